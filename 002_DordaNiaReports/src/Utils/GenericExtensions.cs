@@ -1,0 +1,23 @@
+using System;
+using System.Collections.Generic;
+
+namespace DordaNia.Reports.Utils
+{
+    internal static class GenericExtensions
+    {
+        /// <summary>
+        /// Runs the action eagerly with a zero-based index, then returns the same sequence so the
+        /// caller can keep chaining.
+        /// </summary>
+        public static IEnumerable<T> Each<T>(this IEnumerable<T> list, Action<T, int> action)
+        {
+            int i = 0;
+            foreach (var item in list)
+            {
+                action(item, i++);
+            }
+
+            return list;
+        }
+    }
+}

@@ -1,0 +1,63 @@
+Public MustInherit Class DataTableUtils
+
+    Protected Sub New()
+    End Sub
+
+    ''' <summary>
+    ''' Expects exactly two tables, with table 0 as parent and table 1 as child, and uses only the
+    ''' first relation. Anything else returns Nothing. On a column name clash the parent's column is
+    ''' kept and the child's is dropped.
+    ''' </summary>
+    Public Shared Function FlattenDataSet(ds As System.Data.DataSet) As DataTable
+
+        If ds.Tables.Count <> 2 OrElse ds.Relations.Count = 0 Then
+            Return Nothing
+        End If
+
+        Dim flatTable As New DataTable()
+        Dim parentTable As DataTable = ds.Tables.Item(0)
+        Dim chidTable As DataTable = ds.Tables.Item(1)
+        For Each column As DataColumn In parentTable.Columns
+            flatTable.Columns.Add(column.ColumnName, column.DataType)
+        Next
+
+        For Each column As DataColumn In chidTable.Columns
+            If Not flatTable.Columns.Contains(column.ColumnName) Then
+                flatTable.Columns.Add(column.ColumnName, column.DataType)
+            End If
+        Next
+
+        Dim fc = ds.Relations(0).ChildKeyConstraint
+        Dim relationFilter As String
+
+        ' With child rows, the output has one row per child, and parents with no children are left
+        ' out. With no child rows at all, each parent appears once and the child columns are
+        ' DBNull.
+        If chidTable.Rows.Count > 0 Then
+            For Each chidRow As DataRow In chidTable.Rows
+                ' Key values are quoted as text, e.g. ParentId = '5', one clause per relation
+                ' column joined by AND.
+                relationFilter = String.Join(" AND ", fc.Columns.Select(Function(column As DataColumn, index As Integer) $"{fc.RelatedColumns(index).ColumnName} = '{chidRow(column.ColumnName)}'"))
+
+                Dim parentRow = parentTable.Select(relationFilter).FirstOrDefault()
+                Dim flattenRow = flatTable.NewRow()
+                For Each column As DataColumn In flatTable.Columns
+                    flattenRow(column.ColumnName) = If(parentTable.Columns.Contains(column.ColumnName), parentRow(column.ColumnName), chidRow(column.ColumnName))
+                Next
+                flatTable.Rows.Add(flattenRow)
+            Next
+        Else
+            For Each parentRow As DataRow In parentTable.Rows
+                Dim flattenRow = flatTable.NewRow()
+                For Each column As DataColumn In flatTable.Columns
+                    flattenRow(column.ColumnName) = If(parentTable.Columns.Contains(column.ColumnName), parentRow(column.ColumnName), DBNull.Value)
+                Next
+                flatTable.Rows.Add(flattenRow)
+            Next
+        End If
+
+        Return flatTable
+
+    End Function
+
+End Class

@@ -1,0 +1,114 @@
+Imports Serilog
+Imports System.Runtime.CompilerServices
+Imports System.Windows.Threading
+
+Module FormExtensions
+    ''' <summary>
+    ''' Call this extension method to make sure that the given checked list box has all checkboxes unchecked.
+    ''' </summary>
+    <Extension>
+    Public Sub UncheckAll(control As CheckedListBox)
+        For Each index As Integer In control.CheckedIndices
+            control.SetItemChecked(index, False)
+        Next
+    End Sub
+
+    <Extension>
+    Public Sub CheckItem(Of TItem)(control As CheckedListBox, predicate As Func(Of TItem, Boolean))
+        For i = 0 To control.Items.Count - 1
+            ' CType throws if an item is not a TItem. Items that fail the predicate are left as
+            ' they are, never unchecked.
+            Dim item = CType(control.Items(i), TItem)
+
+            If predicate.Invoke(item) Then
+                control.SetItemChecked(i, True)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows confirmation message, returns the button that was clicked (Yes or No)
+    ''' </summary>
+    <Extension>
+    Public Function ShowConfirm(form As Form, message As String, Optional ByVal title As String = "Confirmation") As DialogResult
+        Return MessageBox.Show(form, message, title, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+    End Function
+
+    ''' <summary>
+    ''' Shows an Unsuccessful message
+    ''' </summary>
+    ''' <param name="sourceForm">The Form of which the Exception occured in</param>
+    ''' <param name="ex">The Exception that was caught</param>
+    ''' <param name="title">Custom Title, Optional</param>
+    <Extension>
+    Sub ShowErrorMessage(sourceForm As Form, ex As Exception, Optional title As String = "Unsuccessful")
+        ' The full exception goes to the log, while the dialog shows only messages.
+        Log.Error(ex, "Generic Error {formName}", sourceForm.Name)
+
+        Dim message As String = ex.Message
+
+        ' Message priority is an aggregate inner exception's messages, then a single inner
+        ' exception's message, then the outer message. Only one level of nesting is looked at.
+        Dim inner = ex.InnerException
+        If inner IsNot Nothing Then
+            message = inner.Message
+        End If
+
+        Dim inneraggrerate As AggregateException = TryCast(ex.InnerException, AggregateException)
+
+        If inneraggrerate IsNot Nothing Then
+            message = String.Join(Environment.NewLine, inneraggrerate.InnerExceptions.Select(Function(e) e.Message))
+        End If
+
+        Call sourceForm.ShowErrorMessage(message, title)
+    End Sub
+
+    ''' <summary>
+    ''' Shows an ERROR message, thread-safe so it won't crash the thread if called from other threads
+    ''' </summary>
+    ''' <param name="errorMessage">Main message to show</param>
+    ''' <param name="title">Title for the MessageBox</param>
+    <Extension>
+    Sub ShowErrorMessage(form As Form, errorMessage As String, Optional title As String = "Unsuccessful")
+        ' Off the UI thread, Invoke blocks the caller until the dialog closes, and the given form
+        ' owns it. On the UI thread, frmMDIParent.Instance owns it.
+        If form.InvokeRequired Then
+            form.Invoke(Sub()
+                            MessageBox.Show(form, errorMessage, title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        End Sub)
+
+            Exit Sub
+        End If
+
+        MessageBox.Show(frmMDIParent.Instance, errorMessage, title, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+    End Sub
+
+    ''' <summary>
+    ''' Utility extension method that executes a given action when the form is first loaded.
+    ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
+    Public Sub RunOnLoaded(form As Form, action As Action)
+        Dim timer As DispatcherTimer = Nothing
+        ' This DispatcherTimer constructor starts the timer right away. Turning it off first makes
+        ' the action run only once. The Loaded priority lets pending layout work finish first. It
+        ' uses the calling thread's dispatcher, so call it from the UI thread.
+        timer = New DispatcherTimer(TimeSpan.FromMilliseconds(1), DispatcherPriority.Loaded,
+                                    Sub()
+                                        timer.IsEnabled = False
+                                        action?.Invoke()
+                                    End Sub, Dispatcher.CurrentDispatcher)
+    End Sub
+
+    ''' <summary>
+    ''' Utility extension method that executes a given action when the form is first loaded.
+    ''' </summary>
+    <System.Runtime.CompilerServices.Extension()>
+    Public Sub RunOnLoaded(form As Form, action As Func(Of Task))
+        Dim timer As DispatcherTimer = Nothing
+        timer = New DispatcherTimer(TimeSpan.FromMilliseconds(1), DispatcherPriority.Loaded,
+                                    Async Sub()
+                                        timer.IsEnabled = False
+                                        Await action()
+                                    End Sub, Dispatcher.CurrentDispatcher)
+    End Sub
+End Module

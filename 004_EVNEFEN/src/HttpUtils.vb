@@ -1,0 +1,13 @@
+Imports System.Net.Http
+Imports System.Threading.Tasks
+
+Public Class HttpUtils
+    ''' <summary>
+    ''' The caller owns the returned stream and must dispose it. A non-success HTTP status throws.
+    ''' </summary>
+    Public Shared Async Function LoadImageStream(imageUrl As String) As Task(Of System.IO.Stream)
+        Dim httpClient = New HttpClient()
+        Return Await httpClient.GetStreamAsync(imageUrl)
+    End Function
+
+End Class

@@ -1,0 +1,67 @@
+Imports EVNEFEN
+Imports System.Runtime.InteropServices
+Imports System.Runtime.CompilerServices
+
+Namespace Global.Microsoft.Office.Interop.Excel
+
+    ''' <summary>
+    ''' Only the members declared here can be called through this embedded type. Type equivalence
+    ''' relies on the GUID matching Excel's Workbooks interface.
+    ''' </summary>
+    <ComImport()> _
+    <Guid("000208DB-0000-0000-C000-000000000046")> _
+    <TypeIdentifier()> _
+    Public Interface Workbooks
+        Inherits IEnumerable
+
+        ''' <summary>
+        ''' LCIDConversion(1) inserts the locale id as the second argument, after Template. Omitting
+        ''' Template creates a workbook with Excel's default sheets.
+        ''' </summary>
+        <MethodImpl(MethodImplOptions.InternalCall)> _
+        <DispId(181)> _
+        <LCIDConversion(1)> _
+        Function Add(<[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Template As Object) As <MarshalAs(UnmanagedType.Interface)> Workbook
+
+        ''' <summary>
+        ''' This closes every open workbook in the application, not just one. Excel may prompt to
+        ''' save any workbook with unsaved changes.
+        ''' </summary>
+        <MethodImpl(MethodImplOptions.InternalCall)> _
+        <DispId(277)> _
+        <LCIDConversion(0)> _
+        Sub Close()
+
+        ''' <summary>
+        ''' Index may be a workbook name or a 1-based position, so (1) is the first open workbook,
+        ''' not the second.
+        ''' </summary>
+        <DispId(0)> _
+        Default ReadOnly Property _Default(<[In](), MarshalAs(UnmanagedType.Struct)> ByVal Index As Object) As <MarshalAs(UnmanagedType.Interface)> Workbook
+
+        ''' <summary>
+        ''' Only Filename is required. The locale id travels as the sixteenth argument, after all
+        ''' fifteen declared parameters, per LCIDConversion(15).
+        ''' </summary>
+        <MethodImpl(MethodImplOptions.InternalCall)> _
+        <DispId(1923)> _
+        <LCIDConversion(15)> _
+        Function Open(<[In](), MarshalAs(UnmanagedType.BStr)> ByVal Filename As String, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal UpdateLinks As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal [ReadOnly] As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Format As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Password As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal WriteResPassword As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal IgnoreReadOnlyRecommended As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Origin As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Delimiter As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Editable As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Notify As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Converter As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal AddToMru As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Local As Object, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal CorruptLoad As Object) _
+            As <MarshalAs(UnmanagedType.Interface)> Workbook
+    End Interface
+
+End Namespace

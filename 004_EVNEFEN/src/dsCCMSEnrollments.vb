@@ -1,0 +1,2 @@
+Partial Class dsCCMSEnrollments
+End Class

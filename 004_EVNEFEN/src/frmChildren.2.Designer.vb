@@ -1,0 +1,62 @@
+Partial Class frmChildren
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPersonal As TabPage
+    Friend WithEvents TabNotes As TabPage
+    Friend WithEvents txtNotes As TextBox
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents CmpFormChanged1 As cmpFormChanged
+    Friend WithEvents btnClose As Button
+    Friend WithEvents btnAddNew As Button
+    Friend WithEvents gbChildDetails As GroupBox
+    Friend WithEvents chkActive As CheckBox
+    Friend WithEvents cmbIndigenous As ComboBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents cmbFamily As ComboBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents txtDOB As TextBox
+    Friend WithEvents txtCRN As TextBox
+    Friend WithEvents txtChildFirstname As TextBox
+    Friend WithEvents txtChildSurname As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents btnDelete As Button
+    Friend WithEvents lblCRNTick As Label
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents lblChildsAge As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents grpMaleFemale As GroupBox
+    Friend WithEvents rdoFemale As RadioButton
+    Friend WithEvents rdoMale As RadioButton
+    Friend WithEvents grpAttendance As GroupBox
+    Friend WithEvents lblLastDay As Label
+    Friend WithEvents lblFirstDay As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents cmbReligion As ComboBox
+    Friend WithEvents btnSave As Button
+    Friend WithEvents TabImm As TabPage
+    Friend WithEvents lblImmunisationCurrentAge As Label
+    Friend WithEvents TabWaitingList As TabPage
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents cmbPriority As ComboBox
+    Friend WithEvents lblWaitingListUnsaved As Label
+    Friend WithEvents DataGridView3 As DataGridView
+    Friend WithEvents Label18 As Label
+    Friend WithEvents txtWaitListComments As TextBox
+    Friend WithEvents btnWaitListAdd As Button
+    Friend WithEvents txtDateApplied As TextBox
+    Friend WithEvents TabHealth As TabPage
+    Friend WithEvents txtAllergies As TextBox
+    Friend WithEvents txtMedication As TextBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents txtDateRequired As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents gdxImmunisations As Janus.Windows.GridEX.GridEX
+
+End Class

@@ -1,0 +1,59 @@
+Partial Class frmChildren
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents butClearImm As System.Windows.Forms.Button
+    Friend WithEvents lblImmNotes As System.Windows.Forms.Label
+    Friend WithEvents txtImmNotes As System.Windows.Forms.TextBox
+    Friend WithEvents txtImmWarning As System.Windows.Forms.TextBox
+    Friend WithEvents butPrintImmRecord As System.Windows.Forms.Button
+    Friend WithEvents lblEnrolmentLastUpdated As System.Windows.Forms.Label
+    Friend WithEvents butToday As System.Windows.Forms.Button
+    Friend WithEvents txtEnrolmentLastUpdated As System.Windows.Forms.TextBox
+    Friend WithEvents lblNonEnglish As System.Windows.Forms.Label
+    Friend WithEvents lblDisabilities As System.Windows.Forms.Label
+    Friend WithEvents cmbNonEnglish As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbDisabilities As System.Windows.Forms.ComboBox
+    Friend WithEvents butBond As System.Windows.Forms.Button
+    Friend WithEvents lblSchool As System.Windows.Forms.Label
+    Friend WithEvents cmbSchool As System.Windows.Forms.ComboBox
+    Friend WithEvents TabTransport As System.Windows.Forms.TabPage
+    Friend WithEvents KmGroupBox1 As KMGroupBox
+    Friend WithEvents btnBookingInsert As System.Windows.Forms.Button
+    Friend WithEvents btnBookingDelete As System.Windows.Forms.Button
+    Friend WithEvents grdBookings As Janus.Windows.GridEX.GridEX
+    Friend WithEvents txtChildGuid As System.Windows.Forms.TextBox
+    Friend WithEvents txtFamilyGuid As System.Windows.Forms.TextBox
+    Friend WithEvents lblChildGuid As System.Windows.Forms.Label
+    Friend WithEvents lblFamilyGuid As System.Windows.Forms.Label
+    Friend WithEvents ChildName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ChildrenGuid As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ChildID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txtEstimatedHours As System.Windows.Forms.TextBox
+    Friend WithEvents txtEstimatedPercentage As System.Windows.Forms.TextBox
+    Friend WithEvents lblDisplayChildGuid As System.Windows.Forms.Label
+    Friend WithEvents DayName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ClassSessionName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TOC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents chkIsEligibleForPreSchoolHours As System.Windows.Forms.CheckBox
+    Friend WithEvents dtpWaitingListApplied As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpWaitingListRequired As System.Windows.Forms.DateTimePicker
+    Friend WithEvents chkNotEstimateFeeRelief As System.Windows.Forms.CheckBox
+    Friend WithEvents chkIsSchoolAge As System.Windows.Forms.CheckBox
+    Friend WithEvents FaCSIAEntlAdjustCPOFR1 As EVNEFEN.CCMSCPOFRInterface.FaCSIAEntlAdjustCPOFR
+    Friend WithEvents gdxImmLog As Janus.Windows.GridEX.GridEX
+    Friend WithEvents butPrintImmLog As System.Windows.Forms.Button
+    Friend WithEvents butCopyChildGuid As System.Windows.Forms.Button
+    Friend WithEvents chkKindyHubFlag As System.Windows.Forms.CheckBox
+    Friend WithEvents butCopyToNewCentre As System.Windows.Forms.Button
+    Friend WithEvents cmbChildGroups As System.Windows.Forms.ComboBox
+    Friend WithEvents lblChildGroup As System.Windows.Forms.Label
+    Friend WithEvents grpTransportComment As System.Windows.Forms.GroupBox
+    Friend WithEvents lblTransportComment As System.Windows.Forms.Label
+    Friend WithEvents txtTransportRollComment As System.Windows.Forms.TextBox
+    Friend WithEvents TabQKFS As System.Windows.Forms.TabPage
+    Friend WithEvents chkQKFS_Include As System.Windows.Forms.CheckBox
+
+End Class

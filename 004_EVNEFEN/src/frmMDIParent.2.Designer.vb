@@ -1,0 +1,55 @@
+Partial Class frmMDIParent
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripStatusLoggedOn As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents tsbEnrolments As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents mnuInformalEnrolment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFormaliseEnrolment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateEnrolmentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CancelEnrolmentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QueryEnrolmentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsbSettings As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbEnrolments2 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents CreateEnrolmentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CancelEnrolmentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlsKM As System.Windows.Forms.ToolStrip
+    Friend WithEvents tlsCCMS As System.Windows.Forms.ToolStrip
+    Friend WithEvents SetDatabaseLocationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestFormToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CentreDetailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateEnrolmentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsbPayments As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbVacancies As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ProgramLocation As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents CreateASingleEnrolmentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsEziPaymentsCCMS As ToolStripDropDownButton
+    Friend WithEvents CustomersToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents UploadPaymentsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DownloadPaymentsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EziPaymentReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents tsbQueryAttendance As ToolStripButton
+    Friend WithEvents ToolStripButtonCreateAttendance As ToolStripButton
+    Friend WithEvents ISSToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CreateISSClaimToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents QueryISClaimToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As ToolStripSeparator
+    Friend WithEvents tsbFamilies As ToolStripButton
+    Friend WithEvents tsbChildren As ToolStripButton
+    Friend WithEvents tsbGenerate As ToolStripButton
+    Friend WithEvents tsbSettings1 As ToolStripDropDownButton
+    Friend WithEvents DatabaseLocationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BuildDatabaseComponentsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ManageListToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BackgroundColorToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CentreDetailsToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents StatementMessageToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClassesSessionsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClassificationCodesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MigrateToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents tsbReports As ToolStripDropDownButton
+    Friend WithEvents AccountsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ListsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AbsencesToolStripMenuItem As ToolStripMenuItem
+End Class

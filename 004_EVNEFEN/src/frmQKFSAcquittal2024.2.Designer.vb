@@ -1,0 +1,66 @@
+Partial Class frmQKFSAcquittal2024
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents QKFSSetup As TabControl
+    Friend WithEvents tpForescasts As TabPage
+    Friend WithEvents Button1 As Button
+    Friend WithEvents txtForecastGuid As TextBox
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents lblUploadComplete As Label
+    Friend WithEvents lblReturnMessage As Label
+    Friend WithEvents chkUseTestLink1 As CheckBox
+    Friend WithEvents butSendAcquittal2 As Button
+    Friend WithEvents butSendAcquittal1 As Button
+    Friend WithEvents Label11 As Label
+    Friend WithEvents txtForecastServiceType As TextBox
+    Friend WithEvents lblEndDate As Label
+    Friend WithEvents lblStartDate As Label
+    Friend WithEvents txtEndYW As TextBox
+    Friend WithEvents txtStartYW As TextBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents butRemoveProgramToForecast As Button
+    Friend WithEvents butAddProgramToForecast As Button
+    Friend WithEvents lblIncludeProgram As Label
+    Friend WithEvents cboAddProgram As ComboBox
+    Friend WithEvents dgvDisplayProgramsForecast As DataGridView
+    Friend WithEvents ProgramName As DataGridViewTextBoxColumn
+    Friend WithEvents QKFSForecastProgramsGuid As DataGridViewTextBoxColumn
+    Friend WithEvents QKFSProgramGuid As DataGridViewTextBoxColumn
+    Friend WithEvents txtForecastStatus As TextBox
+    Friend WithEvents lblForecastStatus As Label
+    Friend WithEvents txtForecastDescription As TextBox
+    Friend WithEvents lblForecastDescription As Label
+    Friend WithEvents lblSoftware As Label
+    Friend WithEvents txtSoftware As TextBox
+    Friend WithEvents lblForecastType As Label
+    Friend WithEvents txtForecastName As TextBox
+    Friend WithEvents lblForecastName As Label
+    Friend WithEvents dgvForecasts As DataGridView
+    Friend WithEvents QKFSForecastsGuid As DataGridViewTextBoxColumn
+    Friend WithEvents ForecastName As DataGridViewTextBoxColumn
+    Friend WithEvents Year As DataGridViewTextBoxColumn
+    Friend WithEvents ForcastPeriod As DataGridViewTextBoxColumn
+    Friend WithEvents Type As DataGridViewTextBoxColumn
+    Friend WithEvents YourDescription As DataGridViewTextBoxColumn
+    Friend WithEvents StartYearWeek As DataGridViewTextBoxColumn
+    Friend WithEvents EndYearWeek As DataGridViewTextBoxColumn
+    Friend WithEvents Status As DataGridViewTextBoxColumn
+    Friend WithEvents tpTerms As TabPage
+    Friend WithEvents butCreateProgramDays As Button
+    Friend WithEvents lblSelectForecast As Label
+    Friend WithEvents cboForecastsTerms As ComboBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents dgvQKFSProgramsTerms As DataGridView
+    Friend WithEvents QKFSProgramName_Terms As DataGridViewTextBoxColumn
+    Friend WithEvents QKFSProgramsGuidForTerms As DataGridViewTextBoxColumn
+    Friend WithEvents butSaveWeek As Button
+    Friend WithEvents gbxDays As GroupBox
+    Friend WithEvents lblSelectAProgramMessage As Label
+    Friend WithEvents gridexQKFSProgramDays As Janus.Windows.GridEX.GridEX
+    Friend WithEvents but3 As Button
+    Friend WithEvents but4 As Button
+    Friend WithEvents but2 As Button
+    Friend WithEvents but1 As Button
+
+End Class

@@ -1,0 +1,3 @@
+namespace VALLANOR.CCS.Client.Entities.AccountManagement
+{
+}

@@ -1,0 +1,76 @@
+namespace VALLANOR.CCS.Client.Json
+{
+    using System;
+    using System.Collections.Generic;
+    using System.Reflection;
+    using VALLANOR.CCS.Client.Extensions;
+    using Newtonsoft.Json;
+    using Newtonsoft.Json.Serialization;
+
+    public class CustomContractResolver : DefaultContractResolver
+    {
+        private readonly JsonPropertyBehaviourAttribute _defaultPropertyBehaviour = JsonPropertyBehaviourAttribute.Default;
+
+        public CustomContractResolver() { }
+
+        internal CustomContractResolver(JsonPropertyBehaviourAttribute defaultPropertyBehaviour)
+        {
+            this._defaultPropertyBehaviour = defaultPropertyBehaviour ?? JsonPropertyBehaviourAttribute.Default;
+        }
+
+        protected override IList<Newtonsoft.Json.Serialization.JsonProperty> CreateProperties(Type type, MemberSerialization memberSerialization)
+        {
+            return base.CreateProperties(type, memberSerialization);
+        }
+
+        /// <summary>
+        /// Every member is wrapped so serialization honours JsonPropertyBehaviourAttribute and null
+        /// strings are written as "".
+        /// </summary>
+        protected override Newtonsoft.Json.Serialization.JsonProperty CreateProperty(MemberInfo member, MemberSerialization memberSerialization)
+        {
+            var property = base.CreateProperty(member, memberSerialization);
+            var behaviour = member.GetCustomAttribute<JsonPropertyBehaviourAttribute>() ?? _defaultPropertyBehaviour;
+            var propertyInfo = member as PropertyInfo;
+
+            property.ShouldSerialize = instance => this.ShouldSerialize(instance, propertyInfo, behaviour);
+            // Whether a member is read back depends only on its behaviour, never on the incoming
+            // value.
+            property.ShouldDeserialize = value => behaviour.CanBeDeserialised();
+
+            if (propertyInfo != null)
+            {
+                // Fields keep the default value provider; only properties get the null-to-empty
+                // conversion.
+                property.ValueProvider = new NullToEmptyStringValueProvider(propertyInfo);
+            }
+
+            return property;
+        }
+
+        /// <summary>
+        /// Reads the property directly rather than through the value provider, so a null string is
+        /// still seen as null here.
+        /// </summary>
+        private bool ShouldSerialize(object instance, PropertyInfo property, JsonPropertyBehaviourAttribute behaviourAttribute)
+        {
+            if (!behaviourAttribute.CanBeSerialized())
+            {
+                return false;
+            }
+
+            if (!behaviourAttribute.IgnoreIfNullOrEmpty)
+            {
+                return true;
+            }
+
+            var value = property.GetValue(instance);
+
+            // Null or whitespace strings are omitted only when IgnoreIfNullOrEmpty is set;
+            // otherwise a null string is written as "" by the value provider.
+            return value != null && !(value is string && string.IsNullOrWhiteSpace((string)value));
+        }
+
+        public static readonly CustomContractResolver Instance = new CustomContractResolver();
+    }
+}
