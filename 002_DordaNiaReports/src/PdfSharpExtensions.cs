@@ -13,10 +13,10 @@ namespace DordaNia.Reports
     public static class PdfSharpExtensions
     {
         /// <summary>
-        /// Columns are added with no width and rows with no cells filled; zero for either gives an
-        /// empty table.
+        /// Columns are added with no width and rows with no cells filled; the table holds one row
+        /// unless told otherwise, so callers can fill row 0 at once.
         /// </summary>
-        public static Table AddTable(this Section section, int columns = 0, int rows = 0)
+        public static Table AddTable(this Section section, int columns = 0, int rows = 1)
         {
             var table = section.AddTable();
 

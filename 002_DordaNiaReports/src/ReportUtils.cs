@@ -21,6 +21,7 @@ namespace DordaNia.Reports
 				case ReportColumnValueType.Date:
 				case ReportColumnValueType.DateTime:
 				case ReportColumnValueType.Currency:
+				case ReportColumnValueType.ColumnHeader:
 					return col.ColumnValue;
 
 				case ReportColumnValueType.Boolean:

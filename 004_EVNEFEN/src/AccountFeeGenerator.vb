@@ -206,7 +206,7 @@ Public Class AccountFeeGenerator
                                         (Select concat(cl.Code, ' - ', s.Name) From Classifications as cl Inner Join Sessions as s On cl.ClassificationsGuid = s.ClassGuid Where s.SessionsGuid = AccountTransactions.EntryGuid) as xSessionDescription,
                                         (Select cl.TypeOfCare From Classifications as cl Inner Join Sessions as s On cl.ClassificationsGuid = s.ClassGuid Where s.SessionsGuid = AccountTransactions.EntryGuid) as xTypeOfCare
                                     from AccountTransactions
-                                    Where EntryType In ({CInt(TransactionEntryTypes.kChild)})
+                                    Where EntryType In ({CInt(EntryTypes.Fees)})
                                         And YearWeek = @YearWeek
                                         And ChildGUID = '{ChildGUID}'   
                                         Order By TransDate"
@@ -379,7 +379,7 @@ Public Class AccountFeeGenerator
             ' them. Without a valid enrolment, none are added back.
             If UCase(clsCentreDetails.State) = "QLD" Then
                 'Delete state funding can not be calculated
-                ExecuteParameterized($"Delete From AccountTransactions Where ChildGuid = '{ChildGUID}' and YearWeek = @YearWeek and EntryType = {CInt(TransactionEntryTypes.StateFunding)} ",
+                ExecuteParameterized($"Delete From AccountTransactions Where ChildGuid = '{ChildGUID}' and YearWeek = @YearWeek and EntryType = {CInt(EntryTypes.StateFunding)} ",
                                      New MySqlParameter("@YearWeek", strYearWeek))
                 If Not hasValidEnrolment Then
                     RaiseProgressMessage("State Funding Not Included")
@@ -419,7 +419,7 @@ Public Class AccountFeeGenerator
         ' saved above was written before Start Strong was recalculated.
         If UCase(clsCentreDetails.State) = "NSW" Then
             'Delete NSW StartStrong can not be calculated
-            ExecuteParameterized($"Delete From AccountTransactions Where ChildGuid = '{ChildGUID}' and YearWeek = @YearWeek and EntryType = {CInt(TransactionEntryTypes.StateFunding)} ",
+            ExecuteParameterized($"Delete From AccountTransactions Where ChildGuid = '{ChildGUID}' and YearWeek = @YearWeek and EntryType = {CInt(EntryTypes.StateFunding)} ",
                                  New MySqlParameter("@YearWeek", strYearWeek))
             clsCCSCalculator.CalcNSWStartStrong(ChildGUID.ToString, strYearWeek, FamilyGUID.ToString)
             RefreshAccountSummaryTable(strYearWeek, Guid.Parse(FamilyGUID.ToString), Nothing)
@@ -517,7 +517,7 @@ Public Class AccountFeeGenerator
         SummariseAccountTransactions(yearWeek, Guid.Parse(childGuid), Guid.Parse(familyGuid), accountSummaryRow)
 
         'Check if we have family maximum hours set for FeeRelief calculation
-        If BoolCheck(GetParameterizedValue($"Select IsEstimatedFeeRelief From AccountTransactions Where EntryType = {CInt(TransactionEntryTypes.AdditionalFee)} And YearWeek = @YearWeek And ChildGuid = @ChildGuid  LIMIT 1",
+        If BoolCheck(GetParameterizedValue($"Select IsEstimatedFeeRelief From AccountTransactions Where EntryType = {CInt(EntryTypes.CCB)} And YearWeek = @YearWeek And ChildGuid = @ChildGuid  LIMIT 1",
                                            New MySqlParameter("@YearWeek", yearWeek), New MySqlParameter("@ChildGuid", childGuid))) Then
             accountSummaryRow("FamilyPercentage") = (DecCheck(GetParameterizedValue("Select ChildEstimatedPercentage From Children Where Visible = True And ChildrenGuid = @ChildGuid  LIMIT 1",
                                                                                       New MySqlParameter("@ChildGuid", childGuid))))
@@ -587,7 +587,7 @@ Public Class AccountFeeGenerator
         Dim sqlCommand = $"Update AccountTransactions Set 
 	             AdditionalFeeGuid = '{bcpSupportId}'
 	            ,AdditionalFeeAmount = Amount * -1
-            Where EntryType = {CInt(TransactionEntryTypes.kChild)} 
+            Where EntryType = {CInt(EntryTypes.Fees)} 
                  And YearWeek = @YearWeek 
                  And ChildGuid = @ChildGuid"
 

@@ -163,7 +163,7 @@ Public Class BookingManager
                     accTransRow("CentreGuid") = clsCentreDetails.CentreGUID
                     ' The load query filters on EntryType = 2. This value has to name the same
                     ' entry type, or the row is not found on the next run.
-                    accTransRow("EntryType") = CInt(EntryType.BookingEntry).ToString()
+                    accTransRow("EntryType") = CInt(EntryTypes.Fees).ToString()
                     accTransRow("YearWeek") = yw
                     accTransRow("ThirdPartyGuid") = templateSession("ThirdPartyGuid")
                     accTransRow("ThirdPartyAmount") = templateSession("ThirdPartyAmount")

@@ -1,4 +1,5 @@
 Imports VALLANOR.CCS.Client
+Imports EVNEFEN.clsYearWeekDates
 
 
 Public Class CCMSv2Operations

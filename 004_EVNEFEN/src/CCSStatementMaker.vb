@@ -163,8 +163,8 @@ Public Class CCSStatementMaker
                     ' Selects every non-fee entry, plus fee entries only where FeeGenerated is
                     ' true. Date order makes the running balances follow the statement dates.
                     strSQL = " Select * from AccountTransactions" &
-                             " Where  (EntryType <> " & eEntryTypes.Fees &
-                             " Or (FeeGenerated = True And EntryType= " & eEntryTypes.Fees & ") )  " &
+                             " Where  (EntryType <> " & EntryTypes.Fees &
+                             " Or (FeeGenerated = True And EntryType= " & EntryTypes.Fees & ") )  " &
                              " And " & $" TransDate between {SqlDate(StartDate)}  And {SqlDate(EndDate)}  And " &
                              " ChildGUID  = '" & ChildsGUIDValue & "'" &
                              " Order By TransDate "
@@ -210,7 +210,7 @@ Public Class CCSStatementMaker
                             SignedInDateTime = ""
                             SignedOutDateTime = ""
                             Select Case NumCheck(tr("EntryType"))
-                                Case eEntryTypes.Fees
+                                Case EntryTypes.Fees
                                     ' An excursion gets its own row before the fee row, and its
                                     ' cost is added on top of the fee Amount.
                                     If Not String.IsNullOrEmpty(tr("ExcursionGuid").ToString) Then
@@ -257,7 +257,7 @@ Public Class CCSStatementMaker
                                     Balance = Balance + Fees
                                     FamilyBalance = FamilyBalance + Fees
                                     WasAbsent = If(BoolCheck(tr("Absent")), "(A)", " ")
-                                Case eEntryTypes.Fees_Adjustment
+                                Case EntryTypes.Surcharge
 
                                     Description = tr("Description").ToString
                                     Decimal.TryParse(tr("Amount").ToString, Fees)
@@ -266,32 +266,32 @@ Public Class CCSStatementMaker
                                     Balance = Balance + Fees
                                     FamilyBalance += Fees
 
-                                Case eEntryTypes.Family_Day_Care_Return
+                                Case EntryTypes.CCB
                                     ' Shown indented, in the FeeRelief column, and subtracted.
                                     Description = "   " & tr("Description").ToString
                                     Decimal.TryParse(tr("Amount").ToString, FeeRelief)
                                     Balance = Balance - FeeRelief
                                     FamilyBalance = FamilyBalance - FeeRelief
 
-                                Case eEntryTypes.Payments
+                                Case EntryTypes.Payment
                                     Decimal.TryParse(tr("Amount").ToString, Payments)
                                     Balance = Balance - Payments
                                     FamilyBalance = FamilyBalance - Payments
 
                                     Description = tr("Description").ToString
-                                Case eEntryTypes.Payment_Reversal
+                                Case EntryTypes.PaymentRefund
                                     Description = tr("Description").ToString
                                     ' A reversal appears in the Payments column but adds to the
                                     ' balance.
                                     Decimal.TryParse(tr("Amount").ToString, Payments)
                                     Balance = Balance + Payments
                                     FamilyBalance = FamilyBalance + Payments
-                                Case eEntryTypes.Preschool_CCS_Payment
+                                Case EntryTypes.QKFS
                                     Description = tr("Description").ToString
                                     Decimal.TryParse(tr("Amount").ToString, Payments)
                                     Balance = Balance - Payments
                                     FamilyBalance = FamilyBalance - Payments
-                                Case eEntryTypes.CCS_Payment
+                                Case EntryTypes.StateFunding
                                     Description = tr("Description").ToString
                                     Decimal.TryParse(tr("Amount").ToString, Payments)
                                     Balance = Balance - Payments

@@ -214,13 +214,13 @@ Public Class CCSStatementMakerSummary
                     DebitType = NumCheck(dRowFees.Item("EntryType"))
                     LastWeek = dRowFees.Item("YearWeek")
                     Select Case DebitType
-                        Case EntryTypes.Payments
+                        Case EntryTypes.Payment
                             AmountPaid = AmountPaid + DecCheck(dRowFees.Item("SumOfAmount"))
                             ReceiptNumber = gblDBConnector.GetSQLValue("Select ReceiptNo from Receipt Where " _
                          & "FamilyGuid = '" & FmlyId.Key.ToString & "' and YearWeek = '" & LastWeek & "' " _
                         & "LIMIT 1")
                         ' Credits reduce the paid amount rather than the amount due.
-                        Case EntryTypes.Credits
+                        Case EntryTypes.PaymentRefund
                             AmountPaid = AmountPaid - DecCheck(dRowFees.Item("SumOfAmount"))
                         Case EntryTypes.Fees
                             ' Fees, hours and third-party amount are assigned, not added, because
@@ -230,12 +230,12 @@ Public Class CCSStatementMakerSummary
                             Fees = DecCheck(dRowFees.Item("SumOfAmount")) + DecCheck(dRowFees.Item("SumOfExcursionCost"))
                             TPFees = DecCheck(dRowFees.Item("SumOfThirdPartyAmount"))
                             AmountPaid = AmountPaid + TPFees
-                        Case EntryTypes.FeeRelief
+                        Case EntryTypes.CCB
                             ' SumOfFeeRelief holds only EntryType 4 amounts.
                             FeeRelief = DecCheck(dRowFees.Item("SumOfFeeRelief"))
-                        Case EntryTypes.Surcharges
+                        Case EntryTypes.Surcharge
                             Surcharges = Surcharges + DecCheck(dRowFees.Item("SumOfAmount"))
-                        Case EntryTypes.SurchargeRelief
+                        Case EntryTypes.SurchargeRefund
                             Surcharges = Surcharges - DecCheck(dRowFees.Item("SumOfAmount"))
                         Case EntryTypes.StateFunding
                             ' SumOfStateFunding holds only EntryType 17 amounts.

@@ -9,7 +9,7 @@ Imports CrystalDecisions.Shared
 ''' <summary>
 ''' Cache wrapper for crtNSWStartStrongByWeek; it creates the report on request.
 ''' </summary>
-<ToolboxBitmapAttribute(GetType(ExportOptions), "report.bmp")> _
+<ToolboxBitmapAttribute(GetType(CrystalDecisions.Shared.ExportOptions), "report.bmp")> _
 Public Class CachedcrtNSWStartStrongByWeek
     Inherits System.ComponentModel.Component
     Implements ICachedReport

@@ -52,7 +52,7 @@ Public Class CrtlExcursionConfirmationsSelection : Implements IPrint
         SQL = " Select DISTINCT concat_ws(' ', Families.GuardiansSurname, Families.GuardiansFirstName) as FamilyName," &
               "Families.ID, Families.FamilyGUID, Families.GuardiansSurname, Families.GuardiansFirstName " &
               "  From AccountTransactions INNER Join Families On AccountTransactions.FamilyGUID = Families.FamilyGUID  " &
-              "WHERE AccountTransactions.EntryType = " & clsEnums.ChildEntryTypes.Excursion & " And AccountTransactions.YearWeek Between '" & SelectedStartWeek & "' And '" & SelectedEndWeek & "' " &
+              "WHERE AccountTransactions.EntryType = " & EntryTypes.Fees & " And AccountTransactions.YearWeek Between '" & SelectedStartWeek & "' And '" & SelectedEndWeek & "' " &
               " Order By Families.GuardiansSurname, Families.GuardiansFirstName "
 
         dtTemp = Vars.gblDBConnector.GetDataTable(SQL)
@@ -149,7 +149,7 @@ Public Class CrtlExcursionConfirmationsSelection : Implements IPrint
               "Families.GuardiansStreet, Families.ID, Classifications_2.Name & '  ' & Classifications_2.Text1 & '  ' & Classifications_2.Text2 AS GuardiansSuburb, " &
               "concat_ws(' ',Classifications.Code, Sessions.Name) AS ClassAndSession, Classifications_1.Name AS Excursion  " & _
               "FROM(((Transactions INNER JOIN Sessions ON Transactions.EntryID = Sessions.ID) INNER JOIN Classifications On Sessions.ClassID = Classifications.ID) LEFT JOIN Classifications As Classifications_1 On Transactions.ExcursionID = Classifications_1.ID) INNER JOIN ((Children INNER JOIN Families On Children.FamilyID = Families.ID) LEFT JOIN Classifications As Classifications_2 On Families.GuardiansSuburbID = Classifications_2.ID) On Transactions.ChildID = Children.ID  " & _
-              "WHERE Transactions.EntryType = " & clsEnums.ChildEntryTypes.Excursion & " and Transactions.YearWeek Between  '" & strStartWeek & "'  and '" & strEndWeek & "' " & _
+              "WHERE Transactions.EntryType = " & EntryTypes.Fees & " and Transactions.YearWeek Between  '" & strStartWeek & "'  and '" & strEndWeek & "' " & _
               "ORDER BY Families.GuardiansSurname, Families.GuardiansFirstName, Children.Surname, Children.FirstName, Transactions.TransDate "
 
         Dim dtTemp As DataTable = Vars.gblDBConnector.GetDataTable(SQL)
@@ -253,7 +253,7 @@ Public Class CrtlExcursionConfirmationsSelection : Implements IPrint
               "FROM(((AccountTransactions INNER JOIN Sessions ON AccountTransactions.EntryGuid = Sessions.SessionsGuid) INNER JOIN Classifications On Sessions.ClassGuid = Classifications.ClassificationsGuid) " &
               "LEFT JOIN Classifications As Classifications_1 On AccountTransactions.ExcursionGuid = Classifications_1.ClassificationsGuid) INNER JOIN ((Children INNER JOIN Families On Children.FamilyGuid = Families.FamilyGuid) LEFT JOIN Classifications As Classifications_2 On Families.GuardiansSuburbGuid = Classifications_2.ClassificationsGuid) " &
               "On AccountTransactions.ChildGuid = Children.ChildrenGuid  " &
-              "WHERE AccountTransactions.EntryType = " & clsEnums.ChildEntryTypes.Excursion & " and AccountTransactions.YearWeek Between  '" & strStartWeek & "'  and '" & strEndWeek & "' " &
+              "WHERE AccountTransactions.EntryType = " & EntryTypes.Fees & " and AccountTransactions.YearWeek Between  '" & strStartWeek & "'  and '" & strEndWeek & "' " &
               "ORDER BY Families.GuardiansSurname, Families.GuardiansFirstName, Children.Surname, Children.FirstName, AccountTransactions.TransDate "
 
 

@@ -36,7 +36,7 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
         lblTypeOfCare.Visible = (clsCentreDetails.CentreType = 1)
         cmbTOC.Visible = (clsCentreDetails.CentreType = 1)
         'Add in the Schools to the ListBox
-        Dim rcd = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & ClassificationType.School & "  and Visible = True " &
+        Dim rcd = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.SchoolsType & "  and Visible = True " &
                                               " order by Name")
         rcd.TableName = "Schools"
         dsReportDataSet.Tables.Add(rcd)
@@ -214,7 +214,7 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
                             & " INNER JOIN Sessions ON AccountTransactions.EntryGuid = Sessions.SessionsGUID)" _
                             & " INNER JOIN Classifications ON Sessions.ClassGUID = Classifications.ClassificationsGUID)" _
                             & " INNER JOIN Classifications AS Classifications_1 ON Children.SchoolGuid = Classifications_1.ClassificationsGUID " _
-                            & " WHERE AccountTransactions.EntryType  = " & EntryType.Booking _
+                            & " WHERE AccountTransactions.EntryType  = " & EntryTypes.Fees _
                             & " And AccountTransactions.YearWeek = '" & SelectedWeek _
                             & "' And AccountTransactions.TransDate In " & weekdays _
                             & " And Classifications_1.ClassificationsGUID In " & SelectedSchoolsGuid _

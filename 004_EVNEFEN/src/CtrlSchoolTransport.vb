@@ -31,7 +31,7 @@ Public Class CtrlSchoolTransport
 
     Private Sub CtrlSchoolTransport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only visible school classifications are listed, sorted by name.
-        Dim dtTable = Vars.gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & ClassificationTypes.Schools & "  and Visible = True order by Name")
+        Dim dtTable = Vars.gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.SchoolsType & "  and Visible = True order by Name")
         dtTable.TableName = "Schools"
         dsReportDataSet.Tables.Add(dtTable)
         ' Because the source is a DataTable, each selected item is a DataRowView.

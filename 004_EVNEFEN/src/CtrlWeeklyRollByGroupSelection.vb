@@ -45,9 +45,9 @@ Public Class CtrlWeeklyRollByGroupSelection
     Private Sub CtrlWeeklyRollSelection_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim dtDataTable As DataTable
-        ' Only visible classes of TypeID.Class are offered, sorted by name.
+        ' Only visible classes of TypeOfClassification.ClassType are offered, sorted by name.
         dtDataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " &
-                                       TypeID.Class & " and Visible = True  order by Name")
+                                       TypeOfClassification.ClassType & " and Visible = True  order by Name")
         dtDataTable.TableName = "Class"
         dsReportDataSet.Tables.Add(dtDataTable)
 

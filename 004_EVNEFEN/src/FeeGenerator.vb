@@ -325,7 +325,7 @@ Public Class FeeGenerator
             CalculatePaymentDue(Temprow)
             ' BSC centres keep fee relief separately for before school, after school and vacation
             ' care. Every other centre type uses the LDC set.
-            If clsCentreDetails.CentreType = TypeOfCentre.BSC Then
+            If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
                 CreateFeeReliefTransactions(Temprow, "BSC")
                 CreateFeeReliefTransactions(Temprow, "ASC")
                 CreateFeeReliefTransactions(Temprow, "VAC")
@@ -609,7 +609,7 @@ Public Class FeeGenerator
         _SessionsTable = gblDBConnector.GetDataTable("Select Sessions.ID as SessionID, Sessions.Name as SessionName," &
                                                "Classifications.Name as ClassName,Classifications.Code & ' - ' & Sessions.Name as SessionDescription, " &
                                                " Hours, Start,Finish,Cost from Sessions,Classifications " &
-                                               " where Classifications.ID = Sessions.ClassID and Classifications.TypeID = " & TypeOfClassification.Session)
+                                               " where Classifications.ID = Sessions.ClassID and Classifications.TypeID = " & TypeOfClassification.ClassType)
 
 
     End Sub
@@ -662,15 +662,15 @@ Public Class FeeGenerator
                 _Data.Tables("CCBSummary").Rows.Add(summRow)
             End If
             Select Case clsCentreDetails.CentreType
-                Case TypeOfCentre.LDC
+                Case TypeOfCentre.LongDayCare
                     UpdateTransaction(Mrow, TypeOfCare.LongDayCare, clsCentreDetails.ServiceCCBApprovalDateLDC)
-                Case TypeOfCentre.OSHC
+                Case TypeOfCentre.Occasional
                     UpdateTransaction(Mrow, TypeOfCare.OccasionalCare, clsCentreDetails.ServiceCCBApprovalDateLDC)
-                Case TypeOfCentre.FDC
+                Case TypeOfCentre.FamilyDayCare
                     UpdateTransaction(Mrow, TypeOfCare.FamilyDayCare, clsCentreDetails.ServiceCCBApprovalDateLDC)
                 ' BSC centres are processed once for each of their three types of care, each with
                 ' its own approval value.
-                Case TypeOfCentre.BSC     'Combined BSC & ASC & VAC
+                Case TypeOfCentre.OSHC     'Combined BSC & ASC & VAC
                     UpdateTransaction(Mrow, TypeOfCare.BeforeSchoolCare, clsCentreDetails.ServiceCCBApprovalDateBSC)
                     UpdateTransaction(Mrow, TypeOfCare.AfterSchoolCare, clsCentreDetails.ServiceCCBApprovalDateASC)
                     UpdateTransaction(Mrow, TypeOfCare.VacationalCare, clsCentreDetails.ServiceCCBApprovalDateVAC)

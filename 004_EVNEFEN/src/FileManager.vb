@@ -1,4 +1,5 @@
 Imports System.IO
+Imports EVNEFEN.Utils
 
 ''' <summary>
 ''' Singleton. The root folder is resolved on first use and then cached for the life of the process.

@@ -84,6 +84,34 @@ Module FormExtensions
     End Sub
 
     ''' <summary>
+    ''' The form forms of the calls below, as written inside a form: ShowErrorMessage(Me, ...).
+    ''' </summary>
+    <Extension>
+    Public Function ShowConfirm(form As Form, sourceForm As Form, message As String, Optional ByVal title As String = "Confirmation") As DialogResult
+        Return sourceForm.ShowConfirm(message, title)
+    End Function
+
+    <Extension>
+    Sub ShowErrorMessage(form As Form, sourceForm As Form, ex As Exception, Optional title As String = "Unsuccessful")
+        sourceForm.ShowErrorMessage(ex, title)
+    End Sub
+
+    <Extension>
+    Sub ShowErrorMessage(form As Form, sourceForm As Form, errorMessage As String, Optional title As String = "Unsuccessful")
+        sourceForm.ShowErrorMessage(errorMessage, title)
+    End Sub
+
+    <Extension>
+    Public Sub RunOnLoaded(form As Form, sourceForm As Form, action As Action)
+        sourceForm.RunOnLoaded(action)
+    End Sub
+
+    <Extension>
+    Public Sub RunOnLoaded(form As Form, sourceForm As Form, action As Func(Of Task))
+        sourceForm.RunOnLoaded(action)
+    End Sub
+
+    ''' <summary>
     ''' Utility extension method that executes a given action when the form is first loaded.
     ''' </summary>
     <System.Runtime.CompilerServices.Extension()>

@@ -74,7 +74,7 @@ Public Class FrmLogin
 
         Dim cn As MySqlConnection = New MySqlConnection(gblConnectionString)
 
-        DailyPassword = CInt(CInt(Day(Today)) * CInt(Month(Today)) * 13)
+        DailyPassword = CInt(CInt(DateAndTime.Day(Today)) * CInt(Month(Today)) * 13)
 
         Dim CheckPassword As String = "kindy"
         If UsernameTextBox.Text = CheckPassword And PasswordTextBox.Text = Trim(Str(DailyPassword)) Then
@@ -106,7 +106,7 @@ Public Class FrmLogin
                 cedits.Parameters.AddWithValue("@Password", PasswordTextBox.Text)
 
                 Dim read As MySqlDataReader = cedits.ExecuteReader()
-                clsCentreDetails.IsSamsonPassword = UCase(PasswordTextBox.Text) = UCase("Samson")
+                clsCentreDetails.IsIxririoPassword = UCase(PasswordTextBox.Text) = UCase("Samson")
 
                 If read.Read() Then
                     clsCentreDetails.KMLoginPassword = $"{read("Password1")}"

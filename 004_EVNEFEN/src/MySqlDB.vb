@@ -37,6 +37,15 @@ Public Class MySqlDB
         Return n
     End Function
 
+    Public Property ConnectionType As String
+        Get
+            ' The type is fixed, and assignments are ignored.
+            Return "MYSQL"
+        End Get
+        Set(value As String)
+        End Set
+    End Property
+
     Public Function GetDBConnection() As MySqlConnection
         Try
             Return New MySqlConnection(gblConnectionString)
@@ -63,6 +72,24 @@ Public Class MySqlDB
     Public Function GetDataReader(ByVal cmd As MySqlCommand) As MySqlDataReader
         Dim dataReader As MySqlDataReader = cmd.ExecuteReader()
         Return dataReader
+    End Function
+
+    ''' <summary>
+    ''' The reader runs on the caller's connection, which must already be open and stays open.
+    ''' </summary>
+    Public Function ExecuteQuery(ByVal qry As String, ByVal conn As MySqlConnection) As MySqlDataReader
+        Dim cmd As New MySqlCommand(qry, conn)
+        Return cmd.ExecuteReader()
+    End Function
+
+    Public Function TableExists(ByVal tblName As String) As Boolean
+        Using conn As New MySqlConnection(gblConnectionString)
+            Dim cmd As New MySqlCommand("SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES Where table_SCHEMA = @schema And table_name = @table", conn)
+            cmd.Parameters.AddWithValue("@schema", Vars.gblXMLDB.DatabaseName)
+            cmd.Parameters.AddWithValue("@table", tblName)
+            conn.Open()
+            Return CInt(cmd.ExecuteScalar()) > 0
+        End Using
     End Function
 
     Public Function GetDataTable(ByVal sql As String) As DataTable
@@ -201,7 +228,7 @@ Public Class MySqlDB
         End Try
     End Sub
 
-    Public Sub AddField(ByVal colName As String, ByVal tblName As String, ByVal colType As ColType, ByVal size As Integer)
+    Public Sub AddField(ByVal colName As String, ByVal tblName As String, ByVal colType As ColType, Optional ByVal size As Integer = 0)
         Dim conn As New MySqlConnection(gblConnectionString)
 
         Try

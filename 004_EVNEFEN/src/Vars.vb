@@ -387,7 +387,7 @@ Public Module Vars
     Public Function GetChildGroupsList() As DataSet
         If dsChildGroups Is Nothing Then
             Dim ds As New DataSet
-            Dim dt As DataTable = gblDBConnector.GetDataTable("Select * from Classifications where TypeID=" & TypeOfClassification.ChildGroup)
+            Dim dt As DataTable = gblDBConnector.GetDataTable("Select * from Classifications where TypeID=" & TypeOfClassification.ChildGroups)
             dt.TableName = "ChildGroups"
             ds.Tables.Add(dt)
             dsChildGroups = ds

@@ -1,5 +1,5 @@
 'Mouse stuff 
-Module Win32
+Class Win32
     ''' <summary>
     ''' Keep the CallBack delegate referenced for as long as the hook is installed. Otherwise
     ''' garbage collection can free it while Windows still calls it.
@@ -24,4 +24,4 @@ Module Win32
         Public y As Integer
     End Structure
 
-End Module
+End Class

@@ -436,7 +436,7 @@ Public Class clsAccountGenerator
                             ,time_format(t.SignedTimeOut, '%H:%i') as AttendanceTimeOut
                             ,t.*
                         From AccountTransactions as t")
-        sql.Append($" Where t.YearWeek = '{EscapeSql(YW)}' And t.EntryType = {CInt(EntryType.eAttendance)} ")
+        sql.Append($" Where t.YearWeek = '{EscapeSql(YW)}' And t.EntryType = {CInt(EntryTypes.Fees)} ")
         sql.Append($"   And t.ChildGuid = '{childGuid}' ")
         sql.Append($"   And t.FeeGenerated = {gblDBConnector.GetBool(True)} ")
 
@@ -486,7 +486,7 @@ Public Class clsAccountGenerator
                 dr = dt.NewRow
                 dr("TransDate") = modLibrary.GetDateFromDayOfWeek(modDateRoutines.GetMondayDateFromYW(YW), i)
                 dr("ChildGuid") = childGuid.ToString
-                dr("EntryType") = CInt(EntryType.eAttendance)
+                dr("EntryType") = CInt(EntryTypes.Fees)
                 dr("YearWeek") = YW
                 dr("absenceDocumentHeld") = False
                 dr("Absent") = False
@@ -524,7 +524,7 @@ Public Class clsAccountGenerator
 
         ' No child filter here, so the counts cover every child's attendance in the week, grouped
         ' by class name.
-        rs = gblDBConnector.GetDataTable(" select distinct Classifications.ClassificationsGUID,Classifications.Name from Sessions,AccountTransactions,Classifications where Classifications.ClassificationsGUID = Sessions.ClassGUID and AccountTransactions.EntryGuid = Sessions.SessionsGUID and AccountTransactions.YearWeek = '" & EscapeSql(yw) & "' and AccountTransactions.EntryType = " & EntryType.eAttendance & " order by Classifications.Name")
+        rs = gblDBConnector.GetDataTable(" select distinct Classifications.ClassificationsGUID,Classifications.Name from Sessions,AccountTransactions,Classifications where Classifications.ClassificationsGUID = Sessions.ClassGUID and AccountTransactions.EntryGuid = Sessions.SessionsGUID and AccountTransactions.YearWeek = '" & EscapeSql(yw) & "' and AccountTransactions.EntryType = " & EntryTypes.Fees & " order by Classifications.Name")
 
         For Each dr As DataRow In rs.Rows
             Dim tt As DateTime
@@ -534,7 +534,7 @@ Public Class clsAccountGenerator
 
             drThisAbs("Class") = "    Absences"
 
-            submit = "Select AccountTransactions.AccountTransactionsGUID, AccountTransactions.Transdate, AccountTransactions.Absent, AccountTransactions.SessionHours, AccountTransactions.SessionType from AccountTransactions, Sessions where AccountTransactions.EntryGuid = Sessions.SessionsGUID and AccountTransactions.YearWeek = '" & EscapeSql(yw) & "' and Sessions.ClassGUID = '" & dr("ClassificationsGUID").ToString & "' and AccountTransactions.EntryType = " & EntryType.eAttendance & ""
+            submit = "Select AccountTransactions.AccountTransactionsGUID, AccountTransactions.Transdate, AccountTransactions.Absent, AccountTransactions.SessionHours, AccountTransactions.SessionType from AccountTransactions, Sessions where AccountTransactions.EntryGuid = Sessions.SessionsGUID and AccountTransactions.YearWeek = '" & EscapeSql(yw) & "' and Sessions.ClassGUID = '" & dr("ClassificationsGUID").ToString & "' and AccountTransactions.EntryType = " & EntryTypes.Fees & ""
 
             Dim rsClass As DataTable = gblDBConnector.GetDataTable(submit)
             ' Abs is a non-null copy of Absent, so a null Absent counts as not absent in the
@@ -720,7 +720,7 @@ Public Class clsAccountGenerator
 	                                        IF(trans.FeeGenerated = True Or s.Cost Is Null, trans.Amount, s.Cost) as Amount	
                                         from AccountTransactions as trans
                                         Left Join Sessions as s On trans.EntryGuid = s.SessionsGuid
-                                        where YearWeek between '{EscapeSql(startYearWeek)}' and '{EscapeSql(endYearWeek)}' and ChildGUID = '{childGuid}' and EntryType = {CInt(EntryType.eAttendance)} order by TransDate")
+                                        where YearWeek between '{EscapeSql(startYearWeek)}' and '{EscapeSql(endYearWeek)}' and ChildGUID = '{childGuid}' and EntryType = {CInt(EntryTypes.Fees)} order by TransDate")
     End Function
 
     Public Function GetTemplateData(childGuid As Guid) As DataTable

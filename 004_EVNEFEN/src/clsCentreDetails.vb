@@ -204,7 +204,7 @@ Public Class clsCentreDetails
     Public Shared NSWSEID As String
     Public Shared BPayCustomerPrefix As String = ""
     Public Shared BPayBillerCode As String = ""
-    Friend Shared IsSamsonPassword As Boolean = False
+    Friend Shared IsIxririoPassword As Boolean = False
 
     ''' <summary>
     ''' Builds gblMainFormCaption from the assembly version and CentreName. A blank CentreName (Trim
@@ -464,7 +464,7 @@ Public Class clsCentreDetails
 
     Public Shared ReadOnly Property IsSuperUser As Boolean
         Get
-            Return IsSamsonPassword OrElse UCase(KMLoginPassword) = "<SUPER_USER_PASSWORD>"
+            Return IsIxririoPassword OrElse UCase(KMLoginPassword) = "<SUPER_USER_PASSWORD>"
         End Get
     End Property
 

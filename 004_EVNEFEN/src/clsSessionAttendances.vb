@@ -97,7 +97,7 @@ Public Class clsSessionAttendances
                 sessionOfCare.SessionUnitOfMeasure = If("True".Equals($"{sessionAttRow("IsSessionCostPerHour")}"), "HOUR", "SESSIO")
 
                 'Pre school program or not
-                If clsCentreDetails.CentreType = clsCentreDetails.StaffAndCentreDetailsCentreType.PreSchool Then
+                If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
                     ' For other centre types the flag keeps its default.
                     sessionOfCare.IsPreSchoolProgram = preSchoolHours > 0
                 End If

@@ -5,7 +5,7 @@ Public Class clsTransportRoutines
 
     Public Function GetTransportDetails(ByVal strYearWeek As String, ByVal childId As Integer) As DataTable
 
-        Dim selectedTrans = gblDBConnector.GetDataTable("Select * From Transactions Where YearWeek = '" & Replace(strYearWeek, "'", "''") & "'  and ChildID = " & childId & " and EntryType = " & EntryType.TRANSPORT_CHARGED & "  Order by TransDate")
+        Dim selectedTrans = gblDBConnector.GetDataTable("Select * From Transactions Where YearWeek = '" & Replace(strYearWeek, "'", "''") & "'  and ChildID = " & childId & " and EntryType = " & EntryTypes.Transport & "  Order by TransDate")
         Return selectedTrans
 
     End Function
@@ -15,7 +15,7 @@ Public Class clsTransportRoutines
         Dim dbTransTable As DataTable
 
         ' The SQL range includes the end week, but the loop below never builds a row for it.
-        dbTransTable = gblDBConnector.GetDataTable("Select * From Transactions Where YearWeek >= '" & Replace(StartYearWeek, "'", "''") & "' and YearWeek <='" & Replace(EndYearWeek, "'", "''") & "' and ChildID = " & ChildID & " and EntryType = " & EntryType.TRANSPORT_CHARGED & "  Order by YearWeek")
+        dbTransTable = gblDBConnector.GetDataTable("Select * From Transactions Where YearWeek >= '" & Replace(StartYearWeek, "'", "''") & "' and YearWeek <='" & Replace(EndYearWeek, "'", "''") & "' and ChildID = " & ChildID & " and EntryType = " & EntryTypes.Transport & "  Order by YearWeek")
         Dim transpTable As New DataTable
         transpTable.Columns.Add("ChildID", GetType(Integer))
         transpTable.Columns.Add("TransportID", GetType(Long))
@@ -105,7 +105,7 @@ Public Class clsTransportRoutines
 
     Public Function GetAttendanceAndOrBookings(ByVal strYearWeek As String, ByVal lngChildID As Long) As DataTable
 
-        Dim transactTable = gblDBConnector.GetDataTable("select * from Transactions where YearWeek = '" & Replace(strYearWeek, "'", "''") & "' and ChildID =" & lngChildID & " and EntryType = " & EntryType.ATTENDANCE & " order by TransDate")
+        Dim transactTable = gblDBConnector.GetDataTable("select * from Transactions where YearWeek = '" & Replace(strYearWeek, "'", "''") & "' and ChildID =" & lngChildID & " and EntryType = " & EntryTypes.Fees & " order by TransDate")
         ' The extra Session column starts DBNull on every row for callers to fill.
         transactTable.Columns.Add("Session", GetType(String))
         Return transactTable

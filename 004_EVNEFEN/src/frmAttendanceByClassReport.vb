@@ -6,7 +6,7 @@ Public Class frmAttendanceByClassReport
         MyBase.OnLoad(e)
         ' lbClasses items are DataRowViews of this table, so the ClassificationsGuid and ID
         ' columns read in btnPrint_Click must stay in the select.
-        Dim lObjDataTable As DataTable = gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " & enmClass.mClass & "  and Visible = True  order by Name")
+        Dim lObjDataTable As DataTable = gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " & TypeOfClassification.ClassType & "  and Visible = True  order by Name")
         lObjDataTable.TableName = "Class"
         ds.Tables.Add(lObjDataTable)
         lbClasses.DataSource = lObjDataTable
@@ -68,7 +68,7 @@ Public Class frmAttendanceByClassReport
                   "Classifications.Name As ClassName, Sessions.Name As SessionName, Children.Surname, Children.FirstName, Children.Visible  From Children " &
                   "Left Join ((AccountTransactions as T " &
                   "Left Join Sessions On T.EntryGuid = Sessions.SessionsGuid) Left Join Classifications On Sessions.ClassGuid = Classifications.ClassificationsGuid) ON Children.ChildrenGuid = T.ChildGuid "
-            sql += " WHERE T.YearWeek Between '" & txtStartYW.Text & "' And '" & txtEndYW.Text & "' AND T.EntryType = " & enmTransactionType.ATT & " And T.EntryType = " & enmTransactionType.ATT & " And FeeGenerated = True "
+            sql += " WHERE T.YearWeek Between '" & txtStartYW.Text & "' And '" & txtEndYW.Text & "' AND T.EntryType = " & EntryTypes.Fees & " And T.EntryType = " & EntryTypes.Fees & " And FeeGenerated = True "
             If Not chkIncludeABS.Checked Then
                 sql &= " and T.Absent = 0 "
             End If
@@ -98,7 +98,7 @@ Public Class frmAttendanceByClassReport
                   "INNER Join ((Transactions INNER Join Sessions On Transactions.EntryID = Sessions.ID) INNER Join Classifications On Sessions.ClassID = Classifications.ID) ON Children.ID = Transactions.ChildID "
             ' This branch leaves out ISS sessions and, further down, identifies absences by
             ' SessionType name rather than an Absent flag.
-            sql += " WHERE Transactions.YearWeek Between '" & txtStartYW.Text & "' And '" & txtEndYW.Text & "' AND Transactions.EntryType = " & enmTransactionType.ATT & " And Transactions.EntryType = " & enmTransactionType.ATT & " and Transactions.SessionType <> 'ISS Regular Hrs' and Transactions.SessionType <> 'ISS Absence' " &
+            sql += " WHERE Transactions.YearWeek Between '" & txtStartYW.Text & "' And '" & txtEndYW.Text & "' AND Transactions.EntryType = " & EntryTypes.Fees & " And Transactions.EntryType = " & EntryTypes.Fees & " and Transactions.SessionType <> 'ISS Regular Hrs' and Transactions.SessionType <> 'ISS Absence' " &
                 " AND FeeGenerated = -1 "
             If Not chkIncludeABS.Checked Then
                 sql &= " and Transactions.SessionType <> 'Hrs Additional Absence' " &

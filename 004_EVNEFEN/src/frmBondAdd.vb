@@ -1,5 +1,7 @@
 Imports MySql.Data
 Imports MySql.Data.MySqlClient
+Imports EVNEFEN.clsCentreDetails
+Imports EVNEFEN.clsYearWeekDates
 
 ''' <summary>
 ''' One form serves six modes picked by the constructor string: "Bond Invoice", "Bond Payment",
@@ -84,7 +86,7 @@ Public Class frmBondAdd
                 ' row is added and the list stays empty.
                 Dim dt As DataTable = gblDBConnector _
                     .GetDataTable("Select ID, Name As PayType, ClassificationsGuid FROM Classifications" &
-                                  " WHERE TypeID = " & (Classification.PaymentType) & "  and Visible = True " &
+                                  " WHERE TypeID = " & (TypeOfClassification.PaymentType) & "  and Visible = True " &
                                   " ORDER BY Name")
                 dt.TableName = "PayTypes"
                 If dt.Rows.Count > 0 Then
@@ -190,7 +192,7 @@ Public Class frmBondAdd
         RecDesc = cmbPaymentType.Text
         ' The stored PaymentType is always BondCredit. The chosen combo entry only supplies
         ' PaymentTypeGuid and the description.
-        Paytype = PaymentTypes.BondCredit
+        Paytype = EntryTypes.BondCredit
 
         Try
 
@@ -259,7 +261,7 @@ Public Class frmBondAdd
                         wYWNumb & "'")
                 ' EntryGuid ties this transaction to the receipt through RecieptID.
                 MakeSql(sqlString, "EntryGuid", "'" & RecieptID & "'")
-                MakeSql(sqlString, "EntryType", EntryTypes.PaymentReceived)
+                MakeSql(sqlString, "EntryType", EntryTypes.Payment)
                 MakeSql(sqlString, "Amount", RecAmount)
                 MakeSql(sqlString, "Description", "'" & SqlEscape(RecDesc) & "'")
                 MakeSql(sqlString, "TransDate",
@@ -666,7 +668,7 @@ Public Class frmBondAdd
 
         PayTypeID = dbNullCheck(cmbPaymentType.SelectedValue)
         RecDesc = cmbPaymentType.Text
-        Paytype = PaymentTypes.BondCredit
+        Paytype = EntryTypes.BondCredit
 
         Try
 
@@ -733,7 +735,7 @@ Public Class frmBondAdd
                 MakeSql(sqlString, "YearWeek", "'" &
                         wYWNumb & "'")
                 MakeSql(sqlString, "EntryGuid", "'" & RecieptID & "'")
-                MakeSql(sqlString, "EntryType", EntryTypes.PaymentReceived)
+                MakeSql(sqlString, "EntryType", EntryTypes.Payment)
                 MakeSql(sqlString, "Amount", RecAmount)
                 MakeSql(sqlString, "Description", "'" & SqlEscape(RecDesc) & "'")
                 MakeSql(sqlString, "TransDate",
@@ -888,7 +890,7 @@ Public Class frmBondAdd
 
         Dim dt As DataTable = gblDBConnector _
                             .GetDataTable("Select ID, Name As PayType, ClassificationsGuid FROM Classifications" &
-                                          " WHERE TypeID = " & (Classification.PaymentType) & "  and Visible = True " &
+                                          " WHERE TypeID = " & (TypeOfClassification.PaymentType) & "  and Visible = True " &
                                           " ORDER BY Name")
         dt.TableName = "PayTypes"
         If dt.Rows.Count > 0 Then
@@ -909,7 +911,7 @@ Public Class frmBondAdd
         ' row is added only when rows come back.
         Dim drt As DataTable = gblDBConnector _
                             .GetDataTable("Select ID, Name As RefundType, ClassificationsGuid FROM Classifications" &
-                                          " WHERE TypeID = " & (Classification.RefundType) & "  and Visible = True " &
+                                          " WHERE TypeID = " & (TypeOfClassification.PaymentRefundType) & "  and Visible = True " &
                                           " ORDER BY Name")
         drt.TableName = "RefundTypes"
         If drt.Rows.Count > 0 Then

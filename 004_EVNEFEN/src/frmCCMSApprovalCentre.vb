@@ -47,23 +47,23 @@ Public Class frmCCMSApprovalCentre
         Dim ApprovalID As String = ""
 
         ' Set visibility
-        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = Enums.AdapterType.OSH
+        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = TypeOfCentre.OSHC
         ' The label follows the combo, which is shown only for OSH centres.
         lblTypeOfCare.Visible = Me.cmbTypeOfCare.Visible
 
         ' Need to display a type of Care dropdown for OSH. For Others set the displayed type of care label
         Select Case clsCentreDetails.CentreType
-            Case Enums.AdapterType.LDC
+            Case TypeOfCentre.LongDayCare
                 ApprovalID = clsCentreDetails.ServiceCCBApprovalIDLDC
                 lblTOC_top.Text = "Long Day Care"
 
-            Case Enums.AdapterType.OCC
+            Case TypeOfCentre.Occasional
                 ApprovalID = clsCentreDetails.ServiceCCBApprovalIDOCC
                 lblTOC_top.Text = "Occasional Care"
 
             ' For OSH no ID is chosen here. The combo offers only the care types whose approval
             ' IDs are non-blank, and the ID is set when one is picked. Trim treats Nothing as "".
-            Case Enums.AdapterType.OSH
+            Case TypeOfCentre.OSHC
                 If Trim(clsCentreDetails.ServiceCCBApprovalIDBSC) <> "" Then
                     cmbTypeOfCare.Items.Add("Before")
                 End If
@@ -76,7 +76,7 @@ Public Class frmCCMSApprovalCentre
                     cmbTypeOfCare.Items.Add("Vacational")
                 End If
 
-            Case Enums.AdapterType.PS
+            Case TypeOfCentre.PreSchool
                 ApprovalID = clsCentreDetails.ServiceCCBApprovalIDPS
                 lblTOC_top.Text = "PreSchool"
 

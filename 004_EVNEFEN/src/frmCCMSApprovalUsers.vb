@@ -48,25 +48,25 @@ Public Class frmCCMSApprovalUsers
         txtKM_LogedOnAs.Text = Trim(clsCentreDetails.KMLoginFirstName) & " " & Trim(clsCentreDetails.KMLoginLastName)
         gpbCarerAddress.Visible = False
 
-        ' Only OSHC25 can offer several types of care. Other centre types add at most one entry,
+        ' Only OSHC can offer several types of care. Other centre types add at most one entry,
         ' and only when their approval ID is not blank.
         Select Case clsCentreDetails.CentreType
-            Case modCCBApprovalEnums.enmTypeOfCare.LDC
+            Case TypeOfCentre.LongDayCare
                 If Trim(clsCentreDetails.ServiceCCBApprovalIDLDC) <> "" Then
                     cmbTypeOfCare.Items.Add("LDC")
                 End If
                 txtCCBApprovalID.Text = clsCentreDetails.ServiceCCBApprovalIDLDC.ToString
-            Case modCCBApprovalEnums.enmTypeOfCare.OSHC20
+            Case TypeOfCentre.Occasional
                 If Trim(clsCentreDetails.ServiceCCBApprovalIDOCC) <> "" Then
                     cmbTypeOfCare.Items.Add("OCC")
                 End If
                 txtCCBApprovalID.Text = clsCentreDetails.ServiceCCBApprovalIDOCC.ToString
-            Case modCCBApprovalEnums.enmTypeOfCare.PS
+            Case TypeOfCentre.PreSchool
                 If Trim(clsCentreDetails.ServiceCCBApprovalIDPS) <> "" Then
                     cmbTypeOfCare.Items.Add("PS")
                 End If
                 txtCCBApprovalID.Text = clsCentreDetails.ServiceCCBApprovalIDPS.ToString
-            Case modCCBApprovalEnums.enmTypeOfCare.OSHC25
+            Case TypeOfCentre.OSHC
                 cmbTypeOfCare.Items.Clear()
                 ' The blank first entry leaves the approval ID empty until a type of care is
                 ' picked. That stops a synchronise under the wrong approval.
@@ -88,13 +88,13 @@ Public Class frmCCMSApprovalUsers
         LoadKMUsers()
         LoadCCMSUsers()
 
-        ' For non-OSHC25 centres, selecting the entry here fires SelectedIndexChanged, which sets
+        ' For non-OSHC centres, selecting the entry here fires SelectedIndexChanged, which sets
         ' the approval ID from the combo text.
-        If clsCentreDetails.CentreType <> modCCBApprovalEnums.enmTypeOfCare.OSHC25 Then cmbTypeOfCare.SelectedIndex = 0
+        If clsCentreDetails.CentreType <> TypeOfCentre.OSHC Then cmbTypeOfCare.SelectedIndex = 0
 
         ' When the centre has no authorised person ("0"), the logged-on user is shown instead,
         ' with a generated ID. Example: "LDC", user 12, "Ann", "Lee" gives "KM_LDC_12_AnnL", cut
-        ' to 20 characters. For OSHC25 the combo still holds its blank entry here, so the key
+        ' to 20 characters. For OSHC the combo still holds its blank entry here, so the key
         ' starts "KM_ _".
         If clsCentreDetails.AuthorisedPersonnelID = "0" Then
             txtAuthorisedPersonFirstname.Text = clsCentreDetails.KMLoginFirstName

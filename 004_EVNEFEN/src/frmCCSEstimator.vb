@@ -84,7 +84,7 @@ Public Class frmCCSEstimator
                                         "Classifications.Name as ClassName, concat_ws(' ',Classifications.Code,' -', Sessions.Name) As SessionDescription, Hours, Start,Finish,Cost " +
         "from Sessions,Classifications  " +
         "where Classifications.ClassificationsGUID = Sessions.ClassGuid and Classifications.TypeID = " +
-                                              CStr(enumClass.Session) + " and Sessions.Visible = True " +
+                                              CStr(TypeOfClassification.ClassType) + " and Sessions.Visible = True " +
                                               " Order By Classifications.Name, Sessions.Name ")
         dt.TableName = ("Sessions")
         ' SessionsGuid is the key that CellValueChanged looks up with Select when a session is
@@ -372,8 +372,8 @@ Public Class frmCCSEstimator
         'Set to true so that the formulas are also displayed
         butDisplayDetails.Visible = True
 
-        'Kindy centres can display the QKFS estimate
-        If clsCentreDetails.CentreType = enumCentre.Kindy Then
+        'PreSchool (kindy) centres can display the QKFS estimate
+        If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
             butDisplayQKFSEstimate.Visible = True
         End If
 

@@ -42,7 +42,7 @@ Public Class frmCOVID_19Support
                          & "   FROM     AccountTransactions  " _
                          & " GROUP BY AccountTransactions.YearWeek, AccountTransactions.EntryType, AccountTransactions.FeeGenerated " _
                          & String.Format(" HAVING   AccountTransactions.YearWeek  Between '{0}' And '{1}' ", strStartYearWeek, strEndingYearWeek) _
-                         & "  And AccountTransactions.EntryType = " & EntryType.Fee _
+                         & "  And AccountTransactions.EntryType = " & EntryTypes.Fees _
                          & "  And FeeGenerated = True "
     Dim tblCentreFees = gblDBConnector.GetDataTable(strSQL)
 
@@ -105,7 +105,7 @@ Public Class frmCOVID_19Support
       'Get Number Of Children
       Dim tblChildGUIDs As DataTable = gblDBConnector.GetDataTable(" SELECT DISTINCT AccountTransactions.ChildGUID FROM AccountTransactions " _
                                      & String.Format(" Where   AccountTransactions.YearWeek  = '{0}' And ", strYearWeek) _
-                                     & " AccountTransactions.EntryType = " & EntryType.Fee & " And FeeGenerated = True ")
+                                     & " AccountTransactions.EntryType = " & EntryTypes.Fees & " And FeeGenerated = True ")
 
       rBCP.Item("NoOfChildren") = tblChildGUIDs?.Rows.Count
       tblBCPPaymentVsFees.Rows.Add(rBCP)

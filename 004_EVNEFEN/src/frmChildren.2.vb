@@ -56,9 +56,9 @@ Partial Public Class frmChildren
         lblEnrolmentLastUpdated.Visible = UCase(clsCentreDetails.CentreName).Contains("TELDAREN")
         txtEnrolmentLastUpdated.Visible = UCase(clsCentreDetails.CentreName).Contains("TELDAREN")
         butToday.Visible = UCase(clsCentreDetails.CentreName).Contains("TELDAREN")
-        ' Both pre-school flags apply only to CCS centre types.
-        chkIsEligibleForPreSchoolHours.Visible = (clsCentreDetails.CentreType = CentreType.CCS)
-        chkIsSchoolAge.Visible = (clsCentreDetails.CentreType = CentreType.CCS)
+        ' Both pre-school flags apply only to long day care centres.
+        chkIsEligibleForPreSchoolHours.Visible = (clsCentreDetails.CentreType = TypeOfCentre.LongDayCare)
+        chkIsSchoolAge.Visible = (clsCentreDetails.CentreType = TypeOfCentre.LongDayCare)
         ' Start Strong is shown only for NSW centres.
         chkStartStrong.Visible = (UCase(clsCentreDetails.State) = "NSW")
 

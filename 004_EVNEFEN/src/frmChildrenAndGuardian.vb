@@ -39,7 +39,7 @@ Public Class frmChildrenAndGuardian
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         MyBase.OnLoad(e)
         Dim ClassesTable = gblDBConnector.GetDataTable("Select * From Classifications" &
-                                                       " Where TypeID = " & clsClassifications.ClassNames &
+                                                       " Where TypeID = " & TypeOfClassification.ClassType &
                                                        " Order By Name ")
         ClassesTable.TableName = "Classes"
         ds.Tables.Add(ClassesTable)

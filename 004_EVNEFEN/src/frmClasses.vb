@@ -27,36 +27,36 @@ Partial Public Class frmClasses
             txtChildrenPer1Staff.Text = dr.Item("Text1").ToString
             txtMessage.Text = dr.Item("Comments").ToString
             Select Case clsCentreDetails.CentreType
-                Case enmDBCentreTypes.NSW_LDC
-                    type = enmTypeOfCareNSW.LongDayCare
-                Case enmDBCentreTypes.NSW_OSHC
+                Case TypeOfCentre.LongDayCare
+                    type = TypeOfCare.LongDayCare
+                Case TypeOfCentre.OSHC
                     ' A null TypeOfCare leaves the combo unselected.
                     If Not IsDBNull(dr.Item("TypeOfCare")) Then
                         type = CType(dr.Item("TypeOfCare"), Integer)
-                        If type = enmTypeOfCareNSW.AfterSchoolCare Then
+                        If type = TypeOfCare.AfterSchoolCare Then
                             cmbTOC.SelectedIndex = 0
-                        ElseIf type = enmTypeOfCareNSW.BeforeSchoolCare Then
+                        ElseIf type = TypeOfCare.BeforeSchoolCare Then
                             cmbTOC.SelectedIndex = 1
-                        ElseIf type = enmTypeOfCareNSW.VacationalCare Then
+                        ElseIf type = TypeOfCare.VacationalCare Then
                             cmbTOC.SelectedIndex = 2
                         End If
                     End If
-                Case enmDBCentreTypes.NSW_PreSchool
-                    type = enmTypeOfCareNSW.PreSchoolCare
-                Case enmDBCentreTypes.NSW_OCC
-                    type = enmTypeOfCareNSW.OccasionalCare
+                Case TypeOfCentre.PreSchool
+                    type = TypeOfCare.PreSchoolCare
+                Case TypeOfCentre.Occasional
+                    type = TypeOfCare.OccasionalCare
             End Select
             Select Case clsCentreDetails.CentreType
-                Case enmDBCentreTypes.NSW_LDC
+                Case TypeOfCentre.LongDayCare
 
-                Case enmDBCentreTypes.NSW_OSHC
+                Case TypeOfCentre.OSHC
 
-                Case enmDBCentreTypes.NSW_OCC
+                Case TypeOfCentre.Occasional
 
             End Select
         End If
         Select Case clsCentreDetails.CentreType
-            Case enmDBCentreTypes.NSW_OSHC
+            Case TypeOfCentre.OSHC
                 lblTOC.Visible = True
                 cmbTOC.Visible = True
             Case Else
@@ -104,9 +104,9 @@ Partial Public Class frmClasses
         dr("ModifiedOn") = Today.ToString
         dr("ModifiedBy") = clsCentreDetails.KMLoginFullName
         Select Case clsCentreDetails.CentreType
-            Case enmDBCentreTypes.NSW_LDC
+            Case TypeOfCentre.LongDayCare
                 dr("TypeOfCare") = TypeOfCare.LongDayCare
-            Case enmDBCentreTypes.NSW_OSHC
+            Case TypeOfCentre.OSHC
                 ' Index order follows the combo items ASC, BSC, VAC, and Init relies on the same
                 ' order. With nothing selected, TypeOfCare is left as it was.
                 If cmbTOC.SelectedIndex = 0 Then
@@ -116,9 +116,9 @@ Partial Public Class frmClasses
                 ElseIf cmbTOC.SelectedIndex = 2 Then
                     dr("TypeOfCare") = TypeOfCare.VacationalCare
                 End If
-            Case enmDBCentreTypes.NSW_OCC
+            Case TypeOfCentre.Occasional
                 dr("TypeOfCare") = TypeOfCare.OccasionalCare
-            Case enmDBCentreTypes.NSW_PreSchool
+            Case TypeOfCentre.PreSchool
                 dr("TypeOfCare") = TypeOfCare.PreSchoolCare
             Case Else
 

@@ -16,16 +16,16 @@ Public Class frmEnrolmentsQuery
 
     Private Sub btnQuery_Click(sender As Object, e As EventArgs) Handles btnQuery.Click
         Dim approvalId As String = Nothing
-        ' For UnionWorkers and InHomeCare no case matches, so approvalId stays Nothing and the
+        ' For FamilyDayCare and Nanny no case matches, so approvalId stays Nothing and the
         ' query is sent without an approval ID.
         Select Case clsCentreDetails.CentreType
-            Case modLibrary.CentreTypes.FDC
+            Case TypeOfCentre.LongDayCare
                 approvalId = clsCentreDetails.CCSServiceID
-            Case modLibrary.CentreTypes.OOSC
+            Case TypeOfCentre.Occasional
                 approvalId = clsCentreDetails.ServiceCCBApprovalIDOCC
-            Case CentreTypes.Preschool
+            Case TypeOfCentre.PreSchool
                 approvalId = clsCentreDetails.ServiceCCBApprovalIDPS
-            Case CentreTypes.LongDayCare
+            Case TypeOfCentre.OSHC
                 ' Checked before SelectedItem is read below, because SelectedItem is Nothing while
                 ' no type of care is chosen.
                 If cmbTypeOfCare.Text = "" Then
@@ -175,26 +175,26 @@ Public Class frmEnrolmentsQuery
     End Sub
 
     ''' <summary>
-    ''' Only LongDayCare fills the list. Preschool is not handled, so the combo stays visible but
+    ''' Only OSHC fills the list. PreSchool is not handled, so the combo stays visible but
     ''' empty, and btnQuery does not read it for that centre type.
     ''' </summary>
     Private Sub FillTypeOfCare()
 
         Select Case clsCentreDetails.CentreType
-            Case modLibrary.CentreTypes.FDC
+            Case TypeOfCentre.LongDayCare
                 cmbTypeOfCare.Visible = False
-            Case modLibrary.CentreTypes.UnionWorkers
+            Case TypeOfCentre.FamilyDayCare
                 cmbTypeOfCare.Visible = False
-            Case modLibrary.CentreTypes.OOSC
+            Case TypeOfCentre.Occasional
                 cmbTypeOfCare.Visible = False
-            Case modLibrary.CentreTypes.LongDayCare
+            Case TypeOfCentre.OSHC
                 cmbTypeOfCare.Items.Clear()
                 cmbTypeOfCare.Items.Add("ASC")
                 cmbTypeOfCare.Items.Add("BSC")
                 cmbTypeOfCare.Items.Add("VAC")
                 ' No default selection, so the user must pick one before btnQuery will run.
                 cmbTypeOfCare.SelectedIndex = -1
-            Case modLibrary.CentreTypes.InHomeCare
+            Case TypeOfCentre.Nanny
                 cmbTypeOfCare.Visible = False
         End Select
     End Sub

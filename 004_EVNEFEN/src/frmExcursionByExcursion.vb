@@ -11,7 +11,7 @@ Public Class frmExcursionByExcursion
 
     Private Sub frmExcursionByExcursion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim dt As DataTable = gblDBConnector.GetDataTable("Select ID, Name From Classifications " &
-        "Where TypeID = " & ENUMClassificationType.ESVCESAToursandExcursions &
+        "Where TypeID = " & TypeOfClassification.ExcursionType &
         " Order By Name")
         Dim newRow As DataRow = dt.NewRow
         newRow.BeginEdit()
@@ -71,7 +71,7 @@ Public Class frmExcursionByExcursion
         Dim dt As DataTable = gblDBConnector.GetDataTable("Select Sessions.ID as SessionID, Sessions.Name as SessName,Classifications.Code as ClassName, " &
                  "Classifications.TypeOfCare,  Hours, Start,Finish,Cost " &
                  "from Sessions,Classifications  " &
-                 "where Classifications.ID = Sessions.ClassID and Classifications.TypeID = " & ENUMClassificationType.ESVCSessionServices & "  " &
+                 "where Classifications.ID = Sessions.ClassID and Classifications.TypeID = " & TypeOfClassification.ClassType & "  " &
                  "Order By Classifications.Name, Sessions.Name ")
         dt.TableName = "SessionsTable"
         dt.Columns.Add("SessionName", GetType(String))
@@ -102,7 +102,7 @@ Public Class frmExcursionByExcursion
     Private Sub LoadExcursionCombo()
         If mDataSet.Tables.Contains("ExcursionsTable") Then mDataSet.Tables.Remove("ExcursionsTable")
         Dim dt As DataTable = gblDBConnector.GetDataTable("Select ID, Name, " &
-                 " SubsidyValue from Classifications where Classifications.TypeID = " & ENUMClassificationType.ESVCESAToursandExcursions & "  " &
+                 " SubsidyValue from Classifications where Classifications.TypeID = " & TypeOfClassification.ExcursionType & "  " &
                  "Order By Classifications.Name  ")
         dt.TableName = "ExcursionsTable"
         mDataSet.Tables.Add(dt)

@@ -275,7 +275,7 @@ Public Class frmFamilyStatements
         ' Only text of exactly four characters after trimming sets a date. Any other length clears
         ' the matching label.
         If Yearweek.Trim.Length = 4 Then   ' it is a full yearweek
-            If clsCentreDetails.CentreType <> CentreTypeEnum.CCMS Then
+            If clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Then
                 ' When this test is true, the method returns before the label is set, so
                 ' lblFromDate keeps its earlier value.
                 If sender.name = "txtFromWeekNo" AndAlso Yearweek > "1826" Then
@@ -675,7 +675,7 @@ Public Class frmFamilyStatements
         Dim datEndDate As Date
         ' The end date passed to Calc_OB is the Monday of CCMSStartWeek when the centre type is
         ' not CCMS. Otherwise it is the default Date.
-        If clsCentreDetails.CentreType <> CentreTypeEnum.CCMS Then
+        If clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Then
             datEndDate = GetMondayDateFromYW(clsCentreDetails.CCMSStartWeek)
         Else
             datEndDate = #12:00:00 AM#
@@ -854,7 +854,7 @@ Public Class frmFamilyStatements
         Dim objReader As MySqlDataReader
         Dim atdecOB As Decimal
         Dim datEndDate As Date
-        If clsCentreDetails.CentreType <> CentreTypeEnum.CCMS Then
+        If clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Then
             datEndDate = GetMondayDateFromYW(clsCentreDetails.CCMSStartWeek)
         Else
             datEndDate = #12:00:00 AM#

@@ -322,7 +322,7 @@ Public Class frmGapFeeAuditReports
                             AmountPaid = AmountPaid + DecCheck(tr("SumOfAmount"))
                             Receipt = CStr(gblDBConnector.GetSQLValue("Select Description from Receipt Where FamilyGuid = '" & SqlText(FamilyGuid.ToString) & "' and YearWeek = '" & SqlText(week) & "'  LIMIT 1"))
                             Continue For
-                        Case modPublicVars.EntryTypes.Reversal
+                        Case modPublicVars.EntryTypes.PaymentRefund
                             AmountPaid = AmountPaid - DecCheck(tr("SumOfAmount"))
                             Continue For
                         Case modPublicVars.EntryTypes.Fees
@@ -335,13 +335,13 @@ Public Class frmGapFeeAuditReports
                             ' so it lowers the week's balance change.
                             AmountPaid += ThirdPartyPayment
                             Continue For
-                        Case modPublicVars.EntryTypes.FeeRelief
+                        Case modPublicVars.EntryTypes.CCB
                             FeeRelief = DecCheck(tr("SumOfFeeRelief"))
                             Continue For
                         Case modPublicVars.EntryTypes.Surcharge
                             Surcharges = Surcharges + DecCheck(tr("SumOfAmount"))
                             Continue For
-                        Case modPublicVars.EntryTypes.SurchargeReversal
+                        Case modPublicVars.EntryTypes.SurchargeRefund
                             Surcharges = Surcharges - DecCheck(tr("SumOfAmount"))
                             Continue For
                         Case modPublicVars.EntryTypes.StateFunding

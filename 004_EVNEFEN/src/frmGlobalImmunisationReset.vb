@@ -37,7 +37,7 @@ Public Class frmGlobalImmunisationReset
                     dtCmd.Connection = Conn
                     ' Only classifications of the immunisation type are deleted; other code types
                     ' stay.
-                    dtCmd.CommandText = "Delete From Classifications Where TypeID = " & TypeID.Immunisation
+                    dtCmd.CommandText = "Delete From Classifications Where TypeID = " & TypeOfClassification.ImmunisationType
                     dtCmd.ExecuteNonQuery()
                 End Using
             End Using

@@ -2,7 +2,9 @@ Imports Janus.Windows.GridEX
 Imports Janus.Windows.GridEX.EditControls
 
 Imports VALLANOR.CCS.Model
+Imports EVNEFEN.clsCentreDetails
 Imports MySql.Data
+Imports EVNEFEN.clsYearWeekDates
 ''' <summary>
 ''' Staff form that lists booked child sessions for one week or a range of weeks and marks selected
 ''' rows absent, or clears their absence.
@@ -230,7 +232,7 @@ Public Class frmGlobalMarkAbsencesCCS
                                               " FROM ((Children INNER JOIN AccountTransactions ON Children.ChildrenGuid = AccountTransactions.ChildGuid) " &
                                               " INNER JOIN Sessions ON AccountTransactions.EntryGuid = Sessions.SessionsGuid)" &
                                               " INNER JOIN Classifications ON Sessions.ClassGuid = Classifications.ClassificationsGuid " &
-                                              " WHERE AccountTransactions.YearWeek " & SelectedWeek & " And AccountTransactions.EntryType = " & SessionEntry.Child & " And AccountTransactions.FeeGenerated " &
+                                              " WHERE AccountTransactions.YearWeek " & SelectedWeek & " And AccountTransactions.EntryType = " & EntryTypes.Fees & " And AccountTransactions.FeeGenerated " &
                                               " ORDER BY Children.Surname, Children.FirstName, AccountTransactions.TransDate "
 
         Dim gridData As DataTable = gblDBConnector.GetDataTable(grid1QueryText)

@@ -18,7 +18,7 @@ Public Class frmGlobalSessionType
 
         dtpSessionDate.Value = Today
 
-        If clsCentreDetails.CentreType = CentreType.OSSHC Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
             lblTypeOfCare.Visible = True
             cmbTypeOfCare.Visible = True
             cmbTypeOfCare.Items.Clear()
@@ -87,11 +87,11 @@ Public Class frmGlobalSessionType
         clsYearWeekDates.GetYWFromDate(dtpSessionDate.Value)
         Select Case cmbTypeOfCare.Text
             Case "ASC"
-                mToc = " and Transactions.TOC = " & TypeOfCare.ASC
+                mToc = " and Transactions.TOC = " & TypeOfCare.AfterSchoolCare
             Case "BSC"
-                mToc = " and Transactions.TOC = " & TypeOfCare.BSC
+                mToc = " and Transactions.TOC = " & TypeOfCare.BeforeSchoolCare
             Case "VAC"
-                mToc = " and Transactions.TOC = " & TypeOfCare.VAC
+                mToc = " and Transactions.TOC = " & TypeOfCare.VacationalCare
             Case "LDC"
 
             Case "FDC"
@@ -107,7 +107,7 @@ Public Class frmGlobalSessionType
         " FROM ((Children INNER JOIN Transactions ON Children.ID = Transactions.ChildID)" & _
         " INNER JOIN Sessions ON Transactions.EntryID = Sessions.ID)" & _
         " INNER JOIN Classifications ON Sessions.ClassID = Classifications.ID " & _
-        " WHERE Transactions.TransDate  = " & SqlDate(dtpSessionDate.Value) & mToc & " AND Transactions.EntryType = " & TransactionEntryType.Attendance & " And Transactions.FeeGenerated " & _
+        " WHERE Transactions.TransDate  = " & SqlDate(dtpSessionDate.Value) & mToc & " AND Transactions.EntryType = " & EntryTypes.Fees & " And Transactions.FeeGenerated " & _
         " ORDER BY Children.Surname, Children.FirstName "
 
 

@@ -5,7 +5,7 @@
 Public Class frmISSReportSelection
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
-        ' The care-type list is filled whether or not it is shown. Only the IHC branch in
+        ' The care-type list is filled whether or not it is shown. Only the OSHC branch in
         ' btnShow_Click reads its text.
         cmbTypeOfCare.Visible = clsCentreDetails.CentreType = 1
         lblTypeOfCare.Visible = cmbTypeOfCare.Visible
@@ -45,12 +45,12 @@ Public Class frmISSReportSelection
             ' For a centre type not listed here the approval ID and reportType stay empty, and the
             ' report prints a blank type of care.
             Select Case clsCentreDetails.CentreType
-                Case CentreTypes.ObtaVex
+                Case TypeOfCentre.LongDayCare
                     CCBapprovalIDForSelection = clsCentreDetails.ServiceCCBApprovalIDLDC
-                Case CentreTypes.OSHC
+                Case TypeOfCentre.Occasional
 
                     CCBapprovalIDForSelection = clsCentreDetails.ServiceCCBApprovalIDOCC
-                Case CentreTypes.IHC
+                Case TypeOfCentre.OSHC
                     Select Case cmbTypeOfCare.Text
                         Case "Before"
                             CCBapprovalIDForSelection = clsCentreDetails.ServiceCCBApprovalIDBSC
@@ -66,7 +66,7 @@ Public Class frmISSReportSelection
                             MsgBox("Invalid type of care")
                             Exit Sub
                     End Select
-                Case CentreTypes.PreSchool
+                Case TypeOfCentre.PreSchool
                     CCBapprovalIDForSelection = clsCentreDetails.ServiceCCBApprovalIDPS
             End Select
             lblProcessing.Visible = True

@@ -333,8 +333,8 @@ Partial Public Class frmMDIParent
         ToolStripButton2.Visible = False
         CheckVersionUpdateToolStripMenuItem.Visible = False
 
-        ' The PreSchools EziDebit toolbar appears only for the PreSchoolAlbury centre type.
-        tsEziPaymentsCCS_PreSchools.Visible = (clsCentreDetails.CentreType = GroupBase.PreSchoolAlbury)
+        ' The PreSchools EziDebit toolbar appears only for the PreSchool centre type.
+        tsEziPaymentsCCS_PreSchools.Visible = (clsCentreDetails.CentreType = TypeOfCentre.PreSchool)
         tsbtnPayments.Enabled = True
         tsmiReturnFeeReduction.Enabled = True
         tsmiChildWellbeing.Enabled = True
@@ -342,14 +342,14 @@ Partial Public Class frmMDIParent
         tsmiCCMS.Enabled = True
 
         ' Restoring an EziDebit payment is offered only when the Samson password is used.
-        tsmiRestoreEziDebitPayment.Visible = clsCentreDetails.IsSamsonPassword
+        tsmiRestoreEziDebitPayment.Visible = clsCentreDetails.IsIxririoPassword
 
         ' Comparison binds tighter than Or. This reads as group code DravoZa, or group code
         ' Ixsarex, or the Samson password, and all three operands are always evaluated.
-        ExportDataTablesToolStripMenuItem.Visible = clsCentreDetails.GroupCode = "DravoZa" Or clsCentreDetails.GroupCode = "Ixsarex" Or clsCentreDetails.IsSamsonPassword
-        ' This is shown for every centre type except PreSchoolAlbury, and for PreSchoolAlbury only
+        ExportDataTablesToolStripMenuItem.Visible = clsCentreDetails.GroupCode = "DravoZa" Or clsCentreDetails.GroupCode = "Ixsarex" Or clsCentreDetails.IsIxririoPassword
+        ' This is shown for every centre type except PreSchool, and for PreSchool only
         ' when the Samson password is used.
-        PaymentActivityReportToolStripMenuItem.Visible = clsCentreDetails.CentreType <> GroupBase.PreSchoolAlbury Or clsCentreDetails.IsSamsonPassword
+        PaymentActivityReportToolStripMenuItem.Visible = clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Or clsCentreDetails.IsIxririoPassword
 
         GlobalPaymentsByChildToolStripMenuItem.Visible = False
         ' tsbQGrants is set again near the end of Load from state and service type. This hides it

@@ -135,7 +135,7 @@ Public Class frmMyChildCentreDetails
         ' Starts with all seven days closed for the centre's default service. Any day with no grid
         ' rows is uploaded as closed. Grid Day values must be "1" to "7" to match a template
         ' entry.
-        Dim service = If(clsCentreDetails.CentreType = CCSType.PreSchool, "NONOSH", "OSHVAC")
+        Dim service = If(clsCentreDetails.CentreType = TypeOfCentre.PreSchool, "NONOSH", "OSHVAC")
 
         Dim weekDays = New List(Of OperationalDay)
         For d = 1 To 7

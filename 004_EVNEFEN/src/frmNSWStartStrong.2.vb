@@ -1,4 +1,6 @@
 Imports MySql.Data.MySqlClient
+Imports EVNEFEN.clsCentreDetails
+Imports EVNEFEN.clsYearWeekDates
 
 Partial Public Class frmNSWStartStrong
     Inherits System.Windows.Forms.Form

@@ -10,8 +10,6 @@ Partial Public Class frmParent
     Private AdminManagerConnectionString As Object = "Server=db1.example;Database=administration;Uid=<user>;Pwd=<password>; convert zero datetime=True "
     Private CancelRow As Integer = -1
 
-    Private Property formChanged As Boolean
-
     Public Sub New()
         InitializeComponent()
     End Sub

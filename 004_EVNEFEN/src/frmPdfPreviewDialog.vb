@@ -71,7 +71,7 @@ Public Class frmPdfPreviewDialog
         If (saveFileDialog.ShowDialog = DialogResult.OK) Then
 
             Try
-                Using stream As IO.Stream = saveFileDialog.OpenFile()
+                Using stream As System.IO.Stream = saveFileDialog.OpenFile()
                     If stream IsNot Nothing Then
                         ' Render from a clone so the PDF renderer does not share the document
                         ' object the preview is displaying.

@@ -80,7 +80,7 @@ Public Class frmQryISS
         End If
         Dim strError As String = ""
         ' Each pass picks one care type's approval ID; an empty ID skips that care type.
-        For X = 1 To 6
+        For X As Integer = 1 To 6
             Select Case X
                 Case 1
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDLDC

@@ -750,7 +750,7 @@ Public Class frmQueryPaymentsCCBApprovals
        " AmountDueAfter  =  WeeklyFeeAfter  +  SurchargesAfter  + IF(ExcursionsAfter  > 0 ,ExcursionsAfter  ,0) - CreditsAfter   - CCBAmountAfter  -  JetAmountAfter  - CCBSpecialAfter,  " &
        " AmountDueVac    =  WeeklyFeeVac    +  SurchargesVac    + IF(ExcursionsVac    > 0 ,ExcursionsVac    ,0) - CreditsVac     - CCBAmountVac    -  JetAmountVac    - CCBSpecialVac     " &
        " Where YearWeek = @YearWeek"
-        sqlDelete = "Delete * From Transactions Where YearWeek = @YearWeek  and (EntryType = " & TransType.CCBEstimate & " or EntryType = " & TransType.JETCCBEstimate & " or EntryType = " & TransType.SCCBEstimate & ")"
+        sqlDelete = "Delete * From Transactions Where YearWeek = @YearWeek  and (EntryType = " & EntryTypes.CCB & " or EntryType = " & EntryTypes.CCBJet & " or EntryType = " & EntryTypes.CCBSpecial & ")"
         Try
             With cmdSumUpdate
                 .Connection = New MySqlConnection(gblConnectionString)
@@ -852,25 +852,25 @@ Public Class frmQueryPaymentsCCBApprovals
                                 Do While ReaderDA.Read()
                                     Select Case ReaderDA("PaymentType").ToString
                                         Case "CCB Fee Reduction"
-                                            PayType = TransType.CCBEstimate
+                                            PayType = EntryTypes.CCB
                                             PayTypeDetail = 1
                                             CCBAmount = DecCheck(ReaderDA("SumOfGSTExclusiveAmount"))
                                             PayAmount = CCBAmount
                                             PaymentDescription = "Weekly CCB"
                                         Case "SCCB"
-                                            PayType = TransType.SCCBEstimate
+                                            PayType = EntryTypes.CCBSpecial
                                             PayTypeDetail = 1
                                             CCBSpecial = DecCheck(ReaderDA("SumOfGSTExclusiveAmount"))
                                             PayAmount = CCBSpecial
                                             PaymentDescription = "Special CCB"
                                         Case "JETCCFA"
-                                            PayType = TransType.JETCCBEstimate
+                                            PayType = EntryTypes.CCBJet
                                             PayTypeDetail = 1
                                             JetAmount = DecCheck(ReaderDA("SumOfGSTExclusiveAmount"))
                                             PayAmount = JetAmount
                                             PaymentDescription = "JET "
                                         Case "GCCB"
-                                            PayType = TransType.CCBEstimate
+                                            PayType = EntryTypes.CCB
                                             PayTypeDetail = 4
                                             CCBSpecial = DecCheck(ReaderDA("SumOfGSTExclusiveAmount"))
                                             PayAmount = CCBSpecial

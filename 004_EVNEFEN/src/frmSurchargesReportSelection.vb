@@ -186,7 +186,7 @@ Public Class frmSurchargesReportSelection
         Try
             ' This is the lookup source for both description routines. The guid and ID lookups
             ' only find rows with these two TypeIDs.
-            gblDBConnector.FillDataTable(ds.Classification, "select ID, ClassificationsGuid, Name as Description, IncludesGST from Classifications where (TypeID = " & CLASS_TYPES.SURCHARGE_CREDIT_REASONS & " or TypeID = " & CLASS_TYPES.DEPOSIT_ENTRY_REASONS & ")")
+            gblDBConnector.FillDataTable(ds.Classification, "select ID, ClassificationsGuid, Name as Description, IncludesGST from Classifications where (TypeID = " & TypeOfClassification.SurchargeCreditType & " or TypeID = " & TypeOfClassification.SurchargeType & ")")
         Catch ex As Exception
             MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Error 4.4")
         End Try
@@ -209,9 +209,9 @@ Public Class frmSurchargesReportSelection
 
             Dim drSurchargeCredtiTypes() As DataRow = ds.Classification.Select("ClassificationsGuid = '" & String.Format("{0}", dr.SurchargeCreditTypeGuid) & "'")
 
-            ' Any entry type other than SURCHARGES counts as a credit. The query only returns
+            ' Any entry type other than Surcharge counts as a credit. The query only returns
             ' surcharges and credits.
-            If dr.EntryType = CLASS_TYPES.SURCHARGES Then
+            If dr.EntryType = EntryTypes.Surcharge Then
                 dr.SurchargeCredit = "S"
             Else
                 dr.SurchargeCredit = "C"
@@ -264,7 +264,7 @@ Public Class frmSurchargesReportSelection
 
             Dim drSurchargeCredtiTypes() As DataRow = ds.Classification.Select("ID = " & flr.SurchargeCreditTypeID.ToString)
 
-            If flr.EntryType = CLASS_TYPES.SURCHARGES Then
+            If flr.EntryType = EntryTypes.Surcharge Then
                 flr.SurchargeCredit = "S"
             Else
                 flr.SurchargeCredit = "C"
@@ -341,11 +341,11 @@ Public Class frmSurchargesReportSelection
         Dim whereClause As String = ""
 
         If rdoSurAndCredit.Checked Then
-            whereClause = "(EntryType = " & CLASS_TYPES.SURCHARGES & " or EntryType = " & CLASS_TYPES.CREDITS & ")"
+            whereClause = "(EntryType = " & EntryTypes.Surcharge & " or EntryType = " & EntryTypes.SurchargeRefund & ")"
         ElseIf rdoSur.Checked Then
-            whereClause = "EntryType = " & CLASS_TYPES.SURCHARGES
+            whereClause = "EntryType = " & EntryTypes.Surcharge
         ElseIf rdoCredit.Checked Then
-            whereClause = "EntryType = " & CLASS_TYPES.CREDITS
+            whereClause = "EntryType = " & EntryTypes.SurchargeRefund
         End If
 
         strSql = String.Format("Select Surname,Firstname, Amount, AccountTransactions.Comments, " _
@@ -403,11 +403,11 @@ Public Class frmSurchargesReportSelection
         Dim whereClause As String = ""
 
         If rdoSurAndCredit.Checked Then
-            whereClause = "(EntryType = " & CLASS_TYPES.SURCHARGES & " or EntryType = " & CLASS_TYPES.CREDITS & ")"
+            whereClause = "(EntryType = " & EntryTypes.Surcharge & " or EntryType = " & EntryTypes.SurchargeRefund & ")"
         ElseIf rdoSur.Checked Then
-            whereClause = "EntryType = " & CLASS_TYPES.SURCHARGES
+            whereClause = "EntryType = " & EntryTypes.Surcharge
         ElseIf rdoCredit.Checked Then
-            whereClause = "EntryType = " & CLASS_TYPES.CREDITS
+            whereClause = "EntryType = " & EntryTypes.SurchargeRefund
         End If
 
 
@@ -454,11 +454,11 @@ Public Class frmSurchargesReportSelection
         End If
 
         If rdoSurAndCredit.Checked Then
-            whereClause = "(EntryType = " & CLASS_TYPES.SURCHARGES & " or EntryType = " & CLASS_TYPES.CREDITS & ")"
+            whereClause = "(EntryType = " & EntryTypes.Surcharge & " or EntryType = " & EntryTypes.SurchargeRefund & ")"
         ElseIf rdoSur.Checked Then
-            whereClause = "EntryType = " & CLASS_TYPES.SURCHARGES
+            whereClause = "EntryType = " & EntryTypes.Surcharge
         ElseIf rdoCredit.Checked Then
-            whereClause = "EntryType = " & CLASS_TYPES.CREDITS
+            whereClause = "EntryType = " & EntryTypes.SurchargeRefund
         End If
 
         strSql = strSql & "Select Surname,Firstname, Amount, Transactions.Comments, " _
@@ -504,11 +504,11 @@ Public Class frmSurchargesReportSelection
         End If
 
         If rdoSurAndCredit.Checked Then
-            whereClause = "(EntryType = " & CLASS_TYPES.SURCHARGES & " or EntryType = " & CLASS_TYPES.CREDITS & ")"
+            whereClause = "(EntryType = " & EntryTypes.Surcharge & " or EntryType = " & EntryTypes.SurchargeRefund & ")"
         ElseIf rdoSur.Checked Then
-            whereClause = "EntryType = " & CLASS_TYPES.SURCHARGES
+            whereClause = "EntryType = " & EntryTypes.Surcharge
         ElseIf rdoCredit.Checked Then
-            whereClause = "EntryType = " & CLASS_TYPES.CREDITS
+            whereClause = "EntryType = " & EntryTypes.SurchargeRefund
         End If
 
         strSql = strSql & "Select Surname,Firstname, Amount, Transactions.Comments, " _

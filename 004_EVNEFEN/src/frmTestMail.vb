@@ -32,7 +32,7 @@ Public Class frmTestMail
     Private Sub LogEmailSettings()
         AddLogMessage("Using Email Settings: ")
         AddLogMessage($" - Service: {emailService.ServiceName}")
-        If clsCentreDetails.IsSamsonPassword Then
+        If clsCentreDetails.IsIxririoPassword Then
             AddLogMessage($" - Config: {emailService.SettingsDetails}")
         End If
     End Sub

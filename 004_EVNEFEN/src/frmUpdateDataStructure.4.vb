@@ -125,7 +125,7 @@ Partial Public Class frmUpdateDataStructure
             gblDBConnector.ExecuteNonQuery("Update Sessions Set Visible = True")
             ' Only classifications of the Session type are made visible, alongside the
             ' sessions themselves.
-            gblDBConnector.ExecuteNonQuery("Update Classifications Set Visible = True Where TypeID = " & Classifications.Enumerations.Session)
+            gblDBConnector.ExecuteNonQuery("Update Classifications Set Visible = True Where TypeID = " & TypeOfClassification.ClassType)
         End If
 
         If gblTempDBVersion < FIX_INVALID_CCS_PAYMENTS Then

@@ -368,6 +368,6 @@ Partial Public Class frmUpdateDataStructure
     Private Sub UpdateDefaultSchoolAge()
         ' The Boolean is written into the SQL as the text True or False. Every child row is
         ' overwritten, whatever its earlier value.
-        gblDBConnector.ExecuteNonQuery($"Update Children Set IsSchoolAge = {clsCentreDetails.CentreType = CentreServiceType.ASCC} ")
+        gblDBConnector.ExecuteNonQuery($"Update Children Set IsSchoolAge = {clsCentreDetails.CentreType = TypeOfCentre.OSHC} ")
     End Sub
 End Class

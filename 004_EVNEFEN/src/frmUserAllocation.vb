@@ -17,13 +17,13 @@ Public Class frmUserAllocation
         Dim cmd As String
         Dim ApprovalID As String = ""
         Select Case clsCentreDetails.CentreType
-            Case Is = CentreTypes.DayCare
+            Case Is = TypeOfCentre.LongDayCare
                 ApprovalID = clsCentreDetails.ServiceCCBApprovalIDLDC
                 lblTOC.Text = "Long Day Care"
-            Case Is = CentreTypes.Casual
+            Case Is = TypeOfCentre.Occasional
                 ApprovalID = clsCentreDetails.ServiceCCBApprovalIDOCC
                 lblTOC.Text = "Occasional Care"
-            Case Is = CentreTypes.OSHC
+            Case Is = TypeOfCentre.OSHC
                 ' OSHC leaves ApprovalID empty and offers only the care types whose approval ID is
                 ' not blank. The user has to pick one in the combo before the text box holds an
                 ' ID.
@@ -39,13 +39,13 @@ Public Class frmUserAllocation
                     cmbTypeOfCare.Items.Add("Vacational")
                 End If
                 lblTOC.Text = "Outside School Hours Care"
-            Case Is = CentreTypes.PreSchool
+            Case Is = TypeOfCentre.PreSchool
                 ApprovalID = clsCentreDetails.ServiceCCBApprovalIDPS
                 lblTOC.Text = "PreSchool"
         End Select
 
         txtCCBApprovalID.Text = ApprovalID
-        If clsCentreDetails.CentreType = CentreTypes.OSHC Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
             cmbTypeOfCare.Visible = True
         Else
             cmbTypeOfCare.Visible = False
@@ -224,7 +224,7 @@ Public Class frmUserAllocation
     Private Sub cmbTypeOfCare_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTypeOfCare.SelectedIndexChanged
         ' Changing the care type only swaps the ID and the label. The grid keeps the old data
         ' until the next sync.
-        If clsCentreDetails.CentreType = CentreTypes.OSHC Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
             Select Case cmbTypeOfCare.Text
                 Case Is = "Before"
                     txtCCBApprovalID.Text = clsCentreDetails.ServiceCCBApprovalIDBSC

@@ -23,7 +23,7 @@ Partial Public Class frmUsers
         MyBase.OnLoad(e)
 
         Dim Font_Sans As Font
-        Font_Sans = New Font("Sans Serif", 12, FontStyle.Regular)
+        Font_Sans = New Font("Sans Serif", 12, Drawing.FontStyle.Regular)
 
         ds = New DataSet : dt = New DataTable
         ' concat_ws skips NULLs, so Surname "Smith" and Firstname "Ann" give "Smith Ann", and a

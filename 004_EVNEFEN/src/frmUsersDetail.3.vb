@@ -48,7 +48,7 @@ Partial Public Class frmUsersDetail
 		End If
 
 		'Need additional option to link
-		If clsCentreDetails.CentreType = CentreType.FCC Then
+		If clsCentreDetails.CentreType = TypeOfCentre.FamilyDayCare Then
 			HideCCSTabs()
 			gbCCSOptions.Visible = False
 			btnSuperUserRemoveCCSData.Visible = False

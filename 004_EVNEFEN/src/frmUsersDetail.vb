@@ -103,6 +103,18 @@ Partial Public Class frmUsersDetail
     Private selectedUserId As String
     Private selectedRow As DataRowView
     ''' <summary>
+    ''' What the user is doing on the form: adding a user, adding or updating CCS personnel, or
+    ''' linking a user to personnel.
+    ''' </summary>
+    Private Enum FormState
+        None
+        NewUser
+        NewCCSUser
+        UpdateCCSDetails
+        LinkUser
+    End Enum
+
+    ''' <summary>
     ''' The form starts in FormState.None rather than in any editing state.
     ''' </summary>
     Private currentFormState As FormState = FormState.None

@@ -106,8 +106,8 @@ Public Class frmSession
 			txtCost.Text = 0
 		Else
 
-			' NurseryOnline centres may save a zero or negative cost.
-			If clsCentreDetails.CentreType <> CentreTypes.NurseryOnline AndAlso StringToDec(txtCost.Text) <= 0 Then
+			' PreSchool centres may save a zero or negative cost.
+			If clsCentreDetails.CentreType <> TypeOfCentre.PreSchool AndAlso StringToDec(txtCost.Text) <= 0 Then
 				MsgBox("Please enter a valid cost")
 				Exit Sub
 			End If

@@ -42,7 +42,7 @@ Module modCCBCalc
         Dim ChildsReader As IDataReader
         Dim EstimatedValues As New clsEstimatedCCBFields
         Dim FileRef As String = ""
-        If clsCentreDetails.CentreType = CCMSCareType.PreSchool Then Return EstimatedValues
+        If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then Return EstimatedValues
 
 
         '*******************************************************************************************
@@ -261,38 +261,38 @@ Module modCCBCalc
 
         For LoopCareType As Integer = 0 To 9
             Select Case LoopCareType
-                Case CCMSCareType.BeforeSchoolCare
+                Case TypeOfCare.BeforeSchoolCare
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDBSC
                     CareTypeText = "BSC"
-                    CareType = CCMSCareType.BeforeSchoolCare
+                    CareType = TypeOfCare.BeforeSchoolCare
                     CareType = 8
 
-                Case CCMSCareType.AfterSchoolCare
+                Case TypeOfCare.AfterSchoolCare
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDASC
                     CareTypeText = "ASC"
-                    CareType = CCMSCareType.AfterSchoolCare
+                    CareType = TypeOfCare.AfterSchoolCare
 
-                Case CCMSCareType.LongDayCare
+                Case TypeOfCare.LongDayCare
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDLDC
                     CareTypeText = "LDC"
-                    CareType = CCMSCareType.LongDayCare
+                    CareType = TypeOfCare.LongDayCare
 
                  'OOSH
-                Case CCMSCareType.OutOfSchoolHours
+                Case TypeOfCare.OccasionalCare
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDOCC
                     CareTypeText = "OCC"
-                    CareType = CCMSCareType.OutOfSchoolHours
+                    CareType = TypeOfCare.OccasionalCare
 
-                Case CCMSCareType.PreSchool
+                Case TypeOfCare.PreSchoolCare
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDPS
                     CareTypeText = "PS"
                     CareType = 7
 
 
-                Case CCMSCareType.VacationCare
+                Case TypeOfCare.VacationalCare
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDVAC
                     CareTypeText = "VAC"
-                    CareType = CCMSCareType.VacationCare
+                    CareType = TypeOfCare.VacationalCare
             End Select
 
             If Trim(CCBApprovalID).Length > 0 Then
@@ -910,17 +910,17 @@ Module modCCBCalc
             End If
 
             Select Case CurrentCareType
-                Case CStr(CCMSCareType.BeforeSchoolCare)
+                Case CStr(TypeOfCare.BeforeSchoolCare)
                     'Adjust the Amounts for BSC only. (Hours is not shared).
                     If SummaryRecord("AttendanceIDBSC") = "" Then
                         SummaryRecord("AttendanceIDBSC") = dbNullCheck(Row("AttendanceID"))
                     End If
-                Case CStr(CCMSCareType.AfterSchoolCare)
+                Case CStr(TypeOfCare.AfterSchoolCare)
                     'Adjust the Amounts for ASC
                     If SummaryRecord("AttendanceIDASC") = "" Then
                         SummaryRecord("AttendanceIDASC") = dbNullCheck(Row("AttendanceID"))
                     End If
-                Case CStr(CCMSCareType.VacationCare)
+                Case CStr(TypeOfCare.VacationalCare)
                     'Adjust the Amounts for VAC
                     If SummaryRecord("AttendanceIDVAC") = "" Then
                         SummaryRecord("AttendanceIDVAC") = dbNullCheck(Row("AttendanceID"))
@@ -1015,7 +1015,7 @@ Module modCCBCalc
 
                                         'Only want actual Fees from the Sessions table ( but if query has NOW's negative as well then ok to change to == 1
                                         Select Case CurrentCareType
-                                            Case CStr(CCMSCareType.BeforeSchoolCare)
+                                            Case CStr(TypeOfCare.BeforeSchoolCare)
                                                 SummaryRecord("WeeklyHoursBSC") += DecCheck(Row("Hours"))
                                                 SummaryRecord("WeeklyFeeBSC") += DecCheck(Row("Amount"))
                                                 SummaryRecord("ExcursionsCCBYesBSC") += DecCheck(Row("ExcursionCost"))
@@ -1023,7 +1023,7 @@ Module modCCBCalc
                                                     SummaryRecord("JetFeesBSC") += DecCheck(Row("Amount"))
                                                     SummaryRecord("JetHoursBSC") += DecCheck(Row("Hours"))
                                                 End If
-                                            Case CStr(CCMSCareType.AfterSchoolCare)
+                                            Case CStr(TypeOfCare.AfterSchoolCare)
                                                 SummaryRecord("WeeklyHoursASC") += DecCheck(Row("Hours"))
                                                 SummaryRecord("WeeklyFeeASC") += DecCheck(Row("Amount"))
                                                 SummaryRecord("ExcursionsCCBYesASC") += DecCheck(Row("ExcursionCost"))
@@ -1031,7 +1031,7 @@ Module modCCBCalc
                                                     SummaryRecord("JetFeesASC") += DecCheck(Row("Amount"))
                                                     SummaryRecord("JetHoursASC") += DecCheck(Row("Hours"))
                                                 End If
-                                            Case CStr(CCMSCareType.VacationCare)
+                                            Case CStr(TypeOfCare.VacationalCare)
                                                 SummaryRecord("WeeklyHoursVac") += DecCheck(Row("Hours"))
                                                 SummaryRecord("WeeklyFeeVac") += DecCheck(Row("Amount"))
                                                 SummaryRecord("ExcursionsCCBYesVAC") += DecCheck(Row("ExcursionCost"))
@@ -1069,19 +1069,19 @@ Module modCCBCalc
 
                     Case EntryTypes.Surcharge
                         Select Case CurrentCareType
-                            Case CStr(CCMSCareType.BeforeSchoolCare)
+                            Case CStr(TypeOfCare.BeforeSchoolCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("SurchargesCCBYesBSC") += DecCheck(Row("Amount"))
                                 Else
                                     SummaryRecord("SurchargesCCBNoBSC") += DecCheck(Row("Amount"))
                                 End If
-                            Case CStr(CCMSCareType.AfterSchoolCare)
+                            Case CStr(TypeOfCare.AfterSchoolCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("SurchargesCCBYesASC") += DecCheck(Row("Amount"))
                                 Else
                                     SummaryRecord("SurchargesCCBNoASC") += DecCheck(Row("Amount"))
                                 End If
-                            Case CStr(CCMSCareType.VacationCare)
+                            Case CStr(TypeOfCare.VacationalCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("SurchargesCCBYesVAC") += DecCheck(Row("Amount"))
                                 Else
@@ -1097,19 +1097,19 @@ Module modCCBCalc
 
                     Case EntryTypes.SurchargeRefund
                         Select Case CurrentCareType
-                            Case CStr(CCMSCareType.BeforeSchoolCare)
+                            Case CStr(TypeOfCare.BeforeSchoolCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("CreditsCCBYesBSC") += DecCheck(Row("Amount"))
                                 Else
                                     SummaryRecord("CreditsCCBNoBSC") += DecCheck(Row("Amount"))
                                 End If
-                            Case CStr(CCMSCareType.AfterSchoolCare)
+                            Case CStr(TypeOfCare.AfterSchoolCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("CreditsCCBYesASC") += DecCheck(Row("Amount"))
                                 Else
                                     SummaryRecord("CreditsCCBNoASC") += DecCheck(Row("Amount"))
                                 End If
-                            Case CStr(CCMSCareType.VacationCare)
+                            Case CStr(TypeOfCare.VacationalCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("CreditsCCBYesVAC") += DecCheck(Row("Amount"))
                                 Else
@@ -1125,17 +1125,17 @@ Module modCCBCalc
 
                     Case EntryTypes.CCR
                         Select Case CurrentCareType
-                            Case CStr(CCMSCareType.BeforeSchoolCare)
+                            Case CStr(TypeOfCare.BeforeSchoolCare)
                                 SummaryRecord("CCRAmountBSC") += DecCheck(Row("Amount"))
                                 If Row("Description") = "Weekly CCR" Then
                                     SummaryRecord("CCMSPaymentReceivedBefore") = TriState.True
                                 End If
-                            Case CStr(CCMSCareType.AfterSchoolCare)
+                            Case CStr(TypeOfCare.AfterSchoolCare)
                                 SummaryRecord("CCRAmountASC") += DecCheck(Row("Amount"))
                                 If Row("Description") = "Weekly CCR" Then
                                     SummaryRecord("CCMSPaymentReceivedAfter") = TriState.True
                                 End If
-                            Case CStr(CCMSCareType.VacationCare)
+                            Case CStr(TypeOfCare.VacationalCare)
                                 SummaryRecord("CCRAmountVAC") += DecCheck(Row("Amount"))
                                 If Row("Description") = "Weekly CCR" Then
                                     SummaryRecord("CCMSPaymentReceivedVac") = TriState.True
@@ -1149,11 +1149,11 @@ Module modCCBCalc
 
                     Case EntryTypes.CCBSpecial
                         Select Case CurrentCareType
-                            Case CStr(CCMSCareType.BeforeSchoolCare)
+                            Case CStr(TypeOfCare.BeforeSchoolCare)
                                 SummaryRecord("CCBSpecialBSC") += DecCheck(Row("Amount"))
-                            Case CStr(CCMSCareType.AfterSchoolCare)
+                            Case CStr(TypeOfCare.AfterSchoolCare)
                                 SummaryRecord("CCBSpecialASC") += DecCheck(Row("Amount"))
-                            Case CStr(CCMSCareType.VacationCare)
+                            Case CStr(TypeOfCare.VacationalCare)
                                 SummaryRecord("CCBSpecialVAC") += DecCheck(Row("Amount"))
                             Case Else
                                 SummaryRecord("CCBSpecial") += DecCheck(Row("Amount"))
@@ -1161,11 +1161,11 @@ Module modCCBCalc
 
                     Case EntryTypes.CCBJet
                         Select Case CurrentCareType
-                            Case CStr(CCMSCareType.BeforeSchoolCare)
+                            Case CStr(TypeOfCare.BeforeSchoolCare)
                                 SummaryRecord("JetAmountBSC") += DecCheck(Row("Amount"))
-                            Case CStr(CCMSCareType.AfterSchoolCare)
+                            Case CStr(TypeOfCare.AfterSchoolCare)
                                 SummaryRecord("JetAmountASC") += DecCheck(Row("Amount"))
-                            Case CStr(CCMSCareType.VacationCare)
+                            Case CStr(TypeOfCare.VacationalCare)
                                 SummaryRecord("JetAmountVAC") += DecCheck(Row("Amount"))
                             Case Else
                                 SummaryRecord("JetAmount") += DecCheck(Row("Amount"))
@@ -1173,11 +1173,11 @@ Module modCCBCalc
 
                     Case EntryTypes.CCB
                         Select Case CurrentCareType
-                            Case CStr(CCMSCareType.BeforeSchoolCare)
+                            Case CStr(TypeOfCare.BeforeSchoolCare)
                                 SummaryRecord("CCBAmountBSC") += DecCheck(Row("Amount"))
-                            Case CStr(CCMSCareType.AfterSchoolCare)
+                            Case CStr(TypeOfCare.AfterSchoolCare)
                                 SummaryRecord("CCBAmountASC") += DecCheck(Row("Amount"))
-                            Case CStr(CCMSCareType.VacationCare)
+                            Case CStr(TypeOfCare.VacationalCare)
                                 SummaryRecord("CCBAmountVAC") += DecCheck(Row("Amount"))
                             Case Else
                                 SummaryRecord("CCBAmount") += DecCheck(Row("Amount"))
@@ -1223,7 +1223,7 @@ Module modCCBCalc
         ''************************************************************************************************************************************************************
         '   Calculate the amount due after adding up child income and deducting child outgoings.
         '   For a Centre with Before, After and Vacation Care
-        If clsCentreDetails.CentreType = CCMSCareType.BeforeSchoolCare Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
             'Before Care
             AmountDue = SummaryRecord("WeeklyFeeBSC") + SummaryRecord("SurchargesCCBYesBSC") + SummaryRecord("SurchargesCCBNoBSC") + SummaryRecord("ExcursionsCCBYesBSC") + SummaryRecord("ExcursionsCCBNoBSC")
             AmountDue -= (SummaryRecord("JetAmountBSC") + SummaryRecord("CCBAmountBSC") + SummaryRecord("CCRAmountBSC") + SummaryRecord("CCBSpecialBSC") + SummaryRecord("CreditsCCBYesBSC") + SummaryRecord("CreditsCCBNoBSC"))
@@ -1497,7 +1497,7 @@ Module modCCBCalc
         Dim SummaryTable As DataTable = Vars.gblDBConnector.GetDataTable("select * from CCBSummary where ChildID = " & lngChildID & " and YearWeek = '" & strYearWeek & "'")
         For Each SummaryRecord As DataRow In SummaryTable.Rows
 
-            If clsCentreDetails.CentreType <> CCMSCareType.BeforeSchoolCare Then
+            If clsCentreDetails.CentreType <> TypeOfCentre.OSHC Then
                 'Sometimes there are zero ERROR No FEE Records
                 If DecCheck(SummaryRecord("AmountPaid")) = 0 AndAlso
                     DecCheck(SummaryRecord("RefundGiven")) = 0 AndAlso

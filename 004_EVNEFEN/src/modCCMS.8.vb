@@ -47,7 +47,7 @@ Partial Module modCCMS
 
             If Output.ReturnMessage = "OK" Then
                 LastPage = Output.LastPage = "true"
-                For x = 0 To Output.ListOfISCaseClaims.Length - 1
+                For x As Integer = 0 To Output.ListOfISCaseClaims.Length - 1
                     Dim ISCaseCaseClaim As CCMSISSCaseClaimInterface.ISCaseClaim = Output.ListOfISCaseClaims(x)
                     'Uses only those being modified in the WE
                     If ISCaseCaseClaim.WeekEnding.Date = WeekEndingDate.Date Then
@@ -282,7 +282,7 @@ Partial Module modCCMS
                 ' Nothing.
                 LastPage = RemResponse.LastPage = "true"
                 If RemResponse.ReturnMessage = "OK" Then
-                    For x = 0 To RemResponse.ListOfPayments.Length - 1
+                    For x As Integer = 0 To RemResponse.ListOfPayments.Length - 1
                         Dim CCMSRemittance As CCMSRemittanceInterface.Payment = RemResponse.ListOfPayments(x)
                         Dim NewRow As DataRow = NewDT.NewRow
                         NewRow("PaymentLineItemID") = dbNullCheck(RemResponse.ListOfPayments(x).PaymentLineItemId)
@@ -353,7 +353,7 @@ Partial Module modCCMS
             Dim Output As CCMSISSCaseClaimInterface.QueryISCaseClaim_Output = WS.QueryISCaseClaim(Input)
             If Output.ReturnMessage = "OK" Then
                 LastPage = Output.LastPage = "true"
-                For x = 0 To Output.ListOfISCaseClaims.Length - 1
+                For x As Integer = 0 To Output.ListOfISCaseClaims.Length - 1
                     Dim ISCaseCaseClaim As CCMSISSCaseClaimInterface.ISCaseClaim = Output.ListOfISCaseClaims(x)
 
                     If ISCaseCaseClaim.WeekEnding.Date = WeekEndingDate.Date Then

@@ -270,7 +270,7 @@ Module modDateRoutines
 
             ' This is this year's birthday. For 29 Feb, DateSerial rolls over to 1 Mar in non-leap
             ' years.
-            BirthDate = DateSerial(Year(Now), Month(DOB), Day(DOB))
+            BirthDate = DateSerial(Year(Now), Month(DOB), DateAndTime.Day(DOB))
 
             ' A Boolean True is -1 here, so a year is taken off and 12 months added before the
             ' birthday. For example, DOB 20 Mar 2020 on 10 Jan 2025 gives 4y 9m 21d.
@@ -281,7 +281,7 @@ Module modDateRoutines
                 AgeMonths = AgeMonths - 1
                 ' Day 0 is the last day of the previous month, so the days borrowed come from that
                 ' month's length.
-                AgeDays = Day(DateSerial(Year(Now), Month(Now), 0)) + AgeDays
+                AgeDays = DateAndTime.Day(DateSerial(Year(Now), Month(Now), 0)) + AgeDays
             End If
 
             ' An unknown format returns an empty string.

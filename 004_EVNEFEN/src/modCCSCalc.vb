@@ -5,7 +5,7 @@ Module modCCSCalc
         Dim objClsEstimatedCCBFields As New modCCBCalc.clsEstimatedCCBFields
 
         ' For FDC centres nothing is read, and the returned object keeps its default values.
-        If clsCentreDetails.CentreType <> modPublicVars.enumCentreType.enumFDC Then
+        If clsCentreDetails.CentreType <> TypeOfCentre.FamilyDayCare Then
             Dim conJoin As IDbConnection = gblDBConnector.GetDBConnection
             ' A null year week is escaped as an empty string, and no summary row then matches.
             Dim rdrCurrentChild As IDataReader = gblDBConnector.GetDataReader("Select * From CCBSummary Where ChildID = " & inChildID & " and YearWeek = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(inYearWeek, "")) & "'", conJoin)
@@ -169,13 +169,13 @@ Module modCCSCalc
                             Select Case NumCheck(TransRow("TypeOfCare")) '"Get the number of weekly session hours"
                                 ' All three of these care types count toward the CBC session
                                 ' hours.
-                                Case ENTypeOfCare.enumCare_UnderThree, ENTypeOfCare.enumCare_PreSchool, ENTypeOfCare.enumCare_PreSchoolAgencyProvided
+                                Case TypeOfCare.LongDayCare, TypeOfCare.PreSchoolCare, TypeOfCare.OccasionalCare
                                     SummaryRecord("WeeklySessionHoursCBC") += DecCheck(TransRow("SessionHours"))
-                                Case ENTypeOfCare.enumBSC
+                                Case TypeOfCare.BeforeSchoolCare
                                     SummaryRecord("WeeklySessionHoursBSC") += DecCheck(TransRow("SessionHours"))
-                                Case ENTypeOfCare.enumASC
+                                Case TypeOfCare.AfterSchoolCare
                                     SummaryRecord("WeeklySessionHoursASC") += DecCheck(TransRow("SessionHours"))
-                                Case ENTypeOfCare.enumCare_VAC
+                                Case TypeOfCare.VacationalCare
                                     SummaryRecord("WeeklySessionHoursVAC") += DecCheck(TransRow("SessionHours"))
                             End Select
 

@@ -601,7 +601,7 @@ Module modExcelRoutines
             State = parts(parts.Length - 2)
             suburb = parts(parts.Length - 3)
             traversal = ""
-            For x = 0 To parts.Length - 4
+            For x As Integer = 0 To parts.Length - 4
                 If x > 0 Then
                     traversal &= " "
                 End If
@@ -636,7 +636,7 @@ Module modExcelRoutines
                 suburb = ""
                 ' Words 0 to Length - offSet form the suburb. offSet is one more than the number
                 ' of trailing words taken for state and postcode.
-                For x = 0 To parts.Length - offSet
+                For x As Integer = 0 To parts.Length - offSet
                     If x > 0 Then
                         suburb &= " "
                     End If

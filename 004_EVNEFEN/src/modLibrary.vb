@@ -735,7 +735,7 @@ Module modLibrary
     Public Sub CleanSql(ByRef sql As String)
         sql = String.Format(sql, "", "")
     End Sub
-    Public Sub MakeSql(ByRef currSql As String, fieldName As String, value As String, update As Boolean, first As Boolean)
+    Public Sub MakeSql(ByRef currSql As String, fieldName As String, value As String, Optional update As Boolean = False, Optional first As Boolean = False)
         If update Then
             currSql = String.Format(currSql, (If(first, "", ", ")) & fieldName & " = " & value & "{0}")
         Else

@@ -4,7 +4,7 @@ Imports VALLANOR.CCS.Client
 ''' Module members are shared by the whole process, so fields such as strSQL, ReturnValue and
 ''' MessageText hold one value at a time and are overwritten by the next routine that uses them.
 ''' </summary>
-Module modPublicVars
+Public Module modPublicVars
 #Region "Routine Variables, to be used for different purposes in various parts of the program"
     ''' <summary>
     ''' Holds a single apostrophe, not a double-quote character; the same apostrophe is also listed
@@ -67,7 +67,8 @@ Module modPublicVars
 
     ''' <summary>
     ''' Values differ from TypeOfCentre for the same names (FamilyDayCare is 8 here and 4 there,
-    ''' Nanny 9 against 5), so never cast one enum to the other. Value 6 has no member.
+    ''' Nanny 9 against 5), so never cast one enum to the other. NoTypeSelected (6) is no type of
+    ''' care.
     ''' </summary>
     Enum TypeOfCare
         LongDayCare = 0
@@ -80,6 +81,7 @@ Module modPublicVars
         VacationalCare = 3
         Combinedcare = 4
         OccasionalCare = 5
+        NoTypeSelected = 6
         PreSchoolCare = 7
         FamilyDayCare = 8
         Nanny = 9

@@ -39,7 +39,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON AccountTransactions.EntryGuid = Receipt.ReceiptGUID) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Receipt.PaymentTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Payment _
+                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and ReceiptNo  Between " & Val(StartValue) & "  and " & Val(EndValue) _
                 & " ORDER BY Receipt.ReceiptNo "
@@ -55,7 +55,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON AccountTransactions.EntryGuid = Receipt.ReceiptGUID) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Receipt.PaymentTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Payment _
+                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and ReceiptDate  Between " & SqlDate(CDate(StartValue)) & " and " & SqlDate(CDate(EndValue)) _
                 & " ORDER BY Receipt.ReceiptDate "
@@ -71,7 +71,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON AccountTransactions.EntryGuid = Receipt.ReceiptGUID) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Receipt.PaymentTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Payment _
+                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Receipt.YearWeek  Between '" & SqlText(StartValue) & "' and '" & SqlText(EndValue) _
                 & "' ORDER BY Receipt.YearWeek "
@@ -86,7 +86,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON AccountTransactions.EntryGuid = Refunds.RefundsGuid) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Refunds.RefundTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Refund _
+                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.PaymentRefund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Refunds.RefundNo  Between " & Val(StartValue) & "  and " & Val(EndValue) _
                 & " ORDER BY Refunds.RefundNo "
@@ -103,7 +103,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON AccountTransactions.EntryGuid = Refunds.RefundsGuid) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Refunds.RefundTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Refund _
+                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.PaymentRefund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                  & "and '" & SqlText(EndFamily) & "' and Refunds.RefundDate  Between " & SqlDate(CDate(StartValue)) & " and " _
                 & SqlDate(CDate(EndValue)) _
@@ -118,7 +118,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON AccountTransactions.EntryGuid = Refunds.RefundsGuid) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Refunds.RefundTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Refund _
+                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.PaymentRefund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Refunds.YearWeek  Between '" & SqlText(StartValue) & "' and '" & SqlText(EndValue) _
                 & "' ORDER BY Refunds.RefundNo "
@@ -184,7 +184,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON Transactions.EntryID = Receipt.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Receipt.PaymentType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Payment _
+                & " WHERE Transactions.EntryType  = " & EntryTypes.Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and ReceiptNo  Between " & Val(StartValue) & "  and " & Val(EndValue) _
                 & " ORDER BY Receipt.ReceiptNo "
@@ -198,7 +198,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON Transactions.EntryID = Receipt.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Receipt.PaymentType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Payment _
+                & " WHERE Transactions.EntryType  = " & EntryTypes.Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and ReceiptDate  Between " & SqlDate(CDate(StartValue)) _
                 & " and " & SqlDate(CDate(EndValue)) _
@@ -213,7 +213,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON Transactions.EntryID = Receipt.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Receipt.PaymentType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Payment _
+                & " WHERE Transactions.EntryType  = " & EntryTypes.Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Receipt.YearWeek  Between '" & SqlText(StartValue) & "' and '" & SqlText(EndValue) _
                 & "' ORDER BY Receipt.YearWeek "
@@ -228,7 +228,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON Transactions.EntryID = Refunds.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Refunds.RefundType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Refund _
+                & " WHERE Transactions.EntryType  = " & EntryTypes.PaymentRefund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Refunds.RefundNo  Between " & Val(StartValue) & "  and " & Val(EndValue) _
                 & " ORDER BY Refunds.RefundNo "
@@ -242,7 +242,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON Transactions.EntryID = Refunds.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Refunds.RefundType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Refund _
+                & " WHERE Transactions.EntryType  = " & EntryTypes.PaymentRefund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Refunds.RefundDate  Between " & SqlDate(CDate(StartValue)) _
                 & " and " & SqlDate(CDate(EndValue)) _
@@ -257,7 +257,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON Transactions.EntryID = Refunds.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Refunds.RefundType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Refund _
+                & " WHERE Transactions.EntryType  = " & EntryTypes.PaymentRefund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Refunds.YearWeek  Between '" & SqlText(StartValue) & "' and '" & SqlText(EndValue) _
                 & "' ORDER BY Refunds.RefundNo "
@@ -281,13 +281,13 @@ Module modReceipts
         rpt.DataDefinition.FormulaFields("CentreABN").Text = "'ABN: " & clsCentreDetails.CentreABN & "'"
         rpt.DataDefinition.FormulaFields("txtReceiptNo").Text = "'" & rptTitle & "'"
         rpt.DataDefinition.FormulaFields("Suburb").Text = "'" & strSuburb & "'"
-        ' FDC fills three approval slots and the other types fill only the first. Centre types not
+        ' OSHC fills three approval slots and the other types fill only the first. Centre types not
         ' listed here leave the AppID and Approval fields unset by this code.
         Select Case clsCentreDetails.CentreType
-            Case enmCentreType.LDC
+            Case TypeOfCentre.LongDayCare
                 rpt.DataDefinition.FormulaFields("AppID1").Text = "'LDC'"
                 rpt.DataDefinition.FormulaFields("Approval1").Text = "'" & clsCentreDetails.ServiceCCBApprovalIDLDC & "'"
-            Case enmCentreType.OSHC
+            Case TypeOfCentre.Occasional
                 rpt.DataDefinition.FormulaFields("AppID1").Text = "'OCC'"
                 rpt.DataDefinition.FormulaFields("Approval1").Text = "'" & clsCentreDetails.ServiceCCBApprovalIDOCC & "'"
                 ' For this single OCC approval value, the number is printed on the RegCareNo line
@@ -297,14 +297,14 @@ Module modReceipts
                     rpt.DataDefinition.FormulaFields("AppID1").Text = "''"
                     rpt.DataDefinition.FormulaFields("Approval1").Text = "''"
                 End If
-            Case enmCentreType.FDC
+            Case TypeOfCentre.OSHC
                 rpt.DataDefinition.FormulaFields("AppID1").Text = "'BSC'"
                 rpt.DataDefinition.FormulaFields("Approval1").Text = "'" & clsCentreDetails.ServiceCCBApprovalIDBSC & "'"
                 rpt.DataDefinition.FormulaFields("AppID2").Text = "'ASC'"
                 rpt.DataDefinition.FormulaFields("Approval2").Text = "'" & clsCentreDetails.ServiceCCBApprovalIDASC & "'"
                 rpt.DataDefinition.FormulaFields("AppID3").Text = "'VAC'"
                 rpt.DataDefinition.FormulaFields("Approval3").Text = "'" & clsCentreDetails.ServiceCCBApprovalIDVAC & "'"
-            Case enmCentreType.OutOfSchool
+            Case TypeOfCentre.PreSchool
                 rpt.DataDefinition.FormulaFields("AppID1").Text = "'PS'"
                 rpt.DataDefinition.FormulaFields("Approval1").Text = "'" & clsCentreDetails.ServiceCCBApprovalIDPS & "'"
         End Select
@@ -338,12 +338,12 @@ Module modReceipts
         gblDBConnector.FillDataTable(ds.dtCentreDetails, "select * from CentreDetails")
         Dim drRepData As dsPaymentsReport.ReportDataRow = ds.ReportData.NewRow
         ds.ReportData.AddReportDataRow(drRepData)
-        ' Only receipt, refund and enrolment-salutation classifications are loaded, so
+        ' Only payment, refund and bank name classifications are loaded, so
         ' SetDescriptions cannot resolve an ID of any other type.
         Dim strSQL As String = "select ID, Name as Description from Classifications " _
-                              & "where (TypeID = " & enmClassificationType.Receipt _
-                              & " or TypeID = " & enmClassificationType.Refunds _
-                              & " or TypeID = " & enmClassificationType.EnrolmentSalutations & ")"
+                              & "where (TypeID = " & TypeOfClassification.PaymentType _
+                              & " or TypeID = " & TypeOfClassification.PaymentRefundType _
+                              & " or TypeID = " & TypeOfClassification.BankNameType & ")"
         gblDBConnector.FillDataTable(ds.Classification, strSQL)
     End Sub
     ''' <summary>

@@ -11,15 +11,15 @@ Module modSingleGetRoutines
         Dim temp As String = ""
 
         Select Case clsCentreDetails.CentreType
-            Case CentreType.CCB
+            Case TypeOfCentre.LongDayCare
 
-            Case CentreType.BSC
+            Case TypeOfCentre.OSHC
 
-            Case CentreType.SOUTHCOAST
+            Case TypeOfCentre.Occasional
 
-            Case CentreType.CCCNorthCoast
+            Case TypeOfCentre.PreSchool
 
-            Case CentreType.CCCEastGippsland
+            Case TypeOfCentre.FamilyDayCare
 
         End Select
 

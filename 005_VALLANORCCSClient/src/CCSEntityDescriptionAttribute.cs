@@ -21,12 +21,12 @@ namespace VALLANOR.CCS.Client
         /// <summary>
         /// Constructor
         /// </summary>
-        /// <param name="name">The entity name</param>
-        public CCSEntityDescriptionAttribute(string name)
+        /// <param name="resourceKey">The entity name</param>
+        public CCSEntityDescriptionAttribute(string resourceKey)
         {
             // Stored as given; nothing here strips generic arguments, so callers must pass the
             // name already in the form the service expects.
-            Name = name;
+            Name = resourceKey;
         }
         #endregion
     }

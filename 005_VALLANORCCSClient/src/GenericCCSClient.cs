@@ -4,6 +4,7 @@ using VALLANOR.CCS.Client.Entities.Common.Responses;
 using VALLANOR.CCS.Client.Extensions;
 using VALLANOR.CCS.Client.Helpers;
 using VALLANOR.CCS.Client.Http;
+using VALLANOR.CCS.Client.Json;
 using VALLANOR.CCS.Client.Utils;
 using Microsoft.Extensions.Logging;
 using System;

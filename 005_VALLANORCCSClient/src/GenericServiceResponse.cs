@@ -1,7 +1,6 @@
 namespace VALLANOR.CCS.Client
 {
     using System;
-    using System.IdentityModel.Tokens.Jwt;
     using System.Net.Http;
     using System.Threading.Tasks;
     using VALLANOR.CCS.Client.Json;

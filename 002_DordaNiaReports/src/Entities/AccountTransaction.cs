@@ -9,7 +9,13 @@ namespace DordaNia.Reports.Entities
         Surcharge,
         Credit,
         FeeRelief,
-        StateFunding
+        StateFunding,
+
+        // Names the account records are also given; each stands for the member it equals.
+        Attendance = Fee,
+        Debt = Surcharge,
+        Subsidy = FeeRelief,
+        EarlyLearning = StateFunding
     }
     /// <summary>
     /// One line of a child's account statement; Type decides how Amount is treated.

@@ -1,4 +1,5 @@
 using DordaNia.Reports.Entities;
+using DordaNia.Reports.Utils.Pdf;
 using MigraDoc.DocumentObjectModel;
 using MigraDoc.DocumentObjectModel.Tables;
 using MigraDoc.Rendering;
@@ -57,6 +58,8 @@ namespace DordaNia.Reports.SubsidyReport
         /// </summary>
         protected virtual void CreateDocument()
         {
+            // The program renders these documents with PDFsharp, which needs the fonts served.
+            DejaVuFontResolver.Register();
             document = new Document
             {
                 Info =

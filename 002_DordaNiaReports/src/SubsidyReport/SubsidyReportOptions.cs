@@ -12,6 +12,18 @@ namespace DordaNia.Reports.SubsidyReport {
         /// </summary>
         public string BPayBillerCode { get; set; }
         public string BPayReferenceNumber { get; set; }
+        public bool PrintStatementOfEntitlement { get; set; }
+        public bool IncludeSignatureSection { get; set; }
+
+        /// <summary>
+        /// Heading of the first page of each family.
+        /// </summary>
+        public string ReportTitle { get; set; }
+
+        /// <summary>
+        /// BPAY logo image; without it the BPAY frame is left out.
+        /// </summary>
+        public string BPayLogoBase64 { get; set; }
 
         /// <summary>
         /// Throws InvalidOperationException when no print option is set, so a report is never

@@ -19,5 +19,14 @@ namespace DordaNia.Reports.Utils
 
             return list;
         }
+
+        /// <summary>
+        /// ParserUtils.StringToEnum as an extension: case-insensitive name match, default(T) when
+        /// none.
+        /// </summary>
+        public static T StringToEnum<T>(this string value) where T : struct, IConvertible
+        {
+            return ParserUtils.StringToEnum<T>(value);
+        }
     }
 }

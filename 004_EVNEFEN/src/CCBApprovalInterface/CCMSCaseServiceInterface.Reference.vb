@@ -90,3 +90,53 @@ Namespace CCMSEnrolmentInterface
     Public Delegate Sub FormaliseEnrolmentCompletedEventHandler(ByVal sender As Object, ByVal e As FormaliseEnrolmentCompletedEventArgs)
     
 End Namespace
+
+Namespace CCMSISSCaseClaimInterface
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1038.0")>  _
+    Public Delegate Sub QueryISInnovativeSolutionsCaseClaimCompletedEventHandler(ByVal sender As Object, ByVal e As QueryISInnovativeSolutionsCaseClaimCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1038.0")>  _
+    Public Delegate Sub CreateISCaseClaimCompletedEventHandler(ByVal sender As Object, ByVal e As CreateISCaseClaimCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1038.0")>  _
+    Public Delegate Sub QueryISCaseClaimCompletedEventHandler(ByVal sender As Object, ByVal e As QueryISCaseClaimCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1038.0")>  _
+    Public Delegate Sub CancelISCaseClaimCompletedEventHandler(ByVal sender As Object, ByVal e As CancelISCaseClaimCompletedEventArgs)
+    
+End Namespace
+
+Namespace CCMSISSCaseInterface
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1038.0")>  _
+    Public Delegate Sub QueryISInnovativeSolutionsCaseCompletedEventHandler(ByVal sender As Object, ByVal e As QueryISInnovativeSolutionsCaseCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1038.0")>  _
+    Public Delegate Sub QueryISCasesCompletedEventHandler(ByVal sender As Object, ByVal e As QueryISCasesCompletedEventArgs)
+    
+End Namespace
+
+Namespace CCMSMessageInterface
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1038.0")>  _
+    Public Delegate Sub RetrieveMessagesCompletedEventHandler(ByVal sender As Object, ByVal e As RetrieveMessagesCompletedEventArgs)
+    
+End Namespace
+
+Namespace CCMSRemittanceInterface
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1038.0")>  _
+    Public Delegate Sub QueryRemittanceCompletedEventHandler(ByVal sender As Object, ByVal e As QueryRemittanceCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1038.0")>  _
+    Public Delegate Sub QueryPaymentsCompletedEventHandler(ByVal sender As Object, ByVal e As QueryPaymentsCompletedEventArgs)
+    
+End Namespace
+
+Namespace CCMSVacanciesInterface
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1038.0")>  _
+    Public Delegate Sub UpdateCareProvidedandVacanciesCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateCareProvidedandVacanciesCompletedEventArgs)
+    
+End Namespace

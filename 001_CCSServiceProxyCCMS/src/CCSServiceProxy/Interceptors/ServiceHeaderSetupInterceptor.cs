@@ -2,6 +2,7 @@ using System;
 using System.Reflection;
 using Castle.DynamicProxy;
 using VALLANOR.CCS.Client;
+using VALLANOR.CCS.Client.Utils;
 
 namespace CCSServiceProxy.Interceptors
 {

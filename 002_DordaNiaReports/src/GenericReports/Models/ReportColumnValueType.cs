@@ -18,5 +18,9 @@ namespace DordaNia.Reports.GenericReports.Models
         /// Has no case in the Excel number-format switch, so its cell gets no format.
         /// </summary>
         [StringValue("ImageBase64")] ImageBase64,// C# byte[]
+        /// <summary>
+        /// Kept as the value its column holds, with no format of its own.
+        /// </summary>
+        [StringValue("ColumnHeader")] ColumnHeader,
     }
 }

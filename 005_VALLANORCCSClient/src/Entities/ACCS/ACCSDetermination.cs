@@ -184,7 +184,7 @@ namespace VALLANOR.CCS.Client.Entities.ACCS
         /// </summary>
         [JsonProperty("ExtensionReasons")]
         [JsonConverter(typeof(ListResultJsonConverter))]
-        [JsonPropertyBehaviour(JsonPropertyBehaviours.ReadWrite, testEquals: true, testHasValue: true)]
+        [JsonPropertyBehaviour(JsonPropertyBehaviours.ReadWrite, isFilter: true, ignoreIfNullOfEmpty: true)]
         public IList<ExtensionReason> ExtensionReasons { get; set; }
 
         /// <summary>

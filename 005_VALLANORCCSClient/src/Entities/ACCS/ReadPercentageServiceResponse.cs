@@ -1,5 +1,7 @@
 namespace VALLANOR.CCS.Client.Entities.ACCS
 {
+    using VALLANOR.CCS.Client.Json;
+
     /// <summary>
     /// This override is needed because the percentage result arrives under the "ACCSPercentage"
     /// root name, not the default one.

@@ -1,5 +1,4 @@
 using VALLANOR.CCS.Client.Converters;
-using VALLANOR.CCS.Client.Entities.CareVacancy.Enums;
 using Newtonsoft.Json;
 using System.Collections.Generic;
 

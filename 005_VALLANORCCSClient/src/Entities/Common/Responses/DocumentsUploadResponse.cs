@@ -1,7 +1,6 @@
 using System.Collections.Generic;
 using System.Linq;
 using VALLANOR.CCS.Client.Converters.Entities;
-using VALLANOR.CCS.Client.Domains;
 using Newtonsoft.Json;
 
 namespace VALLANOR.CCS.Client.Entities.Common.Responses

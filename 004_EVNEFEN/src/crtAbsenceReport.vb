@@ -1,0 +1,11 @@
+''' <summary>
+''' The crtAbsenceReport report. Made by frmAbsencesReport. There is no .rpt layout: it prints the data and formula
+''' fields that its caller sets.
+''' </summary>
+Public Class crtAbsenceReport
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+End Class

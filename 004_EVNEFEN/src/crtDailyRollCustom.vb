@@ -1,0 +1,11 @@
+''' <summary>
+''' The crtDailyRollCustom report. Made by CtrlDailyRollSelection. There is no .rpt layout: it prints the data and formula
+''' fields that its caller sets.
+''' </summary>
+Public Class crtDailyRollCustom
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+End Class

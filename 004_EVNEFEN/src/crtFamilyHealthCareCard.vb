@@ -1,0 +1,11 @@
+''' <summary>
+''' The crtFamilyHealthCareCard report. Made by frmMDIParent.2. There is no .rpt layout: it prints the data and formula
+''' fields that its caller sets.
+''' </summary>
+Public Class crtFamilyHealthCareCard
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+End Class

@@ -1,0 +1,11 @@
+''' <summary>
+''' The crtFamilyStatements report. Made by StatementMaker, frmEmailing, frmFamilyStatements. There is no .rpt layout: it prints the data and formula
+''' fields that its caller sets.
+''' </summary>
+Public Class crtFamilyStatements
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+End Class

@@ -1,0 +1,11 @@
+''' <summary>
+''' The crtImmunisationLog report. Made by frmChildren.6. There is no .rpt layout: it prints the data and formula
+''' fields that its caller sets.
+''' </summary>
+Public Class crtImmunisationLog
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+End Class

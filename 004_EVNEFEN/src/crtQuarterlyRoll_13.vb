@@ -1,0 +1,11 @@
+''' <summary>
+''' The crtQuarterlyRoll_13 report. Made by CrtlQuaterlyRollSelection. There is no .rpt layout: it prints the data and formula
+''' fields that its caller sets.
+''' </summary>
+Public Class crtQuarterlyRoll_13
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+End Class

@@ -1,0 +1,11 @@
+''' <summary>
+''' The crtStateFunding report. Made by frmNSWStartStrong.4, frmQKSFAllocation. There is no .rpt layout: it prints the data and formula
+''' fields that its caller sets.
+''' </summary>
+Public Class crtStateFunding
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+End Class

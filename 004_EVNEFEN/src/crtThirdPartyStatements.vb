@@ -1,0 +1,11 @@
+''' <summary>
+''' The crtThirdPartyStatements report. Made by frmThirdPartyStatements. There is no .rpt layout: it prints the data and formula
+''' fields that its caller sets.
+''' </summary>
+Public Class crtThirdPartyStatements
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+End Class

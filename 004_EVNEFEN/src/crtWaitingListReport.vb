@@ -1,0 +1,11 @@
+''' <summary>
+''' The crtWaitingListReport report. Made by its cached report class CachedcrtWaitingListReport. There is no .rpt layout: it prints the data and formula
+''' fields that its caller sets.
+''' </summary>
+Public Class crtWaitingListReport
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+End Class

@@ -1,0 +1,11 @@
+''' <summary>
+''' The crtWeeklyRollListFormat report. Made by CtrlWeeklyGroupSelection, CtrlWeeklyRollByGroupSelection. There is no .rpt layout: it prints the data and formula
+''' fields that its caller sets.
+''' </summary>
+Public Class crtWeeklyRollListFormat
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+    End Sub
+End Class
