@@ -181,10 +181,10 @@ Public MustInherit Class FamilyStatementReportGenerator
             Dim multipartContent As New MultipartFormDataContent()
 
             ' Read the PDF file and add it to the form data
-            Dim fileBytes As Byte() = IO.File.ReadAllBytes(FullPath)
+            Dim fileBytes As Byte() = System.IO.File.ReadAllBytes(FullPath)
             Dim byteArrayContent As New ByteArrayContent(fileBytes)
             byteArrayContent.Headers.ContentType = New MediaTypeHeaderValue("application/pdf")
-            multipartContent.Add(byteArrayContent, "pdfFile", IO.Path.GetFileName(FullPath))
+            multipartContent.Add(byteArrayContent, "pdfFile", System.IO.Path.GetFileName(FullPath))
 
             ' Add HTTP headers
             client.DefaultRequestHeaders.Add("User-Agent", "VB.NET HttpClient")

@@ -1539,9 +1539,25 @@ Partial Public Class dsReports
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property GuardiansSurnameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGuardiansSurname
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public ReadOnly Property PrintStatementColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnPrintStatement
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As FamiliesRow
+            Get
+                Return CType(Me.Rows(index),FamiliesRow)
             End Get
         End Property
         
@@ -1612,6 +1628,21 @@ Partial Public Class dsReports
             MyBase.New(rb)
             Me.tableFamilies = CType(Me.Table,FamiliesDataTable)
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property GuardiansSurname() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableFamilies.GuardiansSurnameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GuardiansSurname' in table 'Families' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFamilies.GuardiansSurnameColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

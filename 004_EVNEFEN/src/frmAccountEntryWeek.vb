@@ -43,7 +43,7 @@ Public Class frmAccountEntryWeek
 
         ' Nothing else in this form assigns LocalFamilyPercentage and LocalFamilyMaximumHours; the
         ' values shown on load come through this call.
-        Call clsCCSCalculator.SetChildEntitlementForWeek(childGuid.ToString, yearweek, LocalFamilyPercentage, LocalFamilyMaximumHours, LocalMaxFeeRelief, mEnrolment.EnrolmentId, mMondayDate)
+        Call clsCCSCalculator.SetChildEntitlementForWeek(childGuid.ToString, yearweek, LocalFamilyPercentage, LocalFamilyMaximumHours, LocalMaxFeeRelief, mEnrolment?.EnrolmentId, mMondayDate)
 
 
     End Sub

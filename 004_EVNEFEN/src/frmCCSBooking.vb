@@ -186,7 +186,7 @@ Public Class frmCCSBooking
                 row = foundRows(0)
             End If
 
-            childrenDs.Tables("Children").DefaultView.RemoveFilter()
+            childrenDs.Tables("Children").DefaultView.RowFilter = ""
 
             If row IsNot Nothing Then
                 ' Finds the row's position by reference to get its 1-based index.
@@ -567,7 +567,7 @@ Public Class frmCCSBooking
             mBookingsDirty = True
             Dim dr As DataRow = DirectCast(row.DataRow, DataRowView).Row
             Dim status As BookingCanNotBeDeletedReason = mBookingManager.CanBookingBeDeleted(dr)
-            If status = BookingCanNotBeDeletedReason.CanBeDeleted Then
+            If status = BookingCanNotBeDeletedReason.None Then
                 ' Deleting an Added row removes it outright. Other rows stay as Deleted until
                 ' saved.
                 dr.Delete()
@@ -584,7 +584,7 @@ Public Class frmCCSBooking
         ' are skipped because their values can no longer be read.
         For Each row As DataRow In dt.Rows.Cast(Of DataRow)().ToList()
             If row.RowState <> DataRowState.Deleted Then
-                If mBookingManager.CanBookingBeDeleted(row) = BookingCanNotBeDeletedReason.CanBeDeleted Then
+                If mBookingManager.CanBookingBeDeleted(row) = BookingCanNotBeDeletedReason.None Then
                     row.Delete()
                 Else
                     canDeleteAll = False
@@ -1486,7 +1486,7 @@ Public Class frmCCSBooking
         Dim lkpFrm = CType(sender, frmLookupSingle)
         Dim row = lkpFrm.SelectedRow
         ' Remove the filter
-        childrenDs.Tables("Children").DefaultView.RemoveFilter()
+        childrenDs.Tables("Children").DefaultView.RowFilter = ""
 
         If (Not row Is Nothing) Then
             ' A row from another table gives IndexOf -1, so the value becomes 0 and nothing loads.

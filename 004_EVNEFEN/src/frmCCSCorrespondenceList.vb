@@ -72,7 +72,7 @@ Public Class frmCCSCorrespondenceList
     Private Async Sub btnServiceCorrespondences_Click(sender As Object, e As EventArgs) Handles btnServiceCorrespondences.Click
         Try
             BeginLongTaskRequested()
-            Dim dataFilter = DataFilter.Create(Of CorrespondencesDataFilter)() _
+            Dim dataFilter = VALLANOR.CCS.Client.DataFilter.Create(Of CorrespondencesDataFilter)() _
                                             .WithServiceId(clsCentreDetails.CCSServiceID) _
                                             .WithDate(dtpDateFrom.Value, dtpDateTo.Value)
             Dim correspondences = Await _ccsClient.Messages.GetCorrespondencesAsync(dataFilter)
@@ -91,7 +91,7 @@ Public Class frmCCSCorrespondenceList
     Private Async Sub btnProviderCorrespondences_Click(sender As Object, e As EventArgs) Handles btnProviderCorrespondences.Click
         Try
             BeginLongTaskRequested()
-            Dim dataFilter = DataFilter.Create(Of CorrespondencesDataFilter)() _
+            Dim dataFilter = VALLANOR.CCS.Client.DataFilter.Create(Of CorrespondencesDataFilter)() _
                                             .WithProviderId(clsCentreDetails.CCSProviderId) _
                                             .WithDate(dtpDateFrom.Value, dtpDateTo.Value)
             Dim correspondences = Await _ccsClient.Messages.GetCorrespondencesAsync(dataFilter)

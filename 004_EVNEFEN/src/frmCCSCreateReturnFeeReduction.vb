@@ -165,8 +165,8 @@ Public Class frmCCSCreateReturnFeeReduction
             request.EnrolmentId = Me.mPayload.EnrolmentId
             request.TotalFeeReductionAmount = Me.mPayload.TotalFeeReductionForWeek
             request.SessionReportStartDate = Me.mPayload.SessionReportStartDate
-            request.AmountNotPassedOn = Me.txtAmountNotPassedOn.Text.DecCheck
-            request.AmountPassedOn = Me.txtAmountPassedOn.Text.DecCheck
+            request.AmountNotPassedOn = DecCheck(Me.txtAmountNotPassedOn.Text)
+            request.AmountPassedOn = DecCheck(Me.txtAmountPassedOn.Text)
             request.Reason = Me.txtReturnReason.Text
 
             Dim response = Await Me.FeeReductionClient.CreateAsync(request, Nothing)

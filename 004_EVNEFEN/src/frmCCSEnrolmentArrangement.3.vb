@@ -137,11 +137,11 @@ Partial Public Class frmCCSEnrolmentArrangement
                 results.Add(" - Sessions with type Routine must have the session day specified.")
             End If
 
-            If notice.Sessions.Any(Function(s) s.SessionType = "ROUTIN" AndAlso String.IsNullOrEmpty(s.SessionStartTime)) Then
+            If notice.Sessions.Any(Function(s) s.SessionType = "ROUTIN" AndAlso s.StartTime = TimeSpan.Zero) Then
                 results.Add(" - Sessions with type Routine must have the start time specified.")
             End If
 
-            If notice.Sessions.Any(Function(s) s.SessionType = "ROUTIN" AndAlso String.IsNullOrEmpty(s.SessionEndTime)) Then
+            If notice.Sessions.Any(Function(s) s.SessionType = "ROUTIN" AndAlso s.EndTime = TimeSpan.Zero) Then
                 results.Add(" - Sessions with type Routine must have the end time specified.")
             End If
 

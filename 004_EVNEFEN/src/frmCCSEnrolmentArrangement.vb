@@ -108,6 +108,15 @@ Partial Public Class frmCCSEnrolmentArrangement
 
     Private _isFormChanged As Boolean
 
+    ''' <summary>
+    ''' Opens the enrolment of the child; an empty enrolmentGuid starts a new enrolment.
+    ''' </summary>
+    Public Sub New(childGuid As String, enrolmentGuid As String)
+        InitializeComponent()
+        Me.childGuid = childGuid
+        Me.enrolmentGUID = enrolmentGuid
+    End Sub
+
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

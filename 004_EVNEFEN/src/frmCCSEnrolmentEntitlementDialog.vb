@@ -2,6 +2,7 @@ Imports System.Threading
 Imports System.Windows.Threading
 Imports VALLANOR.CCS.Client
 Imports VALLANOR.CCS.Client.Entities.Entitlements
+Imports Microsoft.Extensions.DependencyInjection
 Public Class frmCCSEnrolmentEntitlementDialog
     Dim uiDispatcher As Dispatcher
     Dim enrolmentId As String

@@ -102,7 +102,7 @@ Public Class frmCCSEnrolments
                 'update the reasons list
                 If Not String.IsNullOrEmpty($"{ccsEnrolmentsGUID}") Then _
                     row("reason") = CCSConstants.Enrolments.StatusReasons.All _
-                                        .GetOrDefault(Of String, String)($"{row("reasonCode")}", $"{row("reasonCode")}")
+                                        .GetOrDefault($"{row("reasonCode")}", $"{row("reasonCode")}")
 
                 Dim arrangementType As String = $"{row("arrangementType")}"
                 Dim guardianName = $"{row("guardianName")}"

@@ -8,7 +8,7 @@ Imports System.Threading
 Public Class frmCCSMessages
     Private _ccsClient As ICCSClient
     Private Sub frmCCSMessages_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        _ccsClient = ServiceProvider.GetService(Of ICCSClient)()
+        _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)()
         Dim typesNew As DataTable = CCSConstants.Messages.NotificationTypes.ToDataTable
         Dim typeRow As DataRow = typesNew.NewRow()
         ' The blank key marks "(All)"; the click handlers turn an empty selection into Nothing so

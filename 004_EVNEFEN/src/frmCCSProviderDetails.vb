@@ -211,9 +211,9 @@ Public Class frmCCSProviderDetails
 
         ' Contacts are sent only when at least one of email, mobile or phone has a value.
         If FormUtils.HasAnyValue(txtContactEmail, txtContactMobile, txtContactPhone) Then
-            request.Contacts = New List(Of ContactDetail) From
+            request.Contacts = New List(Of VALLANOR.CCS.Client.Entities.AccountManagement.ContactDetail) From
             {
-                New ContactDetail With {
+                New VALLANOR.CCS.Client.Entities.AccountManagement.ContactDetail With {
                     .Email = txtContactEmail.Text,
                     .Mobile = txtContactMobile.Text,
                     .Phone = txtContactPhone.Text,

@@ -107,8 +107,8 @@ Partial Public Class frmCCSServiceDetails
         ' Contacts are always sent, even when the boxes are empty.
         Await UpdateServiceDetails(New CCSServiceUpdate() With {
                                    .ServiceId = clsCentreDetails.CCSServiceID,
-                                   .Contacts = New List(Of ContactDetail) From {
-                                       New ContactDetail() With {
+                                   .Contacts = New List(Of VALLANOR.CCS.Client.Entities.AccountManagement.ContactDetail) From {
+                                       New VALLANOR.CCS.Client.Entities.AccountManagement.ContactDetail() With {
                                            .DateOfEvent = Date.Today,
                                            .Email = txtContactEmail.Text,
                                            .Mobile = txtContactMobile.Text,

@@ -34,7 +34,7 @@ Public Class frmMyChildCentreDetails
 
         ' Pre-schools may offer only the NONOSH service. All other centre types may offer every
         ' service except NONOSH.
-        If clsCentreDetails.CentreType = VALLANOR.CCS.Client.CCSType.PreSchool Then
+        If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
             ' Enumerates a copy of the rows. Deleting a newly added row removes it from the Rows
             ' collection, which would break a live enumeration.
             For Each row As DataRow In servicesTable.AsEnumerable.ToList

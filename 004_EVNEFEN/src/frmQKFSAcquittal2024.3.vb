@@ -14,7 +14,7 @@ Partial Public Class frmQKFSAcquittal2024
         LoadTeachersToCombo()
         ShowHideButtons()
         lblSelectAProgramMessage.Visible = True
-        chkUseTestLink1.Visible = clsCentreDetails.IsIxririoPassword()
+        chkUseTestLink1.Visible = clsCentreDetails.IsIxririoPassword
         ' set the handlers for the start and end times
         AddHandler dtpStartTime.ValueChanged, AddressOf Me.StartFinishChanged
         AddHandler dtpEndTime.ValueChanged, AddressOf Me.StartFinishChanged

@@ -7,7 +7,7 @@ Public Class frmRemittancev2
     Dim dsPay As DataSet
     Private apiClient As CCMSApiClient
     Private Sub frmRemittance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        apiClient = New CCMSApiClient(ServiceProvider.ServiceSettings)
+        apiClient = New CCMSApiClient(CcsServiceConfigurationAccessor.ServiceSettings)
         ' The clearing number list is loaded once per form instance. It only includes rows that
         ' have both an approval id and a clearing number, sorted descending.
         If IsNothing(dsPay) Then
@@ -72,8 +72,8 @@ Public Class frmRemittancev2
         Dim requestHeader As RemittanceOutput = New RemittanceOutput
         'Populate the Request header
         request.TransactionId = Guid.NewGuid.ToString()
-        request.SourceSystemCode = ServiceProvider.ServiceSettings.Extra.Item("CCMS_SourceSystemCode")
-        request.ApprovalId = ServiceProvider.ServiceSettings.ServiceId
+        request.SourceSystemCode = CcsServiceConfigurationAccessor.ServiceSettings.Extra.Item("CCMS_SourceSystemCode")
+        request.ApprovalId = CcsServiceConfigurationAccessor.ServiceSettings.ServiceId
         ' A blank clearing number leaves ClearingNumber unset, so the query is not limited to one
         ' clearing.
         If Trim(ClearingNumber) <> "" Then

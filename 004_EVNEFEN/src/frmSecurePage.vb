@@ -57,7 +57,7 @@ Partial Public Class frmMDIParent
         Await FetchCentreDetailsFromAdminServer()
 
         ' The status label is set through the UI dispatcher.
-        Await uiDispatcher.InvokeAsync(Sub() Me.StripStatusLabel.Text = clsCentreDetails.Name)
+        Await uiDispatcher.InvokeAsync(Sub() Me.StripStatusLabel.Text = clsCentreDetails.CentreName)
 
         Await Task.Run(AddressOf GetCentreMessages)
     End Function
@@ -103,26 +103,28 @@ Partial Public Class frmMDIParent
                                                                                                               Return Not String.IsNullOrEmpty($"{v.Value}")
                                                                                                           End Function))
 
+                    ' Inside the initializer ".Item" would mean the new payload, so the row is named.
+                    Dim centreRow As DataRow = getCentre.Rows(0)
                     Dim updateCentre As New AdminCentrePayloadUpload() With {
-                            .Id = $"{ .Item("CentreDetailsGuid")}",
-                            .Name = $"{ .Item("Name")}",
-                            .ABN = $"{ .Item("ABN")}",
-                            .ACN = $"{ .Item("ACN")}",
-                            .Email = $"{ .Item("EmailAddress")}",
-                            .Phone = $"{ .Item("Phone")}",
-                            .Street = $"{ .Item("Street")}",
+                            .Id = $"{centreRow.Item("CentreDetailsGuid")}",
+                            .Name = $"{centreRow.Item("Name")}",
+                            .ABN = $"{centreRow.Item("ABN")}",
+                            .ACN = $"{centreRow.Item("ACN")}",
+                            .Email = $"{centreRow.Item("EmailAddress")}",
+                            .Phone = $"{centreRow.Item("Phone")}",
+                            .Street = $"{centreRow.Item("Street")}",
                             .Suburb = $"{suburbV}",
                             .State = $"{ stateV}",
                             .PostCode = $"{postCodeV}",
-                            .TypeOfCentre = $"{ .Item("TypeOfCentre")}",
-                            .OpeningTime = $"{ .Item("OpeningTime")}",
-                            .ClosingTime = $"{ .Item("ClosingTime")}",
-                            .MaxNumberOfChildren = If(String.IsNullOrEmpty($"{ .Item("MaxNumberOfChildren")}"), 0, CType(.Item("MaxNumberOfChildren"), Integer)),
+                            .TypeOfCentre = $"{centreRow.Item("TypeOfCentre")}",
+                            .OpeningTime = $"{centreRow.Item("OpeningTime")}",
+                            .ClosingTime = $"{centreRow.Item("ClosingTime")}",
+                            .MaxNumberOfChildren = If(String.IsNullOrEmpty($"{centreRow.Item("MaxNumberOfChildren")}"), 0, CType(centreRow.Item("MaxNumberOfChildren"), Integer)),
                             .VersionNo = clsCentreDetails.ProgramVersion,
                             .ProviderID = clsCentreDetails.CCSProviderId,
                             .ServiceId = clsCentreDetails.CCSServiceID,
                             .CentreBundle = jsonObjectModelFiltered.ToString(Formatting.None),
-                            .BillingEmailAddress = $"{ .Item("EmailForAccountsDept")}"
+                            .BillingEmailAddress = $"{centreRow.Item("EmailForAccountsDept")}"
                         }
 
                     ' The upload is skipped when the row has no CentreDetailsGuid.

@@ -222,7 +222,7 @@ Public Class frmSessionSubsidyDetailsDialog
             txtServiceAmount.Text = "-"
             txtIndividualAmount.Text = "-"
         Else
-            Dim careDateEntitlements As List(Of SubsidyEntitlement) = SelectedReport.SessionOfCares.Where(Function(s) s.Entitlements IsNot Nothing).SelectMany(Function(s) s.Entitlements).ToList()
+            Dim careDateEntitlements As List(Of VALLANOR.CCS.Client.Entities.SessionSubsidies.SubsidyEntitlement) = SelectedReport.SessionOfCares.Where(Function(s) s.Entitlements IsNot Nothing).SelectMany(Function(s) s.Entitlements).ToList()
             ' Recipient codes are compared raw, before being mapped to display text, so these
             ' literals must match the codes in the data.
             Dim serviceAmount As Decimal = careDateEntitlements.Where(Function(e) e.Recipient = "SERVIC").Sum(Function(e) e.Amount)
@@ -292,7 +292,7 @@ Public Class frmSessionSubsidyDetailsDialog
 
         ' Same recipient split as CalculateRecipientEntitlements; keep the two in step so the
         ' printout matches the header.
-        Dim careDateEntitlements As List(Of SubsidyEntitlement) = SelectedReport.SessionOfCares.Where(Function(s) s.Entitlements IsNot Nothing).SelectMany(Function(s) s.Entitlements).ToList()
+        Dim careDateEntitlements As List(Of VALLANOR.CCS.Client.Entities.SessionSubsidies.SubsidyEntitlement) = SelectedReport.SessionOfCares.Where(Function(s) s.Entitlements IsNot Nothing).SelectMany(Function(s) s.Entitlements).ToList()
         Dim serviceAmount As Decimal = careDateEntitlements.Where(Function(e) e.Recipient = "SERVIC").Sum(Function(e) e.Amount)
         Dim individualAmount As Decimal = careDateEntitlements.Where(Function(e) e.Recipient = "INDIVI").Sum(Function(e) e.Amount)
         proof.SessionReport.ServiceAmountPaid = serviceAmount
@@ -336,7 +336,7 @@ Public Class frmSessionSubsidyDetailsDialog
             ' The panel stays disabled while loading, so a submission cannot be clicked before
             ' SessionReports is set.
             BeginLongTask()
-            Dim subsidies As IEnumerable(Of SessionSubsidy) = Await _ccsClient.SessionSubsidy.GetSessionSubsidiesAsync(enrolmentId, reportStartDate, Nothing, Nothing)
+            Dim subsidies As IEnumerable(Of SessionSubsidy) = Await _ccsClient.SessionSubsidy.GetSessionSubsidiesAsync(enrolmentId, reportStartDate)
             ' With no subsidies the dialog closes instead of showing empty grids and header.
             If Not subsidies.Any() Then
                 Me.ShowErrorMessage("No session subsidy found. Please try again.", "Unsuccessful")

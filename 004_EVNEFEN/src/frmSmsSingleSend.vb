@@ -1,4 +1,5 @@
 Imports DordaNia.Services.Sms
+Imports Microsoft.Extensions.DependencyInjection
 
 Public Class frmSmsSingleSend
     Private smsService As ISmsService

@@ -65,7 +65,7 @@ Public Class frmWaitingList
             Dim sqlSessions As String
             ' Only classifications of the Care type are offered. concat_ws skips NULL parts, so a
             ' session whose classification has no code shows just its name.
-            sqlSessions = "Select Sessions.SessionsGuid, concat_ws(' ',Classifications.Code, Sessions.Name) As SessionName from Sessions, Classifications where Classifications.ClassificationsGuid = Sessions.ClassGuid and Classifications.TypeID = " & TypeOfClassification.ClassType.Care & "  Order By Classifications.Name, Sessions.Name "
+            sqlSessions = "Select Sessions.SessionsGuid, concat_ws(' ',Classifications.Code, Sessions.Name) As SessionName from Sessions, Classifications where Classifications.ClassificationsGuid = Sessions.ClassGuid and Classifications.TypeID = " & TypeOfClassification.ClassType & "  Order By Classifications.Name, Sessions.Name "
             'Load the session datatable
             Dim dtSessions As DataTable = gblDBConnector.GetDataTable(sqlSessions)
             'Name the new data table Sessions

@@ -261,38 +261,38 @@ Module modCCBCalc
 
         For LoopCareType As Integer = 0 To 9
             Select Case LoopCareType
-                Case TypeOfCare.BeforeSchoolCare
+                Case CCMSCareType.BeforeSchoolCare
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDBSC
                     CareTypeText = "BSC"
-                    CareType = TypeOfCare.BeforeSchoolCare
+                    CareType = CCMSCareType.BeforeSchoolCare
                     CareType = 8
 
-                Case TypeOfCare.AfterSchoolCare
+                Case CCMSCareType.AfterSchoolCare
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDASC
                     CareTypeText = "ASC"
-                    CareType = TypeOfCare.AfterSchoolCare
+                    CareType = CCMSCareType.AfterSchoolCare
 
-                Case TypeOfCare.LongDayCare
+                Case CCMSCareType.LongDayCare
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDLDC
                     CareTypeText = "LDC"
-                    CareType = TypeOfCare.LongDayCare
+                    CareType = CCMSCareType.LongDayCare
 
                  'OOSH
-                Case TypeOfCare.OccasionalCare
+                Case CCMSCareType.OutOfSchoolHours
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDOCC
                     CareTypeText = "OCC"
-                    CareType = TypeOfCare.OccasionalCare
+                    CareType = CCMSCareType.OutOfSchoolHours
 
-                Case TypeOfCare.PreSchoolCare
+                Case CCMSCareType.PreSchool
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDPS
                     CareTypeText = "PS"
                     CareType = 7
 
 
-                Case TypeOfCare.VacationalCare
+                Case CCMSCareType.VacationCare
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDVAC
                     CareTypeText = "VAC"
-                    CareType = TypeOfCare.VacationalCare
+                    CareType = CCMSCareType.VacationCare
             End Select
 
             If Trim(CCBApprovalID).Length > 0 Then
@@ -910,17 +910,17 @@ Module modCCBCalc
             End If
 
             Select Case CurrentCareType
-                Case CStr(TypeOfCare.BeforeSchoolCare)
+                Case CStr(CCMSCareType.BeforeSchoolCare)
                     'Adjust the Amounts for BSC only. (Hours is not shared).
                     If SummaryRecord("AttendanceIDBSC") = "" Then
                         SummaryRecord("AttendanceIDBSC") = dbNullCheck(Row("AttendanceID"))
                     End If
-                Case CStr(TypeOfCare.AfterSchoolCare)
+                Case CStr(CCMSCareType.AfterSchoolCare)
                     'Adjust the Amounts for ASC
                     If SummaryRecord("AttendanceIDASC") = "" Then
                         SummaryRecord("AttendanceIDASC") = dbNullCheck(Row("AttendanceID"))
                     End If
-                Case CStr(TypeOfCare.VacationalCare)
+                Case CStr(CCMSCareType.VacationCare)
                     'Adjust the Amounts for VAC
                     If SummaryRecord("AttendanceIDVAC") = "" Then
                         SummaryRecord("AttendanceIDVAC") = dbNullCheck(Row("AttendanceID"))
@@ -1015,7 +1015,7 @@ Module modCCBCalc
 
                                         'Only want actual Fees from the Sessions table ( but if query has NOW's negative as well then ok to change to == 1
                                         Select Case CurrentCareType
-                                            Case CStr(TypeOfCare.BeforeSchoolCare)
+                                            Case CStr(CCMSCareType.BeforeSchoolCare)
                                                 SummaryRecord("WeeklyHoursBSC") += DecCheck(Row("Hours"))
                                                 SummaryRecord("WeeklyFeeBSC") += DecCheck(Row("Amount"))
                                                 SummaryRecord("ExcursionsCCBYesBSC") += DecCheck(Row("ExcursionCost"))
@@ -1023,7 +1023,7 @@ Module modCCBCalc
                                                     SummaryRecord("JetFeesBSC") += DecCheck(Row("Amount"))
                                                     SummaryRecord("JetHoursBSC") += DecCheck(Row("Hours"))
                                                 End If
-                                            Case CStr(TypeOfCare.AfterSchoolCare)
+                                            Case CStr(CCMSCareType.AfterSchoolCare)
                                                 SummaryRecord("WeeklyHoursASC") += DecCheck(Row("Hours"))
                                                 SummaryRecord("WeeklyFeeASC") += DecCheck(Row("Amount"))
                                                 SummaryRecord("ExcursionsCCBYesASC") += DecCheck(Row("ExcursionCost"))
@@ -1031,7 +1031,7 @@ Module modCCBCalc
                                                     SummaryRecord("JetFeesASC") += DecCheck(Row("Amount"))
                                                     SummaryRecord("JetHoursASC") += DecCheck(Row("Hours"))
                                                 End If
-                                            Case CStr(TypeOfCare.VacationalCare)
+                                            Case CStr(CCMSCareType.VacationCare)
                                                 SummaryRecord("WeeklyHoursVac") += DecCheck(Row("Hours"))
                                                 SummaryRecord("WeeklyFeeVac") += DecCheck(Row("Amount"))
                                                 SummaryRecord("ExcursionsCCBYesVAC") += DecCheck(Row("ExcursionCost"))
@@ -1069,19 +1069,19 @@ Module modCCBCalc
 
                     Case EntryTypes.Surcharge
                         Select Case CurrentCareType
-                            Case CStr(TypeOfCare.BeforeSchoolCare)
+                            Case CStr(CCMSCareType.BeforeSchoolCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("SurchargesCCBYesBSC") += DecCheck(Row("Amount"))
                                 Else
                                     SummaryRecord("SurchargesCCBNoBSC") += DecCheck(Row("Amount"))
                                 End If
-                            Case CStr(TypeOfCare.AfterSchoolCare)
+                            Case CStr(CCMSCareType.AfterSchoolCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("SurchargesCCBYesASC") += DecCheck(Row("Amount"))
                                 Else
                                     SummaryRecord("SurchargesCCBNoASC") += DecCheck(Row("Amount"))
                                 End If
-                            Case CStr(TypeOfCare.VacationalCare)
+                            Case CStr(CCMSCareType.VacationCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("SurchargesCCBYesVAC") += DecCheck(Row("Amount"))
                                 Else
@@ -1097,19 +1097,19 @@ Module modCCBCalc
 
                     Case EntryTypes.SurchargeRefund
                         Select Case CurrentCareType
-                            Case CStr(TypeOfCare.BeforeSchoolCare)
+                            Case CStr(CCMSCareType.BeforeSchoolCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("CreditsCCBYesBSC") += DecCheck(Row("Amount"))
                                 Else
                                     SummaryRecord("CreditsCCBNoBSC") += DecCheck(Row("Amount"))
                                 End If
-                            Case CStr(TypeOfCare.AfterSchoolCare)
+                            Case CStr(CCMSCareType.AfterSchoolCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("CreditsCCBYesASC") += DecCheck(Row("Amount"))
                                 Else
                                     SummaryRecord("CreditsCCBNoASC") += DecCheck(Row("Amount"))
                                 End If
-                            Case CStr(TypeOfCare.VacationalCare)
+                            Case CStr(CCMSCareType.VacationCare)
                                 If Not IsDBNull(Row("CCB")) AndAlso Row("CCB") Then
                                     SummaryRecord("CreditsCCBYesVAC") += DecCheck(Row("Amount"))
                                 Else
@@ -1125,17 +1125,17 @@ Module modCCBCalc
 
                     Case EntryTypes.CCR
                         Select Case CurrentCareType
-                            Case CStr(TypeOfCare.BeforeSchoolCare)
+                            Case CStr(CCMSCareType.BeforeSchoolCare)
                                 SummaryRecord("CCRAmountBSC") += DecCheck(Row("Amount"))
                                 If Row("Description") = "Weekly CCR" Then
                                     SummaryRecord("CCMSPaymentReceivedBefore") = TriState.True
                                 End If
-                            Case CStr(TypeOfCare.AfterSchoolCare)
+                            Case CStr(CCMSCareType.AfterSchoolCare)
                                 SummaryRecord("CCRAmountASC") += DecCheck(Row("Amount"))
                                 If Row("Description") = "Weekly CCR" Then
                                     SummaryRecord("CCMSPaymentReceivedAfter") = TriState.True
                                 End If
-                            Case CStr(TypeOfCare.VacationalCare)
+                            Case CStr(CCMSCareType.VacationCare)
                                 SummaryRecord("CCRAmountVAC") += DecCheck(Row("Amount"))
                                 If Row("Description") = "Weekly CCR" Then
                                     SummaryRecord("CCMSPaymentReceivedVac") = TriState.True
@@ -1149,11 +1149,11 @@ Module modCCBCalc
 
                     Case EntryTypes.CCBSpecial
                         Select Case CurrentCareType
-                            Case CStr(TypeOfCare.BeforeSchoolCare)
+                            Case CStr(CCMSCareType.BeforeSchoolCare)
                                 SummaryRecord("CCBSpecialBSC") += DecCheck(Row("Amount"))
-                            Case CStr(TypeOfCare.AfterSchoolCare)
+                            Case CStr(CCMSCareType.AfterSchoolCare)
                                 SummaryRecord("CCBSpecialASC") += DecCheck(Row("Amount"))
-                            Case CStr(TypeOfCare.VacationalCare)
+                            Case CStr(CCMSCareType.VacationCare)
                                 SummaryRecord("CCBSpecialVAC") += DecCheck(Row("Amount"))
                             Case Else
                                 SummaryRecord("CCBSpecial") += DecCheck(Row("Amount"))
@@ -1161,11 +1161,11 @@ Module modCCBCalc
 
                     Case EntryTypes.CCBJet
                         Select Case CurrentCareType
-                            Case CStr(TypeOfCare.BeforeSchoolCare)
+                            Case CStr(CCMSCareType.BeforeSchoolCare)
                                 SummaryRecord("JetAmountBSC") += DecCheck(Row("Amount"))
-                            Case CStr(TypeOfCare.AfterSchoolCare)
+                            Case CStr(CCMSCareType.AfterSchoolCare)
                                 SummaryRecord("JetAmountASC") += DecCheck(Row("Amount"))
-                            Case CStr(TypeOfCare.VacationalCare)
+                            Case CStr(CCMSCareType.VacationCare)
                                 SummaryRecord("JetAmountVAC") += DecCheck(Row("Amount"))
                             Case Else
                                 SummaryRecord("JetAmount") += DecCheck(Row("Amount"))
@@ -1173,11 +1173,11 @@ Module modCCBCalc
 
                     Case EntryTypes.CCB
                         Select Case CurrentCareType
-                            Case CStr(TypeOfCare.BeforeSchoolCare)
+                            Case CStr(CCMSCareType.BeforeSchoolCare)
                                 SummaryRecord("CCBAmountBSC") += DecCheck(Row("Amount"))
-                            Case CStr(TypeOfCare.AfterSchoolCare)
+                            Case CStr(CCMSCareType.AfterSchoolCare)
                                 SummaryRecord("CCBAmountASC") += DecCheck(Row("Amount"))
-                            Case CStr(TypeOfCare.VacationalCare)
+                            Case CStr(CCMSCareType.VacationCare)
                                 SummaryRecord("CCBAmountVAC") += DecCheck(Row("Amount"))
                             Case Else
                                 SummaryRecord("CCBAmount") += DecCheck(Row("Amount"))

@@ -39,7 +39,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON AccountTransactions.EntryGuid = Receipt.ReceiptGUID) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Receipt.PaymentTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.Payment _
+                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and ReceiptNo  Between " & Val(StartValue) & "  and " & Val(EndValue) _
                 & " ORDER BY Receipt.ReceiptNo "
@@ -55,7 +55,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON AccountTransactions.EntryGuid = Receipt.ReceiptGUID) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Receipt.PaymentTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.Payment _
+                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and ReceiptDate  Between " & SqlDate(CDate(StartValue)) & " and " & SqlDate(CDate(EndValue)) _
                 & " ORDER BY Receipt.ReceiptDate "
@@ -71,7 +71,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON AccountTransactions.EntryGuid = Receipt.ReceiptGUID) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Receipt.PaymentTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.Payment _
+                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Receipt.YearWeek  Between '" & SqlText(StartValue) & "' and '" & SqlText(EndValue) _
                 & "' ORDER BY Receipt.YearWeek "
@@ -86,7 +86,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON AccountTransactions.EntryGuid = Refunds.RefundsGuid) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Refunds.RefundTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.PaymentRefund _
+                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Refund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Refunds.RefundNo  Between " & Val(StartValue) & "  and " & Val(EndValue) _
                 & " ORDER BY Refunds.RefundNo "
@@ -103,7 +103,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON AccountTransactions.EntryGuid = Refunds.RefundsGuid) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Refunds.RefundTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.PaymentRefund _
+                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Refund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                  & "and '" & SqlText(EndFamily) & "' and Refunds.RefundDate  Between " & SqlDate(CDate(StartValue)) & " and " _
                 & SqlDate(CDate(EndValue)) _
@@ -118,7 +118,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON AccountTransactions.EntryGuid = Refunds.RefundsGuid) " _
                 & "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) " _
                 & "ON Classifications.ClassificationsGuid = Refunds.RefundTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid " _
-                & " WHERE AccountTransactions.EntryType  = " & EntryTypes.PaymentRefund _
+                & " WHERE AccountTransactions.EntryType  = " & enmTransType.EntryType_Refund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Refunds.YearWeek  Between '" & SqlText(StartValue) & "' and '" & SqlText(EndValue) _
                 & "' ORDER BY Refunds.RefundNo "
@@ -184,7 +184,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON Transactions.EntryID = Receipt.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Receipt.PaymentType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & EntryTypes.Payment _
+                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and ReceiptNo  Between " & Val(StartValue) & "  and " & Val(EndValue) _
                 & " ORDER BY Receipt.ReceiptNo "
@@ -198,7 +198,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON Transactions.EntryID = Receipt.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Receipt.PaymentType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & EntryTypes.Payment _
+                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and ReceiptDate  Between " & SqlDate(CDate(StartValue)) _
                 & " and " & SqlDate(CDate(EndValue)) _
@@ -213,7 +213,7 @@ Module modReceipts
                 & "INNER JOIN Receipt ON Transactions.EntryID = Receipt.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Receipt.PaymentType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & EntryTypes.Payment _
+                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Payment _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Receipt.YearWeek  Between '" & SqlText(StartValue) & "' and '" & SqlText(EndValue) _
                 & "' ORDER BY Receipt.YearWeek "
@@ -228,7 +228,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON Transactions.EntryID = Refunds.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Refunds.RefundType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & EntryTypes.PaymentRefund _
+                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Refund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Refunds.RefundNo  Between " & Val(StartValue) & "  and " & Val(EndValue) _
                 & " ORDER BY Refunds.RefundNo "
@@ -242,7 +242,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON Transactions.EntryID = Refunds.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Refunds.RefundType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & EntryTypes.PaymentRefund _
+                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Refund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Refunds.RefundDate  Between " & SqlDate(CDate(StartValue)) _
                 & " and " & SqlDate(CDate(EndValue)) _
@@ -257,7 +257,7 @@ Module modReceipts
                 & "INNER JOIN Refunds ON Transactions.EntryID = Refunds.ID) " _
                 & "INNER JOIN Children ON Transactions.ChildID = Children.ID) " _
                 & "ON Classifications.ID = Refunds.RefundType) ON Families.ID = Transactions.FamilyID " _
-                & " WHERE Transactions.EntryType  = " & EntryTypes.PaymentRefund _
+                & " WHERE Transactions.EntryType  = " & enmTransType.EntryType_Refund _
                 & " and concat_ws(' ',GuardiansSurname, GuardiansFirstName) Between '" & SqlText(StartFamily) & "' " _
                 & "and '" & SqlText(EndFamily) & "' and Refunds.YearWeek  Between '" & SqlText(StartValue) & "' and '" & SqlText(EndValue) _
                 & "' ORDER BY Refunds.RefundNo "

@@ -50,7 +50,6 @@ namespace VALLANOR.CCS.Client
             return await For<SessionSubsidy>()
                 .FilterBy($"{filter} and {dateFilter}")
                 .Expand(expandTo ?? FluentExpandOptions.Create(EntityExpandOptions.SessionSubsidy.SessionOfCares, EntityExpandOptions.SessionSubsidy.Entitlements))
-                .UsePagination()
                 .QueryAsync(cancellationToken)
                 .ConfigureAwait(false);
         }

@@ -25,7 +25,7 @@ namespace Janus.Windows.GridEX
         readonly HashSet<GridEXRow> edited = new HashSet<GridEXRow>();
         GridEXRow pendingNew;
         int current = -1, busy;
-        bool initializing;
+        bool initializing, syncing;
         InheritableBoolean allowEdit, allowAddNew, allowDelete, rowHeaders;
         SelectionMode selectionMode;
 
@@ -39,7 +39,7 @@ namespace Janus.Windows.GridEX
             view.CellBeginEdit += (s, e) =>
             {
                 var r = RowAt(e.RowIndex); if (r == null) return;
-                var a = new EditingCellEventArgs(ColumnAt(e.ColumnIndex), r.GetValue(ColumnAt(e.ColumnIndex)));
+                var a = new EditingCellEventArgs(ColumnAt(e.ColumnIndex));
                 EditingCell?.Invoke(this, a); e.Cancel = a.Cancel;
             };
             view.CurrentCellDirtyStateChanged += (s, e) =>
@@ -56,7 +56,7 @@ namespace Janus.Windows.GridEX
             view.RowPrePaint += (s, e) => { var r = RowAt(e.RowIndex); if (r != null) FormattingRow?.Invoke(this, new RowLoadEventArgs(r)); };
             view.CellToolTipTextNeeded += (s, e) => { var r = RowAt(e.RowIndex); if (r != null && e.ColumnIndex >= 0) e.ToolTipText = r.Cells.Existing(ColumnAt(e.ColumnIndex))?.ToolTipText; };
             view.CurrentCellChanged += (s, e) => { if (view.CurrentCell != null) current = view.CurrentCell.RowIndex; };
-            view.SelectionChanged += (s, e) => SelectionChanged?.Invoke(this, e);
+            view.SelectionChanged += (s, e) => { if (!syncing) SelectionChanged?.Invoke(this, e); };
             view.CellClick += (s, e) => { if (RowAt(e.RowIndex) != null && e.ColumnIndex >= 0 && !view.IsCurrentCellInEditMode) view.BeginEdit(true); };
             view.CellDoubleClick += (s, e) => { var r = RowAt(e.RowIndex); if (r != null) RowDoubleClick?.Invoke(this, new RowActionEventArgs(r)); };
             view.Click += (s, e) => OnClick(e);
@@ -77,15 +77,16 @@ namespace Janus.Windows.GridEX
                 cb.DropDown -= ComboDropDown; cb.DropDown += ComboDropDown;
             };
             view.NewRowNeeded += (s, e) => NewRow();
-            view.RowValidating += (s, e) =>
-            {
+            view.RowLeave += (s, e) =>
+            {   // leaving a new or changed row commits it, unless AddingRecord/UpdatingRecord cancels: then the row stays current
                 var r = RowAt(e.RowIndex);
                 if (r == null || (r != pendingNew && !edited.Contains(r))) return;
                 var a = new CancelEventArgs();
                 (r == pendingNew ? AddingRecord : UpdatingRecord)?.Invoke(this, a);
-                if (a.Cancel) e.Cancel = true; else edited.Remove(r);
+                if (a.Cancel) { if (IsHandleCreated) BeginInvoke((Action)(() => MoveToRowIndex(shown.IndexOf(r)))); return; }
+                edited.Remove(r);
+                if (r == pendingNew) CommitNew();
             };
-            view.RowValidated += (s, e) => { if (RowAt(e.RowIndex) == pendingNew && pendingNew != null) CommitNew(); };
             view.CancelRowEdit += (s, e) =>
             {
                 if (pendingNew == null) return;
@@ -169,7 +170,10 @@ namespace Janus.Windows.GridEX
         public void EndInit() { initializing = false; Sync(); ApplyView(); }
 
         // ---- events the forms handle ----
-        public event EventHandler<ColumnActionEventArgs> CellValueChanged, CellEdited, CellUpdated, ColumnButtonClick, DropDown;
+        public event EventHandler<ColumnActionEventArgs> CellValueChanged, CellEdited, CellUpdated, DropDown;
+#pragma warning disable CS0067   // raised by no column here: which columns carry buttons was in the designer's layout, which is not to be had
+        public event EventHandler<ColumnActionEventArgs> ColumnButtonClick;
+#pragma warning restore CS0067
         public event EventHandler<EditingCellEventArgs> EditingCell;
         public event EventHandler<RowLoadEventArgs> FormattingRow, LoadingRow;
         public event EventHandler<RowActionEventArgs> RowDoubleClick;
@@ -204,6 +208,7 @@ namespace Janus.Windows.GridEX
             foreach (var c in RootTable.Columns.Where(c => c.prop != null && !fields.Contains(c.prop)).ToList()) { view.Columns.Remove(c.view); c.view = null; }
             RootTable.Columns.RemoveBound(fields);
             if (list is IBindingList bl) bl.ListChanged += ListChanged;
+            Sync();
             Refetch();
         }
 
@@ -211,7 +216,8 @@ namespace Janus.Windows.GridEX
         {
             if (e.ListChangedType == ListChangedType.ItemChanged && e.NewIndex >= 0 && e.NewIndex < list.Count)
             { if (rowOf.TryGetValue(KeyOf(list[e.NewIndex]), out var r)) InvalidateRow(r); return; }
-            if (busy > 0 || view.IsCurrentCellInEditMode) { if (IsHandleCreated) BeginInvoke((Action)Refetch); return; }
+            if (busy > 0) return;   // the grid's own add or commit: its rows already hold the change
+            if (view.IsCurrentCellInEditMode) { if (IsHandleCreated) BeginInvoke((Action)Refetch); return; }
             if (e.ListChangedType == ListChangedType.PropertyDescriptorAdded || e.ListChangedType == ListChangedType.PropertyDescriptorDeleted) Bind();
             else Refetch();
         }
@@ -261,11 +267,18 @@ namespace Janus.Windows.GridEX
             if (initializing) return;
             if (busy > 0) { if (IsHandleCreated) BeginInvoke((Action)SyncRows); return; }
             int n = view.Columns.Count == 0 ? 0 : shown.Count + (view.AllowUserToAddRows ? 1 : 0);
-            if (view.IsCurrentCellInEditMode) view.CancelEdit();
-            if (view.RowCount != n) { view.Rows.Clear(); if (n > 0) view.RowCount = n; }
+            var before = GetRow();
+            syncing = true;
+            try
+            {
+                if (view.IsCurrentCellInEditMode) view.CancelEdit();
+                if (view.RowCount != n) { view.Rows.Clear(); if (n > 0) view.RowCount = n; }
+            }
+            finally { syncing = false; }
             if (current >= shown.Count) current = shown.Count - 1;
             if (current < 0 && shown.Count > 0) current = 0;
             view.Invalidate();
+            if (GetRow() != before && GetRow() != null) SelectionChanged?.Invoke(this, EventArgs.Empty);   // the current row is another one now
         }
 
         void Sync()
@@ -314,6 +327,8 @@ namespace Janus.Windows.GridEX
         internal void RebuildColumn(GridEXColumn c)
         {
             if (c.grid != this || RootTable.Columns.IndexOf(c) < 0) return;
+            bool readOnly = c.EditType == EditType.NoEdit || c.prop?.IsReadOnly == true;
+            if (c.view is DataGridViewComboBoxColumn list && c.HasValueList) { list.DataSource = c.ValueList.ToList(); list.ReadOnly = readOnly; return; }
             DataGridViewColumn v;
             if (c.HasValueList)
                 v = new DataGridViewComboBoxColumn { DataSource = c.ValueList.ToList(), ValueMember = "Value", DisplayMember = "Text", DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing };
@@ -321,8 +336,7 @@ namespace Janus.Windows.GridEX
             else { v = new DataGridViewTextBoxColumn(); if (c.DataType != null) v.ValueType = c.DataType; }
             v.Name = c.Key; v.HeaderText = c.Caption; v.Visible = c.Visible; v.Tag = c;
             v.SortMode = DataGridViewColumnSortMode.Programmatic;
-            v.ReadOnly = c.EditType == EditType.NoEdit || c.prop?.IsReadOnly == true;
-            v.DefaultCellStyle.Format = c.FormatString;
+            v.ReadOnly = readOnly;
             int at = c.view != null ? view.Columns.IndexOf(c.view) : -1;
             if (at >= 0) { v.Width = c.view.Width; view.Columns.RemoveAt(at); view.Columns.Insert(at, v); } else view.Columns.Add(v);
             c.view = v;
@@ -399,16 +413,18 @@ namespace Janus.Windows.GridEX
 
         void NewRow()
         {
+            if (pendingNew != null) return;
             busy++;
             try
             {
                 object item = (list as IBindingList)?.AddNew();
                 pendingNew = new GridEXRow(this, item) { RowType = RowType.NewRecord };
+                if (item != null) rowOf[KeyOf(item)] = pendingNew;
                 all.Add(pendingNew); shown.Add(pendingNew);
                 current = shown.Count - 1;
             }
             finally { busy--; }
-            GetNewRow?.Invoke(this, new GetNewRowEventArgs(pendingNew));
+            GetNewRow?.Invoke(this, new GetNewRowEventArgs());   // the new row is the current one
         }
 
         void CommitNew()
@@ -422,6 +438,7 @@ namespace Janus.Windows.GridEX
 
         void Pushed(int index, GridEXColumn c, object value)
         {
+            if (index == shown.Count && view.AllowUserToAddRows) NewRow();   // typing into the empty last row starts a record
             var r = RowAt(index);
             if (r == null || c == null || Equals(r.GetValue(c) is DBNull ? null : r.GetValue(c), value)) return;   // leaving a cell unchanged is no edit
             busy++;

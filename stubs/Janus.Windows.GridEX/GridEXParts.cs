@@ -100,8 +100,7 @@ namespace Janus.Windows.GridEX
     {
         readonly List<GridEXValueListItem> items = new List<GridEXValueListItem>();
         internal event EventHandler Changed;
-        public int Count => items.Count;
-        public GridEXValueListItem this[int i] => items[i];
+        internal int Count => items.Count;
         public GridEXValueListItem Add(object value, string text) => Add(new GridEXValueListItem(value, text));
         public GridEXValueListItem Add(GridEXValueListItem item) { items.Add(item); Changed?.Invoke(this, EventArgs.Empty); return item; }
         public void Clear() { items.Clear(); Changed?.Invoke(this, EventArgs.Empty); }
@@ -115,7 +114,7 @@ namespace Janus.Windows.GridEX
         internal GridEX grid;
         internal PropertyDescriptor prop;     // the bound field; Nothing for a column of its own (unbound)
         internal DataGridViewColumn view;
-        string caption; bool visible = true; EditType editType; string formatString;
+        string caption; bool visible = true, hasValueList; EditType editType;
 
         internal GridEXColumn(GridEX grid, string key, PropertyDescriptor prop)
         {
@@ -125,16 +124,12 @@ namespace Janus.Windows.GridEX
         }
 
         public string Key { get; }
-        public Type DataType { get; internal set; }
-        public string DataMember => prop?.Name;
+        internal Type DataType { get; set; }
         public GridEXValueListItemCollection ValueList { get; } = new GridEXValueListItemCollection();
-        public bool HasValueList { get => ValueList.Count > 0; set { } }
+        public bool HasValueList { get => hasValueList || ValueList.Count > 0; set { hasValueList = value; grid.RebuildColumn(this); } }
         public AggregateFunction AggregateFunction { get; set; }
-        public int Index => grid.RootTable.Columns.IndexOf(this);
         public string Caption { get => caption; set { caption = value; if (view != null) view.HeaderText = value; } }
         public bool Visible { get => visible; set { visible = value; if (view != null) view.Visible = value; } }
-        public int Width { get => view?.Width ?? 0; set { if (view != null) view.Width = value; } }
-        public string FormatString { get => formatString; set { formatString = value; if (view != null) view.DefaultCellStyle.Format = value; } }
         public EditType EditType { get => editType; set { editType = value; grid.RebuildColumn(this); } }
         internal bool IsCheckBox => EditType == EditType.CheckBox || DataType == typeof(bool);
     }
@@ -145,11 +140,11 @@ namespace Janus.Windows.GridEX
         readonly List<GridEXColumn> cols = new List<GridEXColumn>();
         internal GridEXColumnCollection(GridEX grid) { this.grid = grid; }
 
-        public int Count => cols.Count;
+        internal int Count => cols.Count;
         public GridEXColumn this[int index] => cols[index];
         /// <summary>The column of that key; a key the layout would have held and the data lacks becomes a column of the grid's own.</summary>
         public GridEXColumn this[string key] => Find(key) ?? grid.AddColumn(key, null);
-        public int IndexOf(GridEXColumn c) => cols.IndexOf(c);
+        internal int IndexOf(GridEXColumn c) => cols.IndexOf(c);
         internal GridEXColumn Find(string key) => cols.FirstOrDefault(c => string.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase));
         internal void Add(GridEXColumn c) => cols.Add(c);
         internal void RemoveBound(ICollection<PropertyDescriptor> keep) => cols.RemoveAll(c => c.prop != null && !keep.Contains(c.prop));
@@ -160,8 +155,8 @@ namespace Janus.Windows.GridEX
     public class GridEXSortKey
     {
         public GridEXSortKey(GridEXColumn column, SortOrder sortOrder) { Column = column; SortOrder = sortOrder; }
-        public GridEXColumn Column { get; }
-        public SortOrder SortOrder { get; }
+        internal GridEXColumn Column { get; }
+        internal SortOrder SortOrder { get; }
     }
 
     public class GridEXSortKeyCollection : IEnumerable<GridEXSortKey>
@@ -169,7 +164,6 @@ namespace Janus.Windows.GridEX
         readonly GridEXTable table;
         readonly List<GridEXSortKey> keys = new List<GridEXSortKey>();
         internal GridEXSortKeyCollection(GridEXTable table) { this.table = table; }
-        public int Count => keys.Count;
         public GridEXSortKey Add(string columnKey, SortOrder order) => Add(new GridEXSortKey(table.Columns[columnKey], order));
         public GridEXSortKey Add(GridEXSortKey key) { keys.Add(key); table.grid.ApplyView(); return key; }
         public void Clear() { keys.Clear(); table.grid.ApplyView(); }
@@ -179,14 +173,11 @@ namespace Janus.Windows.GridEX
 
     public class GridEXFormatCondition
     {
-        public GridEXFormatCondition() { }
+        readonly GridEXColumn column; readonly ConditionOperator op; readonly object value1;
         public GridEXFormatCondition(GridEXColumn column, ConditionOperator conditionOperator, object value1)
-        { Column = column; ConditionOperator = conditionOperator; Value1 = value1; }
-        public GridEXColumn Column { get; set; }
-        public ConditionOperator ConditionOperator { get; set; }
-        public object Value1 { get; set; }
+        { this.column = column; op = conditionOperator; this.value1 = value1; }
         public GridEXFormatStyle FormatStyle { get; set; } = new GridEXFormatStyle();
-        internal bool Matches(GridEXRow row) => Column != null && Conditions.Match(row.GetValue(Column), ConditionOperator, Value1);
+        internal bool Matches(GridEXRow row) => column != null && Conditions.Match(row.GetValue(column), op, value1);
     }
 
     public class GridEXFormatConditionCollection : IEnumerable<GridEXFormatCondition>
@@ -194,9 +185,7 @@ namespace Janus.Windows.GridEX
         readonly GridEX grid;
         readonly List<GridEXFormatCondition> items = new List<GridEXFormatCondition>();
         internal GridEXFormatConditionCollection(GridEX grid) { this.grid = grid; }
-        public int Count => items.Count;
         public GridEXFormatCondition Add(GridEXFormatCondition c) { items.Add(c); grid.Invalidate(true); return c; }
-        public void Clear() { items.Clear(); grid.Invalidate(true); }
         public IEnumerator<GridEXFormatCondition> GetEnumerator() => items.GetEnumerator();
         IEnumerator IEnumerable.GetEnumerator() => items.GetEnumerator();
     }
@@ -207,9 +196,9 @@ namespace Janus.Windows.GridEX
         public GridEXFilterCondition() { }
         public GridEXFilterCondition(GridEXColumn column, ConditionOperator conditionOperator, object value1)
         { Column = column; ConditionOperator = conditionOperator; Value1 = value1; }
-        public GridEXColumn Column { get; set; }
-        public ConditionOperator ConditionOperator { get; set; }
-        public object Value1 { get; set; }
+        GridEXColumn Column { get; }
+        ConditionOperator ConditionOperator { get; }
+        object Value1 { get; }
         public void AddCondition(GridEXFilterCondition condition) => AddCondition(LogicalOperator.And, condition);
         public void AddCondition(LogicalOperator logicalOperator, GridEXFilterCondition condition) => more.Add(new KeyValuePair<LogicalOperator, GridEXFilterCondition>(logicalOperator, condition));
 
@@ -268,12 +257,10 @@ namespace Janus.Windows.GridEX
             SortKeys = new GridEXSortKeyCollection(this);
             FormatConditions = new GridEXFormatConditionCollection(grid);
         }
-        public string Key { get; set; }
         public string Caption { get; set; }
         public GridEXColumnCollection Columns { get; }
         public GridEXSortKeyCollection SortKeys { get; }
         public GridEXFormatConditionCollection FormatConditions { get; }
-        public GridEXFilterCondition FilterCondition => filter;
         public void ApplyFilter(GridEXFilterCondition condition) { filter = condition; grid.ApplyView(); grid.RaiseFilterApplied(); }
         public void RemoveFilter() => ApplyFilter(null);
     }
@@ -283,16 +270,15 @@ namespace Janus.Windows.GridEX
         readonly GridEXRow row;
         internal GridEXCell(GridEXRow row, GridEXColumn column) { this.row = row; Column = column; }
         public GridEXColumn Column { get; }
-        public GridEXRow Row => row;
         public object Value { get => row.GetValue(Column); set => row.SetValue(Column, value); }
-        /// <summary>The value as shown: its value-list text, else formatted with the column's format.</summary>
+        /// <summary>The value as shown: its value-list text, else the value as text.</summary>
         public string Text
         {
             get
             {
                 object v = Value;
                 if (Conditions.IsEmpty(v)) return "";
-                return Column.ValueList.TextOf(v) ?? (v is IFormattable f && !string.IsNullOrEmpty(Column.FormatString) ? f.ToString(Column.FormatString, null) : Convert.ToString(v));
+                return Column.ValueList.TextOf(v) ?? Convert.ToString(v);
             }
             set => Value = Column.ValueList.FirstOrDefault(i => i.Text == value) is GridEXValueListItem item ? item.Value : value;
         }
@@ -308,7 +294,6 @@ namespace Janus.Windows.GridEX
         public GridEXCell this[GridEXColumn column] => cells.TryGetValue(column, out var c) ? c : cells[column] = new GridEXCell(row, column);
         public GridEXCell this[string key] => this[row.GridEX.RootTable.Columns[key]];
         public GridEXCell this[int index] => this[row.GridEX.RootTable.Columns[index]];
-        public int Count => row.GridEX.RootTable.Columns.Count;
         internal GridEXCell Existing(GridEXColumn column) => cells.TryGetValue(column, out var c) ? c : null;
         public IEnumerator<GridEXCell> GetEnumerator() => row.GridEX.RootTable.Columns.Select(c => this[c]).GetEnumerator();
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
@@ -347,7 +332,7 @@ namespace Janus.Windows.GridEX
         // a DataRowView (of the root table or of a child table) is read by column name
         DataColumn Field(GridEXColumn column) => (item as DataRowView)?.Row.Table.Columns[column.Key];
 
-        public object GetValue(GridEXColumn column)
+        internal object GetValue(GridEXColumn column)
         {
             var f = Field(column);
             if (f != null) return ((DataRowView)item)[f.Ordinal];
@@ -355,7 +340,7 @@ namespace Janus.Windows.GridEX
             return own.TryGetValue(column, out var v) ? v : null;
         }
 
-        public void SetValue(GridEXColumn column, object value)
+        internal void SetValue(GridEXColumn column, object value)
         {
             var f = Field(column);
             if (f != null || (column.prop != null && item != null && !(item is DataRowView)))
@@ -377,7 +362,6 @@ namespace Janus.Windows.GridEX
 
         public void BeginEdit() { if (item is IEditableObject e) e.BeginEdit(); }
         public void EndEdit() { if (item is IEditableObject e) e.EndEdit(); GridEX.InvalidateRow(this); }
-        public void CancelEdit() { if (item is IEditableObject e) e.CancelEdit(); GridEX.InvalidateRow(this); }
         public bool Delete() => GridEX.DeleteRow(this);
 
         /// <summary>The rows of the first relation under this row's data row.</summary>
@@ -427,9 +411,8 @@ namespace Janus.Windows.GridEX
 
     public class EditingCellEventArgs : CancelEventArgs
     {
-        public EditingCellEventArgs(GridEXColumn column, object value) { Column = column; Value = value; }
+        public EditingCellEventArgs(GridEXColumn column) { Column = column; }
         public GridEXColumn Column { get; }
-        public object Value { get; set; }
     }
 
     public class RowLoadEventArgs : EventArgs
@@ -444,11 +427,7 @@ namespace Janus.Windows.GridEX
         public GridEXRow Row { get; }
     }
 
-    public class GetNewRowEventArgs : EventArgs
-    {
-        public GetNewRowEventArgs(GridEXRow row) { NewRow = row; }
-        public GridEXRow NewRow { get; }
-    }
+    public class GetNewRowEventArgs : EventArgs { }
 
     public class RowCheckStateChangingEventArgs : CancelEventArgs
     {

@@ -54,9 +54,11 @@ Public Class GridTests
             ds.Tables.Add("ISCasePayments").Columns.Add("ISCaseId", GetType(String))
             form.grdCareHours.SetDataBinding(ds, "ISCareHours")
             form.grdSupportHours.SetDataBinding(ds, "ISCasePayments")
-            form.grdCases.SetDataBinding(ds, "ISCases")
             Assert.Equal(3, form.grdCareHours.RowCount)
 
+            ' Binding the cases makes the first one current; the user then picks the second.
+            form.grdCases.SetDataBinding(ds, "ISCases")
+            Assert.Equal({3D}, form.grdCareHours.GetRows().Select(Function(r) CDec(r.Cells("Hours").Value)))
             form.grdCases.Row = 1
 
             Assert.Equal({4D, 5D}, form.grdCareHours.GetRows().Select(Function(r) CDec(r.Cells("Hours").Value)))

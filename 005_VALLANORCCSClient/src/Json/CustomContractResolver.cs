@@ -9,13 +9,13 @@ namespace VALLANOR.CCS.Client.Json
 
     public class CustomContractResolver : DefaultContractResolver
     {
-        private readonly JsonPropertyBehaviourAttribute _defaultPropertyBehaviour = JsonPropertyBehaviourAttribute.Default;
+        private readonly VALLANOR.CCS.Client.JsonPropertyBehaviourAttribute _defaultPropertyBehaviour = VALLANOR.CCS.Client.JsonPropertyBehaviourAttribute.Default;
 
         public CustomContractResolver() { }
 
-        internal CustomContractResolver(JsonPropertyBehaviourAttribute defaultPropertyBehaviour)
+        internal CustomContractResolver(VALLANOR.CCS.Client.JsonPropertyBehaviourAttribute defaultPropertyBehaviour)
         {
-            this._defaultPropertyBehaviour = defaultPropertyBehaviour ?? JsonPropertyBehaviourAttribute.Default;
+            this._defaultPropertyBehaviour = defaultPropertyBehaviour ?? VALLANOR.CCS.Client.JsonPropertyBehaviourAttribute.Default;
         }
 
         protected override IList<Newtonsoft.Json.Serialization.JsonProperty> CreateProperties(Type type, MemberSerialization memberSerialization)
@@ -30,7 +30,7 @@ namespace VALLANOR.CCS.Client.Json
         protected override Newtonsoft.Json.Serialization.JsonProperty CreateProperty(MemberInfo member, MemberSerialization memberSerialization)
         {
             var property = base.CreateProperty(member, memberSerialization);
-            var behaviour = member.GetCustomAttribute<JsonPropertyBehaviourAttribute>() ?? _defaultPropertyBehaviour;
+            var behaviour = member.GetCustomAttribute<VALLANOR.CCS.Client.JsonPropertyBehaviourAttribute>() ?? _defaultPropertyBehaviour;
             var propertyInfo = member as PropertyInfo;
 
             property.ShouldSerialize = instance => this.ShouldSerialize(instance, propertyInfo, behaviour);
@@ -52,7 +52,7 @@ namespace VALLANOR.CCS.Client.Json
         /// Reads the property directly rather than through the value provider, so a null string is
         /// still seen as null here.
         /// </summary>
-        private bool ShouldSerialize(object instance, PropertyInfo property, JsonPropertyBehaviourAttribute behaviourAttribute)
+        private bool ShouldSerialize(object instance, PropertyInfo property, VALLANOR.CCS.Client.JsonPropertyBehaviourAttribute behaviourAttribute)
         {
             if (!behaviourAttribute.CanBeSerialized())
             {

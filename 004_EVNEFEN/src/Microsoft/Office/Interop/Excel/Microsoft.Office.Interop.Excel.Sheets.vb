@@ -17,10 +17,10 @@ Namespace Global.Microsoft.Office.Interop.Excel
         <MethodImpl(MethodImplOptions.InternalCall)> _
         <LCIDConversion(4)> _
         <DispId(181)> _
-        Function Add(<[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Before As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal After As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Count As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Type As Object) _
+        Function Add(<[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Before As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal After As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Count As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Type As Object = Nothing) _
             As <MarshalAs(UnmanagedType.IDispatch)> Object
 
         ''' <summary>
@@ -36,6 +36,11 @@ Namespace Global.Microsoft.Office.Interop.Excel
         ''' </summary>
         <DispId(0)> _
         Default ReadOnly Property _Default(<[In](), MarshalAs(UnmanagedType.Struct)> ByVal Index As Object) As <MarshalAs(UnmanagedType.IDispatch)> Object
+
+        ''' <summary>
+        ''' The same sheet as the default member: by name or by 1-based position.
+        ''' </summary>
+        ReadOnly Property Item(<[In](), MarshalAs(UnmanagedType.Struct)> ByVal Index As Object) As <MarshalAs(UnmanagedType.IDispatch)> Object
 
     End Interface
 

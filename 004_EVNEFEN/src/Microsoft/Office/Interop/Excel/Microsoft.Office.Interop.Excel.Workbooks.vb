@@ -21,7 +21,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
         <MethodImpl(MethodImplOptions.InternalCall)> _
         <DispId(181)> _
         <LCIDConversion(1)> _
-        Function Add(<[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Template As Object) As <MarshalAs(UnmanagedType.Interface)> Workbook
+        Function Add(<[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Template As Object = Nothing) As <MarshalAs(UnmanagedType.Interface)> Workbook
 
         ''' <summary>
         ''' This closes every open workbook in the application, not just one. Excel may prompt to
@@ -47,20 +47,20 @@ Namespace Global.Microsoft.Office.Interop.Excel
         <DispId(1923)> _
         <LCIDConversion(15)> _
         Function Open(<[In](), MarshalAs(UnmanagedType.BStr)> ByVal Filename As String, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal UpdateLinks As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal [ReadOnly] As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Format As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Password As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal WriteResPassword As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal IgnoreReadOnlyRecommended As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Origin As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Delimiter As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Editable As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Notify As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Converter As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal AddToMru As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Local As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal CorruptLoad As Object) _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal UpdateLinks As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal [ReadOnly] As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Format As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Password As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal WriteResPassword As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal IgnoreReadOnlyRecommended As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Origin As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Delimiter As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Editable As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Notify As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Converter As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal AddToMru As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Local As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal CorruptLoad As Object = Nothing) _
             As <MarshalAs(UnmanagedType.Interface)> Workbook
     End Interface
 

@@ -63,14 +63,14 @@ Namespace Global.Microsoft.Office.Interop.Excel
         <MethodImpl(MethodImplOptions.PreserveSig Or MethodImplOptions.InternalCall)> _
         <DispId(398)> _
         Function Find(<[In](), MarshalAs(UnmanagedType.Struct)> ByVal What As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal After As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal LookIn As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal LookAt As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal SearchOrder As Object, _
-            <[In](), [Optional](), DefaultParameterValue(XlSearchDirection.xlNext)> ByVal SearchDirection As XlSearchDirection, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal MatchCase As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal MatchByte As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal SearchFormat As Object) _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal After As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal LookIn As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal LookAt As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal SearchOrder As Object = Nothing, _
+            <[In](), [Optional](), DefaultParameterValue(XlSearchDirection.xlNext)> Optional ByVal SearchDirection As XlSearchDirection = XlSearchDirection.xlNext, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal MatchCase As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal MatchByte As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal SearchFormat As Object = Nothing) _
             As <MarshalAs(UnmanagedType.Interface)> Range
 
         ''' <summary>
@@ -89,7 +89,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
         ''' columns.
         ''' </summary>
         <DispId(6)> _
-        Property Value(<[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal RangeValueDataType As Object) As <MarshalAs(UnmanagedType.Struct)> Object
+        Property Value(<[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal RangeValueDataType As Object = Nothing) As <MarshalAs(UnmanagedType.Struct)> Object
     End Interface
 
     <ComImport()> _
@@ -127,34 +127,34 @@ Namespace Global.Microsoft.Office.Interop.Excel
         <DispId(16865)> _
         Function CountIfs(<[In](), MarshalAs(UnmanagedType.Interface)> ByVal Arg1 As Range, _
             <[In](), MarshalAs(UnmanagedType.Struct)> ByVal Arg2 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg3 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg4 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg5 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg6 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg7 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg8 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg9 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg10 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg11 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg12 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg13 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg14 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg15 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg16 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg17 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg18 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg19 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg20 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg21 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg22 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg23 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg24 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg25 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg26 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg27 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg28 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg29 As Object, _
-            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal Arg30 As Object) As Double
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg3 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg4 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg5 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg6 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg7 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg8 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg9 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg10 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg11 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg12 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg13 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg14 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg15 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg16 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg17 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg18 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg19 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg20 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg21 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg22 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg23 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg24 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg25 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg26 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg27 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg28 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg29 As Object = Nothing, _
+            <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> Optional ByVal Arg30 As Object = Nothing) As Double
     End Interface
 
 End Namespace

@@ -1,0 +1,81 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class frmNewVersion
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.lblCaption = New System.Windows.Forms.Label()
+        Me.txtComment = New System.Windows.Forms.TextBox()
+        Me.butOK = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'lblCaption
+        '
+        Me.lblCaption.AutoSize = True
+        Me.lblCaption.Location = New System.Drawing.Point(10, 10)
+        Me.lblCaption.Name = "lblCaption"
+        Me.lblCaption.TabIndex = 0
+        Me.lblCaption.Text = "A new version of the program is available."
+        '
+        'txtComment
+        '
+        Me.txtComment.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.txtComment.Location = New System.Drawing.Point(10, 32)
+        Me.txtComment.Multiline = True
+        Me.txtComment.Name = "txtComment"
+        Me.txtComment.ReadOnly = True
+        Me.txtComment.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtComment.Size = New System.Drawing.Size(464, 218)
+        Me.txtComment.TabIndex = 1
+        '
+        'butOK
+        '
+        Me.butOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.butOK.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.butOK.Location = New System.Drawing.Point(399, 266)
+        Me.butOK.Name = "butOK"
+        Me.butOK.Size = New System.Drawing.Size(75, 23)
+        Me.butOK.TabIndex = 2
+        Me.butOK.Text = "OK"
+        Me.butOK.UseVisualStyleBackColor = True
+        '
+        'frmNewVersion
+        '
+        Me.AcceptButton = Me.butOK
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(484, 301)
+        Me.Controls.Add(Me.butOK)
+        Me.Controls.Add(Me.txtComment)
+        Me.Controls.Add(Me.lblCaption)
+        Me.Name = "frmNewVersion"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "New Version"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lblCaption As Label
+    Friend WithEvents txtComment As TextBox
+    Friend WithEvents butOK As Button
+End Class
