@@ -15,6 +15,15 @@ Module DataTableExtensions
         Return If(table?.GetChanges()?.Rows.Count, 0) > 0
     End Function
 
+    ''' <summary>
+    ''' The changed rows of a grid's data source (a DataTable or a DataView of one), or Nothing when
+    ''' nothing changed.
+    ''' </summary>
+    Public Function GetDataTableChanges(dataSource As Object) As DataTable
+        Dim table As DataTable = If(TryCast(dataSource, DataTable), TryCast(dataSource, DataView)?.Table)
+        Return table?.GetChanges()
+    End Function
+
     <Extension>
     Public Sub ExportToExcel(grid As GridEX, reportTitle As String, filePath As String)
         Dim reportTable As ReportTable = New ReportTable() With {

@@ -79,7 +79,7 @@ Partial Public Class frmCentreDetails
     ''' Nothing until assigned, so device register and refresh calls cannot go through it before
     ''' then.
     ''' </summary>
-    Private DeviceManager As VALLANOR.CCS.Client.CCSDeviceManager
+    Private DeviceManager As CCSDeviceManager
 
 #End Region
 

@@ -77,7 +77,9 @@ Public Class frmCentreEmployees
         selectedRow("DepartmentGuid") = If(cmbDepartment.SelectedValue, DBNull.Value)
         selectedRow("QualificationStatus") = If(cmbQualification.SelectedValue, DBNull.Value)
         selectedRow("QualificationDescription") = If(cmbQualification.SelectedValue Is Nothing, CObj(DBNull.Value), cmbQualification.Text)
-        selectedRow("KindergartenTeacher") = chkKindergartenTeacher.Checked
+        ' Written as 1 or 0: one create routine makes this column text, and the QKFS screens pick
+        ' teachers with "KindergartenTeacher = 1".
+        selectedRow("KindergartenTeacher") = If(chkKindergartenTeacher.Checked, 1, 0)
         selectedRow("EducatorAppUser") = chkEducatorAppUser.Checked
         selectedRow("ISSEducator") = chkISSEducator.Checked
         selectedRow("ModifiedOn") = Now

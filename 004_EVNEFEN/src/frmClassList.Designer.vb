@@ -145,25 +145,25 @@ Partial Class frmClassList
         '
         Me.btnAddClass.Location = New System.Drawing.Point(10, 372)
         Me.btnAddClass.Name = "btnAddClass"
-        Me.btnAddClass.Size = New System.Drawing.Size(75, 23)
+        Me.btnAddClass.Size = New System.Drawing.Size(85, 23)
         Me.btnAddClass.TabIndex = 2
         Me.btnAddClass.Text = "Add Class"
         Me.btnAddClass.UseVisualStyleBackColor = True
         '
         'btnEditClass
         '
-        Me.btnEditClass.Location = New System.Drawing.Point(91, 372)
+        Me.btnEditClass.Location = New System.Drawing.Point(101, 372)
         Me.btnEditClass.Name = "btnEditClass"
-        Me.btnEditClass.Size = New System.Drawing.Size(75, 23)
+        Me.btnEditClass.Size = New System.Drawing.Size(85, 23)
         Me.btnEditClass.TabIndex = 3
         Me.btnEditClass.Text = "Edit Class"
         Me.btnEditClass.UseVisualStyleBackColor = True
         '
         'btnDeleteClass
         '
-        Me.btnDeleteClass.Location = New System.Drawing.Point(172, 372)
+        Me.btnDeleteClass.Location = New System.Drawing.Point(192, 372)
         Me.btnDeleteClass.Name = "btnDeleteClass"
-        Me.btnDeleteClass.Size = New System.Drawing.Size(75, 23)
+        Me.btnDeleteClass.Size = New System.Drawing.Size(85, 23)
         Me.btnDeleteClass.TabIndex = 4
         Me.btnDeleteClass.Text = "Delete Class"
         Me.btnDeleteClass.UseVisualStyleBackColor = True
@@ -172,25 +172,25 @@ Partial Class frmClassList
         '
         Me.btnAddSession.Location = New System.Drawing.Point(390, 372)
         Me.btnAddSession.Name = "btnAddSession"
-        Me.btnAddSession.Size = New System.Drawing.Size(75, 23)
+        Me.btnAddSession.Size = New System.Drawing.Size(85, 23)
         Me.btnAddSession.TabIndex = 5
         Me.btnAddSession.Text = "Add Session"
         Me.btnAddSession.UseVisualStyleBackColor = True
         '
         'btnEditSession
         '
-        Me.btnEditSession.Location = New System.Drawing.Point(471, 372)
+        Me.btnEditSession.Location = New System.Drawing.Point(481, 372)
         Me.btnEditSession.Name = "btnEditSession"
-        Me.btnEditSession.Size = New System.Drawing.Size(75, 23)
+        Me.btnEditSession.Size = New System.Drawing.Size(85, 23)
         Me.btnEditSession.TabIndex = 6
         Me.btnEditSession.Text = "Edit Session"
         Me.btnEditSession.UseVisualStyleBackColor = True
         '
         'btnDeleteSession
         '
-        Me.btnDeleteSession.Location = New System.Drawing.Point(552, 372)
+        Me.btnDeleteSession.Location = New System.Drawing.Point(572, 372)
         Me.btnDeleteSession.Name = "btnDeleteSession"
-        Me.btnDeleteSession.Size = New System.Drawing.Size(75, 23)
+        Me.btnDeleteSession.Size = New System.Drawing.Size(85, 23)
         Me.btnDeleteSession.TabIndex = 7
         Me.btnDeleteSession.Text = "Delete Session"
         Me.btnDeleteSession.UseVisualStyleBackColor = True

@@ -199,7 +199,7 @@ Public Class frmGlobalQKFSOptions
         mysqlConnection = gblDBConnector.GetDBConnection()
 
         Dim commandBuilder As MySqlCommandBuilder
-        commandBuilder = gblDBConnector.BuildDataAdapter(mysqlConnection, "Select * from Children", "Children")
+        mysqlDataAdapter = gblDBConnector.BuildDataAdapter(mysqlConnection, "Select * from Children", "Children")
 
         mysqlDataAdapter.Update(dsChildren)
 

@@ -273,8 +273,8 @@ Partial Public Class frmMDIParent
     End Sub
 
     Private Sub CCMSRemittanceToolStripMenuItem_Click_1(sender As System.Object, e As System.EventArgs) Handles CCMSRemittanceToolStripMenuItem.Click
-        frmRemittance.MdiParent = Me
-        frmRemittance.Show()
+        frmRemittancev2.MdiParent = Me
+        frmRemittancev2.Show()
     End Sub
 
     Private Sub tsbChildren_Click(sender As System.Object, e As System.EventArgs) Handles tsbChildren.Click

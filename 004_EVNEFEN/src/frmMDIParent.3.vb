@@ -75,7 +75,7 @@ Partial Public Class frmMDIParent
     ''' </summary>
     Private Sub RefreshFormOptions()
         ' ListBookingsToolStripMenuItem_Click reads this Tag to build its window.
-        tsmiKioskListBookings.Tag = New Schedule.KioskBookingListProvider
+        tsmiKioskListBookings.Tag = New KioskBookingListProvider
 
         tsmiKioskUpload.Visible = True
         tsmiKioskDownload.Visible = True
@@ -234,7 +234,7 @@ Partial Public Class frmMDIParent
     ''' thread it runs directly.
     ''' </summary>
     Sub UpdateStripStatusMessage(message As String)
-        uiDispatcher.Invoke(Sub() ssMessage.Text = message)
+        uiDispatcher.Invoke(Sub() StripStatusLabel.Text = message)
     End Sub
 
 

@@ -224,8 +224,8 @@ Partial Public Class frmMDIParent
             MsgBox("Payee Username or Password is Missing. Please enter them in the Centre Details.", MsgBoxStyle.OkOnly, "Missing Data")
             Exit Sub
         End If
-        frmRemittance.MdiParent = Me
-        frmRemittance.Show()
+        frmRemittancev2.MdiParent = Me
+        frmRemittancev2.Show()
     End Sub
 
     Private Function GetExeModifiedDate() As String

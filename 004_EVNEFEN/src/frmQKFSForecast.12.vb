@@ -3,7 +3,7 @@ Imports System.Linq
 Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 Imports System.Data
-Imports ChildDetailsFields
+Imports EVNEFEN.ChildDetailsFields
 
 Partial Public Class frmQKFSForecast
     Inherits System.Windows.Forms.Form

@@ -201,7 +201,7 @@ Partial Public Class frmQKFSForecast
         Dim blsForecastGuid As Object = DgvForecastResult.Rows(e.RowIndex).Cells("ForecastGuid").Value
         PrintForecastHeading = DgvForecastResult.Rows(e.RowIndex).Cells("Description").Value
         If e.RowIndex >= 0 Then
-            Dim blsPrograms As List(Of ChildDetailsFields.ProgramResultFields) = forecast.value(e.RowIndex).programs
+            Dim blsPrograms As List(Of ChildDetailsFields.Program) = forecast.value(e.RowIndex).programs
 
             ' The old columns are cleared so that the positional settings below apply to the new
             ' table's columns.

@@ -237,7 +237,7 @@ Partial Public Class frmQKSFAcquittal
     End Sub
 
 
-    Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
 
         If clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) = False Then
             MsgBox("Not a Valid Week Number", 0, "Year Week Number")
@@ -252,7 +252,7 @@ Partial Public Class frmQKSFAcquittal
         lblStartDate.Text = DateAdd(Microsoft.VisualBasic.DateInterval.Day, 6, DateCheck(GetMondayDateFromYW(txtStartYW.Text)))
 
     End Sub
-    Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs) Handles txtEndYW.TextChanged
         If clsYearWeekDates.ValidateYearWeek(txtEndYW.Text) = False Then
             MsgBox("Not a Valid Week Number", 0, "Year Week Number")
             lblEndDate.Text = ""
@@ -363,7 +363,7 @@ Partial Public Class frmQKSFAcquittal
         txtForecastStatus.Text = ""
 
     End Sub
-    Private Sub butAddProgramToForecast_Click(sender As Object, e As EventArgs)
+    Private Sub butAddProgramToForecast_Click(sender As Object, e As EventArgs) Handles butAddProgramToForecast.Click
         ' Cells(0) has to stay the forecast guid column. With no selected row, the guid from the
         ' previous click is kept.
         If dgvForecasts.SelectedRows.Count > 0 Then
@@ -442,5 +442,11 @@ Partial Public Class frmQKSFAcquittal
 
     End Sub
 
+    Private Sub txtprogramOutOfPocketFee_MouseHover(sender As Object, e As EventArgs) Handles txtprogramOutOfPocketFee.MouseHover
+        ToolTip1.SetToolTip(Me.txtprogramOutOfPocketFee, "This is the published daily out of pocket" & vbCrLf & "cost BEFORE Child Care Subsidy (CCS) or" & vbCrLf & "Additional Child Care Subsidy (ACCS) and" & vbCrLf & "Queensland Government subsidies.")
+    End Sub
+    Private Sub txtprogramUnknownEnrolments_MouseHover(sender As Object, e As EventArgs) Handles txtprogramUnknownEnrolments.MouseHover
+        ToolTip1.SetToolTip(Me.txtprogramUnknownEnrolments, "How many additional" & vbCrLf & "eligible aged children do" & vbCrLf & "you expect to be enrolled? ")
+    End Sub
 
 End Class

@@ -286,7 +286,7 @@ Partial Public Class frmUsers
             dr.Close()
         End If
 
-        Dim da As OleDbDataAdapter = gblDBConnector.GetDataAdapter
+        Dim da As MySql.Data.MySqlClient.MySqlDataAdapter = gblDBConnector.GetDataAdapter
         Dim oConnection As IDbConnection
         Try
             oConnection = gblDBConnector.GetDBConnection

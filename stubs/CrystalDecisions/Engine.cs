@@ -26,7 +26,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         public PrintOptions PrintOptions { get; }
 
         /// <summary>The tables handed in, by name.</summary>
-        public DataSet DataSource { get; private set; } = new DataSet();
+        internal DataSet DataSource { get; private set; } = new DataSet();
 
         /// <summary>Names of the tables the report prints; none named prints every table given.</summary>
         protected virtual string[] ReportTables => null;
@@ -44,7 +44,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         }
 
         /// <summary>The tables that the report shows, in the order given.</summary>
-        public IEnumerable<DataTable> Tables
+        internal IEnumerable<DataTable> Tables
         {
             get
             {
@@ -56,7 +56,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         }
 
         /// <summary>The report's title: its class name without the crt/rd prefix.</summary>
-        public virtual string Title
+        internal string Title
         {
             get
             {
@@ -68,11 +68,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         /// <summary>Writes the report's data to the disk file named in ExportOptions.</summary>
         public void Export()
         {
-            if (ExportOptions.ExportDestinationType != ExportDestinationType.DiskFile)
-                throw new InvalidOperationException("Only export to a disk file is supported.");
-            var file = (ExportOptions.DestinationOptions as DiskFileDestinationOptions)?.DiskFileName;
-            if (string.IsNullOrEmpty(file))
-                throw new InvalidOperationException("No export file name given.");
+            var file = ((DiskFileDestinationOptions)ExportOptions.DestinationOptions).DiskFileName;
             File.WriteAllBytes(file, ReportText.Pdf(ReportText.Lines(this), PrintOptions.PaperOrientation == PaperOrientation.Landscape));
         }
 
@@ -98,7 +94,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         public FormulaFieldDefinitions FormulaFields { get; } = new FormulaFieldDefinitions();
     }
 
-    public class FormulaFieldDefinitions : IEnumerable<FormulaFieldDefinition>
+    public class FormulaFieldDefinitions
     {
         private readonly List<FormulaFieldDefinition> items = new List<FormulaFieldDefinition>();
 
@@ -112,9 +108,7 @@ namespace CrystalDecisions.CrystalReports.Engine
             }
         }
 
-        public int Count => items.Count;
-        public IEnumerator<FormulaFieldDefinition> GetEnumerator() => items.GetEnumerator();
-        System.Collections.IEnumerator System.Collections.IEnumerable.GetEnumerator() => items.GetEnumerator();
+        internal IEnumerable<FormulaFieldDefinition> Items => items;
     }
 
     public class FormulaFieldDefinition
@@ -125,7 +119,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         public string Text { get; set; } = "";
 
         /// <summary>The value a string literal formula gives; other formulas as written.</summary>
-        public string Value
+        internal string Value
         {
             get
             {
@@ -149,7 +143,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         public ReportObjects ReportObjects { get; } = new ReportObjects(null);
     }
 
-    public class Sections : IEnumerable<Section>
+    public class Sections
     {
         private readonly ReportDefinition owner;
         private readonly List<Section> items = new List<Section>();
@@ -168,10 +162,6 @@ namespace CrystalDecisions.CrystalReports.Engine
 
         /// <summary>Sections by position carry the designer's names Section1, Section2, ...</summary>
         public Section this[int index] => this["Section" + (index + 1)];
-
-        public int Count => items.Count;
-        public IEnumerator<Section> GetEnumerator() => items.GetEnumerator();
-        System.Collections.IEnumerator System.Collections.IEnumerable.GetEnumerator() => items.GetEnumerator();
     }
 
     public class Section
@@ -194,7 +184,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         public bool EnableNewPageBefore { get; set; }
     }
 
-    public class ReportObjects : IEnumerable<ReportObject>
+    public class ReportObjects
     {
         private readonly ReportObjects all;
         private readonly List<ReportObject> items = new List<ReportObject>();
@@ -214,10 +204,6 @@ namespace CrystalDecisions.CrystalReports.Engine
                 return o;
             }
         }
-
-        public int Count => items.Count;
-        public IEnumerator<ReportObject> GetEnumerator() => items.GetEnumerator();
-        System.Collections.IEnumerator System.Collections.IEnumerable.GetEnumerator() => items.GetEnumerator();
     }
 
     public class ReportObject
@@ -225,7 +211,6 @@ namespace CrystalDecisions.CrystalReports.Engine
         public ReportObject(string name) { Name = name; }
         public string Name { get; }
         public int Left { get; set; }
-        public int Top { get; set; }
         public int Width { get; set; }
         public int Height { get; set; }
         public ObjectFormat ObjectFormat { get; } = new ObjectFormat();

@@ -14,7 +14,7 @@ namespace CrystalDecisions.CrystalReports.Engine
         internal static List<string> Lines(ReportDocument report)
         {
             var lines = new List<string> { report.Title };
-            foreach (var f in report.DataDefinition.FormulaFields)
+            foreach (var f in report.DataDefinition.FormulaFields.Items)
                 if (f.Value != "") lines.Add(f.Name + ": " + f.Value);
             foreach (var t in report.Tables)
             {

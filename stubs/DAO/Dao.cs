@@ -171,6 +171,7 @@ namespace Microsoft.Office.Interop.Access.Dao
         dbVersion120
     }
 
+    [System.Xml.Serialization.XmlRoot("Database"), System.Xml.Serialization.XmlType("AccessDatabase")]
     public class Database : global::DAO.Database
     {
     }

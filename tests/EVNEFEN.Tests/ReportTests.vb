@@ -33,11 +33,18 @@ Public Class ReportTests
         gblDBConnector = New MySqlDB(New XMLDBNEW)
         gblConnectionString = $"Server=127.0.0.1;Database={Db};Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
         clsCentreDetails.CentreName = "Test Centre"
+        ' The program reads dates back the Australian way (modLibrary.DateCheck), as on a centre's PC.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-AU")
 
         ' Week 2410 starts on Monday 4 March 2024: Bella turns three that week, Liam in July.
         Dim list As New BirthdayListReport With {.PrintByAgeGroup = True, .SelectedWeekNo = "2410",
             .ChildBirthdayWithinWeek = True, .OrderBy = ReportOrderByEnum.Name}
-        list.CreateReport()
+        Try
+            list.CreateReport()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
 
         Dim file = Path.Combine(Path.GetTempPath(), "birthdays-2410.pdf")
         With list.Rpt.ExportOptions
