@@ -1,6 +1,8 @@
 #!/usr/bin/env bash
 # Starts MariaDB on 127.0.0.1:3306 (if it is not running) and makes sure the program's
 # login exists: user evnefen, password evnefen, with rights on every database.
+# InnoDB's strict mode is switched off: the program's widest tables (CentreDetails, made for
+# MySQL 5's one-byte latin1) fail its row-size check under utf8mb4 when columns are added.
 set -eu
 if ! mysqladmin ping --silent 2>/dev/null; then
   mkdir -p /run/mysqld && chown mysql: /run/mysqld
@@ -15,4 +17,5 @@ CREATE USER IF NOT EXISTS 'evnefen'@'127.0.0.1' IDENTIFIED BY 'evnefen';
 GRANT ALL PRIVILEGES ON *.* TO 'evnefen'@'localhost' WITH GRANT OPTION;
 GRANT ALL PRIVILEGES ON *.* TO 'evnefen'@'127.0.0.1' WITH GRANT OPTION;
 FLUSH PRIVILEGES;
+SET GLOBAL innodb_strict_mode = OFF;
 SQL

@@ -31,7 +31,7 @@ printf '%s\n%s\n' "$current" "$block" > /etc/hosts
 
 # A local CA, trusted by Mono, and a certificate for the https hosts, which Mono's HttpListener reads
 # for port 443 from ~/.config/.mono/httplistener.
-tls="$HOME/.config/.mono/httplistener"
+tls="${HOME:-$(getent passwd "$(id -u)" | cut -d: -f6)}/.config/.mono/httplistener"
 mkdir -p "$tls"
 if [ ! -f "$tls/evnefen-stubs-ca.crt" ]; then
   openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=EVNEFEN local stand-ins CA" \

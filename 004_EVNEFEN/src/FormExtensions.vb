@@ -116,15 +116,15 @@ Module FormExtensions
     ''' </summary>
     <System.Runtime.CompilerServices.Extension()>
     Public Sub RunOnLoaded(form As Form, action As Action)
-        Dim timer As DispatcherTimer = Nothing
-        ' This DispatcherTimer constructor starts the timer right away. Turning it off first makes
-        ' the action run only once. The Loaded priority lets pending layout work finish first. It
-        ' uses the calling thread's dispatcher, so call it from the UI thread.
-        timer = New DispatcherTimer(TimeSpan.FromMilliseconds(1), DispatcherPriority.Loaded,
-                                    Sub()
-                                        timer.IsEnabled = False
-                                        action?.Invoke()
-                                    End Sub, Dispatcher.CurrentDispatcher)
+        ' A WinForms timer (Mono's message loop never runs a WPF DispatcherTimer). It ticks on the
+        ' UI thread once the pending messages (the rest of Load, layout) are handled, and is
+        ' disposed at its first tick so the action runs only once. Call it from the UI thread.
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 1}
+        AddHandler timer.Tick, Sub()
+                                   timer.Dispose()
+                                   action?.Invoke()
+                               End Sub
+        timer.Start()
     End Sub
 
     ''' <summary>
@@ -132,11 +132,11 @@ Module FormExtensions
     ''' </summary>
     <System.Runtime.CompilerServices.Extension()>
     Public Sub RunOnLoaded(form As Form, action As Func(Of Task))
-        Dim timer As DispatcherTimer = Nothing
-        timer = New DispatcherTimer(TimeSpan.FromMilliseconds(1), DispatcherPriority.Loaded,
-                                    Async Sub()
-                                        timer.IsEnabled = False
-                                        Await action()
-                                    End Sub, Dispatcher.CurrentDispatcher)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 1}
+        AddHandler timer.Tick, Async Sub()
+                                   timer.Dispose()
+                                   Await action()
+                               End Sub
+        timer.Start()
     End Sub
 End Module

@@ -39,7 +39,7 @@ Public Class KMGroupBox
         End Get
         Set(value As Boolean)
             _isTransparent = value
-            BackColor = If(value, Color.Transparent, SystemColors.Control)
+            If value Then BackColor = Color.Transparent
         End Set
     End Property
 

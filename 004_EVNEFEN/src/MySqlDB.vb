@@ -253,24 +253,24 @@ Public Class MySqlDB
                 Select Case colType
                     Case ColType.Boolean
                         ' Boolean columns are stored as TinyInt(1) with default 0.
-                        sql1 = String.Format("ALTER TABLE {0} ADD {1} TinyInt(1) NULL DEFAULT '0'  ", tblName, colName)
+                        sql1 = String.Format("ALTER TABLE {0} ADD COLUMN {1} TinyInt(1) NULL DEFAULT '0'  ", tblName, colName)
                     Case ColType.Currency
                         ' Decimal(10,4) holds 6 integer digits and 4 decimals, up to 999999.9999.
-                        sql1 = String.Format("ALTER TABLE {0} ADD {1} Decimal(10,4)  DEFAULT '0' ", tblName, colName)
+                        sql1 = String.Format("ALTER TABLE {0} ADD COLUMN {1} Decimal(10,4)  DEFAULT '0' ", tblName, colName)
                     Case ColType.Date
-                        sql1 = String.Format("ALTER TABLE {0} ADD {1} DateTime ", tblName, colName)
+                        sql1 = String.Format("ALTER TABLE {0} ADD COLUMN {1} DateTime ", tblName, colName)
                     Case ColType.Integer
                         ' colType is written by its enum name, so that name must itself be a MySQL
                         ' type. For example, VarChar with size 50 gives VarChar(50).
-                        sql1 = String.Format("ALTER TABLE {0} ADD {1} {2}({3})", tblName, colName, colType, size)
+                        sql1 = String.Format("ALTER TABLE {0} ADD COLUMN {1} {2}({3})", tblName, colName, colType, size)
                     Case ColType.Long
-                        sql1 = String.Format("ALTER TABLE {0} ADD {1} {2}({3})", tblName, colName, colType, size)
+                        sql1 = String.Format("ALTER TABLE {0} ADD COLUMN {1} {2}({3})", tblName, colName, colType, size)
                     Case ColType.Memo
-                        sql1 = String.Format("ALTER TABLE {0} ADD {1} Mediumtext", tblName, colName)
+                        sql1 = String.Format("ALTER TABLE {0} ADD COLUMN {1} Mediumtext", tblName, colName)
                     Case ColType.VarChar
-                        sql1 = String.Format("ALTER TABLE {0} ADD {1} {2}({3})", tblName, colName, colType, size)
+                        sql1 = String.Format("ALTER TABLE {0} ADD COLUMN {1} {2}({3})", tblName, colName, colType, size)
                     Case ColType.MEDIUMBLOB
-                        sql1 = String.Format("ALTER TABLE {0} ADD {1} {2} ", tblName, colName, colType)
+                        sql1 = String.Format("ALTER TABLE {0} ADD COLUMN {1} {2} ", tblName, colName, colType)
                 End Select
 
                 Dim cn As New MySqlConnection(gblConnectionString)

@@ -10,6 +10,18 @@ Public Class StatementMakerSummary
     End Sub
 
     ''' <summary>
+    ''' The base's dataset, typed as this report's FamilyStatementSummary.
+    ''' </summary>
+    Protected Shadows Property ReportData() As FamilyStatementSummary
+        Get
+            Return CType(MyBase.ReportData, FamilyStatementSummary)
+        End Get
+        Set(ByVal value As FamilyStatementSummary)
+            MyBase.ReportData = value
+        End Set
+    End Property
+
+    ''' <summary>
     ''' Sessions joined to Classifications is read once per report here. The class lookup in the row
     ''' loops then filters this cached table instead of querying again for each child.
     ''' </summary>

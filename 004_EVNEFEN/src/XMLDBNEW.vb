@@ -47,8 +47,8 @@ Public Class XMLDBNEW
     'SQL User name
     Private _SQLUserName As String
 
-    'SQL Password
-    Private _SQLPassword As String
+    'SQL Password (the default config record's "pw1234" is used as it stands, not decrypted)
+    Private _SQLPassword As String = "pw1234"
 
     ''' <summary>
     ''' CheckDBVersion fills this from the active connector's connection string.

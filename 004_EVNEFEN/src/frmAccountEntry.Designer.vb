@@ -61,6 +61,7 @@ Partial Class frmAccountEntry
         'grdChildren
         '
         Me.grdChildren.AllowEdit = Janus.Windows.GridEX.InheritableBoolean.[False]
+        Me.grdChildren.ColumnAutoResize = True
         Me.grdChildren.Dock = System.Windows.Forms.DockStyle.Left
         Me.grdChildren.GroupByBoxVisible = False
         Me.grdChildren.Location = New System.Drawing.Point(0, 0)

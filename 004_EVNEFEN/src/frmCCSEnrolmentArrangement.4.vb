@@ -40,6 +40,7 @@ Partial Public Class frmCCSEnrolmentArrangement
         childDatatable = GetTable("Select c.*, f.GuardiansFirstName, f.GuardiansSurname, f.GuardiansDOB, f.CRN as GuardiansCRN From Children c Left Join Families f On c.FamilyGuid = f.FamilyGuid Where c.ChildrenGuid = @p0", childGuid)
         childDataRow = childDatatable.AsEnumerable().FirstOrDefault()
         familyGuid = $"{childDataRow?("FamilyGuid")}"
+        lblEnrolmentDetails.Text = $"Enrolment Details: {childDataRow?("FirstName")} {childDataRow?("Surname")}"
 
         enrolmentDatatable = GetTable("Select * From CCSEnrolments Where CCSEnrolmentsGuid = @p0", $"{enrolmentGUID}")
         enrolmentDataRow = enrolmentDatatable.AsEnumerable().FirstOrDefault()
@@ -55,7 +56,7 @@ Partial Public Class frmCCSEnrolmentArrangement
             ShowEnrolment()
         End If
 
-        enrolmentID = $"{enrolmentDataRow("enrolmentID")}"
+        enrolmentID = If(IsDBNull(enrolmentDataRow("enrolmentID")), Nothing, CStr(enrolmentDataRow("enrolmentID")))
         occurrenceNumber = CInt(NumCheck(enrolmentDataRow("OccurrenceNumber")))
         txtEnrolmentID.Text = enrolmentID
         lblOccurrenceNumber.Text = $"Occurrence Number: {occurrenceNumber}"
@@ -124,7 +125,7 @@ Partial Public Class frmCCSEnrolmentArrangement
     Private Sub BindWeekGrid(grid As GridEX, tableName As String)
         grid.DataSource = enrolmentSessionsDataset.Tables(tableName)
         For Each key In {"CCSEnrolmentSessionsGuid", "enrolmentGuid", "childGuid", "enrolmentID", "cycleWeekNumber", "ID", "ModifiedOn", "ModifiedBy", "CreatedOn", "CreatedBy"}
-            If grid.RootTable.Columns.Find(key) IsNot Nothing Then grid.RootTable.Columns(key).Visible = False
+            If HasColumn(grid, key) Then grid.RootTable.Columns(key).Visible = False
         Next
         FillValueList(grid, "sessionType", GetSessionType)
         FillValueList(grid, "sessionDay", GetSessionDays)
@@ -133,13 +134,17 @@ Partial Public Class frmCCSEnrolmentArrangement
     End Sub
 
     Private Shared Sub FillValueList(grid As GridEX, key As String, values As List(Of clsMetadataValue))
-        Dim column = grid.RootTable.Columns.Find(key)
-        If column Is Nothing Then Return
+        If Not HasColumn(grid, key) Then Return
+        Dim column = grid.RootTable.Columns(key)
         column.ValueList.Clear()
         For Each value In values
             column.ValueList.Add(value.ShortCode, value.Description)
         Next
     End Sub
+
+    Private Shared Function HasColumn(grid As GridEX, key As String) As Boolean
+        Return grid.RootTable.Columns.Any(Function(c) String.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase))
+    End Function
 
     Private Sub grdWeek_CellValueChanged(sender As Object, e As ColumnActionEventArgs) Handles grdWeek1.CellValueChanged, grdWeek2.CellValueChanged
         IsFormChanged = True
@@ -360,7 +365,7 @@ Partial Public Class frmCCSEnrolmentArrangement
     ''' </summary>
     Private Sub btnReenrol_Click(sender As Object, e As EventArgs) Handles btnReenrol.Click
         If Me.ShowConfirm("Do you like to re-enrol this child with a new enrolment?") <> DialogResult.Yes Then Return
-        enrolmentID = ""
+        enrolmentID = Nothing
         occurrenceNumber = 0
         txtEnrolmentID.Text = ""
         cboxNoticeType.SelectedValue = NoticeTypeInitialNotice

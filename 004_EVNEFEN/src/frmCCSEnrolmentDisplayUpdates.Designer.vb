@@ -33,6 +33,7 @@ Partial Class frmCCSEnrolmentDisplayUpdates
         'grdUpdates
         '
         Me.grdUpdates.AllowEdit = Janus.Windows.GridEX.InheritableBoolean.[False]
+        Me.grdUpdates.ColumnAutoResize = True
         Me.grdUpdates.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grdUpdates.GroupByBoxVisible = False
         Me.grdUpdates.Location = New System.Drawing.Point(0, 0)

@@ -38,7 +38,7 @@ Partial Public Class frmCCSServiceDetails
             Dim service = Await _ccsClient.AccountManagement.GetServiceAsync(clsCentreDetails.CCSServiceID, fluent)
             If service IsNot Nothing Then
                 ServiceResponse = service
-                uiDispatcher.Invoke(AddressOf PopulateAccountDetails)
+                uiDispatcher.Invoke(AddressOf DisplayServiceDetails)
             Else
                 Me.ShowErrorMessage("Service not found", "Unsuccessful")
             End If

@@ -203,10 +203,11 @@ Partial Public Class frmCentreDetails
         End Try
     End Sub
 
-    Private Sub frmCentreDetails_Load(sender As Object, e As EventArgs)
+    Private Sub frmCentreDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Captures the UI thread's dispatcher so status updates from the payment calls can be
         ' marshalled back to it.
         dispUI = Dispatcher.CurrentDispatcher
+        LoadFormData()
     End Sub
 
 
@@ -313,7 +314,8 @@ Partial Public Class frmCentreDetails
     ''' </summary>
     Private Sub UpdateEziDebitStatusMessage(text As String, [color] As Color)
         dispUI.Invoke(New Action(Sub()
-
+                                     lblEziDebitStatus.Text = text
+                                     lblEziDebitStatus.ForeColor = [color]
                                  End Sub))
     End Sub
 

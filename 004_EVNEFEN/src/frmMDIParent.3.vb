@@ -231,10 +231,10 @@ Partial Public Class frmMDIParent
 
     ''' <summary>
     ''' Invoke is synchronous, so the caller waits until the label is set. When called on the UI
-    ''' thread it runs directly.
+    ''' thread it runs directly. (Control.Invoke: Mono's message loop runs no WPF Dispatcher.)
     ''' </summary>
     Sub UpdateStripStatusMessage(message As String)
-        uiDispatcher.Invoke(Sub() StripStatusLabel.Text = message)
+        Me.Invoke(New MethodInvoker(Sub() StripStatusLabel.Text = message))
     End Sub
 
 
@@ -469,10 +469,10 @@ Partial Public Class frmMDIParent
 
     ''' <summary>
     ''' Updates the payment gateway button on the UI thread to match the current gateway. It can be
-    ''' called from any thread, but Instance and uiDispatcher must already be set.
+    ''' called from any thread, but Instance must already be set.
     ''' </summary>
     Shared Sub RefreshMenuOptions()
-        uiDispatcher.Invoke(
+        Instance.Invoke(New MethodInvoker(
             Sub()
                 Dim gateway = Bootstrap.GetCurrentPaymentGateway()
 
@@ -499,7 +499,7 @@ Partial Public Class frmMDIParent
                 Instance.tsEziPaymentsCCS.Image = gatewayImage
                 Instance.tsEziPaymentsCCS.Text = gatewayName
 
-            End Sub)
+            End Sub))
 
     End Sub
 

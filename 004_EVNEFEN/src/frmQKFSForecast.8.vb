@@ -49,4 +49,43 @@ Partial Public Class frmQKFSForecast
 
     End Sub
 
+    ''' <summary>
+    ''' Works out each booked session of the child with CalculateQKFS (which also stores it as the
+    ''' forecast transaction) and files the CCS percent, withholding, CCS covered hours, session fee
+    ''' and free kindy amount into the 13-week Mon-Fri slots, the way AllocateEnrolmentHours files
+    ''' hours. The CCS figures come from the child's latest enrolment, and each day's program hours
+    ''' from the program's delivery hours for that slot.
+    ''' </summary>
+    Private Function AllocateCGSD(dtSessionCostandHours As DataTable, childGuid As String, program As ProgramsFields,
+                                  programStartTime As Date, programFinishTime As Date, maxHourlyRate As Decimal) As ChildDetailsFields.Child_CGSD
+        Dim enrolments As New DataTable
+        Using adapter As New MySql.Data.MySqlClient.MySqlDataAdapter("Select * From CCSEnrolments Where childGuid = @ChildGuid Order By OccurrenceNumber Desc LIMIT 1", gblConnectionString)
+            adapter.SelectCommand.Parameters.AddWithValue("@ChildGuid", childGuid)
+            adapter.Fill(enrolments)
+        End Using
+        Dim enrolment As DataRow = enrolments.Rows(0)
+        Dim ccsPercent = Math.Round(DecCheck(enrolment("EntitlementPercentage")), 2)
+        Dim withholdingPercent As Decimal = Math.Round(DecCheck(enrolment("EntitlementWithholding")), 0)
+
+        Dim cgsd As New ChildDetailsFields.Child_CGSD
+        For Each dr As DataRow In dtSessionCostandHours.Rows
+            Dim dayName As String = Format(dr("Transdate"), "ddd")
+            If dayName = "Sat" OrElse dayName = "Sun" Then Continue For
+            ' Week N goes to slot ((N - 1) Mod 13) + 1, as in AllocateEnrolmentHours.
+            Dim slot = $"Week{((CInt(Mid(dr("YearWeek"), 3, 2)) - 1) Mod 13) + 1}{dayName}"
+            Dim kindyFundingHours As Decimal
+            Dim freeKindy = CalculateQKFS(dr("YearWeek"), dr("Transdate"), childGuid, dr("SessionStartTime"), dr("SessionFinishTime"),
+                                          DecCheck(dr("SessionCost")), DecCheck(dr("SessionHours")), programStartTime, programFinishTime,
+                                          DecCheck(CallByName(program, "programDeliveryHours" & slot, CallType.Get)), maxHourlyRate,
+                                          ccsPercent, withholdingPercent, DecCheck(dr("RemainingCCSEligibleHours")),
+                                          dbNullCheck(enrolment("arrangementType")), dbNullCheck(enrolment("EnrolmentID")), kindyFundingHours)
+            CallByName(cgsd, "childCcsPercent" & slot, CallType.Let, ccsPercent)
+            CallByName(cgsd, "childWithholdingPercent" & slot, CallType.Let, withholdingPercent)
+            CallByName(cgsd, "childCcsHoursCovered" & slot, CallType.Let, kindyFundingHours)
+            CallByName(cgsd, "childTotalFee" & slot, CallType.Let, DecCheck(dr("SessionCost")))
+            CallByName(cgsd, "childCcmsCalcFreeKindy" & slot, CallType.Let, freeKindy)
+        Next
+        Return cgsd
+    End Function
+
 End Class

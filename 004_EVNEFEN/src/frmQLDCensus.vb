@@ -650,4 +650,57 @@ Public Class frmQLDCensus
 
     End Sub
 
+    Private Sub CalculateQLDCensusEnrolledNumbers()
+        FillCensusCounts(QLDCensusDS.Tables("QLDCensusEnrolled"), EnrollStartDate, False)
+    End Sub
+
+    Private Sub CalculateAttendanceNumbers()
+        FillCensusCounts(QLDCensusDS.Tables("QLDCensusAttended"), AttendStartDate, True)
+    End Sub
+
+    ''' <summary>
+    ''' Counts the children with a session from startDate to EndDate (attended: fee generated only)
+    ''' by age at the census date, Age1 under one year up to Age10 nine or over, into the four rows
+    ''' Load seeds: all children, Aboriginal and/or Torres Strait Islander, disability, NESB. Weeks
+    ''' up to 1826 read Transactions, later weeks AccountTransactions, as the children's details do.
+    ''' </summary>
+    Private Sub FillCensusCounts(table As DataTable, startDate As Date, attendedOnly As Boolean)
+        Dim sql As String
+        If txtYearWeek.Text > "1826" Then
+            sql = "Select Distinct Children.ChildrenGuid, Children.DOB, Children.IndigenousStatus, Children.Disabilities, Children.NonEnglishBackground " &
+                  " From Children Inner Join AccountTransactions On Children.ChildrenGuid = AccountTransactions.ChildGuid " &
+                  " Where AccountTransactions.EntryType = 2 And AccountTransactions.TransDate Between @From And @To" &
+                  If(attendedOnly, " And AccountTransactions.FeeGenerated = True", "")
+        Else
+            sql = "Select Distinct Children.ID, Children.DOB, Children.IndigenousStatus, Children.Disabilities, Children.NonEnglishBackground " &
+                  " From Children Inner Join Transactions On Children.ID = Transactions.ChildID " &
+                  " Where Transactions.EntryType = 2 And Transactions.TransDate Between @From And @To" &
+                  If(attendedOnly, " And Transactions.SessionType = 'Hrs'", "")
+        End If
+        Dim children As New DataTable
+        Using adapter As New MySql.Data.MySqlClient.MySqlDataAdapter(sql, gblConnectionString)
+            adapter.SelectCommand.Parameters.AddWithValue("@From", startDate)
+            adapter.SelectCommand.Parameters.AddWithValue("@To", EndDate)
+            adapter.Fill(children)
+        End Using
+
+        Dim counts(3, 10) As Integer
+        For Each child As DataRow In children.Rows
+            Dim dob As Date = DateCheck(child("DOB"))
+            Dim age As Integer = CensusDate.Year - dob.Year
+            If dob.AddYears(age) > CensusDate Then age -= 1
+            Dim ageColumn As Integer = Math.Min(Math.Max(age, 0), 9) + 1
+            Dim indigenous As String = dbNullCheck(child("IndigenousStatus"))
+            counts(colTotalNumber, ageColumn) += 1
+            If indigenous <> "" AndAlso indigenous <> "Leave Blank" AndAlso indigenous <> "Not Aboriginal nor TS Islander" Then counts(colATS, ageColumn) += 1
+            If Not {"", "No"}.Contains(dbNullCheck(child("Disabilities"))) Then counts(colDDMed, ageColumn) += 1
+            If Not {"", "No"}.Contains(dbNullCheck(child("NonEnglishBackground"))) Then counts(colNESB, ageColumn) += 1
+        Next
+        For row As Integer = 0 To 3
+            For ageColumn As Integer = 1 To 10
+                table.Rows(row)("Age" & ageColumn) = counts(row, ageColumn).ToString()
+            Next
+        Next
+    End Sub
+
 End Class

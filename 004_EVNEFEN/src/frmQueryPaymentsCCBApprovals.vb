@@ -435,7 +435,7 @@ Public Class frmQueryPaymentsCCBApprovals
                         Try
                             For PaymentIndex = 0 To DirectDebitOutput.ListOfPayments.Length - 1
 
-                                Dim ItemID As CCMSRemittanceInterface.PaymentLineItem_Type = DirectDebitOutput.ListOfPayments(PaymentIndex)
+                                Dim ItemID As CCMSRemittanceInterface.Payment = DirectDebitOutput.ListOfPayments(PaymentIndex)
                                 Dim DirectDebitDR() As DataRow
                                 DirectDebitDR = DirectDebitDT.Select("PaymentLineItemId = '" & DirectDebitOutput.ListOfPayments(PaymentIndex).PaymentLineItemId & "'")
                                 If DirectDebitDR.Length = 0 Then

@@ -56,8 +56,8 @@ Partial Public Class frmMDIParent
         Await UpdateKMAdmin()
         Await FetchCentreDetailsFromAdminServer()
 
-        ' The status label is set through the UI dispatcher.
-        Await uiDispatcher.InvokeAsync(Sub() Me.StripStatusLabel.Text = clsCentreDetails.CentreName)
+        ' The status label is set on the UI thread (Control.Invoke: Mono runs no WPF Dispatcher).
+        Me.Invoke(New MethodInvoker(Sub() Me.StripStatusLabel.Text = clsCentreDetails.CentreName))
 
         Await Task.Run(AddressOf GetCentreMessages)
     End Function

@@ -41,6 +41,7 @@ Partial Class frmSessionSubsidyFamilySelector
         'grdFamilies
         '
         Me.grdFamilies.AllowEdit = Janus.Windows.GridEX.InheritableBoolean.[True]
+        Me.grdFamilies.ColumnAutoResize = True
         Me.grdFamilies.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grdFamilies.GroupByBoxVisible = False
         Me.grdFamilies.Location = New System.Drawing.Point(0, 0)

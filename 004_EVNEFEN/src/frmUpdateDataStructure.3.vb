@@ -1921,6 +1921,601 @@ Partial Public Class frmUpdateDataStructure
         Catch ex As Exception
             txtUpdateMessage.Text &= vbCrLf & " MyChildFeeDetails Table - Failed"
         End Try
+        Application.DoEvents()
+        ' Tables that the program uses and no other step creates, with the columns of their
+        ' DevelopmentDataSet tables (KMOasis and SystemSettings: the columns the code reads).
+        Try
+            Vars.gblDBConnector.CreateTable("CCBSummary", "CCBSummaryGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE CCBSummary 
+                ADD COLUMN ID                        Integer ,
+                ADD COLUMN ChgDate                   DateTime ,
+                ADD COLUMN ChgUser                   Integer ,
+                ADD COLUMN ChildGuid                 VarChar(50) ,
+                ADD COLUMN FamilyGuid                VarChar(50) ,
+                ADD COLUMN ChildID                   Integer ,
+                ADD COLUMN YearWeek                  VarChar(4) ,
+                ADD COLUMN FamilyID                  Integer ,
+                ADD COLUMN NominatedCCBHours         Decimal(10,4) ,
+                ADD COLUMN EstimateGCCB              TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN HigherJetRate             TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN CCBPercentage             Decimal(10,4) ,
+                ADD COLUMN ExtendedHoursReason       Integer ,
+                ADD COLUMN CCBSpecialReason          Integer ,
+                ADD COLUMN WeeklyHours               Decimal(10,4) ,
+                ADD COLUMN WeeklyFee                 Decimal(10,4) ,
+                ADD COLUMN CCBAmount                 Decimal(10,4) ,
+                ADD COLUMN JetHours                  Decimal(10,4) ,
+                ADD COLUMN JetFees                   Decimal(10,4) ,
+                ADD COLUMN JetAmount                 Decimal(10,4) ,
+                ADD COLUMN CCRAmount                 Decimal(10,4) ,
+                ADD COLUMN CCBSpecial                Decimal(10,4) ,
+                ADD COLUMN SurchargesCCBYes          Decimal(10,4) ,
+                ADD COLUMN SurchargesCCBNo           Decimal(10,4) ,
+                ADD COLUMN CreditsCCBYes             Decimal(10,4) ,
+                ADD COLUMN CreditsCCBNo              Decimal(10,4) ,
+                ADD COLUMN AmountDue                 Decimal(10,4) ,
+                ADD COLUMN AttendanceID              VarChar(15) ,
+                ADD COLUMN ExcursionsCCBYes          Decimal(10,4) ,
+                ADD COLUMN ExcursionsCCBNo           Decimal(10,4) ,
+                ADD COLUMN WeeklyHoursBSC            Decimal(10,4) ,
+                ADD COLUMN WeeklyFeeBSC              Decimal(10,4) ,
+                ADD COLUMN JetHoursBSC               Decimal(10,4) ,
+                ADD COLUMN JetFeesBSC                Decimal(10,4) ,
+                ADD COLUMN JetAmountBSC              Decimal(10,4) ,
+                ADD COLUMN CCBAmountBSC              Decimal(10,4) ,
+                ADD COLUMN CCRAmountBSC              Decimal(10,4) ,
+                ADD COLUMN CCBSpecialBSC             Decimal(10,4) ,
+                ADD COLUMN SurchargesCCBYesBSC       Decimal(10,4) ,
+                ADD COLUMN SurchargesCCBNoBSC        Decimal(10,4) ,
+                ADD COLUMN CreditsCCBYesBSC          Decimal(10,4) ,
+                ADD COLUMN CreditsCCBNoBSC           Decimal(10,4) ,
+                ADD COLUMN AmountDueBSC              Decimal(10,4) ,
+                ADD COLUMN AttendanceIDBSC           VarChar(15) ,
+                ADD COLUMN ExcursionsCCBYesBSC       Decimal(10,4) ,
+                ADD COLUMN ExcursionsCCBNoBSC        Decimal(10,4) ,
+                ADD COLUMN ExtendedHoursReasonBSC    Integer ,
+                ADD COLUMN WeeklyHoursASC            Decimal(10,4) ,
+                ADD COLUMN WeeklyFeeASC              Decimal(10,4) ,
+                ADD COLUMN JetHoursASC               Decimal(10,4) ,
+                ADD COLUMN JetFeesASC                Decimal(10,4) ,
+                ADD COLUMN JetAmountASC              Decimal(10,4) ,
+                ADD COLUMN CCBAmountASC              Decimal(10,4) ,
+                ADD COLUMN CCRAmountASC              Decimal(10,4) ,
+                ADD COLUMN CCBSpecialASC             Decimal(10,4) ,
+                ADD COLUMN SurchargesCCBYesASC       Decimal(10,4) ,
+                ADD COLUMN SurchargesCCBNoASC        Decimal(10,4) ,
+                ADD COLUMN CreditsCCBYesASC          Decimal(10,4) ,
+                ADD COLUMN CreditsCCBNoASC           Decimal(10,4) ,
+                ADD COLUMN AmountDueASC              Decimal(10,4) ,
+                ADD COLUMN AttendanceIDASC           VarChar(15) ,
+                ADD COLUMN ExcursionsCCBYesASC       Decimal(10,4) ,
+                ADD COLUMN ExcursionsCCBNoASC        Decimal(10,4) ,
+                ADD COLUMN ExtendedHoursReasonASC    Integer ,
+                ADD COLUMN WeeklyHoursVac            Decimal(10,4) ,
+                ADD COLUMN WeeklyFeeVac              Decimal(10,4) ,
+                ADD COLUMN JetHoursVac               Decimal(10,4) ,
+                ADD COLUMN JetFeesVac                Decimal(10,4) ,
+                ADD COLUMN JetAmountVac              Decimal(10,4) ,
+                ADD COLUMN CCBAmountVac              Decimal(10,4) ,
+                ADD COLUMN CCRAmountVac              Decimal(10,4) ,
+                ADD COLUMN CCBSpecialVac             Decimal(10,4) ,
+                ADD COLUMN SurchargesCCBYesVAC       Decimal(10,4) ,
+                ADD COLUMN SurchargesCCBNoVAC        Decimal(10,4) ,
+                ADD COLUMN CreditsCCBYesVAC          Decimal(10,4) ,
+                ADD COLUMN CreditsCCBNoVAC           Decimal(10,4) ,
+                ADD COLUMN AmountDueVac              Decimal(10,4) ,
+                ADD COLUMN AttendanceIDVac           VarChar(15) ,
+                ADD COLUMN ExcursionsCCBYesVAC       Decimal(10,4) ,
+                ADD COLUMN ExcursionsCCBNoVAC        Decimal(10,4) ,
+                ADD COLUMN ExtendedHoursReasonVAC    Integer ,
+                ADD COLUMN SiblingsInOtherCare       Integer ,
+                ADD COLUMN SchoolAge                 TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN AmountPaid                Decimal(10,4) ,
+                ADD COLUMN RefundGiven               Decimal(10,4) ,
+                ADD COLUMN Modified                  TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN ReceiptNo                 Integer ,
+                ADD COLUMN CentreID                  Integer ,
+                ADD COLUMN PartTimeLoading           Decimal(10,4) ,
+                ADD COLUMN SchoolAgePercent          Decimal(10,4) ,
+                ADD COLUMN BSCApproved               TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN ASCApproved               TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN VACApproved               TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN EstimateCCR               TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN EstimateCCR50             TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN CCMSPaymentReceived       TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN CCMSPaymentReceivedBefore TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN CCMSPaymentReceivedAfter  TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN CCMSPaymentReceivedVac    TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN ISSRecordPresent          TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN KFundingSchemeAmount      Decimal(10,4) ,
+                ADD COLUMN KFundingSchemeHours       Decimal(10,4) ,
+                ADD COLUMN WarningCodes              VarChar(20) ")
+            txtUpdateMessage.Text &= vbCrLf & "CCBSummary Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "CCBSummary Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("ReceiptAllocations", "ReceiptAllocationsGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE ReceiptAllocations 
+                ADD COLUMN ID              Integer ,
+                ADD COLUMN ChgDate         DateTime ,
+                ADD COLUMN ChgUser         Integer ,
+                ADD COLUMN ReceiptNo       Integer ,
+                ADD COLUMN ReceiptDate     DateTime ,
+                ADD COLUMN ReceiptAmount   Decimal(10,4) ,
+                ADD COLUMN FamilyID        Integer ,
+                ADD COLUMN ChildID         Integer ,
+                ADD COLUMN YearWeek        VarChar(4) ,
+                ADD COLUMN Hours           Decimal(10,4) ,
+                ADD COLUMN CCBAmount       Decimal(10,4) ,
+                ADD COLUMN AllocatedAmount Decimal(10,4) ,
+                ADD COLUMN TransID         Integer ,
+                ADD COLUMN SummaryID       Integer ")
+            txtUpdateMessage.Text &= vbCrLf & "ReceiptAllocations Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "ReceiptAllocations Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("SystemSettings", "SystemSettingsGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE SystemSettings 
+                ADD COLUMN DatabaseVersion Decimal(10,4) ")
+            txtUpdateMessage.Text &= vbCrLf & "SystemSettings Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "SystemSettings Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("KMOasis", "KMOasisGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE KMOasis 
+                ADD COLUMN Surname              VarChar(50) ,
+                ADD COLUMN FirstName            VarChar(50) ,
+                ADD COLUMN ChildsName           VarChar(50) ,
+                ADD COLUMN ClassName            VarChar(50) ,
+                ADD COLUMN MondayBooked         VarChar(50) ,
+                ADD COLUMN TuesdayBooked        VarChar(50) ,
+                ADD COLUMN WednesdayBooked      VarChar(50) ,
+                ADD COLUMN ThursdayBooked       VarChar(50) ,
+                ADD COLUMN FridayBooked         VarChar(50) ,
+                ADD COLUMN SaturdayBooked       VarChar(50) ,
+                ADD COLUMN SundayBooked         VarChar(50) ,
+                ADD COLUMN GuardiansFirstName   VarChar(50) ,
+                ADD COLUMN GuardiansSurname     VarChar(50) ,
+                ADD COLUMN GuardiansHomePhone   VarChar(50) ,
+                ADD COLUMN GuardiansMobilePhone VarChar(50) ,
+                ADD COLUMN Email                VarChar(50) ")
+            txtUpdateMessage.Text &= vbCrLf & "KMOasis Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "KMOasis Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("CCMSEnrolments", "CCMSEnrolmentsGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE CCMSEnrolments 
+                ADD COLUMN ID                                Integer ,
+                ADD COLUMN ChgDate                           DateTime ,
+                ADD COLUMN ChgUser                           Integer ,
+                ADD COLUMN TransactionId                     VarChar(36) ,
+                ADD COLUMN ReturnCode                        VarChar(3) ,
+                ADD COLUMN ReturnError                       VarChar(75) ,
+                ADD COLUMN ReturnMessage                     VarChar(250) ,
+                ADD COLUMN CCBApprovalID                     VarChar(15) ,
+                ADD COLUMN FaCSIAEnrolmentID                 VarChar(15) ,
+                ADD COLUMN ServiceProviderEnrolmentReference VarChar(50) ,
+                ADD COLUMN Type                              VarChar(15) ,
+                ADD COLUMN StartDate                         DateTime ,
+                ADD COLUMN EndDate                           DateTime ,
+                ADD COLUMN FormalisedDate                    DateTime ,
+                ADD COLUMN DeemedExitDate                    DateTime ,
+                ADD COLUMN Status                            VarChar(30) ,
+                ADD COLUMN ChildCRN                          VarChar(10) ,
+                ADD COLUMN ChildFirstName                    VarChar(50) ,
+                ADD COLUMN ChildMiddleName                   VarChar(50) ,
+                ADD COLUMN ChildLastName                     VarChar(50) ,
+                ADD COLUMN ChildDateOfBirth                  DateTime ,
+                ADD COLUMN ChildGender                       VarChar(1) ,
+                ADD COLUMN ParentGuardianCRN                 VarChar(10) ,
+                ADD COLUMN ParentGuardianFirstName           VarChar(50) ,
+                ADD COLUMN ParentGuardianMiddleName          VarChar(50) ,
+                ADD COLUMN ParentGuardianLastName            VarChar(50) ,
+                ADD COLUMN ParentGuardianDateOfBirth         DateTime ,
+                ADD COLUMN ParentGuardianGender              VarChar(1) ,
+                ADD COLUMN CCBEligibleHours                  VarChar(6) ,
+                ADD COLUMN CCBMethod                         VarChar(30) ,
+                ADD COLUMN CCRMethod                         VarChar(30) ,
+                ADD COLUMN CCBType                           VarChar(30) ,
+                ADD COLUMN CCBPercentage                     Decimal(10,4) ,
+                ADD COLUMN CCBParentChildStatus              VarChar(15) ,
+                ADD COLUMN CCBParentChildStartDate           DateTime ,
+                ADD COLUMN CCBDetailsUpdated                 DateTime ,
+                ADD COLUMN YTDAbsences                       Integer ,
+                ADD COLUMN RequestEnrolmentAdvance           VarChar(1) ,
+                ADD COLUMN ServiceType                       VarChar(30) ,
+                ADD COLUMN EnrolmentAdvanceAmount            Decimal(10,4) ,
+                ADD COLUMN EnrolmentAdvanceStatus            VarChar(30) ,
+                ADD COLUMN IndigenousStatus                  VarChar(30) ,
+                ADD COLUMN ChildServiceClientID              VarChar(20) ,
+                ADD COLUMN ParentGuardianServiceClientID     VarChar(20) ,
+                ADD COLUMN AuthorisedPersonFirstName         VarChar(50) ,
+                ADD COLUMN AuthorisedPersonLastName          VarChar(50) ,
+                ADD COLUMN AuthorisedPersonId                VarChar(20) ,
+                ADD COLUMN ChildID                           Integer ,
+                ADD COLUMN FamilyID                          Integer ,
+                ADD COLUMN DisabledByUser                    TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN Disability                        VarChar(1) ,
+                ADD COLUMN DisablityEffectiveDate            DateTime ,
+                ADD COLUMN SpecialNeeds                      VarChar(1) ,
+                ADD COLUMN SpecialNeedsEffectiveDate         DateTime ,
+                ADD COLUMN JetDetailsExist                   VarChar(1) ,
+                ADD COLUMN JFAEligibilityDetailsRequest      VarChar(1) ,
+                ADD COLUMN NannyEligibilityId                VarChar(15) ,
+                ADD COLUMN NannyApplicationReferenceNumber   VarChar(15) ,
+                ADD COLUMN NannyEligibilityStatus            VarChar(30) ,
+                ADD COLUMN NannyEligibilityEffectiveDate     DateTime ,
+                ADD COLUMN NannyHouseholdIncome              Integer ,
+                ADD COLUMN NannyApprovedHours                Integer ,
+                ADD COLUMN NannyCurrentSubsidyPercentage     Decimal(10,4) ,
+                ADD COLUMN NannyEligibilityUpdated           VarChar(19) ")
+            txtUpdateMessage.Text &= vbCrLf & "CCMSEnrolments Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "CCMSEnrolments Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("CCMSAttendance", "CCMSAttendanceGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE CCMSAttendance 
+                ADD COLUMN ID                                   Integer ,
+                ADD COLUMN ChgDate                              DateTime ,
+                ADD COLUMN ChgUser                              Integer ,
+                ADD COLUMN CCBApprovalId                        VarChar(15) ,
+                ADD COLUMN FaCSIAEnrolmentID                    VarChar(15) ,
+                ADD COLUMN FaCSIAAttendanceID                   VarChar(15) ,
+                ADD COLUMN ServiceProviderAttendanceReference   VarChar(50) ,
+                ADD COLUMN ServiceProviderAttendanceBatchNumber VarChar(30) ,
+                ADD COLUMN WeekEnding                           DateTime ,
+                ADD COLUMN ServiceExempt                        VarChar(30) ,
+                ADD COLUMN FeeForChargedStandardHours           Decimal(10,4) ,
+                ADD COLUMN FeeForChargedNonStandardHours        Decimal(10,4) ,
+                ADD COLUMN CertifiedStandardHourlyRate          Decimal(10,4) ,
+                ADD COLUMN CertifiedNonStandardHourlyRate       Decimal(10,4) ,
+                ADD COLUMN FeeForChargedAllStandardHours        Decimal(10,4) ,
+                ADD COLUMN TotalFee                             Decimal(10,4) ,
+                ADD COLUMN ChargedStandardHours                 VarChar(6) ,
+                ADD COLUMN ChargedNonStandardHours              VarChar(6) ,
+                ADD COLUMN IncreaseEntitlementReason            VarChar(30) ,
+                ADD COLUMN IncreaseHoursReason                  VarChar(30) ,
+                ADD COLUMN NumberofAbsences                     Integer ,
+                ADD COLUMN ClaimedPeriodsOf24HourCare           Integer ,
+                ADD COLUMN ChargedJFAStandardHours              VarChar(6) ,
+                ADD COLUMN ChargedJFANonStandardHours           VarChar(6) ,
+                ADD COLUMN FeeForChargedJFAStandardHours        Decimal(10,4) ,
+                ADD COLUMN FeeForChargedJFANonStandardHours     Decimal(10,4) ,
+                ADD COLUMN FeeForAllChargedJFAHours             Decimal(10,4) ,
+                ADD COLUMN TotalJFAFee                          Decimal(10,4) ,
+                ADD COLUMN CCBSchoolChild                       VarChar(1) ,
+                ADD COLUMN ClaimedMultipleChildCount            Integer ,
+                ADD COLUMN NominatedHours                       VarChar(6) ,
+                ADD COLUMN AttendanceStatus                     VarChar(30) ,
+                ADD COLUMN CCBPaymentStatus                     VarChar(30) ,
+                ADD COLUMN JFAPaymentStatus                     VarChar(30) ,
+                ADD COLUMN CentrelinkInterfaceStatus            VarChar(30) ,
+                ADD COLUMN CCBTotalFeeReduction                 Decimal(10,4) ,
+                ADD COLUMN CCRTotalFeeReduction                 Decimal(10,4) ,
+                ADD COLUMN CCBAdjustments                       Decimal(10,4) ,
+                ADD COLUMN CCBPayToService                      Decimal(10,4) ,
+                ADD COLUMN CCRPayToService                      Decimal(10,4) ,
+                ADD COLUMN JFATotalEntitlement                  Decimal(10,4) ,
+                ADD COLUMN JFAAdjustments                       Decimal(10,4) ,
+                ADD COLUMN JFAPayToService                      Decimal(10,4) ,
+                ADD COLUMN CCBTotalHours                        VarChar(6) ,
+                ADD COLUMN JFATotalHours                        VarChar(6) ,
+                ADD COLUMN CCBType                              VarChar(30) ,
+                ADD COLUMN CCBMethod                            VarChar(30) ,
+                ADD COLUMN CCBPercentage                        Decimal(10,4) ,
+                ADD COLUMN CCBStandardHoursFeeReduction         Decimal(10,4) ,
+                ADD COLUMN CCBNonStandardHoursFeeReduction      Decimal(10,4) ,
+                ADD COLUMN CCBStandardHours                     VarChar(6) ,
+                ADD COLUMN CCBNonStandardHours                  VarChar(6) ,
+                ADD COLUMN CCBCalculationDetails                VarChar(200) ,
+                ADD COLUMN CCBIneligible                        VarChar(1) ,
+                ADD COLUMN CCBIneligibleReason                  VarChar(200) ,
+                ADD COLUMN CCBLDCPartTimeRate                   Decimal(10,4) ,
+                ADD COLUMN CCBNumberofAbsencesPaid              Integer ,
+                ADD COLUMN CCBPeriodof24HourCarePaid            Integer ,
+                ADD COLUMN CCBMultipleChildCount                Integer ,
+                ADD COLUMN JFAStandardHoursEntitlement          Decimal(10,4) ,
+                ADD COLUMN JFANonStandardHoursEntitlement       Decimal(10,4) ,
+                ADD COLUMN JFAStandardHours                     VarChar(6) ,
+                ADD COLUMN JFANonStandardHours                  VarChar(6) ,
+                ADD COLUMN JFACalculationDetails                VarChar(200) ,
+                ADD COLUMN JFAIneligible                        VarChar(1) ,
+                ADD COLUMN JFAIneligibleReason                  VarChar(200) ,
+                ADD COLUMN YTDAbsences                          Integer ,
+                ADD COLUMN CentrelinkProcessedDate              DateTime ,
+                ADD COLUMN CCBRecovery                          VarChar(30) ,
+                ADD COLUMN DateUploaded                         DateTime ,
+                ADD COLUMN RecoveryPlanDate                     DateTime ")
+            txtUpdateMessage.Text &= vbCrLf & "CCMSAttendance Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "CCMSAttendance Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.ExecuteNonQuery("CREATE TABLE IF NOT EXISTS CCMSAttendanceTemp LIKE CCMSAttendance")
+            Vars.gblDBConnector.CreateTrigger("CCMSAttendanceTemp", "CCMSAttendanceGuid")
+            txtUpdateMessage.Text &= vbCrLf & "CCMSAttendanceTemp Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "CCMSAttendanceTemp Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("CCMSSessions", "CCMSSessionsGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE CCMSSessions 
+                ADD COLUMN ID                              Integer ,
+                ADD COLUMN ChgDate                         DateTime ,
+                ADD COLUMN ChgUser                         Integer ,
+                ADD COLUMN AttendanceID                    VarChar(15) ,
+                ADD COLUMN ServiceProviderSessionReference VarChar(50) ,
+                ADD COLUMN SessionDate                     DateTime ,
+                ADD COLUMN SessionType                     VarChar(30) ,
+                ADD COLUMN SessionHours                    VarChar(6) ,
+                ADD COLUMN SessionStartTime                DateTime ,
+                ADD COLUMN SessionEndTime                  DateTime ,
+                ADD COLUMN AttendedHours                   VarChar(6) ,
+                ADD COLUMN FeeCharged                      Decimal(10,4) ,
+                ADD COLUMN AdditionalAbsenceReason         VarChar(30) ,
+                ADD COLUMN JFASession                      VarChar(1) ,
+                ADD COLUMN CarerID                         VarChar(30) ,
+                ADD COLUMN TimeIn1                         DateTime ,
+                ADD COLUMN TimeOut1                        DateTime ,
+                ADD COLUMN TimeIn2                         DateTime ,
+                ADD COLUMN TimeOut2                        DateTime ,
+                ADD COLUMN TimeIn3                         DateTime ,
+                ADD COLUMN TimeOut3                        DateTime ,
+                ADD COLUMN TimeIn4                         DateTime ,
+                ADD COLUMN TimeOut4                        DateTime ,
+                ADD COLUMN MoreThanFour                    VarChar(1) ,
+                ADD COLUMN Start24HrCarePeriod             VarChar(1) ,
+                ADD COLUMN PreSchoolIndicator              VarChar(30) ,
+                ADD COLUMN PreSchoolHours                  VarChar(6) ,
+                ADD COLUMN ISCaseID                        VarChar(15) ")
+            txtUpdateMessage.Text &= vbCrLf & "CCMSSessions Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "CCMSSessions Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.ExecuteNonQuery("CREATE TABLE IF NOT EXISTS CCMSSessionsTemp LIKE CCMSSessions")
+            Vars.gblDBConnector.CreateTrigger("CCMSSessionsTemp", "CCMSSessionsGuid")
+            txtUpdateMessage.Text &= vbCrLf & "CCMSSessionsTemp Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "CCMSSessionsTemp Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("CCMSPayments", "CCMSPaymentsGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE CCMSPayments 
+                ADD COLUMN ID                         Integer ,
+                ADD COLUMN ChgDate                    DateTime ,
+                ADD COLUMN ChgUser                    Integer ,
+                ADD COLUMN TypeOfError                VarChar(30) ,
+                ADD COLUMN TransactionID              VarChar(36) ,
+                ADD COLUMN ReturnCode                 Integer ,
+                ADD COLUMN ReturnError                VarChar(75) ,
+                ADD COLUMN ReturnMessage              VarChar(250) ,
+                ADD COLUMN LastPage                   VarChar(30) ,
+                ADD COLUMN PaymentLineItemID          VarChar(15) ,
+                ADD COLUMN ClearingNumber             VarChar(30) ,
+                ADD COLUMN PayeeID                    VarChar(15) ,
+                ADD COLUMN CCBApprovalId              VarChar(15) ,
+                ADD COLUMN DatePaid                   DateTime ,
+                ADD COLUMN FinancialYear              VarChar(10) ,
+                ADD COLUMN InvoiceNumber              VarChar(50) ,
+                ADD COLUMN OrganisationInvoiceNumber  VarChar(50) ,
+                ADD COLUMN PaymentType                VarChar(30) ,
+                ADD COLUMN RemittanceDescription      VarChar(250) ,
+                ADD COLUMN ProcessingDate             DateTime ,
+                ADD COLUMN GSTExclusiveAmount         Decimal(10,4) ,
+                ADD COLUMN PaymentOrRefund            VarChar(15) ,
+                ADD COLUMN OffsetIndicator            VarChar(1) ,
+                ADD COLUMN EnrolmentID                VarChar(15) ,
+                ADD COLUMN AttendanceID               VarChar(15) ,
+                ADD COLUMN CCMSPaymentsLastTransfered DateTime ")
+            txtUpdateMessage.Text &= vbCrLf & "CCMSPayments Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "CCMSPayments Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("CCMSJFA", "CCMSJFAGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE CCMSJFA 
+                ADD COLUMN ID                Integer ,
+                ADD COLUMN ChgDate           DateTime ,
+                ADD COLUMN ChgUser           Integer ,
+                ADD COLUMN EnrolmentID       VarChar(15) ,
+                ADD COLUMN EndDate           DateTime ,
+                ADD COLUMN StartDate         DateTime ,
+                ADD COLUMN Days              VarChar(1) ,
+                ADD COLUMN Comments          VarChar(100) ,
+                ADD COLUMN JFADetailsUpdated DateTime ")
+            txtUpdateMessage.Text &= vbCrLf & "CCMSJFA Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "CCMSJFA Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("CCMSMessages", "CCMSMessagesGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE CCMSMessages 
+                ADD COLUMN ID            Integer ,
+                ADD COLUMN ChgDate       DateTime ,
+                ADD COLUMN ChgUser       Integer ,
+                ADD COLUMN TransactionId VarChar(36) ,
+                ADD COLUMN CCBApprovalID VarChar(15) ,
+                ADD COLUMN MessageID     VarChar(15) ,
+                ADD COLUMN Generated     DateTime ,
+                ADD COLUMN Source        VarChar(30) ,
+                ADD COLUMN SourceID      VarChar(15) ,
+                ADD COLUMN Type          VarChar(30) ,
+                ADD COLUMN DateOfEffect  DateTime ,
+                ADD COLUMN Comments      VarChar(200) ,
+                ADD COLUMN DateReceived  DateTime ")
+            txtUpdateMessage.Text &= vbCrLf & "CCMSMessages Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "CCMSMessages Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("Approvals_Centre", "Approvals_CentreGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE Approvals_Centre 
+                ADD COLUMN ID                       Integer ,
+                ADD COLUMN ChgDate                  DateTime ,
+                ADD COLUMN ChgUser                  Integer ,
+                ADD COLUMN KmUserId                 Integer ,
+                ADD COLUMN CCBApprovalID            VarChar(15) ,
+                ADD COLUMN ServiceType              VarChar(30) ,
+                ADD COLUMN ApprovalSourceSystemCode VarChar(30) ,
+                ADD COLUMN CCBStartDate             DateTime ,
+                ADD COLUMN CCBEndDate               DateTime ,
+                ADD COLUMN CCBApprovalStatus        VarChar(30) ,
+                ADD COLUMN CCBPendingClosureDate    VarChar(10) ,
+                ADD COLUMN ServiceName              VarChar(255) ,
+                ADD COLUMN ServiceAddress1          VarChar(60) ,
+                ADD COLUMN ServiceAddress2          VarChar(100) ,
+                ADD COLUMN ServiceSuburb            VarChar(50) ,
+                ADD COLUMN ServiceState             VarChar(10) ,
+                ADD COLUMN ServicePostcode          VarChar(30) ,
+                ADD COLUMN ServiceABN               VarChar(11) ,
+                ADD COLUMN ServicePhoneNumber       VarChar(30) ,
+                ADD COLUMN ServiceFaxNumber         VarChar(40) ,
+                ADD COLUMN ServiceEmail             VarChar(50) ,
+                ADD COLUMN ServiceWebAddress        VarChar(255) ,
+                ADD COLUMN OperatorName             VarChar(255) ,
+                ADD COLUMN OperatorAddress1         VarChar(60) ,
+                ADD COLUMN OperatorAddress2         VarChar(100) ,
+                ADD COLUMN OperatorSuburb           VarChar(50) ,
+                ADD COLUMN OperatorState            VarChar(10) ,
+                ADD COLUMN OperatorPostcode         VarChar(30) ,
+                ADD COLUMN PostalAddress1           VarChar(60) ,
+                ADD COLUMN PostalAddress2           VarChar(100) ,
+                ADD COLUMN PostalSuburb             VarChar(50) ,
+                ADD COLUMN PostalState              VarChar(10) ,
+                ADD COLUMN PostalPostcode           VarChar(30) ")
+            txtUpdateMessage.Text &= vbCrLf & "Approvals_Centre Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "Approvals_Centre Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("Approvals_FeesHeader", "Approvals_FeesHeaderGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE Approvals_FeesHeader 
+                ADD COLUMN ID                              Integer ,
+                ADD COLUMN ChgDate                         DateTime ,
+                ADD COLUMN ChgUser                         Integer ,
+                ADD COLUMN CCBApprovalID                   VarChar(15) ,
+                ADD COLUMN UpdateAuthorisedPersonFirstName VarChar(50) ,
+                ADD COLUMN UpdateAuthorisedPersonLastName  VarChar(50) ,
+                ADD COLUMN UpdateAuthorisedPersonId        VarChar(20) ,
+                ADD COLUMN FeeHeaderRowID                  VarChar(15) ,
+                ADD COLUMN LastUpdatedOn                   DateTime ,
+                ADD COLUMN DOE                             DateTime ,
+                ADD COLUMN IsCurrent                       TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN ExpiryDate                      DateTime ,
+                ADD COLUMN TransportService                VarChar(30) ,
+                ADD COLUMN EducationalPrograms             VarChar(30) ,
+                ADD COLUMN ExcursionIncursion              VarChar(30) ,
+                ADD COLUMN AdditionalComments              Integer ,
+                ADD COLUMN AdditionalLevy                  TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN LevyAmount                      Decimal(10,4) ,
+                ADD COLUMN Email                           VarChar(50) ,
+                ADD COLUMN Phone                           VarChar(30) ,
+                ADD COLUMN WebSite                         VarChar(100) ,
+                ADD COLUMN MyChildContactPeronnelID        VarChar(15) ,
+                ADD COLUMN AdditionalCommentsPublication   Mediumtext ,
+                ADD COLUMN MyChildContactPersonnelId       VarChar(15) ,
+                ADD COLUMN MyChildContactFirstname         VarChar(15) ,
+                ADD COLUMN MyChildContactLastname          VarChar(50) ,
+                ADD COLUMN MyChildContactPhone             VarChar(30) ,
+                ADD COLUMN MyChildContactEmail             VarChar(50) ,
+                ADD COLUMN FeeStatus                       VarChar(30) ")
+            txtUpdateMessage.Text &= vbCrLf & "Approvals_FeesHeader Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "Approvals_FeesHeader Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("Approvals_FeesDetails", "Approvals_FeesDetailsGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE Approvals_FeesDetails 
+                ADD COLUMN ID                   Integer ,
+                ADD COLUMN ChgDate              DateTime ,
+                ADD COLUMN ChgUser              Integer ,
+                ADD COLUMN FeeDetailRowID       VarChar(15) ,
+                ADD COLUMN AgeGroup             VarChar(30) ,
+                ADD COLUMN Period               VarChar(30) ,
+                ADD COLUMN RateMin              Decimal(10,4) ,
+                ADD COLUMN RateMax              Decimal(10,4) ,
+                ADD COLUMN NappiesIncluded      TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN BreakfastIncluded    TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN MorningTeaIncluded   TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN LunchIncluded        TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN AfternoonTeaIncluded TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN OtherMealsIncluded   TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN FeeHeaderRowID       VarChar(30) ,
+                ADD COLUMN CCBApprovalID        VarChar(30) ")
+            txtUpdateMessage.Text &= vbCrLf & "Approvals_FeesDetails Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "Approvals_FeesDetails Table - Failed"
+        End Try
+        Application.DoEvents()
+        Try
+            Vars.gblDBConnector.CreateTable("Approvals_Users", "Approvals_UsersGuid")
+            Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE Approvals_Users 
+                ADD COLUMN ID                        Integer ,
+                ADD COLUMN ChgDate                   DateTime ,
+                ADD COLUMN ChgUser                   Integer ,
+                ADD COLUMN KmUserId                  Integer ,
+                ADD COLUMN CCBApprovalID             VarChar(15) ,
+                ADD COLUMN DateOfEffect              DateTime ,
+                ADD COLUMN IsCurrent                 TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN Status                    VarChar(30) ,
+                ADD COLUMN SPPersonnelId             VarChar(20) ,
+                ADD COLUMN CCMSPersonnelId           VarChar(20) ,
+                ADD COLUMN NQAId                     VarChar(20) ,
+                ADD COLUMN CarerCRN                  VarChar(10) ,
+                ADD COLUMN Relationship              VarChar(30) ,
+                ADD COLUMN CarerStatus               VarChar(30) ,
+                ADD COLUMN StartDate                 DateTime ,
+                ADD COLUMN EndDate                   DateTime ,
+                ADD COLUMN Lastname                  VarChar(50) ,
+                ADD COLUMN Firstname                 VarChar(50) ,
+                ADD COLUMN Title                     VarChar(30) ,
+                ADD COLUMN PositionType              VarChar(30) ,
+                ADD COLUMN PositionTitle             VarChar(100) ,
+                ADD COLUMN RoleOfContact             VarChar(30) ,
+                ADD COLUMN DateOfBirth               DateTime ,
+                ADD COLUMN EmailAddress              VarChar(50) ,
+                ADD COLUMN Qualification1            VarChar(30) ,
+                ADD COLUMN Qualification2            VarChar(30) ,
+                ADD COLUMN Qualification3            VarChar(30) ,
+                ADD COLUMN QualificationOther        VarChar(255) ,
+                ADD COLUMN IsContact                 TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN IsKeyPersonnel            TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN IsAuthorisedPerson        TinyInt(1) NULL DEFAULT '0' ,
+                ADD COLUMN AuthorisationStatus       VarChar(255) ,
+                ADD COLUMN AuthorisedPersonFirstname VarChar(50) ,
+                ADD COLUMN AuthorisedPersonLastname  VarChar(50) ,
+                ADD COLUMN AuthorisedPersonId        VarChar(20) ,
+                ADD COLUMN PhoneNumber               VarChar(30) ,
+                ADD COLUMN AddressLine1              VarChar(60) ,
+                ADD COLUMN AddressLine2              VarChar(60) ,
+                ADD COLUMN Suburb                    VarChar(50) ,
+                ADD COLUMN State                     VarChar(10) ,
+                ADD COLUMN Postcode                  VarChar(30) ,
+                ADD COLUMN KMUserGuid                VarChar(50) ")
+            txtUpdateMessage.Text &= vbCrLf & "Approvals_Users Table"
+        Catch ex As Exception
+            txtUpdateMessage.Text &= vbCrLf & "Approvals_Users Table - Failed"
+        End Try
         ' This message appears whether or not any table failed. The per-table lines in
         ' txtUpdateMessage are the only record of which tables failed.
         MsgBox("Tables Completed")

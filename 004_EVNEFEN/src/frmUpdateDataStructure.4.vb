@@ -98,6 +98,15 @@ Partial Public Class frmUpdateDataStructure
         butUpdateNow.Enabled = False
     End Sub
 
+    ''' <summary>
+    ''' Builds the tables of a new database (frmSetMySQLConnection): the base tables of Create New
+    ''' Tables, then UpdateKMTables for the tables and columns that only it adds.
+    ''' </summary>
+    Friend Sub CreateNewTables()
+        butCreateNew_Click(butCreateNew, EventArgs.Empty)
+        UpdateKMTables(0)
+    End Sub
+
     Private Async Function ExecutePostDatabaseUpdateTasks() As Task
 
         ' The version is read once, before any fix runs, so every check below compares against

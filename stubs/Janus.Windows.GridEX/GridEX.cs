@@ -195,7 +195,7 @@ namespace Janus.Windows.GridEX
             if (src is DataSet ds && member.Length == 0 && ds.Tables.Count > 0) src = ds.Tables[0];
             list = src == null ? null : ListBindingHelper.GetList(src, member) as IList;
             var props = list == null ? new PropertyDescriptorCollection(null)
-                : (list as ITypedList)?.GetItemProperties(null) ?? ListBindingHelper.GetListItemProperties(src, member, null);
+                : (list as ITypedList)?.GetItemProperties(null) ?? ListBindingHelper.GetListItemProperties(list);   // Mono has no (source, member, accessors) form
             var fields = props.Cast<PropertyDescriptor>().Where(p => p.PropertyType == typeof(string) || !typeof(IEnumerable).IsAssignableFrom(p.PropertyType)).ToList();
             DataTable table = (list as DataView)?.Table;
             foreach (var p in fields)

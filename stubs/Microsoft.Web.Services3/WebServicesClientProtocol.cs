@@ -16,6 +16,9 @@ namespace Microsoft.Web.Services3
         private Policy policy;
         private UsernameToken credential;
 
+        /// <summary>Whether messages must be MTOM-encoded; requests here are always plain SOAP.</summary>
+        public bool RequireMtom { get; set; }
+
         public void SetPolicy(Policy policy)
         {
             this.policy = policy;

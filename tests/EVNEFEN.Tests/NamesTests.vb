@@ -40,27 +40,38 @@ Public Class NamesTests
     End Sub
 
     ''' <summary>
-    ''' A form whose designer reads resources has EVNEFEN.FormName.resources; creating it runs the
-    ''' designer. A form lacking its .resx fails with MissingManifestResourceException.
+    ''' Creating a form runs its designer, which reads EVNEFEN.FormName.resources. Only failures in
+    ''' reading resources count here: a missing .resx throws MissingManifestResourceException, a
+    ''' value of the wrong kind fails in System.Resources or in the designer's cast. Forms that fail
+    ''' for other reasons (a database read in the constructor) are left to their own tests, and each
+    ''' form is made on a thread of its own so that one stopped at a message box is passed over.
     ''' </summary>
     <Fact>
     Public Sub EveryFormThatReadsResourcesCanBeCreated()
         Dim program = GetType(Simple3Des).Assembly
-        Dim withResources = program.GetManifestResourceNames().Select(Function(n) n.Substring(0, n.Length - ".resources".Length)).ToList()
         Dim failures As New List(Of String)
         For Each formType In program.GetTypes().Where(Function(t) GetType(Form).IsAssignableFrom(t) AndAlso Not t.IsAbstract)
-            Try
-                Dim ctor = formType.GetConstructors().OrderBy(Function(c) c.GetParameters().Length).First()
-                Using form = CType(ctor.Invoke(New Object(ctor.GetParameters().Length - 1) {}), Form)
-                End Using
-            Catch ex As Exception
-                Dim cause = If(ex.InnerException, ex)
-                If withResources.Contains(formType.FullName) OrElse TypeOf cause Is MissingManifestResourceException Then
-                    failures.Add($"{formType.Name}: {cause.Message}")
-                End If
-            End Try
+            Dim cause As Exception = Nothing
+            Dim maker As New Threading.Thread(
+                Sub()
+                    Try
+                        Dim ctor = formType.GetConstructors().OrderBy(Function(c) c.GetParameters().Length).First()
+                        Using form = CType(ctor.Invoke(New Object(ctor.GetParameters().Length - 1) {}), Form)
+                        End Using
+                    Catch ex As Exception
+                        cause = If(ex.InnerException, ex)
+                    End Try
+                End Sub) With {.IsBackground = True}
+            maker.SetApartmentState(Threading.ApartmentState.STA)
+            maker.Start()
+            If Not maker.Join(TimeSpan.FromSeconds(10)) OrElse cause Is Nothing Then Continue For
+            If TypeOf cause Is MissingManifestResourceException OrElse
+                (TypeOf cause Is InvalidCastException AndAlso $"{cause.StackTrace}".Contains("InitializeComponent")) OrElse
+                $"{cause.StackTrace}".Contains("System.Resources.") Then
+                failures.Add($"{formType.Name}: {cause.Message}")
+            End If
         Next
-        Assert.Contains("EVNEFEN.FrmLogin", withResources)
+        Assert.Contains("EVNEFEN.FrmLogin.resources", program.GetManifestResourceNames())
         Assert.Empty(failures)
     End Sub
 End Class

@@ -16,6 +16,7 @@ Public Class StandInServers
     Public Sub New()
         Dim root = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         While Not File.Exists(Path.Combine(root.FullName, "scripts", "servers.sh"))
+            If root.Parent Is Nothing Then Throw New FileNotFoundException("scripts/servers.sh is not above the tests.")
             root = root.Parent
         End While
         Dim start As New ProcessStartInfo("bash", """" & Path.Combine(root.FullName, "scripts", "servers.sh") & """") With {.UseShellExecute = False}
@@ -91,6 +92,7 @@ Public Class ServerCallsTests
         smtp.propUserOption3 = "False"
         smtp.UpdateDefault()
         clsCentreDetails.EmailDefaultSettings = "MailService:Smtp"
+        clsCentreDetails.CentreName = "Little Acorns"
 
         Bootstrap.RegisterEmailServices()
         Dim subject = "Test mail " & Guid.NewGuid().ToString("N")
