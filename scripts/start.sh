@@ -8,7 +8,7 @@ bash scripts/db.sh
 bash scripts/servers.sh
 exe=004_EVNEFEN/src/bin/Debug/net48/EVNEFEN.exe
 [ -f "$exe" ] || dotnet build 004_EVNEFEN/src/EVNEFEN.vbproj -nologo -v:q
-export MONO_IOMAP=all LANG=en_AU.UTF-8
+export MONO_IOMAP=all LANG=en_NZ.UTF-8
 cd "$(dirname "$exe")"
 if [ -n "${DISPLAY:-}" ]; then exec mono EVNEFEN.exe "$@"
 else exec xvfb-run -a -s "-screen 0 1280x1024x24" mono EVNEFEN.exe "$@"; fi

@@ -1,18 +1,22 @@
 #!/usr/bin/env bash
-# Builds all five parts and runs both test projects under Mono (and Xvfb where there is no
-# display), one test class at a time with a time limit, so that a test stopped at a dialog fails
+# Builds all five parts and runs both test projects under Mono (on an Xvfb of its own where there
+# is no display), one test class at a time with a time limit, so that a test stopped at a dialog fails
 # alone. Ends with the line "N passed, N failed".
 set -u
 cd "$(dirname "$0")/.."
-export MONO_IOMAP=all LANG=en_AU.UTF-8
+export MONO_IOMAP=all LANG=en_NZ.UTF-8
 dotnet build EVNEFEN.slnx -nologo -v:q -clp:ErrorsOnly || { echo "0 passed, 1 failed"; exit 1; }
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 mkdir -p tests/results; rm -f tests/results/*.log
 passed=0; failed=0
+if [ -z "${DISPLAY:-}" ]; then  # one X server of our own for the whole run
+  for n in $(seq 60 99); do [ -e /tmp/.X$n-lock ] || break; done
+  Xvfb :$n -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 & xvfb=$!
+  trap 'kill $xvfb 2>/dev/null' EXIT; export DISPLAY=:$n; sleep 2
+fi
 run() { # dll class
   local dir=$(dirname "$1") name=$(basename "$1" .dll) log=tests/results/$2.log
-  ( cd "$dir" && if [ -n "${DISPLAY:-}" ]; then timeout 600 mono "$runner" "$name.dll" -noshadow -parallel none -class "$2";
-    else timeout 600 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$name.dll" -noshadow -parallel none -class "$2"; fi ) > "$log" 2>&1
+  ( cd "$dir" && timeout 600 mono "$runner" "$name.dll" -noshadow -parallel none -appdomains denied -class "$2" ) > "$log" 2>&1
   grep -qE "Total: 0$" "$log" && return
   local line=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" "$log" | tail -1)
   if [ -z "$line" ]; then failed=$((failed+1)); echo "$2: stopped without a summary (time limit or crash)"; tail -5 "$log"; return; fi

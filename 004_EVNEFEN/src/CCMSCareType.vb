@@ -17,7 +17,7 @@ End Enum
 ''' Transactions), as FeeGenerator writes them.
 ''' </summary>
 Public Class CCMSSessionTypeText
-    Public Const MAD As String = "MAD"
+    Public Const MAD As String = "Make Up Day"
     Public Const ISST1Hrs As String = "ISS T1 Hrs"
     Public Const ISST2Hrs As String = "ISS T2 Hrs"
     Public Const ISSRegHrs As String = "ISS Regular Hrs"

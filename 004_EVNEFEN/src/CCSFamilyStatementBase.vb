@@ -304,9 +304,9 @@ Public Class CCSFamilyStatementBase
     Public Overridable Function GetEmail2(FamilyGuid As String) As String
         Dim retval = ""
 
-        ' No row comes back unless IncludeEmail2 is -1. String.Format turns a missing or DBNull
+        ' No row comes back unless IncludeEmail2 is set. String.Format turns a missing or DBNull
         ' value into "", which then falls to the empty branch.
-        retval = String.Format("{0}", gblDBConnector.GetSQLValue("Select EMail2 From Families Where FamilyGuid = '" & SqlText(FamilyGuid) & "' and IncludeEmail2 = -1"))
+        retval = String.Format("{0}", gblDBConnector.GetSQLValue("Select EMail2 From Families Where FamilyGuid = '" & SqlText(FamilyGuid) & "' and IncludeEmail2 = True"))
         If retval.Length > 6 Then
             Dim i = retval.Contains("@")
             Dim j = retval.Contains(".")

@@ -608,11 +608,11 @@ Public Class CCSReportHelpers
             record.SessionHours = DecCheck(row("SessionHours"))
             record.Amount = DecCheck(row("Amount"))
 
-            ' Cases 5 and any unlisted EntryType, and type-4 payments of zero, skip the whole row.
+            ' Cases 5 and any unlisted EntryType, and type-4 fee relief of zero, skip the whole row.
             ' Continue For also skips the third party and excursion records of that row.
             Select Case entryType
-                Case 1
-                    record.Type = AccountTransactionType.Subsidy
+                Case 1  'payment
+                    record.Type = AccountTransactionType.Payment
                     record.ShortDescription = record.Description
                 Case 2  'attendance
                     record.Type = AccountTransactionType.Attendance
@@ -621,21 +621,21 @@ Public Class CCSReportHelpers
                     If String.IsNullOrWhiteSpace(record.Description) Then
                         record.Description = $"{row("SessionName")}"
                     End If
-                Case 3  'Child Care Benefit
-                    record.Type = AccountTransactionType.Subsidy
+                Case 3  'payment refund
+                    record.Type = AccountTransactionType.Payment
                     record.ShortDescription = record.Description
                     ' Type 3 amounts are forced to be zero or negative: 25 becomes -25, and -25
                     ' stays -25.
                     record.Amount *= If(record.Amount > 0, -1, 1)
-                Case 4 'payment
+                Case 4 'CCS fee relief
                     If record.Amount = 0 Then Continue For
-                    record.Type = AccountTransactionType.Payment
+                    record.Type = AccountTransactionType.Subsidy
                 Case 5
                     Continue For
                 Case 6
                     record.Type = AccountTransactionType.Fee
-                Case 7  'debt
-                    record.Type = AccountTransactionType.Debt
+                Case 7  'surcharge credit
+                    record.Type = AccountTransactionType.Credit
                 Case 17  'archived early learning
                     record.Type = AccountTransactionType.EarlyLearning
                     record.ShortDescription = record.Description

@@ -273,7 +273,7 @@ Public Class CCSStatementMaker
                                     Balance = Balance - FeeRelief
                                     FamilyBalance = FamilyBalance - FeeRelief
 
-                                Case EntryTypes.Payment
+                                Case EntryTypes.Payment, EntryTypes.SurchargeRefund
                                     Decimal.TryParse(tr("Amount").ToString, Payments)
                                     Balance = Balance - Payments
                                     FamilyBalance = FamilyBalance - Payments

@@ -144,7 +144,7 @@ Public Class CCSStatementMakerSummary
                     dRow.Item("Surcharges") = 0
                     dRow.Item("AmountDue") = RunningBalance
                     dRow.Item("AmountPaid") = 0
-                    dRow.Item("SumOfStateFunding") = 0
+                    dRow.Item("StateFundingAmount") = 0
                     dRow.Item("Receipt") = ""
                     dRow.Item("RunningBalance") = RunningBalance
                     dRow.Item("BPayReferenceNumber") = BPayRef

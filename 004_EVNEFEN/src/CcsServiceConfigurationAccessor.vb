@@ -20,7 +20,9 @@ Public Class CcsServiceConfigurationAccessor
                 .ProcessMode = If(My.Settings.KM_CCS_IsTestEnvironment, "T", "P")
             }
             If Not String.IsNullOrWhiteSpace(clsCentreDetails.CCSDeviceName) Then config.DeviceName = clsCentreDetails.CCSDeviceName
-            config.Extra("CCMS_SourceSystemCode") = gblSourceSystemCode
+            config.Extra(KMConstants.CCMSSettingsKeys.SourceSystemCode) = gblSourceSystemCode
+            config.Extra(KMConstants.CCMSSettingsKeys.UserName) = clsCentreDetails.CCMSLoginID
+            config.Extra(KMConstants.CCMSSettingsKeys.Password) = clsCentreDetails.CCMSPassword
             Return config
         End Get
     End Property

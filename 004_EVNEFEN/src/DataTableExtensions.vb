@@ -3,6 +3,7 @@ Imports System.Runtime.CompilerServices
 Imports Janus.Windows.GridEX
 Imports DordaNia.Reports.GenericReports
 Imports DordaNia.Reports.GenericReports.Models
+Imports VALLANOR.CCS.Client.Constants
 
 Module DataTableExtensions
     ''' <summary>
@@ -17,11 +18,22 @@ Module DataTableExtensions
 
     ''' <summary>
     ''' The changed rows of a grid's data source (a DataTable or a DataView of one), or Nothing when
-    ''' nothing changed.
+    ''' nothing changed. Each row carries the CCS action its change asks for in an "action" column
+    ''' (add, update or remove); a removed row keeps the values it had.
     ''' </summary>
     Public Function GetDataTableChanges(dataSource As Object) As DataTable
         Dim table As DataTable = If(TryCast(dataSource, DataTable), TryCast(dataSource, DataView)?.Table)
-        Return table?.GetChanges()
+        Dim changes = table?.GetChanges()
+        If changes Is Nothing Then Return Nothing
+        Dim result = changes.Clone()
+        result.Columns.Add("action")
+        For Each row As DataRow In changes.Rows
+            Dim version = If(row.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current)
+            Dim copy = result.Rows.Add(changes.Columns.Cast(Of DataColumn)().Select(Function(c) row(c, version)).ToArray())
+            copy("action") = If(row.RowState = DataRowState.Added, CCSConstants.AccountManagement.Actions.Add,
+                                If(row.RowState = DataRowState.Deleted, CCSConstants.AccountManagement.Actions.Remove, CCSConstants.AccountManagement.Actions.Update))
+        Next
+        Return result
     End Function
 
     <Extension>

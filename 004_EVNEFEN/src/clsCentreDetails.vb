@@ -356,7 +356,9 @@ Public Class clsCentreDetails
 
             SignatoryName = dbNullCheck(rsCentre("SignatoryName"))
             SignatoryPosition = dbNullCheck(rsCentre("SignatoryPosition"))
-            EziDigitalKey = dbNullCheck(rsCentre("EziDebitDigitalKey"))
+            ' The key the centre details screen saves with the EziDebit gateway's settings (moved there
+            ' from CentreDetails.EziDebitDigitalKey by PaymentGatewayMigration).
+            EziDigitalKey = $"{Vars.gblDBConnector.GetSQLValue("Select SettingValue From PaymentGatewaySettings Where GatewayType = 'ezidebit' And SettingKey = 'digitalkey'")}"
 
             ' Same rule as GroupCode: a missing column is created, and the old value is kept until
             ' the next refresh.

@@ -8,4 +8,13 @@ Public Class crtAbsenceAlert
     Public Sub New()
         MyBase.New
     End Sub
+
+    ''' <summary>
+    ''' Only AbsenceAlert is printed: frmAbsencesReport hands in its whole absence data set.
+    ''' </summary>
+    Protected Overrides ReadOnly Property ReportTables() As String()
+        Get
+            Return New String() {"AbsenceAlert"}
+        End Get
+    End Property
 End Class

@@ -8,4 +8,13 @@ Public Class crtAbsenceReport
     Public Sub New()
         MyBase.New
     End Sub
+
+    ''' <summary>
+    ''' Only Absences is printed: frmAbsencesReport hands in its whole absence data set.
+    ''' </summary>
+    Protected Overrides ReadOnly Property ReportTables() As String()
+        Get
+            Return New String() {"Absences"}
+        End Get
+    End Property
 End Class

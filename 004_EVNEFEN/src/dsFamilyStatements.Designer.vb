@@ -104,6 +104,12 @@ Partial Public Class dsFamilyStatements
         MyBase.Tables.Add(Me.tabledtTransactionDetails)
         Me.tabledtTransactionSummaryCCSAudit = New dtTransactionSummaryCCSAuditDataTable()
         MyBase.Tables.Add(Me.tabledtTransactionSummaryCCSAudit)
+        'The weekly rows of the summary statement (CCSStatementMakerSummary).
+        Dim summary = MyBase.Tables.Add("dtTransactionSummary")
+        For Each column In {"GuardiansName", "GuardiansAddress1", "GuardiansAddress2", "BPayReferenceNumber", "ChildsName", "ChildsAbsences", "ChildsBond",
+                            "WeekEnding", "Hours", "Fees", "FeeRelief", "ThirdPartyAmount", "Surcharges", "AmountDue", "AmountPaid", "StateFundingAmount", "Receipt", "RunningBalance"}
+            summary.Columns.Add(column, GetType(String))
+        Next
     End Sub
     
     '''<summary>

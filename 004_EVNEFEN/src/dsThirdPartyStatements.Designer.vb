@@ -211,6 +211,10 @@ Partial Public Class dsThirdPartyStatements
         
         Private columnSessionName As Global.System.Data.DataColumn
         
+        Private columnRunningBalance As Global.System.Data.DataColumn
+        
+        Private columnEmail As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -247,6 +251,8 @@ Partial Public Class dsThirdPartyStatements
             Me.columnThirdPartyAmount = MyBase.Columns("ThirdPartyAmount")
             Me.columnThirdPartyPayment = MyBase.Columns("ThirdPartyPayment")
             Me.columnSessionName = MyBase.Columns("SessionName")
+            Me.columnRunningBalance = MyBase.Columns("RunningBalance")
+            Me.columnEmail = MyBase.Columns("Email")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -270,6 +276,10 @@ Partial Public Class dsThirdPartyStatements
             MyBase.Columns.Add(Me.columnThirdPartyPayment)
             Me.columnSessionName = New Global.System.Data.DataColumn("SessionName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSessionName)
+            Me.columnRunningBalance = New Global.System.Data.DataColumn("RunningBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRunningBalance)
+            Me.columnEmail = New Global.System.Data.DataColumn("Email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmail)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -84,6 +84,18 @@ Partial Public Class dsWaitingList
         
         Private columnCurrentAge As Global.System.Data.DataColumn
         
+        Private columnMon As Global.System.Data.DataColumn
+        
+        Private columnTue As Global.System.Data.DataColumn
+        
+        Private columnWed As Global.System.Data.DataColumn
+        
+        Private columnThu As Global.System.Data.DataColumn
+        
+        Private columnFri As Global.System.Data.DataColumn
+        
+        Private columnPriority As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -117,6 +129,12 @@ Partial Public Class dsWaitingList
             Me.columnSessionName = MyBase.Columns("SessionName")
             Me.columnComments = MyBase.Columns("Comments")
             Me.columnCurrentAge = MyBase.Columns("CurrentAge")
+            Me.columnMon = MyBase.Columns("Mon")
+            Me.columnTue = MyBase.Columns("Tue")
+            Me.columnWed = MyBase.Columns("Wed")
+            Me.columnThu = MyBase.Columns("Thu")
+            Me.columnFri = MyBase.Columns("Fri")
+            Me.columnPriority = MyBase.Columns("Priority")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -134,6 +152,18 @@ Partial Public Class dsWaitingList
             MyBase.Columns.Add(Me.columnComments)
             Me.columnCurrentAge = New Global.System.Data.DataColumn("CurrentAge", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCurrentAge)
+            Me.columnMon = New Global.System.Data.DataColumn("Mon", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMon)
+            Me.columnTue = New Global.System.Data.DataColumn("Tue", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTue)
+            Me.columnWed = New Global.System.Data.DataColumn("Wed", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWed)
+            Me.columnThu = New Global.System.Data.DataColumn("Thu", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnThu)
+            Me.columnFri = New Global.System.Data.DataColumn("Fri", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFri)
+            Me.columnPriority = New Global.System.Data.DataColumn("Priority", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPriority)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

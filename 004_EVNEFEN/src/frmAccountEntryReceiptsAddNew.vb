@@ -148,6 +148,11 @@ Public Class frmAccountEntryReceiptsAddNew
 
 
             Next
+            ' The columns the user types in; they stood only in the grids' designer layout.
+            For Each grid In {grdReceipts, grdRefunds}
+                grid.RootTable.Columns("AmountPaid").Caption = "Amount"
+                grid.RootTable.Columns("Comment").Caption = "Comment"
+            Next
 
 
             'add Total

@@ -55,7 +55,7 @@ Public Class frmBonds
         dtBondTransactions = gblDBConnector.GetDataTable(mSQL)
         GridEX1.DataSource = dtBondTransactions
         GridEX1.TotalRow = Janus.Windows.GridEX.InheritableBoolean.True
-        GridEX1.RootTable.Columns("Bonds").AggregateFunction = Janus.Windows.GridEX.AggregateFunction.Sum
+        GridEX1.RootTable.Columns("Bond").AggregateFunction = Janus.Windows.GridEX.AggregateFunction.Sum
         GridEX1.RootTable.Columns("Payments").AggregateFunction = Janus.Windows.GridEX.AggregateFunction.Sum
         If mChildGuid <> Guid.Empty Then
             mFamilyGuid = GetData("FamilyGuid", "Children", "ChildrenGuid = '" & mChildGuid.ToString & "'")
@@ -83,7 +83,7 @@ Public Class frmBonds
         ' which reloads the grid.
         FormLoading = False
         If mChildGuid <> Guid.Empty Then
-            cmbChildren.SelectedValue = mChildGuid
+            cmbChildren.SelectedValue = mChildGuid.ToString
             ' Item 0 of the selected row view is the ChildsName column.
             mChildsName = cmbChildren.SelectedItem(0)
         End If
@@ -189,7 +189,7 @@ Public Class frmBonds
         For Each row As Janus.Windows.GridEX.GridEXRow In GridEX1.GetRows
             mdrRow = mdsBonds.Tables("Bonds").NewRow
             mdrRow("Childsname") = row.Cells("Childsname").Value
-            mdrRow("Bond") = row.Cells("Bonds").Value
+            mdrRow("Bond") = row.Cells("Bond").Value
             mdrRow("Payments") = row.Cells("Payments").Value
             mdrRow("Comments") = row.Cells("Comments").Value
             mdrRow("BondsDate") = Format(row.Cells("BondsDate").Value, "dd/MM/yyyy")

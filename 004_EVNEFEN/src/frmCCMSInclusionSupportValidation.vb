@@ -158,40 +158,40 @@ Public Class frmCCMSInclusionSupportValidation
     ''' Marquee while the case sync runs, since its length is not known.
     ''' </summary>
     Private Sub SetProgressAsMarquee()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
         Sub()
             pgbProgressStatus.Value = 0
             pgbProgressStatus.Style = ProgressBarStyle.Marquee
             pgbProgressStatus.MarqueeAnimationSpeed = 5
-        End Sub)
+        End Sub))
     End Sub
 
     Private Sub InitProgressBar(maxValue As Integer)
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
         Sub()
             pgbProgressStatus.Style = ProgressBarStyle.Continuous
             pgbProgressStatus.Maximum = maxValue
             lblProgressCounter.Text = $"0 / {maxValue}"
-        End Sub)
+        End Sub))
     End Sub
 
     Private Sub IncrementProgressValue(Optional incrementValue As Integer = 1)
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
         Sub()
             ' ProgressBar.Increment keeps the value within Maximum.
             pgbProgressStatus.Increment(incrementValue)
             lblProgressCounter.Text = $"{pgbProgressStatus.Value} / {pgbProgressStatus.Maximum}"
-        End Sub)
+        End Sub))
 
     End Sub
 
     Private Sub AddProgressMessage(message As String)
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
         Sub()
             Dim index = lsbProgressStatus.Items.Add(message)
             ' Selecting the new item scrolls the list to the latest message.
             lsbProgressStatus.SelectedIndex = index
-        End Sub)
+        End Sub))
     End Sub
 
     Private Sub lblProgressCounter_Click(sender As Object, e As EventArgs) Handles lblProgressCounter.Click

@@ -204,28 +204,28 @@ Public Class frmCCSAttendancesUploadValidations
 #Region " Form State Control "
 
     Private Sub ResetForm()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 lsbProgressStatus.Items.Clear()
                                 lblProgressCounter.Text = ""
                                 pgbProgressStatus.Style = ProgressBarStyle.Blocks
                                 pgbProgressStatus.Value = 0
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub LockForm()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnTop.Enabled = False
                                 Me.UseWaitCursor = True
                                 isFormLocked = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub UnlockForm()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnTop.Enabled = True
                                 Me.UseWaitCursor = False
                                 isFormLocked = False
-                            End Sub)
+                            End Sub))
     End Sub
 
 #End Region
@@ -233,37 +233,37 @@ Public Class frmCCSAttendancesUploadValidations
 #Region " Progress "
 
     Private Sub SetProgressAsMarquee()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pgbProgressStatus.Value = 0
                                 pgbProgressStatus.Style = ProgressBarStyle.Marquee
                                 pgbProgressStatus.MarqueeAnimationSpeed = 5
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub InitProgressBar(maxValue As Integer)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pgbProgressStatus.Style = ProgressBarStyle.Continuous
                                 pgbProgressStatus.Maximum = maxValue
                                 lblProgressCounter.Text = String.Format("0 / {0}", maxValue)
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub IncrementProgressValue(Optional incrementValue As Integer = 1)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 ' ProgressBar.Increment stops at Maximum, so extra increments
                                 ' never overflow the bar.
                                 pgbProgressStatus.Increment(incrementValue)
                                 lblProgressCounter.Text = String.Format("{0} / {1}", pgbProgressStatus.Value, pgbProgressStatus.Maximum)
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub AddProgressMessage(message As String)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Dim index = lsbProgressStatus.Items.Add(message)
                                 ' Selecting the newest item scrolls the list to the latest
                                 ' message.
                                 lsbProgressStatus.SelectedIndex = index
-                            End Sub)
+                            End Sub))
     End Sub
 
 #End Region

@@ -56,18 +56,18 @@ Public Class frmCCSCorrespondenceList
     ''' Disables the filter panel and grid so no second request can start while one is pending.
     ''' </summary>
     Private Sub BeginLongTaskRequested()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnBottom.Enabled = False
                                 grdCorrespondences.Enabled = False
                                 UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
     Private Sub FinishLongTaskRequested()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnBottom.Enabled = True
                                 grdCorrespondences.Enabled = True
                                 UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
     Private Async Sub btnServiceCorrespondences_Click(sender As Object, e As EventArgs) Handles btnServiceCorrespondences.Click
         Try

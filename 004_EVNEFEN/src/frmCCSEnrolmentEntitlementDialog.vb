@@ -82,12 +82,12 @@ Public Class frmCCSEnrolmentEntitlementDialog
     Private Async Sub LoadEntitlment()
         If Not String.IsNullOrEmpty(enrolmentId) Then
             Try
-                uiDispatcher.Invoke(
+                Me.Invoke(New MethodInvoker(
                     Sub()
                         Panel1.Enabled = False
                         Me.UseWaitCursor = True
                     End Sub
-                )
+                ))
                 Dim result = Await _ccsClient.Entitlement.GetEntitlementAsync(enrolmentId, CancellationToken.None)
                 If result Is Nothing Then
                     MessageBox.Show("Enrolment entitlement not found")
@@ -97,29 +97,29 @@ Public Class frmCCSEnrolmentEntitlementDialog
             Catch ex As Exception
                 Me.ShowErrorMessage(ex, "Unsuccessful")
             Finally
-                uiDispatcher.Invoke(
+                Me.Invoke(New MethodInvoker(
                     Sub()
                         Panel1.Enabled = True
                         Me.UseWaitCursor = False
                     End Sub
-                )
+                ))
             End Try
         End If
 
         ' With no enrolment ID, this shows the entitlement passed in. If the fetch found nothing
         ' or failed, entitlement stays Nothing and the dialog closes.
         If entitlement Is Nothing Then
-            uiDispatcher.Invoke(
+            Me.Invoke(New MethodInvoker(
                 Sub()
                     Me.Close()
                 End Sub
-            )
+            ))
         Else
-            uiDispatcher.Invoke(
+            Me.Invoke(New MethodInvoker(
                 Sub()
                     FillEntitlementDetails(entitlement)
                 End Sub
-            )
+            ))
         End If
     End Sub
 End Class

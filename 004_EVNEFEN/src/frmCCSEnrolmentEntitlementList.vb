@@ -12,7 +12,6 @@ Public Class frmCCSEnrolmentEntitlementList
 #Region " ATTRIBUTES "
 
     Dim uiDispatcher As Dispatcher
-    Dim dispatcherTimer As DispatcherTimer
 
     Private dicEnrolmentEntitlements As New Dictionary(Of String, CcsEntitlement)
 
@@ -29,11 +28,8 @@ Public Class frmCCSEnrolmentEntitlementList
 
         uiDispatcher = Dispatcher.CurrentDispatcher
 
-        ' Defers the first load until after the form has loaded; the 1 ms timer at Loaded priority
-        ' fires once, because its callback disables it before anything else.
-        dispatcherTimer = New DispatcherTimer(TimeSpan.FromMilliseconds(1), DispatcherPriority.Loaded,
-            Sub()
-                dispatcherTimer.IsEnabled = False
+        ' Defers the first load until after the form has loaded (once).
+        Me.RunOnLoaded(Sub()
                 ' Loading runs off the UI thread, so every control change inside LoadEnrolments
                 ' goes through uiDispatcher.Invoke.
                 Task.Run(
@@ -41,18 +37,18 @@ Public Class frmCCSEnrolmentEntitlementList
                         LoadEnrolments()
                     End Sub
                 )
-            End Sub, uiDispatcher)
+            End Sub)
 
     End Sub
 
     Private Sub LoadEnrolments()
 
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
                 Sub()
                     grdEnrolments.Enabled = False
                     Me.UseWaitCursor = True
                 End Sub
-            )
+            ))
 
         Try
 
@@ -84,11 +80,11 @@ Public Class frmCCSEnrolmentEntitlementList
                 r.Item("EnrolmentStatus") = CCSConstants.Enrolments.Statuses.All.GetOrDefault($"{r("EnrolmentStatus")}", $"{r("EnrolmentStatus")}")
             Next
 
-            uiDispatcher.Invoke(
+            Me.Invoke(New MethodInvoker(
                 Sub()
                     grdEnrolments.DataSource = dtFamilies
                 End Sub
-            )
+            ))
 
             ' Print uses the table from the last load that got this far.
             ReportTable = dtFamilies
@@ -99,12 +95,12 @@ Public Class frmCCSEnrolmentEntitlementList
 
         Finally
 
-            uiDispatcher.Invoke(
+            Me.Invoke(New MethodInvoker(
                 Sub()
                     grdEnrolments.Enabled = True
                     Me.UseWaitCursor = False
                 End Sub
-            )
+            ))
 
         End Try
 

@@ -5,8 +5,6 @@ Imports VALLANOR.CCS.Client.Entities.Enrolments
 
 Public Class frmCCSEnrolments
     Private gridDataTable As DataTable
-    Private dispatcherTimer As DispatcherTimer
-    Private uiDispatcher As Dispatcher
 
     Private ReadOnly Property ChildrenSelectQuery As String
         Get
@@ -73,17 +71,9 @@ Public Class frmCCSEnrolments
     End Property
 
     Private Sub frmCCSEnrolments_Load(sender As Object, e As EventArgs) Handles Me.Load
-        uiDispatcher = Dispatcher.CurrentDispatcher
-
-
-        ' This constructor starts the timer at once. Loaded priority lets the form finish showing
-        ' before the grid query runs.
-        dispatcherTimer = New DispatcherTimer(TimeSpan.FromMilliseconds(1),
-                                              DispatcherPriority.Loaded,
-                                              Sub()
-                                                  LoadGridOnStartup()
-                                              End Sub,
-                                              Dispatcher.CurrentDispatcher)
+        ' The grid query runs once the form has finished showing (a WinForms timer: Mono runs no
+        ' WPF DispatcherTimer).
+        Me.RunOnLoaded(AddressOf LoadGridOnStartup)
     End Sub
 
     Private Sub RefreshGrid()
@@ -143,12 +133,12 @@ Public Class frmCCSEnrolments
 
             ' The first load runs on a pool thread, so binding is marshalled to the UI thread.
             ' Calls from the UI thread run straight through.
-            uiDispatcher.Invoke(Sub()
+            Me.Invoke(New MethodInvoker(Sub()
                                     grdEnrolments.DataSource = gridDataTable
                                     ' A new data source drops the grid's filter, so the history
                                     ' filter is applied again.
                                     Me.UpdateShowHistoryFlag(chkShowHistory.Checked)
-                                End Sub)
+                                End Sub))
         Catch ex As Exception
             Me.ShowErrorMessage(ex, "Unsuccessful")
         End Try
@@ -276,7 +266,7 @@ Public Class frmCCSEnrolments
     End Sub
 
     Private Sub UpdateShowHistoryFlag(shouldShowHistory As Boolean)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 If shouldShowHistory Then
                                     grdEnrolments.RemoveFilters()
                                 Else
@@ -286,7 +276,7 @@ Public Class frmCCSEnrolments
                                     Dim c1 As Janus.Windows.GridEX.GridEXFilterCondition = New Janus.Windows.GridEX.GridEXFilterCondition(rootTable.Columns("IsHistory"), Janus.Windows.GridEX.ConditionOperator.Equal, False)
                                     grdEnrolments.RootTable.ApplyFilter(c1)
                                 End If
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub grdEnrolments_ColumnButtonClick(sender As Object, e As Janus.Windows.GridEX.ColumnActionEventArgs) Handles grdEnrolments.ColumnButtonClick
@@ -301,8 +291,6 @@ Public Class frmCCSEnrolments
 
     Private Sub LoadGridOnStartup()
 
-        ' The timer is stopped first so startup loading runs only once.
-        dispatcherTimer.IsEnabled = False
         ' Training mode skips the CCS service and personnel check.
         If Not My.Settings.KM_KioskTrainingModeActivated Then
             If String.IsNullOrEmpty(clsCentreDetails.CCSServiceID) OrElse
@@ -327,11 +315,11 @@ Public Class frmCCSEnrolments
         End If
         ' Hiding the bottom buttons during the download stops the user from starting a second
         ' download.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Me.BeginLongTaskRequested()
                                 Me.lblProccess.Enabled = True
                                 Me.lblProccess.Text = "Downloading Enrolments"
-                            End Sub)
+                            End Sub))
         Try
             ' The download and save run off the UI thread. Label updates go through the
             ' dispatcher.
@@ -340,11 +328,11 @@ Public Class frmCCSEnrolments
             Me.ShowErrorMessage(ex, "Unsuccessful")
         Finally
             ' The grid reloads whether or not the download succeeded.
-            uiDispatcher.Invoke(Sub()
+            Me.Invoke(New MethodInvoker(Sub()
                                     Me.FinishLongTaskRequested()
                                     Me.RefreshGrid()
                                     Me.lblProccess.Text = "Done"
-                                End Sub)
+                                End Sub))
         End Try
 
         Try
@@ -362,15 +350,15 @@ Public Class frmCCSEnrolments
             Dim client As New CCSEnrolmentClient
 
             Dim responseEnrolments As IEnumerable(Of CcsEnrolmentNotice) = Await client.GetEnrolmentsAsync(Nothing, DateTime.MinValue, DateTime.MinValue, False)
-            uiDispatcher.Invoke(Sub()
+            Me.Invoke(New MethodInvoker(Sub()
                                     Me.lblProccess.Text = "Saving Enrolments"
-                                End Sub)
+                                End Sub))
 
             Dim result As clsAccountGenerator.EnrolmentsDownloadedResult = clsAccountGenerator.SynchronizeEnrolmentsWithCCS(responseEnrolments.ToList,
                                                                                                      Sub(status)
-                                                                                                         uiDispatcher.Invoke(Sub()
+                                                                                                         Me.Invoke(New MethodInvoker(Sub()
                                                                                                                                  Me.lblProccess.Text = status
-                                                                                                                             End Sub)
+                                                                                                                             End Sub))
                                                                                                      End Sub)
 
             ' The mismatch report is offered only when at least one enrolment could not be
@@ -379,9 +367,9 @@ Public Class frmCCSEnrolments
                 If MessageBox.Show($"{result.EnrolmentsUpdated} enrolment(s) updated.{Environment.NewLine}" &
                                         $"{result.EnrolmentsMismatched.Count} enrolment(s) could not be synchronised, do you like to see the mismatch report?",
                                    "CCS Enrolments", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
-                    uiDispatcher.Invoke(Sub()
+                    Me.Invoke(New MethodInvoker(Sub()
                                             frmCCSEnrolmentDownloadMismatchReport.ShowReport(result.EnrolmentsMismatched)
-                                        End Sub)
+                                        End Sub))
                 End If
             Else
                 MessageBox.Show($"{result.EnrolmentsUpdated} enrolment(s) updated.")

@@ -97,9 +97,9 @@ Public Class frmCCSEnrolmentsBulkSessionUpdateAuto
         ' maximum and the upload loop all see one row per enrolment.
         dtEnrolments.AcceptChanges()
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdEnrolments.DataSource = dtEnrolments
-                            End Sub)
+                            End Sub))
     End Sub
 
 
@@ -287,54 +287,54 @@ Public Class frmCCSEnrolmentsBulkSessionUpdateAuto
     ''' Rows are bound to the grid, so their status is written on the UI thread.
     ''' </summary>
     Private Sub UpdateRowStatus(row As DataRow, message As String, statusCode As String)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 row("UpdateStatus") = message
                                 row("UpdateStatusCode") = statusCode
                                 grdEnrolments.Refresh()
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub SetProgressAsContinuous()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pgProgress.Style = ProgressBarStyle.Marquee
                                 pgProgress.MarqueeAnimationSpeed = 1
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub SetProgressBar(maxValue As Integer)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pgProgress.Style = ProgressBarStyle.Continuous
                                 pgProgress.Maximum = maxValue
                                 pgProgress.Value = 0
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub IncrementProgress(Optional byValue As Integer = 1)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pgProgress.Increment(byValue)
                                 lbProgressCounter.Text = $"{pgProgress.Value} / {pgProgress.Maximum}"
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub UpdateStatusMessage(message As String)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 lblProgressText.Text = message
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 btnUpdate.Enabled = False
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 btnCancel.Visible = False
                                 btnUpdate.Enabled = True
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     ''' <summary>
@@ -432,12 +432,12 @@ Public Class frmCCSEnrolmentsBulkSessionUpdateAuto
             ' A cancelled run skips the sync and the report.
             If tokenSource.IsCancellationRequested Then Exit Try
 
-            uiDispatcher.Invoke(Sub() btnCancel.Visible = False)
+            Me.Invoke(New MethodInvoker(Sub() btnCancel.Visible = False))
 
             UpdateStatusMessage("Synchronizing enrolments...")
             Await SyncEnrolments()
 
-            uiDispatcher.Invoke(Sub() btnSaveReport.Visible = True)
+            Me.Invoke(New MethodInvoker(Sub() btnSaveReport.Visible = True))
         Catch ex As Exception
             ShowErrorMessage(Me, ex, "Unsuccessful")
         Finally

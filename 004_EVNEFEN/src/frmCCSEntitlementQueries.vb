@@ -55,22 +55,22 @@ Public Class frmCCSEntitlementQueries
     ''' Disables the week inputs, Sync and Close until FinishLongTask runs.
     ''' </summary>
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Panel1.Enabled = False
                                 btnClose.Enabled = False
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Panel1.Enabled = True
                                 btnClose.Enabled = True
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub ReportProgress(message As String)
-        uiDispatcher.Invoke(Sub() lblProgress.Text = message)
+        Me.Invoke(New MethodInvoker(Sub() lblProgress.Text = message))
     End Sub
 End Class

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class frmCCSFamilyStatements
 
-    Private Const OutputFolder As String = "c:\KMReportOutput\"
+    Private ReadOnly OutputFolder As String = FileManager.Instance.GetFamilyStatementsFolderPath & IO.Path.DirectorySeparatorChar
     Private dtFamilies As DataTable
 
     Private Sub frmCCSFamilyStatements_Load(sender As Object, e As EventArgs) Handles MyBase.Load

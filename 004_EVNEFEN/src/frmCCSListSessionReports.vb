@@ -210,7 +210,7 @@ Public Class frmCCSListSessionReports
 
   Private Sub UpdateStatusMessage(message As String)
     ' Invoke blocks the worker thread until the label has been updated on the UI thread.
-    uiDispatcher.Invoke(Sub() lblStatusMessage.Text = message)
+    Me.Invoke(New MethodInvoker(Sub() lblStatusMessage.Text = message))
   End Sub
 
   Private Async Sub btnDisplayAttendances_Click(sender As Object, e As EventArgs) Handles btnDisplayAttendances.Click
@@ -237,7 +237,7 @@ Public Class frmCCSListSessionReports
     Dim enrolmentDetails As DataTable = LoadEnrolmentsDetails(sessionReports.Select(Function(s) s.EnrolmentId))
 
     ' Synchronising is only possible once at least one report has been loaded.
-    uiDispatcher.Invoke(Sub() btnSynchroniseAttendances.Enabled = sessionReports.Count > 0)
+    Me.Invoke(New MethodInvoker(Sub() btnSynchroniseAttendances.Enabled = sessionReports.Count > 0))
     For Each sessionReport In sessionReports
       Dim EnrolmentDetailsRow = enrolmentDetails.Select($"EnrolmentId = '{sessionReport.EnrolmentId}'").FirstOrDefault()
       Dim row = dt.NewRow()
@@ -265,10 +265,10 @@ Public Class frmCCSListSessionReports
       UpdateStatusMessage("")
     End If
 
-    uiDispatcher.Invoke(Sub()
+    Me.Invoke(New MethodInvoker(Sub()
                           grdReports.DataSource = dt
                           grdReports.MoveFirst()
-                        End Sub)
+                        End Sub))
   End Function
 
   Private Async Function DownloadCurrentSessionsReportForYearWeek(yearweek As String) As Task(Of IList(Of SessionReport))

@@ -7,7 +7,6 @@ Imports Microsoft.Extensions.DependencyInjection
 
 Public Class frmCCSProviderDetails
 
-    Private dispatcherTimer As System.Windows.Threading.DispatcherTimer
     Private uiDispatcher As System.Windows.Threading.Dispatcher
     Private _ccsClient As ICCSClient
     Private currentProviderDetails As CCSProvider
@@ -20,12 +19,7 @@ Public Class frmCCSProviderDetails
         ctrlSupportingDocuments.SetDocumentTypes(CCSConstants.AccountManagement.DocumentTypes)
         ' The check and any Close() run from a one-shot timer at Loaded priority, so they happen
         ' after this Load handler has returned rather than inside it.
-        dispatcherTimer = New System.Windows.Threading.DispatcherTimer(TimeSpan.FromMilliseconds(1),
-                                                                       System.Windows.Threading.DispatcherPriority.Loaded,
-                                                                       Sub()
-                                                                           ' Disabled on the first tick so the download starts
-                                                                           ' only once.
-                                                                           dispatcherTimer.IsEnabled = False
+        Me.RunOnLoaded(Sub()
                                                                            If (String.IsNullOrEmpty(clsCentreDetails.CCSProviderId) OrElse String.IsNullOrEmpty(clsCentreDetails.CCSLoginPersonnelId)) Then
                                                                                MessageBox.Show("Please type the CCS Provider ID in Centre Details form or log on with a valid CCS user.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                                                                Close()
@@ -35,8 +29,7 @@ Public Class frmCCSProviderDetails
                                                                            ' That is why DownloadProviderDetailsFromCCS touches
                                                                            ' controls only through uiDispatcher.Invoke.
                                                                            Task.Run(AddressOf DownloadProviderDetailsFromCCS)
-                                                                       End Sub,
-                                                                       System.Windows.Threading.Dispatcher.CurrentDispatcher)
+                                                                       End Sub)
 
     End Sub
 
@@ -289,7 +282,7 @@ Public Class frmCCSProviderDetails
     Private Async Function DownloadProviderDetailsFromCCS() As Task
         ' Dispatcher.Invoke runs directly when already on the UI thread (button click) and
         ' marshals when called from Task.Run.
-        uiDispatcher.Invoke(AddressOf BeginLongTaskRequested)
+        Me.Invoke(New MethodInvoker(AddressOf BeginLongTaskRequested))
         ' The update button ends up disabled only when the download throws. A "Provider not found"
         ' result still leaves it enabled.
         Dim finalEnableButUpdate = True
@@ -321,7 +314,7 @@ Public Class frmCCSProviderDetails
 
             If (currentProviderDetails IsNot Nothing) Then
 
-                uiDispatcher.Invoke(Sub() DisplayProviderDetails(currentProviderDetails))
+                Me.Invoke(New MethodInvoker(Sub() DisplayProviderDetails(currentProviderDetails)))
             Else
                 FormExtensions.ShowErrorMessage(Me, "Provider not found...", "Unsuccessful")
             End If
@@ -330,13 +323,13 @@ Public Class frmCCSProviderDetails
             FormExtensions.ShowErrorMessage(Me, ex, "Unsuccessful")
             finalEnableButUpdate = False
         Finally
-            uiDispatcher.Invoke(Sub()
+            Me.Invoke(New MethodInvoker(Sub()
                                     FinishLongTaskRequested()
                                     ' This runs after FinishLongTaskRequested, which always
                                     ' enables the button, so the download outcome decides the
                                     ' final state.
                                     btnUpdateProvider.Enabled = finalEnableButUpdate
-                                End Sub)
+                                End Sub))
         End Try
     End Function
 

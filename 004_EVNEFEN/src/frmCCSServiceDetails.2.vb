@@ -24,11 +24,7 @@ Partial Public Class frmCCSServiceDetails
         ' The timer runs once at Loaded priority, so the check below happens after Load has
         ' returned. That lets the message box show and Close() work on a form that is already
         ' displayed, instead of being called from inside the Load handler.
-        dispatcherTimer = New DispatcherTimer(TimeSpan.FromMilliseconds(1), DispatcherPriority.Loaded,
-                                                       Sub()
-                                                           ' This disables the timer on its first tick, so the
-                                                           ' check and the download start only once.
-                                                           dispatcherTimer.IsEnabled = False
+        Me.RunOnLoaded(Sub()
                                                            ' Both the service ID and a logged-in personnel ID
                                                            ' are required. Without either, the form closes
                                                            ' before any download.
@@ -41,7 +37,7 @@ Partial Public Class frmCCSServiceDetails
                                                            ' dispatcher captured on the UI thread is kept in
                                                            ' uiDispatcher.
                                                            Task.Run(AddressOf DownloadServiceDetails)
-                                                       End Sub, Dispatcher.CurrentDispatcher)
+                                                       End Sub)
     End Sub
 
 

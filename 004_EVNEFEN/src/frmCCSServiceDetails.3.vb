@@ -18,7 +18,7 @@ Partial Public Class frmCCSServiceDetails
     ''' Finally step ends the busy state whether the fetch succeeds, finds nothing or throws.
     ''' </summary>
     Private Async Function DownloadServiceDetails() As Task
-        uiDispatcher.Invoke(AddressOf BeginLongTaskRequested)
+        Me.Invoke(New MethodInvoker(AddressOf BeginLongTaskRequested))
         Try
             ' Each To names a related section to include with the service. A section left out here
             ' is not requested.
@@ -38,7 +38,7 @@ Partial Public Class frmCCSServiceDetails
             Dim service = Await _ccsClient.AccountManagement.GetServiceAsync(clsCentreDetails.CCSServiceID, fluent)
             If service IsNot Nothing Then
                 ServiceResponse = service
-                uiDispatcher.Invoke(AddressOf DisplayServiceDetails)
+                Me.Invoke(New MethodInvoker(AddressOf DisplayServiceDetails))
             Else
                 Me.ShowErrorMessage("Service not found", "Unsuccessful")
             End If
@@ -46,7 +46,7 @@ Partial Public Class frmCCSServiceDetails
         Catch ex As Exception
             Me.ShowErrorMessage(ex, "Unsuccessful")
         Finally
-            uiDispatcher.Invoke(AddressOf FinishLongTaskRequested)
+            Me.Invoke(New MethodInvoker(AddressOf FinishLongTaskRequested))
         End Try
     End Function
 

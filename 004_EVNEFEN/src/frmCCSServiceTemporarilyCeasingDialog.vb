@@ -77,18 +77,18 @@ Public Class frmCCSServiceTemporarilyCeasingDialog
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnMain.Enabled = False
                                 pnBottom.Enabled = False
                                 UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnMain.Enabled = True
                                 pnBottom.Enabled = True
                                 UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Async Function RemoveNotification() As Task

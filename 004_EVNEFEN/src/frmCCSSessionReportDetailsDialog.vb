@@ -224,7 +224,7 @@ Public Class frmCCSSessionReportDetailsDialog
 						mSessionDetails.SessionReport = (Await _ccsClient.SessionReport.GetSessionReportsAsync(mSessionDetails.EnrolmentId, mSessionDetails.ReportStartDate, False, DefaultExpandOptions, Nothing)).First()
 					End If
 
-					uiDispatcher.Invoke(Sub() LoadUI())
+					Me.Invoke(New MethodInvoker(Sub() LoadUI()))
 
 				Catch ex As Exception
 					Me.ShowErrorMessage(ex, "Unsuccessful")

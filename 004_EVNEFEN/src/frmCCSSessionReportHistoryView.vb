@@ -77,26 +77,26 @@ Public Class frmCCSSessionReportHistoryView
 
         ' RefreshGrid runs on a pool thread, so the table is built there and only the DataSource
         ' assignment is marshalled to the UI thread.
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 Me.grdReports.DataSource = table
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 Me.grdReports.Enabled = False
                 Me.UseWaitCursor = True
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 Me.grdReports.Enabled = True
                 Me.UseWaitCursor = False
-            End Sub)
+            End Sub))
     End Sub
 
     Public Shared Function ShowHistoryDialog(enrolmentId As String, sessionStartDate As String, childName As String, guardianName As String) As DialogResult

@@ -6,7 +6,6 @@ Public Class frmCCSSynchroniseChildrenEntitlementDialog
 
 
     Private uiDispatcher As Dispatcher
-    Private dispatcherTimer As DispatcherTimer
     Private isSynchronising As Boolean = False
 
 
@@ -15,13 +14,8 @@ Public Class frmCCSSynchroniseChildrenEntitlementDialog
         ' reach the controls.
         uiDispatcher = Dispatcher.CurrentDispatcher
         ' The timer only defers the sync until the form has finished loading, at Loaded priority,
-        ' so the dialog is drawn before work starts. The constructor that takes a callback starts
-        ' the timer at once.
-        dispatcherTimer = New DispatcherTimer(TimeSpan.FromMilliseconds(1.0), DispatcherPriority.Loaded, Async Sub()
-                                                                                                           ' Disabled first so the tick runs only once; without
-                                                                                                           ' this the timer would tick again every millisecond
-                                                                                                           ' while the awaits below are pending.
-                                                                                                           dispatcherTimer.IsEnabled = False
+        ' so the dialog is drawn before work starts.
+        Me.RunOnLoaded(Async Sub()
                                                                                                            Await BeginLongTask() '// start showing waiting cursor
                                                                                                            ' The sync runs on a pool thread, so every control
                                                                                                            ' update from here on must go through uiDispatcher.
@@ -36,13 +30,13 @@ Public Class frmCCSSynchroniseChildrenEntitlementDialog
                                                                                                                                   isSynchronising = False
                                                                                                                               End Try
                                                                                                                           End Function)
-                                                                                                       End Sub, uiDispatcher)
+                                                                                                       End Sub)
     End Sub
 
 
     Private Sub UpdateProgressText(ByVal text As String, Optional ByVal isError As Boolean = False, Optional ByVal isSuccess As Boolean = False)
         ' Invoke blocks the calling thread until the label has been updated.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 lblProgressInfo.Text = text
                                 If isError Then
                                     lblProgressInfo.ForeColor = Color.DarkSalmon
@@ -51,17 +45,17 @@ Public Class frmCCSSynchroniseChildrenEntitlementDialog
                                 Else
                                     lblProgressInfo.ForeColor = Color.Black
                                 End If
-                            End Sub)
+                            End Sub))
     End Sub
 
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 btnClose.Enabled = True
                                 Me.UseWaitCursor = False
                                 Application.DoEvents()
                                 btnClose.Focus()
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub frmCCSSynchroniseChildrenEntitlementDialog_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -76,12 +70,12 @@ Public Class frmCCSSynchroniseChildrenEntitlementDialog
     Private Async Function StartSync() As Task
         Dim success = Await Bootstrap.ServiceProvider.GetService(Of ICCSClient)().Entitlement.SynchroniseChildrenEntitlements(Sub(progressMessage)
                                                                                                                                   UpdateProgressText(progressMessage)
-                                                                                                                                  uiDispatcher.Invoke(Sub()
+                                                                                                                                  Me.Invoke(New MethodInvoker(Sub()
                                                                                                                                                           ' Items.Add returns the new item's index; selecting
                                                                                                                                                           ' it keeps the newest message in view.
                                                                                                                                                           Dim selectedIndex = lstLog.Items.Add(progressMessage)
                                                                                                                                                           lstLog.SelectedIndex = selectedIndex
-                                                                                                                                                      End Sub)
+                                                                                                                                                      End Sub))
                                                                                                                               End Sub)
 
 
@@ -97,10 +91,10 @@ Public Class frmCCSSynchroniseChildrenEntitlementDialog
     Private Async Function BeginLongTask() As Task
         ' This is awaited so the button is disabled and the wait cursor shown before the worker
         ' starts.
-        Await uiDispatcher.InvokeAsync(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                            btnClose.Enabled = False
                                            Me.UseWaitCursor = True
-                                       End Sub)
+                                       End Sub))
     End Function
 
 End Class

@@ -387,7 +387,7 @@ Public Class frmCWBCertificateDetails
         txtOrganisationName.Text = _certificateDetails.OrganisationName
         txtStateContactNameId.Text = _certificateDetails.StateContactName
         txtStateEmail.Text = _certificateDetails.StateContactEmail
-        txtStatePhoneNumber.Text = _certificateDetails.StateContactPhone
+        txtStatePhoneNumber.Text = $"{_certificateDetails.StateContactPhone}"
         txtStateReferenceNumber.Text = _certificateDetails.StateReferenceNumber
 
         ' The default date is below DateTimePicker.MinDate and would throw, so unset dates leave

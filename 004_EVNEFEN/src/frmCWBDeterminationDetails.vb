@@ -108,7 +108,7 @@ Public Class frmCWBDeterminationDetails
         txtOrganisationName.Text = mDeterminationDetails.OrganisationName
         txtStateContactNameId.Text = mDeterminationDetails.StateContactName
         txtStateEmail.Text = mDeterminationDetails.StateContactEmail
-        txtStatePhoneNumber.Text = mDeterminationDetails.StateContactPhone
+        txtStatePhoneNumber.Text = $"{mDeterminationDetails.StateContactPhone}"
         txtStateReferenceNumber.Text = mDeterminationDetails.StateReferenceNumber
         ' An unset Date equals Date.MinValue, which is below the DateTimePicker MinDate and would
         ' throw. Only real dates are copied into the pickers.
@@ -326,6 +326,7 @@ Public Class frmCWBDeterminationDetails
 
         mDeterminationDetails.IndicativeRiskToDate = determination.IndicativeRiskToDate
         mDeterminationDetails.ReasonNo3rdParty = determination.AdditionalInfoReasonNo3rdParty
+        mDeterminationDetails.AdditionalInfo = determination.AdditionalInfo
 
         If determination.StateTerritory IsNot Nothing Then
             With determination.StateTerritory

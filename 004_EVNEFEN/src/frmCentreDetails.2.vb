@@ -309,11 +309,11 @@ Partial Public Class frmCentreDetails
     End Sub
 
     ''' <summary>
-    ''' Dispatcher.Invoke is synchronous, so the caller waits until the UI thread has run the
-    ''' action. dispUI must be set first.
+    ''' Invoke is synchronous, so the caller waits until the UI thread has run the action
+    ''' (Control.Invoke: Mono's message loop runs no WPF Dispatcher).
     ''' </summary>
     Private Sub UpdateEziDebitStatusMessage(text As String, [color] As Color)
-        dispUI.Invoke(New Action(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                      lblEziDebitStatus.Text = text
                                      lblEziDebitStatus.ForeColor = [color]
                                  End Sub))

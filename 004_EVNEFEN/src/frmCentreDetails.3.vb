@@ -276,12 +276,12 @@ Partial Public Class frmCentreDetails
     ''' </summary>
     Private Sub ShowPassword(box As TextBox)
         box.UseSystemPasswordChar = False
-        Dim timer As Windows.Threading.DispatcherTimer = Nothing
-        timer = New Windows.Threading.DispatcherTimer(TimeSpan.FromSeconds(3), Windows.Threading.DispatcherPriority.Normal,
-                                                      Sub()
-                                                          box.UseSystemPasswordChar = True
-                                                          timer.Stop()
-                                                      End Sub, dispUI)
+        Dim timer As New Timer With {.Interval = 3000}
+        AddHandler timer.Tick, Sub()
+                                   box.UseSystemPasswordChar = True
+                                   timer.Dispose()
+                               End Sub
+        timer.Start()
     End Sub
 
 End Class

@@ -165,10 +165,10 @@ Partial Public Class frmChildren
         DataGridView1.DataSource = dtChildren
         DataGridView3.AutoGenerateColumns = False
 
-        gdxImmunisations.RootTable.Columns("ImmStatus").ValueList.Clear()
-        gdxImmunisations.RootTable.Columns("ImmStatus").ValueList.Add(" ", " ")
-        gdxImmunisations.RootTable.Columns("ImmStatus").ValueList.Add("Yes", "Yes")
-        gdxImmunisations.RootTable.Columns("ImmStatus").ValueList.Add("N/A", "N/A")
+        gdxImmunisations.RootTable.Columns("ImmunisationStatus").ValueList.Clear()
+        gdxImmunisations.RootTable.Columns("ImmunisationStatus").ValueList.Add(" ", " ")
+        gdxImmunisations.RootTable.Columns("ImmunisationStatus").ValueList.Add("Yes", "Yes")
+        gdxImmunisations.RootTable.Columns("ImmunisationStatus").ValueList.Add("N/A", "N/A")
 
         ' dr is the empty new row here, so these fields start blank; a null value formats as an
         ' empty string.

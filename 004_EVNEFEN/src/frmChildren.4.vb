@@ -369,8 +369,8 @@ Partial Public Class frmChildren
         '#KM8 to sync with KM cloud database.
         grdEnrolments.UpdateData()
         ' UpdateData commits a pending grid edit to the data source, so the table read here
-        ' includes it.
-        Dim dtEnrolments As DataTable = CType(grdEnrolments.DataSource, DataTable)
+        ' includes it. A new child entered on the row the screen opens with has no enrolment table yet.
+        Dim dtEnrolments As DataTable = If(CType(grdEnrolments.DataSource, DataTable), New DataTable)
 
         ' Children, immunisations and school transport are already written when this throws. A
         ' rejected enrolment set therefore leaves those saved, while ds keeps its pending changes

@@ -50,6 +50,7 @@ Public Class frmCustomRollSetup
         Dim CustomReportRow As DataRow = dtCustomReportDataTable.Select("Name = 'Custom Rolls Landscape'").FirstOrDefault
         If IsNothing(CustomReportRow) Then
             CustomReportRow = dtCustomReportDataTable.NewRow()
+            CustomReportRow("CustomReportsGuid") = Guid.NewGuid.ToString
             CustomReportRow("Name") = "Custom Rolls Landscape"
             CustomReportRow("FirstColumnWidth") = 50
             CustomReportRow("FirstColumn") = "Childs Name"
@@ -84,6 +85,7 @@ Public Class frmCustomRollSetup
         CustomReportRow = dtCustomReportDataTable.Select("Name = 'Custom Excursions Roll'").FirstOrDefault
         If IsNothing(CustomReportRow) Then
             CustomReportRow = dtCustomReportDataTable.NewRow()
+            CustomReportRow("CustomReportsGuid") = Guid.NewGuid.ToString
             CustomReportRow("Name") = "Custom Excursions Roll"
             CustomReportRow("RowHeight") = 350
             dtCustomReportDataTable.Rows.Add(CustomReportRow)

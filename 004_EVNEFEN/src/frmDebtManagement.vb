@@ -31,18 +31,18 @@ Public Class frmDebtManagement
 
     Private Sub BeginLongTask()
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 tcMain.Enabled = False
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 tcMain.Enabled = True
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
 #Region "Debts"
@@ -133,13 +133,13 @@ Public Class frmDebtManagement
                     MessageBoxIcon.Information)
         End If
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdDebt.DataSource = table
 
                                 ' The service filter is only offered when there are rows to
                                 ' filter.
                                 chkShowFromAllServices.Enabled = debts.Count > 0
-                            End Sub)
+                            End Sub))
     End Function
 
     Private Async Sub btnDisplayDebts_Click(sender As Object, e As EventArgs) Handles btnDisplayDebts.Click
@@ -148,12 +148,12 @@ Public Class frmDebtManagement
 
             ' The checkbox is turned off before loading and only RefreshDebtGrid turns it back on.
             ' A failed load leaves it off.
-            uiDispatcher.Invoke(
+            Me.Invoke(New MethodInvoker(
             Sub()
 
                 chkShowFromAllServices.Enabled = False
 
-            End Sub)
+            End Sub))
 
             ' The whole tab control is locked so neither search can start while one is running.
             BeginLongTask()
@@ -238,7 +238,7 @@ Public Class frmDebtManagement
         End If
 
         ' Binding runs through the dispatcher so the grid is only touched on the UI thread.
-        Await uiDispatcher.InvokeAsync(Sub() grdArrangements.DataSource = table)
+        Me.Invoke(New MethodInvoker(Sub() grdArrangements.DataSource = table))
     End Function
 
     Private Async Sub btnDisplayArrangements_Click(sender As Object, e As EventArgs) Handles btnDisplayArrangements.Click

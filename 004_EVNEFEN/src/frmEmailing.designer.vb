@@ -235,6 +235,7 @@ Partial Class frmEmailing
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DgvFamilies.AutoGenerateColumns = False
+        Me.DgvFamilies.AllowUserToAddRows = False
         Me.DgvFamilies.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCellsExceptHeaders
         Me.DgvFamilies.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DgvFamilies.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ID, Me.FamilyGUID, Me.GuardiansSurnameDataGridViewTextBoxColumn, Me.GuardiansFirstNameDataGridViewTextBoxColumn, Me.EMail, Me.PrintStatement, Me.Message, Me.Children})

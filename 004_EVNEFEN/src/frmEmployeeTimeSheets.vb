@@ -8,7 +8,6 @@ Public Class frmEmployeeTimeSheets
     Private dsEmployeeTimesheets As New DataSet
     Private TimeSheetDetails As DataTable
     Private kioskClient As New AdminApiClient
-    Private uiDispatcher As System.Windows.Threading.Dispatcher
     Private trainingModeActivated As Boolean
     Private EmployeeNames As DataTable
 
@@ -18,9 +17,8 @@ Public Class frmEmployeeTimeSheets
         ' 1st.
         Me.dtpFromDate.Value = Now.Date.AddDays(-Now.Day + 1)
 
-        ' Captured on the UI thread so the long-task helpers can reach the controls from any
-        ' thread.
-        uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
+        ' The long-task helpers reach the controls through the form's Invoke (Mono's WPF
+        ' Dispatcher does not run with the WinForms message loop).
         trainingModeActivated = My.Settings.KM_KioskTrainingModeActivated
         ' Training mode sends kiosk calls to the testing service instead of the live one.
         kioskClient = New AdminApiClient(If(trainingModeActivated, "https://admin-testing.example", "https://admin.example"))
@@ -45,19 +43,19 @@ Public Class frmEmployeeTimeSheets
     End Sub
 
     Public Sub BeginLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 Me.butRefresh.Enabled = False
                 Me.Cursor = Cursors.WaitCursor
-            End Sub)
+            End Sub))
     End Sub
 
     Public Sub FinishLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 Me.butRefresh.Enabled = True
                 Me.Cursor = Cursors.Default
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub butPrint_Click(sender As Object, e As EventArgs) Handles butPrint.Click

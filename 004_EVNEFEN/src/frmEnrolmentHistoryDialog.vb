@@ -6,7 +6,6 @@ Imports VALLANOR.CCS.Client.Constants
 Public Class frmEnrolmentHistoryDialog
 
     Private uiDispatcher As Dispatcher
-    Private dispatcherTimer As DispatcherTimer
     Private enrolmentId As String
     Private childName As String
 
@@ -14,7 +13,7 @@ Public Class frmEnrolmentHistoryDialog
         uiDispatcher = Dispatcher.CurrentDispatcher
         ' Defers the first load until the form has been shown; the timer starts as soon as it is
         ' created and fires on the UI thread.
-        dispatcherTimer = New DispatcherTimer(TimeSpan.FromMilliseconds(1), DispatcherPriority.Loaded, AddressOf DoInitialLoad, uiDispatcher)
+        Me.RunOnLoaded(Sub() DoInitialLoad(Me, EventArgs.Empty))
 
     End Sub
 
@@ -35,7 +34,7 @@ Public Class frmEnrolmentHistoryDialog
         Next
 
         ' The table is built off the UI thread; only binding it needs the dispatcher.
-        uiDispatcher.Invoke(Sub() grdEnrolments.DataSource = dtHistory)
+        Me.Invoke(New MethodInvoker(Sub() grdEnrolments.DataSource = dtHistory))
     End Sub
 
     Public Shared Sub ShowHistoryDialog(enrolmentId As String, childName As String)
@@ -45,11 +44,11 @@ Public Class frmEnrolmentHistoryDialog
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(AddressOf disableGrid)
+        Me.Invoke(New MethodInvoker(AddressOf disableGrid))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(AddressOf enableGrid)
+        Me.Invoke(New MethodInvoker(AddressOf enableGrid))
     End Sub
 
     Private Sub enableGrid()
@@ -63,8 +62,6 @@ Public Class frmEnrolmentHistoryDialog
     End Sub
 
     Private Sub DoInitialLoad(sender As Object, e As EventArgs)
-        ' Stopping the timer first makes the load run only once.
-        dispatcherTimer.IsEnabled = False
         Try
             txtEnrolmentId.Text = enrolmentId
             txtChildName.Text = childName
@@ -87,7 +84,7 @@ Public Class frmEnrolmentHistoryDialog
             SetEnrolmentsToGrid(enrolmentsHistory)
         Finally
             FinishLongTask()
-            uiDispatcher.Invoke(Sub() pgbLoading.Visible = False)
+            Me.Invoke(New MethodInvoker(Sub() pgbLoading.Visible = False))
         End Try
 
     End Sub

@@ -101,11 +101,11 @@ Public Class frmEziDebitCustomers
         ' deleted rows.
         dtFamilies.AcceptChanges()
 
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 grdCustomers.DataSource = dtFamilies
                 grdCustomers.SelectedItems.Clear()
-            End Sub)
+            End Sub))
     End Sub
 
     Private Function GetSelectedRow() As Janus.Windows.GridEX.GridEXRow
@@ -177,24 +177,24 @@ Public Class frmEziDebitCustomers
     ''' until FinishLongTask.
     ''' </summary>
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 pnRight.Enabled = False
                 pnBottom.Enabled = False
                 grdCustomers.Enabled = False
                 Me.UseWaitCursor = True
-            End Sub)
+            End Sub))
 
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 pnRight.Enabled = True
                 pnBottom.Enabled = True
                 grdCustomers.Enabled = True
                 Me.UseWaitCursor = False
-            End Sub)
+            End Sub))
     End Sub
 
     ''' <summary>
@@ -234,37 +234,37 @@ Public Class frmEziDebitCustomers
     End Sub
 
     Private Sub UpdateInfoMessage(message As String)
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 lblReturnMessage.Text = message
                 lblReturnMessage.Visible = True
                 lblReturnMessage.ForeColor = Color.Black
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub UpdateSuccessMessage(message As String)
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 lblReturnMessage.Text = message
                 lblReturnMessage.Visible = True
                 lblReturnMessage.ForeColor = Color.Green
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub UpdateErrorMessage(message As String)
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 lblReturnMessage.Text = message
                 lblReturnMessage.Visible = True
                 lblReturnMessage.ForeColor = Color.Red
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub HideMessage()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 lblReturnMessage.Visible = False
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub btnPrintActiveList_Click(sender As Object, e As EventArgs) Handles btnPrintActiveList.Click
@@ -301,7 +301,7 @@ Public Class frmEziDebitCustomers
     End Sub
 
     ''' <summary>
-    ''' Runs on a pool thread through Task.Run, so label and grid changes go through uiDispatcher.
+    ''' Runs on a pool thread through Task.Run, so label and grid changes go through Invoke (under Mono no WPF dispatcher runs).
     ''' </summary>
     Private Async Function UpdateCustomerDetails() As Task
         ' GetSelectedRow returns Nothing when no row is selected. The upload and sync buttons are
@@ -336,11 +336,11 @@ Public Class frmEziDebitCustomers
         ' SaveFamilyDetails reads the id from the row, so the new id must be written here first.
         liveRow("GatewayCustomerId") = gatewayCustomerId
         Await SaveFamilyDetails(liveRow, paymentMethodResult)
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 RefreshFamilyDetailsFromSelectedRow()
                 grdCustomers.Refresh()
-            End Sub)
+            End Sub))
         UpdateSuccessMessage("Customer Details Updated...")
     End Function
 
@@ -498,11 +498,11 @@ Public Class frmEziDebitCustomers
         ' as it is.
         Await SaveFamilyDetails(liveRow, CreatePaymentMethodResult.Empty)
         UpdateSuccessMessage("Customer synchronised...")
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 RefreshFamilyDetailsFromSelectedRow()
                 grdCustomers.Refresh()
-            End Sub)
+            End Sub))
     End Function
 
 End Class

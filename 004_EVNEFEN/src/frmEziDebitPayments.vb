@@ -7,7 +7,7 @@ Imports Janus.Windows.GridEX
 ''' <summary>
 ''' Lists gateway transactions for the picked date range, syncs them from the configured gateway,
 ''' then turns paid and refunded rows into receipts and refunds on the family accounts. Long work
-''' runs on worker threads and reaches the controls through uiDispatcher.
+''' runs on worker threads and reaches the controls through Invoke (under Mono no WPF dispatcher runs).
 ''' </summary>
 Public Class frmEziDebitPayments
 
@@ -132,9 +132,9 @@ Public Class frmEziDebitPayments
         Next
 
         ' Binding must happen on the UI thread because this method is also run through Task.Run.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdPayments.DataSource = dtPayments
-                            End Sub)
+                            End Sub))
     End Sub
 
     ''' <summary>
@@ -143,28 +143,28 @@ Public Class frmEziDebitPayments
     ''' </summary>
     Private Sub BeginLongTask()
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnBottom.Enabled = False
                                 pnTop.Enabled = False
                                 grdPayments.Enabled = False
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnBottom.Enabled = True
                                 pnTop.Enabled = True
                                 grdPayments.Enabled = True
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub UpdateStatusMessage(message As String)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 lblStatusMessage.Text = message
-                            End Sub)
+                            End Sub))
     End Sub
 
     ''' <summary>
@@ -383,10 +383,10 @@ Public Class frmEziDebitPayments
                                              End Try
                                          End Sub)
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 frmDialog.ShowDialog()
                                 Me.RefreshPayments()
-                            End Sub)
+                            End Sub))
 
     End Sub
 
@@ -620,7 +620,9 @@ Public Class frmEziDebitPayments
     ''' batches of 10, 10 and 5. Lookups that fail are dropped without an error.
     ''' </summary>
     Private Async Function RequestPaymentsByPaymentIds(fromDate As Date, toDate As Date) As Task(Of IEnumerable(Of Primitives.Payment))
-        Dim ids = Me.dtPayments.Select($"EziPaymentId Is Not Null And (UploadedDate >= '{fromDate:yyyy-MM-dd}' and UploadedDate <= '{toDate:yyyy-MM-dd}')").Select(Function(row) $"{row("EziPaymentId")}").ToList()
+        ' Looked up by the reference the payment was uploaded with (EziKmReference), which is what
+        ' FromPaymentReference carries; the upload leaves EziPaymentId blank.
+        Dim ids = Me.dtPayments.Select($"EziPaymentId Is Not Null And (UploadedDate >= '{fromDate:yyyy-MM-dd}' and UploadedDate <= '{toDate:yyyy-MM-dd}')").Select(Function(row) $"{row("EziKmReference")}").Distinct().ToList()
         Dim batchSize As Integer = 10
         Dim currentIndex As Integer = 0
         Dim results As New List(Of Primitives.Payment)

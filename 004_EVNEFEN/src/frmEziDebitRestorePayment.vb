@@ -165,24 +165,24 @@ Public Class frmEziDebitRestorePayment
     Private Sub BeginLongTask()
         ' Invoke runs the body synchronously, whether it is called from the UI thread or from a
         ' worker.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnTop.Enabled = False
                                 grdChildren.Enabled = False
                                 grdPayments.Enabled = False
                                 Panel1.Enabled = False
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnTop.Enabled = True
                                 grdChildren.Enabled = True
                                 grdPayments.Enabled = True
                                 Panel1.Enabled = True
                                 Me.UseWaitCursor = False
 
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub grdPayments_SelectionChanged(sender As Object, e As EventArgs) Handles grdPayments.SelectionChanged
@@ -209,10 +209,10 @@ Public Class frmEziDebitRestorePayment
     ''' thread. Selecting the new item keeps the latest message visible.
     ''' </summary>
     Private Sub UpdateStatus(message As String)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Dim index = lsbStatus.Items.Add(message)
                                 lsbStatus.SelectedIndex = index
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub RestorePayment()
@@ -353,7 +353,7 @@ Public Class frmEziDebitRestorePayment
         If response.WasSuccessful AndAlso response.Result?.Count > 0 Then
             ' The table is built on the UI thread because it binds to the grid and changes
             ' controls.
-            uiDispatcher.Invoke(Sub() BuildPaymentTable(response.Result))
+            Me.Invoke(New MethodInvoker(Sub() BuildPaymentTable(response.Result)))
         Else
             Me.ShowErrorMessage("No payments for this date range...", "Unsuccessful")
         End If
@@ -383,7 +383,7 @@ Public Class frmEziDebitRestorePayment
         End If
         grdPayments.UpdateData()
         BeginLongTask()
-        uiDispatcher.Invoke(Sub() lsbStatus.Items.Clear())
+        Me.Invoke(New MethodInvoker(Sub() lsbStatus.Items.Clear()))
         Try
             Await Task.Run(AddressOf RestorePayment)
         Catch ex As Exception

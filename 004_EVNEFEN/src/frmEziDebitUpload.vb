@@ -98,14 +98,14 @@ Public Class frmEziDebitUpload
     End Sub
 
     Private Sub ResetGridSelection()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 ' Only rows that are currently true are written, so unselected rows get no edit.
                 For Each r As GridEXRow In txtYearWeekNo.GetDataRows
                     Dim dr As DataRowView = DirectCast(r.DataRow, DataRowView)
                     If dr("Selected") = True Then dr("Selected") = False
                 Next
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub CancelTransactionRecord(referenceCode As String)
@@ -261,9 +261,9 @@ Public Class frmEziDebitUpload
     End Sub
 
     Private Sub RefreshPaymentsList(Optional DisplayZeroBalances As Boolean = False)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 lblFormCaption.Visible = True
-                            End Sub)
+                            End Sub))
 
         ' The balance filter applies to each child row. The family minimum is checked separately,
         ' at upload.
@@ -317,12 +317,12 @@ Public Class frmEziDebitUpload
 
         UpdatePaymentsLimit(dtDataDisplayed)
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 txtYearWeekNo.DataSource = dtDataDisplayed
                                 btnUpload.Enabled = True
 
                                 lblFormCaption.Visible = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     ''' <summary>
@@ -362,23 +362,23 @@ Public Class frmEziDebitUpload
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnTop.Enabled = False
                                 pnBottom.Enabled = False
                                 txtYearWeekNo.Enabled = False
 
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnTop.Enabled = True
                                 pnBottom.Enabled = True
                                 txtYearWeekNo.Enabled = True
 
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub butSaveList_Click(sender As Object, e As EventArgs) Handles butSaveList.Click
@@ -531,7 +531,7 @@ Public Class frmEziDebitUpload
     End Sub
 
     Private Async Function UpdateStatusToUploading(paymentRequest As IEnumerable(Of GridEXRow)) As Task
-        Await uiDispatcher.InvokeAsync(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                            For Each r In paymentRequest
                                                r.DataRow("Status") = "Uploading..."
                                            Next
@@ -539,17 +539,17 @@ Public Class frmEziDebitUpload
                                            ' Moves the grid selection to the family being sent, so
                                            ' staff can follow progress.
                                            txtYearWeekNo.SelectedItems.Add(paymentRequest.Last().RowIndex)
-                                       End Sub)
+                                       End Sub))
     End Function
 
     Private Async Function UpdateRowsWithErrorMessage(paymentRequest As IEnumerable(Of GridEXRow), message As String) As Task
-        Await uiDispatcher.InvokeAsync(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                            For Each r As GridEXRow In paymentRequest
                                                Dim dr As DataRowView = DirectCast(r.DataRow, DataRowView)
                                                dr("Status") = message
                                                dr("Selected") = False
                                            Next
-                                       End Sub)
+                                       End Sub))
     End Function
 
     ''' <summary>
@@ -635,12 +635,12 @@ Public Class frmEziDebitUpload
         ' selected.
         ResetGridSelection()
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 ' Recomputes UploadAmount from the AmountUploaded values raised by
                                 ' successful results, so the grid reflects the new totals without
                                 ' running the query again.
                                 UpdatePaymentsLimit(dtDataDisplayed)
-                            End Sub)
+                            End Sub))
 
     End Function
 
@@ -648,7 +648,7 @@ Public Class frmEziDebitUpload
         ' On success, each row's AmountUploaded grows by its UploadAmount. On failure, the
         ' transaction rows are cancelled and the gateway's reason and code are shown on the rows.
         If (requestResult.WasSuccessful) Then
-            Await uiDispatcher.InvokeAsync(Sub()
+            Me.Invoke(New MethodInvoker(Sub()
                                                UpdateTransactionRecord(requestResult.Result)
 
                                                For Each dr As DataRowView In paymentGridRows.Select(Function(p) p.DataRow)
@@ -659,7 +659,7 @@ Public Class frmEziDebitUpload
                                                    amountUploaded += DecCheck(dr("UploadAmount"))
                                                    dr("AmountUploaded") = amountUploaded
                                                Next
-                                           End Sub)
+                                           End Sub))
         Else
             CancelTransactionRecord(paymentRequest.ReferenceCode)
 

@@ -737,7 +737,7 @@ Public Class frmFileCleanup
         Dim DS As New DataSet
 
         'Put all the children in 1 table.
-        Dim dtbChildren = gblDBConnector.GetDataTable("Select Guardianssurname, GuardiansFirstname, Children.FamilyGuid, Surname, Firstname, Children.ChildrenGuid as PrimaryGuid From Children Inner Join  Families on Children.FamilyGuid  = Families.FamilyGuid  ")
+        Dim dtbChildren = gblDBConnector.GetDataTable("Select Guardianssurname, GuardiansFirstname, Children.FamilyGuid, Surname, Firstname, Children.ChildrenGuid as PrimaryGuid From Children Left Join  Families on Children.FamilyGuid  = Families.FamilyGuid  ")
 
         'Put all the parents in a table
         Dim dtbFamilies = gblDBConnector.GetDataTable("Select FamilyGuid From Families  ")

@@ -1,15 +1,10 @@
 Imports System.Windows.Threading
 
 Public Class frmGenerateFeeCCS
-    Dim uiDisptacher As Dispatcher
     Private uiToolTip As ToolTip
 
     Private Sub frmGenerateFeeCCS_Load(sender As Object,
                                        e As EventArgs) Handles MyBase.Load
-        ' Captured on the UI thread so the background task can send control updates back through
-        ' it. It must be set before any Generate call runs.
-        uiDisptacher = Dispatcher.CurrentDispatcher
-
         txtYearWeek.Text = clsCentreDetails.CentreYearWeek
         uiToolTip = New ToolTip
         chkEstimateCCS.Checked = clsCentreDetails.EstimateCCS
@@ -69,8 +64,8 @@ Public Class frmGenerateFeeCCS
         generator.Saturday = chkSaturday.Checked
         generator.Sunday = chkSunday.Checked
         generator.Weekno = Trim(txtYearWeek.Text)
-        ' These events are raised on the worker thread, so both handlers marshal through
-        ' uiDisptacher.
+        ' These events are raised on the worker thread, so both handlers marshal through the
+        ' form's Invoke (Mono's WPF Dispatcher does not run with the WinForms message loop).
         AddHandler generator.GenerateProgress, AddressOf HandleProgressEvent
         AddHandler generator.GenerateMessage, AddressOf HandleProgressMessageEvent
         Try
@@ -125,7 +120,7 @@ Public Class frmGenerateFeeCCS
             ' runs on success or failure. It relabels the clicked button "Finished" so the next
             ' click closes the form.
             Task.Run(Sub() Generate(processEvent)).ContinueWith(Sub()
-                                                                    uiDisptacher.Invoke(Sub()
+                                                                    Me.Invoke(New MethodInvoker(Sub()
                                                                                             If thisButton.Text = "Remove" Then
                                                                                                 butRemove.Enabled = True
                                                                                                 butRemove.Text = "Finished"
@@ -135,7 +130,7 @@ Public Class frmGenerateFeeCCS
                                                                                                 btnGenerate.Text = "Finished"
                                                                                             End If
 
-                                                                                        End Sub)
+                                                                                        End Sub))
                                                                 End Sub)
 
         End If
@@ -143,14 +138,14 @@ Public Class frmGenerateFeeCCS
 
 
     Private Sub HandleProgressEvent(sender As Object, e As GenerateProgressEventArgs)
-        uiDisptacher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 ' Maximum is raised before Value is assigned, because a Value
                                 ' above the old Maximum would throw.
                                 If ProgressBar1.Maximum <> e.TotalRecords Then ProgressBar1.Maximum = e.TotalRecords
                                 lblFeesGenerated.Text = $"Fees Generated {e.TotalFeeGenerated:c2}"
                                 lblNumberOfChildren.Text = $"No of Children: {e.TotalRecords}"
                                 ProgressBar1.Value = e.TotalProcessed
-                            End Sub)
+                            End Sub))
     End Sub
     Private Sub HandleProgressMessageEvent(sender As Object, e As GenerateMessageEventArgs)
         AddProgressMessage(e.Message)
@@ -158,17 +153,17 @@ Public Class frmGenerateFeeCCS
 
 
     Private Sub UpdateProgressStatus(currentValue As Integer)
-        uiDisptacher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 ProgressBar1.Value = currentValue
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub AddProgressMessage(message As String)
-        uiDisptacher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 lbxProcressComments.Items.Add(message)
                                 ' Selecting the last item scrolls the list to the newest message.
                                 lbxProcressComments.SelectedIndex = lbxProcressComments.Items.Count - 1
-                            End Sub)
+                            End Sub))
     End Sub
 
 End Class

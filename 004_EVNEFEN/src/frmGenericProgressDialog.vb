@@ -31,48 +31,48 @@ Public Class frmGenericProgressDialog
     Public Sub BeginProgress(ByVal progressBarMaxValue As Integer)
 
         'Show the progress bar with specified max value.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
 
                                 Me.CanBeClosed = False
                                 Me.btnClose.Visible = False
                                 Me.pgbProgress.Maximum = progressBarMaxValue
 
-                            End Sub)
+                            End Sub))
 
     End Sub
 
     Public Sub FinishProgress()
 
         'complete the progress bar.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
 
                                 Me.CanBeClosed = True
                                 Me.btnClose.Visible = True
 
                                 Me.pgbProgress.Value = Me.pgbProgress.Maximum
 
-                            End Sub)
+                            End Sub))
 
     End Sub
 
     Public Sub AddMessage(ByVal message As String)
 
         'Add message in listbox.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
 
                                 Dim idx As Integer
                                 idx = Me.lsbProgress.Items.Add(message)
                                 ' Selecting the new item scrolls the list to it.
                                 Me.lsbProgress.SelectedIndex = idx
 
-                            End Sub)
+                            End Sub))
 
     End Sub
 
     Public Sub IncrementProgress(Optional ByVal value As Integer = 1)
 
         'Increase the progress bar value.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
 
                                 ' Stops one short of Maximum; FinishProgress fills the bar.
                                 If (Me.pgbProgress.Value + value) < Me.pgbProgress.Maximum Then
@@ -81,7 +81,7 @@ Public Class frmGenericProgressDialog
 
                                 End If
 
-                            End Sub)
+                            End Sub))
 
     End Sub
 
@@ -98,7 +98,7 @@ Public Class frmGenericProgressDialog
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
 
-        If Not Me.CanBeClosed Then
+        If Me.CanBeClosed Then
 
             Me.Close()
 

@@ -13,20 +13,18 @@ Public Class frmGlobalBookingsUpdateCCS
     Private dtTemplate As New DataTable
     Private bs1 As BindingSource
     Private bs2 As BindingSource
-    Private uiDispatcher As Dispatcher
 
     Private Sub frmGlobalBookingsUpdateCCS_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' The dispatcher is captured here on the UI thread. LoadGrid and UpdateProgressStatus run
-        ' on a worker and use it to reach the controls.
-        uiDispatcher = Dispatcher.CurrentDispatcher
+        ' LoadGrid and UpdateProgressStatus run on a worker and reach the controls through the
+        ' form's Invoke (Mono's WPF Dispatcher does not run with the WinForms message loop).
         ' The designer leaves pnMain disabled with a wait cursor. It is only enabled once LoadGrid
         ' has returned, which includes the early exit on a bad DayOfWeekNo.
         Dim obj = Task.Run(Sub()
                                 LoadGrid()
-                                uiDispatcher.Invoke(Sub()
+                                Me.Invoke(New MethodInvoker(Sub()
                                                         pnMain.Enabled = True
                                                         UseWaitCursor = False
-                                                    End Sub)
+                                                    End Sub))
                             End Sub)
 
 
@@ -118,9 +116,9 @@ Public Class frmGlobalBookingsUpdateCCS
 
         bs1 = New BindingSource(dsGridData, "BookingsDisplay")
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdChildren.DataSource = dtListOfChildren
-                            End Sub)
+                            End Sub))
 
     End Sub
 
@@ -181,8 +179,8 @@ Public Class frmGlobalBookingsUpdateCCS
 
     Private Sub UpdateProgressStatus(message As String, Optional incrementProgress As Boolean = False)
         ' Sometimes this method is not performed on the UI thread.
-        ' To prevent the exceptions, Dispatcher.Invoke() is used.
-        uiDispatcher.Invoke(Sub()
+        ' To prevent the exceptions, Invoke() is used.
+        Me.Invoke(New MethodInvoker(Sub()
                                 ' Set status message label
                                 Me.lblProcessing.Text = message
 
@@ -192,7 +190,7 @@ Public Class frmGlobalBookingsUpdateCCS
                                     ' selection count before the run starts.
                                     ProgressBar1.Increment(1)
                                 End If
-                            End Sub)
+                            End Sub))
     End Sub
 
 

@@ -24,6 +24,7 @@ Public Class frmGlobalDeleteFamilies
             GridEX1.AddItem()
             With GridEX1.GetRow(GridEX1.RowCount - 1)
                 .BeginEdit()
+                .Cells("Selected").Value = False
                 .Cells("GuardiansSurname").Value = FamilyRow("GuardiansSurname").ToString
                 .Cells("GuardiansFirstName").Value = FamilyRow("GuardiansFirstName").ToString
                 .Cells("FamilyID").Value = FamilyRow("ID")

@@ -13,8 +13,8 @@ Public Class frmGlobalImmunisationReset
                 Conn.Open()
                 Using dtCmd = gblDBConnector.GetCommand
                     dtCmd.Connection = Conn
-                    ' ID > 0 matches every row with a positive ID, so this clears the whole table.
-                    dtCmd.CommandText = "Delete From Child_Immunisations Where ID > 0 "
+                    ' Clears the whole table (its create routines give it no ID column).
+                    dtCmd.CommandText = "Delete From Child_Immunisations "
                     dtCmd.ExecuteNonQuery()
                 End Using
             End Using

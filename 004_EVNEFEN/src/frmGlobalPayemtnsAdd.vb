@@ -58,6 +58,10 @@ Public Class frmGlobalPayemtnsAdd
         ' WeeklyAmount is filled once for the week of the load-time date. Changing txtDate later
         ' does not refresh it.
         dtDataDisplayed.Columns.Add("WeeklyAmount", GetType(Decimal))
+        ' The amount the user types for each child, and the receipt number written back; both
+        ' stood only in the grid's designer layout.
+        dtDataDisplayed.Columns.Add("Payment", GetType(Decimal))
+        dtDataDisplayed.Columns.Add("Receipt", GetType(String))
         Dim yw As String = clsYearWeekDates.GetYWFromDate(txtDate.Text)
         Dim dt As DataTable = Vars.gblDBConnector.GetDataTable(String.Format(" Select ChildGuid, AmountDue, Firstname, Surname From AccountSummary INNER JOIN Children on ChildGuid = Children.ChildrenGuid  Where YearWeek = '{0}' Order by Surname, Firstname ", yw))
         For Each dr In dtDataDisplayed.Rows

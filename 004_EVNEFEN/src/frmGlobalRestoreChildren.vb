@@ -26,6 +26,7 @@ Public Class frmGlobalRestoreChildren
 
             row = GridEX1.GetRow(GridEX1.RowCount - 1)
             row.BeginEdit()
+            row.Cells("Selected").Value = False
 
             row.Cells("Firstname").Value = dRow.Item("Firstname").ToString
             row.Cells("Surname").Value = dRow.Item("Surname").ToString

@@ -31,6 +31,7 @@ Public Class frmGlobalRestoreFamilies
             Me.GridEX1.AddItem()                                                            ' Add a row in the View
             With Me.GridEX1.GetRow(Me.GridEX1.RowCount - 1)                                 ' Get something to update
                 .BeginEdit()
+                .Cells("Selected").Value = False
                 .Cells("GuardiansSurname").Value = DataRow("GuardiansSurname").ToString
                 .Cells("GuardiansFirstName").Value = DataRow("GuardiansFirstName").ToString
                 .Cells("FamilyID").Value = DataRow("ID")

@@ -80,34 +80,34 @@ Public Class frmISCasesViewer
 
         ' This method may run on a worker thread, so grid binding is marshalled to the UI
         ' dispatcher.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdCases.SetDataBinding(dsCases, "ISCases")
                                 grdCareHours.SetDataBinding(dsCases, "ISCareHours")
                                 grdSupportHours.SetDataBinding(dsCases, "ISCasePayments")
-                            End Sub)
+                            End Sub))
     End Sub
 
     ''' <summary>
     ''' Disabling the top panel disables the sync button, which blocks a second sync while one runs.
     ''' </summary>
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
 
                                 Panel1.Enabled = False
                                 SplitContainer1.Enabled = False
 
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
 
                                 Panel1.Enabled = True
                                 SplitContainer1.Enabled = True
 
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub grdCases_SelectionChanged(sender As Object, e As EventArgs) Handles grdCases.SelectionChanged

@@ -13,7 +13,6 @@ Public Class frmKioskBookingSessionsUpdate
     Private Const Status_Success As String = "success"
     Private Const Status_Error As String = "error"
     Private kioskClient As AdminApiClient = New AdminApiClient()
-    Private uiDispatcher As Dispatcher
 
     ' All bookings shown in the grid.
     Private allBookings As List(Of KioskBooking)
@@ -38,9 +37,8 @@ Public Class frmKioskBookingSessionsUpdate
     Private isProcessing As Boolean = False
 
     Private Sub frmKioskBookingSessionsUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Captured on the UI thread during Load, so that later Invoke calls from the save task
-        ' marshal back to it. It must be set before Init or any Invoke runs.
-        uiDispatcher = Dispatcher.CurrentDispatcher
+        ' The save task reaches the controls through the form's Invoke (Mono's WPF Dispatcher does
+        ' not run with the WinForms message loop).
         bookingsUpdated = New List(Of KioskBooking)()
 
         RunOnLoaded(Me, AddressOf Init)
@@ -72,9 +70,9 @@ Public Class frmKioskBookingSessionsUpdate
         Next
 
         ' The grid may only be bound on the UI thread.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdBookings.DataSource = dtBookings
-                            End Sub)
+                            End Sub))
 
     End Sub
 
@@ -96,27 +94,27 @@ Public Class frmKioskBookingSessionsUpdate
     End Function
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnMain.Enabled = False
                                 btnSaveChanges.Enabled = False
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnMain.Enabled = True
                                 btnSaveChanges.Enabled = True
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
 
     End Sub
 
     Private Sub UpdateRowStatus(row As Janus.Windows.GridEX.GridEXRow, statusCode As String, statusMessage As String)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 row.DataRow("updateStatus") = statusMessage
                                 row.DataRow("updateStatusCode") = statusCode
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub frmKioskBookingSessionsUpdate_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
@@ -130,9 +128,9 @@ Public Class frmKioskBookingSessionsUpdate
 
 
     Private Sub UpdateProgress(message As String)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 lblUpdateProgress.Text = message
-                            End Sub)
+                            End Sub))
     End Sub
 
     ''' <summary>
@@ -220,9 +218,9 @@ Public Class frmKioskBookingSessionsUpdate
         End Try
 
         ' Redraws the grid so the final status values of each row are shown.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdBookings.Refresh()
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Async Function StartProcess() As Task

@@ -12,8 +12,6 @@ Public Class frmKioskDownload
     ' since we can cancel the request with the HTTP client.
     Private tokenSource As CancellationTokenSource
 
-    'Dispatcher used to update the UI
-    Private uiDispatcher As Dispatcher
 
     Private kioskApiClient As AdminApiClient = New AdminApiClient
     Private autoSyncDispatcher As DispatcherTimer = Nothing
@@ -41,9 +39,8 @@ Public Class frmKioskDownload
     ' Class events
     '#################################################################################################################
     Private Sub frmKioskDownload_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' Need to record the dispatcher to update the UI.
-        uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
-
+        ' The workers reach the controls through the form's Invoke (Mono's WPF Dispatcher does not
+        ' run with the WinForms message loop).
         trainingModeActivated = My.Settings.KM_KioskTrainingModeActivated
 
         kioskApiClient = New AdminApiClient(If(trainingModeActivated, "https://admin-testing.kiosk-service.example", "https://admin.kiosk-service.example"))
@@ -80,7 +77,7 @@ Public Class frmKioskDownload
 
     Public Sub PrintErrorMessage(message As String, ex As Exception)
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 lstLog.Items.Add(New ListBoxStyledItem() With {
                                         .Text = message,
                                         .ForeColor = Color.Red,
@@ -99,24 +96,24 @@ Public Class frmKioskDownload
                                     index += "-"
                                     tempEx = tempEx.InnerException
                                 Loop While (tempEx IsNot Nothing)
-                            End Sub)
+                            End Sub))
 
     End Sub
 
     Public Sub UpdateStatus(statusText As String, Optional autoSelectLine As Boolean = False)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 lstLog.Items.Add(statusText)
                                 If autoSelectLine Then
                                     lstLog.SelectedIndex = lstLog.Items.Count - 1
                                 End If
-                            End Sub)
+                            End Sub))
     End Sub
 
     Public Sub IncrementProgress(Optional value As Integer = 1)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pgbProgress.Increment(value)
                                 lblProgressStats.Text = $"{pgbProgress.Value} / {pgbProgress.Maximum}"
-                            End Sub)
+                            End Sub))
     End Sub
 
     Public Sub UpdateTransactions(bookings As JArray)
@@ -141,10 +138,10 @@ Public Class frmKioskDownload
                                  And IF(t.AccountTransactionsGuid is null, 0, length(t.AccountTransactionsGuid)) > 0"
         Dim dtTrans = gblDBConnector.GetDataTable(transSql)
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pgbProgress.Style = ProgressBarStyle.Continuous
                                 pgbProgress.Maximum = bookings.Count
-                            End Sub)
+                            End Sub))
 
         ' 1. Update the transaction with the data
         '    downloaded from the server
@@ -416,22 +413,23 @@ Public Class frmKioskDownload
 
         'Initialise variable
         SelectedWeek = ""
+        ' The prompt characters are dropped as well: Mono's Text shows them while the mask updates.
 
-        If txtYearWeek.Text.Replace(" ", "").Length > 3 Then
+        If txtYearWeek.Text.Replace(" ", "").Replace(txtYearWeek.PromptChar, "").Length > 3 Then
             'Validate year and week number
-            If clsYearWeekDates.ValidateYearWeek(txtYearWeek.Text.Replace(" ", "")) = False Then
+            If clsYearWeekDates.ValidateYearWeek(txtYearWeek.Text.Replace(" ", "").Replace(txtYearWeek.PromptChar, "")) = False Then
                 MsgBox("Not a Valid Week Number", , "Year Week Number")
                 lblWeekEndingDate.Text = ""
                 Exit Sub
             End If
 
             'Convert week number to dates
-            dateFrom = DateCheck(GetMondayDateFromYW(txtYearWeek.Text.Replace(" ", "")))
+            dateFrom = DateCheck(GetMondayDateFromYW(txtYearWeek.Text.Replace(" ", "").Replace(txtYearWeek.PromptChar, "")))
             dateTo = DateAdd(DateInterval.Day, 6, dateFrom)
 
             'Populate date labels
             lblWeekEndingDate.Text = dateFrom & " - " & dateTo
-            SelectedWeek = txtYearWeek.Text.Replace(" ", "")
+            SelectedWeek = txtYearWeek.Text.Replace(" ", "").Replace(txtYearWeek.PromptChar, "")
         End If
     End Sub
 
@@ -523,7 +521,7 @@ Public Class frmKioskDownload
         Catch ex As Exception
             ' Fail to authenticate the kiosk.
             Me.ShowErrorMessage(ex, "Unsuccessful")
-            Me.uiDispatcher.Invoke(Sub() Me.Close())
+            Me.Invoke(New MethodInvoker(Sub() Me.Close()))
             Return
         End Try
 
@@ -556,7 +554,7 @@ Public Class frmKioskDownload
 
             ' Save the Last Download Time for prevent errors when the Kiosk try to download a week without a previews download
             clsCentreDetails.KioskLastDownLoaded = DateTime.Now
-            gblDBConnector.ExecuteNonQuery("Update CentreDetails Set KioskLastDownLoaded = #" & DateTime.Now & "#")
+            gblDBConnector.ExecuteNonQuery("Update CentreDetails Set KioskLastDownLoaded = " & SqlDateTime(DateTime.Now))
 
             If autoSync Then
                 Me.Close()
@@ -604,9 +602,9 @@ Public Class frmKioskDownload
         Try
             If bookings Is Nothing OrElse bookings.Count <= 0 OrElse tokenSource.IsCancellationRequested Then
                 Me.UpdateStatus("No data to be updated.")
-                uiDispatcher.Invoke(Sub()
+                Me.Invoke(New MethodInvoker(Sub()
                                         pgbProgress.MarqueeAnimationSpeed = 0
-                                    End Sub)
+                                    End Sub))
             Else
                 Dim bookingsWithoutSession As IEnumerable(Of KioskBooking) = Me.CheckForBookingsWithoutSession(bookings)
 
@@ -623,7 +621,7 @@ Public Class frmKioskDownload
                     Await Task.Run(AddressOf Me.DownloadSignatures)
                 End If
 
-                uiDispatcher.Invoke(Sub()
+                Me.Invoke(New MethodInvoker(Sub()
                                         lstLog.SelectedIndex = lstLog.Items.Count - 1
 
                                         If tokenSource.IsCancellationRequested Then
@@ -635,7 +633,7 @@ Public Class frmKioskDownload
                                         If downloadReportManager.HasItems Then
                                             frmKioskDownloadReport.ShowReport(downloadReportManager.GetItems)
                                         End If
-                                    End Sub)
+                                    End Sub))
             End If
 
         Catch ex As Exception
@@ -665,12 +663,12 @@ Public Class frmKioskDownload
 
         Dim totalSignaturesToBeDownloaded As Integer = absentCount + signInCount + signOutCount
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pgbProgress.Style = ProgressBarStyle.Continuous
                                 pgbProgress.Maximum = totalSignaturesToBeDownloaded
                                 pgbProgress.Value = 0
                                 lblProgressStats.Text = $"0 / {totalSignaturesToBeDownloaded}"
-                            End Sub)
+                            End Sub))
 
         Dim taskList As List(Of Task) = New List(Of Task)
 

@@ -15,7 +15,6 @@ Public Class frmKioskSingleChildAttendancesReport
     Private selectedChildRow As DataRow
     Private selectedChildId As String
 
-    Private uiDispatcher As Dispatcher
     Private apiClient As AdminApiClient
 
 #End Region
@@ -23,13 +22,12 @@ Public Class frmKioskSingleChildAttendancesReport
 #Region "FORM EVENTS"
 
     ''' <summary>
-    ''' uiDispatcher is captured here, on the UI thread, because BeginLongTask and FinishLongTask
-    ''' marshal through it.
+    ''' BeginLongTask and FinishLongTask marshal through the form's Invoke (Mono's WPF Dispatcher
+    ''' does not run with the WinForms message loop).
     ''' </summary>
     Private Sub frmKioskSingleChildAttendancesReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        uiDispatcher = Dispatcher.CurrentDispatcher
         apiClient = New AdminApiClient()
-        Me.RunOnLoaded(Sub() uiDispatcher.Invoke(New Action(AddressOf LoadUi)))
+        Me.RunOnLoaded(Sub() Me.Invoke(New MethodInvoker(AddressOf LoadUi)))
     End Sub
 
     Private Sub LoadUi()
@@ -131,19 +129,19 @@ Public Class frmKioskSingleChildAttendancesReport
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
                 Sub()
                     pnMain.Enabled = False
                     UseWaitCursor = True
-                End Sub)
+                End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
                 Sub()
                     pnMain.Enabled = True
                     UseWaitCursor = False
-                End Sub)
+                End Sub))
     End Sub
 
     Private Async Sub btnRequest_Click(sender As Object, e As EventArgs) Handles btnRequest.Click

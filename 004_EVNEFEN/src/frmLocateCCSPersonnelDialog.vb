@@ -73,11 +73,11 @@ Public Class frmLocateCCSPersonnelDialog
     End Sub
 
     Private Async Sub LoadCCSUsers()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 dgvUsers.Enabled = False
                 Me.UseWaitCursor = True
-            End Sub)
+            End Sub))
 
         Try
             Dim options = FluentExpandOptions.Create()
@@ -92,12 +92,12 @@ Public Class frmLocateCCSPersonnelDialog
             ' An empty result closes the dialog without setting OK.
             If allPersonnels.Count = 0 Then
                 MessageBox.Show("There isn't any record for this provider/service.")
-                uiDispatcher.Invoke(Sub() Me.Close())
+                Me.Invoke(New MethodInvoker(Sub() Me.Close()))
                 Exit Sub
             End If
 
             Dim userTable = CreateUsersTableFromPersonnelResponse(allPersonnels)
-            uiDispatcher.Invoke(
+            Me.Invoke(New MethodInvoker(
                 Sub()
                     ' Only the designer columns show, matched by DataPropertyName.
                     dgvUsers.AutoGenerateColumns = False
@@ -106,13 +106,13 @@ Public Class frmLocateCCSPersonnelDialog
                     dgvUsers.Enabled = True
                     Me.UseWaitCursor = False
                 End Sub
-            )
+            ))
         Catch ex As Exception
             Me.ShowErrorMessage(ex, "Unsuccessful")
-            uiDispatcher.Invoke(
+            Me.Invoke(New MethodInvoker(
                 Sub()
                     Me.Close()
-                End Sub)
+                End Sub))
         End Try
     End Sub
 End Class

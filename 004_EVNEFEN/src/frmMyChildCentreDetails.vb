@@ -7,7 +7,6 @@ Public Class frmMyChildCentreDetails
 
     Private dsOperationDetailsDataSet, dsOperationSessionsDataSet As DataSet
     Private uiDispatcher As Dispatcher
-    Private dispatcherTimer As DispatcherTimer
     Private _ccsClient As ICCSClient
 
     Private Sub frmMyChildCentreDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -16,13 +15,11 @@ Public Class frmMyChildCentreDetails
         uiDispatcher = Dispatcher.CurrentDispatcher
         LoadForm()
 
-        ' The callback runs once, after the form's loaded-priority work, because it disables its
-        ' own timer first. LoadFromDatabase adds rows to the datasets that LoadForm created, so
+        ' The callback runs once, after the form's load. LoadFromDatabase adds rows to the datasets that LoadForm created, so
         ' LoadForm must run before this.
-        dispatcherTimer = New DispatcherTimer(TimeSpan.FromMilliseconds(1), DispatcherPriority.Loaded, Sub()
-                                                                                                          dispatcherTimer.IsEnabled = False
-                                                                                                          uiDispatcher.Invoke(Sub() LoadFromDatabase())
-                                                                                                      End Sub, uiDispatcher)
+        Me.RunOnLoaded(Sub()
+                                                                                                          Me.Invoke(New MethodInvoker(Sub() LoadFromDatabase()))
+                                                                                                      End Sub)
     End Sub
 
     Private Sub LoadForm()
@@ -396,23 +393,23 @@ Public Class frmMyChildCentreDetails
     ''' Disables all input while the upload runs, so the data cannot change mid-upload.
     ''' </summary>
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 gboxContactDetails.Enabled = False
                                 gboxFeeDetails.Enabled = False
                                 gboxOperationalDetails.Enabled = False
                                 pnBottom.Enabled = False
                                 UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 gboxContactDetails.Enabled = True
                                 gboxFeeDetails.Enabled = True
                                 gboxOperationalDetails.Enabled = True
                                 pnBottom.Enabled = True
                                 UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     ''' <summary>

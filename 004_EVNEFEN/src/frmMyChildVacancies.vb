@@ -16,7 +16,6 @@ Public Class frmMyChildVacancies
     ''' </summary>
     Private VacanciesDataSets As Dictionary(Of DayOfWeek, DataSet) = New Dictionary(Of DayOfWeek, DataSet)
     Private uiDispatcher As Windows.Threading.Dispatcher
-    Private dispatcherTimer As Windows.Threading.DispatcherTimer
 
     ''' <summary>
     ''' Holds one session type, vacancy type and age group key, one item per age-group row of a day.
@@ -33,12 +32,8 @@ Public Class frmMyChildVacancies
         ' date labels.
         txtWeekNo.Text = clsYearWeekDates.GetYWFromDate(Date.Today.AddDays(7))
         uiDispatcher = Windows.Threading.Dispatcher.CurrentDispatcher
-        ' This timer constructor starts the timer at once. At Loaded priority it defers loading
-        ' the list names until the form has finished loading.
-        dispatcherTimer = New Windows.Threading.DispatcherTimer(TimeSpan.FromMilliseconds(1),
-                                                         Windows.Threading.DispatcherPriority.Loaded,
-                                                         AddressOf dispatcherTimer_Tick,
-                                                         uiDispatcher)
+        ' This defers loading the list names until the form has finished loading.
+        Me.RunOnLoaded(Sub() dispatcherTimer_Tick(Me, EventArgs.Empty))
     End Sub
 
     Private Sub LoadSavedList()
@@ -561,38 +556,35 @@ Public Class frmMyChildVacancies
     End Function
 
     Private Sub dispatcherTimer_Tick(sender As Object, e As EventArgs)
-        ' Disabled first so the load runs only once.
-        dispatcherTimer.IsEnabled = False
-
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 LoadSavedList()
                 ' LoadSavedList always adds at least one name, so index 0 exists. Selecting it
                 ' loads that list into the form.
                 cboxSavedVacancyList.SelectedIndex = 0
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub BeginLongTask()
         ' All three panels are disabled during the upload so neither the list, the grids nor the
         ' button can change mid-request.
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 pnBottom.Enabled = False
                 pnTop.Enabled = False
                 FlowLayoutPanel1.Enabled = False
                 UseWaitCursor = True
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 pnBottom.Enabled = True
                 pnTop.Enabled = True
                 FlowLayoutPanel1.Enabled = True
                 UseWaitCursor = False
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub grdMondayVacancies_AddingRecord(sender As Object, e As CancelEventArgs) Handles grdMondayVacancies.AddingRecord, grdMondayVacancies.UpdatingRecord,

@@ -512,7 +512,7 @@ Public Class frmNSWVouchers
 
     ''' <summary>
     ''' Validates the grid and then writes the display table through a StateVouchers adapter. In Add
-    ''' mode a child must have been picked first. A row whose first cell is DBNull is removed and
+    ''' mode a child must have been picked first. A row with no child (DBNull) is removed and
     ''' the save stops. A zero voucher value is reset to 500.
     ''' </summary>
     Private Sub SaveToDB()
@@ -525,7 +525,7 @@ Public Class frmNSWVouchers
                 MessageBox.Show("No New Entrys")
                 Exit For
             End If
-            If IsDBNull(row.Cells(0).Value) Then
+            If IsDBNull(row.Cells("ChildrenGuid").Value) Then
                 row.Delete()
 
                 Exit Sub
@@ -556,6 +556,11 @@ Public Class frmNSWVouchers
         Next
 
         If ds.Tables.Contains("dtDisplayChildrenAndVoucher") Then
+            ' Mono's adapter refuses a table without every StateVouchers column (.NET writes the
+            ' missing ones as null), and the grid's queries leave out the created columns.
+            For Each column In {"CreatedOn", "CreatedBy"}
+                If Not ds.Tables("dtDisplayChildrenAndVoucher").Columns.Contains(column) Then ds.Tables("dtDisplayChildrenAndVoucher").Columns.Add(column)
+            Next
 
             Dim adapter = gblDBConnector.GetDataAdapter
             Using cn As IDbConnection = gblDBConnector.GetDBConnection

@@ -107,6 +107,7 @@ Partial Class frmNationalWorkforceCensus
         Me.DataGridView1.Location = New System.Drawing.Point(28, 98)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.RowTemplate.Height = 26
         Me.DataGridView1.Size = New System.Drawing.Size(280, 351)
         Me.DataGridView1.TabIndex = 21
         '

@@ -281,7 +281,8 @@ Partial Public Class frmParent
     Private Sub DataGridView1_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView1.SelectionChanged
         Dim dr As DataRow = Nothing
         If DataGridView1.SelectedRows.Count > 0 Then
-            dr = DirectCast(DataGridView1.SelectedRows(0).DataBoundItem, DataRowView).Row
+            ' While a hidden family leaves the filtered list the selected grid row has no item yet.
+            dr = TryCast(DataGridView1.SelectedRows(0).DataBoundItem, DataRowView)?.Row
         End If
         If dr IsNot Nothing Then SelectRow(dr)
     End Sub

@@ -33,7 +33,6 @@ Public Class frmPdfPreviewDialog
     Public document As Document
     Public documentGenerator As Task(Of Document)
     Dim uiDispatcher As Dispatcher
-    Private dispatcherTimer As DispatcherTimer
     Private Sub frmPdfPreviewDialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Captured here because Load runs on the UI thread; later Invoke calls rely on it.
@@ -45,10 +44,9 @@ Public Class frmPdfPreviewDialog
         cboxZoom.ComboBox.DisplayMember = "Value"
         cboxZoom.ComboBox.ValueMember = "Key"
         If Not documentGenerator Is Nothing Then
-            ' The Loaded priority defers generation until the form has finished loading, so the
-            ' progress bar shows instead of Load blocking.
-            dispatcherTimer = New System.Windows.Threading.DispatcherTimer(TimeSpan.FromMilliseconds(1),
-                DispatcherPriority.Loaded, AddressOf OnUpdateDocument, uiDispatcher)
+            ' Generation waits until the form has finished loading, so the progress bar shows
+            ' instead of Load blocking.
+            Me.RunOnLoaded(Sub() OnUpdateDocument(Me, EventArgs.Empty))
         Else
             SetDocument(document)
         End If
@@ -56,9 +54,9 @@ Public Class frmPdfPreviewDialog
     Private Sub SetDocument(document As Document)
         ' This can be called from the background task, so the assignment is marshalled onto the UI
         ' thread captured in Load.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Me.DocumentPreview1.Document = document
-                            End Sub)
+                            End Sub))
     End Sub
     Private Sub UpdatePageCounter()
         ' For example, page 2 of 5 at best fit reads "2 of 5 [BestFit]".
@@ -103,21 +101,21 @@ Public Class frmPdfPreviewDialog
     End Sub
     Private Sub BeginLongTask()
         isWorking = True
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Me.Panel1.Enabled = False
                                 Me.DocumentPreview1.Enabled = False
                                 tspbarLoading.Visible = True
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
     Private Sub FinishLongTask()
         isWorking = False
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Me.Panel1.Enabled = True
                                 Me.DocumentPreview1.Enabled = True
                                 tspbarLoading.Visible = False
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
 
     End Sub
     Private isWorking As Boolean = False
@@ -173,9 +171,6 @@ Public Class frmPdfPreviewDialog
     End Sub
 
     Private Async Sub OnUpdateDocument(sender As Object, e As EventArgs)
-        ' Stop the timer first so this one-shot tick cannot fire again every millisecond while
-        ' generation is still running.
-        dispatcherTimer.IsEnabled = False
         Try
 
             BeginLongTask()

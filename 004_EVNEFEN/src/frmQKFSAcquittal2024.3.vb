@@ -184,7 +184,17 @@ Partial Public Class frmQKFSAcquittal2024
 
             End Using
         End Using
+        BindingSources_CurrentChanged(Nothing, EventArgs.Empty)
         FormStatus = "Loaded"
+    End Sub
+
+    ''' <summary>
+    ''' Shows the programs of the current forecast and the teachers of the current program (see
+    ''' ShowChildRows).
+    ''' </summary>
+    Private Sub BindingSources_CurrentChanged(sender As Object, e As EventArgs) Handles BindingSource_Forecasts.CurrentChanged, BindingSource_Programs.CurrentChanged
+        BindingSource_Forecasts.ShowChildRows("r_ForecastPrograms", dgvDisplayProgramsForecast, dgvQKFSProgramsTerms, dgvDisplayProgramsEnrolments)
+        BindingSource_Programs.ShowChildRows("r_ProgramTeachers", dgvQKFSTeachersAllocated)
     End Sub
 
 

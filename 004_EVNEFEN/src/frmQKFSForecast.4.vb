@@ -208,9 +208,18 @@ Partial Public Class frmQKFSForecast
             End Using
         End Using
 
+        BindingSources_CurrentChanged(Nothing, EventArgs.Empty)
         FormStatus = "Loaded"
     End Sub
 
+    ''' <summary>
+    ''' Shows the programs of the current forecast and the teachers of the current program (see
+    ''' ShowChildRows).
+    ''' </summary>
+    Private Sub BindingSources_CurrentChanged(sender As Object, e As EventArgs) Handles BindingSource_Forecasts.CurrentChanged, BindingSource_Programs.CurrentChanged
+        BindingSource_Forecasts.ShowChildRows("r_ForecastPrograms", dgvDisplayProgramsForecast, dgvQKFSProgramsTerms, dgvDisplayProgramsEnrolments)
+        BindingSource_Programs.ShowChildRows("r_ProgramTeachers", dgvQKFSTeachersAllocated)
+    End Sub
 
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
         ' This runs on every text change, so the message also appears while a week number is

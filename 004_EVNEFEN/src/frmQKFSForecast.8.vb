@@ -69,7 +69,7 @@ Partial Public Class frmQKFSForecast
 
         Dim cgsd As New ChildDetailsFields.Child_CGSD
         For Each dr As DataRow In dtSessionCostandHours.Rows
-            Dim dayName As String = Format(dr("Transdate"), "ddd")
+            Dim dayName As String = CDate(dr("Transdate")).ToString("ddd", Globalization.CultureInfo.InvariantCulture)
             If dayName = "Sat" OrElse dayName = "Sun" Then Continue For
             ' Week N goes to slot ((N - 1) Mod 13) + 1, as in AllocateEnrolmentHours.
             Dim slot = $"Week{((CInt(Mid(dr("YearWeek"), 3, 2)) - 1) Mod 13) + 1}{dayName}"

@@ -247,9 +247,19 @@ Partial Public Class frmQKFSSetup
 
             End Using
         End Using
+        BindingSources_CurrentChanged(Nothing, EventArgs.Empty)
         FormStatus = "Loaded"
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Shows the programs of the current forecast and the teachers of the current program (see
+    ''' ShowChildRows).
+    ''' </summary>
+    Private Sub BindingSources_CurrentChanged(sender As Object, e As EventArgs) Handles BindingSource_Forecasts.CurrentChanged, BindingSource1.CurrentChanged
+        BindingSource_Forecasts.ShowChildRows("r_ForecastPrograms", dgvDisplayProgramsForecast, dgvQKFSProgramsTerms, dgvDisplayProgramsEnrolments)
+        BindingSource1.ShowChildRows("r_ProgramTeachers", dgvQKFSTeachersAllocated)
     End Sub
 
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged

@@ -56,10 +56,10 @@ Partial Public Class frmQKFSSetup
     ''' </summary>
     Dim SelectedQKFSProgramGuid
     ''' <summary>
-    ''' None of these is created here, so each stays Nothing until something assigns it. Using one
-    ''' before that throws a NullReferenceException.
+    ''' The DataSet is created here; the three tables are not, so each stays Nothing until something
+    ''' assigns it. Using one before that throws a NullReferenceException.
     ''' </summary>
-    Dim ds_ProgramGroup As DataSet
+    Dim ds_ProgramGroup As New DataSet
     Dim dt_Programs As DataTable
     Dim dt_Teachers As DataTable
     Dim dt_Enrolments As DataTable

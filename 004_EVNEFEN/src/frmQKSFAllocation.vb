@@ -363,12 +363,12 @@ Public Class frmQKSFAllocation
                     For Each row In gridexAllocationWeekly.GetRows
                         RecordChanged = False
                         Dim NewAmount As Decimal = 0
-                        Dim ChildGuid As String = row.Cells("ChildrenGuid").Value.ToString
+                        Dim ChildGuid As String = row.Cells("ChildGuid").Value.ToString
 
                         ' Only children with at least 15 QK Hours are processed. For the others no
                         ' transaction is touched, but their grid Amount cell is still set to 0
                         ' below.
-                        If DecCheck(row.Cells("QK Hours").Value) >= 15 Then
+                        If DecCheck(row.Cells("QKHours").Value) >= 15 Then
                             Dim ParentPrePaid = gblDBConnector.GetSQLValue(String.Format(" Select Amount From AccountTransactions Where YearWeek = '{0}' and EntryType = 17 and EntryGuid <> '{1}' and ChildGuid = '{2}'", YW, sTypeGuid, ChildGuid))
                             Dim WeeklyAmount = row.Cells("StateFundingAmount").Value
                             ' Another funding type's amount for the same child and week is taken
@@ -404,7 +404,7 @@ Public Class frmQKSFAllocation
                                     NewTransRow.Item("ModifiedOn") = Today.ToString("yyyy-MM-dd")
                                     NewTransRow.Item("ModifiedBy") = clsCentreDetails.KMLoginFullName
                                     NewTransRow.Item("CentreGuid") = clsCentreDetails.CentreGUID.ToString
-                                    NewTransRow.Item("ChildGuid") = row.Cells("ChildrenGuid").Value
+                                    NewTransRow.Item("ChildGuid") = row.Cells("ChildGuid").Value
                                     NewTransRow.Item("FamilyGuid") = row.Cells("FamilyGuid").Value
                                     NewTransRow.Item("YearWeek") = YW
                                     NewTransRow.Item("EntryGuid") = sTypeGuid
@@ -438,7 +438,7 @@ Public Class frmQKSFAllocation
                         dbadapter.Update(dsDaily, "table_Trans")
                         ' The cell must hold guid text, otherwise Guid.Parse throws and stops the
                         ' loop part way through.
-                        RefreshAccountSummaryTable(YW, Guid.Empty, Guid.Parse(row.Cells("ChildrenGuid").Value))
+                        RefreshAccountSummaryTable(YW, Guid.Empty, Guid.Parse(row.Cells("ChildGuid").Value))
                         Application.DoEvents()
 
                     Next

@@ -9,11 +9,10 @@ Public Class frmRemoveEziDebitPayments
     Private Sub butRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butRefresh.Click
         Dim strSql As String
 
-        ' The date is formatted month first with literal slashes, whatever the machine's culture,
-        ' because the # date literal in this query is read month first. Only rows uploaded on that
-        ' exact day are listed.
-        strSql = " SELECT Families.GuardiansSurname, Families.GuardiansFirstName, EziDebitTransactions.UploadedDate, EziDebitTransactions.KMStatus, EziDebitTransactions.EziPaymentAmount, Children.FirstName, EziDebitTransactions.KMReceiptId, EziDebitTransactions.EziKmReference  FROM Children INNER JOIN (Families INNER JOIN EziDebitTransactions ON Families.FamilyGUID = EziDebitTransactions.FamilyGuid) ON Children.ChildrenGUID = EziDebitTransactions.ChildGuid  Where UploadedDate = #" & DateTimePicker1.Value.ToString("MM\/dd\/yyyy") & "# ORDER BY GuardiansSurname, Families.GuardiansFirstName, Children.FirstName "
-        Dim eziDebitTranTable As DataTable = gblDBConnector.GetDataTable(strSql)
+        ' Only rows uploaded on that exact day are listed. The day goes in as a parameter: MySQL
+        ' reads an Access #date# literal as the start of a comment.
+        strSql = " SELECT Families.GuardiansSurname, Families.GuardiansFirstName, EziDebitTransactions.UploadedDate, EziDebitTransactions.KMStatus, EziDebitTransactions.EziPaymentAmount, Children.FirstName, EziDebitTransactions.KMReceiptId, EziDebitTransactions.EziKmReference  FROM Children INNER JOIN (Families INNER JOIN EziDebitTransactions ON Families.FamilyGUID = EziDebitTransactions.FamilyGuid) ON Children.ChildrenGUID = EziDebitTransactions.ChildGuid  Where UploadedDate = @UploadedDate ORDER BY GuardiansSurname, Families.GuardiansFirstName, Children.FirstName "
+        Dim eziDebitTranTable As DataTable = ParamSql.Table(strSql, "@UploadedDate", DateTimePicker1.Value.Date)
         dgvPayments.DataSource = eziDebitTranTable
 
     End Sub

@@ -41,6 +41,7 @@ Public Class frmRestoreDeletedSessions
             ' The row just added is always the last one, so RowCount - 1 addresses it.
             With GridEX1.GetRow(GridEX1.RowCount - 1)
                 .BeginEdit()
+                .Cells("Selected").Value = False
                 .Cells("Class").Value = row.Item("Class").ToString
                 .Cells("Session").Value = row.Item("Sess").ToString
                 .Cells("Start").Value = row.Item("Start")

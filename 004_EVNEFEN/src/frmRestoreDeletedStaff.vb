@@ -38,6 +38,7 @@ Public Class frmRestoreDeletedStaff
             ' The row just added is always the last one.
             With GridEX1.GetRow(GridEX1.RowCount - 1)
                 .BeginEdit()
+                .Cells("Selected").Value = False
                 .Cells("Employee").Value = row.Item("Employee").ToString
                 .Cells("CentreEmployeesGUID").Value = row.Item("CentreEmployeesGUID")
                 .EndEdit()

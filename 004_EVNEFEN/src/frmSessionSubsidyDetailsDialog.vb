@@ -49,11 +49,11 @@ Public Class frmSessionSubsidyDetailsDialog
                                                         Inner Join CCSEnrolments as e On c.ChildrenGuid = e.ChildGuid
                                                             Where c.Visible = True And e.EnrolmentId = '{MySqlHelper.EscapeString(If(enrolmentId, ""))}'"))) = 0 Then
                          'it is not a child, never enrolled or deleted
-                         uiDispatcher.Invoke(Sub()
+                         Me.Invoke(New MethodInvoker(Sub()
                                                  btnPrintStatement.Visible = False
                                                  btnPrintEntitlementConfirmation.Visible = False
                                                  lblWarn.Visible = True
-                                             End Sub)
+                                             End Sub))
                      End If
                  End Sub)
     End Sub
@@ -88,13 +88,13 @@ Public Class frmSessionSubsidyDetailsDialog
             dt.Rows.Add(dr)
         Next
         ' The table is built on the calling thread and only the binding is done on the UI thread.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdSessionCares.DataSource = dt
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub LoadSubmissionDates()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 mnSubmissions.Items.Clear()
                                 For Each itm In SessionReports
                                     Dim item = DirectCast(mnSubmissions.Items.Add($"{itm.InitialSubmittedDateTime.ToLocalTime():dd/MM/yy HH:mm:ss}"), ToolStripItem)
@@ -103,7 +103,7 @@ Public Class frmSessionSubsidyDetailsDialog
                                 Next
 
                                 HighlightSelectedSessionReport()
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub HighlightSelectedSessionReport()
@@ -121,7 +121,7 @@ Public Class frmSessionSubsidyDetailsDialog
     End Sub
 
     Private Sub LoadTopHeader()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 txtReportDate.Text = $"{DateTimeUtils.ParseDateOrDefault(SelectedReport.SessionReportStartDate, SelectedReport.SessionReportStartDate):dd/MM/yyyy}"
                                 txtProcessingStatus.Text = CCSConstants.SessionReport.Statuses.All.GetOrDefault(SelectedReport.SessionReportProcessingStatus, SelectedReport.SessionReportProcessingStatus)
                                 txtFeeCharged.Text = $"$ {SelectedReport.WeeklyFeeChargedByService:n2}"
@@ -132,7 +132,7 @@ Public Class frmSessionSubsidyDetailsDialog
                                 ' Called inside the Invoke because it writes to the header text
                                 ' boxes.
                                 CalculateRecipientEntitlements()
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub LoadCareEntitlements()
@@ -169,9 +169,9 @@ Public Class frmSessionSubsidyDetailsDialog
             dt.Rows.Add(dtr)
         Next
 
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdEntitlements.DataSource = dt
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub OnSubmissionDatesClicked(ByVal sender As Object, ByVal e As EventArgs)
@@ -179,23 +179,23 @@ Public Class frmSessionSubsidyDetailsDialog
         ' This runs on the UI thread, where Dispatcher.Invoke executes its delegate inline, so no
         ' deadlock occurs.
         LoadUI()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 HighlightSelectedSessionReport()
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnMain.Enabled = False
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnMain.Enabled = True
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub grdSessionCares_SelectionChanged(sender As Object, e As EventArgs) Handles grdSessionCares.SelectionChanged

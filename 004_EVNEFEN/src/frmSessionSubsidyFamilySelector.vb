@@ -49,11 +49,18 @@ Public Class frmSessionSubsidyFamilySelector
         Return families
     End Function
 
+    ''' <summary>
+    ''' What the statement prints: the statement of entitlement.
+    ''' </summary>
+    Private Shared Sub StatementOfEntitlement(options As DordaNia.Reports.SubsidyReport.SubsidyReportOptions)
+        options.PrintStatementOfEntitlement = True
+    End Sub
+
     Private Async Sub btnPreview_Click(sender As Object, e As EventArgs) Handles btnPreview.Click
         Dim families = SelectedFamilies()
         If families Is Nothing Then Exit Sub
         Try
-            Await FamilyStatementReportGenerator.PreviewMultipleEntitlements(families, txtFromWeek.Text, txtToWeek.Text, Nothing)
+            Await FamilyStatementReportGenerator.PreviewMultipleEntitlements(families, txtFromWeek.Text, txtToWeek.Text, AddressOf StatementOfEntitlement)
         Catch ex As Exception
             Me.ShowErrorMessage(ex, "Unsuccessful")
         End Try
@@ -69,7 +76,7 @@ Public Class frmSessionSubsidyFamilySelector
         For Each family In families
             lblStatus.Text = $"Saving {family.GuardianName}..."
             Try
-                saved.Add(Await FamilyStatementReportGenerator.SaveToLocal(family, txtFromWeek.Text, txtToWeek.Text, Nothing, "PDF"))
+                saved.Add(Await FamilyStatementReportGenerator.SaveToLocal(family, txtFromWeek.Text, txtToWeek.Text, AddressOf StatementOfEntitlement, "PDF"))
             Catch ex As Exception
                 failed.Add($"{family.GuardianName}: {ex.Message}")
             End Try

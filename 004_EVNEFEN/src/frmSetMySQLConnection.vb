@@ -86,6 +86,7 @@ Public Class frmSetMySQLConnection
 
         ' The first centre and its first user. The new row's version is set one below the
         ' current one, so that the next start runs every upgrade step (CheckforUpdates) on it.
+        ' The user is made visible: the users screen lists only visible users.
         If CInt(gblDBConnector.GetSQLValue("Select Count(*) From CentreDetails")) = 0 Then
             Using objNewCentre As New frmNewCentreDetails
                 objNewCentre.ShowDialog()
@@ -94,6 +95,7 @@ Public Class frmSetMySQLConnection
                     Return False
                 End If
             End Using
+            gblDBConnector.ExecuteNonQuery("Update UserDetails Set Visible = True")
             DataStructure.WindBackDBVersion()
         End If
         lblStatus.Text = "Complete"

@@ -96,9 +96,9 @@ Public Class frmSmsNotificationList
         Next
 
         ' This method runs inside Task.Run, so the grid is bound back on the UI thread.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdList.DataSource = dtFamilies
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub btnSelectUsingFilter_Click(sender As Object, e As EventArgs)
@@ -142,23 +142,23 @@ Public Class frmSmsNotificationList
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnTop.Enabled = False
                                 pnGrid.Enabled = False
                                 pnBottom.Enabled = False
 
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnTop.Enabled = True
                                 pnGrid.Enabled = True
                                 pnBottom.Enabled = True
 
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     ''' <summary>

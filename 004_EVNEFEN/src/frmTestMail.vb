@@ -5,16 +5,11 @@ Imports DordaNia.Services.Interfaces
 Imports DordaNia.Services.Models.Mail
 
 Public Class frmTestMail
-    Private uiDispatcher As Dispatcher
     Private useEmailSettings As clsUserDefaults
     Private emailService As IEmailService
     Private TokenSource As CancellationTokenSource
 
     Private Sub frmTestMail_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' Captured on the UI thread during Load. Every Invoke below marshals back through it, so
-        ' it must be set before any logging.
-        uiDispatcher = Dispatcher.CurrentDispatcher
-
         Me.RunOnLoaded(
             Sub()
                 LoadEmailSettings()
@@ -49,28 +44,28 @@ Public Class frmTestMail
     End Sub
 
     Private Sub AddLogMessage(message As String)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 lstLog.Items.Add(message)
                                 ' Selecting the last entry keeps the newest message in view.
                                 lstLog.SelectedIndex = lstLog.Items.Count - 1
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 Panel1.Enabled = False
                 ' Hiding the control box stops the window being closed mid-send.
                 Me.ControlBox = False
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 Panel1.Enabled = True
                 Me.ControlBox = True
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
@@ -96,7 +91,7 @@ Public Class frmTestMail
         Finally
             ' Cancel is disabled after success or failure alike. It is re-enabled only once a
             ' token exists.
-            uiDispatcher.Invoke(Sub() btnCancel.Enabled = False)
+            Me.Invoke(New MethodInvoker(Sub() btnCancel.Enabled = False))
             FinishLongTask()
         End Try
     End Sub
@@ -121,7 +116,7 @@ Public Class frmTestMail
 
 
         TokenSource = New CancellationTokenSource()
-        uiDispatcher.Invoke(Sub() btnCancel.Enabled = True)
+        Me.Invoke(New MethodInvoker(Sub() btnCancel.Enabled = True))
 
         ' The token is checked only before the delegate starts. Cancelling later does not reach
         ' emailService.SendAsync, which receives no token.

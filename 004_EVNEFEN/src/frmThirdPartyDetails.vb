@@ -191,8 +191,8 @@ Public Class frmThirdPartyDetails
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
         If dr IsNot Nothing Then
-            ' The placeholder row has a null ID, so Delete does nothing for it.
-            If Not dr.IsNull("ID") Then
+            ' The placeholder row has an empty guid, so Delete does nothing for it.
+            If dr("ThirdPartiesGuid").ToString <> "" Then
                 ' Deletion is allowed only when no AccountTransactions row references this guid.
                 If NumCheck(gblDBConnector.GetSQLValue("select count(ThirdPartyGuid) from AccountTransactions where ThirdPartyGuid='" & SqlText(dr("ThirdPartiesGuid").ToString) & "' ")) = 0 Then
                     If MsgBox("Are you sure you want to delete " & dr("Organisation") & "?", vbYesNo, "Confirm") = MsgBoxResult.Yes Then

@@ -9,7 +9,9 @@ Public Class frmThirdPartyStatements
     Dim conn As MySqlConnection
     Private MyUserSettings As clsUserDefaults
     Dim PrintCCMSStatement As Boolean
-    Dim EmailFolder = "c:\KMReportOutput\"
+    ' The centre's own output folder (FileManager), where the family statements go too; a fixed
+    ' "c:\KMReportOutput\" is no folder under Mono.
+    Dim EmailFolder = FileManager.Instance.GetRootFolder & IO.Path.DirectorySeparatorChar
     Dim dtThirdParties As DataTable = Nothing
     Dim mEmailErrors As Boolean
     Dim Rpt As crtThirdPartyStatements
@@ -141,6 +143,7 @@ Public Class frmThirdPartyStatements
                 dr("ThirdPartyContact") = row("ThirdPartyContact")
                 dr("ChildrenGUID") = row("ChildrenGUID")
                 dr("ChildsName") = row("ChildsName")
+                dr("Email") = row("Email")
                 sLastChild = row("ThirdPartyGuid") & row("ChildrenGuid")
                 dr("ThirdPartyAmount") = obAmount
                 dr("ThirdPartyPayment") = 0
@@ -157,6 +160,7 @@ Public Class frmThirdPartyStatements
             myRow("ThirdPartyContact") = row("ThirdPartyContact")
             myRow("ChildrenGUID") = row("ChildrenGUID")
             myRow("ChildsName") = row("ChildsName")
+            myRow("Email") = row("Email")
 
             ' Entry type 16 rows are payments and reduce the balance; every other row adds
             ' ThirdPartyAmount. For example, an opening balance of 100, a charge of 50 and a
@@ -221,19 +225,18 @@ Public Class frmThirdPartyStatements
 
         ' Export to PDF
         If Destination = "PDF" Or Destination = "Email" Then
-            For Each dr As DataRow In statementData.Rows
+            ' One file and one mail for each third party, named by its organisation.
+            For Each dr As DataRow In statementData.DefaultView.ToTable(True, "ThirdPartiesGuid", "Organisation", "Email").Rows
 
-                ' The file is named by organisation, so every row of one organisation writes to
-                ' the same path.
                 newFileName = strOutputFolder & dr("Organisation") & ".pdf"
+                PrintToPDF(newFileName)
                 If Destination = "Email" Then
                     Dim emailAddress As String = String.Format("{0}", dr("Email"))
                     emailAddress = Trim(emailAddress).ToLower
 
-                    PrintToPDF(newFileName)
 
                     Try
-                        Dim rows = dtThirdParties.Select("ThirdPartiesGUID = '" & dr("ThirdPartyGuid") & "'")
+                        Dim rows = dtThirdParties.Select("ThirdPartiesGUID = '" & dr("ThirdPartiesGuid") & "'")
                         If rows.Length = 1 Then
                             ' Clears this party's earlier message so the column shows only errors
                             ' from this run.
@@ -248,7 +251,7 @@ Public Class frmThirdPartyStatements
                     Catch ex As Exception
 
                         gotError = True
-                        Dim rows = dtThirdParties.Select("ThirdPartiesGUID = '" & dr("ThirdPartyGuid") & "'")
+                        Dim rows = dtThirdParties.Select("ThirdPartiesGUID = '" & dr("ThirdPartiesGuid") & "'")
                         If rows.Length = 1 Then
                             If ex.InnerException IsNot Nothing Then
                                 rows(0)("Message") = ex.InnerException.Message

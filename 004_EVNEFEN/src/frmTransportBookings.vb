@@ -116,8 +116,9 @@ Public Class frmTransportBookings
         For Each gr As Janus.Windows.GridEX.GridEXRow In grdBookings.GetRows()
 
 
-            ' Rows with an empty first cell are removed instead of being saved.
-            If IsDBNull(gr.Cells(0).Value) Then
+            ' Rows with no child are removed instead of being saved. (The child's column led the
+            ' designer's layout, which the grid no longer has: the first column is now the key.)
+            If IsDBNull(gr.Cells("ChildGuid").Value) Then
                 gr.Delete()
                 Continue For
             End If

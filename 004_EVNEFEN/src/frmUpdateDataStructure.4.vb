@@ -105,6 +105,10 @@ Partial Public Class frmUpdateDataStructure
     Friend Sub CreateNewTables()
         butCreateNew_Click(butCreateNew, EventArgs.Empty)
         UpdateKMTables(0)
+        ' The first upgrade steps (CheckforUpdates) add columns to these two before later steps
+        ' create them; a new database has them from the start.
+        gblDBConnector.CreateTable("QKFSForecastTransactions", "QKFSForecastTransactionsGuid")
+        gblDBConnector.CreateTable("NSWStartStrongSettings", "NSWStartStrongSettingsGuid")
     End Sub
 
     Private Async Function ExecutePostDatabaseUpdateTasks() As Task

@@ -10,7 +10,6 @@ Imports System.Windows.Threading
 Public Class frmUploadAttendances
 
     Private dsAttendances As DataSet = New DataSet
-    Private dispatcherTimer As DispatcherTimer
     Private uiDispatcher As Dispatcher
 
     Private mSessionAttendances As clsSessionAttendances = New clsSessionAttendances()
@@ -47,13 +46,9 @@ Public Class frmUploadAttendances
 
 
         'IMPORTANT: code below needs to be delayed to avoid blocking the UI.
-        dispatcherTimer = New DispatcherTimer(TimeSpan.FromMilliseconds(1),
-                                              DispatcherPriority.Loaded,
-                                              Sub(ByVal sender2 As Object, e2 As EventArgs)
-                                                  ' The constructor starts the timer, so it is
-                                                  ' disabled first. This makes the address check run
-                                                  ' only once, after the form has loaded.
-                                                  dispatcherTimer.IsEnabled = False
+        Me.RunOnLoaded(Sub()
+                                                  ' The address check runs once, after the form has
+                                                  ' loaded.
                                                   If String.IsNullOrWhiteSpace(clsCentreDetails.PostCode) OrElse
                                                      String.IsNullOrWhiteSpace(clsCentreDetails.State) OrElse
                                                      String.IsNullOrWhiteSpace(clsCentreDetails.Street) OrElse
@@ -61,8 +56,7 @@ Public Class frmUploadAttendances
                                                       Me.ShowErrorMessage(String.Format("Opps, before you submit your lovely attendances, you need to update your address details at Centre Details.{0}Go there quickly, I will be waiting for you here ;)", Environment.NewLine), "Unsuccessful")
                                                       Close()
                                                   End If
-                                              End Sub,
-                                              uiDispatcher)
+                                              End Sub)
     End Sub
 
     Private Sub CheckExpiryDate()
@@ -356,7 +350,7 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
                 ' This runs on the worker thread started in SubmitSessionReport. Only the edits to
                 ' grid-bound rows are marshalled through uiDispatcher.
                 mSessionAttendances.UpdateTransactionsRecords(result, rows)
-                uiDispatcher.Invoke(Sub()
+                Me.Invoke(New MethodInvoker(Sub()
 
                                         For Each row In rows
 
@@ -375,18 +369,18 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
 
                                         Next
 
-                                    End Sub)
+                                    End Sub))
 
             Else
 
                 Dim errors As String = String.Join(Environment.NewLine, submissionResponse.Errors.Select(Function(m) $"[{m.Code}] {m.Message}"))
-                uiDispatcher.Invoke(Sub()
+                Me.Invoke(New MethodInvoker(Sub()
 
                                         For Each row In rows
                                             row("UploadError") = errors
                                         Next
 
-                                    End Sub)
+                                    End Sub))
 
                 blnHasSubmissionFailures = True
 
@@ -405,11 +399,11 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
         End If
 
         ' The error column is shown only when some submission failed.
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdTransactions.RootTable.Columns("UploadError").Visible = blnHasSubmissionFailures
                                 ' Step #4: Forces grid refresh, to trigger cell value change and apply new warning colours after upload or checking attendances.
                                 grdTransactions.Refresh()
-                            End Sub)
+                            End Sub))
 
     End Sub
 
@@ -486,7 +480,7 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
     ''' canCloseForm is set only after the UI thread has disabled the controls.
     ''' </summary>
     Private Sub BeginLongTaskRequested()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
 
                                 pnTop.Enabled = False
                                 btnUploadAttendances.Enabled = False
@@ -494,30 +488,30 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
                                 grdTransactions.Enabled = False
 
                                 UseWaitCursor = True
-                            End Sub)
+                            End Sub))
         canCloseForm = False
     End Sub
 
     Private Sub FinishLongTaskRequested()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnTop.Enabled = True
                                 btnUploadAttendances.Enabled = True
                                 btnClose.Enabled = True
                                 grdTransactions.Enabled = True
 
                                 UseWaitCursor = False
-                            End Sub)
+                            End Sub))
         canCloseForm = True
     End Sub
 
     Private Sub UpdateProcessingStatus(message As String, Optional isError As Boolean = False)
         'All UI elements should always be accessed from the UI thread
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
 
                                 lblProcessing.Text = message
                                 lblProcessing.BackColor = If(isError, Color.LightCoral, Color.Transparent)
 
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub ClearAttendanceUploadErrors()
@@ -814,7 +808,7 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
                             ' same enrolment and start date.
                             Dim noChangesFlag As Boolean = Not updatedSessions.Any(Function(s) s.EnrolmentId = enrolmentId AndAlso s.SessionReportStartDate = sessionReport.SessionReportStartDate)
 
-                            uiDispatcher.Invoke(Sub()
+                            Me.Invoke(New MethodInvoker(Sub()
                                                     Dim rows As DataRow() = dataTable.Select($"YearWeek = '{yearWeek}' And EnrolmentId = '{enrolmentId}'")
                                                     For Each row As DataRow In rows
                                                         row("NoChangesFlag") = noChangesFlag
@@ -822,7 +816,7 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
                                                         row("SessionReportLatestStatusCode") = latestSessionReportStatus.Status
                                                         row("SessionReportLatestChangeReason") = latestChangeReason
                                                     Next
-                                                End Sub)
+                                                End Sub))
 
                         End If
                     End Sub)
@@ -832,7 +826,7 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
         Dim anyMoreToUpload As Boolean = dataTable.Select("NoChangesFlag = False And SessionReportLatestStatusCode Not In ('WITHDR', 'MANUAL')").Count > 0
 
         UpdateProcessingStatus("Attendances checked, you can upload the attendances now, thanks ;)")
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 ' The filter is turned on only when some row still has
                                 ' NoChangesFlag False and a status other than WITHDR or MANUAL,
                                 ' the same rule the filter applies.
@@ -842,7 +836,7 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
                                 ' disabled until a check has run.
                                 btnUploadAttendances.Enabled = True
                                 btnToggleSelection.Enabled = True
-                            End Sub)
+                            End Sub))
     End Function
 
     Private Async Function DownloadCurrentSessionsReportForYearWeek(yearweek As String) As Task(Of IList(Of SessionReport))

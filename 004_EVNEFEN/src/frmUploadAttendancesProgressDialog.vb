@@ -23,7 +23,7 @@ Public Class frmUploadAttendancesProgressDialog
 #Region "Listen to the form loaded event"
         Me.RunOnLoaded(
             Sub()
-                uiDispatcher.Invoke(Sub() grdAttendances.DataSource = dtAttendances)
+                Me.Invoke(New MethodInvoker(Sub() grdAttendances.DataSource = dtAttendances))
 
                 ' Start the batch uploading process async
                 Task.Run(AddressOf StartUpload)
@@ -62,15 +62,15 @@ Public Class frmUploadAttendancesProgressDialog
     End Sub
 
     Private Sub IncrementProgressBar(ByVal value As Integer)
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pgbProgess.Increment(value)
                                 ' For example, after two full batches of 23 this shows "20 / 23".
                                 lblProgressCount.Text = String.Format("{0} / {1}", pgbProgess.Value, pgbProgess.Maximum)
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub UpdateStatusMessage(ByVal message As String)
-        uiDispatcher.Invoke(Sub() lblProgressMessage.Text = message)
+        Me.Invoke(New MethodInvoker(Sub() lblProgressMessage.Text = message))
     End Sub
 
     Private Sub ProcessReportSubmissionResponse(submitResponses As IEnumerable(Of SessionReportSubmissionResponse))
@@ -100,7 +100,7 @@ Public Class frmUploadAttendancesProgressDialog
             Next
         Next
 
-        uiDispatcher.Invoke(Sub() grdAttendances.Refresh())
+        Me.Invoke(New MethodInvoker(Sub() grdAttendances.Refresh()))
     End Sub
 #End Region
 
@@ -177,10 +177,10 @@ Public Class frmUploadAttendancesProgressDialog
         BeginLongTask()
         Try
 
-            uiDispatcher.Invoke(Sub()
+            Me.Invoke(New MethodInvoker(Sub()
                                     pgbProgess.Value = 0
                                     pgbProgess.Maximum = mSessionsReport.Count
-                                End Sub)
+                                End Sub))
 
             currentReportIndex = 0
             Do
@@ -204,7 +204,7 @@ Public Class frmUploadAttendancesProgressDialog
             Loop While reportsToUpload.Count > 0
 
             UpdateStatusMessage($"Session Report Submitted...")
-            uiDispatcher.Invoke(Sub() btnClose.Visible = True)
+            Me.Invoke(New MethodInvoker(Sub() btnClose.Visible = True))
 
         Catch ex As Exception
             ShowErrorMessage(Me, ex, "Unsuccessful")
@@ -224,9 +224,9 @@ Public Class frmUploadAttendancesProgressDialog
                 row("UploadStatus") = "Uploading..."
             Next
         Next
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 grdAttendances.Refresh()
-                            End Sub)
+                            End Sub))
 
         ' A failed call marks only this batch as failed and is not rethrown, so the remaining
         ' batches still upload. No responses are recorded for this batch, so the returned list can

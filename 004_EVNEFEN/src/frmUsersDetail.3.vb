@@ -201,6 +201,8 @@ Partial Public Class frmUsersDetail
 		If Not tcUserDetails.TabPages.Contains(tpCCSDetails) Then tcUserDetails.TabPages.Add(tpCCSDetails)
 		If Not tcUserDetails.TabPages.Contains(tpSupportingDocuments) Then tcUserDetails.TabPages.Add(tpSupportingDocuments)
 		If Not tcUserDetails.TabPages.Contains(tpGeneralDetails) Then tcUserDetails.TabPages.Add(tpGeneralDetails)
+		' Only personnel already at CCS (a linked user) can be removed from the provider.
+		btnRemoveFromCCSProvider.Visible = currentFormState = FormState.UpdateCCSDetails
   End Sub
 
   Private Sub chkPersonHasOwnerOperatedChildCare_CheckedChanged(sender As Object, e As EventArgs) Handles chkPersonHasOwnerOperatedChildCare.CheckedChanged
@@ -221,10 +223,13 @@ Partial Public Class frmUsersDetail
 
   Private Sub lnkShowPassword_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkShowPassword.LinkClicked
     txtKMPassword.UseSystemPasswordChar = False
-    Dim displayPasswordTimer As New Windows.Threading.DispatcherTimer(TimeSpan.FromSeconds(3), Windows.Threading.DispatcherPriority.Normal, Sub()
-                                                                                                                                               txtKMPassword.UseSystemPasswordChar = True
-                                                                                                                                               displayPasswordTimer.Stop()
-                                                                                                                                             End Sub, uiDispatcher)
+    ' A WinForms timer: Mono's message loop runs no WPF DispatcherTimer.
+    Dim displayPasswordTimer As New Timer With {.Interval = 3000}
+    AddHandler displayPasswordTimer.Tick, Sub()
+                                            txtKMPassword.UseSystemPasswordChar = True
+                                            displayPasswordTimer.Dispose()
+                                          End Sub
+    displayPasswordTimer.Start()
   End Sub
 
   Private Function CreateTopLevelPersonnelPayload() As CCSPersonnelUpdate

@@ -22,8 +22,8 @@ Partial Public Class frmUsersDetail
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
         If selectedRow Is Nothing Then Return
         If Me.ShowConfirm($"Do you like to delete the user {selectedRow("Name")}?") <> DialogResult.Yes Then Return
-        ' Users are hidden rather than removed, as the user list only shows visible users.
-        ExecuteUserCommand("Update UserDetails Set Visible = False Where UserDetailsGuid = @UserId")
+        ' Removed rather than hidden: the login reads every user row, hidden or not.
+        ExecuteUserCommand("Delete From UserDetails Where UserDetailsGuid = @UserId")
         ReloadUsers()
     End Sub
 

@@ -250,6 +250,15 @@ Partial Public Class frmWaitingListEntry
 
         grdDaysRequired.DropDowns("DropDownSessions").AutoSizeColumns()
 
+        ' The grid's design-time layout (day names, the sessions drop-down on SessionGuid) is not in
+        ' the form's resources, so the two columns get their lists here. Days run 0 = Sunday to 6.
+        For Each rwSession As DataRow In dtSessions.Rows
+            grdDaysRequired.RootTable.Columns("SessionGuid").ValueList.Add(rwSession("SessionsGuid"), rwSession("SessionName"))
+        Next
+        For DayNumber As Integer = 0 To 6
+            grdDaysRequired.RootTable.Columns("DayNumber").ValueList.Add(DayNumber, WeekdayName(DayNumber + 1, False, FirstDayOfWeek.Sunday))
+        Next
+
     End Sub
     Private Sub LoadPriorityCombo()
         dtPriorityCombo = Vars.gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PriorityName FROM Classifications WHERE TypeID = " & 10 & " ORDER BY Code")

@@ -250,7 +250,7 @@ Public Class frmWaitingListFamilies
 
         Dim dr As DataRow = Nothing
         If dgParents.SelectedRows.Count > 0 Then
-            dr = CType(dgParents.SelectedRows(0).DataBoundItem, DataRowView).Row
+            dr = TryCast(dgParents.SelectedRows(0).DataBoundItem, DataRowView)?.Row
         End If
         If dr IsNot Nothing Then
             SelectRow(dr)

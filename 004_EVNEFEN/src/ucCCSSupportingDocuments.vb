@@ -21,7 +21,7 @@ Public Class ucCCSSupportingDocuments
         End Get
         Set(value As Boolean)
             If uiDispatcher IsNot Nothing Then
-                uiDispatcher.Invoke(Sub() Me.gdSupportingDocuments.Visible = value)
+                Me.Invoke(New MethodInvoker(Sub() Me.gdSupportingDocuments.Visible = value))
             Else
                 gdSupportingDocuments.Visible = value
             End If
@@ -37,7 +37,7 @@ Public Class ucCCSSupportingDocuments
             _showUploadDocumentsButton = value
 
             If uiDispatcher IsNot Nothing Then
-                uiDispatcher.Invoke(Sub() Me.btnUploadDocuments.Visible = value)
+                Me.Invoke(New MethodInvoker(Sub() Me.btnUploadDocuments.Visible = value))
             Else
                 btnUploadDocuments.Visible = value
             End If

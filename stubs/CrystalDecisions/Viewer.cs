@@ -11,6 +11,7 @@ namespace CrystalDecisions.Windows.Forms
     {
         private readonly Label heading = new Label { Dock = DockStyle.Top, AutoSize = true, Padding = new Padding(4) };
         private readonly ComboBox tables = new ComboBox { Dock = DockStyle.Top, DropDownStyle = ComboBoxStyle.DropDownList };
+        private readonly Button export = new Button { Text = "Export", Dock = DockStyle.Top };
         private readonly DataGridView grid = new DataGridView
         {
             Dock = DockStyle.Fill, ReadOnly = true, AllowUserToAddRows = false, AllowUserToDeleteRows = false,
@@ -24,8 +25,24 @@ namespace CrystalDecisions.Windows.Forms
             Controls.Add(grid);
             Controls.Add(tables);
             Controls.Add(heading);
+            Controls.Add(export);
+            export.Click += (s, e) => ExportReport();
             grid.DataError += (s, e) => e.ThrowException = false;
             tables.SelectedIndexChanged += (s, e) => grid.DataSource = report?.Tables.ElementAtOrDefault(tables.SelectedIndex);
+        }
+
+        /// <summary>The viewer's export: asks for a PDF file and writes the report to it.</summary>
+        public void ExportReport()
+        {
+            if (report == null) return;
+            using (var dialog = new SaveFileDialog { Filter = "PDF (*.pdf)|*.pdf", FileName = report.Title + ".pdf" })
+            {
+                if (dialog.ShowDialog(this) != DialogResult.OK) return;
+                report.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile;
+                report.ExportOptions.ExportFormatType = CrystalDecisions.Shared.ExportFormatType.PortableDocFormat;
+                report.ExportOptions.DestinationOptions = new CrystalDecisions.Shared.DiskFileDestinationOptions { DiskFileName = dialog.FileName };
+                report.Export();
+            }
         }
 
         public int ActiveViewIndex { get; set; }
@@ -41,6 +58,8 @@ namespace CrystalDecisions.Windows.Forms
             {
                 source = value;
                 report = value is ICachedReport cached ? cached.CreateReport() : value as ReportDocument;
+                // Cleared as the viewer's form is disposed, maybe from the finalizer thread: leave the controls alone.
+                if (value == null) return;
                 var lines = report == null ? new string[0] : ReportText.Lines(report).TakeWhile(l => l != "");
                 heading.Text = string.Join("\n", lines);
                 tables.Items.Clear();

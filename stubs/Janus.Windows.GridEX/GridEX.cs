@@ -17,6 +17,7 @@ namespace Janus.Windows.GridEX
             Dock = DockStyle.Fill, VirtualMode = true, AllowUserToAddRows = false, AllowUserToDeleteRows = false,
             AllowUserToResizeRows = false, SelectionMode = DataGridViewSelectionMode.FullRowSelect, MultiSelect = false,
             EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2, RowHeadersVisible = false, BackgroundColor = SystemColors.Window,
+            ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize,   // a header font larger than the default still shows
         };
         object dataSource; string dataMember;
         IList list;
@@ -25,6 +26,7 @@ namespace Janus.Windows.GridEX
         readonly HashSet<GridEXRow> edited = new HashSet<GridEXRow>();
         GridEXRow pendingNew;
         int current = -1, busy;
+        DateTime cellClicked;
         bool initializing, syncing;
         InheritableBoolean allowEdit, allowAddNew, allowDelete, rowHeaders;
         SelectionMode selectionMode;
@@ -57,7 +59,14 @@ namespace Janus.Windows.GridEX
             view.CellToolTipTextNeeded += (s, e) => { var r = RowAt(e.RowIndex); if (r != null && e.ColumnIndex >= 0) e.ToolTipText = r.Cells.Existing(ColumnAt(e.ColumnIndex))?.ToolTipText; };
             view.CurrentCellChanged += (s, e) => { if (view.CurrentCell != null) current = view.CurrentCell.RowIndex; };
             view.SelectionChanged += (s, e) => { if (!syncing) SelectionChanged?.Invoke(this, e); };
-            view.CellClick += (s, e) => { if (RowAt(e.RowIndex) != null && e.ColumnIndex >= 0 && !view.IsCurrentCellInEditMode) view.BeginEdit(true); };
+            view.CellClick += (s, e) => { cellClicked = DateTime.Now; if (RowAt(e.RowIndex) != null && e.ColumnIndex >= 0 && !view.IsCurrentCellInEditMode) view.BeginEdit(true); };
+            view.CellContentClick += (s, e) =>
+            {
+                var c = ColumnAt(e.ColumnIndex);
+                if (c == null || !c.IsButton || RowAt(e.RowIndex) == null) return;
+                current = e.RowIndex;
+                columnButtonClick?.Invoke(this, new ColumnActionEventArgs(c));
+            };
             view.CellDoubleClick += (s, e) => { var r = RowAt(e.RowIndex); if (r != null) RowDoubleClick?.Invoke(this, new RowActionEventArgs(r)); };
             view.Click += (s, e) => OnClick(e);
             view.DoubleClick += (s, e) => OnDoubleClick(e);
@@ -73,6 +82,7 @@ namespace Janus.Windows.GridEX
             };
             view.EditingControlShowing += (s, e) =>
             {
+                e.Control.MouseDown -= EditorMouseDown; e.Control.MouseDown += EditorMouseDown;
                 if (!(e.Control is ComboBox cb)) return;
                 cb.DropDown -= ComboDropDown; cb.DropDown += ComboDropDown;
             };
@@ -171,9 +181,14 @@ namespace Janus.Windows.GridEX
 
         // ---- events the forms handle ----
         public event EventHandler<ColumnActionEventArgs> CellValueChanged, CellEdited, CellUpdated, DropDown;
-#pragma warning disable CS0067   // raised by no column here: which columns carry buttons was in the designer's layout, which is not to be had
-        public event EventHandler<ColumnActionEventArgs> ColumnButtonClick;
-#pragma warning restore CS0067
+        /// <summary>Which columns carried buttons was in the designer's layout, which is not to be had: a grid whose
+        /// form handles this gets one column of buttons of its own, "ButtonColumn", whose click raises it.</summary>
+        public event EventHandler<ColumnActionEventArgs> ColumnButtonClick
+        {
+            add { columnButtonClick += value; if (RootTable.Columns.Find("ButtonColumn") == null) AddColumn("ButtonColumn", null, true).Caption = ""; }
+            remove { columnButtonClick -= value; }
+        }
+        EventHandler<ColumnActionEventArgs> columnButtonClick;
         public event EventHandler<EditingCellEventArgs> EditingCell;
         public event EventHandler<RowLoadEventArgs> FormattingRow, LoadingRow;
         public event EventHandler<RowActionEventArgs> RowDoubleClick;
@@ -193,6 +208,7 @@ namespace Janus.Windows.GridEX
             if (list is IBindingList old) old.ListChanged -= ListChanged;
             object src = dataSource; string member = dataMember ?? "";
             if (src is DataSet ds && member.Length == 0 && ds.Tables.Count > 0) src = ds.Tables[0];
+            if (src is DataTable dt && member == dt.TableName) member = "";   // a table source named by its own DataMember
             list = src == null ? null : ListBindingHelper.GetList(src, member) as IList;
             var props = list == null ? new PropertyDescriptorCollection(null)
                 : (list as ITypedList)?.GetItemProperties(null) ?? ListBindingHelper.GetListItemProperties(list);   // Mono has no (source, member, accessors) form
@@ -314,9 +330,9 @@ namespace Janus.Windows.GridEX
         }
 
         // ---- columns ----
-        internal GridEXColumn AddColumn(string key, PropertyDescriptor prop)
+        internal GridEXColumn AddColumn(string key, PropertyDescriptor prop, bool button = false)
         {
-            var c = new GridEXColumn(this, key, prop);
+            var c = new GridEXColumn(this, key, prop) { IsButton = button };
             RootTable.Columns.Add(c);
             RebuildColumn(c);
             SyncRows();
@@ -333,6 +349,7 @@ namespace Janus.Windows.GridEX
             if (c.HasValueList)
                 v = new DataGridViewComboBoxColumn { DataSource = c.ValueList.ToList(), ValueMember = "Value", DisplayMember = "Text", DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing };
             else if (c.IsCheckBox) v = new DataGridViewCheckBoxColumn();
+            else if (c.IsButton) v = new DataGridViewButtonColumn { Text = "...", UseColumnTextForButtonValue = true };
             else { v = new DataGridViewTextBoxColumn(); if (c.DataType != null) v.ValueType = c.DataType; }
             v.Name = c.Key; v.HeaderText = c.Caption; v.Visible = c.Visible; v.Tag = c;
             v.SortMode = DataGridViewColumnSortMode.Programmatic;
@@ -438,6 +455,7 @@ namespace Janus.Windows.GridEX
 
         void Pushed(int index, GridEXColumn c, object value)
         {
+            if (c != null && c.HasValueList && c.ValueList.ValueOfText(value) is GridEXValueListItem picked) value = picked.Value;   // Mono's list cell hands back the text picked
             if (index == shown.Count && view.AllowUserToAddRows) NewRow();   // typing into the empty last row starts a record
             var r = RowAt(index);
             if (r == null || c == null || Equals(r.GetValue(c) is DBNull ? null : r.GetValue(c), value)) return;   // leaving a cell unchanged is no edit
@@ -449,6 +467,13 @@ namespace Janus.Windows.GridEX
             CellValueChanged?.Invoke(this, a);
             CellEdited?.Invoke(this, a);
             CellUpdated?.Invoke(this, a);
+        }
+
+        /// <summary>A click starts editing the cell, so the second click of a double click on a row lands on the editor.</summary>
+        void EditorMouseDown(object sender, MouseEventArgs e)
+        {
+            var r = GetRow();
+            if (r != null && (DateTime.Now - cellClicked).TotalMilliseconds <= SystemInformation.DoubleClickTime) RowDoubleClick?.Invoke(this, new RowActionEventArgs(r));
         }
 
         void ComboDropDown(object sender, EventArgs e) { var c = ColumnAt(view.CurrentCell?.ColumnIndex ?? -1); if (c != null) DropDown?.Invoke(this, new ColumnActionEventArgs(c)); }

@@ -105,6 +105,9 @@ namespace Janus.Windows.GridEX
         public GridEXValueListItem Add(GridEXValueListItem item) { items.Add(item); Changed?.Invoke(this, EventArgs.Empty); return item; }
         public void Clear() { items.Clear(); Changed?.Invoke(this, EventArgs.Empty); }
         internal string TextOf(object value) => items.FirstOrDefault(i => Conditions.Same(value, i.Value))?.Text;
+        /// <summary>The item whose text this is, when it is no item's value.</summary>
+        internal GridEXValueListItem ValueOfText(object text) =>
+            text is string t && !items.Any(i => Conditions.Same(t, i.Value)) ? items.FirstOrDefault(i => i.Text == t) : null;
         public IEnumerator<GridEXValueListItem> GetEnumerator() => items.GetEnumerator();
         IEnumerator IEnumerable.GetEnumerator() => items.GetEnumerator();
     }
@@ -132,6 +135,7 @@ namespace Janus.Windows.GridEX
         public bool Visible { get => visible; set { visible = value; if (view != null) view.Visible = value; } }
         public EditType EditType { get => editType; set { editType = value; grid.RebuildColumn(this); } }
         internal bool IsCheckBox => EditType == EditType.CheckBox || DataType == typeof(bool);
+        internal bool IsButton { get; set; }
     }
 
     public class GridEXColumnCollection : IEnumerable<GridEXColumn>

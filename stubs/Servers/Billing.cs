@@ -57,7 +57,8 @@ namespace Servers
                 var added = sent is JObject o ? (JObject)o.DeepClone() : new JObject { { "items", sent } };
                 if (Store.Field(added, "id") == null) added["id"] = Guid.NewGuid().ToString();
                 added["createdOn"] = Program.Stamp();
-                return Reply.Json(201, Store.Add(set, added));
+                // The QKFS API answers a forecast or acquittal it takes with 200 OK (201 Created tells the 2023 screens it was lodged before).
+                return Reply.Json(request.Service == "qkfs" ? 200 : 201, Store.Add(set, added));
             }
 
             switch (request.Method)

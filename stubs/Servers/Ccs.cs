@@ -119,7 +119,10 @@ namespace Servers
             var known = match.Count == 0 ? null : Store.Find(set, match);
             if (known != null)
             {
+                int.TryParse((string)known["occurrenceNumber"], out var occurrence);
                 Store.Merge(known, sent);
+                if (resource == "enrolments") Enrolment(known, occurrence + 1);
+                if (resource == "personnelprofiles") Personnel(known, sent);
                 known["lastUpdatedDateTime"] = Program.Stamp();
                 return (200, known);
             }
@@ -129,7 +132,34 @@ namespace Servers
                 item[key.Field] = Store.Next(set, 1000000001).ToString();
             item["createdDateTime"] = item["lastUpdatedDateTime"] = Program.Stamp();
             if (resource == "sessionreports") item["initialSubmittedDateTime"] = item["createdDateTime"];
+            if (resource == "enrolments") Enrolment(item, 1);
+            if (resource == "personnelprofiles") Personnel(item, sent);
             return (201, Store.Add(set, item));
+        }
+
+        /// <summary>CCS reads a personnel's provider and service roles back as one list of roles; a role
+        /// sent again (by its type) takes the place of the one kept.</summary>
+        private static void Personnel(JObject item, JObject sent)
+        {
+            var roles = item["Roles"] as JArray ?? new JArray();
+            var services = (sent["Services"] as JArray ?? new JArray()).OfType<JObject>();
+            foreach (var role in (sent["ProviderRoles"] as JArray ?? new JArray()).Concat(services.SelectMany(s => s["Roles"] as JArray ?? new JArray())).OfType<JObject>())
+            {
+                roles.Where(r => (string)r["type"] == (string)role["type"]).ToList().ForEach(r => r.Remove());
+                roles.Add(role.DeepClone());
+            }
+
+            item["Roles"] = roles;
+        }
+
+        /// <summary>CCS numbers each notice on an enrolment as an occurrence of its own, reads its start and end
+        /// dates back as the arrangement's, and holds a new enrolment pending the family's confirmation.</summary>
+        private static void Enrolment(JObject item, int occurrence)
+        {
+            item["occurrenceNumber"] = occurrence;
+            item["arrangementStartDate"] = item["startDate"];
+            item["arrangementEndDate"] = item["endDate"];
+            if ((string)item["status"] == null) item["status"] = "PENDIN";
         }
 
         /// <summary>A $batch of POSTs, each part answered in turn as an HTTP message of its own.</summary>
@@ -253,6 +283,8 @@ namespace Servers
 
             if (CcmsQueries.TryGetValue(op, out var query))
             {
+                // What the department and the agencies make (IS cases, payments, messages) reaches it as a POST of the item.
+                if (request.Method == "POST" && sent[query.Item] is JObject made) Store.Add("ccms:" + query.Set, (JObject)made.DeepClone());
                 var criteria = Store.Equal(request.Query.AllKeys.Where(k => k != null && !CcmsPaging.Contains(k)).Select(k => new KeyValuePair<string, string>(k, request.Query[k])));
                 answer[query.List] = new JObject { { query.Item, new JArray(Store.Items("ccms:" + query.Set).Where(i => Store.Matches(i, criteria))) } };
                 answer["LastPage"] = "true";

@@ -78,9 +78,18 @@ namespace Servers
 
         private static readonly string[] PaymentFields =
         {
-            "CustomerName", "DebitDate", "EzidebitCustomerID", "PaymentAmount", "PaymentID", "PaymentMethod", "PaymentReference", "ScheduledAmount",
-            "YourGeneralReference", "YourSystemReference"
+            "CustomerName", "DebitDate", "EzidebitCustomerID", "PaymentAmount", "PaymentID", "PaymentMethod", "PaymentReference", "PaymentStatus",
+            "ScheduledAmount", "SettlementDate", "YourGeneralReference", "YourSystemReference"
         };
+
+        /// <summary>The bank settles a payment on its debit date: until then it waits (W), from then it is successful (S).</summary>
+        private static JObject Settled(JObject payment)
+        {
+            var due = DateTime.TryParse((string)payment["DebitDate"], CultureInfo.InvariantCulture, DateTimeStyles.None, out var date) && date.Date <= DateTime.Today;
+            payment["PaymentStatus"] = due ? "S" : "W";
+            payment["SettlementDate"] = due ? payment["DebitDate"] : JValue.CreateNull();
+            return payment;
+        }
 
         /// <summary>EziDebit's customer and payment calls, kept per digital key.</summary>
         private static XElement EziDebit(string op, Func<string, string> arg)
@@ -168,10 +177,11 @@ namespace Servers
                                  ("YourSystemReference", "eq", "YourSystemReference"), ("DebitDate", "ge", "DateFrom"), ("DebitDate", "le", "DateTo")
                              })
                         if (!string.IsNullOrEmpty(arg(argument))) criteria.Add((field, op2, arg(argument)));
-                    return EziResponse(op, new XElement(Ezi + "Data", payments.Where(p => Store.Matches(p, criteria)).Select(p => Fields(Ezi + "Payment", p, PaymentFields))), 0, null);
+                    return EziResponse(op, new XElement(Ezi + "Data", payments.Where(p => Store.Matches(p, criteria)).Select(p => Fields(Ezi + "Payment", Settled(p), PaymentFields))), 0, null);
                 case "GetPaymentDetail":
                     var payment = payments.FirstOrDefault(p => (string)p["PaymentReference"] == arg("PaymentReference")) ?? throw new InvalidOperationException("Payment not found.");
-                    return EziResponse(op, Fields(Ezi + "Data", payment, "DebitDate", "PaymentAmount", "PaymentID", "PaymentMethod", "PaymentReference", "ScheduledAmount", "YourGeneralReference", "YourSystemReference"), 0, null);
+                    return EziResponse(op, Fields(Ezi + "Data", Settled(payment), "DebitDate", "PaymentAmount", "PaymentID", "PaymentMethod", "PaymentReference", "PaymentStatus",
+                        "ScheduledAmount", "SettlementDate", "YourGeneralReference", "YourSystemReference"), 0, null);
                 case "ProcessRefund":
                     var refunded = payments.FirstOrDefault(p => (string)p["PaymentID"] == arg("PaymentID")) ?? throw new InvalidOperationException("Payment not found.");
                     var refund = new JObject { { "RefundPaymentID", Store.Next("ezidebit:refunds", 900001) }, { "BankReceiptID", arg("BankReceiptID") }, { "RefundAmountInCents", arg("RefundAmountInCents") } };

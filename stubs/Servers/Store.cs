@@ -65,6 +65,9 @@ namespace Servers
             return next;
         }
 
+        /// <summary>The last number a series handed out (0 before the first).</summary>
+        public static long Current(string series) => (long?)_data["counters"]?[series] ?? 0;
+
         public static JToken Field(JObject item, string name) =>
             item.Properties().FirstOrDefault(p => string.Equals(p.Name, name, StringComparison.OrdinalIgnoreCase))?.Value;
 

@@ -45,6 +45,8 @@ namespace Servers
                 }))));
             }
 
+            // The third-party integration upload is authorised by the centre's key header, not a token.
+            if (path == "/api/integrations/data/upload" && !string.IsNullOrWhiteSpace(request.Headers["x-api-key"])) return Upload(request, path, sent);
             if (!Program.HasToken("vendor", request)) return Message(401, "No valid access token.");
             var centreId = request.Headers["centre-id"] ?? request.Query["centreid"];
 
@@ -60,11 +62,14 @@ namespace Servers
             {
                 var kept = Store.Find("vendor:centres", new[] { ("Id", "eq", m.Groups["id"].Value) });
                 if (kept == null) return Message(404, "Centre not found.");
-                // Only what the centre was sent: no support or kiosk expiry date is kept, so none is answered.
+                // Only what the centre was sent: no support or kiosk expiry date is kept, so none is answered;
+                // the kiosk key and type are the ones in the centre's own details (its CentreBundle).
+                var bundle = Program.ParseJson((string)kept["CentreBundle"] ?? "{}") as JObject ?? new JObject();
                 return Reply.Json(200, new JObject
                 {
                     { "Centre", new JObject
                     {
+                        { "KMKioskKey", bundle["KMKioskDigitalKey"] }, { "KioskType", bundle["KioskType"] },
                         { "KMVersion", kept["VersionNo"] }, { "PaymentGatewayCustomerId", kept["PaymentGatewayCustomerId"] },
                         { "PaymentGatewayReference", kept["PaymentGatewayReference"] }, { "OnlineBookingsEnabled", Store.Items("vendor:online-centres").Any(c => (string)c["id"] == m.Groups["id"].Value) }
                     } },
@@ -114,7 +119,18 @@ namespace Servers
                 return Upload(request, path, sent);
 
             if ((m = Regex.Match(path, "^/api/server-sync/bookings/week-without-signatures/(?<week>[^/]+)$")).Success)
-                return Reply.Json(200, new JObject { { "bookings", new JArray(Bookings().Where(b => Store.Matches(b, new[] { ("yearWeek", "eq", m.Groups["week"].Value) }))) } });
+            {
+                // As the kiosk server answers: every booking with its sign-in, sign-out and archive fields, and the
+                // number of the last change made to the bookings.
+                var week = Bookings().Where(b => Store.Matches(b, new[] { ("yearWeek", "eq", m.Groups["week"].Value) })).Select(b =>
+                {
+                    var reply = (JObject)b.DeepClone();
+                    foreach (var field in new[] { "signInDateTime", "signOutDateTime", "attendanceStatus" }) if (reply[field] == null) reply[field] = null;
+                    if (reply["isArchived"] == null) reply["isArchived"] = false;
+                    return reply;
+                });
+                return Reply.Json(200, new JObject { { "bookings", new JArray(week) }, { "lastChangesId", Store.Current("vendor:booking-changes") } });
+            }
 
             if ((m = Regex.Match(path, "^/api/v2/server-sync/bookings/signatures/week/(?<week>[^/]+)$")).Success)
                 return Reply.Json(200, new JArray(Store.Items("vendor:signatures").Where(s => (string)s["yearWeek"] == m.Groups["week"].Value)));
@@ -127,6 +143,7 @@ namespace Servers
                 var booking = Booking(m.Groups["id"].Value);
                 if (booking == null) return Message(404, "Booking not found.");
                 if (sent is JObject changes) Store.Merge(booking, changes);
+                Store.Next("vendor:booking-changes", 1);
                 return Reply.Json(200, booking);
             }
 
@@ -215,6 +232,7 @@ namespace Servers
                 count++;
             }
 
+            if (count > 0) Store.Next("vendor:booking-changes", 1);
             return Envelope(true, new JObject { { "bookings", count } });
         }
 

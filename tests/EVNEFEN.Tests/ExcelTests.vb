@@ -32,6 +32,8 @@ Public Class ExcelTests
             GetType(frmQLDCensus).GetMethod("butCreateExcellFile_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form.butCreateExcellFile, EventArgs.Empty})
             file = form.lblAttachMessage2.Text.Substring("Name of file is ".Length)
         End Using
+        ' Mono opens the backslashes of this Windows name as folders (MONO_IOMAP); it is read and removed there.
+        file = file.Replace("\"c, IO.Path.DirectorySeparatorChar)
 
         Try
             Using package As New ExcelPackage(New FileInfo(file))

@@ -14,7 +14,7 @@ Public Class StandInServers
     Public Shared ReadOnly DataDir As String = If(Environment.GetEnvironmentVariable("EVNEFEN_STUBS_DIR"), "/tmp/evnefen-stubs")
 
     Public Sub New()
-        Dim root = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Dim root = New DirectoryInfo(Path.GetDirectoryName(GetType(StandInServers).Assembly.Location))
         While Not File.Exists(Path.Combine(root.FullName, "scripts", "servers.sh"))
             If root.Parent Is Nothing Then Throw New FileNotFoundException("scripts/servers.sh is not above the tests.")
             root = root.Parent

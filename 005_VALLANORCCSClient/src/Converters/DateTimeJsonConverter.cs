@@ -19,6 +19,13 @@ namespace VALLANOR.CCS.Client.Converters
         public override object ReadJson(JsonReader reader, Type objectType, object existingValue, JsonSerializer serializer)
         {
             var isNullable = Nullable.GetUnderlyingType(objectType) != null;
+            // A DateTimeOffset property (a timestamp) takes the date read as an offset.
+            var value = ReadDate(reader, isNullable);
+            return value is DateTime date && (Nullable.GetUnderlyingType(objectType) ?? objectType) == typeof(DateTimeOffset) ? new DateTimeOffset(date) : value;
+        }
+
+        private static object ReadDate(JsonReader reader, bool isNullable)
+        {
 
             switch (reader.TokenType)
             {

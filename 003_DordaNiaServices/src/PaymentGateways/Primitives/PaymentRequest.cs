@@ -39,13 +39,14 @@ namespace DordaNia.Services.PaymentGateways.Primitives
         }
 
         /// <summary>
-        /// A new reference made of the date and the transaction id (a new id when none is set),
-        /// cut to the gateway's maximum length.
+        /// A new reference that names the customer it debits, "f=" and the start of CustomerId (the
+        /// family) up to a "#", as the program's payment restore reads it; then the date and the
+        /// transaction id (a new id when none is set), cut to the gateway's maximum length.
         /// </summary>
         public string GenerateReferenceCode(int maxLength)
         {
             var id = (TransactionId ?? Guid.NewGuid().ToString()).Replace("-", string.Empty);
-            return $"{DateTime.Today:yyyyMMdd}{id}".TakeFirst(maxLength);
+            return $"f={(CustomerId ?? string.Empty).TakeFirst(8)}#{DateTime.Today:yyyyMMdd}{id}".TakeFirst(maxLength);
         }
     }
 

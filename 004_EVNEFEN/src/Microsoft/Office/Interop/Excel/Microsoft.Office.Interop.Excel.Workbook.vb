@@ -49,14 +49,17 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
         ''' <summary>
         ''' Writes the workbook to Filename, which becomes its file. An existing file is replaced.
-        ''' The other arguments are not read.
+        ''' The other arguments are not read. A Windows name such as "C:\Folder\File.xls" is
+        ''' written where Mono opens it (backslashes as folders, MONO_IOMAP), and that folder is
+        ''' made, since Mono's Directory.CreateDirectory made the caller's folder under the whole name.
         ''' </summary>
         Public Sub SaveAs(Filename As Object, Optional FileFormat As Object = Nothing, Optional Password As Object = Nothing,
                           Optional WriteResPassword As Object = Nothing, Optional ReadOnlyRecommended As Object = Nothing,
                           Optional CreateBackup As Object = Nothing, Optional AccessMode As XlSaveAsAccessMode = XlSaveAsAccessMode.xlNoChange,
                           Optional ConflictResolution As Object = Nothing, Optional AddToMru As Object = Nothing,
                           Optional TextCodepage As Object = Nothing, Optional TextVisualLayout As Object = Nothing, Optional Local As Object = Nothing)
-            Dim file As New FileInfo(CStr(Filename))
+            Dim file As New FileInfo(CStr(Filename).Replace("\"c, Path.DirectorySeparatorChar))
+            file.Directory.Create()
             _package.SaveAs(file)
             _FullName = file.FullName
         End Sub

@@ -1,0 +1,483 @@
+Imports System.Reflection
+Imports EVNEFEN
+Imports MySql.Data.MySqlClient
+
+' The accounts and payments jobs (J21 to J24, J35), each on a centre of its own: the database, its
+' tables and the first centre made by the program's setup, then a class, a session, a family with
+' a child and a payment type. They work on the program's globals, so they run one at a time with
+' the other database tests.
+<Collection("Program database")>
+Public Class JobsAccountsTests
+    Implements IClassFixture(Of StandInServers), IDisposable
+
+    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
+    Private Const Week As String = "2611"
+    Private ReadOnly Monday As Date = #3/16/2026#
+    Private Db As String
+    Private ClassGuid, SessionGuid, FamilyGuid, ChildGuid, CashGuid As String
+    ' What the message boxes said, in order.
+    Private ReadOnly Messages As New List(Of String)
+
+    ' Closes each modal window (message boxes, the new centre form's own steps) from its own loop.
+    Private Class ModalHandler
+        Implements IDisposable
+        Private ReadOnly timer As New Timer With {.Interval = 100}
+
+        Public Sub New(action As Action(Of Form))
+            AddHandler timer.Tick, Sub()
+                                       timer.Stop()
+                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
+                                           action(f)
+                                       Next
+                                       timer.Start()
+                                   End Sub
+            timer.Start()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            timer.Dispose()
+        End Sub
+    End Class
+
+    Private Function CloseAndKeep() As ModalHandler
+        Return New ModalHandler(Sub(f)
+                                    ' Mono's message box draws its text, which it keeps in msgbox_text.
+                                    Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)
+                                    Messages.Add(f.Text & ": " & If(text, String.Join(" ", Texts(f)).Trim()))
+                                    f.Close()
+                                End Sub)
+    End Function
+
+    Private Shared Iterator Function Texts(c As Control) As IEnumerable(Of String)
+        For Each child As Control In c.Controls
+            Yield child.Text
+            For Each t In Texts(child)
+                Yield t
+            Next
+        Next
+    End Function
+
+    Private Shared Sub Execute(connection As String, ParamArray sql As String())
+        Using conn As New MySqlConnection(connection)
+            conn.Open()
+            For Each s In sql
+                Using cmd As New MySqlCommand(s, conn)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    Private Shared Function Rows(sql As String) As DataRow()
+        Return gblDBConnector.GetDataTable(sql).Rows.Cast(Of DataRow).ToArray()
+    End Function
+
+    ' A new centre as the first start makes it, in week 2611, with the Koalas class and its Full
+    ' day session ($100, 9:00 to 17:00), the Smith family and their child Bella, Cash among the
+    ' payment types and no BCP support.
+    Private Sub NewCentre(name As String)
+        Db = "evnefen_jobsaccounts_" & name
+        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
+        gblXMLDB = New XMLDBNEW
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmNewCentreDetails Then
+                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
+                                                find("txtCentreName").Text = "Sunny Days"
+                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
+                                                find("txtUserFirstname").Text = "Gina"
+                                                find("txtUserSurname").Text = "Five"
+                                                find("txtLoginName").Text = "gina"
+                                                find("txtLoginPassword").Text = "sunny55"
+                                                find("txtLoginPasswordConfirm").Text = "sunny55"
+                                                CType(find("butOK"), Button).PerformClick()
+                                            Else
+                                                f.Close()
+                                            End If
+                                        End Sub),
+              form As New frmSetMySQLConnection()
+            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
+        End Using
+        Using modal As New ModalHandler(Sub(f) f.Close())
+            If Not clsCentreDetails.RefreshCentreDetails() Then
+                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
+                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
+            End If
+        End Using
+        ClassGuid = Guid.NewGuid().ToString()
+        SessionGuid = Guid.NewGuid().ToString()
+        FamilyGuid = Guid.NewGuid().ToString()
+        ChildGuid = Guid.NewGuid().ToString()
+        CashGuid = Guid.NewGuid().ToString()
+        Execute(gblConnectionString,
+                $"UPDATE CentreDetails SET YearWeek = '{Week}', EmailAddress = 'office@sunny.example'",
+                $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, TypeOfCare) VALUES ('{ClassGuid}', 1, 'KOALA', 'Koalas', 1, 0), ('{CashGuid}', 3, 'CASH', 'Cash', 1, NULL)",
+                $"INSERT INTO Sessions (SessionsGuid, Name, ClassGuid, Start, Finish, Hours, Cost, Visible) VALUES ('{SessionGuid}', 'Full day', '{ClassGuid}', '2026-01-01 09:00', '2026-01-01 17:00', 8, 100, 1)",
+                $"INSERT INTO Families (FamilyGuid, GuardiansSurname, GuardiansFirstName, Email, Visible) VALUES ('{FamilyGuid}', 'Smith', 'Jo', 'jo@family.example', 1)",
+                $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Gender, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Bella', 'Smith', 'F', 1)")
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        ' The 2020 business continuity support turned off, as the centre details screen does.
+        CentreSettingsManager.Initialise()
+        CentreSettingsManager.SaveValue("BCPPaymentsEnabled", False)
+        clsCentreDetails.KMLoginFirstName = "Gina"
+        clsCentreDetails.KMLoginLastName = "Five"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Db IsNot Nothing Then Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
+    End Sub
+
+    ' The grid stand-in draws through a DataGridView: editing one of its cells is the user's edit.
+    Private Shared Sub Edit(grid As Janus.Windows.GridEX.GridEX, row As Integer, key As String, value As Object)
+        Dim view = grid.Controls.OfType(Of DataGridView)().Single()
+        view.CurrentCell = view(view.Columns(key).Index, row)
+        view.CurrentCell.Value = value
+    End Sub
+
+    <Fact>
+    Public Sub J21_AWeekEnteredOnTheAccountScreenAndAReceiptForItLeaveTheFamilyOwingTheRest()
+        NewCentre("j21")
+        MailToTheSink()
+        gblChildGuid = Guid.Parse(ChildGuid)
+        Using modal = CloseAndKeep(), accounts As New frmAccountEntry()
+            accounts.Show()
+            Assert.Equal(Week, CStr(accounts.grdAccount.GetRow().Cells("YearWeek").Value))
+
+            ' The week: the Full day session on the Tuesday row.
+            Using entry As New frmAccountEntryWeek(Guid.Parse(ChildGuid), Week, TypeOfCare.LongDayCare)
+                entry.Show()
+                Assert.Equal(5, entry.grdTransactions.RowCount)
+                Edit(entry.grdTransactions, 1, "EntryGuid", SessionGuid)
+                entry.btnOk.PerformClick()
+            End Using
+            Dim fee = Rows($"Select TransDate, Amount, Description From AccountTransactions Where ChildGuid = '{ChildGuid}' And EntryType = 2").Single()
+            Assert.Equal(Monday.AddDays(1), CDate(fee("TransDate")))
+            Assert.Equal(100D, CDec(fee("Amount")))
+            accounts.btnRefresh.PerformClick()
+            Assert.Equal(100D.ToString("n2"), accounts.txtFamilyBalance.Text)
+
+            ' A receipt of 40 in cash for Bella on the Wednesday.
+            Using receipt As New frmAccountEntryReceiptsAddNew(Guid.Parse(ChildGuid), Week, Guid.Parse(FamilyGuid))
+                receipt.Show()
+                receipt.cmbDate.SelectedIndex = 2
+                receipt.cmbPaymentType.SelectedValue = CashGuid
+                Edit(receipt.grdReceipts, 0, "AmountPaid", 40D)
+                Assert.Equal("40", receipt.txtReceiptTotal.Text)
+                receipt.btnSave.PerformClick()
+            End Using
+            Dim paid = Rows($"Select ReceiptNo, TotalAmount, ReceiptDate From Receipt Where FamilyGuid = '{FamilyGuid}'").Single()
+            Assert.Equal(40D, CDec(paid("TotalAmount")))
+            Assert.Equal(Monday.AddDays(2), CDate(paid("ReceiptDate")))
+            accounts.btnRefresh.PerformClick()
+            Assert.Equal(60D.ToString("n2"), accounts.txtFamilyBalance.Text)
+
+            ' The receipts viewer lists it for the week.
+            Using viewer As New frmAccountEntryReceiptsViewer(Guid.Parse(ChildGuid), Week, Guid.Parse(FamilyGuid))
+                viewer.Show()
+                Assert.Equal(1, viewer.grdHeader.RowCount)
+                Assert.Equal(40D, CDec(viewer.grdHeader.GetRow(0).Cells("TotalAmount").Value))
+            End Using
+
+            ' The family's statement, mailed to Jo from the print options.
+            Dim since = Date.Now.AddSeconds(-1)
+            Using options As New frmAccountEntryPrintOptions With {.SingleFamilyGuid = FamilyGuid}
+                options.Show()
+                options.chkTransactions.Checked = True
+                options.butEmail.PerformClick()
+                WaitFor(Function() options.IsDisposed OrElse Messages.Any())
+            End Using
+            Assert.True(Messages.Count = 0, String.Join("|", Messages))
+            Dim mail = Assert.Single(MailsTo("jo@family.example", since))
+            Assert.Contains("Smith Jo - Family Statement", mail)
+            Assert.Contains(".pdf", mail)
+            accounts.Close()
+        End Using
+    End Sub
+
+    ' Pumps the window messages until the condition holds (the form awaits work of its own).
+    Private Sub WaitFor(condition As Func(Of Boolean))
+        Dim until = Date.Now.AddSeconds(60)
+        While Not condition() AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        If Not condition() AndAlso Db IsNot Nothing Then Console.WriteLine("DBG " & String.Join(";", Rows("Select KMStatus, EziPaymentId, EziPaymentStatus, KMReceiptId, EziSettlementDate From EziDebitTransactions").Select(Function(r) String.Join(",", r.ItemArray))))
+        Assert.True(condition(), "timed out; " & String.Join("|", Messages))
+    End Sub
+
+    ' Bella's Tuesday of the centre's week, priced as generating the week (J16) leaves it.
+    Private Sub BookTuesday()
+        Execute(gblConnectionString, $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, EntryGuid, Amount, FeeGenerated, TypeOfCare) VALUES
+                    ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '{Week}', '2026-03-17', 2, '{SessionGuid}', 100, 1, 0)")
+    End Sub
+
+    ' What Bella owes over all her weeks.
+    Private Function Owing() As Decimal
+        Return CDec(gblDBConnector.GetSQLValue($"Select Sum(AmountDue - AmountPaid) From AccountSummary Where ChildGuid = '{ChildGuid}'"))
+    End Function
+
+    <Fact>
+    Public Sub J22_GlobalFeesAndSurchargesChargeTheChosenDayAndComeOffAgainAndGlobalPaymentsAreReceipted()
+        NewCentre("j22")
+        BookTuesday()
+        Dim lateGuid = Guid.NewGuid().ToString()
+        Dim sickGuid = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible) VALUES ('{lateGuid}', 21, 'LATE', 'Late pick-up', 1), ('{sickGuid}', 4, 'SICK', 'Sick day', 1)")
+        Dim tuesday = Rows($"Select AccountTransactionsGuid From AccountTransactions Where ChildGuid = '{ChildGuid}'").Single()(0)
+        Using modal = CloseAndKeep()
+            ' A late pick-up fee of 15 on the Tuesday of the Koalas.
+            Using form As New frmGlobalAdditionalFeesAdd()
+                form.Show()
+                form.txtWeekNo.Text = Week
+                form.butSelectAll.PerformClick()
+                form.RadioButtonTuesday.Checked = True
+                form.butRefreshGrid.PerformClick()
+                Assert.Equal("Y", form.grdDisplay.GetRow(0).Cells("Tue").Value)
+                form.butSelectAllChildren.PerformClick()
+                form.cmbAdditionalFee.SelectedValue = lateGuid
+                form.txtAmount.Text = "15"
+                form.butAllocate.PerformClick()
+            End Using
+            Assert.Equal(15D, CDec(gblDBConnector.GetSQLValue($"Select AdditionalFeeAmount From AccountTransactions Where AccountTransactionsGuid = '{tuesday}'")))
+            Assert.Equal(115D, Owing())
+            Using form As New frmGlobalAdditionalFeesRemove()
+                form.Show()
+                form.dtpDate.Value = Monday.AddDays(1)
+                form.butRefreshGrid.PerformClick()
+                Edit(form.grdDisplay, 0, "Selected", True)
+                form.butRemove.PerformClick()
+            End Using
+            Assert.Equal(100D, Owing())
+
+            ' A sick day surcharge of 30 on the Tuesday, then taken off.
+            Using form As New frmGlobalSurchargesCCS()
+                form.Show()
+                form.txtWeekNo.Text = Week
+                form.butSelectAll.PerformClick()
+                form.chkTuesday.Checked = True
+                form.butRefreshGrid.PerformClick()
+                form.butSelectAllChildren.PerformClick()
+                form.cmbDate.SelectedIndex = 1
+                form.cmbSurcharge.SelectedValue = sickGuid
+                form.txtSurchargeAmount.Text = "30"
+                form.butAllocate.PerformClick()
+            End Using
+            Assert.Equal(30D, CDec(gblDBConnector.GetSQLValue($"Select Amount From AccountTransactions Where ChildGuid = '{ChildGuid}' And EntryType = 6")))
+            Assert.Equal(130D, Owing())
+            Using form As New frmGlobalSurchargesRemoveCCS()
+                form.Show()
+                form.dtpDate.Value = Monday.AddDays(1)
+                form.butRefreshGrid.PerformClick()
+                form.butSelectAll.PerformClick()
+                form.butRemove.PerformClick()
+            End Using
+            Assert.Equal(100D, Owing())
+
+            ' A payment of 60 for Bella.
+            Using form As New frmGlobalPayemtnsAdd()
+                form.Show()
+                form.txtDate.Text = "18/03/2026"
+                form.cmbPaymentType.SelectedValue = CashGuid
+                Edit(form.GridEX1, 0, "Payment", 60D)
+                form.butUpdatePayments.PerformClick()
+                Assert.Equal("1", CStr(form.GridEX1.GetRow(0).Cells("Receipt").Value))
+            End Using
+            Assert.Equal(60D, CDec(gblDBConnector.GetSQLValue($"Select TotalAmount From Receipt Where FamilyGuid = '{FamilyGuid}' And ReceiptNo = 1")))
+            Assert.Equal(40D, Owing())
+        End Using
+        ' The one message: "Payments Allocated".
+        Assert.Single(Messages)
+    End Sub
+
+    ' The centre's mail goes to the SMTP sink, set where the centre details screen keeps it, and
+    ' the services registered as the program's start registers them.
+    Private Shared Sub MailToTheSink()
+        Dim smtp As New clsUserDefaults("MailService:Smtp")
+        smtp.propUserOption1 = "127.0.0.1"
+        smtp.propUserOption2 = "2525"
+        smtp.propUserOption3 = "False"
+        smtp.UpdateDefault()
+        clsCentreDetails.EmailDefaultSettings = "MailService:Smtp"
+        Bootstrap.RegisterEmailServices()
+        Bootstrap.RegisterDependencyInjection()
+    End Sub
+
+    ' The mails the sink kept since the time given that went to the address.
+    Private Shared Function MailsTo(address As String, since As Date) As String()
+        Return New DirectoryInfo(Path.Combine(StandInServers.DataDir, "mail")).GetFiles("*.eml").Where(Function(f) f.LastWriteTime >= since).
+            Select(Function(f) File.ReadAllText(f.FullName)).Where(Function(t) t.Contains($"X-Envelope-To: <{address}>")).ToArray()
+    End Function
+
+    Private Shared Sub Raise(form As Form, handler As String)
+        form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub J23_AThirdPartyPaymentIsSavedAndTheThirdPartysStatementIsMailedToIt()
+        NewCentre("j23")
+        MailToTheSink()
+        Dim council = Guid.NewGuid().ToString()
+        Dim address = $"fees.{council.Substring(0, 8)}@council.example"
+        Execute(gblConnectionString, $"INSERT INTO ThirdParties (ThirdPartiesGuid, Organisation, Surname, FirstName, Email) VALUES ('{council}', 'Shire Council', 'Grant', 'Kim', '{address}')",
+                $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, EntryGuid, Amount, ThirdPartyGuid, ThirdPartyAmount, SessionName, FeeGenerated) VALUES
+                    ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '{Week}', '2026-03-17', 2, '{SessionGuid}', 100, '{council}', 50, 'Full day', 1)")
+        Dim since = Date.Now.AddSeconds(-1)
+        Using modal = CloseAndKeep()
+            ' The council pays 30 in cash for Bella.
+            Using form As New frmThirdPartyPayments()
+                form.Show()
+                form.cmbChild.SelectedValue = ChildGuid
+                Raise(form, "cmbChild_DropDownClosed")
+                form.cmbThirdParty.SelectedValue = council
+                Raise(form, "cmbThirdParty_DropDownClosed")
+                form.butInsert.PerformClick()
+                Edit(form.GridEX1, 0, "EntryGuid", CashGuid)
+                Edit(form.GridEX1, 0, "Amount", 30D)
+                form.butSave.PerformClick()
+            End Using
+            Dim payment = Rows($"Select Amount, ThirdPartyGuid, YearWeek From AccountTransactions Where ChildGuid = '{ChildGuid}' And EntryType = 16").Single()
+            Assert.Equal(30D, CDec(payment("Amount")))
+            Assert.Equal(council, CStr(payment("ThirdPartyGuid")))
+
+            ' Its statement for the last five weeks, by mail.
+            Using form As New frmThirdPartyStatements()
+                form.Show()
+                form.butSelect.PerformClick()
+                form.butEmail.PerformClick()
+            End Using
+        End Using
+        Assert.True(Messages.Count = 0, String.Join("|", Messages))
+        Dim mail = Assert.Single(MailsTo(address, since))
+        Assert.Contains("Shire Council.pdf", mail)
+    End Sub
+
+    ' Pumps the window messages until the condition holds, closing the message boxes on the way;
+    ' the progress dialog is left to finish its work.
+    Private Sub WaitWhileWorking(condition As Func(Of Boolean))
+        Using modal As New ModalHandler(Sub(f)
+                                            Dim progress = TryCast(f, frmGenericProgressDialog)
+                                            If progress Is Nothing Then
+                                                Messages.Add(f.Text & ": " & $"{f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)}")
+                                                f.Close()
+                                            ElseIf progress.ProcessTask?.IsCompleted Then
+                                                progress.Close()
+                                            End If
+                                        End Sub)
+            WaitFor(condition)
+        End Using
+    End Sub
+
+    ' The centre on EziDebit with a digital key of this run's own, as the centre details screen
+    ' saves it, the Smiths paying by it; the key is returned.
+    Private Function OnEziDebit() As String
+        Dim key = "g5-" & Guid.NewGuid().ToString("N")
+        Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezidebit'",
+                $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezidebit', 'digitalkey', '{key}')",
+                $"UPDATE Families SET EziDebit = 1, GuardiansStreet = '1 Main St' WHERE FamilyGuid = '{FamilyGuid}'")
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        Try
+            Bootstrap.RegisterPaymentGateways()
+        Catch ex As NullReferenceException
+            ' Registered; only the main window's menu, not open here, is left to refresh.
+        End Try
+        Return key
+    End Function
+
+    <Fact>
+    Public Sub J35_AnEziDebitCustomerIsUploadedTheFamilysBalanceIsDebitedAndTheDownloadedPaymentBecomesAReceipt()
+        NewCentre("j35")
+        BookTuesday()
+        Call New AccountFeeGenerator().SummariseAccount(ChildGuid, FamilyGuid, Week)
+        Dim key = OnEziDebit()
+
+        ' The Smiths with their bank account.
+        Using form As New frmEziDebitCustomers()
+            form.Show()
+            WaitWhileWorking(Function() form.grdCustomers.RowCount = 1)
+            form.grdCustomers.MoveToRowIndex(0)
+            form.rbBankAccount.Checked = True
+            form.txtBSB.Text = "062000"
+            form.txtBankAccNo.Text = "12345678"
+            form.btnUpload.PerformClick()
+            WaitWhileWorking(Function() form.lblReturnMessage.Text = "Customer Details Updated..." OrElse Messages.Any())
+        End Using
+        Assert.Empty(Messages)
+        Dim customer = Rows($"Select CustomerId, KMStatus From FamilyPaymentGateway Where FamilyGuid = '{FamilyGuid}' And GatewayType = 'ezidebit'").Single()
+        Dim kept = StandInServers.Kept("ezidebit:customers").Single(Function(c) CStr(c("DigitalKey")) = key)
+        Assert.Equal(CStr(kept("EzidebitCustomerID")), CStr(customer("CustomerId")))
+        Assert.Equal("DR", CStr(kept("PaymentMethod")))
+
+        ' The 100 Bella owes, debited.
+        Using form As New frmEziDebitUpload()
+            form.Show()
+            WaitWhileWorking(Function() form.txtYearWeekNo.RowCount = 1)
+            Assert.Equal(100D, CDec(form.txtYearWeekNo.GetRow(0).Cells("UploadAmount").Value))
+            form.butSelect.PerformClick()
+            form.btnUpload.PerformClick()
+            WaitWhileWorking(Function() $"{form.txtYearWeekNo.GetRow(0).Cells("Status").Value}" <> "" AndAlso form.btnUpload.Enabled)
+            Assert.Equal("Uploaded", form.txtYearWeekNo.GetRow(0).Cells("Status").Value)
+        End Using
+        Dim reference = CStr(Rows($"Select EziKmReference From EziDebitTransactions Where ChildGuid = '{ChildGuid}' And KMStatus = 'pending'").Single()(0))
+        Assert.Equal(100D, CDec(StandInServers.Kept("ezidebit:payments").Single(Function(p) CStr(p("PaymentReference")) = reference)("PaymentAmount")))
+
+        ' Downloaded once the bank has debited it: a receipt for the 100.
+        Using form As New frmEziDebitPayments()
+            form.Show()
+            WaitWhileWorking(Function() form.grdPayments.RowCount = 1)
+            form.btnDownloadPayments.PerformClick()
+            WaitWhileWorking(Function() form.btnDownloadPayments.Enabled AndAlso Not IsDBNull(gblDBConnector.GetSQLValue($"Select KMReceiptId From EziDebitTransactions Where EziKmReference = '{reference}'")))
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal(100D, CDec(gblDBConnector.GetSQLValue($"Select TotalAmount From Receipt Where FamilyGuid = '{FamilyGuid}'")))
+        Assert.Equal(0D, Owing())
+    End Sub
+
+    <Fact>
+    Public Sub J24_APaidEziDebitPaymentOfTheChosenUploadDayIsSetBackToPending()
+        NewCentre("j24")
+        Dim uploaded = Date.Today.AddDays(-3)
+        Execute(gblConnectionString, $"INSERT INTO EziDebitTransactions (EziDebitTransactionsGuid, ChildGuid, FamilyGuid, KMStatus, UploadedDate, EziKmReference, EziPaymentAmount) VALUES
+                    ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', 'paid', '{uploaded:yyyy-MM-dd}', 'REF-1', 100), ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', 'paid', '{Date.Today:yyyy-MM-dd}', 'REF-2', 80)")
+        Using modal = CloseAndKeep(), form As New frmRemoveEziDebitPayments()
+            form.Show()
+            form.DateTimePicker1.Value = uploaded
+            form.butRefresh.PerformClick()
+            Assert.Equal("REF-1", CStr(Assert.Single(form.dgvPayments.Rows.Cast(Of DataGridViewRow)).Cells("EziKmReference").Value))
+            form.butSelectAll.PerformClick()
+            form.butDelete.PerformClick()
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal({"pending", "paid"}, Rows("Select KMStatus From EziDebitTransactions Order By EziKmReference").Select(Function(r) CStr(r(0))))
+    End Sub
+
+    <Fact>
+    Public Sub APaymentTheGatewayTookButTheCentreDoesNotKnowIsRestoredToTheFamilyItsReferenceNames()
+        NewCentre("restore")
+        BookTuesday()
+        Call New AccountFeeGenerator().SummariseAccount(ChildGuid, FamilyGuid, Week)
+        OnEziDebit()
+        ' The Smiths' 100, debited by the gateway as the upload screen asks it to; the centre's own
+        ' record of it is lost.
+        Dim gateway = Bootstrap.GetCurrentPaymentGateway()
+        Dim customer = Task.Run(Function() gateway.UpdateOrCreateCustomerAsync(New DordaNia.Services.PaymentGateways.Primitives.CustomerGateway With {.CustomerId = FamilyGuid, .FirstName = "Jo", .LastName = "Smith"})).Result
+        Dim request As New DordaNia.Services.PaymentGateways.Primitives.PaymentRequest With {.CustomerId = FamilyGuid, .GatewayCustomerId = customer.Result.GatewayCustomerId, .TransactionId = Guid.NewGuid().ToString()}
+        request.AddItem(New DordaNia.Services.PaymentGateways.Primitives.PaymentRequestItem With {.Amount = 100, .ReferenceCode = ChildGuid})
+        request.ReferenceCode = request.GenerateReferenceCode(gateway.ReferenceCodeMaxLength)
+        Assert.True(Task.Run(Function() gateway.RequestPaymentAsync(request)).Result.WasSuccessful)
+
+        Using form As New frmEziDebitRestorePayment()
+            form.Show()
+            form.btnListPayments.PerformClick()
+            WaitWhileWorking(Function() form.grdPayments.RowCount = 1 OrElse Messages.Any())
+            Assert.Equal("Smith, Jo", form.grdPayments.GetRow(0).Cells("FamilyName").Value)
+            form.grdPayments.MoveToRowIndex(0)
+            Assert.Equal(100D, CDec(form.grdChildren.GetRow(0).Cells("Amount").Value))
+            form.btnRestorePayment.PerformClick()
+            WaitWhileWorking(Function() form.lsbStatus.Items.Contains(" ## Done") OrElse Messages.Any())
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal(request.ReferenceCode, CStr(gblDBConnector.GetSQLValue($"Select EziKmReference From EziDebitTransactions Where ChildGuid = '{ChildGuid}' And KMStatus = 'paid'")))
+        Assert.Equal(0D, Owing())
+    End Sub
+End Class

@@ -1,0 +1,419 @@
+Imports System.Reflection
+Imports System.Threading.Tasks
+Imports EVNEFEN
+Imports MySql.Data.MySqlClient
+
+' The bookings and attendance jobs (J15 to J20), each on a centre of its own: the database, its
+' tables and the first centre made by the program's setup, then a class, a session, a family and
+' a child. They work on the program's globals, so they run one at a time with the other
+' database tests.
+<Collection("Program database")>
+Public Class JobsBookingsTests
+    Implements IDisposable, IClassFixture(Of StandInServers)
+
+    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
+    Private Const Week As String = "2611"
+    Private ReadOnly Monday As Date = #3/16/2026#
+    Private Db As String
+    Private ClassGuid, SessionGuid, FamilyGuid, ChildGuid As String
+    ' What the message boxes said, in order.
+    Private ReadOnly Messages As New List(Of String)
+
+    ' Runs on each modal window (message boxes, the new centre form) inside its own loop.
+    Private Class ModalHandler
+        Implements IDisposable
+        Private ReadOnly timer As New Timer With {.Interval = 100}
+
+        Public Sub New(action As Action(Of Form))
+            AddHandler timer.Tick, Sub()
+                                       timer.Stop()
+                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
+                                           action(f)
+                                       Next
+                                       timer.Start()
+                                   End Sub
+            timer.Start()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            timer.Dispose()
+        End Sub
+    End Class
+
+    Private Function CloseAndKeep() As ModalHandler
+        Return New ModalHandler(Sub(f)
+                                    ' Mono's message box draws its text itself and keeps it in a field.
+                                    Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+                                    f.Close()
+                                End Sub)
+    End Function
+
+    Private Shared Sub Execute(connection As String, ParamArray sql As String())
+        Using conn As New MySqlConnection(connection)
+            conn.Open()
+            For Each s In sql
+                Using cmd As New MySqlCommand(s, conn)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    Private Shared Function Rows(sql As String) As DataRow()
+        Return gblDBConnector.GetDataTable(sql).Rows.Cast(Of DataRow).ToArray()
+    End Function
+
+    ' A new centre as the first start makes it (frmSetMySQLConnection, frmNewCentreDetails, then
+    ' the upgrade steps of the next start), in week 2611 with its kiosk key, with the Koalas class,
+    ' its Full day session ($100, 9:00 to 17:00), the Smith family and their child Bella.
+    Private Sub NewCentre(name As String)
+        Db = "evnefen_jobsbookings_" & name
+        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
+        gblXMLDB = New XMLDBNEW
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmNewCentreDetails Then
+                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
+                                                find("txtCentreName").Text = "Wattle Kindy"
+                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
+                                                find("txtUserFirstname").Text = "Ann"
+                                                find("txtUserSurname").Text = "Lee"
+                                                find("txtLoginName").Text = "ann"
+                                                find("txtLoginPassword").Text = "wattle1"
+                                                find("txtLoginPasswordConfirm").Text = "wattle1"
+                                                CType(find("butOK"), Button).PerformClick()
+                                            Else
+                                                f.Close()
+                                            End If
+                                        End Sub),
+              form As New frmSetMySQLConnection()
+            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
+        End Using
+        Using modal As New ModalHandler(Sub(f) f.Close())
+            If Not clsCentreDetails.RefreshCentreDetails() Then
+                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
+                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
+            End If
+        End Using
+        ClassGuid = Guid.NewGuid().ToString()
+        SessionGuid = Guid.NewGuid().ToString()
+        FamilyGuid = Guid.NewGuid().ToString()
+        ChildGuid = Guid.NewGuid().ToString()
+        Execute(gblConnectionString,
+                $"UPDATE CentreDetails SET YearWeek = '{Week}', KMKioskDigitalKey = 'wattle-kiosk-key'",
+                $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, TypeOfCare) VALUES ('{ClassGuid}', 1, 'KOALA', 'Koalas', 1, 0)",
+                $"INSERT INTO Sessions (SessionsGuid, Name, ClassGuid, Start, Finish, Hours, Cost, Visible) VALUES ('{SessionGuid}', 'Full day', '{ClassGuid}', '2026-01-01 09:00', '2026-01-01 17:00', 8, 100, 1)",
+                $"INSERT INTO Families (FamilyGuid, GuardiansSurname, GuardiansFirstName, Visible) VALUES ('{FamilyGuid}', 'Smith', 'Jo', 1)",
+                $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Gender, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Bella', 'Smith', 'F', 1)")
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        ' As Centre Details saves it with BCP Payments unticked (the generation refuses later weeks
+        ' while it is on).
+        CentreSettingsManager.Initialise()
+        CentreSettingsManager.SaveValue("BCPPaymentsEnabled", False)
+        clsCentreDetails.KMLoginFirstName = "Ann"
+        clsCentreDetails.KMLoginLastName = "Lee"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Db IsNot Nothing Then Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
+    End Sub
+
+    ' The grid stand-in draws through a DataGridView: editing one of its cells is the user's edit.
+    Private Shared Sub Edit(grid As Janus.Windows.GridEX.GridEX, row As Integer, key As String, value As Object)
+        Dim view = grid.Controls.OfType(Of DataGridView)().Single()
+        view.CurrentCell = view(view.Columns(key).Index, row)
+        view.CurrentCell.Value = value
+    End Sub
+
+    ' The position in the grid of the row whose column holds the value.
+    Private Shared Function IndexOf(grid As Janus.Windows.GridEX.GridEX, key As String, value As Object) As Integer
+        Return Array.FindIndex(grid.GetRows(), Function(r) Equals(r.Cells(key).Value, value))
+    End Function
+
+    <Fact>
+    Public Sub J15_AWeekBookedFromTheTemplateAndABookingAddedByHandAreSaved()
+        NewCentre("j15")
+        gblChildGuid = Guid.Parse(ChildGuid)
+        Using modal = CloseAndKeep(), form As New frmCCSBooking()
+            form.Show()
+            Assert.Equal("Smith, Bella", form.txtChildName.Text)
+
+            ' The template: Monday and Wednesday, the Full day session.
+            For Each day In {1, 3}
+                form.btnTemplateInsert.PerformClick()
+                ' The new row has no day yet, so it sorts first.
+                Dim i = 0
+                Edit(form.grdTemplate, i, "DayOfWeekNo", day)
+                Edit(form.grdTemplate, i, "SessionGuid", SessionGuid)
+            Next
+            form.butSaveTemplate.PerformClick()
+            Assert.Equal({1, 3}, Rows($"Select DayOfWeekNo From BookingsTemplate Where ChildGuid = '{ChildGuid}' Order By DayOfWeekNo").Select(Function(r) CInt(r(0))))
+
+            ' The centre's week, chosen in the summary, is booked from the template.
+            form.grdSummary.MoveToRowIndex(IndexOf(form.grdSummary, "YearWeek", Week))
+            Assert.Equal(Week, CStr(form.grdSummary.SelectedItems(0).GetRow().DataRow("YearWeek")))
+            form.btnUpdateBookingsFromTemplate.PerformClick()
+            Dim booked = Rows($"Select TransDate, EntryGuid, Amount, FamilyGuid From AccountTransactions Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}' And EntryType = 2 Order By TransDate")
+            Assert.Equal({Monday, Monday.AddDays(2)}, booked.Select(Function(r) CDate(r("TransDate"))))
+            Assert.All(booked, Sub(r)
+                                   Assert.Equal(SessionGuid, CStr(r("EntryGuid")))
+                                   Assert.Equal(100D, CDec(r("Amount")))
+                                   Assert.Equal(FamilyGuid, CStr(r("FamilyGuid")))
+                               End Sub)
+            Assert.Equal(2, form.grdBooking.RowCount)
+
+            ' Friday added by hand in the week grid.
+            form.btnBookingInsert.PerformClick()
+            Dim added = form.grdBooking.RowCount - 1
+            Edit(form.grdBooking, added, "EntryGuid", SessionGuid)
+            Edit(form.grdBooking, added, "TransDate", Monday.AddDays(4))
+            form.butSaveBookings.PerformClick()
+            Assert.Empty(Messages)
+            Dim friday = Rows($"Select SessionTimeIn, Amount From AccountTransactions Where ChildGuid = '{ChildGuid}' And TransDate = '2026-03-20'").Single()
+            Assert.Equal(100D, CDec(friday("Amount")))
+            Assert.Equal(New TimeSpan(9, 0, 0), CDate(friday("SessionTimeIn")).TimeOfDay)
+            form.Close()
+        End Using
+    End Sub
+
+    ' Monday and Wednesday booked through the program's template booking (BookingManager).
+    Private Sub BookMondayAndWednesday()
+        Execute(gblConnectionString, $"INSERT INTO BookingsTemplate (BookingsTemplateGuid, ChildGuid, DayOfWeekNo, SessionGuid, SessionTimeIn, SessionTimeOut, KFundingScheme) VALUES
+                    ('{Guid.NewGuid()}', '{ChildGuid}', 1, '{SessionGuid}', '2026-01-01 09:00', '2026-01-01 17:00', 0),
+                    ('{Guid.NewGuid()}', '{ChildGuid}', 3, '{SessionGuid}', '2026-01-01 09:00', '2026-01-01 17:00', 0)")
+        Call New BookingManager().GenerateBookingsFromTemplate(Guid.Parse(ChildGuid), Week)
+    End Sub
+
+    ' Pumps the window messages until the condition holds (the form works on a thread of its own).
+    Private Shared Sub WaitFor(condition As Func(Of Boolean), Optional state As Func(Of String) = Nothing)
+        Dim until = Date.Now.AddSeconds(60)
+        While Not condition() AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.True(condition(), "timed out " & state?.Invoke())
+    End Sub
+
+    <Fact>
+    Public Sub J16_GeneratingTheWeekPricesItsBookingsSummarisesTheAccountAndMovesTheCentreOn()
+        NewCentre("j16")
+        BookMondayAndWednesday()
+        Using modal = CloseAndKeep(), form As New frmGenerateFeeCCS()
+            form.Show()
+            Assert.Equal(Week, form.txtYearWeek.Text)
+            form.btnSelectAll.PerformClick()
+            form.btnGenerate.PerformClick()
+            WaitFor(Function() form.btnGenerate.Text = "Finished", Function() String.Join("|", form.lbxProcressComments.Items.Cast(Of Object)) & "||" & String.Join("|", Messages))
+            Assert.Equal("No of Children: 1", form.lblNumberOfChildren.Text)
+            form.Close()
+        End Using
+        Dim fees = Rows($"Select FeeGenerated, Amount, Description From AccountTransactions Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}' And EntryType = 2")
+        Assert.Equal(2, fees.Length)
+        Assert.All(fees, Sub(r)
+                             Assert.True(CBool(r("FeeGenerated")))
+                             Assert.Equal("KOALA - Full day", CStr(r("Description")))
+                         End Sub)
+        Dim summary = Rows($"Select WeeklyFee, FamilyGuid From AccountSummary Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}'").Single()
+        Assert.Equal(200D, CDec(summary("WeeklyFee")))
+        Assert.Equal("2612", clsCentreDetails.CentreYearWeek)
+        Assert.Equal("2612", CStr(gblDBConnector.GetSQLValue("Select YearWeek From CentreDetails")))
+    End Sub
+
+    ' The week's fees, generated as frmGenerateFeeCCS does for every day.
+    Private Shared Sub GenerateFees(yearWeek As String)
+        Call New AccountFeeGenerator With {.Monday = True, .Tuesday = True, .Wednesday = True, .Thursday = True, .Friday = True}.GenerateFeesForYearWeek(yearWeek)
+    End Sub
+
+    <Fact>
+    Public Sub J17_GlobalUpdatesBookTheTemplatesChargeAndRemoveAnExcursionAndMarkAnAbsence()
+        NewCentre("j17")
+        Dim nextWeek = clsYearWeekDates.AddToYearWeek(Week, 1)
+        Execute(gblConnectionString, $"INSERT INTO BookingsTemplate (BookingsTemplateGuid, ChildGuid, DayOfWeekNo, SessionGuid, KFundingScheme) VALUES
+                    ('{Guid.NewGuid()}', '{ChildGuid}', 1, '{SessionGuid}', 0), ('{Guid.NewGuid()}', '{ChildGuid}', 3, '{SessionGuid}', 0)",
+                $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, SubsidyValue) VALUES ('{Guid.NewGuid()}', 11, 'ZOO', 'Zoo', 1, 15)")
+        Using modal = CloseAndKeep()
+            ' Global bookings update: every child, booked from the template for two weeks.
+            Using form As New frmGlobalBookingsUpdateCCS()
+                form.Show()
+                WaitFor(Function() form.pnMain.Enabled)
+                form.butSelectAll.PerformClick()
+                form.txtFromWeek.Text = Week
+                form.txtToWeek.Text = nextWeek
+                form.butUpdate.PerformClick()
+                WaitFor(Function() form.butUpdate.Text = "Close")
+                form.Close()
+            End Using
+            Assert.Equal(4, Rows($"Select * From AccountTransactions Where ChildGuid = '{ChildGuid}' And YearWeek In ('{Week}', '{nextWeek}') And EntryType = 2").Length)
+            GenerateFees(Week)
+
+            ' Global excursion: the Zoo, $15, for the Koalas booked on the Monday.
+            Using form As New frmGlobalExcursionsAdd()
+                form.Show()
+                form.txtWeekNo.Text = Week
+                form.butSelectAll.PerformClick()
+                form.RadioButtonMonday.Checked = True
+                form.butRefreshGrid.PerformClick()
+                Assert.Equal(1, form.grdDisplay.RowCount)
+                form.cmbExcursion.SelectedIndex = 1
+                form.txtExcursionAmount.Text = "15"
+                form.butSelectAllChildren.PerformClick()
+                form.butAllocate.PerformClick()
+                Assert.Equal(15D.ToString("C2"), form.lblTotalSurchargeAmount.Text)
+                form.Close()
+            End Using
+            Dim mondayBooking = $"Select ExcursionCost From AccountTransactions Where ChildGuid = '{ChildGuid}' And TransDate = '{Monday:yyyy-MM-dd}'"
+            Assert.Equal(15D, CDec(Rows(mondayBooking).Single()(0)))
+            Assert.Equal(15D, CDec(Rows($"Select ExcursionsCCSNo + ExcursionsCCSYes From AccountSummary Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}'").Single()(0)))
+
+            ' ... and removed again.
+            Using form As New frmGlobalExcursionsRemove()
+                form.Show()
+                form.dtpDate.Value = Monday
+                form.butRefreshGrid.PerformClick()
+                form.butSelectAll.PerformClick()
+                form.butRemove.PerformClick()
+                form.Close()
+            End Using
+            Assert.Equal(0D, CDec(Rows(mondayBooking).Single()(0)))
+
+            ' Global mark absences: the Wednesday of the week, with a reason.
+            Using form As New frmGlobalMarkAbsencesCCS()
+                form.Show()
+                form.txtFromWeekNo.Text = Week
+                form.butRefresh.PerformClick()
+                Assert.Equal(2, form.GridEX1.RowCount)
+                Edit(form.GridEX1, IndexOf(form.GridEX1, "TransDate", Monday.AddDays(2)), "Selected", True)
+                form.cmbAbsenceReasons.SelectedIndex = 1
+                form.btnUpdate.PerformClick()
+                form.Close()
+            End Using
+        End Using
+        Dim absences = Rows($"Select TransDate, Absent, AbsenceReason From AccountTransactions Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}' Order By TransDate")
+        Assert.Equal({False, True}, absences.Select(Function(r) CBool(r("Absent"))))
+        Assert.NotEqual("", CStr(absences(1)("AbsenceReason")))
+    End Sub
+
+    <Fact>
+    Public Sub J18_ATransportBookingForASchoolIsSavedWithItsChildAndDays()
+        NewCentre("j18")
+        Dim school = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible) VALUES ('{school}', 9, 'WPS', 'Wattle Primary', 1)")
+        Using modal = CloseAndKeep(), form As New frmTransportBookings()
+            form.Show()
+            form.cmbSchools.SelectedIndex = 1
+            form.btnBookingInsert.PerformClick()
+            Edit(form.grdBookings, 0, "ChildGuid", ChildGuid)
+            Edit(form.grdBookings, 0, "AMMon", True)
+            Edit(form.grdBookings, 0, "PMWed", True)
+            form.btnSave.PerformClick()
+            form.Close()
+        End Using
+        Dim booking = Rows($"Select ChildGuid, AMMon, AMTue, PMWed, CentreGuid From SchoolTransport Where SchoolGuid = '{school}'").Single()
+        Assert.Equal(ChildGuid, CStr(booking("ChildGuid")))
+        Assert.Equal({True, False, True}, {CBool(booking("AMMon")), CBool(booking("AMTue")), CBool(booking("PMWed"))})
+        Assert.Equal(clsCentreDetails.CentreGUID, CStr(booking("CentreGuid")))
+    End Sub
+
+    <Fact>
+    Public Sub J19_TheWeekGoesToOnlineBookingsAndToKindyHubAndTheRequestsAreListed()
+        NewCentre("j19")
+        BookMondayAndWednesday()
+        Execute(gblConnectionString, $"UPDATE Children SET KindyHubFlag = 1 WHERE ChildrenGuid = '{ChildGuid}'")
+        Using modal = CloseAndKeep()
+            Using form As New frmBookingsToOnlineRequests()
+                form.Show()
+                form.txtFromWeek.Text = Week
+                form.txtToWeek.Text = Week
+                form.btnUpload.PerformClick()
+                WaitFor(Function() form.btnUpload.Enabled AndAlso form.lblStatus.Text <> "Uploading...", Function() String.Join("|", Messages))
+                form.Close()
+            End Using
+            Dim online = StandInServers.Kept("vendor:online-centres").Single(Function(c) CStr(c("centre")("id")) = clsCentreDetails.CentreGUID)
+            Assert.Equal(2, CType(online("bookings"), Newtonsoft.Json.Linq.JArray).Count)
+            Assert.Contains(ChildGuid, online("students").ToString())
+
+            ' Manage bookings: no parent has asked for anything yet.
+            Using form As New frmBookingRequests()
+                form.Show()
+                WaitFor(Function() form.grdRequests.DataSource IsNot Nothing, Function() String.Join("|", Messages))
+                Assert.Equal(0, form.grdRequests.RowCount)
+                form.Close()
+            End Using
+
+            Using form As New frmBookingsIntergration()
+                form.Show()
+                form.txtToWeek.Text = Week
+                form.btnSend.PerformClick()
+                WaitFor(Function() form.btnSend.Enabled, Function() String.Join("|", Messages))
+                Assert.True($"2 booking(s) of weeks {Week} to {Week} sent." = form.lblStatus.Text, String.Join("|", Messages))
+                form.Close()
+            End Using
+        End Using
+        Dim sent = StandInServers.Kept("vendor:/api/integrations/data/upload").Last(Function(u) CStr(u("centreId")) = clsCentreDetails.CentreGUID)
+        Assert.Equal(ChildGuid, CStr(sent("children")(0)("id")))
+    End Sub
+
+    <Fact>
+    Public Sub J20_TheKioskGetsTheChildsWeekAndItsSignInsComeBackWithTheDownload()
+        NewCentre("j20")
+        BookMondayAndWednesday()
+        Dim mondayId = CStr(Rows($"Select AccountTransactionsGuid From AccountTransactions Where ChildGuid = '{ChildGuid}' And TransDate = '{Monday:yyyy-MM-dd}'").Single()(0))
+        Dim signedIn = Monday.AddHours(8.25)
+        Using modal = CloseAndKeep()
+            ' Kiosk settings: a PIN for the centre's kiosks.
+            Using form As New frmKioskSettings()
+                form.Show()
+                WaitFor(Function() form.grdDevices.DataSource IsNot Nothing, Function() String.Join("|", Messages))
+                form.txtPinNumber.Text = "4321"
+                form.btnSave.PerformClick()
+                WaitFor(Function() Messages.Count > 0)
+                form.Close()
+            End Using
+            Assert.Equal("4321", CStr(StandInServers.Kept("vendor:kiosk-settings").Single(Function(k) CStr(k("centreId")) = clsCentreDetails.CentreGUID)("settingsPinNumber")))
+
+            ' Single update: Bella's week goes to the kiosk.
+            Using form As New frmKioskSingleUpdate()
+                form.Show()
+                Assert.Equal(ChildGuid, CStr(form.cboChild.SelectedValue))
+                form.txtYearWeek.Text = Week
+                form.btnUpload.PerformClick()
+                WaitFor(Function() form.btnUpload.Enabled, Function() String.Join("|", Messages))
+                Assert.Equal("Upload complete.", CStr(form.lstLog.Items(form.lstLog.Items.Count - 1)))
+                form.Close()
+            End Using
+
+            ' At the kiosk, Bella is signed in and out on the Monday.
+            Dim kiosk = frmKioskUpload.NewKioskClient()
+            Dim signing = Task.Run(Async Function()
+                                       Await kiosk.UpdateBookingDetails(Await kiosk.KioskAuthenticate(), mondayId, New Newtonsoft.Json.Linq.JObject From {
+                                           {"attendanceStatus", "signedOut"}, {"signInDateTime", signedIn}, {"signOutDateTime", Monday.AddHours(16)}, {"signInIdentifyName", "Jo Smith"}})
+                                   End Function)
+            WaitFor(Function() signing.IsCompleted)
+            Assert.Equal(TaskStatus.RanToCompletion, signing.Status)
+
+            ' The download brings the times back and reports each booking.
+            Using form As New frmKioskDownload()
+                form.Show()
+                WaitFor(Function() form.GetType().GetField("dtChildren", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form) IsNot Nothing, Function() String.Join("|", Messages))
+                form.txtYearWeek.Text = Week
+                form.btnStart.PerformClick()
+                WaitFor(Function() form.btnStart.Visible)
+                Dim log = String.Join("|", form.lstLog.Items.Cast(Of Object))
+                Assert.True(Not log.Contains("error"), log)
+                Dim report = Application.OpenForms.OfType(Of frmKioskDownloadReport).Single()
+                Assert.True(CInt(report.lblSuccessCount.Text) >= 2, log)
+                Assert.True(report.gdReport.RowCount >= 2)
+                report.Close()
+                form.Close()
+            End Using
+        End Using
+        Assert.Contains(Messages, Function(m) m.Contains("Booking downloaded successfully."))
+        ' Opening the download with the centre's week shows no invalid week on the way.
+        Assert.DoesNotContain(Messages, Function(m) m.Contains("Not a Valid Week Number"))
+        Dim signedRow = Rows($"Select SignedTimeIn, SignInIdentifyName From AccountTransactions Where AccountTransactionsGuid = '{mondayId}'").Single()
+        Assert.Equal(signedIn, CDate(signedRow("SignedTimeIn")))
+        Assert.Equal("Jo Smith", CStr(signedRow("SignInIdentifyName")))
+    End Sub
+End Class
+

@@ -1,0 +1,310 @@
+Imports System.Reflection
+Imports EVNEFEN
+Imports MySql.Data.MySqlClient
+
+' Families, children, the waiting list and the online enrolments (JOBS.md J09 to J12), each on a
+' centre of its own made by the program's setup. They work on the program's globals, so they run
+' one at a time with the other database tests.
+<Collection("Program database")>
+Public Class JobsFamiliesTests
+    Implements IClassFixture(Of StandInServers), IDisposable
+
+    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
+    Private Const Admin As String = Server & ";Database=administration"
+    Private Db As String
+    ' Keys of the rows a test starts from (the program's key columns hold GUIDs).
+    Private Const ClassGuid As String = "9f4c2a1e-0000-4000-8000-00000000c1a5"
+    Private Const PriorityGuid As String = "9f4c2a1e-0000-4000-8000-00000000f001"
+    Private Const SessionGuid As String = "9f4c2a1e-0000-4000-8000-000000005e55"
+    Private Const FamilyGuid As String = "9f4c2a1e-0000-4000-8000-00000000fa01"
+    Private Const ChildGuid As String = "9f4c2a1e-0000-4000-8000-00000000c001"
+    Private Const ImmGuid As String = "9f4c2a1e-0000-4000-8000-00000000d001"
+
+    ' Handles each modal window (message boxes, dialogs, the report viewer) from its own loop.
+    Private Class ModalHandler
+        Implements IDisposable
+        Private ReadOnly timer As New Timer With {.Interval = 100}
+
+        Public Sub New(action As Action(Of Form))
+            AddHandler timer.Tick, Sub()
+                                       timer.Stop()
+                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
+                                           action(f)
+                                       Next
+                                       timer.Start()
+                                   End Sub
+            timer.Start()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            timer.Dispose()
+        End Sub
+    End Class
+
+    ' Answers Yes where a message box asks, else closes it.
+    Private Shared Sub AnswerYes(f As Form)
+        Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+        If yes IsNot Nothing Then yes.PerformClick() Else f.Close()
+    End Sub
+
+    ' The rows a report viewer shows, as "column=value" texts.
+    Private Shared Function Shown(viewer As Form) As List(Of String)
+        Dim grid = Descendants(viewer).OfType(Of DataGridView)().First()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
+            Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) $"{grid.Columns(c.ColumnIndex).Name}={c.FormattedValue}"))).ToList()
+    End Function
+
+    Private Shared Iterator Function Descendants(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each d In Descendants(child)
+                Yield d
+            Next
+        Next
+    End Function
+
+    Private Shared Sub Execute(connection As String, ParamArray sql As String())
+        Using conn As New MySqlConnection(connection)
+            conn.Open()
+            For Each s In sql
+                Using cmd As New MySqlCommand(s, conn)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    Private Shared Function Scalar(sql As String, Optional connection As String = Nothing) As Object
+        Using conn As New MySqlConnection(If(connection, gblConnectionString))
+            conn.Open()
+            Using cmd As New MySqlCommand(sql, conn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' A new centre as the first start makes it, with the Kindy class and its Full day session.
+    Private Sub NewCentre(name As String)
+        Db = "evnefen_jobsfamilies_" & name
+        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
+        gblXMLDB = New XMLDBNEW
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmNewCentreDetails Then
+                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
+                                                find("txtCentreName").Text = "Sunny Hill Kindy"
+                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
+                                                find("txtUserFirstname").Text = "Grace"
+                                                find("txtUserSurname").Text = "Admin"
+                                                find("txtLoginName").Text = "grace"
+                                                find("txtLoginPassword").Text = "secret1"
+                                                find("txtLoginPasswordConfirm").Text = "secret1"
+                                                CType(find("butOK"), Button).PerformClick()
+                                            Else
+                                                f.Close()
+                                            End If
+                                        End Sub),
+              form As New frmSetMySQLConnection()
+            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
+        End Using
+        Using modal As New ModalHandler(Sub(f) f.Close())
+            If Not clsCentreDetails.RefreshCentreDetails() Then
+                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
+                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
+            End If
+        End Using
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        Execute(gblConnectionString,
+                $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, TypeOfCare) VALUES ('{ClassGuid}', 1, 'KIN', 'Kindy Room', 1, 0), ('{PriorityGuid}', 10, 'CRK', 'Child at Risk', 1, NULL)",
+                $"INSERT INTO Sessions (SessionsGuid, Name, ClassGuid, Start, Finish, Hours, Cost, Visible) VALUES ('{SessionGuid}', 'Full Day', '{ClassGuid}', '2026-01-01 09:00', '2026-01-01 17:00', 8, 95, 1)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Db IsNot Nothing Then
+            Execute(Admin, $"DELETE FROM Enrolment_Details WHERE CentreGuid = '{clsCentreDetails.CentreGUID}'")
+            Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        End If
+        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
+    End Sub
+
+    Private Shared Sub AddFamily(guid As String, surname As String, firstName As String)
+        Execute(gblConnectionString, $"INSERT INTO Families (FamilyGuid, GuardiansSurname, GuardiansFirstName, Visible) VALUES ('{guid}', '{surname}', '{firstName}', 1)")
+    End Sub
+
+    <Fact>
+    Public Sub J09_AFamilyIsAddedFoundEditedAndDeletedWithItsChild()
+        NewCentre("j09")
+        AddFamily(FamilyGuid, "Tran", "Van")
+        Using form As New frmParent(), modal As New ModalHandler(AddressOf AnswerYes)
+            form.Show()
+            ' A new family on the screen's opening row, guardian and partner.
+            form.txtGuardianSurname.Text = "Nguyen"
+            form.txtGuardianFirstname.Text = "Anh"
+            form.txtDOB.Text = "1985-04-03"
+            form.txtGuardianSuburb.Text = "Ashgrove"
+            form.txtGuardianState.Text = "QLD"
+            form.txtGuardianPostCode.Text = "4060"
+            form.txtPartnerSurname.Text = "Nguyen"
+            form.txtPartnerFirstName.Text = "Binh"
+            form.btnSave.PerformClick()
+            Dim newFamily = CStr(Scalar("Select FamilyGuid From Families Where GuardiansSurname = 'Nguyen' And PartnersFirstName = 'Binh' And Visible = True"))
+            Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{ChildGuid}', '{newFamily}', 'Minh', 'Nguyen', 1)")
+
+            ' Found in the list, edited and saved.
+            form.DataGridView1.CurrentCell = form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) $"{r.Cells(0).Value}" = "Nguyen Anh").Cells(0)
+            Assert.Equal("ASHGROVE", form.txtGuardianSuburb.Text)
+            form.txtGuardianPhone.Text = "07 3366 1234"
+            form.btnSave.PerformClick()
+            Assert.Equal("07 3366 1234", Scalar($"Select GuardiansHomePhone From Families Where FamilyGuid = '{newFamily}'"))
+
+            ' Deleted (a family listed after it moves up): the family leaves the list, and it and its
+            ' child are hidden.
+            form.btnDelete.PerformClick()
+            Assert.DoesNotContain(form.DataGridView1.Rows.Cast(Of DataGridViewRow)(), Function(r) $"{r.Cells(0).Value}" = "Nguyen Anh")
+            Assert.Equal("0|0", Scalar($"Select concat_ws('|', f.Visible, c.Visible) From Families f Join Children c On c.FamilyGuid = f.FamilyGuid Where f.FamilyGuid = '{newFamily}'"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J10_AChildIsAddedOnTheOpeningRowAndItsImmunisationIsSaved()
+        NewCentre("j10")
+        AddFamily(FamilyGuid, "Nguyen", "Anh")
+        Execute(gblConnectionString, $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Text1, Visible) VALUES ('{ImmGuid}', 15, 'M02-0', 'Diphtheria', '2', 1)")
+        Using form As New frmChildren(), modal As New ModalHandler(Sub(f) f.Close())
+            form.Show()
+            form.cmbFamily.SelectedValue = FamilyGuid
+            form.txtChildSurname.Text = "Nguyen"
+            form.txtChildFirstname.Text = "Minh"
+            form.txtDOB.Text = "2021-05-01"
+            form.rdoFemale.Checked = True
+            form.btnSave.PerformClick()
+            Dim newChild = CStr(Scalar($"Select ChildrenGuid From Children Where FamilyGuid = '{FamilyGuid}' And FirstName = 'Minh' And Gender = 'F'"))
+
+            gblChildGuid = New Guid(newChild)
+            form.SyncWithChildID()
+            form.TabControl1.SelectedTab = form.TabImm
+            Dim row = form.gdxImmunisations.GetRow(0)
+            Assert.Equal("Diphtheria", row.Cells("Name").Value)
+            ' The status is picked from its list (blank, Yes, N/A) in the stored column.
+            Assert.True(form.gdxImmunisations.RootTable.Columns("ImmunisationStatus").HasValueList)
+            row.Cells("ImmunisationStatus").Value = "Yes"
+            form.btnSave.PerformClick()
+            Assert.Equal("Yes", Scalar($"Select ImmunisationStatus From Child_Immunisations Where ChildGuid = '{newChild}' And ClassificationGuid = '{ImmGuid}'"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheBondScreenOpensOnTheChildAndItsRegisterShowsTheBond()
+        NewCentre("bonds")
+        AddFamily(FamilyGuid, "Nguyen", "Anh")
+        Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Minh', 'Nguyen', 1)")
+        Dim register As List(Of String) = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmBondAdd Then
+                                                CType(f, frmBondAdd).txtAmount.Text = "250"
+                                                CType(f, frmBondAdd).butSave.PerformClick()
+                                                f.Close()
+                                            ElseIf TypeOf f Is frmReportsViewer Then
+                                                register = Shown(f)
+                                                f.Close()
+                                            Else
+                                                f.Close()
+                                            End If
+                                        End Sub),
+              form As New frmBonds(New Guid(ChildGuid), "Nguyen Minh")
+            form.Show()
+            Assert.Equal("Nguyen Minh", form.cmbChildren.Text)
+            form.butBondInvoice.PerformClick()
+            form.butPrintRegister.PerformClick()
+        End Using
+        Assert.Contains("Bond=250", Assert.Single(register))
+    End Sub
+
+    <Fact>
+    Public Sub J11_APendingFamilysChildGoesOnTheWaitingListAndIntoItsReport()
+        NewCentre("j11")
+        Using form As New frmWaitingListFamilies(), modal As New ModalHandler(AddressOf AnswerYes)
+            form.Show()
+            For Each parent In {"Lee Tom", "Smith Jane"}
+                form.btnAddNew.PerformClick()
+                form.txtParentSurname.Text = parent.Split(" "c)(0)
+                form.txtParentFirstname.Text = parent.Split(" "c)(1)
+                form.btnSave.PerformClick()
+            Next
+            ' Smith, entered by mistake, is picked in the list (Lee listed after it) and deleted.
+            form.dgParents.CurrentCell = form.dgParents.Rows(1).Cells(0)
+            Assert.Equal("Smith", form.txtParentSurname.Text)
+            form.btnDelete.PerformClick()
+        End Using
+        Dim pendingFamily = CStr(Scalar("Select group_concat(WaitingListPendingFamiliesGuid) From WaitingListPendingFamilies"))
+        Assert.Equal("Lee", Scalar($"Select ParentLastName From WaitingListPendingFamilies Where WaitingListPendingFamiliesGuid = '{pendingFamily}'"))
+        Using form As New frmWaitingListChildren()
+            form.Show()
+            form.cmbFamily.SelectedValue = pendingFamily
+            form.txtChildSurname.Text = "Lee"
+            form.txtChildFirstname.Text = "Lily"
+            form.txtDOB.Text = "2022-03-03"
+            form.btnSave.PerformClick()
+        End Using
+
+        ' The entry dialog from the waiting list: dates, priority, and Monday's session.
+        Dim dayShown As String = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmWaitingListEntry Then
+                                                Dim entry = CType(f, frmWaitingListEntry)
+                                                entry.cmbChild.SelectedIndex = 1
+                                                entry.txtDateApplied.Text = "2026-12-01"
+                                                entry.txtDateRequired.Text = "2027-03-01"
+                                                entry.cmbPriority.SelectedIndex = 1
+                                                entry.butInsert.PerformClick()
+                                                Dim day = entry.grdDaysRequired.GetRow(0)
+                                                day.Cells("DayNumber").Value = 1
+                                                day.Cells("SessionGuid").Value = SessionGuid
+                                                dayShown = day.Cells("DayNumber").Text & "/" & day.Cells("SessionGuid").Text
+                                                entry.butSave.PerformClick()
+                                            Else
+                                                f.Close()
+                                            End If
+                                        End Sub),
+              form As New frmWaitingList()
+            form.Show()
+            CType(form.tabPending.Parent, TabControl).SelectedTab = form.tabPending
+            form.butAddPending.PerformClick()
+        End Using
+        Assert.Equal("Monday/KIN - Full Day", dayShown)
+        Assert.Equal($"1|{SessionGuid}|0", Scalar("Select concat_ws('|', DayNumber, SessionGuid, ExistingChild) From WaitingListDays"))
+
+        Dim report As List(Of String) = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmReportsViewer Then report = Shown(f)
+                                            f.Close()
+                                        End Sub),
+              form As New frmWaitingListReport()
+            form.Show()
+            form.lbClasses.SelectedIndex = 0
+            form.btnPrint.PerformClick()
+        End Using
+        Dim line = Assert.Single(report)
+        Assert.Contains("ChildsName=(P) Lee Lily (Lee Tom)", line)
+        Assert.Contains("Mon=True", line)
+    End Sub
+
+    <Fact>
+    Public Sub J12_AnEnrolmentReceivedFromAParentIsImportedAsAFamilyAndChild()
+        NewCentre("j12")
+        ' What the parent's online form leaves in the administration database.
+        Execute(Admin, "INSERT INTO Enrolment_Details (Enrolment_DetailsGuid, CentreGuid, EnrolmentStatus, GuardiansFirstName, GuardiansSurname, GuardiansDOB, GuardiansCRN, " &
+                       "GuardiansStreet, GuardiansSuburb, GuardiansState, GuardiansPostcode, PartnersFirstname, Child1Firstname, Child1Surname, Child1DOB, Child1Gender, Child1CRN, Child1AllergiesComment, Child1LDCMon) " &
+                       $"VALUES ('{Guid.NewGuid()}', '{clsCentreDetails.CentreGUID}', 'Received', 'Priya', 'Patel', '1988-07-21', '555666777A', '9 Fig St', 'BARDON', 'QLD', '4065', 'Raj', 'Asha', 'Patel', '2022-09-09', 'Female', '777888999B', 'Eggs', '1')")
+        Using form As New frmOnlineEnrolments(), modal As New ModalHandler(Sub(f) f.Close())
+            form.Show()
+            form.DataGridView1.Rows(0).Selected = True
+            Assert.Equal("(LDC)  Mo", form.txtDaysRequired.Text.Trim())
+            form.butImport.PerformClick()
+            Assert.Equal(0, form.DataGridView1.Rows.Count)
+        End Using
+        Dim imported = CStr(Scalar("Select FamilyGuid From Families Where CRN = '555666777A' And GuardiansSurname = 'Patel' And PartnersFirstName = 'Raj'"))
+        Assert.Equal(imported & "|Asha|F|Eggs", Scalar("Select concat_ws('|', FamilyGuid, FirstName, Gender, Allergies) From Children Where CRN = '777888999B'"))
+        Assert.Equal("Approved|" & imported, Scalar($"Select concat_ws('|', EnrolmentStatus, FamilyGuid) From Enrolment_Details Where CentreGuid = '{clsCentreDetails.CentreGUID}'", Admin))
+    End Sub
+End Class

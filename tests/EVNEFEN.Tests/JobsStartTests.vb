@@ -1,0 +1,292 @@
+Imports System.Reflection
+Imports EVNEFEN
+Imports Microsoft.Extensions.DependencyInjection
+Imports MySql.Data.MySqlClient
+Imports VALLANOR.CCS.Client.DeviceRegistration
+
+' The setup and start jobs (J01 to J05), each on a centre of its own made by the program's setup
+' (frmSetMySQLConnection), then started as the next start does. They work on the program's
+' globals, so they run one at a time with the other database tests.
+<Collection("Program database")>
+Public Class JobsStartTests
+    Implements IClassFixture(Of StandInServers), IDisposable
+
+    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
+    Private Db As String
+    ' What the message boxes said, in order.
+    Private ReadOnly Messages As New List(Of String)
+
+    ' Runs the action on each modal window from inside its own modal loop.
+    Private Class ModalHandler
+        Implements IDisposable
+        Private ReadOnly timer As New Timer With {.Interval = 100}
+
+        Public Sub New(action As Action(Of Form))
+            AddHandler timer.Tick, Sub()
+                                       timer.Stop()
+                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
+                                           action(f)
+                                       Next
+                                       timer.Start()
+                                   End Sub
+            timer.Start()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            timer.Dispose()
+        End Sub
+    End Class
+
+    ' Keeps what a message box says, then answers Yes where it asks and closes it otherwise.
+    Private Sub KeepAndAnswerYes(f As Form)
+        ' Mono's message box draws its text, which it keeps in msgbox_text.
+        Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+        Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+        If yes IsNot Nothing Then yes.PerformClick() Else f.Close()
+    End Sub
+
+    Private Shared Sub Execute(connection As String, ParamArray sql As String())
+        Using conn As New MySqlConnection(connection)
+            conn.Open()
+            For Each s In sql
+                Using cmd As New MySqlCommand(s, conn)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ' Pumps the window messages until the condition holds (the forms await work of their own).
+    Private Shared Sub WaitFor(condition As Func(Of Boolean), what As String)
+        Dim until = Date.Now.AddSeconds(60)
+        While Not condition()
+            Assert.True(Date.Now < until, "Timed out waiting for " & what)
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ' A new centre "Wattle Kindy" with its first user Ann (ann / wattle1, supervisor), as the
+    ' setup form makes it, and then the next start: the upgrade steps and the centre details.
+    Private Sub NewCentre(name As String)
+        Db = "evnefen_jobsstart_" & name
+        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
+        gblXMLDB = New XMLDBNEW
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmNewCentreDetails Then
+                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
+                                                find("txtCentreName").Text = "Wattle Kindy"
+                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
+                                                find("txtUserFirstname").Text = "Ann"
+                                                find("txtUserSurname").Text = "Lee"
+                                                find("txtLoginName").Text = "ann"
+                                                find("txtLoginPassword").Text = "wattle1"
+                                                find("txtLoginPasswordConfirm").Text = "wattle1"
+                                                CType(find("butOK"), Button).PerformClick()
+                                            Else
+                                                f.Close()
+                                            End If
+                                        End Sub),
+              form As New frmSetMySQLConnection()
+            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
+        End Using
+        Using modal As New ModalHandler(AddressOf KeepAndAnswerYes)
+            If Not clsCentreDetails.RefreshCentreDetails() Then
+                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
+                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
+            End If
+        End Using
+        Execute(gblConnectionString, "UPDATE CentreDetails SET YearWeek = '2611', CCSProviderId = '190-00012345', ServiceID = CONCAT('190-', SUBSTRING(REPLACE(UUID(), '-', ''), 1, 8))")
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        CentreSettingsManager.Initialise()
+        Bootstrap.RegisterDependencyInjection()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Db IsNot Nothing Then Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
+    End Sub
+
+    ' The login form, as the start shows it.
+    Private Shared Sub LogIn(user As String, password As String)
+        Using login As New FrmLogin()
+            login.Show()
+            login.UsernameTextBox.Text = user
+            login.PasswordTextBox.Text = password
+            login.OK.PerformClick()
+            Assert.Equal(DialogResult.OK, login.DialogResult)
+        End Using
+    End Sub
+
+    ' The main window, once its start tasks (Bootstrap.Start, RunLoadedTasks) have put the
+    ' centre's name in the status bar.
+    Private Function OpenMainWindow() As frmMDIParent
+        Dim main As New frmMDIParent()
+        main.Show()
+        WaitFor(Function() main.StripStatusLabel.Text = clsCentreDetails.CentreName OrElse Messages.Any(), "the main window's start tasks")
+        Assert.True(Messages.Count = 0, String.Join("|", Messages))
+        Return main
+    End Function
+
+    <Fact>
+    Public Sub J01_ANewCentreIsUpToDateAfterItsFirstStartWithoutMessagesAndItsUserIsListed()
+        NewCentre("j01")
+        ' The upgrade steps find the tables they add columns to: no "Table ... doesn't exist".
+        Assert.True(Messages.Count = 0, String.Join("|", Messages))
+        Assert.Equal(DefaultDatabaseVersion, clsCentreDetails.DatabaseVersion)
+        Assert.Equal(2L, CLng(gblDBConnector.GetSQLValue($"Select Count(*) From information_schema.columns Where table_schema = '{Db}' And " &
+                                                           "((table_name = 'QKFSForecastTransactions' And column_name = 'EnrolmentID') Or (table_name = 'NSWStartStrongSettings' And column_name = 'WeeklyAmountPerChild3YearOlds'))")))
+
+        ' The users screen lists the first user.
+        Using users As New frmUsersDetail()
+            users.Show()
+            Dim grid = users.Controls.Find("dgvUsers", True).OfType(Of DataGridView)().Single()
+            WaitFor(Function() grid.Rows.Count > 0, "the users list")
+            Assert.Equal("Ann Lee", CStr(CType(grid.Rows(0).DataBoundItem, DataRowView)("Name")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J02_TheMainWindowShowsTheSettingsToASupervisorOnly()
+        NewCentre("j02")
+        Execute(gblConnectionString, "INSERT INTO UserDetails (UserDetailsGuid, Firstname, Surname, Login, Password1, Supervisor, Visible) VALUES (UUID(), 'Ben', 'Ng', 'ben', 'gum2', 0, 1)")
+        Using modal As New ModalHandler(AddressOf KeepAndAnswerYes)
+            LogIn("ann", "wattle1")
+            Using main = OpenMainWindow()
+                Assert.True(main.tsbSettings1.Available)
+                Assert.Contains("Ann", main.Text)
+            End Using
+            LogIn("ben", "gum2")
+            Using main = OpenMainWindow()
+                Assert.False(main.tsbSettings1.Available)
+                Assert.True(main.tsbFamilies.Available)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J03_TheStartRefreshesACCSDeviceKeyDueWithinAWeekAndSendsTheCentreToTheAdminServer()
+        NewCentre("j03")
+        ' The centre's PRODA device, registered as the centre details screen does.
+        Dim service = Bootstrap.ServiceProvider.GetService(Of ICCSDeviceManagementService)()
+        Dim registered = Task.Run(Function() service.RegisterDeviceAsync(New RegistrationDevicePayload With {
+                                      .PRODAOrgId = "2222222222", .DeviceName = "wattle-" & Db.Substring(Db.Length - 3), .DeviceActivationCode = "abc1234567"})).Result
+        Assert.True(registered.IsDeviceActivated)
+        Dim manager As New CCSDeviceManager()
+        manager.SaveDeviceRegistration(registered)
+        manager.UpdateCentreDetailsProperties(registered)
+        Execute(gblConnectionString, "UPDATE CentreDetails SET CCSDeviceKeyExpiryOn = DATE_ADD(NOW(), INTERVAL 2 DAY)")
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+
+        Using modal As New ModalHandler(AddressOf KeepAndAnswerYes)
+            LogIn("ann", "wattle1")
+            Using main = OpenMainWindow()
+            End Using
+        End Using
+        Assert.True(CDate(gblDBConnector.GetSQLValue("Select CCSDeviceKeyExpiryOn From CentreDetails")) > Date.Today.AddDays(30))
+        Assert.Contains(StandInServers.Kept("vendor:centres"), Function(c) CStr(c("Id")) = clsCentreDetails.CentreGUID AndAlso CStr(c("Name")) = "Wattle Kindy")
+    End Sub
+
+    <Fact>
+    Public Sub J04_ATestMailFromTheCentreDetailsReachesTheSmtpSink()
+        NewCentre("j04")
+        Dim subject = "Test mail " & Guid.NewGuid().ToString("N")
+        Dim sent As Boolean
+        Using modal As New ModalHandler(Sub(f)
+                                            Dim test = TryCast(f, frmTestMail)
+                                            If test Is Nothing Then
+                                                KeepAndAnswerYes(f)
+                                            ElseIf Not sent Then
+                                                sent = True
+                                                test.Controls.Find("txtEmails", True).Single().Text = "ann@wattle.example"
+                                                test.Controls.Find("txtSubject", True).Single().Text = subject
+                                                CType(test.Controls.Find("btnSend", True).Single(), Button).PerformClick()
+                                            ElseIf CType(test.Controls.Find("lstLog", True).Single(), ListBox).Items.Contains("E-mail sent..") Then
+                                                test.Close()
+                                            End If
+                                        End Sub),
+              details As New frmCentreDetails()
+            details.Show()
+            ' The Email tab.
+            Dim page As Control = details.btnSendTestEmail
+            While Not TypeOf page Is TabPage
+                page = page.Parent
+            End While
+            CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+            details.txtEmailAddress.Text = "office@wattle.example"
+            details.rbtnMailTypeSmtp.PerformClick()
+            details.txtSMTPServer.Text = "127.0.0.1"
+            details.txtSMTPPort.Text = "2525"
+            details.btnSendTestEmail.PerformClick()
+        End Using
+        Assert.True(Messages.Count = 0, String.Join("|", Messages))
+        Dim mail = Directory.GetFiles(Path.Combine(StandInServers.DataDir, "mail"), "*.eml").
+            Select(Function(f) File.ReadAllText(f)).SingleOrDefault(Function(text) text.Contains(subject))
+        Assert.NotNull(mail)
+        Assert.Contains("X-Envelope-To: <ann@wattle.example>", mail)
+        Assert.Contains("From: office@wattle.example", mail)
+    End Sub
+
+    <Fact>
+    Public Sub J05_AUserAddedAtCCSCanBeRemovedThereAndDeleted()
+        NewCentre("j05")
+        ' The centre's PRODA device and the personnel signing in, as the centre details hold them.
+        Using rsa As New Security.Cryptography.RSACryptoServiceProvider(2048)
+            clsCentreDetails.CCSRSAPrivateKeyXML = rsa.ToXmlString(True)
+        End Using
+        clsCentreDetails.CCSPRODAOrgId = "2222222222"
+        clsCentreDetails.CCSDeviceName = "wattle-j05"
+        clsCentreDetails.CCSLoginPersonnelId = "1000000001"
+        Dim userRow = Function() gblDBConnector.GetDataTable("Select * From UserDetails Where Login = 'ben'").Rows.Cast(Of DataRow)().SingleOrDefault()
+
+        ' The removal's reason dialog is confirmed as it comes (its first reason, today).
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmSelectRemovalReasonDialog Then
+                                                CType(f.Controls.Find("btnConfirm", True).Single(), Button).PerformClick()
+                                            Else
+                                                KeepAndAnswerYes(f)
+                                            End If
+                                        End Sub),
+              users As New frmUsersDetail()
+            users.Show()
+            Dim find = Function(n As String) users.Controls.Find(n, True).Single()
+            Dim click = Sub(n As String) CType(find(n), Button).PerformClick()
+            WaitFor(Function() CType(find("dgvUsers"), DataGridView).Rows.Count > 0, "the users list")
+
+            ' A new user Ben, saved, then added at CCS.
+            click("btnNewUser")
+            find("txtKMFirstName").Text = "Ben"
+            find("txtKMLastName").Text = "Ng"
+            find("txtKMUserName").Text = "ben"
+            find("txtKMPassword").Text = "gum2"
+            click("btnSave")
+            Assert.Equal("Ben", CStr(userRow()("Firstname")))
+            click("btnCCSLinkNewUser")
+            find("txtFirstName").Text = "Ben"
+            find("txtLastName").Text = "Ng"
+            find("txtPhoneNumber").Text = "0400111222"
+            find("txtEmail").Text = "ben@wattle.example"
+            click("btnCCSAddUserToService")
+            WaitFor(Function() Messages.Any(), "CCS's answer")
+            Dim personnelId = CStr(userRow()("CCSPersonnelId"))
+            Assert.Contains(StandInServers.Kept("ccs:/rest/ccs/v2.0/personnelprofiles"), Function(p) CStr(p("personID")) = personnelId AndAlso CStr(p("firstName")) = "Ben")
+
+            ' The linked user's CCS tab offers to remove it from the provider at CCS.
+            Assert.Contains("successfully", Messages.Single())
+            Dim tabs = CType(find("tcUserDetails"), TabControl)
+            tabs.SelectedTab = tabs.TabPages.Cast(Of TabPage)().Single(Function(p) p.Name = "tpCCSDetails")
+            WaitFor(Function() Not users.UseWaitCursor, "the personnel download")
+            WaitFor(Function() find("btnRemoveFromCCSProvider").Visible, "the remove button")
+            Messages.Clear()
+            click("btnRemoveFromCCSProvider")
+            WaitFor(Function() Messages.Any(), "CCS's answer to the removal")
+            Assert.True(IsDBNull(userRow()("CCSPersonnelId")))
+            Assert.Contains(StandInServers.Kept("ccs:/rest/ccs/v2.0/personnelprofiles"), Function(p) CStr(p("personID")) = personnelId AndAlso Not String.IsNullOrEmpty(CStr(p("removalReason"))))
+
+            ' A deleted user is gone, so it no longer logs in.
+            click("btnDelete")
+            Assert.Null(userRow())
+        End Using
+    End Sub
+End Class

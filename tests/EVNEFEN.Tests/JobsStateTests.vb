@@ -1,0 +1,328 @@
+Imports System.Reflection
+Imports EVNEFEN
+Imports MySql.Data.MySqlClient
+Imports Newtonsoft.Json.Linq
+
+' The state funding and report jobs (J36 to J41), each on a centre of its own: the database, its
+' tables and the first centre made by the program's setup, then a QLD centre with the Kindy
+' class, its day session, the Lee family and their child Mia, booked Monday and Tuesday in weeks
+' 2640 and 2641. They work on the program's globals, so they run one at a time with the other
+' database tests.
+<Collection("Program database")>
+Public Class JobsStateTests
+    Implements IDisposable, IClassFixture(Of StandInServers)
+
+    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
+    Private Db As String
+    Private Agreement As String
+    Private ClassGuid, SessionGuid, FamilyGuid, ChildGuid, ProgramGuid As String
+    Private ReadOnly Messages As New List(Of String)
+
+    ' Runs on each modal window (message boxes, the new centre form, report viewers) inside its
+    ' own loop.
+    Private Class ModalHandler
+        Implements IDisposable
+        Private ReadOnly timer As New Timer With {.Interval = 100}
+
+        Public Sub New(action As Action(Of Form))
+            AddHandler timer.Tick, Sub()
+                                       timer.Stop()
+                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
+                                           action(f)
+                                       Next
+                                       timer.Start()
+                                   End Sub
+            timer.Start()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            timer.Dispose()
+        End Sub
+    End Class
+
+    Private Function CloseAndKeep() As ModalHandler
+        Return New ModalHandler(Sub(f)
+                                    Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+                                    f.Close()
+                                End Sub)
+    End Function
+
+    Private Shared Sub Execute(connection As String, ParamArray sql As String())
+        Using conn As New MySqlConnection(connection)
+            conn.Open()
+            For Each s In sql
+                Using cmd As New MySqlCommand(s, conn)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    Private Shared Function Value(sql As String) As Object
+        Return gblDBConnector.GetSQLValue(sql)
+    End Function
+
+    ' Lets the form's async handlers run until the condition holds.
+    Private Shared Sub WaitFor(condition As Func(Of Boolean))
+        Dim until = Date.Now.AddSeconds(60)
+        While Not condition() AndAlso Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.True(condition())
+    End Sub
+
+    ' A new centre as the first start makes it, then set up in Queensland with its QKFS keys (an
+    ' agreement number of this run's own), the Kindy class and session, the Lee family at 2 High
+    ' St Ashgrove, Mia (QKFS eligible, with her CCS enrolment) booked for 7.5 pre-school hours on
+    ' Mondays and Tuesdays of weeks 2640 and 2641, and the P001 program from 9:00 to 16:00.
+    Private Sub NewCentre(name As String)
+        Db = "evnefen_jobsstate_" & name
+        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
+        gblXMLDB = New XMLDBNEW
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmNewCentreDetails Then
+                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
+                                                find("txtCentreName").Text = "Wattle Kindy"
+                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
+                                                find("txtUserFirstname").Text = "Ann"
+                                                find("txtUserSurname").Text = "Lee"
+                                                find("txtLoginName").Text = "ann"
+                                                find("txtLoginPassword").Text = "wattle1"
+                                                find("txtLoginPasswordConfirm").Text = "wattle1"
+                                                CType(find("butOK"), Button).PerformClick()
+                                            Else
+                                                f.Close()
+                                            End If
+                                        End Sub),
+              form As New frmSetMySQLConnection()
+            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
+        End Using
+        Using modal As New ModalHandler(Sub(f) f.Close())
+            If Not clsCentreDetails.RefreshCentreDetails() Then
+                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
+                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
+            End If
+        End Using
+        Agreement = (DateTime.UtcNow.Ticks Mod 10000000000L).ToString("0000000000")
+        Dim suburb = Guid.NewGuid().ToString()
+        ClassGuid = Guid.NewGuid().ToString()
+        SessionGuid = Guid.NewGuid().ToString()
+        FamilyGuid = Guid.NewGuid().ToString()
+        ChildGuid = Guid.NewGuid().ToString()
+        ProgramGuid = Guid.NewGuid().ToString()
+        Dim sql As New List(Of String) From {
+            $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Name, Text1, Text2, Visible) VALUES ('{suburb}', 14, 'ASHGROVE', 'QLD', '4060', 1)",
+            $"UPDATE CentreDetails SET YearWeek = '2642', SuburbGuid = '{suburb}', ServiceType = 'Centre Based Care', QKFSClientKey = 'wattle-client', QKFSSecretKey = 's3cret', QKFSAgreementNumber = '{Agreement}', QKFSBeneficiaryAccountNumber = '1010770000'",
+            $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, TypeOfCare) VALUES ('{ClassGuid}', 1, 'KIN', 'Kindy', 1, 0)",
+            $"INSERT INTO Sessions (SessionsGuid, Name, ClassGuid, Start, Finish, Hours, Cost, Visible) VALUES ('{SessionGuid}', 'Kindy Day', '{ClassGuid}', '2026-01-01 09:00', '2026-01-01 17:00', 8, 80, 1)",
+            $"INSERT INTO Families (FamilyGuid, GuardiansSurname, GuardiansFirstName, GuardiansStreet, GuardiansSuburbGuid, Visible) VALUES ('{FamilyGuid}', 'Lee', 'Anna', '2 High St', '{suburb}', 1)",
+            $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, DOB, Gender, IndigenousStatus, Disabilities, QKFSInclude, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Mia', 'Lee', '2021-10-15', 'F', 'Not Aboriginal nor TS Islander', 'No', 1, 1)",
+            $"INSERT INTO CCSEnrolments (CCSEnrolmentsGuid, childGuid, enrolmentID, arrangementType, arrangementStartDate, latestStatus, EntitlementPercentage, EntitlementMaximumHours, EntitlementWithholding, OccurrenceNumber) VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '1000000001', 'CWA', '2026-01-19', 'CONFIR', 85, 100, 5, 1)",
+            $"INSERT INTO QKFSPrograms (QKFSProgramsGuid, ProgramId, programHours, programOutOfPocketFee, ProgramStartTime, ProgramFinishTime) VALUES ('{ProgramGuid}', 'P001', 7.5, 80, '2026-01-01 09:00', '2026-01-01 16:00')"}
+        For Each day In {#10/5/2026#, #10/6/2026#, #10/12/2026#, #10/13/2026#}
+            sql.Add($"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, EntryGuid, Amount, SessionHours, PreSchoolHours, PreSchoolIndicator, SessionTimeIN, SessionTimeOut, SessionName, Absent, FeeGenerated) " &
+                    $"VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '{If(day.Day < 10, "2640", "2641")}', '{day:yyyy-MM-dd}', 2, '{SessionGuid}', 80, 8, 7.5, 'Inhouse', '{day:yyyy-MM-dd} 09:00', '{day:yyyy-MM-dd} 17:00', 'Kindy Day', 0, 1)")
+        Next
+        Execute(gblConnectionString, sql.ToArray())
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        Assert.Equal("QLD", clsCentreDetails.State)
+        Bootstrap.RegisterDependencyInjection()
+        clsCentreDetails.KMLoginFirstName = "Ann"
+        clsCentreDetails.KMLoginLastName = "Lee"
+    End Sub
+
+    ' The 2026 term 3 and term 4 forecasts, with P001 in term 4 only (13 weeks, every weekday),
+    ' Mia enrolled in it and Tess Tan, fully qualified, teaching it.
+    Private Function Term4Forecast() As String
+        Dim term3 = Guid.NewGuid().ToString()
+        Dim term4 = Guid.NewGuid().ToString()
+        Dim sql As New List(Of String) From {
+            $"INSERT INTO QKFSForecasts (QKFSForecastsGuid, SoftwareType, Period, Year, StartYearWeek, EndYearWeek, ForecastName, YourDescription, Status) VALUES ('{term3}', 'DordaNia', '3', '2026', '2627', '2639', '2026 Term 3 Forecast ', '', 'Not Submitted')",
+            $"INSERT INTO QKFSForecasts (QKFSForecastsGuid, SoftwareType, Period, Year, StartYearWeek, EndYearWeek, ForecastName, YourDescription, Status) VALUES ('{term4}', 'DordaNia', '4', '2026', '2640', '2652', '2026 Term 4 Forecast ', '', 'Not Submitted')",
+            $"INSERT INTO QKFSForecastPrograms (QKFSForecastProgramsGuid, QKFSForecastGuid, QKFSProgramGuid, QKFSProgramName, QKFSForecastName) VALUES ('{Guid.NewGuid()}', '{term4}', '{ProgramGuid}', 'P001', '2026 Term 4 Forecast ')",
+            $"INSERT INTO QKFSProgramEnrolments (QKFSProgramEnrolmentsGuid, ChildrenGuid, QKFSProgramGuid, ChildsFullName, ChildsDOB, QKFSForecastsGuid, Year, Period, ForecastLodged, AcquittalLodged) VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '{ProgramGuid}', 'Lee Mia', '2021-10-15', '{term4}', '2026', '4', 0, 0)",
+            $"INSERT INTO QKFSProgramTeachers (QKFSProgramTeachersGuid, QKFSProgramGuid, teacherNameFirst, teacherNameLast, teacherFullName, teacherQualificationStatus) VALUES ('{Guid.NewGuid()}', '{ProgramGuid}', 'Tess', 'Tan', 'Tess Tan', 'F')"}
+        For week = 1 To 13
+            sql.Add($"INSERT INTO QKFSProgramDays (QKFSProgramDaysGuid, QKFSForecastGuid, QKFSProgramGuid, PeriodNumber, Year, YearWeek, WeekNumber, Monday, Tuesday, Wednesday, Thursday, Friday) VALUES ('{Guid.NewGuid()}', '{term4}', '{ProgramGuid}', 4, '2026', '{2639 + week}', {week}, 1, 1, 1, 1, 1)")
+        Next
+        Execute(gblConnectionString, sql.ToArray())
+        Return term4
+    End Function
+
+    ' Picks the forecast in the grid as a click does.
+    Private Shared Sub SelectForecast(grid As DataGridView, forecastGuid As String)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) $"{CType(r.DataBoundItem, DataRowView)("QKFSForecastsGuid")}" = forecastGuid)
+        grid.CurrentCell = row.Cells(0)
+        row.Selected = True
+        Application.DoEvents()
+    End Sub
+
+    ' What the QKFS stand-in was last sent to the path for this run's agreement.
+    Private Function LastSent(path As String) As JObject
+        Return StandInServers.Kept("qkfs:" & path).Where(Function(o) $"{o("agreementNumber")}" = Agreement).Last()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Db IsNot Nothing Then Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
+    End Sub
+
+    <Fact>
+    Public Sub J36_ATermIsForecastThenAcquittedWithItsProgramChildAndTeacher()
+        NewCentre("j36")
+        Dim term4 = Term4Forecast()
+
+        Using modal = CloseAndKeep(), form As New frmQKFSForecast()
+            form.Show()
+            SelectForecast(form.dgvForecasts, term4)
+            Assert.Equal("P001", $"{CType(form.dgvDisplayProgramsForecast.Rows(0).DataBoundItem, DataRowView)("QKFSProgramName")}")
+            form.butSendForecasts1.PerformClick()
+            WaitFor(Function() form.lblReturnMessage.Text = "Validation Complete")
+            Dim forecast = LastSent("/QGK4A/v2/k4a/Forecast")
+            Assert.Equal({"4", "2026", "True"}, {$"{forecast("period")}", $"{forecast("year")}", $"{forecast("simulate")}"})
+            Dim program = forecast("programs")(0)
+            Assert.Equal("P001", $"{program("programId")}")
+            Assert.Equal("Tess", $"{program("teachers")(0)("teacherNameFirst")}")
+            Dim child = program("children")(0)
+            Assert.Equal({"Mia", "2", "ASHGROVE"}, {$"{child("childNameFirst")}", $"{child("childGender")}", $"{child("childAddresses")(0)("childAddressSuburb")}"})
+            ' Week 1 is 5 October: Monday and Tuesday booked, at 85% CCS and 5% withheld.
+            Assert.Equal(85D, CDec(child("cgsd")("childCcsPercentWeek1Mon")))
+            Assert.Equal(5D, CDec(child("cgsd")("childWithholdingPercentWeek1Tue")))
+            Assert.Equal(0D, CDec(child("cgsd")("childCcsPercentWeek1Wed")))
+
+            form.butSendForecasts2.PerformClick()
+            WaitFor(Function() form.lblUploadComplete.Visible)
+            Assert.Equal("False", $"{LastSent("/QGK4A/v2/k4a/Forecast")("simulate")}")
+        End Using
+        Assert.Equal("Forecast Submitted", Value($"SELECT Status FROM QKFSForecasts WHERE QKFSForecastsGuid = '{term4}'"))
+        Assert.True(CBool(Value("SELECT ForecastLodged FROM QKFSProgramEnrolments")))
+
+        Using modal = CloseAndKeep(), form As New frmQKFSAcquittal2024()
+            form.Show()
+            SelectForecast(form.dgvForecasts, term4)
+            form.butSendAcquittal1.PerformClick()
+            WaitFor(Function() form.lblReturnMessage.Text = "Validation Complete")
+            Dim acquittal = LastSent("/QGK4A/v2/k4a/Acquittal")
+            Assert.Equal({"P001", "Mia", "True"}, {$"{acquittal("programs")(0)("programId")}", $"{acquittal("programs")(0)("children")(0)("childNameFirst")}", $"{acquittal("simulate")}"})
+            Assert.Equal(85D, CDec(acquittal("programs")(0)("children")(0)("cgsd")("childCcsPercentWeek2Tue")))
+            form.butSendAcquittal2.PerformClick()
+            WaitFor(Function() form.lblUploadComplete.Visible)
+        End Using
+        Assert.Equal("Acquittal Submitted", Value($"SELECT Status FROM QKFSForecasts WHERE QKFSForecastsGuid = '{term4}'"))
+        Assert.True(CBool(Value("SELECT AcquittalLodged FROM QKFSProgramEnrolments")))
+        Assert.Empty(Messages)
+    End Sub
+
+    ' The 2023 QKFS screen opened (its forecasts were never made before), then the P001 program
+    ' added to term 2, the second forecast of the list.
+    <Fact>
+    Public Sub J36_TheQkfsSetupMakesThe2023TermsAndAddsAProgramToTheTermPicked()
+        NewCentre("setup")
+        Using modal = CloseAndKeep(), form As New frmQKFSSetup()
+            form.Show()
+        End Using
+        Assert.Equal(4, CInt(Value("SELECT Count(*) FROM QKFSForecasts WHERE Year = '2023'")))
+        Dim term2 = $"{Value("SELECT QKFSForecastsGuid FROM QKFSForecasts WHERE Year = '2023' AND Period = '2'")}"
+        Using modal = CloseAndKeep(), form As New frmQKFSSetup()
+            form.Show()
+            SelectForecast(form.dgvForecasts, term2)
+            form.cboAddProgram.SelectedValue = ProgramGuid
+            form.butAddProgramToForecast.PerformClick()
+            Assert.Equal("P001", $"{CType(form.dgvDisplayProgramsForecast.Rows(0).DataBoundItem, DataRowView)("QKFSProgramName")}")
+        End Using
+        Assert.Equal(13, CInt(Value($"SELECT Count(*) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term2}' AND QKFSProgramGuid = '{ProgramGuid}'")))
+        Assert.Equal("2314", $"{Value($"SELECT Min(YearWeek) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term2}'")}")
+        Assert.Empty(Messages)
+    End Sub
+
+    ' Free kindy for week 2641 on the list of QLD Free Kindy children: Mia (15 hours booked) is
+    ' given the weekly $100, within the $160 due.
+    <Fact>
+    Public Sub J37_StateFundingIsAllocatedWeeklyToTheChildrenOnTheList()
+        NewCentre("funding")
+        Dim freeKindy = $"{Value("SELECT ClassificationsGuid FROM Classifications WHERE Code = 'QKFS-Free'")}"
+        Execute(gblConnectionString,
+                $"INSERT INTO StateFundingLists (StateFundingListsGuid, FundingTypeGuid, ChildGuid) VALUES ('{Guid.NewGuid()}', '{freeKindy}', '{ChildGuid}')",
+                $"INSERT INTO AccountSummary (AccountSummaryGuid, ChildGuid, FamilyGuid, YearWeek, WeeklyFee, AmountDue, StateFundingAmount) VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '2641', 160, 160, 0)")
+        Using modal = CloseAndKeep(), form As New frmQKSFAllocation()
+            form.Show()
+            form.txtWeekNo.Text = "2641"
+            form.cboFundingType.SelectedValue = freeKindy
+            form.txtFundingAmount.Text = "100"
+            form.butRefreshWeekly.PerformClick()
+            form.cboAllocateMethod.SelectedIndex = 2
+            form.butProcess.PerformClick()
+            Assert.True(form.lblUpdateComplete.Visible)
+        End Using
+        Assert.Equal(100D, CDec(Value($"SELECT Amount FROM AccountTransactions WHERE EntryType = 17 AND YearWeek = '2641' AND ChildGuid = '{ChildGuid}' AND EntryGuid = '{freeKindy}'")))
+        Assert.Empty(Messages)
+    End Sub
+
+    ' A voucher added for Mia in the NSW vouchers grid (its child column picked, the rest left as
+    ' the new row has them) is saved with the $500 a voucher is worth.
+    <Fact>
+    Public Sub J37_AVoucherAddedForAChildIsSaved()
+        NewCentre("vouchers")
+        Using modal = CloseAndKeep(), form As New frmNSWVouchers()
+            form.Show()
+            form.btnInsert.PerformClick()
+            Dim view = form.grdVouchers.Controls.OfType(Of DataGridView)().Single()
+            view.CurrentCell = view(view.Columns("ChildrenGuid").Index, view.RowCount - 1)
+            view.CurrentCell.Value = ChildGuid
+            form.btnSave.PerformClick()
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal(500D, CDec(Value($"SELECT VoucherValue FROM StateVouchers WHERE ChildrenGuid = '{ChildGuid}'")))
+    End Sub
+
+    ' The weekly roll of week 2640 for the Kindy class: the viewer lists Mia, in on Monday and
+    ' Tuesday.
+    <Fact>
+    Public Sub J38_TheWeeklyRollShowsTheChildrenBookedEachDay()
+        NewCentre("roll")
+        Dim mia As String() = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmReportsViewer Then
+                                                Application.DoEvents()
+                                                Dim row = CType(f, frmReportsViewer).CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().
+                                                    Single(Function(r) $"{r.Cells("ChildsFullName").Value}".Contains("Mia"))
+                                                mia = {"AttendedMon", "AttendedTue", "AttendedWed"}.Select(Function(c) $"{row.Cells(c).Value}").ToArray()
+                                            End If
+                                            Messages.Add(f.Text)
+                                            f.Close()
+                                        End Sub),
+              form As New frmRollReportSelection(False, "", "")
+            form.Show()
+            form.lbClassificationType.SelectedItem = "Roll - Weekly"
+            Dim selection = form.Panel1.Controls.OfType(Of CtrlWeeklyRollByGroupSelection)().Single()
+            selection.lbClasses.SetSelected(0, True)
+            selection.txtWeekNo.Text = "2640"
+            form.btnPrint.PerformClick()
+        End Using
+        Assert.Equal({"Weekly Roll"}, Messages)
+        Assert.Equal({"True", "True", "False"}, mia)
+    End Sub
+
+    ' Mia away on Tuesday 13 October: the absence register of the year shows that day.
+    <Fact>
+    Public Sub J41_TheAbsenceRegisterListsTheDaysAChildWasAway()
+        NewCentre("absences")
+        Execute(gblConnectionString, "UPDATE AccountTransactions SET Absent = 1, Description = 'Kindy Day' WHERE TransDate = '2026-10-13'")
+        Using modal = CloseAndKeep(), form As New frmAbsencesReport()
+            form.Show()
+            form.dtpStart.Value = #7/2/2026#
+            form.dtpEnd.Value = #6/30/2027#
+            form.butSelectAll.PerformClick()
+            form.butPrintRegister.PerformClick()
+            Dim viewer = Application.OpenForms.OfType(Of frmReportsViewer)().Single()
+            Application.DoEvents()
+            Dim grid = viewer.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single()
+            Dim away = grid.Rows.Cast(Of DataGridViewRow)().Single()
+            Assert.Equal({"Mia", "2026-10-13"}, {$"{away.Cells("FirstName").Value}", CDate(away.Cells("TransDate").Value).ToString("yyyy-MM-dd")})
+            viewer.Close()
+        End Using
+        Assert.Empty(Messages)
+    End Sub
+End Class
