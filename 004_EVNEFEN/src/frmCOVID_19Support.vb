@@ -11,8 +11,8 @@ Public Class frmCOVID_19Support
   Private Sub frmCOVID_19Support_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     txtStartYearWeek.Text = "2014"
     txtEndingYearWeek.Text = clsCentreDetails.CentreYearWeek.ToString
-    txtServiceCRN.Text = clsCentreDetails.CCSServiceID.ToString
-    txtProviderCRN.Text = clsCentreDetails.CCSProviderId.ToString
+    txtServiceCRN.Text = clsCentreDetails.CCSServiceID
+    txtProviderCRN.Text = clsCentreDetails.CCSProviderId
   End Sub
 
   Private Sub LoadData()
@@ -155,8 +155,8 @@ Public Class frmCOVID_19Support
     ' The formula text is a string literal, so it is wrapped in single quotes and embedded quotes
     ' are doubled.
     cRP.DataDefinition.FormulaFields("CentreName").Text = "'" + clsCentreDetails.CentreName.Replace("'", "''") + "'"
-    cRP.DataDefinition.FormulaFields("ProviderCRN").Text = "'" + clsCentreDetails.CCSProviderId.ToString + "'"
-    cRP.DataDefinition.FormulaFields("ServiceCRN").Text = "'" + clsCentreDetails.CCSServiceID.ToString + "'"
+    cRP.DataDefinition.FormulaFields("ProviderCRN").Text = "'" + clsCentreDetails.CCSProviderId + "'"
+    cRP.DataDefinition.FormulaFields("ServiceCRN").Text = "'" + clsCentreDetails.CCSServiceID + "'"
     Dim rptViewer As New frmReportsViewer(cRP, "BCP")
     rptViewer.ShowDialog()
     ' A form shown with ShowDialog is not disposed when closed.

@@ -116,9 +116,10 @@ Public Class frmEziDebitRestorePayment
             End If
         Next
 
-        ' When nothing is missing, the grid is not rebound and Restore stays disabled.
+        ' When nothing is missing, the grid is not rebound and Restore stays disabled. The message
+        ' box is the WinForms one: Mono has no WPF (System.Windows) one.
         If dtPayments.Rows.Count = 0 Then
-            MessageBox.Show("All payments exists in DordaNia database. Use Download Payments to processe the payment instead.")
+            System.Windows.Forms.MessageBox.Show("All payments exists in DordaNia database. Use Download Payments to processe the payment instead.")
             Return
         End If
         btnRestorePayment.Enabled = True

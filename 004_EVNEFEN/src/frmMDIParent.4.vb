@@ -454,8 +454,6 @@ Partial Public Class frmMDIParent
         ' And "Centre Based Care") Or master password, the same grouping as tsbQGrants above.
         tsbNSWStartStrong.Visible = UCase(clsCentreDetails.State) = "NSW" And clsCentreDetails.ServiceType = "Centre Based Care" Or
                                     UCase(clsCentreDetails.KMLoginPassword) = "<MASTER_PASSWORD>"
-        ' The kiosk menu: its booking list, its settings and the caption.
-        RefreshFormOptions()
         SetBackColor()
 
         ' Load returns without waiting for this work. Bootstrap.Start must finish before

@@ -225,7 +225,14 @@ namespace Servers
             {
                 var booking = (JObject)row.DeepClone();
                 if (sent is JObject envelope)
+                {
                     foreach (var p in envelope.Properties().Where(p => p.Value.Type != JTokenType.Array && booking[p.Name] == null)) booking[p.Name] = p.Value.DeepClone();
+                    // The names the kiosk shows with a booking, from the students, classes and sessions sent with it.
+                    JObject Sent(string list, string idField) => (envelope[list] as JArray)?.OfType<JObject>().FirstOrDefault(i => (string)i["id"] == (string)booking[idField]);
+                    if (Sent("students", "studentId") is JObject student) { booking["studentFirstname"] = student["firstName"]; booking["studentSurname"] = student["lastName"]; }
+                    if (Sent("classes", "classId") is JObject group) booking["className"] = group["name"];
+                    if (Sent("sessions", "sessionId") is JObject session) booking["sessionName"] = session["name"];
+                }
                 var kept = Booking((string)Store.Field(booking, "id"));
                 if (kept == null) Store.Add("vendor:bookings", booking);
                 else Store.Merge(kept, booking);

@@ -202,7 +202,6 @@ Public Class JobsAccountsTests
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         End While
-        If Not condition() AndAlso Db IsNot Nothing Then Console.WriteLine("DBG " & String.Join(";", Rows("Select KMStatus, EziPaymentId, EziPaymentStatus, KMReceiptId, EziSettlementDate From EziDebitTransactions").Select(Function(r) String.Join(",", r.ItemArray))))
         Assert.True(condition(), "timed out; " & String.Join("|", Messages))
     End Sub
 
@@ -378,7 +377,7 @@ Public Class JobsAccountsTests
         Assert.True(clsCentreDetails.RefreshCentreDetails())
         Try
             Bootstrap.RegisterPaymentGateways()
-        Catch ex As NullReferenceException
+        Catch ex As Exception When frmMDIParent.Instance Is Nothing OrElse Not frmMDIParent.Instance.IsHandleCreated
             ' Registered; only the main window's menu, not open here, is left to refresh.
         End Try
         Return key
@@ -460,16 +459,20 @@ Public Class JobsAccountsTests
         ' The Smiths' 100, debited by the gateway as the upload screen asks it to; the centre's own
         ' record of it is lost.
         Dim gateway = Bootstrap.GetCurrentPaymentGateway()
-        Dim customer = Task.Run(Function() gateway.UpdateOrCreateCustomerAsync(New DordaNia.Services.PaymentGateways.Primitives.CustomerGateway With {.CustomerId = FamilyGuid, .FirstName = "Jo", .LastName = "Smith"})).Result
+        Dim customer = Threading.Tasks.Task.Run(Function() gateway.UpdateOrCreateCustomerAsync(New DordaNia.Services.PaymentGateways.Primitives.CustomerGateway With {.CustomerId = FamilyGuid, .FirstName = "Jo", .LastName = "Smith"})).Result
         Dim request As New DordaNia.Services.PaymentGateways.Primitives.PaymentRequest With {.CustomerId = FamilyGuid, .GatewayCustomerId = customer.Result.GatewayCustomerId, .TransactionId = Guid.NewGuid().ToString()}
         request.AddItem(New DordaNia.Services.PaymentGateways.Primitives.PaymentRequestItem With {.Amount = 100, .ReferenceCode = ChildGuid})
         request.ReferenceCode = request.GenerateReferenceCode(gateway.ReferenceCodeMaxLength)
-        Assert.True(Task.Run(Function() gateway.RequestPaymentAsync(request)).Result.WasSuccessful)
+        Assert.True(Threading.Tasks.Task.Run(Function() gateway.RequestPaymentAsync(request)).Result.WasSuccessful)
 
         Using form As New frmEziDebitRestorePayment()
             form.Show()
+            ' The gateway is loaded once the form is up, as a user sees it.
+            Dim shown = Date.Now.AddSeconds(1)
+            WaitFor(Function() Date.Now > shown)
             form.btnListPayments.PerformClick()
             WaitWhileWorking(Function() form.grdPayments.RowCount = 1 OrElse Messages.Any())
+            Assert.True(Messages.Count = 0, String.Join("|", Messages))
             Assert.Equal("Smith, Jo", form.grdPayments.GetRow(0).Cells("FamilyName").Value)
             form.grdPayments.MoveToRowIndex(0)
             Assert.Equal(100D, CDec(form.grdChildren.GetRow(0).Cells("Amount").Value))

@@ -351,7 +351,7 @@ Public Class JobsBookingsTests
             End Using
         End Using
         Dim sent = StandInServers.Kept("vendor:/api/integrations/data/upload").Last(Function(u) CStr(u("centreId")) = clsCentreDetails.CentreGUID)
-        Assert.Equal(ChildGuid, CStr(sent("children")(0)("id")))
+        Assert.Equal(ChildGuid, CStr(sent("children")(0)("Id")))
     End Sub
 
     <Fact>

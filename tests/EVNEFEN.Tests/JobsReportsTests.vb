@@ -277,6 +277,24 @@ Public Class JobsReportsTests
     End Sub
 
     <Fact>
+    Public Sub J43_TheCovid19SupportReportOpensForACentreNotYetKnownToCcs()
+        NewCentre("covid")
+        clsCentreDetails.CCSServiceID = Nothing
+        clsCentreDetails.CCSProviderId = Nothing
+        Using modal = CloseBoxes(), form As New frmCOVID_19Support()
+            form.Show()
+            form.txtStartYearWeek.Text = Week
+            form.txtEndingYearWeek.Text = Week
+            form.butDisplay.PerformClick()
+            Dim weeks = CType(form.grdBCP.DataSource, DataTable).Rows.Cast(Of DataRow).
+                Select(Function(r) $"{r("YearWeek")} {CDec(r("CentreFees")):0} {CDec(r("HoursCharged")):0} {r("NoOfChildren")}").ToArray()
+            Assert.Equal({"2610 240 16 1"}, weeks)
+            form.Close()
+        End Using
+        Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
     Public Sub J43_TheECECSurveyTotalsEachDaysChildrenAndHoursSignedIn()
         NewCentre("j43")
         Using modal = CloseBoxes(), form As New frmECECSurvey()

@@ -202,7 +202,10 @@ Public Class JobsStartTests
                                                 test.Controls.Find("txtEmails", True).Single().Text = "ann@wattle.example"
                                                 test.Controls.Find("txtSubject", True).Single().Text = subject
                                                 CType(test.Controls.Find("btnSend", True).Single(), Button).PerformClick()
-                                            ElseIf CType(test.Controls.Find("lstLog", True).Single(), ListBox).Items.Contains("E-mail sent..") Then
+                                            ElseIf test.Controls.Find("Panel1", True).Single().Enabled Then
+                                                ' The send has ended; what it logged is kept unless it says it was sent.
+                                                Dim log = CType(test.Controls.Find("lstLog", True).Single(), ListBox).Items.Cast(Of Object)().Select(Function(i) CStr(i)).ToList()
+                                                If Not log.Contains("E-mail sent..") Then Messages.Add("Test mail: " & String.Join(" / ", log))
                                                 test.Close()
                                             End If
                                         End Sub),
