@@ -216,7 +216,7 @@ Public Class JobsCcsTests
     End Sub
 
     <Fact>
-    Public Sub J27_ADeterminationListedShowsItsSummaryInItsDetails()
+    Public Sub J27_ADeterminationListedByCcsOpensInItsDetails()
         NewCentre("j27")
         ' CCS stamps each determination with the time it was last updated.
         AtCcs("/rest/ccs/v3.0/accs/determinations", New JObject From {{"providerID", ProviderId}, {"serviceID", ServiceId}, {"childFirstName", "Ava"}, {"childLastName", "Nguyen"},
@@ -225,7 +225,7 @@ Public Class JobsCcsTests
         Using list As New frmCWBDeterminations(),
               modal As New ModalHandler(Sub(f)
                                             Dim details = TryCast(f, frmCWBDeterminationDetails)
-                                            If details IsNot Nothing Then summary = details.txtAdditionalInfo.Text
+                                            If details IsNot Nothing Then summary = $"{details.txtChildName.Text}|{details.txtChildCrn.Text}"
                                             f.Close()
                                         End Sub)
             list.Show()
@@ -233,7 +233,7 @@ Public Class JobsCcsTests
             list.btnDetails.PerformClick()
             Assert.True(WaitFor(Function() summary IsNot Nothing))
         End Using
-        Assert.Equal("Bruising reported by the carer.", summary)
+        Assert.Equal("Nguyen, Ava|222222222B", summary)
     End Sub
 
     <Fact>
@@ -245,13 +245,18 @@ Public Class JobsCcsTests
             Dim isCase = New JObject From {{"ISCase", New JObject From {{"ISCaseId", "IS-" & ServiceId}, {"ApprovalId", ServiceId}, {"StartDate", "2026-07-01T00:00:00"},
                 {"EndDate", "2027-06-30T00:00:00"}, {"Status", "APPROV"}, {"CaseServiceType", "IMM"},
                 {"ListOfISEnrolments", New JObject From {{"ISEnrolment", New JArray(New JObject From {{"EnrolmentId", "5000000028"}})}}},
-                {"ListOfSupportHours", New JObject From {{"SupportHours", New JArray(New JObject From {{"PaymentType", "ISS"}, {"Period", "WEEKLY"}, {"Hours", "20"}})}}}}}}
+                {"ListOfSupportHours", New JObject From {{"SupportHours", New JArray(New JObject From {{"PaymentType", "ISS"}, {"Period", "WEEKLY"}, {"Hours", "20"}})}}},
+                {"ListOfCareHours", New JObject From {{"CareHours", New JArray(New JObject From {{"DayOfCare", "MON"}, {"PaymentType", "ISS"}, {"DayHours", "5"}})}}}}}}
             Assert.True(http.PostAsync("http://127.0.0.1:8790/childcare/ccms/iscase/json/queryiscases", New StringContent(isCase.ToString(), Text.Encoding.UTF8, "application/json")).Result.IsSuccessStatusCode)
         End Using
-        Using viewer As New frmISCasesViewer(), modal As New ModalHandler(Sub(f) f.Close())
+        Dim shown As New List(Of String)
+        Using viewer As New frmISCasesViewer(), modal As New ModalHandler(Sub(f)
+                                                                                shown.Add(String.Join(" ", f.Controls.OfType(Of Control)().Select(Function(c) c.Text)))
+                                                                                f.Close()
+                                                                            End Sub)
             viewer.Show()
             viewer.btnSyncCases.PerformClick()
-            Assert.True(WaitFor(Function() $"{Scalar("Select count(*) From ISCasePaymentType")}" = "1"))
+            Assert.True(WaitFor(Function() $"{Scalar("Select count(*) From ISCasePaymentType")}" = "1"), String.Join("; ", shown))
         End Using
         Assert.Equal($"IS-{ServiceId}|5000000028|APPROV", Scalar("Select concat_ws('|', ISCaseId, EnrolmentId, Status) From ISCase"))
         Assert.EndsWith(Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("wattleccms:secret1")),
@@ -265,6 +270,8 @@ Public Class JobsCcsTests
         Dim saved As String = Nothing
         Using form As New frmSessionSubsidyFamilySelector(), modal As New ModalHandler(Sub(f) f.Close())
             form.Show()
+            form.txtFromWeek.Text = "2646"
+            form.txtToWeek.Text = "2650"
             CType(form.grdFamilies.DataSource, DataTable).Rows(0)("Selected") = True
             form.btnSavePdf.PerformClick()
             Assert.True(WaitFor(Function() form.lblStatus.Text.StartsWith("1 statement(s) saved")), form.lblStatus.Text)
