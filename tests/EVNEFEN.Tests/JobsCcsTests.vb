@@ -286,6 +286,7 @@ Public Class JobsCcsTests
     <Fact>
     Public Sub J30_ASessionReportListedOpensItsHistoryFromItsRowButton()
         NewCentre("j30")
+        clsCentreDetails.CentreYearWeek = "2650"
         AddEnrolment("5000000030")
         AtCcs("/rest/ccs/v2.0/sessionreports", New JObject From {{"serviceID", ServiceId}, {"enrolmentID", "5000000030"}, {"sessionReportStartDate", "2026-12-07"},
                   {"sessionReportEndDate", "2026-12-13"}, {"reportType", "AC"}, {"SessionOfCares", New JArray(New JObject From {{"date", "2026-12-07"}, {"amountCharged", "120.00"}})}})

@@ -13,8 +13,9 @@ Public Class JobsStartTests
 
     Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
     Private Db As String
-    ' What the message boxes said, in order.
+    ' What the message boxes said, in order, and what they said during the upgrade steps.
     Private ReadOnly Messages As New List(Of String)
+    Private UpgradeMessages As List(Of String)
 
     ' Runs the action on each modal window from inside its own modal loop.
     Private Class ModalHandler
@@ -97,6 +98,8 @@ Public Class JobsStartTests
                 appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
             End If
         End Using
+        UpgradeMessages = Messages.ToList()
+        Messages.Clear()
         Execute(gblConnectionString, "UPDATE CentreDetails SET YearWeek = '2611', CCSProviderId = '190-00012345', ServiceID = CONCAT('190-', SUBSTRING(REPLACE(UUID(), '-', ''), 1, 8))")
         Assert.True(clsCentreDetails.RefreshCentreDetails())
         CentreSettingsManager.Initialise()
@@ -133,7 +136,7 @@ Public Class JobsStartTests
     Public Sub J01_ANewCentreIsUpToDateAfterItsFirstStartWithoutMessagesAndItsUserIsListed()
         NewCentre("j01")
         ' The upgrade steps find the tables they add columns to: no "Table ... doesn't exist".
-        Assert.True(Messages.Count = 0, String.Join("|", Messages))
+        Assert.True(UpgradeMessages.Count = 0, String.Join("|", UpgradeMessages))
         Assert.Equal(DefaultDatabaseVersion, clsCentreDetails.DatabaseVersion)
         Assert.Equal(2L, CLng(gblDBConnector.GetSQLValue($"Select Count(*) From information_schema.columns Where table_schema = '{Db}' And " &
                                                            "((table_name = 'QKFSForecastTransactions' And column_name = 'EnrolmentID') Or (table_name = 'NSWStartStrongSettings' And column_name = 'WeeklyAmountPerChild3YearOlds'))")))
@@ -192,16 +195,19 @@ Public Class JobsStartTests
     Public Sub J04_ATestMailFromTheCentreDetailsReachesTheSmtpSink()
         NewCentre("j04")
         Dim subject = "Test mail " & Guid.NewGuid().ToString("N")
-        Dim sent As Boolean
+        Dim ticks As Integer
         Using modal As New ModalHandler(Sub(f)
                                             Dim test = TryCast(f, frmTestMail)
                                             If test Is Nothing Then
                                                 KeepAndAnswerYes(f)
-                                            ElseIf Not sent Then
-                                                sent = True
+                                            ElseIf ticks < 2 Then
+                                                ' Once the window has loaded its mail settings, the user sends; the click runs
+                                                ' outside this handler so that its own messages are handled too.
+                                                ticks += 1
+                                                If ticks < 2 Then Return
                                                 test.Controls.Find("txtEmails", True).Single().Text = "ann@wattle.example"
                                                 test.Controls.Find("txtSubject", True).Single().Text = subject
-                                                CType(test.Controls.Find("btnSend", True).Single(), Button).PerformClick()
+                                                test.BeginInvoke(New MethodInvoker(Sub() CType(test.Controls.Find("btnSend", True).Single(), Button).PerformClick()))
                                             ElseIf test.Controls.Find("Panel1", True).Single().Enabled Then
                                                 ' The send has ended; what it logged is kept unless it says it was sent.
                                                 Dim log = CType(test.Controls.Find("lstLog", True).Single(), ListBox).Items.Cast(Of Object)().Select(Function(i) CStr(i)).ToList()
