@@ -26,8 +26,8 @@ Public Class frmCCSSynchroniseChildrenEntitlementDialog
                                                                                                                               Catch ex As Exception
                                                                                                                                   Me.ShowErrorMessage(ex, "Unsuccessful")
                                                                                                                               Finally
-                                                                                                                                  FinishLongTask()
                                                                                                                                   isSynchronising = False
+                                                                                                                                  FinishLongTask()
                                                                                                                               End Try
                                                                                                                           End Function)
                                                                                                        End Sub)

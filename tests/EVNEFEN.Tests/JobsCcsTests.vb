@@ -310,7 +310,7 @@ Public Class JobsCcsTests
         NewCentre("j31")
         Using form As New frmMyChildVacancies(), modal As New ModalHandler(Sub(f) f.Close())
             form.Show()
-            Application.DoEvents()
+            Assert.True(WaitFor(Function() form.cboxSavedVacancyList.SelectedIndex = 0))
             form.rbMondayYes.PerformClick()
             form.btnUploadVacancies.PerformClick()
             Assert.True(WaitFor(Function() StandInServers.Kept("ccs:/rest/ccs/v2.0/care/vacancy").Any(Function(v) CStr(v("serviceID")) = ServiceId)))
@@ -344,7 +344,7 @@ Public Class JobsCcsTests
         NewCentre("j33")
         Using form As New frmUsersDetail(), modal As New ModalHandler(Sub(f) f.Close())
             form.Show()
-            Application.DoEvents()
+            Assert.True(WaitFor(Function() form.gdUserRoles.DataSource IsNot Nothing))
             form.btnNewUser.PerformClick()
             form.txtKMFirstName.Text = "Kim"
             form.txtKMLastName.Text = "Park"

@@ -70,7 +70,8 @@ Public Class JobsStartTests
     ' A new centre "Wattle Kindy" with its first user Ann (ann / wattle1, supervisor), as the
     ' setup form makes it, and then the next start: the upgrade steps and the centre details.
     Private Sub NewCentre(name As String)
-        Db = "evnefen_jobsstart_" & name
+        ' Of this run alone: other runs of these tests may share the server.
+        Db = $"evnefen_jobsstart_{name}_{Diagnostics.Process.GetCurrentProcess().Id}"
         Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
         gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
         gblXMLDB = New XMLDBNEW
@@ -174,7 +175,7 @@ Public Class JobsStartTests
         ' The centre's PRODA device, registered as the centre details screen does.
         Dim service = Bootstrap.ServiceProvider.GetService(Of ICCSDeviceManagementService)()
         Dim registered = Task.Run(Function() service.RegisterDeviceAsync(New RegistrationDevicePayload With {
-                                      .PRODAOrgId = "2222222222", .DeviceName = "wattle-" & Db.Substring(Db.Length - 3), .DeviceActivationCode = "abc1234567"})).Result
+                                      .PRODAOrgId = "2222222222", .DeviceName = "wattle-" & Db.Substring(Db.Length - 10), .DeviceActivationCode = "abc1234567"})).Result
         Assert.True(registered.IsDeviceActivated)
         Dim manager As New CCSDeviceManager()
         manager.SaveDeviceRegistration(registered)
@@ -258,44 +259,49 @@ Public Class JobsStartTests
                                             End If
                                         End Sub),
               users As New frmUsersDetail()
-            users.Show()
-            Dim find = Function(n As String) users.Controls.Find(n, True).Single()
-            Dim click = Sub(n As String) CType(find(n), Button).PerformClick()
-            WaitFor(Function() CType(find("dgvUsers"), DataGridView).Rows.Count > 0, "the users list")
+            Try
+                users.Show()
+                Dim find = Function(n As String) users.Controls.Find(n, True).Single()
+                Dim click = Sub(n As String) CType(find(n), Button).PerformClick()
+                WaitFor(Function() CType(find("dgvUsers"), DataGridView).Rows.Count > 0, "the users list")
 
-            ' A new user Ben, saved, then added at CCS.
-            click("btnNewUser")
-            find("txtKMFirstName").Text = "Ben"
-            find("txtKMLastName").Text = "Ng"
-            find("txtKMUserName").Text = "ben"
-            find("txtKMPassword").Text = "gum2"
-            click("btnSave")
-            Assert.Equal("Ben", CStr(userRow()("Firstname")))
-            click("btnCCSLinkNewUser")
-            find("txtFirstName").Text = "Ben"
-            find("txtLastName").Text = "Ng"
-            find("txtPhoneNumber").Text = "0400111222"
-            find("txtEmail").Text = "ben@wattle.example"
-            click("btnCCSAddUserToService")
-            WaitFor(Function() Messages.Any(), "CCS's answer")
-            Dim personnelId = CStr(userRow()("CCSPersonnelId"))
-            Assert.Contains(StandInServers.Kept("ccs:/rest/ccs/v2.0/personnelprofiles"), Function(p) CStr(p("personID")) = personnelId AndAlso CStr(p("firstName")) = "Ben")
+                ' A new user Ben, saved, then added at CCS.
+                click("btnNewUser")
+                find("txtKMFirstName").Text = "Ben"
+                find("txtKMLastName").Text = "Ng"
+                find("txtKMUserName").Text = "ben"
+                find("txtKMPassword").Text = "gum2"
+                click("btnSave")
+                Assert.Equal("Ben", CStr(userRow()("Firstname")))
+                click("btnCCSLinkNewUser")
+                find("txtFirstName").Text = "Ben"
+                find("txtLastName").Text = "Ng"
+                find("txtPhoneNumber").Text = "0400111222"
+                find("txtEmail").Text = "ben@wattle.example"
+                click("btnCCSAddUserToService")
+                WaitFor(Function() Messages.Any(), "CCS's answer")
+                Dim personnelId = CStr(userRow()("CCSPersonnelId"))
+                Assert.Contains(StandInServers.Kept("ccs:/rest/ccs/v2.0/personnelprofiles"), Function(p) CStr(p("personID")) = personnelId AndAlso CStr(p("firstName")) = "Ben")
 
-            ' The linked user's CCS tab offers to remove it from the provider at CCS.
-            Assert.Contains("successfully", Messages.Single())
-            Dim tabs = CType(find("tcUserDetails"), TabControl)
-            tabs.SelectedTab = tabs.TabPages.Cast(Of TabPage)().Single(Function(p) p.Name = "tpCCSDetails")
-            WaitFor(Function() Not users.UseWaitCursor, "the personnel download")
-            WaitFor(Function() find("btnRemoveFromCCSProvider").Visible, "the remove button")
-            Messages.Clear()
-            click("btnRemoveFromCCSProvider")
-            WaitFor(Function() Messages.Any(), "CCS's answer to the removal")
-            Assert.True(IsDBNull(userRow()("CCSPersonnelId")))
-            Assert.Contains(StandInServers.Kept("ccs:/rest/ccs/v2.0/personnelprofiles"), Function(p) CStr(p("personID")) = personnelId AndAlso Not String.IsNullOrEmpty(CStr(p("removalReason"))))
+                ' The linked user's CCS tab offers to remove it from the provider at CCS.
+                Assert.Contains("successfully", Messages.Single())
+                Dim tabs = CType(find("tcUserDetails"), TabControl)
+                tabs.SelectedTab = tabs.TabPages.Cast(Of TabPage)().Single(Function(p) p.Name = "tpCCSDetails")
+                WaitFor(Function() Not users.UseWaitCursor, "the personnel download")
+                WaitFor(Function() find("btnRemoveFromCCSProvider").Visible, "the remove button")
+                Messages.Clear()
+                click("btnRemoveFromCCSProvider")
+                WaitFor(Function() Messages.Any(), "CCS's answer to the removal")
+                Assert.True(IsDBNull(userRow()("CCSPersonnelId")))
+                Assert.Contains(StandInServers.Kept("ccs:/rest/ccs/v2.0/personnelprofiles"), Function(p) CStr(p("personID")) = personnelId AndAlso Not String.IsNullOrEmpty(CStr(p("removalReason"))))
 
-            ' A deleted user is gone, so it no longer logs in.
-            click("btnDelete")
-            Assert.Null(userRow())
+                ' A deleted user is gone, so it no longer logs in.
+                click("btnDelete")
+                Assert.Null(userRow())
+            Finally
+                ' Unbound first: Mono's grid raises SelectionChanged while the form is disposed.
+                CType(users.Controls.Find("dgvUsers", True).Single(), DataGridView).DataSource = Nothing
+            End Try
         End Using
     End Sub
 End Class
