@@ -668,12 +668,12 @@ Public Class CCSReportHelpers
                                                                   progressUpdate As Action(Of String)) As Task
         ' Save session subsidies to database
         Dim dtSessionSubsidies = gblDBConnector.GetDataTable(
-            $"Select * From CCSSessionSubsidies Where ReportStartDate >= #{startDate:yyyy-MM-dd}# " &
-            $"and ReportStartDate <= #{endDate:yyyy-MM-dd}#")
+            $"Select * From CCSSessionSubsidies Where ReportStartDate >= '{startDate:yyyy-MM-dd}' " &
+            $"and ReportStartDate <= '{endDate:yyyy-MM-dd}'")
 
         Dim dtCareSummary = gblDBConnector.GetDataTable(
-            $"Select * From CCSSessionCareSummary Where CareDate >= #{startDate:yyyy-MM-dd}# " &
-            $"and CareDate <= #{endDate.AddDays(6):yyyy-MM-dd}#")
+            $"Select * From CCSSessionCareSummary Where CareDate >= '{startDate:yyyy-MM-dd}' " &
+            $"and CareDate <= '{endDate.AddDays(6):yyyy-MM-dd}'")
 
         Dim transactions = gblDBConnector.GetDataTable($"
                     Select ChildGuid, YearWeek, TransDate, Description
@@ -684,8 +684,8 @@ Public Class CCSReportHelpers
                     Where EntryType = 2 
                         And FeeGenerated = True
                         And AdditionalFeeGuid = '{ClassificationsManager.GetBcpPaymentSupportTypeId()}'
-                        And TransDate >= #{startDate:yyyy-MM-dd}# 
-                        and TransDate <= #{endDate:yyyy-MM-dd}#")
+                        And TransDate >= '{startDate:yyyy-MM-dd}' 
+                        and TransDate <= '{endDate:yyyy-MM-dd}'")
 
         ' Rows are grouped on "ChildGuid@YearWeek", and the key is split back on "@". This relies
         ' on neither value containing "@".

@@ -71,6 +71,7 @@ Public Class CrtlQuaterlyRollSelection : Implements IPrint
                 Dim MondaysDate As Date = DateCheck(GetMondayDateFromYW(txtWeekNo.Text))
                 lblWeekEndingDate.Text = MondaysDate & " - " & DateAdd(DateInterval.Day, 6, MondaysDate)
                 SelectedStartWeek = txtWeekNo.Text
+                txtNoOfWeeks_TextChanged(sender, e)
                 Me.BackColor = SystemColors.Control
             End If
         End If

@@ -139,7 +139,7 @@ Public Module Vars
         suburb = UCase(Trim(suburb))
         Dim drs() As DataRow = dt.Select("Name = '" & Replace(suburb, "'", "''") & "' and Text1 > ' ' and Text2 > ' ' ")
         If Not drs Is Nothing AndAlso drs.Length > 0 Then
-            If Not IsDBNull(drs(0).Item("ID")) Then
+            If Not IsDBNull(drs(0).Item("ClassificationsGuid")) Then
                 dr = drs(0)
             End If
         End If

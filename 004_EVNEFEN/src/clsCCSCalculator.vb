@@ -395,6 +395,8 @@ Public Class clsCCSCalculator
           ' With no existing row, a rebate row is added only when there is relief to record. With
           ' one row, it is overwritten even with zero. With more than one, the first is
           ' overwritten and the second deleted, and any further rows are left as they are.
+          ' A week holding a CCS payment or a "do not estimate" entry keeps it as it is: only estimates are recalculated.
+          If Not rowCurrentWeekCCSTransaction.Any(Function(r) Not BoolCheck(r("IsEstimatedFeeRelief"))) Then
           Select Case rowCurrentWeekCCSTransaction.Count
             Case 0
               If totalFRThisWeek > 0 Then
@@ -417,11 +419,13 @@ Public Class clsCCSCalculator
               rowCurrentWeekCCSTransaction(0)("Amount") = totalFRThisWeek
               rowCurrentWeekCCSTransaction(1).Delete()
           End Select
+          End If
           '***************************************************
 
           '***************************************************
           ' --- NEXT WEEK CCS REBATE
           Dim rowNextWeekCCSTransaction() As DataRow = tableTargetCCSTransactions.Select($"YearWeek = '{relevantYearWeeks(1)}'")
+          If Not rowNextWeekCCSTransaction.Any(Function(r) Not BoolCheck(r("IsEstimatedFeeRelief"))) Then
           Select Case rowNextWeekCCSTransaction.Count
             Case 0
               If totalFRNextWeek > 0 Then
@@ -443,6 +447,7 @@ Public Class clsCCSCalculator
               rowNextWeekCCSTransaction(0)("Amount") = totalFRNextWeek
               rowNextWeekCCSTransaction(1).Delete()
           End Select
+          End If
           '***************************************************
 
           daCCS.Update(dsCCS, "CCSTransactions")

@@ -72,17 +72,17 @@ Public Class frmCCEasyPayPaymentDetails
 
 
     Private Sub BeginLongTask()
-        _uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                  pnMain.Enabled = False
                                  UseWaitCursor = True
-                             End Sub)
+                             End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        _uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                  pnMain.Enabled = True
                                  UseWaitCursor = False
-                             End Sub)
+                             End Sub))
     End Sub
 
     Private Sub btnMarkTransactionAsCancelled_Click(sender As Object, e As EventArgs) Handles btnMarkTransactionAsCancelled.Click
@@ -113,19 +113,19 @@ Public Class frmCCEasyPayPaymentDetails
                            Try
                                Await LoadPaymentAsync()
 
-                               Await _uiDispatcher.InvokeAsync(Sub()
+                               Me.Invoke(New MethodInvoker(Sub()
                                                                    Try
                                                                        LoadUi()
                                                                    Catch ex As Exception
                                                                        Throw New InvalidOperationException("Error on load the UI. The data structure was modified since last release.",
                                                                                                            ex)
                                                                    End Try
-                                                               End Sub)
+                                                               End Sub))
                            Catch ex As Exception
                                Me.ShowErrorMessage(ex, "Unsuccessful")
-                               ' The catch may run off the UI thread, so Close goes through the
-                               ' dispatcher.
-                               _uiDispatcher.Invoke(Sub() Close())
+                               ' The catch may run off the UI thread, so Close goes through
+                               ' Invoke.
+                               Me.Invoke(New MethodInvoker(Sub() Close()))
                            End Try
                        End Function)
     End Sub

@@ -49,6 +49,8 @@ Partial Public Class frmCCSEnrolmentArrangement
             enrolmentDataRow = enrolmentDatatable.NewRow()
             enrolmentDataRow("CCSEnrolmentsGuid") = enrolmentGUID
             enrolmentDataRow("childGuid") = childGuid
+            ' The table's default (active), which the row would otherwise overwrite with NULL.
+            enrolmentDataRow("IsInactiveInKm") = False
             enrolmentDatatable.Rows.Add(enrolmentDataRow)
             CopyChildDetails()
             CopyGuardianDetails()

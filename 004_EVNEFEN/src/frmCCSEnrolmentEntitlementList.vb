@@ -31,7 +31,7 @@ Public Class frmCCSEnrolmentEntitlementList
         ' Defers the first load until after the form has loaded (once).
         Me.RunOnLoaded(Sub()
                 ' Loading runs off the UI thread, so every control change inside LoadEnrolments
-                ' goes through uiDispatcher.Invoke.
+                ' goes through Me.Invoke.
                 Task.Run(
                     Sub()
                         LoadEnrolments()

@@ -280,7 +280,8 @@ Public Class frmCCSEnrolments
     End Sub
 
     Private Sub grdEnrolments_ColumnButtonClick(sender As Object, e As Janus.Windows.GridEX.ColumnActionEventArgs) Handles grdEnrolments.ColumnButtonClick
-        If e.Column.Key = "showHistory" Then
+        ' The history button is the grid's one column of buttons.
+        If e.Column.Key = "ButtonColumn" Then
             Dim row As DataRowView = grdEnrolments.GetRow().DataRow
             Dim ccsEnrolmentId As String = $"{row("enrolmentId")}"
             Dim childrenName As String = $"{row("ChildsFullName")}"

@@ -57,7 +57,7 @@ Public Class frmCCSEnrolmentsBulkSessionUpdateAuto
         ' Ordering by OccurrenceNumber descending puts the latest occurrence of each enrolment
         ' first, which the de-duplication loop below relies on.
         Dim sql As String = String.Format("Select concat_ws(' ', e.individualLastName, e.individualFirstName) as IndividualName,
-                                    concat_ws(' ' ,e.Surname, e.FirstName) as ChildName,
+                                    concat_ws(' ' ,c.Surname, c.FirstName) as ChildName,
                                    e.*
                                 From CCSEnrolments as e
                                     Inner Join Children as c On e.ChildGuid = c.ChildrenGuid
@@ -469,7 +469,7 @@ Public Class frmCCSEnrolmentsBulkSessionUpdateAuto
 
             Dim enrolmentId = String.Format("{0}", enrolmentRow("enrolmentId"))
             Dim childName = String.Format("{0}", enrolmentRow("ChildName"))
-            Dim enrolmentGuid = String.Format("{0}", enrolmentRow("enrolmentGuid"))
+            Dim enrolmentGuid = String.Format("{0}", enrolmentRow("CCSEnrolmentsGuid"))
 
             UpdateRowStatus(enrolmentRow, "Validating To be processed", UPDATE_STATUS_CODE_PENDING)
             UpdateStatusMessage($"Processing enrolment {enrolmentId} For child {childName}")

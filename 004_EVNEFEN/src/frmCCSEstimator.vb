@@ -31,6 +31,8 @@ Public Class frmCCSEstimator
             ' Tab 0 is tpQKFS, the first page added in the designer. Outside QLD only the CCS page
             ' remains.
             TabControlCalculators.TabPages.RemoveAt(0)
+            ' The page left in its place is not shown by itself under Mono.
+            TabControlCalculators.SelectedTab.Show()
         End If
 
         GovHourlyRateCap = DecCheck(txtGovHourlyRateCap.Text)
@@ -100,6 +102,11 @@ Public Class frmCCSEstimator
 
         GridEXDisplay.DropDowns("DropDownSessions").SetDataBinding(ds, dt.TableName)
         GridEXDisplay.DropDowns("DropDownSessions").AutoSizeColumns()
+        ' The session column took its list from DropDownSessions in the designer's layout, which is
+        ' lost: the sessions are its list here.
+        For Each dr As DataRow In dt.Rows
+            GridEXDisplay.RootTable.Columns("EntryGuid").ValueList.Add(dr("SessionsGuid"), dr("SessionName"))
+        Next
 
         ' The grid starts with one empty row so a session can be picked straight away.
         GridEXDisplay.AddItem()

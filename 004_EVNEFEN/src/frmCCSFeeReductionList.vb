@@ -99,7 +99,8 @@ Public Class frmCCSFeeReductionList
     End Sub
 
     Private Async Sub grdFeeReduction_ColumnButtonClick(sender As Object, e As Janus.Windows.GridEX.ColumnActionEventArgs) Handles grdFeeReduction.ColumnButtonClick
-        If e.Column.Key = "CancelColumn" Then
+        ' The cancel button is the grid's one column of buttons.
+        If e.Column.Key = "ButtonColumn" Then
             Dim cancelReason = InputBox("Type the reason to cancel the return fee reduction", "Confirmation")
             ' InputBox gives an empty string on Cancel, so cancelling and a blank reason both stop
             ' here.

@@ -27,7 +27,7 @@ Public Class frmCCSProviderDetails
                                                                            End If
                                                                            ' Task.Run moves the download off the UI thread.
                                                                            ' That is why DownloadProviderDetailsFromCCS touches
-                                                                           ' controls only through uiDispatcher.Invoke.
+                                                                           ' controls only through the form's Invoke.
                                                                            Task.Run(AddressOf DownloadProviderDetailsFromCCS)
                                                                        End Sub)
 
@@ -280,7 +280,7 @@ Public Class frmCCSProviderDetails
     End Sub
 
     Private Async Function DownloadProviderDetailsFromCCS() As Task
-        ' Dispatcher.Invoke runs directly when already on the UI thread (button click) and
+        ' Invoke runs directly when already on the UI thread (button click) and
         ' marshals when called from Task.Run.
         Me.Invoke(New MethodInvoker(AddressOf BeginLongTaskRequested))
         ' The update button ends up disabled only when the download throws. A "Provider not found"

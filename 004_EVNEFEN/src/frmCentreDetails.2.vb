@@ -474,6 +474,8 @@ Partial Public Class frmCentreDetails
         Next
         DatabaseUtils.UpdateTableData(table, "PaymentGatewaySettings", Nothing)
 
+        ' The centre details read the EziDebit key from these settings, saved after them.
+        clsCentreDetails.RefreshCentreDetails()
         Bootstrap.RegisterPaymentGateways()
     End Sub
 

@@ -32,7 +32,7 @@ Public Class frmChildrenImmPrintOptions
 
             Dim drAddress As DataRow = dtPeople.Select.FirstOrDefault
 
-            uiDispatcher.Invoke(
+            Me.Invoke(New MethodInvoker(
                 Sub()
                     ' display the values in control !!! move back to child window
 
@@ -45,27 +45,27 @@ Public Class frmChildrenImmPrintOptions
                     txtEmailSubject.Text = ChildsFullName.Replace("'", "''") & " Immunisation Report"
 
                 End Sub
-            )
+            ))
         End Sub)     'run after Load finished
     End Sub
 
     Private Sub mImm_Report_GiveProgress(UpToStage As Single, DisplayMesssage As String) Handles mImm_Report.GiveProgress
         ' Marshals to the UI thread because GiveProgress is raised from the background report
         ' task.
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 ' Stages must stay within 0 to progbarUpdate.Maximum (4), or setting Value throws.
                 progbarUpdate.Value = CInt(UpToStage)
                 lblProgressText.Text = DisplayMesssage
             End Sub
-        )
+        ))
     End Sub
 
     ''' <summary>
     ''' Invoke keeps this callable from any thread. On the UI thread it runs at once.
     ''' </summary>
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 ' disable ctrls while the report runs
 
@@ -74,11 +74,11 @@ Public Class frmChildrenImmPrintOptions
                 ' also set form wait curson  
                 Me.UseWaitCursor = True
             End Sub
-        )
+        ))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
            Sub()
                ' enable closing access controls
                butEmail.Enabled = True
@@ -86,7 +86,7 @@ Public Class frmChildrenImmPrintOptions
                ' also set form wait curson  
                Me.UseWaitCursor = False
            End Sub
-       )
+       ))
     End Sub
 
     Private Async Sub butEmail_Click(sender As Object, e As EventArgs) Handles butEmail.Click

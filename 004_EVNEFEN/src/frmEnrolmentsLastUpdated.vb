@@ -30,8 +30,7 @@ Public Class frmEnrolmentsLastUpdated
         ' When the text is not accepted as a date, the date condition is dropped and the no-date
         ' option is offered.
         If DateCheck(txtStartDate.Text) > DateTime.MinValue And DateCheck(txtStartDate.Text) < DateTime.MaxValue Then
-            ' Doubling single quotes keeps the typed text inside one quoted literal.
-            DateFilter = " EnrolmentLastUpdated < '" & txtStartDate.Text.Replace("'", "''") & "' and"
+            DateFilter = " EnrolmentLastUpdated < " & SqlDate(DateCheck(txtStartDate.Text)) & " and"
             chkNoDate.Visible = False
         Else
             chkNoDate.Visible = True

@@ -95,19 +95,19 @@ Public Class frmEzyPayPaymentDetails
     End Function
 
     Private Sub BeginLongTask()
-        _uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 Me.pnMain.Enabled = False
                 Me.UseWaitCursor = True
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        _uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 Me.pnMain.Enabled = True
                 Me.UseWaitCursor = False
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub TransferSurchargeToParentsAccount()
@@ -173,7 +173,7 @@ Public Class frmEzyPayPaymentDetails
             End Try
         End If
 
-        _uiDispatcher.Invoke(AddressOf Init)
+        Me.Invoke(New MethodInvoker(AddressOf Init))
     End Sub
 
     Private Async Sub btnWriteOff_Click(sender As Object, e As EventArgs) Handles btnWriteOff.Click
@@ -189,7 +189,7 @@ Public Class frmEzyPayPaymentDetails
                 ' refresh.
                 _payment = gatewayResult.Result
 
-                _uiDispatcher.Invoke(AddressOf Init)
+                Me.Invoke(New MethodInvoker(AddressOf Init))
 
                 MessageBox.Show("Payment written off successfully.")
             Else
@@ -214,7 +214,7 @@ Public Class frmEzyPayPaymentDetails
             If gatewayResult.WasSuccessful Then
                 _payment = gatewayResult.Result
 
-                _uiDispatcher.Invoke(AddressOf Init)
+                Me.Invoke(New MethodInvoker(AddressOf Init))
 
                 MessageBox.Show("Retry payment sent successfully, please wait the payment.")
             Else

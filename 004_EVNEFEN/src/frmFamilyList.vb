@@ -17,6 +17,8 @@ Public Class frmFamilyList
         ' their stored Type and ListGuid.
         FillingData = True
         Try
+            ' Unbound while the table is refilled, or Mono's grid keeps rows of the old list.
+            dgvList.DataSource = Nothing
             DsReports.List.Clear()
             Dim da As New MySqlDataAdapter()
             Dim cmd As New MySqlCommand("select * from List where Type = " & listType, New MySqlConnection(gblConnectionString))
@@ -127,6 +129,8 @@ Public Class frmFamilyList
         Try
             ' Commits a cell still being edited so its value is saved.
             dgvList.EndEdit()
+            ' And the row's edit, which Mono's grid leaves open when the button takes the focus.
+            BindingContext(DsReports.List).EndCurrentEdit()
             Using sqlConn As New MySqlConnection(Vars.gblDBConnector.GetConnectionString)
                 sqlConn.Open()
                 Using sqlAdapter As New MySqlDataAdapter("Select * From List", sqlConn)

@@ -116,20 +116,20 @@ Public Class frmGatewayRefundPaymentDialog
 
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnMain.Enabled = False
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 pnMain.Enabled = True
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     ''' <summary>
-    ''' Runs on a pool thread through Task.Run, so closing the form goes through uiDispatcher.
+    ''' Runs on a pool thread through Task.Run, so closing the form goes through Invoke.
     ''' </summary>
     Private Async Function RequestRefund() As Task
         Dim result = Await PaymentService.RequestRefundAsync(refundRequest)
@@ -138,11 +138,11 @@ Public Class frmGatewayRefundPaymentDialog
 
             'update transaction records
             UpdateTransactionRecord()
-            MessageBox.Show($"Refund requested.{Environment.NewLine}Credit card should be processed in a few minutes.{Environment.NewLine}Bank account might take up to 3 days.")
-            uiDispatcher.Invoke(Sub()
+            Me.Invoke(New MethodInvoker(Sub()
+                                    MessageBox.Show($"Refund requested.{Environment.NewLine}Credit card should be processed in a few minutes.{Environment.NewLine}Bank account might take up to 3 days.")
                                     DialogResult = DialogResult.OK
                                     Me.Close()
-                                End Sub)
+                                End Sub))
 
         Else
             Me.ShowErrorMessage($"{result.ErrorReason} {result.ErrorCode}", "Unsuccessful")

@@ -154,7 +154,7 @@ Public Class frmGlobalRestoreFamilies
                         DeletedGridRowStyle.BackColor = Color.Red
                         Me.GridEX1.GetRow(SelectedRow.Position).RowStyle = DeletedGridRowStyle
                         System.Windows.Forms.Application.DoEvents()
-                    ElseIf CLng(gblDBConnector.GetSQLValue("Select ID From Children Where Visible = True and FamilyGuid = '" & MySqlHelper.EscapeString(If(FamilyGuid, "")) & "'")) > 0 Then
+                    ElseIf gblDBConnector.GetSQLValue("Select ID From Children Where Visible = True and FamilyGuid = '" & MySqlHelper.EscapeString(If(FamilyGuid, "")) & "'") IsNot Nothing Then
                         CMD = "Update Families Set Visible = " & gblDBConnector.GetBool(True) & "  Where FamilyGuid  = @FamilyGuid"
                         MyCommand.CommandText = CMD
                         MyCommand.ExecuteNonQuery()

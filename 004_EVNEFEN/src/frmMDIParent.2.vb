@@ -131,6 +131,7 @@ Partial Public Class frmMDIParent
                 ' Only reached after the update succeeds. On any error the message is shown and
                 ' the in-memory colour keeps its old value.
                 clsCentreDetails.BackGroundColour = ColorCode
+                SetBackColor()
             Catch ex As Exception
                 MsgBox(ex.Message)
             Finally

@@ -443,16 +443,17 @@ Partial Public Class frmMDIParent
         ' path so users can tell which install is open.
         StatusStrip.Items(1).Text = Application.ExecutablePath.ToString
 
-        ' State is uppercased before comparing, but ServiceType must match "Centre Based Care"
-        ' exactly, including case. For example, "QLD" with "centre based care" stays hidden unless
-        ' the master password is used.
+        ' State is uppercased before comparing, but ServiceType must match "Centre-based Day Care"
+        ' (as the new centre form and the CCS service details write it) exactly, including case.
+        ' For example, "QLD" with "centre-based day care" stays hidden unless the master password
+        ' is used.
         tsbQGrants.Visible = (
-                                (UCase(clsCentreDetails.State) = "QLD" And clsCentreDetails.ServiceType = "Centre Based Care") Or
+                                (UCase(clsCentreDetails.State) = "QLD" And clsCentreDetails.ServiceType = "Centre-based Day Care") Or
                                 UCase(clsCentreDetails.KMLoginPassword) = "<MASTER_PASSWORD>"
                              )
         ' There are no parentheses here, and in VB And binds tighter than Or. This reads as (NSW
-        ' And "Centre Based Care") Or master password, the same grouping as tsbQGrants above.
-        tsbNSWStartStrong.Visible = UCase(clsCentreDetails.State) = "NSW" And clsCentreDetails.ServiceType = "Centre Based Care" Or
+        ' And "Centre-based Day Care") Or master password, the same grouping as tsbQGrants above.
+        tsbNSWStartStrong.Visible = UCase(clsCentreDetails.State) = "NSW" And clsCentreDetails.ServiceType = "Centre-based Day Care" Or
                                     UCase(clsCentreDetails.KMLoginPassword) = "<MASTER_PASSWORD>"
         SetBackColor()
 

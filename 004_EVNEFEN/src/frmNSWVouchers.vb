@@ -1027,12 +1027,11 @@ Public Class frmNSWVouchers
 
 
     ''' <summary>
-    ''' Synchronise calls this from a worker thread, so the label update goes through the dispatcher
-    ''' captured in Load.
+    ''' Synchronise calls this from a worker thread, so the label update goes through Invoke.
     ''' </summary>
     Private Sub ReportProgress(message As String)
 
-        uiDispatcher.Invoke(Sub() lblProgress.Text = message)
+        Me.Invoke(New MethodInvoker(Sub() lblProgress.Text = message))
 
     End Sub
 
@@ -1040,17 +1039,17 @@ Public Class frmNSWVouchers
     ''' Panel1 is disabled so that a second sync cannot start while one runs.
     ''' </summary>
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Panel1.Enabled = False
                                 Me.UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Panel1.Enabled = True
                                 Me.UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub butCreateReceipt_Click(sender As Object, e As EventArgs) Handles butCreateReceipt.Click, butAllocateOnly.Click

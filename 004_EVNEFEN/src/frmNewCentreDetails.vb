@@ -66,6 +66,13 @@ Public Class frmNewCentreDetails
         Try
 
             gblDBConnector.ExecuteNonQuery("Insert Into CentreDetails (Name, ServiceType, CentreDetailsGUID, SpecialFlag) Values ('" & txtCentreName.Text.Replace("'", "''") & "', '" & CentreType.Replace("'", "''") & "', '" & System.Guid.NewGuid().ToString & "', " & 10001L & ")")
+            ' The start date is the centre's first current week (Centre Details - Current Week); the
+            ' first centre is number 1, which the lists reading "CentreDetails Where ID > 0" need.
+            Using conn = gblDBConnector.GetDBConnection, cmd = gblDBConnector.GetCommand("Update CentreDetails Set YearWeek = @YearWeek, ID = 1", conn)
+                cmd.Parameters.AddWithValue("@YearWeek", clsYearWeekDates.GetYWFromDate(dtpStartDate.Value))
+                conn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, , "Failed to Update Centre Details")
         End Try

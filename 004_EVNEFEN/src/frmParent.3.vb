@@ -350,6 +350,8 @@ Partial Public Class frmParent
                         ' accepted for the same reason as the one in LoadData.
                         Dim drBindingSource As DataRow = dt.NewRow
                         drBindingSource("ID") = DBNull.Value
+                        ' The family's number, which children (FamilyID) and the BPay list join on.
+                        dr.Item("ID") = NumCheck(gblDBConnector.GetSQLValue("Select Max(ID) From Families")) + 1
                         dr.Item("FamilyGUID") = System.Guid.NewGuid
                         dr.Item("CentreGuid") = CentreGUID
                         drBindingSource("GuardianName") = ""

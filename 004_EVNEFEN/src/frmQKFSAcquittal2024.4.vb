@@ -157,6 +157,9 @@ Partial Public Class frmQKFSAcquittal2024
                 If ds_ProgramGroup.Tables("table_Forecasts").Select(String.Format("Year = '{0}' and  Period = '{1}' ",
                     CStr(ForecastYear), CStr(Term))).Count = 0 Then
                     Dim NewForecastRow = ds_ProgramGroup.Tables("table_Forecasts").NewRow
+                    ' The key is given here: the grid keeps this row, and the database trigger's key
+                    ' would not reach it.
+                    NewForecastRow("QKFSForecastsGuid") = Guid.NewGuid.ToString
                     NewForecastRow("CreatedOn") = Date.Now()
                     NewForecastRow("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
                     NewForecastRow("ModifiedOn") = Date.Now()

@@ -455,6 +455,9 @@ Partial Public Class frmQKFSForecast
                     Dim dr As DataRow
 
                     dr = ds_ProgramGroup.Tables("table_Forecasts").NewRow
+                    ' The key is given here: the grid keeps this row, and the database trigger's key
+                    ' would not reach it.
+                    dr("QKFSForecastsGuid") = Guid.NewGuid.ToString
                     dr("CreatedOn") = Date.Now()
                     dr("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
                     dr("ModifiedOn") = Date.Now()

@@ -87,6 +87,9 @@ Partial Public Class frmQKFSSetup
                 ' again adds no second forecast for a term. Year and Period are matched as text.
                 If iCount = 0 Then
                     Dim dr As DataRow = ds_ProgramGroup.Tables("table_Forecasts").NewRow()
+                    ' The key is given here: the grid keeps this row, and the database trigger's key
+                    ' would not reach it.
+                    dr("QKFSForecastsGuid") = Guid.NewGuid.ToString
                     dr("CreatedOn") = DateTime.Now
                     dr("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
                     dr("ModifiedOn") = DateTime.Now

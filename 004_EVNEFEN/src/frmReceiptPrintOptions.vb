@@ -44,34 +44,34 @@ Public Class frmReceiptPrintOptions
                 ' This is Nothing when no family row matches the GUID.
                 drData = dtData.Select.FirstOrDefault
 
-                uiDispatcher.Invoke(
+                Me.Invoke(New MethodInvoker(
                         Sub()
                             ' Formatting through "{0}" turns a DBNull column into an empty string.
                             txtGuardianEmail.Text = String.Format("{0}", drData("EMail"))
                             txtPartnerEmail.Text = String.Format("{0}", drData("EMail2"))
                             chkIncludeEmail2.Checked = BoolCheck(drData("IncludeEmail2"))
                             Me.txtEmailSubject.Text = SubjectText
-                        End Sub)
+                        End Sub))
             End Sub)
 
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 butEmail.Enabled = False
                 butPrint.Enabled = False
                 Me.UseWaitCursor = True
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 butEmail.Enabled = True
                 butPrint.Enabled = True
                 Me.UseWaitCursor = False
-            End Sub)
+            End Sub))
     End Sub
 
     Private Sub butPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butPrint.Click

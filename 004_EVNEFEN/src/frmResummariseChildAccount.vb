@@ -123,11 +123,11 @@ Public Class frmResummariseChildAccount
     Private Sub UpdateStatus(message As String)
         ' Invoke waits for the UI thread, so status lines appear in order while the worker
         ' continues.
-        uiDispatcher.Invoke(
+        Me.Invoke(New MethodInvoker(
             Sub()
                 Dim index = lsbProgress.Items.Add(message)
                 lsbProgress.SelectedIndex = index
-            End Sub)
+            End Sub))
     End Sub
 
 End Class

@@ -176,7 +176,7 @@ Public Class frmSessionSubsidyDetailsDialog
 
     Private Sub OnSubmissionDatesClicked(ByVal sender As Object, ByVal e As EventArgs)
         SelectedReport = DirectCast(DirectCast(sender, ToolStripMenuItem).Tag, SessionSubsidy)
-        ' This runs on the UI thread, where Dispatcher.Invoke executes its delegate inline, so no
+        ' This runs on the UI thread, where Invoke executes its delegate inline, so no
         ' deadlock occurs.
         LoadUI()
         Me.Invoke(New MethodInvoker(Sub()
@@ -328,7 +328,7 @@ Public Class frmSessionSubsidyDetailsDialog
     End Sub
 
     ''' <summary>
-    ''' Runs on a pool thread from Task.Run, so every control change goes through uiDispatcher, and
+    ''' Runs on a pool thread from Task.Run, so every control change goes through Invoke, and
     ''' errors are caught here because nothing awaits this Sub.
     ''' </summary>
     Private Async Sub StartLoadSubsidies()

@@ -251,14 +251,14 @@ Public Class frmWaitingList
         '1////////////////////////////////////////////////////////////////////////////////////////////
         If Not GridEX1.SelectedItems.Count = 1 Then Exit Sub
         Dim grid As Janus.Windows.GridEX.GridEXRow = GridEX1.SelectedItems(0).GetRow()
-        ' The selected item is read as a group row, whose child records are one child's day rows.
-        ' The first of them carries the child guid. With no child records the click ends without a
-        ' message.
-        If Not grid.GetChildRecords.Length > 0 Then Exit Sub
+        ' A group row's first child record, or a selected day row itself, carries the child guid.
+        ' With neither the click ends without a message.
+        Dim grChild As Janus.Windows.GridEX.GridEXRow = If(grid.RowType = Janus.Windows.GridEX.RowType.Record, grid, grid.GetChildRecords.FirstOrDefault)
+        If grChild Is Nothing Then Exit Sub
         ' Cells(1) is read as the child guid, so the GridEX1 layout must keep that column at
         ' position 1. The pending handlers read it by name instead. Single quotes are doubled
         ' because the value is spliced into a SQL string literal.
-        Dim strChildGuid As String = grid.GetChildRecords.FirstOrDefault.Cells(1).Text.Replace("'", "''")
+        Dim strChildGuid As String = grChild.Cells(1).Text.Replace("'", "''")
         ' In VB, string > "" is true for any non-empty string.
         If strChildGuid > "" Then
             ' Rows(0) throws if the child is no longer in Children, for example after being
@@ -307,8 +307,9 @@ Public Class frmWaitingList
         '1////////////////////////////////////////////////////////////////////////////////////////////
         If Not GridEX2.SelectedItems.Count = 1 Then Exit Sub
         Dim grid As Janus.Windows.GridEX.GridEXRow = GridEX2.SelectedItems(0).GetRow()
-        If Not grid.GetChildRecords.Length > 0 Then Exit Sub
-        Dim strChildGuid As String = grid.GetChildRecords.FirstOrDefault.Cells("ChildrenGuid").Text.Replace("'", "''")
+        Dim grChild As Janus.Windows.GridEX.GridEXRow = If(grid.RowType = Janus.Windows.GridEX.RowType.Record, grid, grid.GetChildRecords.FirstOrDefault)
+        If grChild Is Nothing Then Exit Sub
+        Dim strChildGuid As String = grChild.Cells("ChildrenGuid").Text.Replace("'", "''")
 
         If strChildGuid > "" Then
             Dim drModify As DataRow = gblDBConnector.GetDataTable("Select ID, WaitingListPendingChildrenGuid as ChildrenGuid, PriorityGuid as WaitListPriorityGuid , ChildLastName as Surname, ChildFirstName as FirstName, DateApplied as WaitListDateApplied, DateRequired  as WaitListDateRequired, WaitingListComments as WaitListComments From WaitingListPendingChildren Where WaitingListPendingChildrenGuid =  '" & strChildGuid & "'").Rows(0)
@@ -359,11 +360,12 @@ Public Class frmWaitingList
         '1////////////////////////////////////////////////////////////////////////////////////////////
         If GridEX2.SelectedItems.Count = 1 Then
             Dim grid As Janus.Windows.GridEX.GridEXRow = GridEX2.SelectedItems(0).GetRow()
-            If Not grid.GetChildRecords.Length > 0 Then Exit Sub
+            Dim grChild As Janus.Windows.GridEX.GridEXRow = If(grid.RowType = Janus.Windows.GridEX.RowType.Record, grid, grid.GetChildRecords.FirstOrDefault)
+            If grChild Is Nothing Then Exit Sub
 
             'Find the details of the selected pending child
             '--------------------------------------------------------------------------------------
-            Dim strChildGuid As String = grid.GetChildRecords.FirstOrDefault.Cells("ChildrenGuid").Text.Replace("'", "''")
+            Dim strChildGuid As String = grChild.Cells("ChildrenGuid").Text.Replace("'", "''")
             ' An empty guid, such as an orphaned day row, skips the transfer. The pending grid is
             ' still reloaded at the end.
             If strChildGuid > "" Then
@@ -428,6 +430,7 @@ Public Class frmWaitingList
                     ' points at the new child, and the booking templates below take their
                     ' ChildGuid from those rows.
                     Rw("FamilyGUID") = $"{drPendingChild("WaitingListPendingFamiliesGuid")}"
+                    Rw("ID") = NumCheck(gblDBConnector.GetSQLValue("Select Max(ID) From Families")) + 1
                     Rw("Visible") = True
                     Rw("CentreGuid") = $"{clsCentreDetails.CentreGUID}"
                     dtFamilyNew.Rows.Add(Rw)
@@ -454,6 +457,7 @@ Public Class frmWaitingList
                     rwChild("ModifiedBy") = $"{clsCentreDetails.KMLoginFullName}"
                     rwChild("ChildrenGUID") = $"{drPendingChild("WaitingListPendingChildrenGuid")}"
                     rwChild("FamilyGUID") = $"{drPendingChild("WaitingListPendingFamiliesGuid")}"
+                    rwChild("FamilyID") = Rw("ID")
                     rwChild("Visible") = True
                     rwChild("CentreGuid") = $"{clsCentreDetails.CentreGUID}"
                     dtChildrenNew.Rows.Add(rwChild)

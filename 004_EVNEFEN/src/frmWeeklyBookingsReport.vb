@@ -20,17 +20,17 @@ Public Class frmWeeklyBookingsReport
     End Sub
 
     Private Sub BeginLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Panel1.Enabled = False
                                 UseWaitCursor = True
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub FinishLongTask()
-        uiDispatcher.Invoke(Sub()
+        Me.Invoke(New MethodInvoker(Sub()
                                 Panel1.Enabled = True
                                 UseWaitCursor = False
-                            End Sub)
+                            End Sub))
     End Sub
 
     Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
@@ -44,7 +44,7 @@ Public Class frmWeeklyBookingsReport
             Try
                 BeginLongTask()
                 Await adminClient.RequestWeeklyBookingReport(txtYearWeek.Text)
-                MessageBox.Show("Report requested. Please check your e-mail in a few minutes.")
+                System.Windows.Forms.MessageBox.Show("Report requested. Please check your e-mail in a few minutes.")
             Catch ex As Exception
                 ShowErrorMessage(Me, ex, "Unsuccessful")
             Finally

@@ -344,7 +344,12 @@ namespace Janus.Windows.GridEX
         {
             if (c.grid != this || RootTable.Columns.IndexOf(c) < 0) return;
             bool readOnly = c.EditType == EditType.NoEdit || c.prop?.IsReadOnly == true;
-            if (c.view is DataGridViewComboBoxColumn list && c.HasValueList) { list.DataSource = c.ValueList.ToList(); list.ReadOnly = readOnly; return; }
+            if (c.view is DataGridViewComboBoxColumn list && c.HasValueList)
+            {   // Mono's column hands a new list to its template only: the rows already shown keep the old one
+                list.DataSource = c.ValueList.ToList(); list.ReadOnly = readOnly;
+                foreach (DataGridViewRow row in view.Rows) if (row.Cells[list.Index] is DataGridViewComboBoxCell cell) cell.DataSource = list.DataSource;
+                return;
+            }
             DataGridViewColumn v;
             if (c.HasValueList)
                 v = new DataGridViewComboBoxColumn { DataSource = c.ValueList.ToList(), ValueMember = "Value", DisplayMember = "Text", DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing };
@@ -353,6 +358,7 @@ namespace Janus.Windows.GridEX
             else { v = new DataGridViewTextBoxColumn(); if (c.DataType != null) v.ValueType = c.DataType; }
             v.Name = c.Key; v.HeaderText = c.Caption; v.Visible = c.Visible; v.Tag = c;
             v.SortMode = DataGridViewColumnSortMode.Programmatic;
+            v.MinimumWidth = 40;   // a grid that fits its columns to its width (ColumnAutoResize) keeps them readable, scrolling past
             v.ReadOnly = readOnly;
             int at = c.view != null ? view.Columns.IndexOf(c.view) : -1;
             if (at >= 0) { v.Width = c.view.Width; view.Columns.RemoveAt(at); view.Columns.Insert(at, v); } else view.Columns.Add(v);

@@ -16,7 +16,7 @@ namespace Servers
             { "enrolments", ("enrolmentID", true) }, { "certificates", ("certificateID", true) },
             { "determinations", ("determinationID", true) }, { "returnfeereductions", ("returnFeeReductionID", true) },
             { "personnelprofiles", ("personID", true) }, { "arrangements", ("alternativePaymentArrangementID", true) },
-            { "events", ("eventID", true) }, { "serviceprofiles", ("serviceID", false) }, { "providerprofiles", ("providerID", false) },
+            { "events", ("eventID", true) }, { "debts", ("ID", true) }, { "serviceprofiles", ("serviceID", false) }, { "providerprofiles", ("providerID", false) },
         };
 
         /// <summary>Resources whose records are told apart by several fields.</summary>
@@ -132,6 +132,7 @@ namespace Servers
                 item[key.Field] = Store.Next(set, 1000000001).ToString();
             item["createdDateTime"] = item["lastUpdatedDateTime"] = Program.Stamp();
             if (resource == "sessionreports") item["initialSubmittedDateTime"] = item["createdDateTime"];
+            if (resource == "arrangements") item["dateSubmitted"] = DateTime.Now.ToString("yyyy-MM-dd");
             if (resource == "enrolments") Enrolment(item, 1);
             if (resource == "personnelprofiles") Personnel(item, sent);
             return (201, Store.Add(set, item));

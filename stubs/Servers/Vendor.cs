@@ -64,6 +64,7 @@ namespace Servers
                 if (kept == null) return Message(404, "Centre not found.");
                 // Only what the centre was sent: no support or kiosk expiry date is kept, so none is answered;
                 // the kiosk key and type are the ones in the centre's own details (its CentreBundle).
+                // The hourly rate caps are the ones the vendor's admin has posted to /api/ccs-hourly-rate-caps.
                 var bundle = Program.ParseJson((string)kept["CentreBundle"] ?? "{}") as JObject ?? new JObject();
                 return Reply.Json(200, new JObject
                 {
@@ -73,7 +74,7 @@ namespace Servers
                         { "KMVersion", kept["VersionNo"] }, { "PaymentGatewayCustomerId", kept["PaymentGatewayCustomerId"] },
                         { "PaymentGatewayReference", kept["PaymentGatewayReference"] }, { "OnlineBookingsEnabled", Store.Items("vendor:online-centres").Any(c => (string)c["id"] == m.Groups["id"].Value) }
                     } },
-                    { "CCSHourlyRateCap", new JArray(Store.Items("vendor:hourly-rate-caps")) }
+                    { "CCSHourlyRateCap", new JArray(Store.Items("vendor:/api/ccs-hourly-rate-caps")) }
                 });
             }
 

@@ -191,6 +191,17 @@ Public Class JobsAccountsTests
             Dim mail = Assert.Single(MailsTo("jo@family.example", since))
             Assert.Contains("Smith Jo - Family Statement", mail)
             Assert.Contains(".pdf", mail)
+
+            ' The receipt, mailed to Jo from its own print options (as the viewer's Email opens them).
+            since = Date.Now.AddSeconds(-1)
+            Using options As New frmReceiptPrintOptions With {.ReceiptNoToPrint = CLng(paid("ReceiptNo")), .SingleFamilyGuid = FamilyGuid, .SubjectText = "Receipt - Sunny Days"}
+                options.Show()
+                WaitFor(Function() options.txtGuardianEmail.Text = "jo@family.example")
+                options.butEmail.PerformClick()
+                WaitFor(Function() Messages.Any())
+            End Using
+            Assert.Equal("Complete: Receipt Sent", Messages.Single())
+            Assert.Single(MailsTo("jo@family.example", since), Function(m) m.Contains("Subject: Receipt - Sunny Days") AndAlso m.Contains(".PDF"))
             accounts.Close()
         End Using
     End Sub

@@ -407,6 +407,14 @@ Public Class JobsBookingsTests
                 report.Close()
                 form.Close()
             End Using
+
+            ' The kiosk's weekly bookings report, asked of the admin server.
+            Using form As New frmWeeklyBookingsReport()
+                form.Show()
+                form.txtYearWeek.Text = Week
+                form.btnRequest.PerformClick()
+                WaitFor(Function() form.Panel1.Enabled AndAlso Messages.Any(Function(m) m.Contains("Report requested")), Function() String.Join("|", Messages))
+            End Using
         End Using
         Assert.Contains(Messages, Function(m) m.Contains("Booking downloaded successfully."))
         ' Opening the download with the centre's week shows no invalid week on the way.

@@ -196,6 +196,28 @@ Public Class JobsCcsTests
     End Sub
 
     <Fact>
+    Public Sub J25_AnEnrolmentsRowButtonOpensItsHistoryAtCcs()
+        NewCentre("j25h")
+        AddEnrolment("5000000025")
+        AtCcs("/rest/ccs/v3.0/enrolments", New JObject From {{"serviceID", ServiceId}, {"enrolmentID", "5000000025"}, {"arrangementType", "CWA"}, {"startDate", "2026-12-14"}})
+        Dim shown As String = Nothing
+        Using list As New frmCCSEnrolments(), modal As New ModalHandler(Sub(f)
+                                                                              ' The history dialog is closed once it has loaded.
+                                                                              Dim history = TryCast(f, frmEnrolmentHistoryDialog)
+                                                                              If history Is Nothing OrElse Not history.pgbLoading.Visible Then
+                                                                                  If history IsNot Nothing Then shown = $"{history.txtEnrolmentId.Text}|{history.grdEnrolments.RowCount}"
+                                                                                  f.Close()
+                                                                              End If
+                                                                          End Sub)
+            list.Show()
+            Assert.True(WaitFor(Function() list.grdEnrolments.RowCount = 1))
+            ClickButtonCell(list.grdEnrolments, 0)
+            Assert.True(WaitFor(Function() shown IsNot Nothing))
+        End Using
+        Assert.Equal("5000000025|1", shown)
+    End Sub
+
+    <Fact>
     Public Sub J26_SynchronisedEntitlementsGiveTheEnrolmentAndTheChildTheirPercentage()
         NewCentre("j26")
         AddEnrolment("5000000026")
@@ -234,6 +256,21 @@ Public Class JobsCcsTests
             Assert.True(WaitFor(Function() summary IsNot Nothing))
         End Using
         Assert.Equal("Nguyen, Ava|222222222B", summary)
+    End Sub
+
+    <Fact>
+    Public Sub J27_AChildEnrolledThroughItsArrangementIsOfferedForACertificate()
+        NewCentre("j27e")
+        Using form As New frmCCSEnrolmentArrangement(ChildGuid, ""), modal As New ModalHandler(Sub(f) f.Close())
+            form.Show()
+            form.cboxArrangementType.SelectedValue = "CWA"
+            form.cboxSessionIndicator.SelectedValue = "R"
+            form.txtStartDate.Text = Date.Today.ToShortDateString()
+            form.btnSave.PerformClick()
+            Assert.Equal("Saved", form.lblProcessStatus.Text)
+        End Using
+        Dim children = ChildWellbeingFormHelpers.LoadChildrenLookupTableWithEnrolmentId()
+        Assert.Equal("Ava", CStr(Assert.Single(children.Rows.Cast(Of DataRow)())("Firstname")))
     End Sub
 
     <Fact>
@@ -292,6 +329,9 @@ Public Class JobsCcsTests
                   {"sessionReportEndDate", "2026-12-13"}, {"reportType", "AC"}, {"SessionOfCares", New JArray(New JObject From {{"date", "2026-12-07"}, {"amountCharged", "120.00"}})}})
         Dim history As Form = Nothing
         Using list As New frmCCSListSessionReports(), modal As New ModalHandler(Sub(f)
+                                                                                     ' The history is closed once it has loaded its report.
+                                                                                     Dim view = TryCast(f, frmCCSSessionReportHistoryView)
+                                                                                     If view IsNot Nothing AndAlso (view.grdReports.RowCount = 0 OrElse view.UseWaitCursor) Then Return
                                                                                      history = f
                                                                                      f.Close()
                                                                                  End Sub)

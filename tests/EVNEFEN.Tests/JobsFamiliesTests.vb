@@ -2,9 +2,9 @@ Imports System.Reflection
 Imports EVNEFEN
 Imports MySql.Data.MySqlClient
 
-' Families, children, the waiting list and the online enrolments (JOBS.md J09 to J12), each on a
-' centre of its own made by the program's setup. They work on the program's globals, so they run
-' one at a time with the other database tests.
+' Families, children, the waiting list, online enrolments, recycle bin and global changes (JOBS.md
+' J09 to J14), each on a centre of its own made by the program's setup. They work on the program's
+' globals, so they run one at a time with the other database tests.
 <Collection("Program database")>
 Public Class JobsFamiliesTests
     Implements IClassFixture(Of StandInServers), IDisposable
@@ -114,6 +114,7 @@ Public Class JobsFamiliesTests
             End If
         End Using
         Assert.True(clsCentreDetails.RefreshCentreDetails())
+        CentreSettingsManager.Initialise()
         Execute(gblConnectionString,
                 $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, TypeOfCare) VALUES ('{ClassGuid}', 1, 'KIN', 'Kindy Room', 1, 0), ('{PriorityGuid}', 10, 'CRK', 'Child at Risk', 1, NULL)",
                 $"INSERT INTO Sessions (SessionsGuid, Name, ClassGuid, Start, Finish, Hours, Cost, Visible) VALUES ('{SessionGuid}', 'Full Day', '{ClassGuid}', '2026-01-01 09:00', '2026-01-01 17:00', 8, 95, 1)")
@@ -287,6 +288,16 @@ Public Class JobsFamiliesTests
         Dim line = Assert.Single(report)
         Assert.Contains("ChildsName=(P) Lee Lily (Lee Tom)", line)
         Assert.Contains("Mon=True", line)
+
+        ' The child's day row picked on the pending tab is transferred: family and child become real
+        ' ones, joined by the family's number, and Monday becomes a booking.
+        Using modal As New ModalHandler(Sub(f) f.Close()), form As New frmWaitingList()
+            form.Show()
+            CType(form.tabPending.Parent, TabControl).SelectedTab = form.tabPending
+            form.GridEX2.SelectedItems.Add(0)
+            form.butTransferToExisting.PerformClick()
+        End Using
+        Assert.Equal("Lee|Lily|1|1", Scalar("Select concat_ws('|', f.GuardiansSurname, c.FirstName, c.FamilyID = f.ID, b.DayOfWeekNo) From Families f Join Children c On c.FamilyGuid = f.FamilyGuid Join BookingsTemplate b On b.ChildGuid = c.ChildrenGuid"))
     End Sub
 
     <Fact>
@@ -306,5 +317,84 @@ Public Class JobsFamiliesTests
         Dim imported = CStr(Scalar("Select FamilyGuid From Families Where CRN = '555666777A' And GuardiansSurname = 'Patel' And PartnersFirstName = 'Raj'"))
         Assert.Equal(imported & "|Asha|F|Eggs", Scalar("Select concat_ws('|', FamilyGuid, FirstName, Gender, Allergies) From Children Where CRN = '777888999B'"))
         Assert.Equal("Approved|" & imported, Scalar($"Select concat_ws('|', EnrolmentStatus, FamilyGuid) From Enrolment_Details Where CentreGuid = '{clsCentreDetails.CentreGUID}'", Admin))
+    End Sub
+
+    <Fact>
+    Public Sub J13_AFamilyAndAPriorityAreTakenBackFromTheRecycleBin()
+        NewCentre("j13")
+        Execute(gblConnectionString, $"INSERT INTO Families (FamilyGuid, GuardiansSurname, GuardiansFirstName, Visible) VALUES ('{FamilyGuid}', 'Tran', 'Van', 0)",
+                $"UPDATE Classifications SET Visible = 0 WHERE ClassificationsGuid = '{PriorityGuid}'")
+        Using form As New frmGlobalRestoreFamilies(), modal As New ModalHandler(AddressOf AnswerYes)
+            form.Show()
+            Assert.Equal("Tran", Assert.Single(form.GridEX1.GetRows()).Cells("GuardiansSurname").Value)
+            form.GridEX1.GetRow(0).Cells("Selected").Value = True
+            form.butRestore.PerformClick()
+        End Using
+        Using form As New frmRestoreClassifications()
+            form.Show()
+            Dim row = form.GridEX1.GetRows().Single(Function(r) $"{r.Cells("Name").Value}" = "Child at Risk")
+            Assert.Equal("WaitingListPriorityType", row.Cells("Category").Value)
+            row.Cells("Selected").Value = True
+            form.butRestore.PerformClick()
+            Assert.DoesNotContain(form.GridEX1.GetRows(), Function(r) $"{r.Cells("Name").Value}" = "Child at Risk")
+        End Using
+        Assert.Equal("1|1", Scalar($"Select concat_ws('|', f.Visible, c.Visible) From Families f, Classifications c Where f.FamilyGuid = '{FamilyGuid}' And c.ClassificationsGuid = '{PriorityGuid}'"))
+    End Sub
+
+    <Fact>
+    Public Sub J14_AFamilyAddedOnItsScreenGetsABPayCodeAndIsListedWithItsChild()
+        NewCentre("j14")
+        Using form As New frmParent(), modal As New ModalHandler(AddressOf AnswerYes)
+            form.Show()
+            form.txtGuardianSurname.Text = "Patel"
+            form.txtGuardianFirstname.Text = "Priya"
+            form.txtDOB.Text = "1988-07-21"
+            form.btnSave.PerformClick()
+        End Using
+        Dim family = CStr(Scalar("Select FamilyGuid From Families Where GuardiansSurname = 'Patel'"))
+        Using form As New frmChildren(), modal As New ModalHandler(Sub(f) f.Close())
+            form.Show()
+            form.cmbFamily.SelectedValue = family
+            form.txtChildSurname.Text = "Patel"
+            form.txtChildFirstname.Text = "Asha"
+            form.txtDOB.Text = "2022-09-09"
+            form.rdoFemale.Checked = True
+            form.btnSave.PerformClick()
+        End Using
+        Using form As New frmGlobalAssignBpayCodes()
+            form.Show()
+            form.butUpdate.PerformClick()
+        End Using
+        Dim code = CStr(Scalar($"Select BPayReferenceNumber From Families Where FamilyGuid = '{family}'"))
+        Assert.NotEmpty(code)
+
+        ' The BPay list joins each child to its family by the family's number.
+        Dim list As List(Of String) = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmReportsViewer Then list = Shown(f)
+                                            f.Close()
+                                        End Sub),
+              form As New frmBPayList()
+            form.Show()
+            form.btnPrint.PerformClick()
+        End Using
+        Assert.Equal($"FamilyName=PATEL Priya|ChildName=PATEL Asha|BPayCode={code}", Assert.Single(list))
+    End Sub
+
+    <Fact>
+    Public Sub EmptyingTheFamilyBinKeepsAFamilyWhoseChildIsStillShown()
+        NewCentre("bin")
+        Execute(gblConnectionString, $"INSERT INTO Families (FamilyGuid, GuardiansSurname, GuardiansFirstName, Visible) VALUES ('{FamilyGuid}', 'Tran', 'Van', 0)",
+                $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Mai', 'Tran', 1)")
+        Using form As New frmGlobalRestoreFamilies()
+            form.Show()
+            form.GridEX1.GetRow(0).Cells("Selected").Value = True
+            form.butEmptyRecycleBin.PerformClick()
+            Dim confirm = Application.OpenForms.OfType(Of frmEmptyBinConfirmation)().Single()
+            confirm.txtAnswer.Text = "remove"
+            confirm.butConfirm.PerformClick()
+            Assert.EndsWith("Child Found", CStr(form.GridEX1.GetRow(0).Cells("GuardiansFirstName").Text))
+        End Using
+        Assert.Equal("1|1", Scalar($"Select concat_ws('|', f.Visible, c.Visible) From Families f Join Children c On c.FamilyGuid = f.FamilyGuid Where f.FamilyGuid = '{FamilyGuid}'"))
     End Sub
 End Class

@@ -20,7 +20,8 @@ Public Class JobsListsTests
         "ThirdParties (thirdPartiesGuid VarChar(50) PRIMARY KEY, ID Integer, Title VarChar(50), FirstName VarChar(50), Surname VarChar(50), Street VarChar(50), SuburbGuid VarChar(50), MobilePhone VarChar(50), Organisation VarChar(50), Email VarChar(50))",
         "AccountTransactions (AccountTransactionsGuid VarChar(50) PRIMARY KEY, ThirdPartyGuid VarChar(50))",
         "Sessions (SessionsGuid VarChar(50) PRIMARY KEY, ClassGuid VarChar(50), Name VarChar(50), Hours Decimal(10,4), Cost Decimal(10,4), Start DateTime, Finish DateTime, Visible TinyInt(1) DEFAULT 0)",
-        "Child_Immunisations (Child_ImmunisationsGuid VarChar(50) PRIMARY KEY, ChildGuid VarChar(50), ClassificationGuid VarChar(50), ImmunisationStatus VarChar(50))"}
+        "Child_Immunisations (Child_ImmunisationsGuid VarChar(50) PRIMARY KEY, ChildGuid VarChar(50), ClassificationGuid VarChar(50), ImmunisationStatus VarChar(50))",
+        "List (ListGuid VarChar(50) PRIMARY KEY, ID Integer, Name VarChar(50), Type Integer)"}
 
     Private Shared Sub Execute(connection As String, ParamArray sql As String())
         Using conn As New MySqlConnection(connection)
@@ -91,6 +92,26 @@ Public Class JobsListsTests
             form.btnDelete.PerformClick()
         End Using
         Assert.Equal(0L, Scalar("Select Count(*) From ThirdParties"))
+    End Sub
+
+    <Fact>
+    Public Sub AFamilyListNamedInItsGridIsSavedAndShownAgain()
+        UseDatabase("INSERT INTO List (ListGuid, Type) VALUES ('l1', 1)")
+
+        Using form As New frmFamilyList(), closer = ClosingMessageBoxes()
+            form.Show()
+            form.cmbListType.SelectedIndex = 0   ' Statement lists
+            Dim grid = form.dgvList
+            grid.CurrentCell = grid.Rows(0).Cells(0)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "Term 1 families"
+            grid.NotifyCurrentCellDirty(True)
+            form.btnSave.PerformClick()
+            ' Reloaded: the list and the empty row for a new one.
+            Assert.Equal(2, grid.Rows.Count)
+            Assert.Equal("Term 1 families", grid.Rows(0).Cells(0).Value)
+        End Using
+        Assert.Equal("Term 1 families", Scalar("Select Name From List"))
     End Sub
 
     <Fact>

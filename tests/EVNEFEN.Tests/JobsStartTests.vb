@@ -85,6 +85,8 @@ Public Class JobsStartTests
                                                 find("txtLoginName").Text = "ann"
                                                 find("txtLoginPassword").Text = "wattle1"
                                                 find("txtLoginPasswordConfirm").Text = "wattle1"
+                                                ' Wednesday of week 11 of 2026 (the weeks count from Monday 5 January).
+                                                CType(find("dtpStartDate"), DateTimePicker).Value = New Date(2026, 3, 18)
                                                 CType(find("butOK"), Button).PerformClick()
                                             Else
                                                 f.Close()
@@ -101,7 +103,7 @@ Public Class JobsStartTests
         End Using
         UpgradeMessages = Messages.ToList()
         Messages.Clear()
-        Execute(gblConnectionString, "UPDATE CentreDetails SET YearWeek = '2611', CCSProviderId = '190-00012345', ServiceID = CONCAT('190-', SUBSTRING(REPLACE(UUID(), '-', ''), 1, 8))")
+        Execute(gblConnectionString, "UPDATE CentreDetails SET CCSProviderId = '190-00012345', ServiceID = CONCAT('190-', SUBSTRING(REPLACE(UUID(), '-', ''), 1, 8))")
         Assert.True(clsCentreDetails.RefreshCentreDetails())
         CentreSettingsManager.Initialise()
         Bootstrap.RegisterDependencyInjection()
@@ -139,6 +141,10 @@ Public Class JobsStartTests
         ' The upgrade steps find the tables they add columns to: no "Table ... doesn't exist".
         Assert.True(UpgradeMessages.Count = 0, String.Join("|", UpgradeMessages))
         Assert.Equal(DefaultDatabaseVersion, clsCentreDetails.DatabaseVersion)
+        ' The start date typed on the setup form is the centre's current week.
+        Assert.Equal("2611", clsCentreDetails.CentreYearWeek)
+        ' The CWA verification and CCMS sign-in read the centre "Where ID > 0".
+        Assert.Equal(clsCentreDetails.CentreName, CStr(gblDBConnector.GetSQLValue("Select Name From CentreDetails Where ID > 0")))
         Assert.Equal(2L, CLng(gblDBConnector.GetSQLValue($"Select Count(*) From information_schema.columns Where table_schema = '{Db}' And " &
                                                            "((table_name = 'QKFSForecastTransactions' And column_name = 'EnrolmentID') Or (table_name = 'NSWStartStrongSettings' And column_name = 'WeeklyAmountPerChild3YearOlds'))")))
 
@@ -167,6 +173,24 @@ Public Class JobsStartTests
                 Assert.True(main.tsbFamilies.Available)
             End Using
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub J07_ABackgroundColourPickedFromTheSettingsMenuShowsAtOnce()
+        NewCentre("j07")
+        ' The colour dialog is answered OK with the colour it offers first (black).
+        Dim inside As Func(Of Control, IEnumerable(Of Control)) = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(x) inside(x).Prepend(x))
+        Using modal As New ModalHandler(Sub(f)
+                                            If f.GetType().Name <> "DialogForm" Then KeepAndAnswerYes(f) : Return
+                                            CType(inside(f).First(Function(c) TypeOf c Is Button AndAlso c.Text = "OK"), Button).PerformClick()
+                                        End Sub)
+            LogIn("ann", "wattle1")
+            Using main = OpenMainWindow()
+                main.BackgroundColorToolStripMenuItem.PerformClick()
+                Assert.Equal(Drawing.Color.Black.ToArgb(), main.Controls.OfType(Of MdiClient)().Single().BackColor.ToArgb())
+            End Using
+        End Using
+        Assert.Equal(Drawing.Color.Black.ToArgb(), CInt(gblDBConnector.GetSQLValue("Select BackGroundColourCode From CentreDetails")))
     End Sub
 
     <Fact>

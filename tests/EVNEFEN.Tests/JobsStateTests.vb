@@ -3,11 +3,11 @@ Imports EVNEFEN
 Imports MySql.Data.MySqlClient
 Imports Newtonsoft.Json.Linq
 
-' The state funding and report jobs (J36 to J41), each on a centre of its own: the database, its
-' tables and the first centre made by the program's setup, then a QLD centre with the Kindy
-' class, its day session, the Lee family and their child Mia, booked Monday and Tuesday in weeks
-' 2640 and 2641. They work on the program's globals, so they run one at a time with the other
-' database tests.
+' The payment gateway, state funding and report jobs (J35 to J41), each on a centre of its own:
+' the database, its tables and the first centre made by the program's setup, then a QLD (or NSW)
+' centre with the Kindy class, its day session, the Lee family and their child Mia, booked Monday
+' and Tuesday in weeks 2640 and 2641. They work on the program's globals, so they run one at a
+' time with the other database tests.
 <Collection("Program database")>
 Public Class JobsStateTests
     Implements IDisposable, IClassFixture(Of StandInServers)
@@ -76,7 +76,7 @@ Public Class JobsStateTests
     ' agreement number of this run's own), the Kindy class and session, the Lee family at 2 High
     ' St Ashgrove, Mia (QKFS eligible, with her CCS enrolment) booked for 7.5 pre-school hours on
     ' Mondays and Tuesdays of weeks 2640 and 2641, and the P001 program from 9:00 to 16:00.
-    Private Sub NewCentre(name As String)
+    Private Sub NewCentre(name As String, Optional state As String = "QLD")
         Db = "evnefen_jobsstate_" & name
         Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
         gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
@@ -113,8 +113,8 @@ Public Class JobsStateTests
         ChildGuid = Guid.NewGuid().ToString()
         ProgramGuid = Guid.NewGuid().ToString()
         Dim sql As New List(Of String) From {
-            $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Name, Text1, Text2, Visible) VALUES ('{suburb}', 14, 'ASHGROVE', 'QLD', '4060', 1)",
-            $"UPDATE CentreDetails SET YearWeek = '2642', SuburbGuid = '{suburb}', ServiceType = 'Centre Based Care', QKFSClientKey = 'wattle-client', QKFSSecretKey = 's3cret', QKFSAgreementNumber = '{Agreement}', QKFSBeneficiaryAccountNumber = '1010770000'",
+            $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Name, Text1, Text2, Visible) VALUES ('{suburb}', 14, 'ASHGROVE', '{state}', '4060', 1)",
+            $"UPDATE CentreDetails SET YearWeek = '2642', SuburbGuid = '{suburb}', QKFSClientKey = 'wattle-client', QKFSSecretKey = 's3cret', QKFSAgreementNumber = '{Agreement}', QKFSBeneficiaryAccountNumber = '1010770000'",
             $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, TypeOfCare) VALUES ('{ClassGuid}', 1, 'KIN', 'Kindy', 1, 0)",
             $"INSERT INTO Sessions (SessionsGuid, Name, ClassGuid, Start, Finish, Hours, Cost, Visible) VALUES ('{SessionGuid}', 'Kindy Day', '{ClassGuid}', '2026-01-01 09:00', '2026-01-01 17:00', 8, 80, 1)",
             $"INSERT INTO Families (FamilyGuid, GuardiansSurname, GuardiansFirstName, GuardiansStreet, GuardiansSuburbGuid, Visible) VALUES ('{FamilyGuid}', 'Lee', 'Anna', '2 High St', '{suburb}', 1)",
@@ -127,7 +127,7 @@ Public Class JobsStateTests
         Next
         Execute(gblConnectionString, sql.ToArray())
         Assert.True(clsCentreDetails.RefreshCentreDetails())
-        Assert.Equal("QLD", clsCentreDetails.State)
+        Assert.Equal(state, clsCentreDetails.State)
         Bootstrap.RegisterDependencyInjection()
         clsCentreDetails.KMLoginFirstName = "Ann"
         clsCentreDetails.KMLoginLastName = "Lee"
@@ -215,18 +215,16 @@ Public Class JobsStateTests
         Assert.Empty(Messages)
     End Sub
 
-    ' The 2023 QKFS screen opened (its forecasts were never made before), then the P001 program
-    ' added to term 2, the second forecast of the list.
+    ' The 2023 QKFS screen opened the first time makes the 2023 terms, and the P001 program is
+    ' added there to term 2, the second forecast of the list.
     <Fact>
     Public Sub J36_TheQkfsSetupMakesThe2023TermsAndAddsAProgramToTheTermPicked()
         NewCentre("setup")
+        Dim term2 As String
         Using modal = CloseAndKeep(), form As New frmQKFSSetup()
             form.Show()
-        End Using
-        Assert.Equal(4, CInt(Value("SELECT Count(*) FROM QKFSForecasts WHERE Year = '2023'")))
-        Dim term2 = $"{Value("SELECT QKFSForecastsGuid FROM QKFSForecasts WHERE Year = '2023' AND Period = '2'")}"
-        Using modal = CloseAndKeep(), form As New frmQKFSSetup()
-            form.Show()
+            Assert.Equal(4, CInt(Value("SELECT Count(*) FROM QKFSForecasts WHERE Year = '2023'")))
+            term2 = $"{Value("SELECT QKFSForecastsGuid FROM QKFSForecasts WHERE Year = '2023' AND Period = '2'")}"
             SelectForecast(form.dgvForecasts, term2)
             form.cboAddProgram.SelectedValue = ProgramGuid
             form.butAddProgramToForecast.PerformClick()
@@ -242,6 +240,8 @@ Public Class JobsStateTests
     <Fact>
     Public Sub J37_StateFundingIsAllocatedWeeklyToTheChildrenOnTheList()
         NewCentre("funding")
+        ' The state's funding types, as Ctrl+S on the State Funding codes makes them.
+        CheckClassificationDefaults(TypeOfClassification.StateFunding)
         Dim freeKindy = $"{Value("SELECT ClassificationsGuid FROM Classifications WHERE Code = 'QKFS-Free'")}"
         Execute(gblConnectionString,
                 $"INSERT INTO StateFundingLists (StateFundingListsGuid, FundingTypeGuid, ChildGuid) VALUES ('{Guid.NewGuid()}', '{freeKindy}', '{ChildGuid}')",
@@ -275,6 +275,206 @@ Public Class JobsStateTests
         End Using
         Assert.Empty(Messages)
         Assert.Equal(500D, CDec(Value($"SELECT VoucherValue FROM StateVouchers WHERE ChildrenGuid = '{ChildGuid}'")))
+    End Sub
+
+    ' The QLD census of week 2640: Mia, four at the census date, counted enrolled and attending,
+    ' and her 15 pre-school hours written to the upload file.
+    <Fact>
+    Public Sub J36_TheQldCensusCountsTheChildrenAndWritesTheirUploadFile()
+        NewCentre("census")
+        Dim upload As String
+        Using modal = CloseAndKeep(), form As New frmQLDCensus()
+            form.Show()
+            form.txtYearWeek.Text = "2640"
+            form.butCalculate.PerformClick()
+            Assert.Equal({"1", "1"}, {$"{CType(form.gdxEnrolled.DataSource, DataTable).Rows(0)("Age5")}", $"{CType(form.gdxAttendance.DataSource, DataTable).Rows(0)("Age5")}"})
+            CType(form.Section4.Parent, TabControl).SelectedTab = form.Section4
+            form.butDisplayChildrenDetails.PerformClick()
+            form.butCreateCSVFile.PerformClick()
+            upload = form.lblAttachMessage2.Text.Replace("Name of file is ", "")
+        End Using
+        Assert.Equal({"Process Complete: File Created Successfully"}, Messages)
+        Assert.Equal("Mia,Lee,15/10/2021,2,4,2,2,2 High St,ASHGROVE,4060,QLD,15,15,0,2,2", File.ReadAllLines(upload)(1))
+    End Sub
+
+    ' Mia's visa picked in the global QKFS options grid is saved to her record.
+    <Fact>
+    Public Sub J36_AVisaPickedInTheGlobalQkfsOptionsIsSaved()
+        NewCentre("options")
+        Term4Forecast()
+        Using modal = CloseAndKeep(), form As New frmGlobalQKFSOptions()
+            form.Show()
+            Dim view = form.GridEXQKSFOptions.Controls.OfType(Of DataGridView)().Single()
+            view.CurrentCell = view(view.Columns("QKFSVisaTypeCode").Index, 0)
+            view.CurrentCell.Value = "8"
+            form.btnSave.PerformClick()
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal("8", $"{Value($"SELECT QKFSVisaTypeCode FROM Children WHERE ChildrenGuid = '{ChildGuid}'")}")
+    End Sub
+
+    ' NSW Start Strong for week 2641: $4340 a year over 40 weeks gives Mia, ticked on the
+    ' children tab, $108.50 of the $160 due.
+    <Fact>
+    Public Sub J37_StartStrongPaysTheWeeklyShareOfTheYearsAmount()
+        NewCentre("startstrong", "NSW")
+        Execute(gblConnectionString, $"INSERT INTO AccountSummary (AccountSummaryGuid, ChildGuid, FamilyGuid, YearWeek, WeeklyFee, AmountDue, StateFundingAmount) VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '2641', 160, 160, 0)")
+        Using modal = CloseAndKeep(), form As New frmNSWStartStrong()
+            form.Show()
+            form.TabNSWStartStrong.SelectedTab = form.TabChildren
+            form.dgvChildren4YearOlds.CurrentCell = form.dgvChildren4YearOlds.Rows(0).Cells("StartStrong")
+            form.dgvChildren4YearOlds.CurrentCell.Value = True
+            form.BindingSourceChildren.EndEdit()
+            form.btnSave.PerformClick()
+            form.TabNSWStartStrong.SelectedTab = form.TabSettings
+            Dim year = form.dgvSettings.Rows.Cast(Of DataGridViewRow)().Single(Function(r) $"{r.Cells("Year").Value}" = "2026")
+            year.Cells("AnnualAmountPerChild").Value = 4340
+            year.Cells("NumberOfWeeks").Value = 40
+            form.butSaveSettings.PerformClick()
+            form.TabNSWStartStrong.SelectedTab = form.TabWeeklyProcess
+            form.txtWeekNo.Text = "2641"
+            form.butRefresh.PerformClick()
+            form.butProcess.PerformClick()
+            Assert.True(form.lblUpdateComplete.Visible)
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal(108.5D, CDec(Value($"SELECT Amount FROM AccountTransactions WHERE EntryType = 17 AND YearWeek = '2641' AND ChildGuid = '{ChildGuid}'")))
+    End Sub
+
+    ' EzyPay's reports of the last month, each saved where the user picks: the Lees' $100
+    ' invoice, not yet collected, in the outstanding collections; and the file of the settlement
+    ' EzyPay made of it.
+    <Fact>
+    Public Sub J35_EzyPaysOutstandingAndSettlementReportsAreSaved()
+        NewCentre("ezypay")
+        Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'",
+                "INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'wattle'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'ann'), ('ezypay', 'password', 'wattle1'), ('ezypay', 'merchant-id', 'm-1')")
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        Try
+            Bootstrap.RegisterPaymentGateways()
+        Catch ex As Exception When frmMDIParent.Instance Is Nothing OrElse Not frmMDIParent.Instance.IsHandleCreated
+        End Try
+        Dim gateway = Bootstrap.GetCurrentPaymentGateway()
+        Dim request As New DordaNia.Services.PaymentGateways.Primitives.PaymentRequest With {.CustomerId = FamilyGuid, .GatewayCustomerId = "lee-" & Agreement}
+        request.AddItem(New DordaNia.Services.PaymentGateways.Primitives.PaymentRequestItem With {.Amount = 100, .ReferenceCode = ChildGuid})
+        request.ReferenceCode = request.GenerateReferenceCode(gateway.ReferenceCodeMaxLength)
+        Dim invoice = Task.Run(Function() gateway.RequestPaymentAsync(request)).Result
+        Assert.True(invoice.WasSuccessful, invoice.ErrorReason)
+        Using client As New Net.Http.HttpClient()
+            Dim settled = New JObject From {{"status", "settled"}, {"transactions", New JArray(New JObject From {{"invoice", invoice.Result.Id}, {"customer", "lee-" & Agreement}, {"amount", 100}})}}
+            Assert.True(client.PostAsync("https://api-global.ezypay.com/v2/billing/settlements", New Net.Http.StringContent(settled.ToString(), Text.Encoding.UTF8, "application/json")).Result.IsSuccessStatusCode)
+        End Using
+
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        If Directory.Exists(folder) Then Directory.Delete(folder, True)
+        Directory.CreateDirectory(folder)
+        Dim saved As New List(Of String)
+        Dim seen As New HashSet(Of Form)
+        ' Each file dialog takes a path of this test's own and saves.
+        Using modal As New ModalHandler(Sub(f)
+                                            If Not seen.Add(f) Then Return
+                                            Dim named = All(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                            Dim save = All(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Save")
+                                            If named IsNot Nothing AndAlso save IsNot Nothing Then
+                                                named.Text = Path.Combine(folder, $"report{saved.Count}.csv")
+                                                saved.Add(named.Text)
+                                                f.BeginInvoke(New MethodInvoker(AddressOf save.PerformClick))
+                                            Else
+                                                Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+                                                f.Close()
+                                            End If
+                                        End Sub)
+            Using form As New frmEzyPayOutstandingReport()
+                form.Show()
+                form.btnGenerate.PerformClick()
+                WaitFor(Function() form.btnGenerate.Enabled)
+            End Using
+            Using form As New frmEzyPaySettlementReport()
+                form.Show()
+                form.btnList.PerformClick()
+                WaitFor(Function() form.grdSettlements.RowCount > 0 OrElse Messages.Any())
+                form.grdSettlements.MoveToRowIndex(form.grdSettlements.RowCount - 1)
+                form.btnDownload.PerformClick()
+                WaitFor(Function() form.lblStatus.Text.StartsWith("Settlement saved") OrElse Messages.Any())
+            End Using
+        End Using
+        Assert.Empty(Messages)
+        Dim outstanding = File.ReadAllLines(saved(0)).Single(Function(l) l.Contains(request.ReferenceCode)).Split(","c)
+        Assert.Equal({invoice.Result.Id, "lee-" & Agreement, "100"}, {outstanding(0), outstanding(1), CDec(outstanding(3)).ToString("0")})
+        Assert.Equal({"invoice,customer,amount", $"{invoice.Result.Id},lee-{Agreement},100"}, File.ReadAllLines(saved(1)))
+    End Sub
+
+    Private Shared Iterator Function All(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each grandchild In All(child)
+                Yield grandchild
+            Next
+        Next
+    End Function
+
+    ' The 2023 acquittal screen: term 4 with P001, Mia and Tess validated, then submitted.
+    <Fact>
+    Public Sub J36_TheAcquittalScreenValidatesThenSubmitsATerm()
+        NewCentre("acquittal")
+        Dim term4 = Term4Forecast()
+        Using modal = CloseAndKeep(), form As New frmQKSFAcquittal()
+            form.Show()
+            SelectForecast(form.dgvForecasts, term4)
+            form.butSendForecasts1.PerformClick()
+            WaitFor(Function() form.lblReturnMessage.Text = "Validation Complete" OrElse Messages.Any())
+            Assert.Empty(Messages)
+            Dim acquittal = LastSent("/QGK4A/kindy4-all/Acquittal")
+            Assert.Equal({"P001", "Mia", "True"}, {$"{acquittal("programs")(0)("programId")}", $"{acquittal("programs")(0)("children")(0)("childNameFirst")}", $"{acquittal("simulate")}"})
+            form.butSendForecasts2.PerformClick()
+            WaitFor(Function() form.lblUploadComplete.Visible OrElse Messages.Any())
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal("Acquittal Submitted", Value($"SELECT Status FROM QKFSForecasts WHERE QKFSForecastsGuid = '{term4}'"))
+    End Sub
+
+    ' The NSW vouchers screen brings the children's CCS entitlements and session subsidies of the
+    ' last weeks down with the centre's PRODA device, telling each step as it goes.
+    <Fact>
+    Public Sub J37_TheVouchersScreenSynchronisesSessionsFromCcs()
+        NewCentre("vouchersync", "NSW")
+        Using rsa As New Security.Cryptography.RSACryptoServiceProvider(2048)
+            clsCentreDetails.CCSRSAPrivateKeyXML = rsa.ToXmlString(True)
+        End Using
+        clsCentreDetails.CCSPRODAOrgId = "6000000006"
+        clsCentreDetails.CCSDeviceName = "jobs-state-device"
+        clsCentreDetails.CCSProviderId = "190-60000006"
+        clsCentreDetails.CCSServiceID = "190-60000016"
+        clsCentreDetails.CCSLoginPersonnelId = "1000000001"
+        Bootstrap.RegisterDependencyInjection()
+        Using modal = CloseAndKeep(), form As New frmNSWVouchers()
+            form.Show()
+            form.TabNSWVouchers.SelectedTab = form.tabOutput
+            form.btnSync.PerformClick()
+            Dim until = Date.Now.AddSeconds(60)
+            While form.lblProgress.Text <> "Sync Completed" AndAlso Not Messages.Any() AndAlso Date.Now < until
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+            Assert.Empty(Messages)
+            Assert.Equal("Sync Completed", form.lblProgress.Text)
+        End Using
+    End Sub
+
+    ' The QKFS forecast screen opened the first time makes the terms from 2024, and P001 added
+    ' to 2026 term 4 there gets its 13 weeks.
+    <Fact>
+    Public Sub J36_AProgramIsAddedToATermTheForecastScreenHasJustMade()
+        NewCentre("forecastterms")
+        Using modal = CloseAndKeep(), form As New frmQKFSForecast()
+            form.Show()
+            Dim term4 = $"{Value("SELECT QKFSForecastsGuid FROM QKFSForecasts WHERE Year = '2026' AND Period = '4'")}"
+            SelectForecast(form.dgvForecasts, term4)
+            form.cboAddProgram.SelectedValue = ProgramGuid
+            form.butAddProgramToForecast.PerformClick()
+            Assert.Equal(13, CInt(Value($"SELECT Count(*) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term4}' AND QKFSProgramGuid = '{ProgramGuid}'")))
+        End Using
+        Assert.Empty(Messages)
     End Sub
 
     ' The weekly roll of week 2640 for the Kindy class: the viewer lists Mia, in on Monday and
