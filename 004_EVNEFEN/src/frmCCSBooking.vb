@@ -464,6 +464,12 @@ Public Class frmCCSBooking
 
         DirectCast(grdTemplate.DropDowns("DropDownSessions"), Janus.Windows.GridEX.GridEX).SetDataBinding(dsSessions, dtSessions.TableName)
         DirectCast(grdTemplate.DropDowns("DropDownSessions"), Janus.Windows.GridEX.GridEX).AutoSizeColumns()
+        ' The session columns took their list from DropDownSessions in the designer's layout, which
+        ' is lost: the sessions are their list here.
+        For Each row As DataRow In dtSessions.Rows
+            grdBooking.RootTable.Columns("EntryGuid").ValueList.Add(row("SessionsGuid"), row("SessionName"))
+            grdTemplate.RootTable.Columns("SessionGuid").ValueList.Add(row("SessionsGuid"), row("SessionName"))
+        Next
     End Sub
 
 

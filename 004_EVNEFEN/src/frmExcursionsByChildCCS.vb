@@ -133,6 +133,16 @@ Public Class frmExcursionsByChildCCS
             dsExcursions.Tables.Add(dtExcursions)
             CType(gridexBookings.DropDowns("DropDownExcursions"), Janus.Windows.GridEX.GridEX).SetDataBinding(dsExcursions, "ExcursionsTable")
             CType(gridexBookings.DropDowns("DropDownExcursions"), Janus.Windows.GridEX.GridEX).AutoSizeColumns()
+            ' The session and excursion columns took their lists from DropDownSessions and
+            ' DropDownExcursions in the designer's layout, which is lost: their rows are the lists here.
+            gridexBookings.RootTable.Columns("EntryGuid").ValueList.Clear()
+            gridexBookings.RootTable.Columns("ExcursionGuid").ValueList.Clear()
+            For Each row As DataRow In dtSessions.Rows
+                gridexBookings.RootTable.Columns("EntryGuid").ValueList.Add(row("SessionGuid"), row("SessionName"))
+            Next
+            For Each row As DataRow In dtExcursions.Rows
+                gridexBookings.RootTable.Columns("ExcursionGuid").ValueList.Add(row("ExcursionGuid"), row("ExcursionName"))
+            Next
             'Generate Rows In A WeekDay - so that blank days can be imported
             Dim dtBlanks As DataTable = dsExcursions.Tables("ExistingBookingsTable").Clone
             Dim fromdate As Date = GetMondayDateFromYW(fromYW)

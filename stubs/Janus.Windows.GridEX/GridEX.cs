@@ -41,6 +41,7 @@ namespace Janus.Windows.GridEX
             view.CellBeginEdit += (s, e) =>
             {
                 var r = RowAt(e.RowIndex); if (r == null) return;
+                _ = BindingContext;   // made later, by Mono's list editor as it opens, it would end the edit
                 var a = new EditingCellEventArgs(ColumnAt(e.ColumnIndex));
                 EditingCell?.Invoke(this, a); e.Cancel = a.Cancel;
             };
@@ -85,6 +86,8 @@ namespace Janus.Windows.GridEX
                 e.Control.MouseDown -= EditorMouseDown; e.Control.MouseDown += EditorMouseDown;
                 if (!(e.Control is ComboBox cb)) return;
                 cb.DropDown -= ComboDropDown; cb.DropDown += ComboDropDown;
+                var c = ColumnAt(view.CurrentCell.ColumnIndex);   // Mono's list editor opens on its first item: it shows the cell's own
+                cb.SelectedIndex = c.ValueList.ToList().FindIndex(i => Conditions.Same(i.Value, GetRow()?.GetValue(c)));
             };
             view.NewRowNeeded += (s, e) => NewRow();
             view.RowLeave += (s, e) =>
@@ -464,7 +467,7 @@ namespace Janus.Windows.GridEX
             if (c != null && c.HasValueList && c.ValueList.ValueOfText(value) is GridEXValueListItem picked) value = picked.Value;   // Mono's list cell hands back the text picked
             if (index == shown.Count && view.AllowUserToAddRows) NewRow();   // typing into the empty last row starts a record
             var r = RowAt(index);
-            if (r == null || c == null || Equals(r.GetValue(c) is DBNull ? null : r.GetValue(c), value)) return;   // leaving a cell unchanged is no edit
+            if (r == null || c == null || Equals(r.GetValue(c) is DBNull ? null : r.GetValue(c), value) || Conditions.IsEmpty(r.GetValue(c)) && Conditions.IsEmpty(value)) return;   // leaving a cell unchanged is no edit
             busy++;
             try { r.SetValue(c, value); }
             finally { busy--; }

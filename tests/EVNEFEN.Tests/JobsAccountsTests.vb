@@ -149,6 +149,7 @@ Public Class JobsAccountsTests
                 entry.Show()
                 Assert.Equal(5, entry.grdTransactions.RowCount)
                 Edit(entry.grdTransactions, 1, "EntryGuid", SessionGuid)
+                Assert.Equal("Koalas - Full day", entry.grdTransactions.GetRow(1).Cells("EntryGuid").Text)
                 entry.btnOk.PerformClick()
             End Using
             Dim fee = Rows($"Select TransDate, Amount, Description From AccountTransactions Where ChildGuid = '{ChildGuid}' And EntryType = 2").Single()

@@ -167,6 +167,7 @@ Public Class JobsBookingsTests
             form.btnBookingInsert.PerformClick()
             Dim added = form.grdBooking.RowCount - 1
             Edit(form.grdBooking, added, "EntryGuid", SessionGuid)
+            Assert.Equal("KOALA - Full day", form.grdBooking.GetRow(added).Cells("EntryGuid").Text)
             Edit(form.grdBooking, added, "TransDate", Monday.AddDays(4))
             form.butSaveBookings.PerformClick()
             Assert.Empty(Messages)
