@@ -10,7 +10,6 @@ Imports Newtonsoft.Json.Linq
 ''' when the gateway reports it cancelled.
 ''' </summary>
 Public Class frmCCEasyPayPaymentDetails
-    Private _uiDispatcher As Dispatcher
     Private _paymentObject As JObject
     Private _gatewayClient As ChildcareEasyPayPaymentGateway
 
@@ -104,9 +103,6 @@ Public Class frmCCEasyPayPaymentDetails
 #Region "Form events"
 
     Private Sub frmCCEasyPayPaymentDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Load runs on the UI thread, so this dispatcher lets the Invoke calls below reach the
-        ' controls from async continuations.
-        _uiDispatcher = Dispatcher.CurrentDispatcher
         _gatewayClient = Bootstrap.GetCurrentPaymentGateway()
 
         Me.RunOnLoaded(Async Function()

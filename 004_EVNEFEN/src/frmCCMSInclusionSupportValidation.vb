@@ -15,11 +15,7 @@ Public Class frmCCMSInclusionSupportValidation
             {5, "OCC"},
             {3, "VAC"}
         }.AsReadOnly()
-    Dim uiDispatcher As System.Windows.Threading.Dispatcher
     Private Sub frmCCMSInclusionSupportValidation_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' Captured on the UI thread during Load. RunValidationCheck runs on a pool thread, so the
-        ' progress helpers use this dispatcher to reach the controls.
-        uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
         ' Defaults to the week before the centre's current year week.
         txtYearWeek.Text = clsYearWeekDates.AddToYearWeek(clsCentreDetails.CentreYearWeek, -1)
     End Sub

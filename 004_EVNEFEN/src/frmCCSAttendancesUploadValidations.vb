@@ -3,7 +3,6 @@ Imports MySql.Data.MySqlClient
 
 Public Class frmCCSAttendancesUploadValidations
 
-    Dim uiDispatcher As Dispatcher
     Dim EnrolmentService As New CCSEnrolmentClient
 
     ' Makes it possible to avoid re-syncing enrolments if a user 
@@ -17,7 +16,6 @@ Public Class frmCCSAttendancesUploadValidations
 
         ' This is captured on the UI thread so that the background work can marshal back to it.
         ' Invoke is synchronous, so each update is shown before the work continues.
-        uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
         ' Defaults to the week before the centre's current year week.
         txtYearWeek.Text = clsYearWeekDates.AddToYearWeek(clsCentreDetails.CentreYearWeek, -1)
 
@@ -272,7 +270,7 @@ Public Class frmCCSAttendancesUploadValidations
 
     Private Sub frmCCSAttendancesUploadValidations_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Closing is blocked while the background task can still push updates to this form's
-        ' controls through the dispatcher.
+        ' controls through the form's Invoke.
         If isFormLocked Then
             e.Cancel = True
             ShowErrorMessage(Me, $"Hey, I am doing some work still.{Environment.NewLine}Go grab a coffee and come back soon.", "Coffee Time ^-^")
@@ -294,7 +292,7 @@ Public Class frmCCSAttendancesUploadValidations
         Dim success = True
         Try
             ' RunValidationCheck runs on a thread-pool thread. Every UI update inside it goes
-            ' through uiDispatcher.
+            ' through the form's Invoke.
             Await Task.Run(AddressOf RunValidationCheck)
 
         Catch ex As Exception

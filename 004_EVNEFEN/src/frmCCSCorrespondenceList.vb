@@ -12,13 +12,11 @@ Public Class frmCCSCorrespondenceList
     ''' provider id, so it must describe the rows currently in the grid.
     ''' </summary>
     Private isServiceCorrespondence As Boolean = True
-    Private uiDispatcher As System.Windows.Threading.Dispatcher
 
     Private Sub frmCCSCorrespondenceList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)()
         ' Captured here because Load runs on the UI thread; Begin/FinishLongTaskRequested marshal
         ' through it.
-        uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
         dtpDateTo.Value = Date.Today
         dtpDateTo.MaxDate = Date.Today
         dtpDateFrom.Value = Date.Today.AddDays(-14)

@@ -4,7 +4,6 @@ Imports VALLANOR.CCS.Client
 Imports VALLANOR.CCS.Client.Entities.Entitlements
 Imports Microsoft.Extensions.DependencyInjection
 Public Class frmCCSEnrolmentEntitlementDialog
-    Dim uiDispatcher As Dispatcher
     Dim enrolmentId As String
     Dim entitlement As CcsEntitlement
     Private _ccsClient As ICCSClient
@@ -12,7 +11,6 @@ Public Class frmCCSEnrolmentEntitlementDialog
     Private Sub frmCCSEnrolmentEntitlementDialog_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Captured here on the UI thread so the background load can marshal control updates back
         ' to it; it must be set before the Task.Run below.
-        uiDispatcher = Dispatcher.CurrentDispatcher()
         Me.RunOnLoaded(
             Sub()
                 _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)()

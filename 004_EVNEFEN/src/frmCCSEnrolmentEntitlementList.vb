@@ -11,7 +11,6 @@ Public Class frmCCSEnrolmentEntitlementList
 
 #Region " ATTRIBUTES "
 
-    Dim uiDispatcher As Dispatcher
 
     Private dicEnrolmentEntitlements As New Dictionary(Of String, CcsEntitlement)
 
@@ -26,7 +25,6 @@ Public Class frmCCSEnrolmentEntitlementList
 
     Private Sub frmCCSEnrolmentEntitlement_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
         ' Defers the first load until after the form has loaded (once).
         Me.RunOnLoaded(Sub()

@@ -22,7 +22,6 @@ Public Class frmCCSEnrolmentsBulkSessionUpdateAuto
     ''' Captured on Load so the background upload can marshal every control and bound-row change
     ''' back to the UI thread.
     ''' </summary>
-    Dim uiDispatcher As Dispatcher
     Private Const UPDATE_STATUS_CODE_PENDING As String = "pending"
     Private Const UPDATE_STATUS_CODE_FAIL As String = "fail"
     Private Const UPDATE_STATUS_CODE_SUCCESS As String = "success"
@@ -33,7 +32,6 @@ Public Class frmCCSEnrolmentsBulkSessionUpdateAuto
 
     Private Sub frmCCSEnrolmentsBulkSessionUpdateAuto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        uiDispatcher = Dispatcher.CurrentDispatcher
         EnrolmentClient = New CCSEnrolmentClient()
 
         RunOnLoaded(Me, Sub()

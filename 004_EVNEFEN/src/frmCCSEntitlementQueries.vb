@@ -6,12 +6,10 @@ Imports VALLANOR.CCS.Client.Entities.Entitlements
 
 Public Class frmCCSEntitlementQueries
     Private ReportHelper As CCSReportHelpers
-    Private uiDispatcher As Dispatcher
     Private Sub frmCCSEntitlementQueries_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ReportHelper = New CCSReportHelpers()
         ' Captured on the UI thread at load so progress and busy-state updates from other threads
         ' can be marshalled back to the controls.
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
         Dim ywCurrent As String = clsYearWeekDates.GetYWFromDate(Date.Today)
 

@@ -6,14 +6,12 @@ Imports Microsoft.Extensions.DependencyInjection
 
 Public Class frmCCSListSessionReports
 
-  Private uiDispatcher As System.Windows.Threading.Dispatcher
   Private LatestSessionReports As IList(Of SessionReport)
   Private _ccsClient As VALLANOR.CCS.Client.ICCSClient
 
   Private Sub frmCCSListSessionReports_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     ' This must be captured here, on the UI thread. UpdateStatusMessage and the grid binding are
     ' later invoked through it from Task.Run threads.
-    uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
     ' The form opens on the week before the centre's current year week.
     txtYearWeek.Text = clsYearWeekDates.AddToYearWeek(clsCentreDetails.CentreYearWeek, -1)
     _ccsClient = Bootstrap.ServiceProvider.GetService(Of VALLANOR.CCS.Client.ICCSClient)

@@ -7,7 +7,6 @@ Imports Microsoft.Extensions.DependencyInjection
 
 Public Class frmCCSProviderDetails
 
-    Private uiDispatcher As System.Windows.Threading.Dispatcher
     Private _ccsClient As ICCSClient
     Private currentProviderDetails As CCSProvider
     Private providerSupportingDocuments As DataTable
@@ -15,7 +14,6 @@ Public Class frmCCSProviderDetails
     Private Sub frmCCSProviderDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)()
         ' Captured here on the UI thread so the background download can marshal back to it.
-        uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
         ctrlSupportingDocuments.SetDocumentTypes(CCSConstants.AccountManagement.DocumentTypes)
         ' The check and any Close() run from a one-shot timer at Loaded priority, so they happen
         ' after this Load handler has returned rather than inside it.
@@ -360,7 +358,7 @@ Public Class frmCCSProviderDetails
 
     Private Async Function UpdateProviderDetails(request As CCSProvider) As Task
         ' This is called from click handlers on the UI thread, so controls are changed directly
-        ' without the dispatcher.
+        ' without Invoke.
         BeginLongTaskRequested()
         Try
             Dim response = Await _ccsClient.AccountManagement.SubmitProviderAsync(request, Nothing)

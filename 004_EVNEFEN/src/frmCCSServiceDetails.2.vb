@@ -19,7 +19,6 @@ Partial Public Class frmCCSServiceDetails
 
         InitFormsData()
 
-        uiDispatcher = Dispatcher.CurrentDispatcher
         ctrlSupportingDocuments.SetDocumentTypes(CCSConstants.AccountManagement.DocumentTypes)
         ' The timer runs once at Loaded priority, so the check below happens after Load has
         ' returned. That lets the message box show and Close() work on a form that is already
@@ -33,9 +32,8 @@ Partial Public Class frmCCSServiceDetails
                                                                Close()
                                                                Return
                                                            End If
-                                                           ' The download runs on a thread-pool thread. The
-                                                           ' dispatcher captured on the UI thread is kept in
-                                                           ' uiDispatcher.
+                                                           ' The download runs on a thread-pool thread and reaches
+                                                           ' the controls through the form's Invoke.
                                                            Task.Run(AddressOf DownloadServiceDetails)
                                                        End Sub)
     End Sub

@@ -32,7 +32,6 @@ Partial Public Class frmCCSServiceDetails
     ''' thread-pool thread. Work done in its handler therefore blocks the window while it runs.
     ''' </summary>
     Private dispatcherTimer As DispatcherTimer
-    Private uiDispatcher As Dispatcher
     Private ServiceSupportingDocuments As DataTable
 
     ''' <summary>

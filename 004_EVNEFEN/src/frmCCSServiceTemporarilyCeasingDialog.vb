@@ -7,7 +7,6 @@ Imports VALLANOR.CCS.Client.Entities.AccountManagement.Service
 
 Public Class frmCCSServiceTemporarilyCeasingDialog
 
-    Dim uiDispatcher As Dispatcher
     Dim isNewRecord As Boolean = True
     Dim currentRecord As ServiceTemporarilyCeasing
     Private serviceId As String
@@ -15,9 +14,6 @@ Public Class frmCCSServiceTemporarilyCeasingDialog
     Private _ccsClient As ICCSClient
 
     Private Sub frmCCSServiceTemporarilyCeasingDialog_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' This captures the UI thread's dispatcher, so BeginLongTask and FinishLongTask update
-        ' controls on that thread.
-        uiDispatcher = Dispatcher.CurrentDispatcher
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)
         LoadForms()
     End Sub

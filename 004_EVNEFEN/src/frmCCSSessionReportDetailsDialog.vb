@@ -63,7 +63,6 @@ Public Class frmCCSSessionReportDetailsDialog
 
 	Private isReadOnly As Boolean = False
 
-	Private uiDispatcher As System.Windows.Threading.Dispatcher
 
 
 #End Region ' Fields
@@ -208,9 +207,6 @@ Public Class frmCCSSessionReportDetailsDialog
 #End Region ' Private Methods
 
 	Private Sub frmCCSSessionReportDetailsDialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-		' This captures the UI thread's dispatcher so that LoadUI can be marshalled back to it
-		' after the await.
-		uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
 		_ccsClient = Bootstrap.ServiceProvider.GetService(Of VALLANOR.CCS.Client.ICCSClient)()
 		Me.RunOnLoaded(
 			Async Function()

@@ -10,15 +10,11 @@ Public Class frmCCSSessionReportHistoryView
     Private mGuardianName As String
     Private mChildName As String
 
-    Private uiDispatcher As Dispatcher
     Private _ccsClient As ICCSClient
 
     Private SessionReportList As IEnumerable(Of SessionReport)
 
     Private Sub frmCCSSessionReportHistoryView_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Captured here because Load runs on the UI thread; RefreshRecords later runs off it and
-        ' needs this dispatcher to touch controls.
-        uiDispatcher = Dispatcher.CurrentDispatcher
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)()
 
         Me.RunOnLoaded(

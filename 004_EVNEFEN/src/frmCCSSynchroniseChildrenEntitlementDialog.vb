@@ -5,20 +5,16 @@ Imports System.Windows.Threading
 Public Class frmCCSSynchroniseChildrenEntitlementDialog
 
 
-    Private uiDispatcher As Dispatcher
     Private isSynchronising As Boolean = False
 
 
     Private Sub frmCCSSynchroniseChildrenEntitlementDialog_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' Load runs on the UI thread, so this captures the dispatcher the worker thread uses to
-        ' reach the controls.
-        uiDispatcher = Dispatcher.CurrentDispatcher
         ' The timer only defers the sync until the form has finished loading, at Loaded priority,
         ' so the dialog is drawn before work starts.
         Me.RunOnLoaded(Async Sub()
                                                                                                            Await BeginLongTask() '// start showing waiting cursor
                                                                                                            ' The sync runs on a pool thread, so every control
-                                                                                                           ' update from here on must go through uiDispatcher.
+                                                                                                           ' update from here on must go through the form's Invoke.
                                                                                                            Await Task.Run(Async Function()
                                                                                                                               Try
                                                                                                                                   isSynchronising = True

@@ -9,11 +9,8 @@ Public Class frmChildrenImmPrintOptions
 
     WithEvents mImm_Report As ImmunisationReport
 
-    Private uiDispatcher As Dispatcher
 
     Private Sub frmChildrenImmPrintOptions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' ? is correct dispatcher to use ... need thread so single soon as can on start
-        uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
         mImm_Report = New ImmunisationReport
         ' move to position 200 x, y in MDIParent
         Me.Left = frmMDIParent.Left + 200

@@ -8,7 +8,6 @@ Imports Microsoft.Extensions.DependencyInjection
 
 Public Class frmDebtManagement
 
-    Private uiDispatcher As Dispatcher
     Private dispatcherTimer As DispatcherTimer
     Private _ccsClient As ICCSClient
 
@@ -16,7 +15,6 @@ Public Class frmDebtManagement
 
         ' Captured in Load, which runs on the UI thread, so later Invoke calls run on the thread
         ' that owns the controls.
-        uiDispatcher = Dispatcher.CurrentDispatcher
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)()
 
         ' MaxDate is set before Value so each default value is checked against the new limit. The
@@ -237,7 +235,7 @@ Public Class frmDebtManagement
                     MessageBoxIcon.Information)
         End If
 
-        ' Binding runs through the dispatcher so the grid is only touched on the UI thread.
+        ' Binding runs through the form's Invoke so the grid is only touched on the UI thread.
         Me.Invoke(New MethodInvoker(Sub() grdArrangements.DataSource = table))
     End Function
 

@@ -5,12 +5,10 @@ Imports VALLANOR.CCS.Client.Constants
 
 Public Class frmEnrolmentHistoryDialog
 
-    Private uiDispatcher As Dispatcher
     Private enrolmentId As String
     Private childName As String
 
     Private Sub frmEnrolmentHistoryDialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        uiDispatcher = Dispatcher.CurrentDispatcher
         ' Defers the first load until the form has been shown; the timer starts as soon as it is
         ' created and fires on the UI thread.
         Me.RunOnLoaded(Sub() DoInitialLoad(Me, EventArgs.Empty))
@@ -33,7 +31,7 @@ Public Class frmEnrolmentHistoryDialog
             rowInTable("reasonCode") = CCSConstants.Enrolments.Statuses.All.GetOrDefault(String.Format("{0}", rowInTable("reasonCode")), String.Format("{0}", rowInTable("reasonCode")))
         Next
 
-        ' The table is built off the UI thread; only binding it needs the dispatcher.
+        ' The table is built off the UI thread; only binding it needs the form's Invoke.
         Me.Invoke(New MethodInvoker(Sub() grdEnrolments.DataSource = dtHistory))
     End Sub
 
@@ -75,7 +73,7 @@ Public Class frmEnrolmentHistoryDialog
     End Sub
 
     ''' <summary>
-    ''' Runs on a thread-pool thread, so every control access here goes through uiDispatcher.
+    ''' Runs on a thread-pool thread, so every control access here goes through the form's Invoke.
     ''' </summary>
     Private Async Sub LoadHistoryAndBindToGrid()
         BeginLongTask()

@@ -4,14 +4,10 @@ Imports DordaNia.Services.PaymentGateways.Primitives
 Imports System.Windows.Threading
 
 Public Class frmEziDebitCustomers
-    Dim uiDispatcher As Dispatcher
     Dim dispatcherTimer As DispatcherTimer
     Dim dtFamilies As DataTable
     Private PaymentService As IPaymentGatewayService
     Private Sub frmEziDebitCustomers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Captured first because every helper that touches controls marshals through this
-        ' dispatcher.
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
         ' Any failure to load the gateway or the families closes the form.
         RunOnLoaded(

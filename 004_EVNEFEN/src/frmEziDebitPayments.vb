@@ -11,7 +11,6 @@ Imports Janus.Windows.GridEX
 ''' </summary>
 Public Class frmEziDebitPayments
 
-    Private uiDispatcher As Dispatcher
 
     Private mAccountGenerator As AccountFeeGenerator = New AccountFeeGenerator
     ''' <summary>
@@ -26,10 +25,6 @@ Public Class frmEziDebitPayments
 
     Private Sub frmEziDebitPayments_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        ' Captured here on the UI thread because RefreshPayments, BeginLongTask, FinishLongTask
-        ' and UpdateStatusMessage are also called from worker threads. They update controls
-        ' through this dispatcher, so it has to be set before any of them runs.
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
         If clsCentreDetails.IsIxririoPassword = True Then
             grdPayments.SelectionMode = Janus.Windows.GridEX.SelectionMode.MultipleSelection
@@ -106,7 +101,7 @@ Public Class frmEziDebitPayments
     ''' Rebuilds dtPayments from scratch for the picker range, limited to the configured gateway
     ''' type. Both dates are inclusive and sent as yyyy-MM-dd. The inner joins drop any transaction
     ''' whose family or child row is missing. This can run on a worker thread, so only the grid
-    ''' binding goes through the dispatcher.
+    ''' binding goes through the form's Invoke.
     ''' </summary>
     Private Sub RefreshPayments()
 
@@ -361,7 +356,7 @@ Public Class frmEziDebitPayments
 
     ''' <summary>
     ''' Receipts are generated before refunds. This runs on a worker thread, so the dialog is shown
-    ''' through the dispatcher. Invoke blocks until the dialog closes, and then the grid is
+    ''' through the form's Invoke. Invoke blocks until the dialog closes, and then the grid is
     ''' refreshed to show the new receipt and refund ids.
     ''' </summary>
     Private Sub ProcessPaymentRecords()

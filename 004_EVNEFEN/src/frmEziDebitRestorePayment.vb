@@ -10,14 +10,10 @@ Imports MySql.Data.MySqlClient
 Public Class frmEziDebitRestorePayment
     Private dtPayments As DataTable
     Private dtChildren As DataTable
-    Private uiDispatcher As Dispatcher
     Private mPayments As IEnumerable(Of Payment)
     Private mAccountGenerator As AccountFeeGenerator = New AccountFeeGenerator
     Private PaymentService As IPaymentGatewayService
     Private Sub frmEziDebitRestorePayment_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The dispatcher is captured on the UI thread so that work started with Task.Run can
-        ' marshal control updates back through it.
-        uiDispatcher = Dispatcher.CurrentDispatcher
         dtpPaymentTo.Value = Date.Today
         ' Future dates cannot be picked for the end of the range.
         dtpPaymentTo.MaxDate = Date.Today

@@ -22,7 +22,6 @@ Public Class frmEziDebitUpload
     ''' Captured on the UI thread at load. Code running inside Task.Run uses it to reach the grid
     ''' and the panels.
     ''' </summary>
-    Private uiDispatcher As System.Windows.Threading.Dispatcher
     Private dispatcherTimer As System.Windows.Threading.DispatcherTimer
 
     Private PaymentService As IPaymentGatewayService
@@ -36,9 +35,6 @@ Public Class frmEziDebitUpload
     Private ValidYearWeekFilter As Boolean
 
     Private Sub frmEziUploadPayment_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Must be assigned before the Task.Run below, because the refresh and the long-task
-        ' helpers all go through this dispatcher.
-        uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
 
         Me.RunOnLoaded(Sub()
                            Task.Run(Sub()

@@ -10,7 +10,6 @@ Imports Newtonsoft.Json.Linq
 ''' family.
 ''' </summary>
 Public Class frmEzyPayPaymentDetails
-    Private _uiDispatcher As Dispatcher
     Private _payment As Payment
     Private _paymentId As String
     Private _paymentService As EzyPayPaymentGatewayService
@@ -18,7 +17,6 @@ Public Class frmEzyPayPaymentDetails
     Private Sub frmEzyPayPaymentDetails_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Captured on the UI thread so work finishing on pool threads can update controls through
         ' it.
-        _uiDispatcher = Dispatcher.CurrentDispatcher
         _paymentService = Bootstrap.GetCurrentPaymentGateway()
 
         Me.RunOnLoaded(AddressOf LoadForms)

@@ -8,7 +8,6 @@ Imports MySql.Data.MySqlClient
 Public Class frmGatewayRefundPaymentDialog
 
     Private PaymentService As IPaymentGatewayService
-    Private uiDispatcher As Dispatcher
     Private PaymentManager As New PaymentManager
     Private refundRequest As RefundRequest
     Private familyName As String
@@ -18,7 +17,6 @@ Public Class frmGatewayRefundPaymentDialog
     Private Sub frmGatewayRefundPaymentDialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Captured here, on the UI thread, so that work running on a pool thread can marshal
         ' control changes back through it.
-        uiDispatcher = Dispatcher.CurrentDispatcher
         ' The service lookup waits until the form is shown. Any failure closes the dialog with
         ' Abort.
         Me.RunOnLoaded(Sub()

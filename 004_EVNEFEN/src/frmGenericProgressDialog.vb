@@ -2,8 +2,6 @@ Imports System.Windows.Threading
 
 Public Class frmGenericProgressDialog
 
-    ' dispatcher to run in the UI thread
-    Dim uiDispatcher As Dispatcher
 
     ' Handles form closing with progress dialog
     Private CanBeClosed As Boolean = True
@@ -12,13 +10,11 @@ Public Class frmGenericProgressDialog
 
     Private Sub frmGenericProgressDialog_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        ' Get the UI dispatcher
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
         Me.RunOnLoaded(
     Sub()
-        ' Started only once the form has loaded, so the task's progress calls find the dispatcher
-        ' set. The task must not already be started, or Start throws.
+        ' Started only once the form has loaded, so the task's progress calls find the form
+        ' shown. The task must not already be started, or Start throws.
         ProcessTask?.Start()
     End Sub)
 

@@ -4,16 +4,12 @@ Imports KM.ccs.Cloud.Client
 
 Public Class frmISCasesViewer
 
-    Private uiDispatcher As Dispatcher
     Private dispatcherTimer As DispatcherTimer
     Private ccmsOperations As CCMSv2Operations
 
     Private dsCases As DataSet
 
     Private Sub frmISCasesViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Captured on the UI thread. RefreshGrid later runs inside Task.Run, where
-        ' CurrentDispatcher would return a different dispatcher for that worker thread.
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
         ' GetService returns Nothing when the type is not registered. The sync click would then
         ' fail, and its Catch would show the error.
@@ -79,7 +75,7 @@ Public Class frmISCasesViewer
         dsCases.Tables.Add(dtSupportPayments)
 
         ' This method may run on a worker thread, so grid binding is marshalled to the UI
-        ' dispatcher.
+        ' thread.
         Me.Invoke(New MethodInvoker(Sub()
                                 grdCases.SetDataBinding(dsCases, "ISCases")
                                 grdCareHours.SetDataBinding(dsCases, "ISCareHours")

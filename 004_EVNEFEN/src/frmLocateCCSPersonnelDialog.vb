@@ -3,7 +3,6 @@ Imports VALLANOR.CCS.Client.Entities.AccountManagement.Personnel
 Imports Microsoft.Extensions.DependencyInjection
 Imports System.Windows.Threading
 Public Class frmLocateCCSPersonnelDialog
-    Private uiDispatcher As Dispatcher
     Private loadFormDispatcher As DispatcherTimer
 
     Private _ccsClient As ICCSClient
@@ -15,7 +14,6 @@ Public Class frmLocateCCSPersonnelDialog
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)()
 
         ' Captured on the UI thread so work started by Task.Run can marshal control updates back.
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
         Me.RunOnLoaded(
             Sub()

@@ -6,13 +6,11 @@ Imports Microsoft.Extensions.DependencyInjection
 Public Class frmMyChildCentreDetails
 
     Private dsOperationDetailsDataSet, dsOperationSessionsDataSet As DataSet
-    Private uiDispatcher As Dispatcher
     Private _ccsClient As ICCSClient
 
     Private Sub frmMyChildCentreDetails_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of VALLANOR.CCS.Client.ICCSClient)
 
-        uiDispatcher = Dispatcher.CurrentDispatcher
         LoadForm()
 
         ' The callback runs once, after the form's load. LoadFromDatabase adds rows to the datasets that LoadForm created, so

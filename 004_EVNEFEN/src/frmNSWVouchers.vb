@@ -16,7 +16,6 @@ Imports DordaNia.Services.Settings
 ''' </summary>
 Public Class frmNSWVouchers
     Private ReportHelper As CCSReportHelpers
-    Private uiDispatcher As System.Windows.Threading.Dispatcher
     Private SelectWeekStartDate As Date
     Private SelectWeekEndingDate As Date
     Private ds As New DataSet
@@ -45,7 +44,6 @@ Public Class frmNSWVouchers
         btnSave.Enabled = False
 
         ReportHelper = New CCSReportHelpers
-        uiDispatcher = System.Windows.Threading.Dispatcher.CurrentDispatcher
 
         Dim Thisweek As String
         Thisweek = clsYearWeekDates.GetYWFromDate(Date.Today)

@@ -32,11 +32,9 @@ Public Class frmPdfPreviewDialog
     Public OnSendEmail As Func(Of SendEmailEventArgs, Task)
     Public document As Document
     Public documentGenerator As Task(Of Document)
-    Dim uiDispatcher As Dispatcher
     Private Sub frmPdfPreviewDialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Captured here because Load runs on the UI thread; later Invoke calls rely on it.
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
         ' Items are KeyValuePair(Of Zoom, String), so the label is shown and the enum is the
         ' value; the cast in DropDownClosed depends on this.

@@ -12,7 +12,6 @@ Public Class frmReceiptPrintOptions
     Public SubjectText As String
 
     'Variables for handling running tasks in the background
-    Dim uiDispatcher As Dispatcher
 
     Private Sub frmReceiptPrintOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -20,7 +19,6 @@ Public Class frmReceiptPrintOptions
 
         ' Captured on the UI thread during Load so later work on other threads can hand control
         ' updates back to it.
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
         mReceiptandRefunds = New ReceiptandRefunds
 

@@ -8,7 +8,6 @@ Public Class frmResummariseChildAccount
 
     Private dtChildren As DataTable
     Private mSelectedRow As DataRow
-    Private uiDispatcher As Dispatcher
 
 
     Private Sub frmResummariseChildAccount_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -17,7 +16,6 @@ Public Class frmResummariseChildAccount
         ' Default start is four weeks back, giving five weeks counting the current one.
         txtWeekStart.Text = clsYearWeekDates.AddToYW(currentWeek, -4)
         ' Captured on the UI thread so the worker thread can add progress lines.
-        uiDispatcher = Dispatcher.CurrentDispatcher()
         Me.RunOnLoaded(Sub() dtChildren = GetChildrenTable())
     End Sub
 

@@ -8,7 +8,6 @@ Imports Microsoft.Extensions.DependencyInjection
 Imports MySql.Data.MySqlClient
 
 Public Class frmSessionSubsidyDetailsDialog
-    Private uiDispatcher As Dispatcher
     Private dispatcherTimer As System.Windows.Threading.DispatcherTimer
     Dim _ccsClient As ICCSClient
     ''' <summary>
@@ -25,7 +24,6 @@ Public Class frmSessionSubsidyDetailsDialog
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)()
         ' Captured on the UI thread during Load; background work calls Invoke on it to touch
         ' controls.
-        uiDispatcher = Dispatcher.CurrentDispatcher
         ' Appends the child name each time Load runs, giving for example "Session Subsidy Details
         ' (Sam)".
         Text = Text & String.Format(" ({0})", childName)

@@ -3,14 +3,12 @@ Imports MigraDoc.DocumentObjectModel
 
 Public Class frmSessionSubsidySync
     Dim ReportHelper As CCSReportHelpers
-    Private uiDispatcher As Dispatcher
 
     Private Sub frmSessionSubsidySync_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ReportHelper = New CCSReportHelpers()
         ' Captured on the UI thread at load, because progress and enable/disable calls come from
         ' the worker thread and must be marshalled back. Invoke blocks the worker until the UI
         ' update has run.
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
 
         Dim currentYW As String = clsYearWeekDates.GetYWFromDate(Date.Today)

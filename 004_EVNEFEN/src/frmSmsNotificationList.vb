@@ -6,7 +6,6 @@ Imports Microsoft.Extensions.DependencyInjection
 Public Class frmSmsNotificationList
     Private dtFamilies As DataTable
     Private dtListFamilies As DataTable
-    Private uiDispatcher As Dispatcher
 
     Private smsService As ISmsService
 
@@ -15,7 +14,6 @@ Public Class frmSmsNotificationList
     Private Sub frmSmsNotificationList_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Captured on the UI thread here because InitFamilyTable and the long-task helpers run
         ' through it, including from Task.Run. It must be set before LoadFormAsync starts.
-        uiDispatcher = Dispatcher.CurrentDispatcher
 
         txtYearWeek.Text = clsYearWeekDates.GetYWFromDate(Today)
         dtpByDate.Value = CDate(Today.ToString("dd/MM/yyyy"))

@@ -10,7 +10,6 @@ Imports System.Windows.Threading
 Public Class frmUploadAttendances
 
     Private dsAttendances As DataSet = New DataSet
-    Private uiDispatcher As Dispatcher
 
     Private mSessionAttendances As clsSessionAttendances = New clsSessionAttendances()
     Private canCloseForm As Boolean = True
@@ -24,7 +23,6 @@ Public Class frmUploadAttendances
 
         ' This is captured on the UI thread during Load, and every later Invoke from a worker
         ' thread relies on it.
-        uiDispatcher = Dispatcher.CurrentDispatcher
         LoadUIComponents()
 
         CheckExpiryDate()
@@ -348,7 +346,7 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
             If submissionResponse.Success Then
 
                 ' This runs on the worker thread started in SubmitSessionReport. Only the edits to
-                ' grid-bound rows are marshalled through uiDispatcher.
+                ' grid-bound rows are marshalled through the form's Invoke.
                 mSessionAttendances.UpdateTransactionsRecords(result, rows)
                 Me.Invoke(New MethodInvoker(Sub()
 
@@ -752,7 +750,7 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
                 ' This sits inside the Try so the Finally always sets canCloseForm back to True.
                 BeginLongTaskRequested()
                 ' CheckAttendances runs on a worker thread and reaches the grid table only through
-                ' uiDispatcher.Invoke. That needs the UI thread to be free, as it is while this
+                ' the form's Invoke. That needs the UI thread to be free, as it is while this
                 ' Await is pending.
                 Await Task.Run(AddressOf CheckAttendances)
 
@@ -788,7 +786,7 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
 
         Dim updatedSessions As List(Of SessionReport) = mSessionAttendances.GenerateDeltaBetweenSessionsList(currentStateSessionReports, previousCheckpointSessionReports, True).ToList()
 
-        ' There is one task per downloaded report. Each blocks in uiDispatcher.Invoke until the UI
+        ' There is one task per downloaded report. Each blocks in the form's Invoke until the UI
         ' thread applies its row changes, and all must finish before the upload summary below is
         ' computed.
         Await Task.WhenAll(previousCheckpointSessionReports.Select(

@@ -29,7 +29,6 @@ Partial Public Class frmUsersDetail
 
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)()
 
-        uiDispatcher = Dispatcher.CurrentDispatcher
         If clsCentreDetails.IsIxririoPassword = True Then
             btnSuperUserRemoveCCSData.Visible = True
             lnkShowPassword.Visible = True

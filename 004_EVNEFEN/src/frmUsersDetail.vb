@@ -93,7 +93,6 @@ Partial Public Class frmUsersDetail
     Friend WithEvents PictureBox1 As PictureBox
     Friend WithEvents lnkShowPassword As LinkLabel
 
-    Private uiDispatcher As System.Windows.Threading.Dispatcher
     Private shouldLoadPersonnelDetails As Boolean = True
     ''' <summary>
     ''' These selection fields start as Nothing, so code that reads them before a user row has been

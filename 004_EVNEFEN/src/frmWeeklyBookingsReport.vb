@@ -3,7 +3,6 @@ Imports System.Windows.Threading
 
 Public Class frmWeeklyBookingsReport
 
-    Private uiDispatcher As Dispatcher
 
     Private trainingModeActivated As Boolean
     Private adminClient As AdminApiClient
@@ -11,7 +10,6 @@ Public Class frmWeeklyBookingsReport
     Private Sub frmWeeklyBookingsReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Captured on the UI thread during Load, so BeginLongTask and FinishLongTask can update
         ' controls through it from any thread.
-        uiDispatcher = Dispatcher.CurrentDispatcher
         trainingModeActivated = My.Settings.KM_KioskTrainingModeActivated
         ' The training-mode setting is read only here, so changing it takes effect only when the
         ' form is next opened.
