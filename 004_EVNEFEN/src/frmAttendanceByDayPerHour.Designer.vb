@@ -22,7 +22,11 @@ Partial Class frmAttendanceByDayPerHour
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Dim ChartArea1 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Legend1 As System.Windows.Forms.DataVisualization.Charting.Legend = New System.Windows.Forms.DataVisualization.Charting.Legend()
+        Dim Series1 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Me.butRefresh = New System.Windows.Forms.Button()
+        Me.ChartAttendances = New System.Windows.Forms.DataVisualization.Charting.Chart()
         Me.lblWeekNo = New System.Windows.Forms.Label()
         Me.txtWeekNo = New System.Windows.Forms.TextBox()
         Me.lblWeekEnding = New System.Windows.Forms.Label()
@@ -33,6 +37,7 @@ Partial Class frmAttendanceByDayPerHour
         Me.chkWednesday = New System.Windows.Forms.CheckBox()
         Me.chkThursday = New System.Windows.Forms.CheckBox()
         Me.chkFriday = New System.Windows.Forms.CheckBox()
+        CType(Me.ChartAttendances, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -46,6 +51,25 @@ Partial Class frmAttendanceByDayPerHour
         Me.butRefresh.Text = "Refresh"
         Me.butRefresh.UseVisualStyleBackColor = True
         Me.butRefresh.Visible = False
+        '
+        'ChartAttendances
+        '
+        Me.ChartAttendances.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ChartAttendances.BackColor = System.Drawing.Color.CadetBlue
+        ChartArea1.Name = "ChartArea1"
+        Me.ChartAttendances.ChartAreas.Add(ChartArea1)
+        Legend1.Name = "Legend1"
+        Me.ChartAttendances.Legends.Add(Legend1)
+        Me.ChartAttendances.Location = New System.Drawing.Point(97, 43)
+        Me.ChartAttendances.Name = "ChartAttendances"
+        Series1.ChartArea = "ChartArea1"
+        Series1.Legend = "Legend1"
+        Series1.Name = "Mon"
+        Me.ChartAttendances.Series.Add(Series1)
+        Me.ChartAttendances.Size = New System.Drawing.Size(945, 254)
+        Me.ChartAttendances.TabIndex = 1
+        Me.ChartAttendances.Text = "Monday"
         '
         'lblWeekNo
         '
@@ -90,10 +114,11 @@ Partial Class frmAttendanceByDayPerHour
         Me.DataGridView1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(97, 43)
+        Me.DataGridView1.Location = New System.Drawing.Point(97, 303)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(960, 337)
+        Me.DataGridView1.Size = New System.Drawing.Size(960, 77)
         Me.DataGridView1.TabIndex = 31
+        Me.DataGridView1.Visible = False
         '
         'chkMonday
         '
@@ -160,9 +185,11 @@ Partial Class frmAttendanceByDayPerHour
         Me.Controls.Add(Me.lblWeekEndingDate)
         Me.Controls.Add(Me.txtWeekNo)
         Me.Controls.Add(Me.lblWeekNo)
+        Me.Controls.Add(Me.ChartAttendances)
         Me.Controls.Add(Me.butRefresh)
         Me.Name = "frmAttendanceByDayPerHour"
         Me.Text = "Attendance By Day Per Hour"
+        CType(Me.ChartAttendances, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -170,6 +197,7 @@ Partial Class frmAttendanceByDayPerHour
     End Sub
 
     Friend WithEvents butRefresh As Button
+    Friend WithEvents ChartAttendances As DataVisualization.Charting.Chart
     Friend WithEvents lblWeekNo As Label
     Friend WithEvents txtWeekNo As TextBox
     Friend WithEvents lblWeekEnding As Label

@@ -1,6 +1,6 @@
 ''' <summary>
-''' This form lists, for one year-week, how many children are present at each half-hour mark from
-''' 06:30 to 18:00 on each weekday.
+''' This form charts, for one year-week, how many children are present at each half-hour mark from
+''' 06:30 to 18:00. It draws one series for each ticked weekday.
 ''' </summary>
 Public Class frmAttendanceByDayPerHour
     ''' <summary>
@@ -22,7 +22,7 @@ Public Class frmAttendanceByDayPerHour
     End Sub
     ''' <summary>
     ''' This queries the selected week's sign-ins and sign-outs and turns them into half-hour
-    ''' occupancy counts per weekday, shown in the grid.
+    ''' occupancy counts per weekday. It then charts one series for each ticked day.
     ''' </summary>
     Private Sub LoadChartData()
 
@@ -329,7 +329,8 @@ Order by YearWeek, AttDate", MySql.Data.MySqlClient.MySqlHelper.EscapeString(CSt
             PreviousDayOfWeek = DayOfTheWeek
         Next
         ' The loop only writes a day when the next day starts, so the last day is written here.
-        ' With no rows at all, this still adds 24 zero rows with a blank day.
+        ' With no rows at all, this still adds 24 zero rows with a blank day, and those match no
+        ' series.
         Dim FinalRow As DataRow = AttendanceTotals.NewRow
         FinalRow("YearWeek") = YearWeek
         FinalRow("DayOfWeek") = PreviousDayOfWeek
@@ -475,8 +476,46 @@ Order by YearWeek, AttDate", MySql.Data.MySqlClient.MySqlHelper.EscapeString(CSt
         FinalRow("TimeSlotValue") = TimeIn1800
         AttendanceTotals.Rows.Add(FinalRow)
 
-        ' The grid shows the totals: one row per weekday and half-hour slot.
+        ' The grid is hidden, but it is bound to the same table so the totals can be inspected.
         Me.DataGridView1.DataSource = AttendanceTotals
+        Me.ChartAttendances.DataSource = AttendanceTotals
+        ' This removes the designer's "Mon" series, plus any series from an earlier call. Every
+        ' refresh rebuilds the chart from scratch.
+        Me.ChartAttendances.Series.Clear()
+
+        ' An interval of 1 shows a label for each of the 24 slots rather than letting the axis
+        ' skip some.
+        Me.ChartAttendances.ChartAreas("ChartArea1").AxisX.Interval = 1
+
+        ' These series names must match the names used when adding points below, or the lookup by
+        ' name fails.
+        If Me.chkMonday.Checked Then Me.ChartAttendances.Series.Add("Monday")
+        If Me.chkTuesday.Checked Then Me.ChartAttendances.Series.Add("Tuesday")
+        If Me.chkWednesday.Checked Then Me.ChartAttendances.Series.Add("Wednesday")
+        If Me.chkThursday.Checked Then Me.ChartAttendances.Series.Add("Thursday")
+        If Me.chkFriday.Checked Then Me.ChartAttendances.Series.Add("Friday")
+
+        ' Points go in table order, so each series runs from 06:30 to 18:00. The slot label is
+        ' used as the X value.
+        For Each row In AttendanceTotals.Rows
+            Dim kv = row("DayOfWeek")
+            Select Case kv
+                Case "Mon"
+                    If Me.chkMonday.Checked Then Me.ChartAttendances.Series("Monday").Points.AddXY(row("TimeSlotLabel"), row("TimeSlotValue"))
+                Case "Tue"
+                    If Me.chkTuesday.Checked Then Me.ChartAttendances.Series("Tuesday").Points.AddXY(row("TimeSlotLabel"), row("TimeSlotValue"))
+                Case "Wed"
+                    If Me.chkWednesday.Checked Then Me.ChartAttendances.Series("Wednesday").Points.AddXY(row("TimeSlotLabel"), row("TimeSlotValue"))
+                Case "Thu"
+                    If Me.chkThursday.Checked Then Me.ChartAttendances.Series("Thursday").Points.AddXY(row("TimeSlotLabel"), row("TimeSlotValue"))
+                Case "Fri"
+                    If Me.chkFriday.Checked Then Me.ChartAttendances.Series("Friday").Points.AddXY(row("TimeSlotLabel"), row("TimeSlotValue"))
+
+            End Select
+
+
+        Next
+
     End Sub
 
     ''' <summary>
@@ -504,7 +543,8 @@ Order by YearWeek, AttDate", MySql.Data.MySqlClient.MySqlHelper.EscapeString(CSt
     End Sub
 
     ''' <summary>
-    ''' Ticking or unticking a day reruns the whole query.
+    ''' Ticking or unticking a day reruns the whole query and rebuilds every series, not just the
+    ''' one for that day.
     ''' </summary>
     Private Sub chkMonday_CheckedChanged(sender As Object, e As EventArgs) Handles chkMonday.CheckedChanged
         LoadChartData()

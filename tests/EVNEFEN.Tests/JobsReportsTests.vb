@@ -385,6 +385,10 @@ Public Class JobsReportsTests
             Assert.Equal(48, slots.Length)
             Assert.Equal({"08:30=0", "09:00=1", "16:30=1", "17:00=0"}, {slots(4), slots(5), slots(20), slots(21)})
             Assert.Equal({"09:00=0", "09:30=1", "12:00=1", "12:30=0"}, {slots(29), slots(30), slots(35), slots(36)})
+            ' The chart draws the ticked day alone: Wednesday's 24 half hours.
+            form.chkWednesday.Checked = True
+            Dim wednesday = form.ChartAttendances.Series.Single(Function(s) s.Name = "Wednesday").Points
+            Assert.Equal(slots.Skip(24).Select(Function(s) s.Split("="c)(1)), wednesday.Select(Function(p) $"{p.YValues(0)}"))
             form.Close()
         End Using
         Assert.Empty(Messages)
