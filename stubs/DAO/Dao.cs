@@ -1,5 +1,6 @@
-// Stand-in for DAO, the Access database engine (DAO.DBEngine.120): keeps a database's table, field, index and relation definitions in its file (as XML).
+// Stand-in for DAO, the Access database engine (DAO.DBEngine.120): keeps a database's table, field, index and relation definitions, and the tables' rows, in its file (as XML).
 using System;
+using System.Collections.Generic;
 using System.Collections.ObjectModel;
 using System.IO;
 using System.Runtime.InteropServices;
@@ -118,6 +119,8 @@ namespace DAO
         public string Name { get; set; }
         public Named<Field> Fields { get; } = new Named<Field>();
         public Named<Index> Indexes { get; } = new Named<Index>();
+        /// <summary>The rows written through the OLE DB side (OleDb.cs).</summary>
+        public List<Row> Rows { get; } = new List<Row>();
 
         public Field CreateField(string name, DataTypeEnum type = DataTypeEnum.dbText, int size = 0)
         {
@@ -128,6 +131,13 @@ namespace DAO
         {
             return new Index { Name = name };
         }
+    }
+
+    public class Row
+    {
+        /// <summary>The row's values in field order (Nothing for a null).</summary>
+        [XmlElement("Value", IsNullable = true)]
+        public object[] Values { get; set; }
     }
 
     public class Field : INamed

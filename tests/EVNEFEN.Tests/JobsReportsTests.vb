@@ -394,6 +394,39 @@ Public Class JobsReportsTests
         Assert.Empty(Messages)
     End Sub
 
+    ' Export data tables: a new Access file in the temporary folder, then the week's children and
+    ' every bond copied into it.
+    <Fact>
+    Public Sub J08_ExportDataTablesWritesTheWeeksChildrenAndTheBondsIntoTheAccessFile()
+        NewCentre("export")
+        Execute(gblConnectionString, $"INSERT INTO Bonds (BondsGuid, ChildGuid, FamilyGuid, EntryType, BondsDate, Bond, Visible) VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', 1, '2026-03-09', 150, 1)")
+        Dim accdb = Path.Combine(Path.GetTempPath(), Db & ".ACCDB")
+        File.Delete(accdb)
+        Using modal = CloseBoxes(), form As New frmExportDataTables()
+            form.Show()
+            GetType(frmExportDataTables).GetField("SelectedFolder", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, Path.GetTempPath().TrimEnd("/"c))
+            form.txtStartYW.Text = Week
+            form.txtEndYW.Text = Week
+            form.txtNewDBName.Text = Db
+            form.butCreateDB.PerformClick()
+            form.chkChildren.Checked = True
+            form.chkBonds.Checked = True
+            form.butExport.PerformClick()
+            form.Close()
+        End Using
+        Assert.Equal({$"Export to   {Path.GetTempPath().TrimEnd("/"c)}\{Db}.ACCDB   Complete"}, Messages)
+        Dim rows = Function(table As String)
+                       Dim ds As New DataSet
+                       Using adapter As New OleDbDataAdapter($"Select * From {table}", New OleDbConnection("Data Source=" & accdb))
+                           adapter.Fill(ds, table)
+                       End Using
+                       Return ds.Tables(table).Rows.Cast(Of DataRow)()
+                   End Function
+        Assert.Equal({"Mia Cooper"}, rows("Children").Select(Function(r) $"{r("FirstName")} {r("Surname")}"))
+        Assert.Equal({150D}, rows("Bonds").Select(Function(r) r("Bond")))
+        File.Delete(accdb)
+    End Sub
+
     <Fact>
     Public Sub J43_TheCovid19SupportReportOpensForACentreNotYetKnownToCcs()
         NewCentre("covid")
