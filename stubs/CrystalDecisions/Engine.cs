@@ -39,7 +39,8 @@ namespace CrystalDecisions.CrystalReports.Engine
         public void SetDataSource(DataTable table)
         {
             var ds = new DataSet();
-            ds.Tables.Add(table.Copy());
+            if (table != null)
+                ds.Tables.Add(table.Copy());
             DataSource = ds;
         }
 

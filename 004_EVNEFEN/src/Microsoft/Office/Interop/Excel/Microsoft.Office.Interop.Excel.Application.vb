@@ -7,7 +7,9 @@ Namespace Global.Microsoft.Office.Interop.Excel
     ''' <summary>
     ''' The Excel application that New Application and CreateObject("Excel.Application") make. Its
     ''' workbooks are .xlsx files read and written through EPPlus; no Excel window is shown, and
-    ''' prompts never come, whatever Visible, DisplayAlerts and AlertBeforeOverwriting say.
+    ''' prompts never come, whatever Visible, DisplayAlerts and AlertBeforeOverwriting say. Made
+    ''' visible, it hands its workbooks to the user, who keeps them: those still open when the
+    ''' program next waits for the user are saved to their files.
     ''' </summary>
     <ProgId("Excel.Application")>
     Public Class Application
@@ -18,7 +20,25 @@ Namespace Global.Microsoft.Office.Interop.Excel
             _workbooks = New WorkbookCollection(Me)
         End Sub
 
+        Private _visible As Boolean
+
         Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                If value AndAlso Not _visible Then AddHandler System.Windows.Forms.Application.Idle, AddressOf KeptByUser
+                _visible = value
+            End Set
+        End Property
+
+        Private Sub KeptByUser(sender As Object, e As EventArgs)
+            RemoveHandler System.Windows.Forms.Application.Idle, AddressOf KeptByUser
+            For Each book As Workbook In _workbooks
+                If book.FullName IsNot Nothing Then book.Save()
+            Next
+        End Sub
+
         Public Property DisplayAlerts As Boolean = True
         Public Property AlertBeforeOverwriting As Boolean = True
 

@@ -1,3 +1,4 @@
+' Stand-in for Excel's Workbook (Microsoft.Office.Interop.Excel), with its sheets: a workbook of the Excel stand-in application (Application.vb), an .xlsx file read and written through EPPlus.
 Imports System.IO
 Imports OfficeOpenXml
 

@@ -1,3 +1,4 @@
+' Stand-in for Excel's Worksheet (Microsoft.Office.Interop.Excel), with its ranges, cells and fonts, on an EPPlus worksheet of the Excel stand-in's workbook.
 Imports OfficeOpenXml
 
 Namespace Global.Microsoft.Office.Interop.Excel

@@ -1,3 +1,4 @@
+' Stand-in for Excel's WorksheetFunction (Microsoft.Office.Interop.Excel): COUNTIF and COUNTIFS over the Excel stand-in's cells.
 Namespace Global.Microsoft.Office.Interop.Excel
 
     ''' <summary>
