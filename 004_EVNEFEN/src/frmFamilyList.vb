@@ -24,6 +24,11 @@ Public Class frmFamilyList
             Dim cmd As New MySqlCommand("select * from List where Type = " & listType, New MySqlConnection(gblConnectionString))
             da.SelectCommand = cmd
             da.Fill(DsReports.List)
+            FillingData = False
+            ' Mono's grid mishandles its own row for a new entry (it adds rows the list does not hold), so
+            ' the list holds a blank row to type a new name into.
+            DsReports.List.DefaultView.AllowNew = False
+            DsReports.List.AddListRow(DsReports.List.NewListRow())
             dgvList.AutoGenerateColumns = False
             dgvList.DataSource = DsReports.List
         Catch ex As Exception
@@ -82,28 +87,25 @@ Public Class frmFamilyList
                 Exit Sub
             End If
 
-            ' Read the ID before Delete, because a deleted row's current values can no longer be
+            ' Read the ListGuid before Delete, because a deleted row's current values can no longer be
             ' read.
-            Dim listID = CInt(dv("ID"))
-            If listID <= 0 Then
+            Dim listGuid = dv("ListGuid").ToString
+            If dv.Row.RowState = DataRowState.Added Then
                 Exit Sub
             End If
 
             If MsgBox("Are you sure you want to delete " & dv("Name").ToString, MsgBoxStyle.YesNo, "Confirmation") <> MsgBoxResult.Yes Then
                 Exit Sub
             End If
-            ' The list row is removed and saved before its memberships; if the membership delete
-            ' fails, the list is gone but its ListFamily rows remain.
             dv.Delete()
-            Dim taUpdate As New dsReportsTableAdapters.ListTableAdapter
-            taUpdate.Update(DsReports.List)
             DsReports.List.AcceptChanges()
 
-            'delete all families from list
+            'delete the list and all families from it
             Dim conn As New MySqlConnection(gblConnectionString)
             conn.Open()
 
-            Dim cmd As New MySqlCommand("delete from ListFamily where ListID = " & listID, conn)
+            Dim cmd As New MySqlCommand("delete from List where ListGuid = @ListGuid; delete from ListFamily where ListGuid = @ListGuid", conn)
+            cmd.Parameters.AddWithValue("@ListGuid", listGuid)
             cmd.ExecuteNonQuery()
             conn.Close()
             conn = Nothing
@@ -131,6 +133,10 @@ Public Class frmFamilyList
             dgvList.EndEdit()
             ' And the row's edit, which Mono's grid leaves open when the button takes the focus.
             BindingContext(DsReports.List).EndCurrentEdit()
+            ' Only rows given a name are new lists.
+            For Each row In DsReports.List.Select("IsNull(Name, '') = ''", "", DataViewRowState.Added)
+                row.Delete()
+            Next
             Using sqlConn As New MySqlConnection(Vars.gblDBConnector.GetConnectionString)
                 sqlConn.Open()
                 Using sqlAdapter As New MySqlDataAdapter("Select * From List", sqlConn)

@@ -21,7 +21,8 @@ Public Class JobsListsTests
         "AccountTransactions (AccountTransactionsGuid VarChar(50) PRIMARY KEY, ThirdPartyGuid VarChar(50))",
         "Sessions (SessionsGuid VarChar(50) PRIMARY KEY, ClassGuid VarChar(50), Name VarChar(50), Hours Decimal(10,4), Cost Decimal(10,4), Start DateTime, Finish DateTime, Visible TinyInt(1) DEFAULT 0)",
         "Child_Immunisations (Child_ImmunisationsGuid VarChar(50) PRIMARY KEY, ChildGuid VarChar(50), ClassificationGuid VarChar(50), ImmunisationStatus VarChar(50))",
-        "List (ListGuid VarChar(50) PRIMARY KEY, ID Integer, Name VarChar(50), Type Integer)"}
+        "List (ListGuid VarChar(50) PRIMARY KEY, ID Integer, Name VarChar(50), Type Integer)",
+        "ListFamily (ListFamilyGuid VarChar(50) PRIMARY KEY, ListGuid VarChar(50), FamilyGuid VarChar(50))"}
 
     Private Shared Sub Execute(connection As String, ParamArray sql As String())
         Using conn As New MySqlConnection(connection)
@@ -96,22 +97,30 @@ Public Class JobsListsTests
 
     <Fact>
     Public Sub AFamilyListNamedInItsGridIsSavedAndShownAgain()
-        UseDatabase("INSERT INTO List (ListGuid, Type) VALUES ('l1', 1)")
+        UseDatabase()
 
         Using form As New frmFamilyList(), closer = ClosingMessageBoxes()
             form.Show()
             form.cmbListType.SelectedIndex = 0   ' Statement lists
             Dim grid = form.dgvList
-            grid.CurrentCell = grid.Rows(0).Cells(0)
-            grid.BeginEdit(True)
-            grid.EditingControl.Text = "Term 1 families"
-            grid.NotifyCurrentCellDirty(True)
-            form.btnSave.PerformClick()
-            ' Reloaded: the list and the empty row for a new one.
-            Assert.Equal(2, grid.Rows.Count)
-            Assert.Equal("Term 1 families", grid.Rows(0).Cells(0).Value)
+            ' Two lists, each typed into the empty row for a new one and saved.
+            For Each name In {"Term 1 families", "Term 2 families"}
+                grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells(0)
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = name
+                grid.NotifyCurrentCellDirty(True)
+                form.btnSave.PerformClick()
+            Next
+            ' Reloaded: the lists and the empty row for a new one; then the first one removed.
+            Dim shown = grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) $"{r.Cells(0).Value}").ToList()
+            Assert.Equal({"", "Term 1 families", "Term 2 families"}, shown.OrderBy(Function(n) n))
+            grid.CurrentCell = grid.Rows(shown.IndexOf("Term 1 families")).Cells(0)
+            closer.Stop()
+            Using yes = AnsweringYes()
+                form.btnRemove.PerformClick()
+            End Using
         End Using
-        Assert.Equal("Term 1 families", Scalar("Select Name From List"))
+        Assert.Equal("Term 2 families", Scalar("Select Group_Concat(IfNull(Name, '?')) From List"))
     End Sub
 
     <Fact>
