@@ -10,7 +10,7 @@ using System.Windows.Forms;
 
 namespace Janus.Windows.GridEX
 {
-    public enum TriState { Empty, False, True }
+    public enum TriState { Empty = 1, False = 0, True = -1 }   // True and False as the forms read them: -1 and 0
     public enum InheritableBoolean { Default, False, True }
     public enum VisualStyle { Standard, Office2003, Office2007, Office2010, OfficeXP }
     public enum TextAlignment { Empty, Near, Center, Far }
@@ -52,9 +52,9 @@ namespace Janus.Windows.GridEX
         public Color BackColor { get; set; }
         public Color ForeColor { get; set; }
         public Color BackColorGradient { get; set; }
-        public TriState FontBold { get; set; }
-        public TriState FontItalic { get; set; }
-        public TriState FontStrikeout { get; set; }
+        public TriState FontBold { get; set; } = TriState.Empty;
+        public TriState FontItalic { get; set; } = TriState.Empty;
+        public TriState FontStrikeout { get; set; } = TriState.Empty;
         public float FontSize { get; set; }
         public Font Font { get; set; }
         public TextAlignment TextAlignment { get; set; }

@@ -287,12 +287,16 @@ Public Class JobsBookingsTests
                 Edit(form.GridEX1, IndexOf(form.GridEX1, "TransDate", Monday.AddDays(2)), "Selected", True)
                 form.cmbAbsenceReasons.SelectedIndex = 1
                 form.btnUpdate.PerformClick()
+                Dim absences = Function() Rows($"Select TransDate, Absent, AbsenceReason From AccountTransactions Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}' Order By TransDate")
+                Assert.Equal({False, True}, absences().Select(Function(r) CBool(r("Absent"))))
+                Assert.NotEqual("", CStr(absences()(1)("AbsenceReason")))
+                ' ... and cleared again.
+                Edit(form.GridEX1, IndexOf(form.GridEX1, "TransDate", Monday.AddDays(2)), "Selected", True)
+                form.btnClearAbsence.PerformClick()
+                Assert.Equal({False, False}, absences().Select(Function(r) CBool(r("Absent"))))
                 form.Close()
             End Using
         End Using
-        Dim absences = Rows($"Select TransDate, Absent, AbsenceReason From AccountTransactions Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}' Order By TransDate")
-        Assert.Equal({False, True}, absences.Select(Function(r) CBool(r("Absent"))))
-        Assert.NotEqual("", CStr(absences(1)("AbsenceReason")))
     End Sub
 
     <Fact>
