@@ -41,7 +41,6 @@ namespace Janus.Windows.GridEX
             view.CellBeginEdit += (s, e) =>
             {
                 var r = RowAt(e.RowIndex); if (r == null) return;
-                _ = BindingContext;   // made later, by Mono's list editor as it opens, it would end the edit
                 var a = new EditingCellEventArgs(ColumnAt(e.ColumnIndex));
                 EditingCell?.Invoke(this, a); e.Cancel = a.Cancel;
             };
@@ -209,6 +208,12 @@ namespace Janus.Windows.GridEX
         void Bind()
         {
             if (list is IBindingList old) old.ListChanged -= ListChanged;
+            if (view.HorizontalScrollingOffset > 0 && view.CurrentCell != null)
+            {   // scrolled right, Mono's grid would paint columns it no longer has: back to the first one
+                syncing = true;
+                view.CurrentCell = view[view.Columns.Cast<DataGridViewColumn>().First(c => c.Visible).Index, view.CurrentCell.RowIndex];
+                syncing = false;
+            }
             object src = dataSource; string member = dataMember ?? "";
             if (src is DataSet ds && member.Length == 0 && ds.Tables.Count > 0) src = ds.Tables[0];
             if (src is DataTable dt && member == dt.TableName) member = "";   // a table source named by its own DataMember
@@ -320,7 +325,8 @@ namespace Janus.Windows.GridEX
             if (AlternatingColors) AlternatingRowFormatStyle.ApplyTo(view.AlternatingRowsDefaultCellStyle, Font);
         }
 
-        protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); ApplyStyles(); }
+        // The form's BindingContext, made later (by Mono's list editor as it opens), would end an edit and rebind the form's grids.
+        protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); ApplyStyles(); _ = BindingContext; }
         public override void Refresh() { ApplyStyles(); view.Invalidate(); base.Refresh(); }
 
         void FormatCell(GridEXRow r, GridEXColumn c, DataGridViewCellStyle style)

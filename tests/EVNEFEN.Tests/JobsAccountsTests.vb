@@ -346,6 +346,12 @@ Public Class JobsAccountsTests
                 Edit(form.GridEX1, 0, "EntryGuid", CashGuid)
                 Edit(form.GridEX1, 0, "Amount", 30D)
                 form.butSave.PerformClick()
+                ' Scrolled to its last column, the grid is cleared for the next child and still shows.
+                Dim view = form.GridEX1.Controls.OfType(Of DataGridView)().Single()
+                view.CurrentCell = view(view.ColumnCount - 1, 0)
+                Raise(form, "cmbChild_DropDownClosed")
+                Application.DoEvents()
+                Assert.True(form.Visible)
             End Using
             Dim payment = Rows($"Select Amount, ThirdPartyGuid, YearWeek From AccountTransactions Where ChildGuid = '{ChildGuid}' And EntryType = 16").Single()
             Assert.Equal(30D, CDec(payment("Amount")))

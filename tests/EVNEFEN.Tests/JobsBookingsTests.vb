@@ -166,6 +166,9 @@ Public Class JobsBookingsTests
             ' Friday added by hand in the week grid.
             form.btnBookingInsert.PerformClick()
             Dim added = form.grdBooking.RowCount - 1
+            Dim view = form.grdBooking.Controls.OfType(Of DataGridView)().Single()
+            view.CurrentCell = view(view.Columns("EntryGuid").Index, added)
+            view.BeginEdit(True)   ' as a click on its session cell does
             Edit(form.grdBooking, added, "EntryGuid", SessionGuid)
             Assert.Equal("KOALA - Full day", form.grdBooking.GetRow(added).Cells("EntryGuid").Text)
             Edit(form.grdBooking, added, "TransDate", Monday.AddDays(4))
