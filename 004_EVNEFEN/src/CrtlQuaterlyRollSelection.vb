@@ -83,7 +83,7 @@ Public Class CrtlQuaterlyRollSelection : Implements IPrint
         ' the MondaysDate field are set here and nowhere else.
         If SelectedStartWeek > "" And NoOfWeeks > 0 Then
             MondaysDate = DateCheck(GetMondayDateFromYW(txtWeekNo.Text))
-            lblWeekEndingDate.Text = MondaysDate & " - " & DateAdd(DateInterval.Day, (NoOfWeeks * 7) + 6, MondaysDate)
+            lblWeekEndingDate.Text = MondaysDate & " - " & DateAdd(DateInterval.Day, (NoOfWeeks - 1) * 7 + 6, MondaysDate)
             SelectedEndWeek = clsYearWeekDates.AddToYW(SelectedStartWeek, NoOfWeeks)
         End If
     End Sub

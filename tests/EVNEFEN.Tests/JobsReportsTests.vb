@@ -292,6 +292,7 @@ Public Class JobsReportsTests
             form.lbClassificationType.SelectedItem = "Roll - Term"
             Dim selection = form.Panel1.Controls.OfType(Of CrtlQuaterlyRollSelection)().Single()
             selection.txtWeekNo.Text = "2611"
+            Assert.Equal("16/03/2026 - 12/04/2026", selection.lblWeekEndingDate.Text)   ' the four weeks' Monday to the last Sunday
             selection.butRefresh.PerformClick()
             selection.butSelectAll.PerformClick()
             form.btnPrint.PerformClick()
