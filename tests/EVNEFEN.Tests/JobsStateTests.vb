@@ -231,6 +231,7 @@ Public Class JobsStateTests
             Assert.Equal("P001", $"{CType(form.dgvDisplayProgramsForecast.Rows(0).DataBoundItem, DataRowView)("QKFSProgramName")}")
         End Using
         Assert.Equal(13, CInt(Value($"SELECT Count(*) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term2}' AND QKFSProgramGuid = '{ProgramGuid}'")))
+        Assert.Equal(1, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))   ' the program's link alone, no empty row
         Assert.Equal("2314", $"{Value($"SELECT Min(YearWeek) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term2}'")}")
         Assert.Empty(Messages)
     End Sub
