@@ -195,6 +195,17 @@ Partial Public Class frmMDIParent
                 clsCentreDetails.KioskExpiryDate = centreDetails.KioskExpiryDate
                 clsCentreDetails.KioskExpiryWithGracePeriod = centreDetails.KioskExpiryDateWithGracePeriod
 
+                ' Without a kiosk key issued to the centre the Kiosk button asks to have it activated;
+                ' with one the kiosk menu is set up and its expiry checked (on the UI thread).
+                Me.Invoke(New MethodInvoker(Sub()
+                                                If String.IsNullOrEmpty(clsCentreDetails.KmKioskDigitalKey) Then
+                                                    AddHandler tsbKiosk.Click, AddressOf tsbKiosk_Click
+                                                Else
+                                                    RefreshFormOptions()
+                                                    CheckExpiryDates()
+                                                End If
+                                            End Sub))
+
                 ''Save CCS Hourly Rate Caps
                 Dim ccsHourlyRateCapsTable = Vars.gblDBConnector.GetDataTable($"Select * From CCSHourlyRateCaps")
                 ' If this list is Nothing, the loop throws into the catch. The centre row and

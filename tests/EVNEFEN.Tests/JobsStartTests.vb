@@ -210,6 +210,20 @@ Public Class JobsStartTests
         Using modal As New ModalHandler(AddressOf KeepAndAnswerYes)
             LogIn("ann", "wattle1")
             Using main = OpenMainWindow()
+                ' No kiosk key issued to the centre: the Kiosk button asks to have it activated.
+                main.tsbKiosk.PerformClick()
+                WaitFor(Function() Messages.Any(Function(m) m.Contains("to have the Kiosk option activated")), "the kiosk prompt")
+            End Using
+            ' Once the admin server issues one, the next start sets up the kiosk menu instead.
+            Using http As New Net.Http.HttpClient()
+                http.PostAsync($"http://127.0.0.1:8790/stub/vendor/centre/{clsCentreDetails.CentreGUID}", New Net.Http.StringContent("{""KMKioskKey"":""wattle-kiosk-key"",""OnlineBookingsEnabled"":false}", Text.Encoding.UTF8, "application/json")).Result.EnsureSuccessStatusCode()
+            End Using
+            Messages.Clear()
+            Using main = OpenMainWindow()
+                WaitFor(Function() main.tsmiKioskListBookings.Tag IsNot Nothing, "the kiosk menu")
+                main.tsbKiosk.PerformClick()
+                Application.DoEvents()
+                Assert.Empty(Messages)
             End Using
         End Using
         Assert.True(CDate(gblDBConnector.GetSQLValue("Select CCSDeviceKeyExpiryOn From CentreDetails")) > Date.Today.AddDays(30))
