@@ -2,6 +2,8 @@ Namespace My
     Partial Friend Class MyApplication
 
         Private Sub MyApplication_Startup(sender As Object, e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+            ' As WinForms does, an exception a handler lets out is shown and the program goes on (Mono would end it).
+            AddHandler System.Windows.Forms.Application.ThreadException, Sub(s, t) If New ThreadExceptionDialog(t.Exception).ShowDialog() = DialogResult.Abort Then System.Windows.Forms.Application.Exit()
             Dim objSimple3Des As New Simple3Des("KM7Key")   'Create new Simple3DES object so that we can decrypt the Database password
             Dim blnCheck As Boolean = False                 'Flag to determine if the details in the db config file are correct
             Dim blnReadOK As Boolean = False
