@@ -166,6 +166,9 @@ Public Class JobsBookingsTests
             ' Friday added by hand in the week grid.
             form.btnBookingInsert.PerformClick()
             Dim added = form.grdBooking.RowCount - 1
+            Dim view = form.grdBooking.Controls.OfType(Of DataGridView)().Single()
+            view.CurrentCell = view(view.Columns("EntryGuid").Index, added)
+            view.BeginEdit(True)   ' as a click on its session cell does
             Edit(form.grdBooking, added, "EntryGuid", SessionGuid)
             Assert.Equal("KOALA - Full day", form.grdBooking.GetRow(added).Cells("EntryGuid").Text)
             Edit(form.grdBooking, added, "TransDate", Monday.AddDays(4))
@@ -287,12 +290,16 @@ Public Class JobsBookingsTests
                 Edit(form.GridEX1, IndexOf(form.GridEX1, "TransDate", Monday.AddDays(2)), "Selected", True)
                 form.cmbAbsenceReasons.SelectedIndex = 1
                 form.btnUpdate.PerformClick()
+                Dim absences = Function() Rows($"Select TransDate, Absent, AbsenceReason From AccountTransactions Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}' Order By TransDate")
+                Assert.Equal({False, True}, absences().Select(Function(r) CBool(r("Absent"))))
+                Assert.NotEqual("", CStr(absences()(1)("AbsenceReason")))
+                ' ... and cleared again.
+                Edit(form.GridEX1, IndexOf(form.GridEX1, "TransDate", Monday.AddDays(2)), "Selected", True)
+                form.btnClearAbsence.PerformClick()
+                Assert.Equal({False, False}, absences().Select(Function(r) CBool(r("Absent"))))
                 form.Close()
             End Using
         End Using
-        Dim absences = Rows($"Select TransDate, Absent, AbsenceReason From AccountTransactions Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}' Order By TransDate")
-        Assert.Equal({False, True}, absences.Select(Function(r) CBool(r("Absent"))))
-        Assert.NotEqual("", CStr(absences(1)("AbsenceReason")))
     End Sub
 
     <Fact>
