@@ -1,7 +1,5 @@
-Imports System.Reflection
 Imports EVNEFEN
 Imports Microsoft.Extensions.DependencyInjection
-Imports MySql.Data.MySqlClient
 Imports VALLANOR.CCS.Client.DeviceRegistration
 
 ' The setup and start jobs (J01 to J05), each on a centre of its own made by the program's setup
@@ -11,50 +9,15 @@ Imports VALLANOR.CCS.Client.DeviceRegistration
 Public Class JobsStartTests
     Implements IClassFixture(Of StandInServers), IDisposable
 
-    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
     Private Db As String
     ' What the message boxes said, in order, and what they said during the upgrade steps.
     Private ReadOnly Messages As New List(Of String)
     Private UpgradeMessages As List(Of String)
 
-    ' Runs the action on each modal window from inside its own modal loop.
-    Private Class ModalHandler
-        Implements IDisposable
-        Private ReadOnly timer As New Timer With {.Interval = 100}
-
-        Public Sub New(action As Action(Of Form))
-            AddHandler timer.Tick, Sub()
-                                       timer.Stop()
-                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           action(f)
-                                       Next
-                                       timer.Start()
-                                   End Sub
-            timer.Start()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
     ' Keeps what a message box says, then answers Yes where it asks and closes it otherwise.
     Private Sub KeepAndAnswerYes(f As Form)
-        ' Mono's message box draws its text, which it keeps in msgbox_text.
-        Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
-        Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
-        If yes IsNot Nothing Then yes.PerformClick() Else f.Close()
-    End Sub
-
-    Private Shared Sub Execute(connection As String, ParamArray sql As String())
-        Using conn As New MySqlConnection(connection)
-            conn.Open()
-            For Each s In sql
-                Using cmd As New MySqlCommand(s, conn)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
+        Messages.Add(f.Text & ": " & MessageText(f))
+        AnswerYes(f)
     End Sub
 
     ' Pumps the window messages until the condition holds (the forms await work of their own).
@@ -72,35 +35,8 @@ Public Class JobsStartTests
     Private Sub NewCentre(name As String)
         ' Of this run alone: other runs of these tests may share the server.
         Db = $"evnefen_jobsstart_{name}_{Diagnostics.Process.GetCurrentProcess().Id}"
-        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
-        gblXMLDB = New XMLDBNEW
-        Using modal As New ModalHandler(Sub(f)
-                                            If TypeOf f Is frmNewCentreDetails Then
-                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
-                                                find("txtCentreName").Text = "Wattle Kindy"
-                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
-                                                find("txtUserFirstname").Text = "Ann"
-                                                find("txtUserSurname").Text = "Lee"
-                                                find("txtLoginName").Text = "ann"
-                                                find("txtLoginPassword").Text = "wattle1"
-                                                find("txtLoginPasswordConfirm").Text = "wattle1"
-                                                ' Wednesday of week 11 of 2026 (the weeks count from Monday 5 January).
-                                                CType(find("dtpStartDate"), DateTimePicker).Value = New Date(2026, 3, 18)
-                                                CType(find("butOK"), Button).PerformClick()
-                                            Else
-                                                f.Close()
-                                            End If
-                                        End Sub),
-              form As New frmSetMySQLConnection()
-            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
-        End Using
-        Using modal As New ModalHandler(AddressOf KeepAndAnswerYes)
-            If Not clsCentreDetails.RefreshCentreDetails() Then
-                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
-                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
-            End If
-        End Using
+        ' Wednesday of week 11 of 2026 (the weeks count from Monday 5 January).
+        SetUpCentre(Db, New Date(2026, 3, 18), AddressOf KeepAndAnswerYes)
         UpgradeMessages = Messages.ToList()
         Messages.Clear()
         Execute(gblConnectionString, "UPDATE CentreDetails SET CCSProviderId = '190-00012345', ServiceID = CONCAT('190-', SUBSTRING(REPLACE(UUID(), '-', ''), 1, 8))")
@@ -110,18 +46,17 @@ Public Class JobsStartTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Db IsNot Nothing Then Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
+        DropCentre(Db)
     End Sub
 
     ' The login form, as the start shows it.
-    Private Shared Sub LogIn(user As String, password As String)
+    Private Shared Sub LogIn(user As String, password As String, Optional result As DialogResult = DialogResult.OK)
         Using login As New FrmLogin()
             login.Show()
             login.UsernameTextBox.Text = user
             login.PasswordTextBox.Text = password
             login.OK.PerformClick()
-            Assert.Equal(DialogResult.OK, login.DialogResult)
+            Assert.Equal(result, login.DialogResult)
         End Using
     End Sub
 
@@ -155,6 +90,12 @@ Public Class JobsStartTests
             WaitFor(Function() grid.Rows.Count > 0, "the users list")
             Assert.Equal("Ann Lee", CStr(CType(grid.Rows(0).DataBoundItem, DataRowView)("Name")))
         End Using
+
+        ' The next start reads the settings file the setup wrote, its password kept encrypted.
+        gblXMLDB = New XMLDBNEW
+        Assert.True(ReadCompanyXMLFile())
+        Assert.Equal(Db, gblXMLDB.DatabaseName)
+        Assert.Equal("evnefen", New Simple3Des("KM7Key").DecryptData(gblXMLDB.SQLPassword))
     End Sub
 
     <Fact>
@@ -162,6 +103,10 @@ Public Class JobsStartTests
         NewCentre("j02")
         Execute(gblConnectionString, "INSERT INTO UserDetails (UserDetailsGuid, Firstname, Surname, Login, Password1, Supervisor, Visible) VALUES (UUID(), 'Ben', 'Ng', 'ben', 'gum2', 0, 1)")
         Using modal As New ModalHandler(AddressOf KeepAndAnswerYes)
+            ' A wrong password is refused with a message.
+            LogIn("ann", "wattle2", DialogResult.None)
+            Assert.Single(Messages)
+            Messages.Clear()
             LogIn("ann", "wattle1")
             Using main = OpenMainWindow()
                 Assert.True(main.tsbSettings1.Available)
@@ -179,10 +124,9 @@ Public Class JobsStartTests
     Public Sub J07_ABackgroundColourPickedFromTheSettingsMenuShowsAtOnce()
         NewCentre("j07")
         ' The colour dialog is answered OK with the colour it offers first (black).
-        Dim inside As Func(Of Control, IEnumerable(Of Control)) = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(x) inside(x).Prepend(x))
         Using modal As New ModalHandler(Sub(f)
                                             If f.GetType().Name <> "DialogForm" Then KeepAndAnswerYes(f) : Return
-                                            CType(inside(f).First(Function(c) TypeOf c Is Button AndAlso c.Text = "OK"), Button).PerformClick()
+                                            CType(Descendants(f).First(Function(c) TypeOf c Is Button AndAlso c.Text = "OK"), Button).PerformClick()
                                         End Sub)
             LogIn("ann", "wattle1")
             Using main = OpenMainWindow()
@@ -253,13 +197,33 @@ Public Class JobsStartTests
             details.txtSMTPServer.Text = "127.0.0.1"
             details.txtSMTPPort.Text = "2525"
             details.btnSendTestEmail.PerformClick()
+
+            ' Saved with a new name and KindyHub on: the mail settings are kept with them.
+            details.txtCentreName.Text = "Koala Corner"
+            details.chkKindyHub.Checked = True
+            details.btnSave.PerformClick()
         End Using
         Assert.True(Messages.Count = 0, String.Join("|", Messages))
+        Assert.Equal("Koala Corner|office@wattle.example", Scalar("Select concat_ws('|', Name, EmailAddress) From CentreDetails"))
+        Assert.Equal("True", Scalar("Select SettingsValue From CentreSettings Where SettingsKey = 'KindyHubEnabled'"))
+        Assert.Equal("Koala Corner", clsCentreDetails.CentreName)
         Dim mail = Directory.GetFiles(Path.Combine(StandInServers.DataDir, "mail"), "*.eml").
             Select(Function(f) File.ReadAllText(f)).SingleOrDefault(Function(text) text.Contains(subject))
         Assert.NotNull(mail)
         Assert.Contains("X-Envelope-To: <ann@wattle.example>", mail)
         Assert.Contains("From: office@wattle.example", mail)
+    End Sub
+
+    <Fact>
+    Public Sub J03_AnAdminMessageClosedIsMarkedReadForTheUser()
+        NewCentre("msg")
+        Using modal As New ModalHandler(Sub(f) f.Close())
+            LogIn("ann", "wattle1")
+            ' As the main window shows a message from the admin server.
+            Call New DisplayMessage("Closed on Friday", "News", 9).ShowMsg()
+        End Using
+        Assert.Equal(9L, clsCentreDetails.KMLoginUserLastMessageTimeStamp)
+        Assert.Equal("9", Scalar($"Select LastMessageTimeStamp From UserDetails Where UserDetailsGuid = '{clsCentreDetails.KMLoginUserID}'"))
     End Sub
 
     <Fact>
