@@ -10,7 +10,6 @@ Imports MySql.Data.MySqlClient
 Public Class JobsAccountsTests
     Implements IClassFixture(Of StandInServers), IDisposable
 
-    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
     Private Const Week As String = "2611"
     Private ReadOnly Monday As Date = #3/16/2026#
     Private Db As String
@@ -18,55 +17,13 @@ Public Class JobsAccountsTests
     ' What the message boxes said, in order.
     Private ReadOnly Messages As New List(Of String)
 
-    ' Closes each modal window (message boxes, the new centre form's own steps) from its own loop.
-    Private Class ModalHandler
-        Implements IDisposable
-        Private ReadOnly timer As New Timer With {.Interval = 100}
-
-        Public Sub New(action As Action(Of Form))
-            AddHandler timer.Tick, Sub()
-                                       timer.Stop()
-                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           action(f)
-                                       Next
-                                       timer.Start()
-                                   End Sub
-            timer.Start()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
     Private Function CloseAndKeep() As ModalHandler
         Return New ModalHandler(Sub(f)
-                                    ' Mono's message box draws its text, which it keeps in msgbox_text.
-                                    Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)
-                                    Messages.Add(f.Text & ": " & If(text, String.Join(" ", Texts(f)).Trim()))
+                                    Dim text = MessageText(f)
+                                    Messages.Add(f.Text & ": " & If(text <> "", text, String.Join(" ", Descendants(f).Select(Function(c) c.Text)).Trim()))
                                     f.Close()
                                 End Sub)
     End Function
-
-    Private Shared Iterator Function Texts(c As Control) As IEnumerable(Of String)
-        For Each child As Control In c.Controls
-            Yield child.Text
-            For Each t In Texts(child)
-                Yield t
-            Next
-        Next
-    End Function
-
-    Private Shared Sub Execute(connection As String, ParamArray sql As String())
-        Using conn As New MySqlConnection(connection)
-            conn.Open()
-            For Each s In sql
-                Using cmd As New MySqlCommand(s, conn)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-    End Sub
 
     Private Shared Function Rows(sql As String) As DataRow()
         Return gblDBConnector.GetDataTable(sql).Rows.Cast(Of DataRow).ToArray()
@@ -77,33 +34,7 @@ Public Class JobsAccountsTests
     ' payment types and no BCP support.
     Private Sub NewCentre(name As String)
         Db = "evnefen_jobsaccounts_" & name
-        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
-        gblXMLDB = New XMLDBNEW
-        Using modal As New ModalHandler(Sub(f)
-                                            If TypeOf f Is frmNewCentreDetails Then
-                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
-                                                find("txtCentreName").Text = "Sunny Days"
-                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
-                                                find("txtUserFirstname").Text = "Gina"
-                                                find("txtUserSurname").Text = "Five"
-                                                find("txtLoginName").Text = "gina"
-                                                find("txtLoginPassword").Text = "sunny55"
-                                                find("txtLoginPasswordConfirm").Text = "sunny55"
-                                                CType(find("butOK"), Button).PerformClick()
-                                            Else
-                                                f.Close()
-                                            End If
-                                        End Sub),
-              form As New frmSetMySQLConnection()
-            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
-        End Using
-        Using modal As New ModalHandler(Sub(f) f.Close())
-            If Not clsCentreDetails.RefreshCentreDetails() Then
-                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
-                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
-            End If
-        End Using
+        SetUpCentre(Db)
         ClassGuid = Guid.NewGuid().ToString()
         SessionGuid = Guid.NewGuid().ToString()
         FamilyGuid = Guid.NewGuid().ToString()
@@ -124,15 +55,7 @@ Public Class JobsAccountsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Db IsNot Nothing Then Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
-    End Sub
-
-    ' The grid stand-in draws through a DataGridView: editing one of its cells is the user's edit.
-    Private Shared Sub Edit(grid As Janus.Windows.GridEX.GridEX, row As Integer, key As String, value As Object)
-        Dim view = grid.Controls.OfType(Of DataGridView)().Single()
-        view.CurrentCell = view(view.Columns(key).Index, row)
-        view.CurrentCell.Value = value
+        DropCentre(Db)
     End Sub
 
     <Fact>
@@ -301,23 +224,9 @@ Public Class JobsAccountsTests
         Assert.Single(Messages)
     End Sub
 
-    ' The centre's mail goes to the SMTP sink, set where the centre details screen keeps it, and
-    ' the services registered as the program's start registers them.
-    Private Shared Sub MailToTheSink()
-        Dim smtp As New clsUserDefaults("MailService:Smtp")
-        smtp.propUserOption1 = "127.0.0.1"
-        smtp.propUserOption2 = "2525"
-        smtp.propUserOption3 = "False"
-        smtp.UpdateDefault()
-        clsCentreDetails.EmailDefaultSettings = "MailService:Smtp"
-        Bootstrap.RegisterEmailServices()
-        Bootstrap.RegisterDependencyInjection()
-    End Sub
-
     ' The mails the sink kept since the time given that went to the address.
     Private Shared Function MailsTo(address As String, since As Date) As String()
-        Return New DirectoryInfo(Path.Combine(StandInServers.DataDir, "mail")).GetFiles("*.eml").Where(Function(f) f.LastWriteTime >= since).
-            Select(Function(f) File.ReadAllText(f.FullName)).Where(Function(t) t.Contains($"X-Envelope-To: <{address}>")).ToArray()
+        Return MailsSince(since).Where(Function(t) t.Contains($"X-Envelope-To: <{address}>")).ToArray()
     End Function
 
     Private Shared Sub Raise(form As Form, handler As String)
@@ -369,7 +278,7 @@ Public Class JobsAccountsTests
         Using modal As New ModalHandler(Sub(f)
                                             Dim progress = TryCast(f, frmGenericProgressDialog)
                                             If progress Is Nothing Then
-                                                Messages.Add(f.Text & ": " & $"{f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)}")
+                                                Messages.Add(f.Text & ": " & MessageText(f))
                                                 f.Close()
                                             ElseIf progress.ProcessTask?.IsCompleted Then
                                                 progress.Close()

@@ -11,7 +11,6 @@ Imports MySql.Data.MySqlClient
 Public Class JobsBookingsTests
     Implements IDisposable, IClassFixture(Of StandInServers)
 
-    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
     Private Const Week As String = "2611"
     Private ReadOnly Monday As Date = #3/16/2026#
     Private Db As String
@@ -19,45 +18,13 @@ Public Class JobsBookingsTests
     ' What the message boxes said, in order.
     Private ReadOnly Messages As New List(Of String)
 
-    ' Runs on each modal window (message boxes, the new centre form) inside its own loop.
-    Private Class ModalHandler
-        Implements IDisposable
-        Private ReadOnly timer As New Timer With {.Interval = 100}
-
-        Public Sub New(action As Action(Of Form))
-            AddHandler timer.Tick, Sub()
-                                       timer.Stop()
-                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           action(f)
-                                       Next
-                                       timer.Start()
-                                   End Sub
-            timer.Start()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
     Private Function CloseAndKeep() As ModalHandler
         Return New ModalHandler(Sub(f)
                                     ' Mono's message box draws its text itself and keeps it in a field.
-                                    Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+                                    Messages.Add(f.Text & ": " & MessageText(f))
                                     f.Close()
                                 End Sub)
     End Function
-
-    Private Shared Sub Execute(connection As String, ParamArray sql As String())
-        Using conn As New MySqlConnection(connection)
-            conn.Open()
-            For Each s In sql
-                Using cmd As New MySqlCommand(s, conn)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-    End Sub
 
     Private Shared Function Rows(sql As String) As DataRow()
         Return gblDBConnector.GetDataTable(sql).Rows.Cast(Of DataRow).ToArray()
@@ -68,33 +35,7 @@ Public Class JobsBookingsTests
     ' its Full day session ($100, 9:00 to 17:00), the Smith family and their child Bella.
     Private Sub NewCentre(name As String)
         Db = "evnefen_jobsbookings_" & name
-        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
-        gblXMLDB = New XMLDBNEW
-        Using modal As New ModalHandler(Sub(f)
-                                            If TypeOf f Is frmNewCentreDetails Then
-                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
-                                                find("txtCentreName").Text = "Wattle Kindy"
-                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
-                                                find("txtUserFirstname").Text = "Ann"
-                                                find("txtUserSurname").Text = "Lee"
-                                                find("txtLoginName").Text = "ann"
-                                                find("txtLoginPassword").Text = "wattle1"
-                                                find("txtLoginPasswordConfirm").Text = "wattle1"
-                                                CType(find("butOK"), Button).PerformClick()
-                                            Else
-                                                f.Close()
-                                            End If
-                                        End Sub),
-              form As New frmSetMySQLConnection()
-            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
-        End Using
-        Using modal As New ModalHandler(Sub(f) f.Close())
-            If Not clsCentreDetails.RefreshCentreDetails() Then
-                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
-                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
-            End If
-        End Using
+        SetUpCentre(Db)
         ClassGuid = Guid.NewGuid().ToString()
         SessionGuid = Guid.NewGuid().ToString()
         FamilyGuid = Guid.NewGuid().ToString()
@@ -115,15 +56,7 @@ Public Class JobsBookingsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Db IsNot Nothing Then Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
-    End Sub
-
-    ' The grid stand-in draws through a DataGridView: editing one of its cells is the user's edit.
-    Private Shared Sub Edit(grid As Janus.Windows.GridEX.GridEX, row As Integer, key As String, value As Object)
-        Dim view = grid.Controls.OfType(Of DataGridView)().Single()
-        view.CurrentCell = view(view.Columns(key).Index, row)
-        view.CurrentCell.Value = value
+        DropCentre(Db)
     End Sub
 
     ' The position in the grid of the row whose column holds the value.
@@ -314,6 +247,61 @@ Public Class JobsBookingsTests
         Assert.Equal(ChildGuid, CStr(booking("ChildGuid")))
         Assert.Equal({True, False, True}, {CBool(booking("AMMon")), CBool(booking("AMTue")), CBool(booking("PMWed"))})
         Assert.Equal(clsCentreDetails.CentreGUID, CStr(booking("CentreGuid")))
+    End Sub
+
+    <Fact>
+    Public Sub J18_SigningInAndOutStoresTheTimesOfTheDayAndAnAbsentBookingKeepsNoTimes()
+        NewCentre("signin")
+        Dim liam = Guid.NewGuid().ToString(), old = Guid.NewGuid().ToString(), bella = Guid.NewGuid().ToString(), liams = Guid.NewGuid().ToString()
+        Dim day = Function(d As Date) $"'{d:yyyy-MM-dd}', 2, '{SessionGuid}', '{d:yyyy-MM-dd} 09:00', '{d:yyyy-MM-dd} 17:00'"
+        ' Today's bookings of Bella and Liam, of Old who has left, and Bella's of yesterday.
+        Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{liam}', '{FamilyGuid}', 'Liam', 'Smith', 1), ('{old}', '{FamilyGuid}', 'Old', 'Smith', 0)",
+                "INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, TransDate, EntryType, EntryGuid, SessionTimeIn, SessionTimeOut) VALUES " &
+                $"('{bella}', '{ChildGuid}', {day(Date.Today)}), ('{liams}', '{liam}', {day(Date.Today)}), (UUID(), '{old}', {day(Date.Today)}), (UUID(), '{ChildGuid}', {day(Date.Today.AddDays(-1))})")
+        Using form As New frmAttendancesTimes()
+            form.Show()
+            Assert.Equal(2, form.grdAttendances.RowCount)
+            Assert.Equal("Full day", CStr(form.grdAttendances.GetRow(0).Cells("Session").Value))
+            form.grdAttendances.MoveToRowIndex(0)
+            Dim before = Date.Now.AddSeconds(-Date.Now.Second - 1)
+            form.btnSignIn.PerformClick()
+            form.btnSignOut.PerformClick()
+            form.grdAttendances.MoveToRowIndex(1)
+            form.grdAttendances.SetValue("SignIn", "08:05")
+            form.grdAttendances.SetValue("Absent", True)
+            form.btnSave.PerformClick()
+            form.Close()
+            Dim signed = Rows($"Select SignedTimeIn, SignedTimeOut, Absent From AccountTransactions Where AccountTransactionsGuid = '{bella}'").Single()
+            Assert.InRange(CDate(signed("SignedTimeIn")), before, Date.Now)
+            Assert.Equal(Date.Today, CDate(signed("SignedTimeOut")).Date)
+            Assert.False(CBool(signed("Absent")))
+        End Using
+        Assert.Equal("1", Scalar($"Select concat_ws('|', Absent, SignedTimeIn) From AccountTransactions Where AccountTransactionsGuid = '{liams}'"))
+    End Sub
+
+    <Fact>
+    Public Sub J10_TheChildLookupOffersTheChildrenStillHereByTheSurnameTyped()
+        NewCentre("lookup")
+        Dim liam = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{liam}', '{FamilyGuid}', 'Liam', 'Adams', 1), (UUID(), '{FamilyGuid}', 'Sam', 'Smyth', 0)")
+        gblChildGuid = Guid.Parse(liam)
+        Dim offered As Integer
+        Using modal As New ModalHandler(Sub(f)
+                                            Dim lookup = TryCast(f, frmLookupSingle)
+                                            If lookup Is Nothing Then f.Close() : Return
+                                            lookup.txtSearch.Text = "Sm"
+                                            offered = lookup.BindingSource1.Count
+                                            lookup.btnOK.PerformClick()
+                                        End Sub),
+              form As New frmCCSBooking()
+            form.Show()
+            Assert.Equal("Adams, Liam", form.txtChildName.Text)
+            form.btnSelectChild.PerformClick()
+            Assert.Equal("Smith, Bella", form.txtChildName.Text)
+            form.Close()
+        End Using
+        ' Sam Smyth, who has left, is not offered.
+        Assert.Equal(1, offered)
     End Sub
 
     <Fact>

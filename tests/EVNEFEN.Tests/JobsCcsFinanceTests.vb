@@ -13,7 +13,6 @@ Imports Newtonsoft.Json.Linq
 Public Class JobsCcsFinanceTests
     Implements IClassFixture(Of StandInServers), IDisposable
 
-    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
     Private Const ClassGuid As String = "6a6c2a1e-0000-4000-8000-00000000c1a5"
     Private Const SessionGuid As String = "6a6c2a1e-0000-4000-8000-000000005e55"
     Private Const FamilyGuid As String = "6a6c2a1e-0000-4000-8000-00000000fa01"
@@ -22,47 +21,6 @@ Public Class JobsCcsFinanceTests
     Private Db As String
     Private ReadOnly ServiceId As String = "190-" & Guid.NewGuid().ToString("N").Substring(0, 8)
     Private ReadOnly ProviderId As String = "190-" & Guid.NewGuid().ToString("N").Substring(0, 8)
-
-    ' Handles each modal window (message boxes, dialogs) from inside its own loop.
-    Private Class ModalHandler
-        Implements IDisposable
-        Private ReadOnly timer As New Timer With {.Interval = 100}
-
-        Public Sub New(action As Action(Of Form))
-            AddHandler timer.Tick, Sub()
-                                       timer.Stop()
-                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           action(f)
-                                       Next
-                                       timer.Start()
-                                   End Sub
-            timer.Start()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
-    Private Shared Sub Execute(connection As String, ParamArray sql As String())
-        Using conn As New MySqlConnection(connection)
-            conn.Open()
-            For Each s In sql
-                Using cmd As New MySqlCommand(s, conn)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-    End Sub
-
-    Private Shared Function Scalar(sql As String) As Object
-        Using conn As New MySqlConnection(gblConnectionString)
-            conn.Open()
-            Using cmd As New MySqlCommand(sql, conn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     ' Lets the screens' timers, tasks and invokes run until the condition holds (at most 30 s).
     Private Shared Function WaitFor(condition As Func(Of Boolean)) As Boolean
@@ -75,44 +33,12 @@ Public Class JobsCcsFinanceTests
         Return True
     End Function
 
-    ' Answers Yes where a message box asks, else closes it.
-    Private Shared Sub AnswerYes(f As Form)
-        Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
-        If yes IsNot Nothing Then yes.PerformClick() Else f.Close()
-    End Sub
-
     ' A new centre as the first start makes it, with a family, a child (85% for 72 hours a fortnight
     ' as the Children screen keeps it), a class, a session and the child's enrolment, and the centre's
     ' PRODA device and CCS identifiers as the centre details hold them.
     Private Sub NewCentre(name As String)
         Db = "evnefen_jobsccsfin_" & name
-        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
-        gblXMLDB = New XMLDBNEW
-        Using modal As New ModalHandler(Sub(f)
-                                            If TypeOf f Is frmNewCentreDetails Then
-                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
-                                                find("txtCentreName").Text = "Banksia Early Learning"
-                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
-                                                find("txtUserFirstname").Text = "Jo"
-                                                find("txtUserSurname").Text = "Green"
-                                                find("txtLoginName").Text = "jo"
-                                                find("txtLoginPassword").Text = "secret1"
-                                                find("txtLoginPasswordConfirm").Text = "secret1"
-                                                CType(find("butOK"), Button).PerformClick()
-                                            Else
-                                                f.Close()
-                                            End If
-                                        End Sub),
-              form As New frmSetMySQLConnection()
-            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
-        End Using
-        Using modal As New ModalHandler(Sub(f) f.Close())
-            If Not clsCentreDetails.RefreshCentreDetails() Then
-                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
-                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
-            End If
-        End Using
+        SetUpCentre(Db)
         Assert.True(clsCentreDetails.RefreshCentreDetails())
         Execute(gblConnectionString,
                 $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, TypeOfCare) VALUES ('{ClassGuid}', 1, 'JOE', 'Joeys', 1, 0)",
@@ -134,26 +60,12 @@ Public Class JobsCcsFinanceTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         clsCCSCalculator.CCSHourlyRateCaps.Clear()
-        If Db IsNot Nothing Then Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
+        DropCentre(Db)
     End Sub
 
     ' The hourly rate caps of the year, as the admin server hands them to the program at start.
     Private Shared Sub RateCaps()
         clsCCSCalculator.CCSHourlyRateCaps("2026-2027") = New AdminCCSHourlyRateCap With {.FinancialYear = "2026-2027", .NonSchoolAgeCap = 15.04D, .SchoolAgeCap = 13.17D}
-    End Sub
-
-    ' Puts a record at the CCS stand-in as CCS would have it (signed in as any PRODA device).
-    Private Shared Sub AtCcs(resource As String, record As JObject)
-        Dim part = Function(json As String) Convert.ToBase64String(Text.Encoding.UTF8.GetBytes(json)).TrimEnd("="c).Replace("+"c, "-"c).Replace("/"c, "_"c)
-        Using http As New HttpClient()
-            Dim form As New FormUrlEncodedContent(New Dictionary(Of String, String) From {
-                {"grant_type", "urn:ietf:params:oauth:grant-type:jwt-bearer"}, {"assertion", $"{part("{""alg"":""none""}")}.{part("{""sub"":""ccs""}")}.x"}})
-            Dim token = CStr(JObject.Parse(http.PostAsync("http://127.0.0.1:8790/mga/sps/oauth/oauth20/token", form).Result.Content.ReadAsStringAsync().Result)("access_token"))
-            http.DefaultRequestHeaders.Authorization = New Headers.AuthenticationHeaderValue("Bearer", token)
-            Dim answer = http.PostAsync("http://127.0.0.1:8790" & resource, New StringContent(record.ToString(), Text.Encoding.UTF8, "application/json")).Result
-            Assert.True(answer.IsSuccessStatusCode, answer.ToString())
-        End Using
     End Sub
 
     ' Two long days of the week 2649 (7 to 13 December 2026) booked and charged.

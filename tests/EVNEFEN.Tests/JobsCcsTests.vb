@@ -12,7 +12,6 @@ Imports Newtonsoft.Json.Linq
 Public Class JobsCcsTests
     Implements IClassFixture(Of StandInServers), IDisposable
 
-    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
     Private Const Admin As String = Server & ";Database=administration"
     Private Const ClassGuid As String = "6a6c2a1e-0000-4000-8000-00000000c1a5"
     Private Const SessionGuid As String = "6a6c2a1e-0000-4000-8000-000000005e55"
@@ -21,47 +20,6 @@ Public Class JobsCcsTests
     Private Db As String
     Private ReadOnly ServiceId As String = "190-" & Guid.NewGuid().ToString("N").Substring(0, 8)
     Private ReadOnly ProviderId As String = "190-" & Guid.NewGuid().ToString("N").Substring(0, 8)
-
-    ' Handles each modal window (message boxes, dialogs) from inside its own loop.
-    Private Class ModalHandler
-        Implements IDisposable
-        Private ReadOnly timer As New Timer With {.Interval = 100}
-
-        Public Sub New(action As Action(Of Form))
-            AddHandler timer.Tick, Sub()
-                                       timer.Stop()
-                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           action(f)
-                                       Next
-                                       timer.Start()
-                                   End Sub
-            timer.Start()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
-    Private Shared Sub Execute(connection As String, ParamArray sql As String())
-        Using conn As New MySqlConnection(connection)
-            conn.Open()
-            For Each s In sql
-                Using cmd As New MySqlCommand(s, conn)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-    End Sub
-
-    Private Shared Function Scalar(sql As String) As Object
-        Using conn As New MySqlConnection(gblConnectionString)
-            conn.Open()
-            Using cmd As New MySqlCommand(sql, conn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     ' Lets the screens' timers, tasks and invokes run until the condition holds (at most 30 s).
     Private Shared Function WaitFor(condition As Func(Of Boolean)) As Boolean
@@ -78,33 +36,7 @@ Public Class JobsCcsTests
     ' the centre's PRODA device and CCS identifiers as the centre details hold them.
     Private Sub NewCentre(name As String)
         Db = "evnefen_jobsccs_" & name
-        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
-        gblXMLDB = New XMLDBNEW
-        Using modal As New ModalHandler(Sub(f)
-                                            If TypeOf f Is frmNewCentreDetails Then
-                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
-                                                find("txtCentreName").Text = "Wattle Grove Early Learning"
-                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
-                                                find("txtUserFirstname").Text = "Sam"
-                                                find("txtUserSurname").Text = "Lee"
-                                                find("txtLoginName").Text = "sam"
-                                                find("txtLoginPassword").Text = "secret1"
-                                                find("txtLoginPasswordConfirm").Text = "secret1"
-                                                CType(find("butOK"), Button).PerformClick()
-                                            Else
-                                                f.Close()
-                                            End If
-                                        End Sub),
-              form As New frmSetMySQLConnection()
-            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
-        End Using
-        Using modal As New ModalHandler(Sub(f) f.Close())
-            If Not clsCentreDetails.RefreshCentreDetails() Then
-                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
-                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
-            End If
-        End Using
+        SetUpCentre(Db)
         Assert.True(clsCentreDetails.RefreshCentreDetails())
         Execute(gblConnectionString,
                 $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, TypeOfCare) VALUES ('{ClassGuid}', 1, 'JOE', 'Joeys', 1, 0)",
@@ -138,19 +70,6 @@ Public Class JobsCcsTests
         If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
     End Sub
 
-    ' Puts a record at the CCS stand-in as CCS would have it (signed in as any PRODA device).
-    Private Shared Sub AtCcs(resource As String, record As JObject)
-        Dim part = Function(json As String) Convert.ToBase64String(Text.Encoding.UTF8.GetBytes(json)).TrimEnd("="c).Replace("+"c, "-"c).Replace("/"c, "_"c)
-        Using http As New HttpClient()
-            Dim form As New FormUrlEncodedContent(New Dictionary(Of String, String) From {
-                {"grant_type", "urn:ietf:params:oauth:grant-type:jwt-bearer"}, {"assertion", $"{part("{""alg"":""none""}")}.{part("{""sub"":""ccs""}")}.x"}})
-            Dim token = CStr(JObject.Parse(http.PostAsync("http://127.0.0.1:8790/mga/sps/oauth/oauth20/token", form).Result.Content.ReadAsStringAsync().Result)("access_token"))
-            http.DefaultRequestHeaders.Authorization = New Headers.AuthenticationHeaderValue("Bearer", token)
-            Dim answer = http.PostAsync("http://127.0.0.1:8790" & resource, New StringContent(record.ToString(), Text.Encoding.UTF8, "application/json")).Result
-            Assert.True(answer.IsSuccessStatusCode, answer.ToString())
-        End Using
-    End Sub
-
     ' A click on the row's cell of the grid's button column.
     Private Shared Sub ClickButtonCell(grid As Janus.Windows.GridEX.GridEX, row As Integer)
         Dim view = grid.Controls.OfType(Of DataGridView)().Single()
@@ -162,7 +81,7 @@ Public Class JobsCcsTests
     Public Sub J25_AnEnrolmentSubmittedFromItsArrangementIsListedAndDownloadedWithItsCcsStatus()
         NewCentre("j25")
         Dim enrolmentId As String
-        Using list As New frmCCSEnrolments(), modal As New ModalHandler(Sub(f) f.Close())
+        Using list As New frmCCSEnrolments(), modal As New ModalHandler(Sub(f) If f.Text = "CCS Enrolments" Then AnswerYes(f) Else f.Close())
             list.Show()
             ' The list loads once the screen has shown: the child, with no enrolment yet.
             Assert.True(WaitFor(Function() list.grdEnrolments.RowCount = 1))
@@ -188,9 +107,16 @@ Public Class JobsCcsTests
             Assert.Equal(enrolmentId, CStr(sent("enrolmentID")))
             Assert.Equal("120.0000", CStr(sent("Sessions")(0)("standardAmount")))
 
-            ' Downloaded again, the enrolment keeps its row and takes the status CCS gives it.
+            ' Downloaded again, the enrolment keeps its row and takes the status CCS gives it; one of
+            ' a child not known here is listed in the mismatch report.
+            AtCcs("/rest/ccs/v3.0/enrolments", New JObject From {{"serviceID", ServiceId}, {"enrolmentID", "5000000099"}, {"childCRN", "333333333C"}, {"childFirstName", "Oscar"}, {"childLastName", "Brown"}})
             list.butSynchronizeEnrolments.PerformClick()
             Assert.True(WaitFor(Function() $"{Scalar("Select latestStatus From CCSEnrolments")}" = "PENDIN"))
+            Assert.True(WaitFor(Function() Application.OpenForms.OfType(Of frmCCSEnrolmentDownloadMismatchReport)().Any()))
+            Using report = Application.OpenForms.OfType(Of frmCCSEnrolmentDownloadMismatchReport)().Single()
+                Dim row = Assert.Single(report.gdReport.GetRows())
+                Assert.Equal("5000000099|Brown, Oscar", $"{row.Cells("EnrolmentId").Text}|{row.Cells("ChildName").Text}")
+            End Using
         End Using
         Assert.Equal($"{enrolmentId}|1|1", Scalar("Select concat_ws('|', enrolmentID, OccurrenceNumber, count(*)) From CCSEnrolments"))
     End Sub
@@ -276,6 +202,7 @@ Public Class JobsCcsTests
     <Fact>
     Public Sub J28_InclusionSupportCasesAreSynchronisedFromCcmsWithTheCentresSignIn()
         NewCentre("j28")
+        AddEnrolment("5000000028")
         ' The Inclusion Agency's case, as CCMS lists it for the service.
         Using http As New HttpClient()
             http.DefaultRequestHeaders.Authorization = New Headers.AuthenticationHeaderValue("Basic", Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("agency:secret")))
@@ -288,13 +215,18 @@ Public Class JobsCcsTests
         End Using
         Dim shown As New List(Of String)
         Using viewer As New frmISCasesViewer(), modal As New ModalHandler(Sub(f)
-                                                                                shown.Add(String.Join(" ", f.Controls.OfType(Of Control)().Select(Function(c) c.Text)))
+                                                                                shown.Add(MessageText(f))
                                                                                 f.Close()
                                                                             End Sub)
             viewer.Show()
             viewer.btnSyncCases.PerformClick()
-            Assert.True(WaitFor(Function() $"{Scalar("Select count(*) From ISCasePaymentType")}" = "1"), String.Join("; ", shown))
+            Assert.True(WaitFor(Function() shown.Any()), String.Join("; ", shown))
+            Assert.Equal("Inclusion Support Cases Synchronised.", shown.Single())
+            ' The case is shown with its child and its care hours.
+            Assert.Equal("Nguyen Ava", viewer.grdCases.GetRow(0).Cells("ChildName").Text)
+            Assert.Equal("MON", viewer.grdCareHours.GetRow(0).Cells("DayOfCare").Text)
         End Using
+        Assert.Equal("1", $"{Scalar("Select count(*) From ISCasePaymentType")}")
         Assert.Equal($"IS-{ServiceId}|5000000028|APPROV", Scalar("Select concat_ws('|', ISCaseId, EnrolmentId, Status) From ISCase"))
         Assert.EndsWith(Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("wattleccms:secret1")),
                         Directory.GetFiles(Path.Combine(StandInServers.DataDir, "requests"), "*ccms*").Select(Function(f) File.ReadAllText(f)).
@@ -360,23 +292,30 @@ Public Class JobsCcsTests
     End Sub
 
     <Fact>
-    Public Sub J32_ADebtsRowButtonOpensTheAlternativePaymentArrangementForIt()
+    Public Sub J32_ADebtsRowButtonOpensTheAlternativePaymentArrangementSubmittedForIt()
         NewCentre("j32")
         AtCcs("/rest/ccs/v1.0/debts", New JObject From {{"providerID", ProviderId}, {"issuedDate", Date.Today.AddDays(-7).ToString("yyyy-MM-dd")}, {"status", "OPEN"},
                   {"originalAmount", "500.00"}, {"outstandingBalance", "450.00"}, {"serviceID", ServiceId}, {"serviceName", "Wattle Grove"}})
         Dim shown As String = Nothing
+        ' The arrangement: 40% withheld from the service's subsidy; the message after it is closed.
         Using form As New frmDebtManagement(), modal As New ModalHandler(Sub(f)
                                                                                Dim dialog = TryCast(f, frmCCSDebtSubmitAlternativePaymentDialog)
-                                                                               If dialog IsNot Nothing Then shown = $"{dialog.txtOutstandingBalance.Text}|{dialog.txtOffsettingServiceId.Text}"
-                                                                               f.Close()
+                                                                               If dialog Is Nothing Then f.Close() : Return
+                                                                               If shown IsNot Nothing Then Return
+                                                                               shown = $"{dialog.txtOutstandingBalance.Text}|{dialog.txtOffsettingServiceId.Text}"
+                                                                               dialog.cboxArrangementType.SelectedValue = "WHS"
+                                                                               dialog.nudOffsettingPercentage.Value = 40
+                                                                               dialog.btnSubmit.PerformClick()
                                                                            End Sub)
             form.Show()
             form.btnDisplayDebts.PerformClick()
             Assert.True(WaitFor(Function() form.grdDebt.RowCount = 1))
             ClickButtonCell(form.grdDebt, 0)
-            Assert.True(WaitFor(Function() shown IsNot Nothing))
+            Assert.True(WaitFor(Function() StandInServers.Kept("ccs:/rest/ccs/v1.0/debts/arrangements").Any(Function(a) CStr(a("offsettingArrangementServiceID")) = ServiceId)))
         End Using
         Assert.Equal($"$450.00|{ServiceId}", shown)
+        Dim sent = StandInServers.Kept("ccs:/rest/ccs/v1.0/debts/arrangements").Single(Function(a) CStr(a("offsettingArrangementServiceID")) = ServiceId)
+        Assert.Equal($"WHS|40|{ProviderId}", $"{sent("paymentArrangementType")}|{sent("offsettingArrangementPercentage")}|{sent("providerID")}")
     End Sub
 
     <Fact>

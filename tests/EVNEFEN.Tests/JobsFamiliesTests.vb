@@ -1,6 +1,4 @@
-Imports System.Reflection
 Imports EVNEFEN
-Imports MySql.Data.MySqlClient
 
 ' Families, children, the waiting list, online enrolments, recycle bin and global changes (JOBS.md
 ' J09 to J14), each on a centre of its own made by the program's setup. They work on the program's
@@ -9,7 +7,6 @@ Imports MySql.Data.MySqlClient
 Public Class JobsFamiliesTests
     Implements IClassFixture(Of StandInServers), IDisposable
 
-    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
     Private Const Admin As String = Server & ";Database=administration"
     Private Db As String
     ' Keys of the rows a test starts from (the program's key columns hold GUIDs).
@@ -20,33 +17,6 @@ Public Class JobsFamiliesTests
     Private Const ChildGuid As String = "9f4c2a1e-0000-4000-8000-00000000c001"
     Private Const ImmGuid As String = "9f4c2a1e-0000-4000-8000-00000000d001"
 
-    ' Handles each modal window (message boxes, dialogs, the report viewer) from its own loop.
-    Private Class ModalHandler
-        Implements IDisposable
-        Private ReadOnly timer As New Timer With {.Interval = 100}
-
-        Public Sub New(action As Action(Of Form))
-            AddHandler timer.Tick, Sub()
-                                       timer.Stop()
-                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           action(f)
-                                       Next
-                                       timer.Start()
-                                   End Sub
-            timer.Start()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
-    ' Answers Yes where a message box asks, else closes it.
-    Private Shared Sub AnswerYes(f As Form)
-        Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
-        If yes IsNot Nothing Then yes.PerformClick() Else f.Close()
-    End Sub
-
     ' The rows a report viewer shows, as "column=value" texts.
     Private Shared Function Shown(viewer As Form) As List(Of String)
         Dim grid = Descendants(viewer).OfType(Of DataGridView)().First()
@@ -54,65 +24,10 @@ Public Class JobsFamiliesTests
             Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) $"{grid.Columns(c.ColumnIndex).Name}={c.FormattedValue}"))).ToList()
     End Function
 
-    Private Shared Iterator Function Descendants(c As Control) As IEnumerable(Of Control)
-        For Each child As Control In c.Controls
-            Yield child
-            For Each d In Descendants(child)
-                Yield d
-            Next
-        Next
-    End Function
-
-    Private Shared Sub Execute(connection As String, ParamArray sql As String())
-        Using conn As New MySqlConnection(connection)
-            conn.Open()
-            For Each s In sql
-                Using cmd As New MySqlCommand(s, conn)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-    End Sub
-
-    Private Shared Function Scalar(sql As String, Optional connection As String = Nothing) As Object
-        Using conn As New MySqlConnection(If(connection, gblConnectionString))
-            conn.Open()
-            Using cmd As New MySqlCommand(sql, conn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     ' A new centre as the first start makes it, with the Kindy class and its Full day session.
     Private Sub NewCentre(name As String)
         Db = "evnefen_jobsfamilies_" & name
-        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
-        gblXMLDB = New XMLDBNEW
-        Using modal As New ModalHandler(Sub(f)
-                                            If TypeOf f Is frmNewCentreDetails Then
-                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
-                                                find("txtCentreName").Text = "Sunny Hill Kindy"
-                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
-                                                find("txtUserFirstname").Text = "Grace"
-                                                find("txtUserSurname").Text = "Admin"
-                                                find("txtLoginName").Text = "grace"
-                                                find("txtLoginPassword").Text = "secret1"
-                                                find("txtLoginPasswordConfirm").Text = "secret1"
-                                                CType(find("butOK"), Button).PerformClick()
-                                            Else
-                                                f.Close()
-                                            End If
-                                        End Sub),
-              form As New frmSetMySQLConnection()
-            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
-        End Using
-        Using modal As New ModalHandler(Sub(f) f.Close())
-            If Not clsCentreDetails.RefreshCentreDetails() Then
-                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
-                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
-            End If
-        End Using
+        SetUpCentre(Db)
         Assert.True(clsCentreDetails.RefreshCentreDetails())
         CentreSettingsManager.Initialise()
         Execute(gblConnectionString,
@@ -379,6 +294,65 @@ Public Class JobsFamiliesTests
             form.btnPrint.PerformClick()
         End Using
         Assert.Equal($"FamilyName=PATEL Priya|ChildName=PATEL Asha|BPayCode={code}", Assert.Single(list))
+    End Sub
+
+    <Fact>
+    Public Sub J14_DeletingChildrenHidesOnlyTheTickedChild()
+        NewCentre("delchild")
+        AddFamily(FamilyGuid, "Able", "Jo")
+        Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Amy', 'Able', 1), (UUID(), '{FamilyGuid}', 'Ben', 'Baker', 1)")
+        Using form As New frmGlobalDeleteChildren(), modal As New ModalHandler(AddressOf AnswerYes)
+            form.Show()
+            Assert.Equal(2, form.GridEX1.RowCount)
+            form.GridEX1.GetRow(1).Cells("Selected").Value = True
+            form.butDelete.PerformClick()
+        End Using
+        Assert.Equal("Able", Scalar("Select group_concat(Surname) From Children Where Visible = True"))
+    End Sub
+
+    <Fact>
+    Public Sub J10_TheGlobalLookupFindsAChildByAParentsNameAndMakesItTheCurrentChild()
+        NewCentre("lookup")
+        Dim brown = Guid.NewGuid().ToString()
+        AddFamily(FamilyGuid, "Nguyen", "Anh")
+        AddFamily(brown, "Brown", "Bob")
+        Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Minh', 'Tran', 1), (UUID(), '{brown}', 'Ben', 'Brown', 1)")
+        gblChildGuid = Guid.Empty
+        Using form As New frmGlobalLookup()
+            form.Show()
+            form.txtSearch.Text = "nguyen"
+            form.butSearch.PerformClick()
+            Assert.Equal(1, form.DataGridView1.Rows.Count)
+            form.butSelect.PerformClick()
+        End Using
+        Assert.Equal(New Guid(ChildGuid), gblChildGuid)
+    End Sub
+
+    <Fact>
+    Public Sub J10_AChildCopiedToANewCentreTakesItsFamilyAlongOnce()
+        ' The new centre, made by its own first start.
+        Const Target As String = Server & ";Database=evnefen_jfcopy"
+        SetUpCentre("evnefen_jfcopy")
+        Dim targetCentre = clsCentreDetails.CentreGUID
+        Try
+            NewCentre("copy")
+            AddFamily(FamilyGuid, "Tran", "Van")
+            Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Minh', 'Tran', 1)")
+            Using form As New frmCopyToNewCentre()
+                form.ChildGuidToBeCopied = ChildGuid
+                form.Show()
+                Assert.Equal("Minh Tran", form.lblChild.Text)
+                ' Its connection, typed where the user default "CentreConnectionString" fills it in.
+                form.txtConnection.Text = Target
+                form.butCopy.PerformClick()
+                Assert.Equal("Child copied to the new centre", form.lblResult.Text)
+                form.butCopy.PerformClick()
+                Assert.Equal("Child already exists at the new centre", form.lblResult.Text)
+            End Using
+            Assert.Equal($"{targetCentre}|{targetCentre}|Minh|1", Scalar("Select concat_ws('|', f.CentreGuid, c.CentreGuid, c.FirstName, count(*)) From Children c Join Families f On f.FamilyGuid = c.FamilyGuid", Target))
+        Finally
+            Execute(Server, "DROP DATABASE IF EXISTS evnefen_jfcopy")
+        End Try
     End Sub
 
     <Fact>

@@ -1,91 +1,30 @@
 Imports EVNEFEN
-Imports Janus.Windows.GridEX
-Imports MySql.Data.MySqlClient
 
 ' Centre setup lists, database tools, recycle bin and global changes (JOBS.md J06-J08, J13, J14),
-' through the screens on a scratch database of their own.
+' through the screens, each on a centre of its own made by the program's setup.
 <Collection("Program database")>
 Public Class JobsListsTests
     Implements IDisposable
 
-    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
-    Private Const Db As String = "evnefen_jobslists_tests"
+    Private Db As String
 
-    ' Columns as the program's create routines make them.
-    Private Shared ReadOnly Tables As String() = {
-        "CustomReports (CustomReportsGuid VarChar(50) PRIMARY KEY, Name VarChar(50), FirstColumn VarChar(50), FirstColumnWidth Decimal(10,4), RowHeight Decimal(10,4), Heading1 VarChar(50), Heading2 VarChar(50), Heading3 VarChar(50), Heading4 VarChar(50), Heading5 VarChar(50), Heading6 VarChar(50), Heading7 VarChar(50), Heading8 VarChar(50), Width1 Decimal(10,4), Width2 Decimal(10,4), Width3 Decimal(10,4), Width4 Decimal(10,4), Width5 Decimal(10,4), Width6 Decimal(10,4), Width7 Decimal(10,4), Width8 Decimal(10,4))",
-        "Families (FamilyGuid VarChar(50) PRIMARY KEY, ID Integer, GuardiansSurname VarChar(50), GuardiansFirstName VarChar(50), Visible TinyInt(1) DEFAULT 0)",
-        "Children (ChildrenGuid VarChar(50) PRIMARY KEY, ID Integer, FamilyGuid VarChar(50), FirstName VarChar(50), Surname VarChar(50), Visible TinyInt(1) DEFAULT 0)",
-        "Classifications (ClassificationsGuid VarChar(50) PRIMARY KEY, TypeID Integer, Code VarChar(12), Name VarChar(50), Text1 VarChar(50), Text2 VarChar(50), Visible TinyInt(1) DEFAULT 0)",
-        "ThirdParties (thirdPartiesGuid VarChar(50) PRIMARY KEY, ID Integer, Title VarChar(50), FirstName VarChar(50), Surname VarChar(50), Street VarChar(50), SuburbGuid VarChar(50), MobilePhone VarChar(50), Organisation VarChar(50), Email VarChar(50))",
-        "AccountTransactions (AccountTransactionsGuid VarChar(50) PRIMARY KEY, ThirdPartyGuid VarChar(50))",
-        "Sessions (SessionsGuid VarChar(50) PRIMARY KEY, ClassGuid VarChar(50), Name VarChar(50), Hours Decimal(10,4), Cost Decimal(10,4), Start DateTime, Finish DateTime, Visible TinyInt(1) DEFAULT 0)",
-        "Child_Immunisations (Child_ImmunisationsGuid VarChar(50) PRIMARY KEY, ChildGuid VarChar(50), ClassificationGuid VarChar(50), ImmunisationStatus VarChar(50))",
-        "List (ListGuid VarChar(50) PRIMARY KEY, ID Integer, Name VarChar(50), Type Integer)"}
-
-    Private Shared Sub Execute(connection As String, ParamArray sql As String())
-        Using conn As New MySqlConnection(connection)
-            conn.Open()
-            For Each s In sql
-                Using cmd As New MySqlCommand(s, conn)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-    End Sub
-
-    Private Shared Function Scalar(sql As String) As Object
-        Using conn As New MySqlConnection(gblConnectionString)
-            conn.Open()
-            Using cmd As New MySqlCommand(sql, conn)
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    Private Shared Sub UseDatabase(ParamArray rows As String())
-        Execute(Server, $"DROP DATABASE IF EXISTS {Db}", $"CREATE DATABASE {Db}")
-        gblConnectionString = $"{Server};Database={Db}"
-        Execute(gblConnectionString, Tables.Select(Function(t) "CREATE TABLE " & t).ToArray())
+    ' A new centre as the first start makes it.
+    Private Sub NewCentre(name As String, ParamArray rows As String())
+        Db = "evnefen_jobslists_" & name
+        SetUpCentre(Db)
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
         If rows.Length > 0 Then Execute(gblConnectionString, rows)
-        gblXMLDB = New XMLDBNEW With {.DatabaseName = Db}
-        gblDBConnector = New MySqlDB(gblXMLDB)
-        clsCentreDetails.CentreGUID = "centre-1"
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
+        DropCentre(Db)
     End Sub
-
-    ' Closes the message box a job ends with, from inside its own modal loop.
-    Private Shared Function ClosingMessageBoxes() As Timer
-        Dim closer As New Timer With {.Interval = 100}
-        AddHandler closer.Tick, Sub()
-                                    For Each box In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToList()
-                                        box.Close()
-                                    Next
-                                End Sub
-        closer.Start()
-        Return closer
-    End Function
-
-    ' Answers Yes to the question a job asks, from inside its own modal loop.
-    Private Shared Function AnsweringYes() As Timer
-        Dim answerer As New Timer With {.Interval = 100}
-        AddHandler answerer.Tick, Sub()
-                                      For Each box In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToList()
-                                          box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick()
-                                      Next
-                                  End Sub
-        answerer.Start()
-        Return answerer
-    End Function
 
     <Fact>
     Public Sub AThirdPartyEnteredHereCanBeDeleted()
-        UseDatabase("INSERT INTO ThirdParties (thirdPartiesGuid, FirstName, Organisation) VALUES ('t1', 'Kim', 'Dept of Education')")
+        NewCentre("thirdparty", "INSERT INTO ThirdParties (thirdPartiesGuid, FirstName, Organisation) VALUES (UUID(), 'Kim', 'Dept of Education')")
 
-        Using form As New frmThirdPartyDetails(), answerer = AnsweringYes()
+        Using form As New frmThirdPartyDetails(), modal As New ModalHandler(AddressOf AnswerYes)
             form.Show()
             ' Row 0 is the blank row that stands for a new organisation.
             form.grdThirdParties.Rows(1).Selected = True
@@ -96,9 +35,9 @@ Public Class JobsListsTests
 
     <Fact>
     Public Sub AFamilyListNamedInItsGridIsSavedAndShownAgain()
-        UseDatabase("INSERT INTO List (ListGuid, Type) VALUES ('l1', 1)")
+        NewCentre("familylist", "INSERT INTO List (ListGuid, Type) VALUES (UUID(), 1)")
 
-        Using form As New frmFamilyList(), closer = ClosingMessageBoxes()
+        Using form As New frmFamilyList(), modal As New ModalHandler(Sub(f) f.Close())
             form.Show()
             form.cmbListType.SelectedIndex = 0   ' Statement lists
             Dim grid = form.dgvList
@@ -116,9 +55,7 @@ Public Class JobsListsTests
 
     <Fact>
     Public Sub TheFirstCustomRollSetupIsSavedOnANewDatabase()
-        UseDatabase()
-        ' The key trigger the program gives every table.
-        gblDBConnector.CreateTrigger("CustomReports", "CustomReportsGuid")
+        NewCentre("customroll")
 
         Using form As New frmCustomRollSetup()
             form.Show()
@@ -131,25 +68,27 @@ Public Class JobsListsTests
 
     <Fact>
     Public Sub FileCleanupFindsAndDeletesAChildWhoseFamilyIsGone()
-        UseDatabase("INSERT INTO Families (FamilyGuid, GuardiansSurname, Visible) VALUES ('f1', 'Nguyen', 1)",
-                    "INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('c1', 'f1', 'Minh', 'Tran', 1), ('c2', 'gone', 'Ben', 'Brown', 1)")
+        Dim family = Guid.NewGuid().ToString(), minh = Guid.NewGuid().ToString(), ben = Guid.NewGuid().ToString()
+        NewCentre("cleanup", $"INSERT INTO Families (FamilyGuid, GuardiansSurname, Visible) VALUES ('{family}', 'Nguyen', 1)",
+                  $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{minh}', '{family}', 'Minh', 'Tran', 1), ('{ben}', UUID(), 'Ben', 'Brown', 1)")
 
         Using form As New frmFileCleanup()
             form.Show()
             form.TabControl1.SelectedTab = form.tpOrphans
             form.butOrphanChildren.PerformClick()
             Assert.Equal(1, form.GridEX1.RowCount)
-            Assert.Equal("c2", form.GridEX1.GetRow(0).Cells("PrimaryGuid").Value)
+            Assert.Equal(ben, form.GridEX1.GetRow(0).Cells("PrimaryGuid").Value)
             form.GridEX1.GetRow(0).Cells("Selected").Value = True
             form.butDeleteChildren.PerformClick()
         End Using
-        Assert.Equal("c1", Scalar("Select group_concat(ChildrenGuid) From Children"))
+        Assert.Equal(minh, Scalar("Select group_concat(ChildrenGuid) From Children"))
     End Sub
 
     <Fact>
     Public Sub ADeletedSessionCanBeTickedAndRestored()
-        UseDatabase("INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible) VALUES ('k1', 1, 'BAB', 'Babies', 1)",
-                    "INSERT INTO Sessions (SessionsGuid, ClassGuid, Name, Visible) VALUES ('s1', 'k1', 'Full Day', 1), ('s2', 'k1', 'Half Day', 0)")
+        Dim babies = Guid.NewGuid().ToString()
+        NewCentre("sessions", $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible) VALUES ('{babies}', 1, 'BAB', 'Babies', 1)",
+                  $"INSERT INTO Sessions (SessionsGuid, ClassGuid, Name, Visible) VALUES (UUID(), '{babies}', 'Full Day', 1), (UUID(), '{babies}', 'Half Day', 0)")
 
         Using form As New frmRestoreDeletedSessions()
             form.Show()
@@ -166,13 +105,48 @@ Public Class JobsListsTests
 
     <Fact>
     Public Sub ImmunisationResetRemovesEveryChildsDetails()
-        UseDatabase("INSERT INTO Child_Immunisations (Child_ImmunisationsGuid, ChildGuid, ImmunisationStatus) VALUES ('i1', 'c1', 'Yes'), ('i2', 'c2', 'N/A')")
+        NewCentre("immreset", "INSERT INTO Child_Immunisations (Child_ImmunisationsGuid, ChildGuid, ImmunisationStatus) VALUES (UUID(), UUID(), 'Yes'), (UUID(), UUID(), 'N/A')")
 
-        Using form As New frmGlobalImmunisationReset(), closer = ClosingMessageBoxes()
+        Using form As New frmGlobalImmunisationReset(), modal As New ModalHandler(Sub(f) f.Close())
             form.Show()
             form.txtRemove.Text = "remove details"
             form.butRemoveDetails.PerformClick()
         End Using
         Assert.Equal(0L, Scalar("Select Count(*) From Child_Immunisations"))
+    End Sub
+
+    <Fact>
+    Public Sub J06_AReligionAddedOnItsCodeFormIsInTheChildScreensReligionList()
+        NewCentre("religion")
+        ' The codes as frmClassificationCodes hands them to its code forms.
+        Dim ds As New DataSet()
+        ds.Tables.Add(gblDBConnector.GetDataTable("Select * from Classifications where TypeID = 2 and Visible = true order by Name"))
+        ds.Tables(0).TableName = "Classifications"
+        Using form As New frmReligion(ds)
+            form.Show()
+            form.txtShortCode.Text = "BUD"
+            form.txtDescription.Text = "Buddhism"
+            form.btnSave.PerformClick()
+            Assert.Equal(DialogResult.OK, form.DialogResult)
+        End Using
+        ' The query the child screen fills its religion list with.
+        Assert.Contains("Buddhism", gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name FROM Classifications WHERE TypeID = 2 and Visible = True ORDER BY Name").AsEnumerable().Select(Function(r) r("Name").ToString()))
+    End Sub
+
+    <Fact>
+    Public Sub J07_TheClassListShowsTheSessionsOfTheClassAndDeletingAClassHidesItsSessions()
+        Dim babies = Guid.NewGuid().ToString(), toddlers = Guid.NewGuid().ToString(), full = Guid.NewGuid().ToString()
+        NewCentre("classes", $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible) VALUES ('{babies}', 1, 'BAB', 'Babies', 1), ('{toddlers}', 1, 'TOD', 'Toddlers', 1), (UUID(), 2, 'NONE', 'No religion', 1)",
+                  $"INSERT INTO Sessions (SessionsGuid, ClassGuid, Name, Visible) VALUES (UUID(), '{babies}', 'Full Day', 1), (UUID(), '{babies}', 'Half Day', 1), ('{full}', '{toddlers}', 'Full Day', 1)")
+        Using form As New frmClassList()
+            form.Show()
+            Assert.Equal(2, form.dgvClasses.Rows.Count)
+            Assert.Equal(2, form.dgvSessions.Rows.Count)
+            form.btnDeleteClass.PerformClick()
+            Assert.Equal(1, form.dgvClasses.Rows.Count)
+            Assert.Equal(1, form.dgvSessions.Rows.Count)
+        End Using
+        Assert.Equal(toddlers, Scalar("Select group_concat(ClassificationsGuid) From Classifications Where TypeID = 1 And Visible = True"))
+        Assert.Equal(full, Scalar("Select group_concat(SessionsGuid) From Sessions Where Visible = True"))
     End Sub
 End Class

@@ -12,51 +12,17 @@ Imports Newtonsoft.Json.Linq
 Public Class JobsStateTests
     Implements IDisposable, IClassFixture(Of StandInServers)
 
-    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
     Private Db As String
     Private Agreement As String
     Private ClassGuid, SessionGuid, FamilyGuid, ChildGuid, ProgramGuid As String
     Private ReadOnly Messages As New List(Of String)
 
-    ' Runs on each modal window (message boxes, the new centre form, report viewers) inside its
-    ' own loop.
-    Private Class ModalHandler
-        Implements IDisposable
-        Private ReadOnly timer As New Timer With {.Interval = 100}
-
-        Public Sub New(action As Action(Of Form))
-            AddHandler timer.Tick, Sub()
-                                       timer.Stop()
-                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           action(f)
-                                       Next
-                                       timer.Start()
-                                   End Sub
-            timer.Start()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
     Private Function CloseAndKeep() As ModalHandler
         Return New ModalHandler(Sub(f)
-                                    Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+                                    Messages.Add(f.Text & ": " & MessageText(f))
                                     f.Close()
                                 End Sub)
     End Function
-
-    Private Shared Sub Execute(connection As String, ParamArray sql As String())
-        Using conn As New MySqlConnection(connection)
-            conn.Open()
-            For Each s In sql
-                Using cmd As New MySqlCommand(s, conn)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-    End Sub
 
     Private Shared Function Value(sql As String) As Object
         Return gblDBConnector.GetSQLValue(sql)
@@ -78,33 +44,7 @@ Public Class JobsStateTests
     ' Mondays and Tuesdays of weeks 2640 and 2641, and the P001 program from 9:00 to 16:00.
     Private Sub NewCentre(name As String, Optional state As String = "QLD")
         Db = "evnefen_jobsstate_" & name
-        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
-        gblXMLDB = New XMLDBNEW
-        Using modal As New ModalHandler(Sub(f)
-                                            If TypeOf f Is frmNewCentreDetails Then
-                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
-                                                find("txtCentreName").Text = "Wattle Kindy"
-                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
-                                                find("txtUserFirstname").Text = "Ann"
-                                                find("txtUserSurname").Text = "Lee"
-                                                find("txtLoginName").Text = "ann"
-                                                find("txtLoginPassword").Text = "wattle1"
-                                                find("txtLoginPasswordConfirm").Text = "wattle1"
-                                                CType(find("butOK"), Button).PerformClick()
-                                            Else
-                                                f.Close()
-                                            End If
-                                        End Sub),
-              form As New frmSetMySQLConnection()
-            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
-        End Using
-        Using modal As New ModalHandler(Sub(f) f.Close())
-            If Not clsCentreDetails.RefreshCentreDetails() Then
-                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
-                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
-            End If
-        End Using
+        SetUpCentre(Db)
         Agreement = (DateTime.UtcNow.Ticks Mod 10000000000L).ToString("0000000000")
         Dim suburb = Guid.NewGuid().ToString()
         ClassGuid = Guid.NewGuid().ToString()
@@ -165,8 +105,7 @@ Public Class JobsStateTests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Db IsNot Nothing Then Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
+        DropCentre(Db)
     End Sub
 
     <Fact>
@@ -380,7 +319,7 @@ Public Class JobsStateTests
                                                 saved.Add(named.Text)
                                                 f.BeginInvoke(New MethodInvoker(AddressOf save.PerformClick))
                                             Else
-                                                Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+                                                Messages.Add(f.Text & ": " & MessageText(f))
                                                 f.Close()
                                             End If
                                         End Sub)
