@@ -216,6 +216,7 @@ namespace Servers
             if (path.StartsWith("/childcare/ccms/")) return "ccms";
             if (path.StartsWith("/v3/mail/")) return "sendgrid";
             if (path.StartsWith("/v1/Account/")) return "plivo";
+            if (path.StartsWith("/v2/billing/")) return "ezypay";
             if (request.Headers["SOAPAction"] != null || request.ContentType.Contains("xml")) return "soap";
             return "vendor";
         }

@@ -296,11 +296,7 @@ Public Class JobsAccountsTests
                 $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezidebit', 'digitalkey', '{key}')",
                 $"UPDATE Families SET EziDebit = 1, GuardiansStreet = '1 Main St' WHERE FamilyGuid = '{FamilyGuid}'")
         Assert.True(clsCentreDetails.RefreshCentreDetails())
-        Try
-            Bootstrap.RegisterPaymentGateways()
-        Catch ex As Exception When frmMDIParent.Instance Is Nothing OrElse Not frmMDIParent.Instance.IsHandleCreated
-            ' Registered; only the main window's menu, not open here, is left to refresh.
-        End Try
+        RegisterGateways()
         Return key
     End Function
 

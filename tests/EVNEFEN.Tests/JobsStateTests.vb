@@ -289,10 +289,7 @@ Public Class JobsStateTests
         Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'",
                 "INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'wattle'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'ann'), ('ezypay', 'password', 'wattle1'), ('ezypay', 'merchant-id', 'm-1')")
         Assert.True(clsCentreDetails.RefreshCentreDetails())
-        Try
-            Bootstrap.RegisterPaymentGateways()
-        Catch ex As Exception When frmMDIParent.Instance Is Nothing OrElse Not frmMDIParent.Instance.IsHandleCreated
-        End Try
+        RegisterGateways()
         Dim gateway = Bootstrap.GetCurrentPaymentGateway()
         Dim request As New DordaNia.Services.PaymentGateways.Primitives.PaymentRequest With {.CustomerId = FamilyGuid, .GatewayCustomerId = "lee-" & Agreement}
         request.AddItem(New DordaNia.Services.PaymentGateways.Primitives.PaymentRequestItem With {.Amount = 100, .ReferenceCode = ChildGuid})
@@ -301,7 +298,7 @@ Public Class JobsStateTests
         Assert.True(invoice.WasSuccessful, invoice.ErrorReason)
         Using client As New Net.Http.HttpClient()
             Dim settled = New JObject From {{"status", "settled"}, {"transactions", New JArray(New JObject From {{"invoice", invoice.Result.Id}, {"customer", "lee-" & Agreement}, {"amount", 100}})}}
-            Assert.True(client.PostAsync("https://api-global.ezypay.com/v2/billing/settlements", New Net.Http.StringContent(settled.ToString(), Text.Encoding.UTF8, "application/json")).Result.IsSuccessStatusCode)
+            Assert.True(client.PostAsync("http://127.0.0.1:8790/v2/billing/settlements", New Net.Http.StringContent(settled.ToString(), Text.Encoding.UTF8, "application/json")).Result.IsSuccessStatusCode)
         End Using
 
         Dim folder = Path.Combine(Path.GetTempPath(), Db)

@@ -157,6 +157,15 @@ Public Module ProgramDatabase
         Bootstrap.RegisterDependencyInjection()
     End Sub
 
+    ' The payment gateways registered as the program registers them (at its start, on saving the
+    ' centre details): under the main window, whose menu then shows the centre's gateway.
+    Public Sub RegisterGateways()
+        Using main As New frmMDIParent()
+            Assert.NotEqual(IntPtr.Zero, main.Handle)
+            Bootstrap.RegisterPaymentGateways()
+        End Using
+    End Sub
+
     ' The mails the sink kept since the time given.
     Public Function MailsSince(since As Date) As String()
         Return New DirectoryInfo(Path.Combine(StandInServers.DataDir, "mail")).GetFiles("*.eml").Where(Function(f) f.LastWriteTime >= since).
