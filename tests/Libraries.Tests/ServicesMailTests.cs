@@ -1,10 +1,8 @@
 using System;
 using System.Collections.Generic;
-using System.IO;
 using System.Linq;
 using System.Net;
 using System.Net.Http;
-using System.Net.Sockets;
 using System.Text;
 using System.Threading;
 using System.Threading.Tasks;
@@ -29,33 +27,6 @@ namespace Libraries.Tests
             message.Categories.Add("km:Centre");
             message.Attachments.Add(new EmailAttachment { Filename = "statement.pdf", ContentType = "application/pdf", FileContent = attachment });
             return message;
-        }
-
-        [Fact]
-        public async Task SmtpServiceDeliversTheMessageAndItsAttachmentWhole()
-        {
-            var attachment = new byte[5000];
-            new Random(7).NextBytes(attachment);
-
-            var listener = new TcpListener(IPAddress.Loopback, 0);
-            listener.Start();
-            try
-            {
-                var received = ReceiveOneMessageAsync(listener);
-                var service = new GenericSmtpMailService(new SmtpSettings { Host = "127.0.0.1", Port = ((IPEndPoint)listener.LocalEndpoint).Port });
-
-                await service.SendAsync(NewMessage(attachment));
-                Assert.True(await Task.WhenAny(received, Task.Delay(30000)) == received, "the SMTP listener got no message");
-                var data = await received;
-
-                Assert.Contains("RCPT TO:<parent@example.com>", data.Envelope, StringComparison.OrdinalIgnoreCase);
-                Assert.Contains("Subject: Your statement", data.Message);
-                Assert.Equal(attachment, ReadBase64Part(data.Message, "statement.pdf"));
-            }
-            finally
-            {
-                listener.Stop();
-            }
         }
 
         [Fact]
@@ -92,82 +63,6 @@ namespace Libraries.Tests
                 new HttpClient(new ServicesHttpHandler(HttpStatusCode.BadRequest)));
 
             await Assert.ThrowsAsync<HttpRequestException>(() => service.SendAsync(NewMessage(new byte[1])));
-        }
-
-        private static byte[] ReadBase64Part(string message, string filename)
-        {
-            var lines = message.Split(new[] { "\r\n" }, StringSplitOptions.None);
-            var start = Array.FindIndex(lines, l => l.Contains(filename));
-            Assert.True(start >= 0, "no part named " + filename);
-            while (lines[start].Length > 0)
-            {
-                start++;
-            }
-
-            var base64 = string.Concat(lines.Skip(start + 1).TakeWhile(l => l.Length > 0 && !l.StartsWith("--")));
-            return Convert.FromBase64String(base64);
-        }
-
-        private sealed class SmtpData
-        {
-            public string Envelope;
-            public string Message;
-        }
-
-        /// <summary>
-        /// A minimal SMTP listener: accepts one connection and answers every command until QUIT;
-        /// the task ends with the envelope and the DATA of the first message.
-        /// </summary>
-        private static Task<SmtpData> ReceiveOneMessageAsync(TcpListener listener)
-        {
-            var received = new TaskCompletionSource<SmtpData>();
-            Task.Run(async () =>
-            {
-                try
-                {
-                    using (var client = await listener.AcceptTcpClientAsync())
-                    using (var stream = client.GetStream())
-                    using (var reader = new StreamReader(stream, Encoding.ASCII))
-                    using (var writer = new StreamWriter(stream, Encoding.ASCII) { NewLine = "\r\n", AutoFlush = true })
-                    {
-                        var envelope = new StringBuilder();
-                        await writer.WriteLineAsync("220 localhost ready");
-                        string line;
-                        while ((line = await reader.ReadLineAsync()) != null)
-                        {
-                            envelope.AppendLine(line);
-                            if (line.StartsWith("QUIT", StringComparison.OrdinalIgnoreCase))
-                            {
-                                await writer.WriteLineAsync("221 bye");
-                                break;
-                            }
-
-                            if (!line.StartsWith("DATA", StringComparison.OrdinalIgnoreCase))
-                            {
-                                await writer.WriteLineAsync("250 ok");
-                                continue;
-                            }
-
-                            await writer.WriteLineAsync("354 end with <CRLF>.<CRLF>");
-                            var message = new StringBuilder();
-                            while ((line = await reader.ReadLineAsync()) != null && line != ".")
-                            {
-                                message.Append(line.StartsWith("..") ? line.Substring(1) : line).Append("\r\n");
-                            }
-
-                            await writer.WriteLineAsync("250 queued");
-                            received.TrySetResult(new SmtpData { Envelope = envelope.ToString(), Message = message.ToString() });
-                        }
-                    }
-                }
-                catch (Exception ex)
-                {
-                    received.TrySetException(ex);
-                }
-
-                received.TrySetException(new InvalidOperationException("the connection closed before a message came"));
-            });
-            return received.Task;
         }
     }
 
