@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports EVNEFEN
-Imports MySql.Data.MySqlClient
 
 ' The accounts and payments jobs (J21 to J24, J35), each on a centre of its own: the database, its
 ' tables and the first centre made by the program's setup, then a class, a session, a family with
@@ -18,15 +17,7 @@ Public Class JobsAccountsTests
     Private ReadOnly Messages As New List(Of String)
 
     Private Function CloseAndKeep() As ModalHandler
-        Return New ModalHandler(Sub(f)
-                                    Dim text = MessageText(f)
-                                    Messages.Add(f.Text & ": " & If(text <> "", text, String.Join(" ", Descendants(f).Select(Function(c) c.Text)).Trim()))
-                                    f.Close()
-                                End Sub)
-    End Function
-
-    Private Shared Function Rows(sql As String) As DataRow()
-        Return gblDBConnector.GetDataTable(sql).Rows.Cast(Of DataRow).ToArray()
+        Return KeepAndClose(Messages)
     End Function
 
     ' A new centre as the first start makes it, in week 2611, with the Koalas class and its Full

@@ -1,7 +1,6 @@
 Imports System.Reflection
 Imports System.Threading.Tasks
 Imports EVNEFEN
-Imports MySql.Data.MySqlClient
 
 ' The bookings and attendance jobs (J15 to J20), each on a centre of its own: the database, its
 ' tables and the first centre made by the program's setup, then a class, a session, a family and
@@ -19,15 +18,7 @@ Public Class JobsBookingsTests
     Private ReadOnly Messages As New List(Of String)
 
     Private Function CloseAndKeep() As ModalHandler
-        Return New ModalHandler(Sub(f)
-                                    ' Mono's message box draws its text itself and keeps it in a field.
-                                    Messages.Add(f.Text & ": " & MessageText(f))
-                                    f.Close()
-                                End Sub)
-    End Function
-
-    Private Shared Function Rows(sql As String) As DataRow()
-        Return gblDBConnector.GetDataTable(sql).Rows.Cast(Of DataRow).ToArray()
+        Return KeepAndClose(Messages)
     End Function
 
     ' A new centre as the first start makes it (frmSetMySQLConnection, frmNewCentreDetails, then

@@ -1,8 +1,5 @@
-Imports System.Net.Http
 Imports System.Reflection
-Imports System.Security.Cryptography
 Imports EVNEFEN
-Imports MySql.Data.MySqlClient
 Imports Newtonsoft.Json.Linq
 
 ' The CCS money screens (JOBS.md J32: payments, return fee reductions, estimates, the estimator, the
@@ -47,15 +44,7 @@ Public Class JobsCcsFinanceTests
                 $"INSERT INTO Children (ChildrenGuid, FamilyGuid, Surname, FirstName, DOB, CRN, Visible, ChildEstimatedPercentage, ChildEstimatedHours) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Nguyen', 'Ava', '2021-05-01', '222222222B', 1, 85, 72)",
                 $"INSERT INTO CCSEnrolments (CCSEnrolmentsGuid, childGuid, enrolmentID, OccurrenceNumber, arrangementType, arrangementStartDate, sessionIndicator, latestStatus, childFirstName, childLastName, childCRN, IsInactiveInKm) " &
                 $"VALUES ('{EnrolmentGuid}', '{ChildGuid}', '5000000032', 1, 'CWA', '2026-11-02', 'R', 'CONFIR', 'Ava', 'Nguyen', '222222222B', 0)")
-        Using rsa As New RSACryptoServiceProvider(2048)
-            clsCentreDetails.CCSRSAPrivateKeyXML = rsa.ToXmlString(True)
-        End Using
-        clsCentreDetails.CCSPRODAOrgId = "6000000006"
-        clsCentreDetails.CCSDeviceName = "jobs-ccs-finance-device"
-        clsCentreDetails.CCSProviderId = ProviderId
-        clsCentreDetails.CCSServiceID = ServiceId
-        clsCentreDetails.CCSLoginPersonnelId = "1000000001"
-        Bootstrap.RegisterDependencyInjection()
+        CcsDevice(ProviderId, ServiceId)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

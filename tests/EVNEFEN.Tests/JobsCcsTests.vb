@@ -1,8 +1,6 @@
 Imports System.Net.Http
 Imports System.Reflection
-Imports System.Security.Cryptography
 Imports EVNEFEN
-Imports MySql.Data.MySqlClient
 Imports Newtonsoft.Json.Linq
 
 ' The CCS screens (JOBS.md J25 to J34) on a centre of its own made by the program's setup, with a
@@ -43,17 +41,9 @@ Public Class JobsCcsTests
                 $"INSERT INTO Sessions (SessionsGuid, Name, ClassGuid, Start, Finish, Hours, Cost, Visible) VALUES ('{SessionGuid}', 'Long Day', '{ClassGuid}', '2026-01-01 09:00', '2026-01-01 17:00', 8, 120, 1)",
                 $"INSERT INTO Families (FamilyGuid, GuardiansSurname, GuardiansFirstName, GuardiansDOB, CRN, Visible) VALUES ('{FamilyGuid}', 'Nguyen', 'Linh', '1990-02-01', '211111111A', 1)",
                 $"INSERT INTO Children (ChildrenGuid, FamilyGuid, Surname, FirstName, DOB, CRN, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Nguyen', 'Ava', '2021-05-01', '222222222B', 1)")
-        Using rsa As New RSACryptoServiceProvider(2048)
-            clsCentreDetails.CCSRSAPrivateKeyXML = rsa.ToXmlString(True)
-        End Using
-        clsCentreDetails.CCSPRODAOrgId = "6000000006"
-        clsCentreDetails.CCSDeviceName = "jobs-ccs-device"
-        clsCentreDetails.CCSProviderId = ProviderId
-        clsCentreDetails.CCSServiceID = ServiceId
-        clsCentreDetails.CCSLoginPersonnelId = "1000000001"
         clsCentreDetails.CCMSLoginID = "wattleccms"
         clsCentreDetails.CCMSPassword = "secret1"
-        Bootstrap.RegisterDependencyInjection()
+        CcsDevice(ProviderId, ServiceId)
     End Sub
 
     ' An enrolment of the child as the enrolments download keeps it.
@@ -339,6 +329,8 @@ Public Class JobsCcsTests
             roles.Rows.Add("MANCON", "Z16", "Manager", Date.Today)
             form.btnCCSAddUserToService.PerformClick()
             Assert.True(WaitFor(Function() $"{Scalar("Select CCSPersonnelId From UserDetails Where Login = 'kim'")}" <> ""))
+            ' Unbound first: Mono's grid raises SelectionChanged while the form is disposed.
+            CType(form.Controls.Find("dgvUsers", True).Single(), DataGridView).DataSource = Nothing
         End Using
         Dim personId = CStr(Scalar("Select CCSPersonnelId From UserDetails Where Login = 'kim'"))
         Dim personnel = StandInServers.Kept("ccs:/rest/ccs/v2.0/personnelprofiles").Single(Function(p) CStr(p("personID")) = personId)

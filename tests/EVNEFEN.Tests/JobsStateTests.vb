@@ -1,6 +1,4 @@
-Imports System.Reflection
 Imports EVNEFEN
-Imports MySql.Data.MySqlClient
 Imports Newtonsoft.Json.Linq
 
 ' The payment gateway, state funding and report jobs (J35 to J41), each on a centre of its own:
@@ -18,10 +16,7 @@ Public Class JobsStateTests
     Private ReadOnly Messages As New List(Of String)
 
     Private Function CloseAndKeep() As ModalHandler
-        Return New ModalHandler(Sub(f)
-                                    Messages.Add(f.Text & ": " & MessageText(f))
-                                    f.Close()
-                                End Sub)
+        Return KeepAndClose(Messages)
     End Function
 
     Private Shared Function Value(sql As String) As Object
@@ -309,8 +304,8 @@ Public Class JobsStateTests
         ' Each file dialog takes a path of this test's own and saves.
         Using modal As New ModalHandler(Sub(f)
                                             If Not seen.Add(f) Then Return
-                                            Dim named = All(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                            Dim save = All(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Save")
+                                            Dim named = Descendants(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                            Dim save = Descendants(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Save")
                                             If named IsNot Nothing AndAlso save IsNot Nothing Then
                                                 named.Text = Path.Combine(folder, $"report{saved.Count}.csv")
                                                 saved.Add(named.Text)
@@ -340,15 +335,6 @@ Public Class JobsStateTests
         Assert.Equal({"invoice,customer,amount", $"{invoice.Result.Id},lee-{Agreement},100"}, File.ReadAllLines(saved(1)))
     End Sub
 
-    Private Shared Iterator Function All(c As Control) As IEnumerable(Of Control)
-        For Each child As Control In c.Controls
-            Yield child
-            For Each grandchild In All(child)
-                Yield grandchild
-            Next
-        Next
-    End Function
-
     ' The 2023 acquittal screen: term 4 with P001, Mia and Tess validated, then submitted.
     <Fact>
     Public Sub J36_TheAcquittalScreenValidatesThenSubmitsATerm()
@@ -374,15 +360,7 @@ Public Class JobsStateTests
     <Fact>
     Public Sub J37_TheVouchersScreenSynchronisesSessionsFromCcs()
         NewCentre("vouchersync", "NSW")
-        Using rsa As New Security.Cryptography.RSACryptoServiceProvider(2048)
-            clsCentreDetails.CCSRSAPrivateKeyXML = rsa.ToXmlString(True)
-        End Using
-        clsCentreDetails.CCSPRODAOrgId = "6000000006"
-        clsCentreDetails.CCSDeviceName = "jobs-state-device"
-        clsCentreDetails.CCSProviderId = "190-60000006"
-        clsCentreDetails.CCSServiceID = "190-60000016"
-        clsCentreDetails.CCSLoginPersonnelId = "1000000001"
-        Bootstrap.RegisterDependencyInjection()
+        CcsDevice("190-60000006", "190-60000016")
         Using modal = CloseAndKeep(), form As New frmNSWVouchers()
             form.Show()
             form.TabNSWVouchers.SelectedTab = form.tabOutput

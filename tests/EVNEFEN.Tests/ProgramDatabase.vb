@@ -26,6 +26,13 @@ Public Class StandInServers
         Dim store = JObject.Parse(File.ReadAllText(Path.Combine(DataDir, "store.json")))
         Return If(TryCast(store(name), JArray), New JArray()).OfType(Of JObject)()
     End Function
+
+    ' A test's own call to the stand-ins (README: a kiosk key issued, a payment settled).
+    Public Shared Sub TestCall(path As String, json As String)
+        Using http As New Net.Http.HttpClient()
+            Assert.True(http.PostAsync("http://127.0.0.1:8790" & path, New Net.Http.StringContent(json)).Result.IsSuccessStatusCode)
+        End Using
+    End Sub
 End Class
 
 ' Runs the action on each modal window (message boxes, dialogs, report viewers) from inside its
@@ -121,6 +128,20 @@ Public Module ProgramDatabase
         Return $"{f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)}"
     End Function
 
+    ' Closes each modal window, keeping what it said: a message box its title and text, another
+    ' window its title and the text of its controls.
+    Public Function KeepAndClose(messages As List(Of String)) As ModalHandler
+        Return New ModalHandler(Sub(f)
+                                    Dim text = MessageText(f)
+                                    messages.Add(f.Text & ": " & If(text <> "", text, String.Join(" ", Descendants(f).Select(Function(c) c.Text)).Trim()))
+                                    f.Close()
+                                End Sub)
+    End Function
+
+    Public Function Rows(sql As String) As DataRow()
+        Return gblDBConnector.GetDataTable(sql).Rows.Cast(Of DataRow).ToArray()
+    End Function
+
     ' Answers Yes where a message box asks, else closes it.
     Public Sub AnswerYes(f As Form)
         Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
@@ -154,6 +175,20 @@ Public Module ProgramDatabase
         smtp.UpdateDefault()
         clsCentreDetails.EmailDefaultSettings = "MailService:Smtp"
         Bootstrap.RegisterEmailServices()
+        Bootstrap.RegisterDependencyInjection()
+    End Sub
+
+    ' The centre's PRODA device (a key of its own) and CCS identifiers, as the centre details hold
+    ' them, and the services registered as the program's start registers them.
+    Public Sub CcsDevice(providerId As String, serviceId As String)
+        Using rsa As New Security.Cryptography.RSACryptoServiceProvider(2048)
+            clsCentreDetails.CCSRSAPrivateKeyXML = rsa.ToXmlString(True)
+        End Using
+        clsCentreDetails.CCSPRODAOrgId = "6000000006"
+        clsCentreDetails.CCSDeviceName = "jobs-ccs-device"
+        clsCentreDetails.CCSProviderId = providerId
+        clsCentreDetails.CCSServiceID = serviceId
+        clsCentreDetails.CCSLoginPersonnelId = "1000000001"
         Bootstrap.RegisterDependencyInjection()
     End Sub
 
