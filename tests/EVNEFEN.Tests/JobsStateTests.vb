@@ -1,6 +1,4 @@
-Imports System.Reflection
 Imports EVNEFEN
-Imports MySql.Data.MySqlClient
 Imports Newtonsoft.Json.Linq
 
 ' The payment gateway, state funding and report jobs (J35 to J41), each on a centre of its own:
@@ -12,51 +10,14 @@ Imports Newtonsoft.Json.Linq
 Public Class JobsStateTests
     Implements IDisposable, IClassFixture(Of StandInServers)
 
-    Private Const Server As String = "Server=127.0.0.1;Uid=evnefen;Pwd=evnefen;SslMode=Disabled"
     Private Db As String
     Private Agreement As String
     Private ClassGuid, SessionGuid, FamilyGuid, ChildGuid, ProgramGuid As String
     Private ReadOnly Messages As New List(Of String)
 
-    ' Runs on each modal window (message boxes, the new centre form, report viewers) inside its
-    ' own loop.
-    Private Class ModalHandler
-        Implements IDisposable
-        Private ReadOnly timer As New Timer With {.Interval = 100}
-
-        Public Sub New(action As Action(Of Form))
-            AddHandler timer.Tick, Sub()
-                                       timer.Stop()
-                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           action(f)
-                                       Next
-                                       timer.Start()
-                                   End Sub
-            timer.Start()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
     Private Function CloseAndKeep() As ModalHandler
-        Return New ModalHandler(Sub(f)
-                                    Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
-                                    f.Close()
-                                End Sub)
+        Return KeepAndClose(Messages)
     End Function
-
-    Private Shared Sub Execute(connection As String, ParamArray sql As String())
-        Using conn As New MySqlConnection(connection)
-            conn.Open()
-            For Each s In sql
-                Using cmd As New MySqlCommand(s, conn)
-                    cmd.ExecuteNonQuery()
-                End Using
-            Next
-        End Using
-    End Sub
 
     Private Shared Function Value(sql As String) As Object
         Return gblDBConnector.GetSQLValue(sql)
@@ -78,33 +39,7 @@ Public Class JobsStateTests
     ' Mondays and Tuesdays of weeks 2640 and 2641, and the P001 program from 9:00 to 16:00.
     Private Sub NewCentre(name As String, Optional state As String = "QLD")
         Db = "evnefen_jobsstate_" & name
-        Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        gblXMLFileName = Path.Combine(Path.GetTempPath(), Db)
-        gblXMLDB = New XMLDBNEW
-        Using modal As New ModalHandler(Sub(f)
-                                            If TypeOf f Is frmNewCentreDetails Then
-                                                Dim find = Function(n As String) f.Controls.Find(n, True).Single()
-                                                find("txtCentreName").Text = "Wattle Kindy"
-                                                CType(find("cmbCentreType"), ComboBox).SelectedIndex = 0
-                                                find("txtUserFirstname").Text = "Ann"
-                                                find("txtUserSurname").Text = "Lee"
-                                                find("txtLoginName").Text = "ann"
-                                                find("txtLoginPassword").Text = "wattle1"
-                                                find("txtLoginPasswordConfirm").Text = "wattle1"
-                                                CType(find("butOK"), Button).PerformClick()
-                                            Else
-                                                f.Close()
-                                            End If
-                                        End Sub),
-              form As New frmSetMySQLConnection()
-            Assert.True(form.SetUpDatabase("127.0.0.1", Db, "evnefen", "evnefen"))
-        End Using
-        Using modal As New ModalHandler(Sub(f) f.Close())
-            If Not clsCentreDetails.RefreshCentreDetails() Then
-                Dim appType = GetType(Simple3Des).Assembly.GetType("EVNEFEN.My.MyApplication")
-                appType.GetMethod("CheckforUpdates", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Activator.CreateInstance(appType), {clsCentreDetails.DatabaseVersion})
-            End If
-        End Using
+        SetUpCentre(Db)
         Agreement = (DateTime.UtcNow.Ticks Mod 10000000000L).ToString("0000000000")
         Dim suburb = Guid.NewGuid().ToString()
         ClassGuid = Guid.NewGuid().ToString()
@@ -165,8 +100,7 @@ Public Class JobsStateTests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Db IsNot Nothing Then Execute(Server, $"DROP DATABASE IF EXISTS {Db}")
-        If gblXMLFileName IsNot Nothing Then File.Delete(gblXMLFileName & ".xml")
+        DropCentre(Db)
     End Sub
 
     <Fact>
@@ -351,10 +285,7 @@ Public Class JobsStateTests
         Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'",
                 "INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'wattle'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'ann'), ('ezypay', 'password', 'wattle1'), ('ezypay', 'merchant-id', 'm-1')")
         Assert.True(clsCentreDetails.RefreshCentreDetails())
-        Try
-            Bootstrap.RegisterPaymentGateways()
-        Catch ex As Exception When frmMDIParent.Instance Is Nothing OrElse Not frmMDIParent.Instance.IsHandleCreated
-        End Try
+        RegisterGateways()
         Dim gateway = Bootstrap.GetCurrentPaymentGateway()
         Dim request As New DordaNia.Services.PaymentGateways.Primitives.PaymentRequest With {.CustomerId = FamilyGuid, .GatewayCustomerId = "lee-" & Agreement}
         request.AddItem(New DordaNia.Services.PaymentGateways.Primitives.PaymentRequestItem With {.Amount = 100, .ReferenceCode = ChildGuid})
@@ -363,7 +294,7 @@ Public Class JobsStateTests
         Assert.True(invoice.WasSuccessful, invoice.ErrorReason)
         Using client As New Net.Http.HttpClient()
             Dim settled = New JObject From {{"status", "settled"}, {"transactions", New JArray(New JObject From {{"invoice", invoice.Result.Id}, {"customer", "lee-" & Agreement}, {"amount", 100}})}}
-            Assert.True(client.PostAsync("https://api-global.ezypay.com/v2/billing/settlements", New Net.Http.StringContent(settled.ToString(), Text.Encoding.UTF8, "application/json")).Result.IsSuccessStatusCode)
+            Assert.True(client.PostAsync("http://127.0.0.1:8790/v2/billing/settlements", New Net.Http.StringContent(settled.ToString(), Text.Encoding.UTF8, "application/json")).Result.IsSuccessStatusCode)
         End Using
 
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
@@ -374,14 +305,14 @@ Public Class JobsStateTests
         ' Each file dialog takes a path of this test's own and saves.
         Using modal As New ModalHandler(Sub(f)
                                             If Not seen.Add(f) Then Return
-                                            Dim named = All(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                            Dim save = All(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Save")
+                                            Dim named = Descendants(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                            Dim save = Descendants(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Save")
                                             If named IsNot Nothing AndAlso save IsNot Nothing Then
                                                 named.Text = Path.Combine(folder, $"report{saved.Count}.csv")
                                                 saved.Add(named.Text)
                                                 f.BeginInvoke(New MethodInvoker(AddressOf save.PerformClick))
                                             Else
-                                                Messages.Add(f.Text & ": " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+                                                Messages.Add(f.Text & ": " & MessageText(f))
                                                 f.Close()
                                             End If
                                         End Sub)
@@ -404,15 +335,6 @@ Public Class JobsStateTests
         Assert.Equal({invoice.Result.Id, "lee-" & Agreement, "100"}, {outstanding(0), outstanding(1), CDec(outstanding(3)).ToString("0")})
         Assert.Equal({"invoice,customer,amount", $"{invoice.Result.Id},lee-{Agreement},100"}, File.ReadAllLines(saved(1)))
     End Sub
-
-    Private Shared Iterator Function All(c As Control) As IEnumerable(Of Control)
-        For Each child As Control In c.Controls
-            Yield child
-            For Each grandchild In All(child)
-                Yield grandchild
-            Next
-        Next
-    End Function
 
     ' The 2023 acquittal screen: term 4 with P001, Mia and Tess validated, then submitted.
     <Fact>
@@ -439,15 +361,7 @@ Public Class JobsStateTests
     <Fact>
     Public Sub J37_TheVouchersScreenSynchronisesSessionsFromCcs()
         NewCentre("vouchersync", "NSW")
-        Using rsa As New Security.Cryptography.RSACryptoServiceProvider(2048)
-            clsCentreDetails.CCSRSAPrivateKeyXML = rsa.ToXmlString(True)
-        End Using
-        clsCentreDetails.CCSPRODAOrgId = "6000000006"
-        clsCentreDetails.CCSDeviceName = "jobs-state-device"
-        clsCentreDetails.CCSProviderId = "190-60000006"
-        clsCentreDetails.CCSServiceID = "190-60000016"
-        clsCentreDetails.CCSLoginPersonnelId = "1000000001"
-        Bootstrap.RegisterDependencyInjection()
+        CcsDevice("190-60000006", "190-60000016")
         Using modal = CloseAndKeep(), form As New frmNSWVouchers()
             form.Show()
             form.TabNSWVouchers.SelectedTab = form.tabOutput
