@@ -1,4 +1,4 @@
-// Stands in for the payment gateways EzyPay and Childcare EasyPay (billing: plain) and the QKFS funding APIs: a token for any credentials, and a REST store of what they are sent.
+// Stands in for the payment gateways EzyPay and Childcare EasyPay (billing: plain) and the QKFS funding APIs: a token for any credentials, and a REST store of what they are sent (QKFS: checked against what a lodgement needs).
 using System;
 using System.Collections.Generic;
 using System.Linq;
@@ -19,7 +19,51 @@ namespace Servers
                 return Reply.Json(200, new JObject { { "access_token", Program.IssueToken(request.Service, client) }, { "token_type", "Bearer" }, { "expires_in", 3600 } });
             }
 
+            // The QKFS API takes only the token it issued, in its accessToken header.
+            if (request.Service == "qkfs" && !Store.Items("tokens:qkfs").Any(t => (string)t["token"] == request.Headers["accessToken"]))
+                return QkfsError(401, "401", "No valid access token.", "accessToken", new JArray());
             return (request.Service == "ezypay" ? EzyPayReport(request, path) : null) ?? Rest(request, request.Service + ":", path);
+        }
+
+        /// <summary>The QKFS API's error form; its code "QG-000" tells a lodgement taken.</summary>
+        private static Reply QkfsError(int status, string code, string message, string target, JArray details) =>
+            Reply.Json(status, new JObject { { "error", new JObject { { "code", code }, { "message", message }, { "target", target }, { "@Common.numericSeverity", status == 200 ? 1 : 4 }, { "details", details } } } });
+
+        /// <summary>
+        /// What a forecast or acquittal lacks of what the program's own request models carry (ForecastFields, QKFSAcquittalFields
+        /// and their programs, children and teachers): a message and a target for each field missing or wrong.
+        /// </summary>
+        private static JArray QkfsProblems(JObject sent)
+        {
+            var problems = new JArray();
+            void Need(JToken item, string at, params string[] fields)
+            {
+                foreach (var f in fields)
+                    if (string.IsNullOrWhiteSpace($"{item?[f]}")) problems.Add(new JObject { { "code", "400" }, { "message", $"{at}{f} is required." }, { "target", at + f } });
+            }
+
+            Need(sent, "", "softwareType", "type", "period", "year", "agreementNumber", "beneficiaryAccountNumber");
+            if (!new[] { "1", "2", "3", "4" }.Contains($"{sent["period"]}")) problems.Add(new JObject { { "code", "400" }, { "message", "period must be 1 to 4." }, { "target", "period" } });
+            var programs = (sent["programs"] as JArray ?? new JArray()).ToList();
+            if (programs.Count == 0) problems.Add(new JObject { { "code", "400" }, { "message", "At least one program is required." }, { "target", "programs" } });
+            for (var p = 0; p < programs.Count; p++)
+            {
+                Need(programs[p], $"programs[{p}].", "programId");
+                var children = (programs[p]["children"] as JArray ?? new JArray()).ToList();
+                for (var c = 0; c < children.Count; c++)
+                {
+                    var at = $"programs[{p}].children[{c}].";
+                    Need(children[c], at, "childIdentifier", "childNameFirst", "childNameLast", "childDateOfBirth", "childGender");
+                    var address = (children[c]["childAddresses"] as JArray)?.FirstOrDefault();
+                    if (address == null) problems.Add(new JObject { { "code", "400" }, { "message", $"{at}childAddresses is required." }, { "target", at + "childAddresses" } });
+                    else Need(address, at + "childAddresses[0].", "childAddressLine1", "childAddressSuburb", "childAddressState", "childAddressPostcode");
+                }
+
+                var teachers = (programs[p]["teachers"] as JArray ?? new JArray()).ToList();
+                for (var t = 0; t < teachers.Count; t++) Need(teachers[t], $"programs[{p}].teachers[{t}].", "teacherNameFirst", "teacherNameLast", "teacherQualificationStatus");
+            }
+
+            return problems;
         }
 
         /// <summary>
@@ -94,6 +138,19 @@ namespace Servers
                 {
                     var criteria = Store.Equal(request.Query.AllKeys.Where(k => k != null).Select(k => new KeyValuePair<string, string>(k, request.Query[k]))).ToList();
                     var items = Store.Items(set).Where(x => Store.Matches(x, criteria)).ToList();
+                    if (request.Service == "qkfs")
+                    {
+                        // The API lists the lodgements of the caller (not the ones only validated) under "value", with their
+                        // programs only when $expand asks for them.
+                        var client = (string)Store.Items("tokens:qkfs").First(t => (string)t["token"] == request.Headers["accessToken"])["subject"];
+                        var key = System.Text.RegularExpressions.Regex.Match(segments.Last(), @"^(?<set>\w+)\('?(?<id>[^')]*)'?\)$");
+                        if (key.Success) items = Store.Items(set.Substring(0, set.LastIndexOf('/') + 1) + key.Groups["set"].Value).Where(x => (string)x["id"] == key.Groups["id"].Value).ToList();
+                        var listed = items.Where(x => (string)x["createdBy"] == client && (bool?)x["simulate"] != true).Select(x =>
+                            request.Query["$expand"] != null ? x : new JObject(x.Properties().Where(f => !(f.Value is JContainer)))).ToList();
+                        if (key.Success) return listed.Count == 0 ? QkfsError(404, "404", "Not found.", key.Groups["id"].Value, new JArray()) : Reply.Json(200, listed[0]);
+                        return Reply.Json(200, new JObject { { "@odata.context", "$metadata#" + segments.Last() }, { "value", new JArray(listed) } });
+                    }
+
                     // A path ending in an id (a GUID or a number) names one thing, which is not kept.
                     return items.Count == 0 && segments.Length > 0 && (Guid.TryParse(segments.Last(), out _) || segments.Last().All(char.IsDigit))
                         ? Reply.Json(404, new JObject { { "message", "Not found." } })
@@ -104,12 +161,16 @@ namespace Servers
                 var added = sent is JObject o ? (JObject)o.DeepClone() : new JObject { { "items", sent } };
                 if (Store.Field(added, "id") == null) added["id"] = Guid.NewGuid().ToString();
                 added["createdOn"] = Program.Stamp();
-                // The QKFS API answers a forecast or acquittal it takes with 200 OK and its message QG-000 (201 Created tells the 2023
-                // screens it was lodged before).
                 if (request.Service != "qkfs") return Reply.Json(201, Store.Add(set, added));
-                var taken = (JObject)Store.Add(set, added).DeepClone();
-                taken["error"] = new JObject { { "code", "QG-000" }, { "message", (bool?)added["simulate"] == true ? "Validated" : "Lodged" }, { "target", "" }, { "CommonnumericSeverity", 1 } };
-                return Reply.Json(200, taken);
+                // The QKFS API refuses a forecast or acquittal that lacks what it needs, naming each field (400), and answers
+                // one it takes with 200 OK and its message QG-000 (201 Created tells the 2023 screens it was lodged before).
+                var problems = QkfsProblems(added);
+                if (problems.Count > 0) return QkfsError(400, "400", string.Join(" ", problems.Select(x => (string)x["message"])), (string)problems[0]["target"], problems);
+                added["createdAt"] = added["modifiedAt"] = DateTime.UtcNow.ToString("yyyy-MM-ddTHH:mm:ss.fffZ");
+                added["createdBy"] = added["modifiedBy"] = Store.Items("tokens:qkfs").First(t => (string)t["token"] == request.Headers["accessToken"])["subject"];
+                added["status"] = 0;
+                Store.Add(set, added);
+                return QkfsError(200, "QG-000", (bool?)added["simulate"] == true ? "Validated" : "Lodged", "", new JArray());
             }
 
             switch (request.Method)

@@ -63,7 +63,7 @@ namespace Servers
                     var found = key == null ? null : Store.Find(set, key);
                     if (found == null) return Error(404, "Record not found.");
                     if (request.Json() is JObject changes) Store.Merge(found, changes);
-                    found["lastUpdatedDateTime"] = Program.Stamp();
+                    found[Updated(resource)] = Program.Stamp();
                     return Reply.Json(200, new JObject { { "d", found } });
                 case "DELETE":
                     var gone = key == null ? null : Store.Find(set, key);
@@ -123,20 +123,23 @@ namespace Servers
                 Store.Merge(known, sent);
                 if (resource == "enrolments") Enrolment(known, occurrence + 1);
                 if (resource == "personnelprofiles") Personnel(known, sent);
-                known["lastUpdatedDateTime"] = Program.Stamp();
+                known[Updated(resource)] = Program.Stamp();
                 return (200, known);
             }
 
             var item = (JObject)sent.DeepClone();
             if (key.NewId && string.IsNullOrEmpty((string)Store.Field(item, key.Field)))
                 item[key.Field] = Store.Next(set, 1000000001).ToString();
-            item["createdDateTime"] = item["lastUpdatedDateTime"] = Program.Stamp();
+            item["createdDateTime"] = item[Updated(resource)] = Program.Stamp();
             if (resource == "sessionreports") item["initialSubmittedDateTime"] = item["createdDateTime"];
             if (resource == "arrangements") item["dateSubmitted"] = DateTime.Now.ToString("yyyy-MM-dd");
             if (resource == "enrolments") Enrolment(item, 1);
             if (resource == "personnelprofiles") Personnel(item, sent);
             return (201, Store.Add(set, item));
         }
+
+        /// <summary>The field CCS gives a record's last change in: updatedDateTime for session reports, else lastUpdatedDateTime.</summary>
+        private static string Updated(string resource) => resource == "sessionreports" ? "updatedDateTime" : "lastUpdatedDateTime";
 
         /// <summary>CCS reads a personnel's provider and service roles back as one list of roles; a role
         /// sent again (by its type) takes the place of the one kept.</summary>
@@ -280,7 +283,7 @@ namespace Servers
             if (!(request.Headers["Authorization"] ?? "").StartsWith("Basic ")) return Reply.Json(401, new JObject { { "ReturnCode", 401 }, { "ReturnMessage", "No credentials." } });
             var op = request.Path.Substring("/childcare/ccms/".Length).ToLowerInvariant();
             var sent = request.Json() as JObject ?? new JObject();
-            var answer = new JObject { { "TransactionId", (string)sent["TransactionId"] ?? request.Query["TransactionId"] }, { "ReturnCode", 0 } };
+            var answer = new JObject { { "TransactionId", (string)sent["TransactionId"] ?? request.Query["TransactionId"] }, { "ReturnCode", 0 }, { "ReturnMessage", "OK" } };
 
             if (CcmsQueries.TryGetValue(op, out var query))
             {

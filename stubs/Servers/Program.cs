@@ -85,12 +85,11 @@ namespace Servers
         public static readonly string[] DatabaseHosts = { "db1.example", "db1.smsportal.example", "db1.parentportal.example", "db1.portal-admin.example", "mysql.sampleprovider.example" };
 
         public static string DataDir = "/tmp/evnefen-stubs";
+        public const int Port = 8790, SmtpPort = 2525;
         private static int _sequence;
 
         public static int Main(string[] args)
         {
-            int port = 8790, smtpPort = 2525;
-            var fixedHosts = true;
             for (var i = 0; i < args.Length; i++)
             {
                 switch (args[i])
@@ -99,43 +98,38 @@ namespace Servers
                         foreach (var h in FixedHosts) Console.WriteLine(h.Host + " " + h.Scheme);
                         foreach (var h in DatabaseHosts) Console.WriteLine(h + " db");
                         return 0;
-                    case "--port": port = int.Parse(args[++i]); break;
-                    case "--smtp": smtpPort = int.Parse(args[++i]); break;
                     case "--data": DataDir = args[++i]; break;
-                    case "--no-fixed-hosts": fixedHosts = false; break;
                 }
             }
 
             Directory.CreateDirectory(Path.Combine(DataDir, "requests"));
             Store.Open(Path.Combine(DataDir, "store.json"));
-            new Thread(() => Smtp.Run(smtpPort, Path.Combine(DataDir, "mail"))) { IsBackground = true }.Start();
+            Vendor.Seed();
+            new Thread(() => Smtp.Run(SmtpPort, Path.Combine(DataDir, "mail"))) { IsBackground = true }.Start();
 
             var main = new HttpListener();
-            main.Prefixes.Add($"http://127.0.0.1:{port}/");
+            main.Prefixes.Add($"http://127.0.0.1:{Port}/");
             main.Start();
             StartLoop(main);
 
-            if (fixedHosts)
+            // One listener per scheme, so a host that does not resolve here or a port that can't be had
+            // leaves the main port working.
+            foreach (var group in FixedHosts.GroupBy(h => h.Scheme))
             {
-                // One listener per scheme, so a host that does not resolve here or a port that can't be had
-                // leaves the main port working.
-                foreach (var group in FixedHosts.GroupBy(h => h.Scheme))
+                var listener = new HttpListener();
+                foreach (var h in group) listener.Prefixes.Add($"{h.Scheme}://{h.Host}:{(h.Scheme == "https" ? 443 : 80)}/");
+                try
                 {
-                    var listener = new HttpListener();
-                    foreach (var h in group) listener.Prefixes.Add($"{h.Scheme}://{h.Host}:{(h.Scheme == "https" ? 443 : 80)}/");
-                    try
-                    {
-                        listener.Start();
-                        StartLoop(listener);
-                    }
-                    catch (Exception ex)
-                    {
-                        Console.Error.WriteLine($"fixed {group.Key} hosts not served: {ex.Message}");
-                    }
+                    listener.Start();
+                    StartLoop(listener);
+                }
+                catch (Exception ex)
+                {
+                    Console.Error.WriteLine($"fixed {group.Key} hosts not served: {ex.Message}");
                 }
             }
 
-            Console.WriteLine($"stand-ins on http://127.0.0.1:{port}/, SMTP on 127.0.0.1:{smtpPort}, data in {DataDir}");
+            Console.WriteLine($"stand-ins on http://127.0.0.1:{Port}/, SMTP on 127.0.0.1:{SmtpPort}, data in {DataDir}");
             Thread.Sleep(Timeout.Infinite);
             return 0;
         }
@@ -196,7 +190,8 @@ namespace Servers
             {
                 Method = http.HttpMethod,
                 Host = host,
-                Path = Uri.UnescapeDataString(http.Url.AbsolutePath),
+                // The path as sent: a %23 in it is a character of the path, not the start of a fragment.
+                Path = Uri.UnescapeDataString(http.RawUrl.Split('?')[0]),
                 Query = http.QueryString,
                 RawQuery = http.Url.Query,
                 Headers = http.Headers,
@@ -222,6 +217,7 @@ namespace Servers
 
         private static Reply Dispatch(Request request)
         {
+            if (request.Path.StartsWith("/stub/")) return TestCall(request);
             switch (request.Service)
             {
                 case "ccs": return Ccs.Rest(request);
@@ -233,6 +229,18 @@ namespace Servers
                 case "plivo": return Messaging.Plivo(request);
                 default: return Billing.Handle(request);
             }
+        }
+
+        /// <summary>
+        /// The calls only a test makes (nothing in the program does), setting what the vendor or a gateway decides:
+        /// POST /stub/vendor/centre/{centreId} (KMKioskKey, OnlineBookingsEnabled) and POST /stub/ezidebit/payment/{reference}
+        /// ({"status": "S"} settled or "F" failed).
+        /// </summary>
+        private static Reply TestCall(Request request)
+        {
+            var m = System.Text.RegularExpressions.Regex.Match(request.Path, "^/stub/(?<what>vendor/centre|ezidebit/payment)/(?<id>[^/]+)$");
+            if (!m.Success || request.Method != "POST" || !(request.Json() is JObject sent)) return Reply.Json(404, new JObject { { "message", "Unknown test call." } });
+            return m.Groups["what"].Value == "vendor/centre" ? Vendor.SetCentre(m.Groups["id"].Value, sent) : Soap.SetPayment(m.Groups["id"].Value, sent);
         }
 
         private static void Record(Request request, Reply reply)

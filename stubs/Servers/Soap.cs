@@ -1,4 +1,4 @@
-// Stands in for the SOAP services the program calls: EziDebit (customers and payments, answered from what it keeps) and the old CCMS, PaymentExchange, CCCA upload and vendor query services (each call kept, answered with an empty result).
+// Stands in for the SOAP services the program calls: EziDebit (customers and payments, answered from what it keeps; a payment waits until a test settles or fails it) and the old CCMS, PaymentExchange, CCCA upload and vendor query services (each call kept, answered with an empty result).
 using System;
 using System.Collections.Generic;
 using System.Globalization;
@@ -82,13 +82,18 @@ namespace Servers
             "ScheduledAmount", "SettlementDate", "YourGeneralReference", "YourSystemReference"
         };
 
-        /// <summary>The bank settles a payment on its debit date: until then it waits (W), from then it is successful (S).</summary>
-        private static JObject Settled(JObject payment)
+        /// <summary>
+        /// A payment waits (W) until a test's own call settles it (S, on its debit date) or fails it (F): billing answers unpaid.
+        /// </summary>
+        public static Reply SetPayment(string reference, JObject sent)
         {
-            var due = DateTime.TryParse((string)payment["DebitDate"], CultureInfo.InvariantCulture, DateTimeStyles.None, out var date) && date.Date <= DateTime.Today;
-            payment["PaymentStatus"] = due ? "S" : "W";
-            payment["SettlementDate"] = due ? payment["DebitDate"] : JValue.CreateNull();
-            return payment;
+            var payment = Store.Items("ezidebit:payments").FirstOrDefault(p => (string)p["PaymentReference"] == reference);
+            var status = (string)sent["status"];
+            if (payment == null || (status != "S" && status != "F")) return Reply.Json(404, new JObject { { "message", "No payment with that reference, or a status other than S or F." } });
+            payment["PaymentStatus"] = status;
+            payment["SettlementDate"] = status == "S" ? payment["DebitDate"] : JValue.CreateNull();
+            Store.Changed();
+            return Reply.Json(200, payment);
         }
 
         /// <summary>EziDebit's customer and payment calls, kept per digital key.</summary>
@@ -162,7 +167,7 @@ namespace Servers
                         { "DigitalKey", key }, { "PaymentID", Store.Next("ezidebit:payments", 700001).ToString() }, { "EzidebitCustomerID", payer["EzidebitCustomerID"] },
                         { "YourSystemReference", payer["YourSystemReference"] }, { "YourGeneralReference", payer["YourGeneralReference"] }, { "CustomerName", payer["CustomerName"] },
                         { "PaymentMethod", payer["PaymentMethod"] }, { "DebitDate", arg("DebitDate") }, { "ScheduledAmount", amount }, { "PaymentAmount", amount },
-                        { "PaymentReference", arg("PaymentReference") }
+                        { "PaymentReference", arg("PaymentReference") }, { "PaymentStatus", "W" }
                     });
                     return EziResponse(op, new XElement(Ezi + "Data", "S"), 0, null);
                 case "DeletePayment":
@@ -177,10 +182,10 @@ namespace Servers
                                  ("YourSystemReference", "eq", "YourSystemReference"), ("DebitDate", "ge", "DateFrom"), ("DebitDate", "le", "DateTo")
                              })
                         if (!string.IsNullOrEmpty(arg(argument))) criteria.Add((field, op2, arg(argument)));
-                    return EziResponse(op, new XElement(Ezi + "Data", payments.Where(p => Store.Matches(p, criteria)).Select(p => Fields(Ezi + "Payment", Settled(p), PaymentFields))), 0, null);
+                    return EziResponse(op, new XElement(Ezi + "Data", payments.Where(p => Store.Matches(p, criteria)).Select(p => Fields(Ezi + "Payment", p, PaymentFields))), 0, null);
                 case "GetPaymentDetail":
                     var payment = payments.FirstOrDefault(p => (string)p["PaymentReference"] == arg("PaymentReference")) ?? throw new InvalidOperationException("Payment not found.");
-                    return EziResponse(op, Fields(Ezi + "Data", Settled(payment), "DebitDate", "PaymentAmount", "PaymentID", "PaymentMethod", "PaymentReference", "PaymentStatus",
+                    return EziResponse(op, Fields(Ezi + "Data", payment, "DebitDate", "PaymentAmount", "PaymentID", "PaymentMethod", "PaymentReference", "PaymentStatus",
                         "ScheduledAmount", "SettlementDate", "YourGeneralReference", "YourSystemReference"), 0, null);
                 case "ProcessRefund":
                     var refunded = payments.FirstOrDefault(p => (string)p["PaymentID"] == arg("PaymentID")) ?? throw new InvalidOperationException("Payment not found.");

@@ -28,9 +28,11 @@ namespace Servers
 
             if (path == "/api/v2/auth/token" && request.Method == "POST")
             {
-                // Sign-in: plain. Any key gets a token.
+                // A token for the program's own app key, and for a kiosk key only once one has been issued to a centre
+                // (a test's own call): the kiosk is a paid add-on, and a licence server that issued no key refuses any.
                 var key = (string)(sent as JObject)?["apikey"];
                 if (string.IsNullOrWhiteSpace(key)) return Message(401, "An API key is required.");
+                if (!AppKeys.Contains(key) && !Store.Items("vendor:centres").Any(c => (string)c["KMKioskKey"] == key)) return Message(401, "The API key is not valid.");
                 return Reply.Json(200, new JObject { { "accessToken", Program.IssueToken("vendor", key) } });
             }
 
@@ -62,17 +64,18 @@ namespace Servers
             {
                 var kept = Store.Find("vendor:centres", new[] { ("Id", "eq", m.Groups["id"].Value) });
                 if (kept == null) return Message(404, "Centre not found.");
-                // Only what the centre was sent: no support or kiosk expiry date is kept, so none is answered;
-                // the kiosk key and type are the ones in the centre's own details (its CentreBundle).
-                // The hourly rate caps are the ones the vendor's admin has posted to /api/ccs-hourly-rate-caps.
+                // Only what the centre was sent: no support or kiosk expiry date is kept, so none is answered; the kiosk
+                // type is the one in the centre's own details (its CentreBundle). The kiosk key and online bookings are
+                // the vendor's paid add-ons: none issued and off, unless a test's own call set them (/stub/vendor/centre).
+                // The hourly rate caps are the published ones and those the vendor's admin has posted to /api/ccs-hourly-rate-caps.
                 var bundle = Program.ParseJson((string)kept["CentreBundle"] ?? "{}") as JObject ?? new JObject();
                 return Reply.Json(200, new JObject
                 {
                     { "Centre", new JObject
                     {
-                        { "KMKioskKey", bundle["KMKioskDigitalKey"] }, { "KioskType", bundle["KioskType"] },
+                        { "KMKioskKey", kept["KMKioskKey"] }, { "KioskType", bundle["KioskType"] },
                         { "KMVersion", kept["VersionNo"] }, { "PaymentGatewayCustomerId", kept["PaymentGatewayCustomerId"] },
-                        { "PaymentGatewayReference", kept["PaymentGatewayReference"] }, { "OnlineBookingsEnabled", Store.Items("vendor:online-centres").Any(c => (string)c["id"] == m.Groups["id"].Value) }
+                        { "PaymentGatewayReference", kept["PaymentGatewayReference"] }, { "OnlineBookingsEnabled", (bool?)kept["OnlineBookingsEnabled"] ?? false }
                     } },
                     { "CCSHourlyRateCap", new JArray(Store.Items("vendor:/api/ccs-hourly-rate-caps")) }
                 });
@@ -158,6 +161,9 @@ namespace Servers
                 return Reply.Json(200, new JObject { { "hasError", false }, { "errorMessage", null } });
             }
 
+            if ((m = Regex.Match(path, "^/api/reports/kiosk/weekly-bookings/(?<week>[^/]+)/send$")).Success && request.Method == "POST")
+                return WeeklyBookingsReport(centreId, m.Groups["week"].Value);
+
             if (path == "/api/sms/send" && sent is JObject sms)
             {
                 var destinations = (sms["Destinations"] as JArray ?? new JArray()).Select(d => (string)d).Where(d => !string.IsNullOrWhiteSpace(d)).ToList();
@@ -176,6 +182,40 @@ namespace Servers
             }
 
             return Generic(request, path, sent);
+        }
+
+        /// <summary>The app key the vendor issued to the program (APP_TOKEN_KEY in AdminApiClient.vb and KmApi/OnlineBookingsManager.vb).</summary>
+        private static readonly string[] AppKeys = { "YOUR_APP_TOKEN_KEY" };
+
+        /// <summary>The published CCS hourly rate caps (centre-based day care, per hour) the vendor's admin server holds from the start.</summary>
+        public static void Seed()
+        {
+            const string caps = "vendor:/api/ccs-hourly-rate-caps";
+            foreach (var (year, nonSchoolAge, schoolAge) in new[] { ("2023-2024", 13.73m, 12.02m), ("2024-2025", 14.29m, 12.51m), ("2025-2026", 14.63m, 12.81m) })
+                if (!Store.Items(caps).Any(c => (string)c["FinancialYear"] == year))
+                    Store.Add(caps, new JObject { { "FinancialYear", year }, { "NonSchoolAgeCap", nonSchoolAge }, { "SchoolAgeCap", schoolAge } });
+            Store.Save();
+        }
+
+        /// <summary>A test's own call: the vendor issues the centre a kiosk key or turns its online bookings on (or off).</summary>
+        public static Reply SetCentre(string id, JObject sent)
+        {
+            var kept = Store.Find("vendor:centres", new[] { ("Id", "eq", id) }) ?? Store.Add("vendor:centres", new JObject { { "Id", id } });
+            Store.Merge(kept, sent);
+            return Reply.Json(200, kept);
+        }
+
+        /// <summary>The kiosk's weekly bookings report: the week's bookings kept for the centre, mailed to its address (to the SMTP sink).</summary>
+        private static Reply WeeklyBookingsReport(string centreId, string week)
+        {
+            var email = (string)Store.Find("vendor:centres", new[] { ("Id", "eq", centreId) })?["Email"];
+            if (string.IsNullOrWhiteSpace(email)) return Message(400, "The centre has no e-mail address.");
+            var rows = Bookings().Where(b => (string)b["centreId"] == centreId && (string)b["yearWeek"] == week).OrderBy(b => (string)b["date"])
+                .Select(b => string.Join(", ", new[] { "date", "studentFirstname", "studentSurname", "className", "sessionName", "signInDateTime", "signOutDateTime", "isAbsent" }.Select(f => $"{b[f]}")));
+            var body = "date, first name, surname, class, session, signed in, signed out, absent\r\n" + string.Join("\r\n", rows);
+            using (var smtp = new System.Net.Mail.SmtpClient("127.0.0.1", Program.SmtpPort))
+                smtp.Send("kiosk-reports@admin.kiosk-sync.example", email, $"Weekly bookings {week}", body);
+            return Message(200, "The report was sent.");
         }
 
         /// <summary>Any other call keeps what it is sent under its path, and a GET lists what the path keeps.</summary>
@@ -247,7 +287,7 @@ namespace Servers
         /// <summary>Online bookings (KmApi): the centre's data as last synchronised, and the parents' booking requests.</summary>
         private static Reply OnlineBookings(Request request, string op, JObject sent)
         {
-            if (request.Bearer() == null) return Message(401, "An API token is required.");
+            if (!AppKeys.Contains(request.Bearer())) return Message(401, "An API token is required.");
             sent = sent ?? new JObject();
             var centreId = (string)sent["centreId"] ?? (string)sent["id"] ?? (string)sent["centre"]?["id"];
             var centre = Store.Find("vendor:online-centres", new[] { ("id", "eq", centreId) });

@@ -163,6 +163,7 @@ Public Class FormsBServerTests
                                 $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, EntryGuid) VALUES
                                     ('{booked}', '{FormsBTests.Child}', '{FormsBTests.Family}', '1933', '2019-08-12', 2, 's1'), ('{cancelled}', '{FormsBTests.Child}', '{FormsBTests.Family}', '1933', '2019-08-13', 2, 's1')")
         clsCentreDetails.KmKioskDigitalKey = "formsb-kiosk-key"
+        StandInServers.TestCall($"/stub/vendor/centre/{clsCentreDetails.CentreGUID}", "{""KMKioskKey"": ""formsb-kiosk-key""}")
         Dim log As New List(Of String)
 
         Await frmKioskUpload.UploadWeekAsync(frmKioskUpload.NewKioskClient(), "1933", Nothing, AddressOf log.Add)

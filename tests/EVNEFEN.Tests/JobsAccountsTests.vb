@@ -433,6 +433,7 @@ Public Class JobsAccountsTests
         Assert.Equal(100D, CDec(StandInServers.Kept("ezidebit:payments").Single(Function(p) CStr(p("PaymentReference")) = reference)("PaymentAmount")))
 
         ' Downloaded once the bank has debited it: a receipt for the 100.
+        StandInServers.TestCall($"/stub/ezidebit/payment/{Uri.EscapeDataString(reference)}", "{""status"": ""S""}")
         Using form As New frmEziDebitPayments()
             form.Show()
             WaitWhileWorking(Function() form.grdPayments.RowCount = 1)
@@ -476,6 +477,7 @@ Public Class JobsAccountsTests
         request.AddItem(New DordaNia.Services.PaymentGateways.Primitives.PaymentRequestItem With {.Amount = 100, .ReferenceCode = ChildGuid})
         request.ReferenceCode = request.GenerateReferenceCode(gateway.ReferenceCodeMaxLength)
         Assert.True(Threading.Tasks.Task.Run(Function() gateway.RequestPaymentAsync(request)).Result.WasSuccessful)
+        StandInServers.TestCall($"/stub/ezidebit/payment/{Uri.EscapeDataString(request.ReferenceCode)}", "{""status"": ""S""}")
 
         Using form As New frmEziDebitRestorePayment()
             form.Show()

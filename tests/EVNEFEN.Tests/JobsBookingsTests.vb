@@ -358,6 +358,8 @@ Public Class JobsBookingsTests
     <Fact>
     Public Sub J20_TheKioskGetsTheChildsWeekAndItsSignInsComeBackWithTheDownload()
         NewCentre("j20")
+        ' The vendor has issued the centre its kiosk key (a paid add-on) and holds its e-mail address.
+        StandInServers.TestCall($"/stub/vendor/centre/{clsCentreDetails.CentreGUID}", "{""KMKioskKey"": ""wattle-kiosk-key"", ""Email"": ""ann@wattle.example""}")
         BookMondayAndWednesday()
         Dim mondayId = CStr(Rows($"Select AccountTransactionsGuid From AccountTransactions Where ChildGuid = '{ChildGuid}' And TransDate = '{Monday:yyyy-MM-dd}'").Single()(0))
         Dim signedIn = Monday.AddHours(8.25)

@@ -30,6 +30,13 @@ Public Class StandInServers
         Dim store = JObject.Parse(File.ReadAllText(Path.Combine(DataDir, "store.json")))
         Return If(TryCast(store(name), JArray), New JArray()).OfType(Of JObject)()
     End Function
+
+    ' A test's own call to the stand-ins (README: a kiosk key issued, a payment settled).
+    Public Shared Sub TestCall(path As String, json As String)
+        Using http As New Net.Http.HttpClient()
+            Assert.True(http.PostAsync("http://127.0.0.1:8790" & path, New Net.Http.StringContent(json)).Result.IsSuccessStatusCode)
+        End Using
+    End Sub
 End Class
 
 ' The program's calls to the outside servers, through its own code, answered by the stand-ins.
