@@ -205,10 +205,14 @@ namespace Servers
             return Reply.Json(200, kept);
         }
 
-        /// <summary>The kiosk's weekly bookings report: the week's bookings kept for the centre, mailed to its address (to the SMTP sink).</summary>
+        /// <summary>
+        /// The kiosk's weekly bookings report: the week's bookings kept for the centre, mailed (to the SMTP sink) to the e-mail(s) of
+        /// its kiosk settings, else to the centre's own address.
+        /// </summary>
         private static Reply WeeklyBookingsReport(string centreId, string week)
         {
-            var email = (string)Store.Find("vendor:centres", new[] { ("Id", "eq", centreId) })?["Email"];
+            var email = $"{Store.Find("vendor:kiosk-settings", new[] { ("centreId", "eq", centreId) })?["notification"]?["email"]}".Replace(';', ',');
+            if (string.IsNullOrWhiteSpace(email)) email = (string)Store.Find("vendor:centres", new[] { ("Id", "eq", centreId) })?["Email"];
             if (string.IsNullOrWhiteSpace(email)) return Message(400, "The centre has no e-mail address.");
             var rows = Bookings().Where(b => (string)b["centreId"] == centreId && (string)b["yearWeek"] == week).OrderBy(b => (string)b["date"])
                 .Select(b => string.Join(", ", new[] { "date", "studentFirstname", "studentSurname", "className", "sessionName", "signInDateTime", "signOutDateTime", "isAbsent" }.Select(f => $"{b[f]}")));

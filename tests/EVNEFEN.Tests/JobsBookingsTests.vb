@@ -358,17 +358,18 @@ Public Class JobsBookingsTests
     <Fact>
     Public Sub J20_TheKioskGetsTheChildsWeekAndItsSignInsComeBackWithTheDownload()
         NewCentre("j20")
-        ' The vendor has issued the centre its kiosk key (a paid add-on) and holds its e-mail address.
-        StandInServers.TestCall($"/stub/vendor/centre/{clsCentreDetails.CentreGUID}", "{""KMKioskKey"": ""wattle-kiosk-key"", ""Email"": ""ann@wattle.example""}")
+        ' The vendor has issued the centre its kiosk key (a paid add-on).
+        StandInServers.TestCall($"/stub/vendor/centre/{clsCentreDetails.CentreGUID}", "{""KMKioskKey"": ""wattle-kiosk-key""}")
         BookMondayAndWednesday()
         Dim mondayId = CStr(Rows($"Select AccountTransactionsGuid From AccountTransactions Where ChildGuid = '{ChildGuid}' And TransDate = '{Monday:yyyy-MM-dd}'").Single()(0))
         Dim signedIn = Monday.AddHours(8.25)
         Using modal = CloseAndKeep()
-            ' Kiosk settings: a PIN for the centre's kiosks.
+            ' Kiosk settings: a PIN for the centre's kiosks and the address of its reports.
             Using form As New frmKioskSettings()
                 form.Show()
                 WaitFor(Function() form.grdDevices.DataSource IsNot Nothing, Function() String.Join("|", Messages))
                 form.txtPinNumber.Text = "4321"
+                form.txtEmail.Text = "ann@wattle.example"
                 form.btnSave.PerformClick()
                 WaitFor(Function() Messages.Count > 0)
                 form.Close()
