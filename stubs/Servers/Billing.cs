@@ -20,10 +20,14 @@ namespace Servers
             }
 
             // The QKFS API takes only the token it issued, in its accessToken header.
-            if (request.Service == "qkfs" && !Store.Items("tokens:qkfs").Any(t => (string)t["token"] == request.Headers["accessToken"]))
+            if (request.Service == "qkfs" && QkfsClient(request) == null)
                 return QkfsError(401, "401", "No valid access token.", "accessToken", new JArray());
             return (request.Service == "ezypay" ? EzyPayReport(request, path) : null) ?? Rest(request, request.Service + ":", path);
         }
+
+        /// <summary>The client the QKFS token in the request was issued to; null for one it did not issue.</summary>
+        private static string QkfsClient(Request request) =>
+            (string)Store.Items("tokens:qkfs").FirstOrDefault(t => (string)t["token"] == request.Headers["accessToken"])?["subject"];
 
         /// <summary>The QKFS API's error form; its code "QG-000" tells a lodgement taken.</summary>
         private static Reply QkfsError(int status, string code, string message, string target, JArray details) =>
@@ -142,9 +146,9 @@ namespace Servers
                     {
                         // The API lists the lodgements of the caller (not the ones only validated) under "value", with their
                         // programs only when $expand asks for them.
-                        var client = (string)Store.Items("tokens:qkfs").First(t => (string)t["token"] == request.Headers["accessToken"])["subject"];
                         var key = System.Text.RegularExpressions.Regex.Match(segments.Last(), @"^(?<set>\w+)\('?(?<id>[^')]*)'?\)$");
                         if (key.Success) items = Store.Items(set.Substring(0, set.LastIndexOf('/') + 1) + key.Groups["set"].Value).Where(x => (string)x["id"] == key.Groups["id"].Value).ToList();
+                        var client = QkfsClient(request);
                         var listed = items.Where(x => (string)x["createdBy"] == client && (bool?)x["simulate"] != true).Select(x =>
                             request.Query["$expand"] != null ? x : new JObject(x.Properties().Where(f => !(f.Value is JContainer)))).ToList();
                         if (key.Success) return listed.Count == 0 ? QkfsError(404, "404", "Not found.", key.Groups["id"].Value, new JArray()) : Reply.Json(200, listed[0]);
@@ -167,7 +171,7 @@ namespace Servers
                 var problems = QkfsProblems(added);
                 if (problems.Count > 0) return QkfsError(400, "400", string.Join(" ", problems.Select(x => (string)x["message"])), (string)problems[0]["target"], problems);
                 added["createdAt"] = added["modifiedAt"] = DateTime.UtcNow.ToString("yyyy-MM-ddTHH:mm:ss.fffZ");
-                added["createdBy"] = added["modifiedBy"] = Store.Items("tokens:qkfs").First(t => (string)t["token"] == request.Headers["accessToken"])["subject"];
+                added["createdBy"] = added["modifiedBy"] = QkfsClient(request);
                 added["status"] = 0;
                 Store.Add(set, added);
                 return QkfsError(200, "QG-000", (bool?)added["simulate"] == true ? "Validated" : "Lodged", "", new JArray());

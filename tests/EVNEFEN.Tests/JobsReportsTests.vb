@@ -356,6 +356,8 @@ Public Class JobsReportsTests
     <Fact>
     Public Sub J20_TheWeeklyBookingsReportIsRequestedForTheWeekTyped()
         NewCentre("weekly")
+        ' The centre's details with its e-mail address, as the program sends them to the admin server at start.
+        Threading.Tasks.Task.Run(Function() New AdminApiClient().UpdateCentreDetails(New AdminCentrePayloadUpload With {.Id = clsCentreDetails.CentreGUID, .Email = "office@wattle.example"})).Wait()
         Dim since = Date.Now.AddSeconds(-1)
         Using modal = CloseBoxes(), form As New frmWeeklyBookingsReport()
             form.Show()
