@@ -50,8 +50,8 @@ Public Class frmQryISSv2
 
         ' Only the designer columns are shown, each filled through its DataPropertyName.
         dgvISSClaims.AutoGenerateColumns = False
-        dgvISSClaims.DataMember = "ISCaseClaim"
         dgvISSClaims.DataSource = dsDisplayISSClaims
+        dgvISSClaims.DataMember = "ISCaseClaim"
 
     End Sub
 
