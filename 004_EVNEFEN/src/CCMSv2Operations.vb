@@ -1,5 +1,4 @@
 Imports VALLANOR.CCS.Client
-Imports EVNEFEN.clsYearWeekDates
 
 
 Public Class CCMSv2Operations

@@ -3,7 +3,6 @@ Imports System.Runtime.CompilerServices
 Imports Janus.Windows.GridEX
 Imports DordaNia.Reports.GenericReports
 Imports DordaNia.Reports.GenericReports.Models
-Imports VALLANOR.CCS.Client.Constants
 
 Module DataTableExtensions
     ''' <summary>

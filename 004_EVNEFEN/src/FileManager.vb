@@ -1,5 +1,4 @@
 Imports System.IO
-Imports EVNEFEN.Utils
 
 ''' <summary>
 ''' Singleton. The root folder is resolved on first use and then cached for the life of the process.

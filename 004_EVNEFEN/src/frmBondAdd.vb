@@ -1,7 +1,5 @@
 Imports MySql.Data
 Imports MySql.Data.MySqlClient
-Imports EVNEFEN.clsCentreDetails
-Imports EVNEFEN.clsYearWeekDates
 
 ''' <summary>
 ''' One form serves six modes picked by the constructor string: "Bond Invoice", "Bond Payment",

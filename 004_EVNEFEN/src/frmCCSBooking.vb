@@ -6,7 +6,6 @@ Imports VALLANOR.CCS.Client.Formatter
 Imports VALLANOR.CCS.Client.Combo.DropDown
 
 Imports System.Runtime.CompilerServices
-Imports EVNEFEN.clsYearWeekDates
 
 ''' <summary>
 ''' One child's bookings, week by week, plus that child's weekly booking template. UpDownHiden.Value

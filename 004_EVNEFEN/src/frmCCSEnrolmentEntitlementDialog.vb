@@ -2,7 +2,6 @@ Imports System.Threading
 Imports System.Windows.Threading
 Imports VALLANOR.CCS.Client
 Imports VALLANOR.CCS.Client.Entities.Entitlements
-Imports Microsoft.Extensions.DependencyInjection
 Public Class frmCCSEnrolmentEntitlementDialog
     Dim enrolmentId As String
     Dim entitlement As CcsEntitlement

@@ -9,7 +9,6 @@ Imports DordaNia.Reports.GenericReports.Models
 Imports VALLANOR.CCS
 Imports VALLANOR.CCS.Client
 Imports VALLANOR.CCS.Client.Constants
-Imports EVNEFEN.Utils
 
 ''' <summary>
 ''' Re-submits every current care-with-threshold enrolment in one run. It copies session details

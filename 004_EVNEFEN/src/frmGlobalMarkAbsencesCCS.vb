@@ -2,9 +2,7 @@ Imports Janus.Windows.GridEX
 Imports Janus.Windows.GridEX.EditControls
 
 Imports VALLANOR.CCS.Model
-Imports EVNEFEN.clsCentreDetails
 Imports MySql.Data
-Imports EVNEFEN.clsYearWeekDates
 ''' <summary>
 ''' Staff form that lists booked child sessions for one week or a range of weeks and marks selected
 ''' rows absent, or clears their absence.

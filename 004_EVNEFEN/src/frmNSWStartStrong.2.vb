@@ -1,6 +1,4 @@
 Imports MySql.Data.MySqlClient
-Imports EVNEFEN.clsCentreDetails
-Imports EVNEFEN.clsYearWeekDates
 
 Partial Public Class frmNSWStartStrong
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,4 @@
 Imports DordaNia.Services.Sms
-Imports Microsoft.Extensions.DependencyInjection
 
 Public Class frmSmsSingleSend
     Private smsService As ISmsService

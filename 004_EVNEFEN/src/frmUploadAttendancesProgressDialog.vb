@@ -3,7 +3,6 @@ Imports VALLANOR.CCS.Client.Entities.SessionReports
 Imports VALLANOR.CCS.Client.Entities.SessionReports.Responses
 Imports VALLANOR.CCS.Client.Extensions
 Imports EVNEFEN.FormExtensions
-Imports Microsoft.Extensions.DependencyInjection
 
 Public Class frmUploadAttendancesProgressDialog
     Private uiDispatcher As Windows.Threading.Dispatcher
