@@ -97,6 +97,8 @@ Public Class clsAccountGenerator
                     enrolmentGuid = Guid.NewGuid()
                     foundRow = ccsEnrolments.NewRow
                     foundRow("CCSEnrolmentsGuid") = enrolmentGuid.ToString
+                    ' The table's default (active), which the row would otherwise overwrite with NULL.
+                    foundRow("IsInactiveInKm") = False
                     ccsEnrolments.Rows.Add(foundRow)
                 End If
 

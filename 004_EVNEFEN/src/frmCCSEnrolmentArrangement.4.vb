@@ -380,6 +380,7 @@ Partial Public Class frmCCSEnrolmentArrangement
         enrolmentDataRow("CCSEnrolmentsGuid") = enrolmentGUID
         enrolmentDataRow("latestStatus") = DBNull.Value
         enrolmentDataRow("lastEnrolmentSubmittedTime") = DBNull.Value
+        enrolmentDataRow("IsInactiveInKm") = False
         enrolmentDatatable.Rows.Add(enrolmentDataRow)
         For Each weekTable As DataTable In enrolmentSessionsDataset.Tables
             weekTable.AcceptChanges()

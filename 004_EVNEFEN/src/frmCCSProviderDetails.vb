@@ -116,9 +116,9 @@ Public Class frmCCSProviderDetails
         Dim providerFinancialDetail = ProviderResponse.Financial? _
             .OrderByDescending(Function(d) d.DateOfEvent) _
             .FirstOrDefault()
-        txtFinancialAccountBSB.Text = providerFinancialDetail?.BSB
+        txtFinancialAccountBSB.Text = $"{providerFinancialDetail?.BSB}"
         txtFinancialAccountName.Text = providerFinancialDetail?.AccountName
-        txtFinancialAccountNumber.Text = providerFinancialDetail?.AccountNumber
+        txtFinancialAccountNumber.Text = $"{providerFinancialDetail?.AccountNumber}"
 
         'Ultimate Holding Entity
         dgvUHE.DataSource = ProviderResponse.UltimateHoldingEntity

@@ -165,10 +165,10 @@ Public Class frmCWAForm
                     SessionStart = "(" & Format(Convert.ToDateTime(drChildBookings.Item("Start")), "HH:mm")
                     SessionFinish = " - " & Format(Convert.ToDateTime(drChildBookings.Item("Finish")), "HH:mm") & ")"
                     SessionCost = String.Format("{0:C}", drChildBookings.Item("Cost"))
-                    ' "{0:C}" uses the current culture's currency format. Only the text up to two
-                    ' places after the first "." is kept, and "$" is put in front. If there is no
-                    ' ".", only the first two characters are kept.
-                    SessionCost = "$" & SessionCost.Substring(0, SessionCost.IndexOf(".") + 3)
+                    ' "{0:C}" uses the current culture's currency format, its "$" included. Only the
+                    ' text up to two places after the first "." is kept. If there is no ".", only
+                    ' the first two characters are kept.
+                    SessionCost = SessionCost.Substring(0, SessionCost.IndexOf(".") + 3)
                 End If
 
                 drChildAndGuardianDetails.Item("BookingsDay" & ctr + ctrInc) = DayOfWeek

@@ -66,6 +66,8 @@ Public Class frmCWBCertificateDetails
         ' GetService returns Nothing when ICCSClient is not registered. A submit would then fail
         ' inside the Try in btnSubmit_Click.
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of ICCSClient)
+        ' The lists are filled first, so that the certificate's values can be picked in them.
+        LoadUI()
 
         If _certificateDetails IsNot Nothing Then
 
@@ -82,7 +84,6 @@ Public Class frmCWBCertificateDetails
         End If
 
         uiDispatcher = Dispatcher.CurrentDispatcher
-        LoadUI()
 
     End Sub
 
@@ -389,6 +390,12 @@ Public Class frmCWBCertificateDetails
         txtStateEmail.Text = _certificateDetails.StateContactEmail
         txtStatePhoneNumber.Text = $"{_certificateDetails.StateContactPhone}"
         txtStateReferenceNumber.Text = _certificateDetails.StateReferenceNumber
+        If _certificateDetails.WeeksAtRisk > 0 Then cboxWeekAtRisk.SelectedValue = $"{_certificateDetails.WeeksAtRisk}"
+        chkIsEvidenceHeld.Checked = _certificateDetails.IsEvidenceHeld
+        chkNotifiedByStateTerritory.Checked = _certificateDetails.WasProviderNotifiedByState
+        chkNoticeToStateStateTerritory.Checked = _certificateDetails.WasStateNotifiedByProvider
+        NotifiedByStateTerritoryChanged()
+        cboxBodyType.SelectedValue = $"{_certificateDetails.StateBodyType}"
 
         ' The default date is below DateTimePicker.MinDate and would throw, so unset dates leave
         ' the picker at its current value.

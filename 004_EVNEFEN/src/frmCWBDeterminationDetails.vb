@@ -326,6 +326,7 @@ Public Class frmCWBDeterminationDetails
 
         mDeterminationDetails.IndicativeRiskToDate = determination.IndicativeRiskToDate
         mDeterminationDetails.ReasonNo3rdParty = determination.AdditionalInfoReasonNo3rdParty
+        mDeterminationDetails.AdditionalInfo = determination.AdditionalInfo
 
         If determination.StateTerritory IsNot Nothing Then
             With determination.StateTerritory

@@ -285,6 +285,9 @@ Partial Public Class frmQKFSSetup
         ' new row instead of editing one.
         If SelectedQKFSProgramGuid = Guid.Empty.ToString OrElse SelectedQKFSProgramGuid = "" Then
             Dim dr As DataRow = ds_ProgramGroup.Tables("table_Programs").NewRow()
+            ' The key is given here: the program list keeps this row, and the database trigger's
+            ' key would not reach it.
+            dr("QKFSProgramsGuid") = Guid.NewGuid.ToString
             dr("CreatedOn") = DateTime.Now
             dr("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
             dr("ModifiedOn") = DateTime.Now

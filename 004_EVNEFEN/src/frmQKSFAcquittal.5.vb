@@ -312,8 +312,6 @@ Partial Public Class frmQKSFAcquittal
             dgvDisplayProgramsForecast.Rows.Remove(dgvDisplayProgramsForecast.SelectedRows(0))
         End If
 
-        ds_ProgramGroup.AcceptChanges()
-
         Dim cnt As IDbConnection
         Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
         gblDBConnector.GetDataAdapter()

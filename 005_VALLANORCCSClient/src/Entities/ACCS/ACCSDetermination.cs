@@ -128,7 +128,7 @@ namespace VALLANOR.CCS.Client.Entities.ACCS
         ///Additional information that may be useful in the consideration of which kind of determination should be made.
         /// </summary>        
         [JsonProperty("additionalInfo")]
-        [JsonPropertyBehaviour(JsonPropertyBehaviours.WriteOnly)]
+        [JsonPropertyBehaviour(JsonPropertyBehaviours.ReadWrite)]
         public string AdditionalInfo { get; set; }
 
         /// <summary>
