@@ -31,18 +31,19 @@ namespace Servers
             string Day(JToken value) => $"{value}".Length >= 10 ? $"{value}".Substring(0, 10) : null;
             bool Within(JObject item, JToken from, JToken until) =>
                 Day(item["createdOn"]) is string made && string.CompareOrdinal(made, Day(from) ?? made) >= 0 && string.CompareOrdinal(made, Day(until) ?? made) <= 0;
+            bool Own(JObject item) => $"{item["merchant"]}" == $"{request.Headers["merchant"]}";
             string Csv(IEnumerable<JObject> rows, params string[] fields) =>
                 string.Join("\r\n", new[] { string.Join(",", fields) }.Concat(rows.Select(r => string.Join(",", fields.Select(f => $"{r.SelectToken(f)}".Replace(",", " "))))));
 
             if (request.Method == "POST" && path == "/v2/billing/reports/outstandingcollectionsreport")
             {
                 var period = request.Json() as JObject ?? new JObject();
-                var open = Store.Items("ezypay:/v2/billing/invoices").Where(i => !new[] { "paid", "written_off" }.Contains($"{i["status"]}") && Within(i, period["from"], period["until"]));
+                var open = Store.Items("ezypay:/v2/billing/invoices").Where(i => Own(i) && !new[] { "paid", "written_off" }.Contains($"{i["status"]}") && Within(i, period["from"], period["until"]));
                 return Reply.Text(200, "text/csv", Csv(open.Select(i => new JObject(i) { ["amount"] = i["items"]?.Sum(x => (decimal?)x.SelectToken("amount.value") ?? 0) }), "id", "customerId", "memo", "amount", "status", "createdOn"));
             }
 
             if (request.Method == "GET" && path == "/v2/billing/settlements")
-                return Reply.Json(200, new JArray(Store.Items("ezypay:/v2/billing/settlements").Where(s => Within(s, request.Query["from"], request.Query["until"]))));
+                return Reply.Json(200, new JArray(Store.Items("ezypay:/v2/billing/settlements").Where(s => Own(s) && Within(s, request.Query["from"], request.Query["until"]))));
 
             var segments = path.Split(new[] { '/' }, StringSplitOptions.RemoveEmptyEntries);
             if (request.Method == "POST" && segments.Length == 5 && path.StartsWith("/v2/billing/settlements/") && segments[4] == "file")
@@ -103,6 +104,8 @@ namespace Servers
                 if (request.Method == "DELETE") return Reply.Json(404, new JObject { { "message", "Not found." } });
                 var added = sent is JObject o ? (JObject)o.DeepClone() : new JObject { { "items", sent } };
                 if (Store.Field(added, "id") == null) added["id"] = Guid.NewGuid().ToString();
+                // EzyPay keeps the merchant each thing is made for, and its vault answers a payment method with its token.
+                if (request.Service == "ezypay") { added["merchant"] = request.Headers["merchant"]; if (path.StartsWith("/v2/vault/")) added["paymentMethodToken"] = added["id"]; }
                 added["createdOn"] = Program.Stamp();
                 // The QKFS API answers a forecast or acquittal it takes with 200 OK and its message QG-000 (201 Created tells the 2023
                 // screens it was lodged before).

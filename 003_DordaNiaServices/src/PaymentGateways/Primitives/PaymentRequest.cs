@@ -41,12 +41,13 @@ namespace DordaNia.Services.PaymentGateways.Primitives
         /// <summary>
         /// A new reference that names the customer it debits, "f=" and the start of CustomerId (the
         /// family) up to a "#", as the program's payment restore reads it; then the date and the
-        /// transaction id (a new id when none is set), cut to the gateway's maximum length.
+        /// transaction id (a new id when none is set): 49 characters, which the program's 50 keep,
+        /// cut to the gateway's maximum length.
         /// </summary>
         public string GenerateReferenceCode(int maxLength)
         {
             var id = (TransactionId ?? Guid.NewGuid().ToString()).Replace("-", string.Empty);
-            return $"f={(CustomerId ?? string.Empty).TakeFirst(8)}#{DateTime.Today:yyyyMMdd}{id}".TakeFirst(maxLength);
+            return $"f={(CustomerId ?? string.Empty).TakeFirst(8)}#{DateTime.Today:yyMMdd}{id}".TakeFirst(maxLength);
         }
     }
 
