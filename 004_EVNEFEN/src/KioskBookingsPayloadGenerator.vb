@@ -16,6 +16,11 @@ Public Class KioskBookingsPayloadGenerator
     ''' </summary>
     Private Property WhereStatement As String
 
+    ''' <summary>
+    ''' The clause's values, as the name/value pairs that ParamSql takes.
+    ''' </summary>
+    Private Property WhereParameters As Object()
+
     Private dsBookings As DataSet
 
     ''' <summary>
@@ -24,12 +29,13 @@ Public Class KioskBookingsPayloadGenerator
     ''' </summary>
     Public Shared ReadOnly DefaultSerializer As New JsonSerializer() With {.NullValueHandling = NullValueHandling.Ignore}
 
-    Public Sub New(whereStatement As String)
+    Public Sub New(whereStatement As String, ParamArray whereParameters() As Object)
         ' An empty or null clause is rejected here, so no query runs without the clause appended.
         If String.IsNullOrEmpty(whereStatement) Then
             Throw New ArgumentNullException(NameOf(whereStatement))
         End If
         Me.WhereStatement = whereStatement
+        Me.WhereParameters = whereParameters
     End Sub
 
 
@@ -216,7 +222,7 @@ Public Class KioskBookingsPayloadGenerator
 		                                    ) On Children.ChildrenGuid = t.ChildGuid
 	                                    )
                                     INNER JOIN Families On Children.FamilyGuid = Families.FamilyGuid {WhereStatement}"
-        Dim result = Vars.gblDBConnector.GetDataTable(q)
+        Dim result = ParamSql.Table(q, WhereParameters)
         result.TableName = "bookings"
         If clsCentreDetails.IsIxririoPassword = True Then
             MsgBox(q)
@@ -244,7 +250,7 @@ Public Class KioskBookingsPayloadGenerator
 		                                    ) On Children.ChildrenGuid = t.ChildGuid
 	                                    )
                                     INNER JOIN Families On Children.FamilyGuid = Families.FamilyGuid {WhereStatement}"
-        Dim result = Vars.gblDBConnector.GetDataTable(q)
+        Dim result = ParamSql.Table(q, WhereParameters)
         result.TableName = "children"
         Return result
     End Function
@@ -303,7 +309,7 @@ Public Class KioskBookingsPayloadGenerator
 	                                Inner Join Classifications On Sessions.ClassGuid = Classifications.ClassificationsGuid)
 	                                Inner Join Children On t.ChildGuid = Children.ChildrenGuid)
                                 {WhereStatement}) Order By ContactId"
-        Dim result = Vars.gblDBConnector.GetDataTable(children)
+        Dim result = ParamSql.Table(children, WhereParameters)
         result.TableName = "contacts"
         Return result
     End Function
@@ -328,7 +334,7 @@ Public Class KioskBookingsPayloadGenerator
 		                                    ) On Children.ChildrenGuid = t.ChildGuid
 	                                    )
                                     INNER JOIN Families On Children.FamilyGuid = Families.FamilyGuid {WhereStatement}"
-        Dim result = Vars.gblDBConnector.GetDataTable(q)
+        Dim result = ParamSql.Table(q, WhereParameters)
         result.TableName = "sessions"
         Return result
     End Function

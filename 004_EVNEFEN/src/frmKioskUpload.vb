@@ -1,4 +1,3 @@
-Imports MySql.Data.MySqlClient
 Imports Newtonsoft.Json.Linq
 
 ''' <summary>
@@ -52,10 +51,9 @@ Public Class frmKioskUpload
         log("Connecting to the kiosk server...")
         Dim token = Await client.KioskAuthenticate()
 
-        ' The generator appends this clause to its queries as it stands, so the values are escaped.
-        Dim where = $" Where t.EntryType = 2 And t.YearWeek = '{MySqlHelper.EscapeString(yearWeek)}' And Children.Visible = True" &
-                    If(childGuid Is Nothing, "", $" And t.ChildGuid = '{MySqlHelper.EscapeString(childGuid)}'")
-        Using generator As New KioskBookingsPayloadGenerator(where)
+        Dim where = " Where t.EntryType = 2 And t.YearWeek = @yearWeek And Children.Visible = True" &
+                    If(childGuid Is Nothing, "", " And t.ChildGuid = @childGuid")
+        Using generator As New KioskBookingsPayloadGenerator(where, "@yearWeek", yearWeek, "@childGuid", childGuid)
             Dim payload = generator.Generate()
             Dim bookings = CType(payload("bookings"), JArray)
             log($"{bookings.Count} booking(s) to upload for week {yearWeek}.")

@@ -56,25 +56,25 @@ Partial Public Class frmQKFSAcquittal2024
             acquittal.beneficiaryAccountNumber = clsCentreDetails.QKFSBeneficiaryAccountNumber
         End If
 
-        Dim startYW As String = MySqlHelper.EscapeString(txtStartYW.Text)
-        Dim endYW As String = MySqlHelper.EscapeString(txtEndYW.Text)
+        Dim startYW As String = txtStartYW.Text
+        Dim endYW As String = txtEndYW.Text
         Dim maxHourlyRate As Decimal = clsCCSCalculator.GetMaxHourlyRate(txtStartYW.Text, False)
 
         For Each programGridRow As DataGridViewRow In dgvDisplayProgramsForecast.Rows
             Dim programGuid As String = $"{programGridRow.Cells("QKFSProgramGuid").Value}"
             If programGuid = "" Then Continue For
-            Dim programTable As DataTable = gblDBConnector.GetDataTable($"Select * From QKFSPrograms Where QKFSProgramsGuid = '{MySqlHelper.EscapeString(programGuid)}' ")
+            Dim programTable As DataTable = ParamSql.Table("Select * From QKFSPrograms Where QKFSProgramsGuid = @program ", "@program", programGuid)
             If programTable.Rows.Count = 0 Then Continue For
             Dim programRow = programTable.Rows(0)
             Dim programHours As Decimal = Math.Round(DecCheck(programRow("programHours")), 2)
             Dim program As New QKFSAcquittal_ProgramsFields2024 With {
                 .programId = $"{programRow("programid")}",
                 .programOutOfPocketFee = DecCheck(programRow("programOutOfPocketFee")),
-                .programKnownEnrolments = CInt(gblDBConnector.GetSQLValue($"Select Count(*) From QKFSProgramEnrolments Where QKFSForecastsGuid = '{MySqlHelper.EscapeString(forecastGuid)}' and QKFSProgramGuid = '{MySqlHelper.EscapeString(programGuid)}'")),
+                .programKnownEnrolments = CInt(ParamSql.Value("Select Count(*) From QKFSProgramEnrolments Where QKFSForecastsGuid = @forecast and QKFSProgramGuid = @program", "@forecast", forecastGuid, "@program", programGuid)),
                 .children = New List(Of QKFSChildDetailsFields_Acquittal2024),
                 .teachers = New List(Of QKFSProgramsTeacherFields_Acquittal2024)}
 
-            For Each dayRow As DataRow In gblDBConnector.GetDataTable($"Select * From QKFSProgramDays Where QKFSForecastGuid = '{MySqlHelper.EscapeString(forecastGuid)}' and QKFSProgramGuid = '{MySqlHelper.EscapeString(programGuid)}' Order By YearWeek").Rows
+            For Each dayRow As DataRow In ParamSql.Table("Select * From QKFSProgramDays Where QKFSForecastGuid = @forecast and QKFSProgramGuid = @program Order By YearWeek", "@forecast", forecastGuid, "@program", programGuid).Rows
                 Dim week = CInt(NumCheck(dayRow("WeekNumber")))
                 If week < 1 OrElse week > 13 Then Continue For
                 For d = 0 To 4
@@ -84,11 +84,11 @@ Partial Public Class frmQKFSAcquittal2024
                 Next
             Next
 
-            Dim enrolments As DataTable = gblDBConnector.GetDataTable($" SELECT * FROM (QKFSProgramEnrolments 
+            Dim enrolments As DataTable = ParamSql.Table(" SELECT * FROM (QKFSProgramEnrolments 
                                                                               Inner Join Children on QKFSProgramEnrolments.ChildrenGuid = Children.ChildrenGuid)
                                                                               Inner Join Families on Children.FamilyGuid = Families.FamilyGuid
-                                                                              Where QKFSProgramGuid = '{MySqlHelper.EscapeString(programGuid)}' And QKFSForecastsGuid = '{MySqlHelper.EscapeString(forecastGuid)}'
-                                                                              Order By ChildsFullName")
+                                                                              Where QKFSProgramGuid = @program And QKFSForecastsGuid = @forecast
+                                                                              Order By ChildsFullName", "@program", programGuid, "@forecast", forecastGuid)
             If enrolments.Rows.Count <> program.programKnownEnrolments Then
                 MsgBox($"{program.programId}  The children of the program differ from its enrolments {vbCrLf}{vbCrLf} Move to the Enrolments Tab {vbCrLf} Check (QKFS Eligible) is Checked ", vbOKOnly, "Data Not Sent")
                 lblReturnMessage.Text = "Data Not Sent"
@@ -104,7 +104,7 @@ Partial Public Class frmQKFSAcquittal2024
                 program.children.Add(child)
             Next
 
-            For Each teacherRow As DataRow In gblDBConnector.GetDataTable($"Select * From QKFSProgramTeachers Where QKFSProgramGuid = '{MySqlHelper.EscapeString(programGuid)}' ").Rows
+            For Each teacherRow As DataRow In ParamSql.Table("Select * From QKFSProgramTeachers Where QKFSProgramGuid = @program ", "@program", programGuid).Rows
                 program.teachers.Add(New QKFSProgramsTeacherFields_Acquittal2024 With {
                     .teacherNameFirst = $"{teacherRow("teacherNameFirst")}",
                     .teacherNameLast = $"{teacherRow("teacherNameLast")}",
@@ -157,8 +157,8 @@ Partial Public Class frmQKFSAcquittal2024
             butSendAcquittal2.Visible = True
             butSendAcquittal1.BackColor = Color.LightGreen
         Else
-            gblDBConnector.ExecuteNonQuery($"Update QKFSForecasts Set Status = 'Acquittal Submitted' Where QKFSForecastsGuid = '{MySqlHelper.EscapeString(forecastGuid)}' ")
-            gblDBConnector.ExecuteNonQuery($"Update QKFSProgramEnrolments Set AcquittalLodged = 1 Where QKFSForecastsGuid = '{MySqlHelper.EscapeString(forecastGuid)}' ")
+            ParamSql.Execute("Update QKFSForecasts Set Status = 'Acquittal Submitted' Where QKFSForecastsGuid = @forecast ", "@forecast", forecastGuid)
+            ParamSql.Execute("Update QKFSProgramEnrolments Set AcquittalLodged = 1 Where QKFSForecastsGuid = @forecast ", "@forecast", forecastGuid)
             lblReturnMessage.Visible = False
             lblUploadComplete.Visible = True
         End If
@@ -197,7 +197,7 @@ Partial Public Class frmQKFSAcquittal2024
         End Select
         If child.childIsRefugeeOrHumanitarianVisaHolder OrElse child.childIsTemporaryResidentVisaHolder Then child.childVisaType = dbNullCheck(row("QKFSVisaTypeCode"))
 
-        Dim address As DataTable = gblDBConnector.GetDataTable($"Select * From Families Inner Join Classifications on Families.GuardiansSuburbGuid = Classifications.ClassificationsGuid Where FamilyGuid = '{MySqlHelper.EscapeString($"{row("FamilyGuid")}")}'")
+        Dim address As DataTable = ParamSql.Table("Select * From Families Inner Join Classifications on Families.GuardiansSuburbGuid = Classifications.ClassificationsGuid Where FamilyGuid = @family", "@family", $"{row("FamilyGuid")}")
         If address.Rows.Count = 0 OrElse {"GuardiansStreet", "Name", "Text1", "Text2"}.Any(Function(c) dbNullCheck(address.Rows(0)(c)) = "") Then
             MsgBox($"Child:  {child.childNameLast}  {child.childNameFirst}  {vbCrLf}Family: {row("GuardiansSurname")}  {row("GuardiansFirstname")}{vbCrLf}{vbCrLf} Address Incomplete ", vbOKOnly, "Data Not Sent")
             Return Nothing
@@ -208,22 +208,22 @@ Partial Public Class frmQKFSAcquittal2024
                 .childAddressSuburb = dbNullCheck(address.Rows(0)("Name")).Replace("*", ""),
                 .childAddressState = dbNullCheck(address.Rows(0)("Text1")), .childAddressPostcode = dbNullCheck(address.Rows(0)("Text2"))}}
 
-        Dim booked As DataTable = gblDBConnector.GetDataTable($"Select YearWeek, TransDate, PreSchoolHours, SessionHours, SignedTimeIn, SignedTimeOut From AccountTransactions
-                                                               Where YearWeek between '{startYW}' and '{endYW}' And ChildGuid = '{MySqlHelper.EscapeString(childGuid)}' And EntryType = 2 And PreSchoolHours > 0
-                                                               Order By TransDate")
+        Dim booked As DataTable = ParamSql.Table("Select YearWeek, TransDate, PreSchoolHours, SessionHours, SignedTimeIn, SignedTimeOut From AccountTransactions
+                                                               Where YearWeek between @start and @end And ChildGuid = @child And EntryType = 2 And PreSchoolHours > 0
+                                                               Order By TransDate", "@start", startYW, "@end", endYW, "@child", childGuid)
         child.enrolment = AllocateEnrolmentHours(booked)
         child.attendance = AllocateAttendanceHours(booked)
 
-        Dim enrolment As DataTable = gblDBConnector.GetDataTable($"Select * From CCSEnrolments Where childGuid = '{MySqlHelper.EscapeString(childGuid)}' Order By OccurrenceNumber Desc LIMIT 1")
+        Dim enrolment As DataTable = ParamSql.Table("Select * From CCSEnrolments Where childGuid = @child Order By OccurrenceNumber Desc LIMIT 1", "@child", childGuid)
         If enrolment.Rows.Count = 0 Then
             MsgBox($"Child:  {child.childNameLast}  {child.childNameFirst}  {vbCrLf}{vbCrLf} No Enrolment ", vbOKOnly, "Data Not Sent")
             Return Nothing
         End If
-        Dim sessions As DataTable = gblDBConnector.GetDataTable($"Select AccountTransactions.YearWeek, AccountTransactions.TransDate, AccountTransactions.SessionHours,
+        Dim sessions As DataTable = ParamSql.Table("Select AccountTransactions.YearWeek, AccountTransactions.TransDate, AccountTransactions.SessionHours,
                                                                   Sessions.Start as SessionStartTime, Sessions.Finish as SessionFinishTime, Sessions.Cost as SessionCost
                                                                   From AccountTransactions Inner Join Sessions on AccountTransactions.EntryGuid = Sessions.SessionsGuid
-                                                                  Where ChildGuid = '{MySqlHelper.EscapeString(childGuid)}' and YearWeek Between '{startYW}' and '{endYW}' and EntryType = 2 and PreSchoolHours > 0
-                                                                  Order By AccountTransactions.YearWeek, AccountTransactions.TransDate")
+                                                                  Where ChildGuid = @child and YearWeek Between @start and @end and EntryType = 2 and PreSchoolHours > 0
+                                                                  Order By AccountTransactions.YearWeek, AccountTransactions.TransDate", "@child", childGuid, "@start", startYW, "@end", endYW)
         sessions.Columns.Add("RemainingCCSEligibleHours", GetType(Decimal))
         AllocateRemainingCCSEligibleHours(sessions, enrolment)
 
