@@ -25,6 +25,8 @@ Partial Public Class frmQKFSSetup
             ' CreateProgramDays still runs either way and only generates days when none exist.
             If dt.Rows.Count = 0 Then
                 Dim dr As DataRow = ds_ProgramGroup.Tables("table_ForecastsPrograms").NewRow()
+                ' The key is given here, so that Remove Program can delete the row it shows.
+                dr("QKFSForecastProgramsGuid") = Guid.NewGuid.ToString
                 dr("CreatedOn") = DateTime.Now
                 dr("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
                 dr("ModifiedOn") = DateTime.Now

@@ -416,10 +416,9 @@ Partial Public Class frmQKFSSetup
     Private Sub butRemoveProgramToForecast_Click(sender As Object, e As EventArgs) Handles butRemoveProgramToForecast.Click
 
         If dgvDisplayProgramsForecast.SelectedRows.Count > 0 Then
-            dgvDisplayProgramsForecast.Rows.Remove(dgvDisplayProgramsForecast.SelectedRows(0))
+            CType(dgvDisplayProgramsForecast.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
 
-        ds_ProgramGroup.AcceptChanges()
         gblDBConnector.GetDataAdapter()
         Dim conn As IDbConnection = gblDBConnector.GetDBConnection
 

@@ -418,6 +418,8 @@ Partial Public Class frmQKSFAcquittal
                 ' The row goes into the in-memory table, so the relation-bound grids show it
                 ' before the database save.
                 rowNew = ds_ProgramGroup.Tables("table_ForecastsPrograms").NewRow()
+                ' The key is given here, so that Remove Program can delete the row it shows.
+                rowNew("QKFSForecastProgramsGuid") = Guid.NewGuid.ToString
                 rowNew("CreatedOn") = Date.Now
                 rowNew("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
                 rowNew("ModifiedOn") = Date.Now

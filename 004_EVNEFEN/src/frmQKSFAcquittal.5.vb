@@ -309,7 +309,7 @@ Partial Public Class frmQKSFAcquittal
     Private Sub butRemoveProgramToForecast_Click(sender As Object, e As EventArgs) Handles butRemoveProgramToForecast.Click
 
         If dgvDisplayProgramsForecast.SelectedRows.Count > 0 Then
-            dgvDisplayProgramsForecast.Rows.Remove(dgvDisplayProgramsForecast.SelectedRows(0))
+            CType(dgvDisplayProgramsForecast.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
 
         Dim cnt As IDbConnection

@@ -215,8 +215,8 @@ Public Class JobsStateTests
         Assert.Empty(Messages)
     End Sub
 
-    ' The 2023 QKFS screen opened the first time makes the 2023 terms, and the P001 program is
-    ' added there to term 2, the second forecast of the list.
+    ' The 2023 QKFS screen opened the first time makes the 2023 terms, and the P002 program saved
+    ' there is added to term 2, the second forecast of the list.
     <Fact>
     Public Sub J36_TheQkfsSetupMakesThe2023TermsAndAddsAProgramToTheTermPicked()
         NewCentre("setup")
@@ -225,12 +225,17 @@ Public Class JobsStateTests
             form.Show()
             Assert.Equal(4, CInt(Value("SELECT Count(*) FROM QKFSForecasts WHERE Year = '2023'")))
             term2 = $"{Value("SELECT QKFSForecastsGuid FROM QKFSForecasts WHERE Year = '2023' AND Period = '2'")}"
+            form.QKFSSetup.SelectedTab = form.tpPrograms
+            form.butNewProgram.PerformClick()
+            form.txtProgramID.Text = "P002"
+            form.butSaveProgram.PerformClick()
+            form.QKFSSetup.SelectedTab = form.tpForescasts
             SelectForecast(form.dgvForecasts, term2)
-            form.cboAddProgram.SelectedValue = ProgramGuid
+            form.cboAddProgram.SelectedIndex = form.cboAddProgram.FindStringExact("P002")
             form.butAddProgramToForecast.PerformClick()
-            Assert.Equal("P001", $"{CType(form.dgvDisplayProgramsForecast.Rows(0).DataBoundItem, DataRowView)("QKFSProgramName")}")
+            Assert.Equal("P002", $"{CType(form.dgvDisplayProgramsForecast.Rows(0).DataBoundItem, DataRowView)("QKFSProgramName")}")
         End Using
-        Assert.Equal(13, CInt(Value($"SELECT Count(*) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term2}' AND QKFSProgramGuid = '{ProgramGuid}'")))
+        Assert.Equal(13, CInt(Value($"SELECT Count(*) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term2}' AND QKFSProgramGuid = (SELECT QKFSProgramsGuid FROM QKFSPrograms WHERE ProgramID = 'P002')")))
         Assert.Equal("2314", $"{Value($"SELECT Min(YearWeek) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term2}'")}")
         Assert.Empty(Messages)
     End Sub
@@ -428,9 +433,16 @@ Public Class JobsStateTests
             Assert.Equal({"P001", "Mia", "True"}, {$"{acquittal("programs")(0)("programId")}", $"{acquittal("programs")(0)("children")(0)("childNameFirst")}", $"{acquittal("simulate")}"})
             form.butSendForecasts2.PerformClick()
             WaitFor(Function() form.lblUploadComplete.Visible OrElse Messages.Any())
+            ' Remove Program takes P001 off the term, also once it is added there again.
+            For Each add In {False, True}
+                If add Then form.butAddProgramToForecast.PerformClick()
+                form.dgvDisplayProgramsForecast.Rows(0).Selected = True
+                form.butRemoveProgramToForecast.PerformClick()
+            Next
         End Using
         Assert.Empty(Messages)
         Assert.Equal("Acquittal Submitted", Value($"SELECT Status FROM QKFSForecasts WHERE QKFSForecastsGuid = '{term4}'"))
+        Assert.Equal(0, CInt(Value($"SELECT Count(*) FROM QKFSForecastPrograms WHERE QKFSForecastGuid = '{term4}'")))
     End Sub
 
     ' The NSW vouchers screen brings the children's CCS entitlements and session subsidies of the
