@@ -444,6 +444,43 @@ Public Class JobsAccountsTests
         Assert.Equal(0D, Owing())
     End Sub
 
+    ' The Smiths on EzyPay (a merchant of this run's own): their bank account kept in the vault as
+    ' their payment method, and the 100 Bella owes invoiced under the reference the centre keeps.
+    <Fact>
+    Public Sub J35_AnEzyPayCustomersBalanceIsInvoicedUnderTheReferenceTheCentreKeeps()
+        NewCentre("ezypay")
+        BookTuesday()
+        Call New AccountFeeGenerator().SummariseAccount(ChildGuid, FamilyGuid, Week)
+        Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'", $"UPDATE Families SET EziDebit = 1 WHERE FamilyGuid = '{FamilyGuid}'",
+                $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', 'm-{Guid.NewGuid():N}')")
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        Try
+            Bootstrap.RegisterPaymentGateways()
+        Catch ex As Exception When frmMDIParent.Instance Is Nothing OrElse Not frmMDIParent.Instance.IsHandleCreated
+        End Try
+        Using form As New frmEziDebitCustomers()
+            form.Show()
+            WaitWhileWorking(Function() form.grdCustomers.RowCount = 1)
+            form.grdCustomers.MoveToRowIndex(0)
+            form.rbBankAccount.Checked = True
+            form.txtBSB.Text = "062000"
+            form.txtBankAccNo.Text = "12345678"
+            form.btnUpload.PerformClick()
+            WaitWhileWorking(Function() form.lblReturnMessage.Text = "Customer Details Updated..." OrElse Messages.Any())
+        End Using
+        Assert.NotEmpty($"{gblDBConnector.GetSQLValue($"Select PaymentMethod From FamilyPaymentGateway Where FamilyGuid = '{FamilyGuid}'")}")
+        Using form As New frmEziDebitUpload()
+            form.Show()
+            WaitWhileWorking(Function() form.txtYearWeekNo.RowCount = 1)
+            form.butSelect.PerformClick()
+            form.btnUpload.PerformClick()
+            WaitWhileWorking(Function() $"{form.txtYearWeekNo.GetRow(0).Cells("Status").Value}" <> "" AndAlso form.btnUpload.Enabled)
+        End Using
+        Assert.Empty(Messages)
+        Dim reference = CStr(gblDBConnector.GetSQLValue($"Select EziKmReference From EziDebitTransactions Where ChildGuid = '{ChildGuid}'"))
+        Assert.Equal(100D, CDec(StandInServers.Kept("ezypay:/v2/billing/invoices").Single(Function(i) CStr(i("memo")) = reference)("items")(0)("amount")("value")))
+    End Sub
+
     <Fact>
     Public Sub J24_APaidEziDebitPaymentOfTheChosenUploadDayIsSetBackToPending()
         NewCentre("j24")

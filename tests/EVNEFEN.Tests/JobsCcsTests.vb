@@ -188,11 +188,15 @@ Public Class JobsCcsTests
             Assert.Equal(enrolmentId, CStr(sent("enrolmentID")))
             Assert.Equal("120.0000", CStr(sent("Sessions")(0)("standardAmount")))
 
-            ' Downloaded again, the enrolment keeps its row and takes the status CCS gives it.
+            ' Downloaded again, the enrolment keeps its row and takes the status CCS gives it; the
+            ' child's enrolment that CCS holds from before comes down active, as Locate Child offers it.
+            AtCcs("/rest/ccs/v3.0/enrolments", New JObject From {{"serviceID", ServiceId}, {"enrolmentID", "5000000125"}, {"noticeType", "200A"}, {"arrangementType", "CWA"},
+                  {"startDate", "2026-01-05"}, {"childFirstName", "Ava"}, {"childLastName", "Nguyen"}, {"childCRN", "222222222B"}, {"status", "CONFIR"}})
             list.butSynchronizeEnrolments.PerformClick()
-            Assert.True(WaitFor(Function() $"{Scalar("Select latestStatus From CCSEnrolments")}" = "PENDIN"))
+            Assert.True(WaitFor(Function() list.lblProccess.Text = "Done"))
         End Using
-        Assert.Equal($"{enrolmentId}|1|1", Scalar("Select concat_ws('|', enrolmentID, OccurrenceNumber, count(*)) From CCSEnrolments"))
+        Assert.Equal($"{enrolmentId}|1|PENDIN|1", Scalar($"Select concat_ws('|', enrolmentID, OccurrenceNumber, latestStatus, count(*)) From CCSEnrolments Where enrolmentID = '{enrolmentId}'"))
+        Assert.Equal(2, ChildWellbeingFormHelpers.LoadChildrenLookupTableWithEnrolmentId().Rows.Count)
     End Sub
 
     <Fact>
@@ -247,7 +251,7 @@ Public Class JobsCcsTests
         Using list As New frmCWBDeterminations(),
               modal As New ModalHandler(Sub(f)
                                             Dim details = TryCast(f, frmCWBDeterminationDetails)
-                                            If details IsNot Nothing Then summary = $"{details.txtChildName.Text}|{details.txtChildCrn.Text}"
+                                            If details IsNot Nothing Then summary = $"{details.txtChildName.Text}|{details.txtChildCrn.Text}|{details.txtAdditionalInfo.Text}"
                                             f.Close()
                                         End Sub)
             list.Show()
@@ -255,7 +259,28 @@ Public Class JobsCcsTests
             list.btnDetails.PerformClick()
             Assert.True(WaitFor(Function() summary IsNot Nothing))
         End Using
-        Assert.Equal("Nguyen, Ava|222222222B", summary)
+        Assert.Equal("Nguyen, Ava|222222222B|Bruising reported by the carer.", summary)
+    End Sub
+
+    <Fact>
+    Public Sub J27_ACertificateListedByCcsOpensWithItsWeeksEvidenceAndStateNotice()
+        NewCentre("j27c")
+        AtCcs("/rest/ccs/v3.0/accs/certificates", New JObject From {{"providerID", ProviderId}, {"serviceID", ServiceId}, {"childFirstName", "Ava"}, {"childLastName", "Nguyen"},
+                  {"childCRN", "222222222B"}, {"certificateStartDate", "2026-12-21"}, {"weeksAtRisk", 3}, {"isEvidenceHeld", True},
+                  {"StateTerritory", New JObject From {{"isNoticeToStateTerritory", True}, {"dateNoticeGiven", "2026-12-14"}, {"bodyType", "CODE05"}}}})
+        Dim shown As String = Nothing
+        Using list As New frmCWBCertificates(),
+              modal As New ModalHandler(Sub(f)
+                                            Dim details = TryCast(f, frmCWBCertificateDetails)
+                                                                                If details IsNot Nothing Then shown = $"{details.cboxWeekAtRisk.Text}|{details.chkIsEvidenceHeld.Checked}|{details.chkNoticeToStateStateTerritory.Checked}|{details.cboxBodyType.SelectedValue}"
+                                            f.Close()
+                                        End Sub)
+            list.Show()
+            Assert.True(WaitFor(Function() list.grdCertificates.RowCount = 1 AndAlso list.btnDetails.Enabled))
+            list.btnDetails.PerformClick()
+            Assert.True(WaitFor(Function() shown IsNot Nothing))
+        End Using
+        Assert.Equal("3 Weeks|True|True|CODE05", shown)
     End Sub
 
     <Fact>
@@ -405,6 +430,16 @@ Public Class JobsCcsTests
         Dim personnel = StandInServers.Kept("ccs:/rest/ccs/v2.0/personnelprofiles").Single(Function(p) CStr(p("personID")) = personId)
         Assert.Equal(ProviderId, CStr(personnel("providerID")))
         Assert.Contains("""MANCON""", personnel.ToString())
+    End Sub
+
+    <Fact>
+    Public Sub J33_TheProviderAtCcsIsShownWithItsServicesWhenItHasNoBankAccountOnRecord()
+        NewCentre("j33p")
+        AtCcs("/rest/ccs/v2.0/providerprofiles", New JObject From {{"providerID", ProviderId}, {"Service", New JObject From {{"results", New JArray(New JObject From {{"serviceID", ServiceId}})}}}})
+        Using form As New frmCCSProviderDetails(), modal As New ModalHandler(Sub(f) f.Close())
+            form.Show()
+            Assert.True(WaitFor(Function() form.dgvServiceDetails.RowCount = 1))
+        End Using
     End Sub
 
     <Fact>

@@ -366,6 +366,7 @@ Public Class JobsStateTests
         Dim invoice = Task.Run(Function() gateway.RequestPaymentAsync(request)).Result
         Assert.True(invoice.WasSuccessful, invoice.ErrorReason)
         Using client As New Net.Http.HttpClient()
+            client.DefaultRequestHeaders.Add("merchant", "m-1")
             Dim settled = New JObject From {{"status", "settled"}, {"transactions", New JArray(New JObject From {{"invoice", invoice.Result.Id}, {"customer", "lee-" & Agreement}, {"amount", 100}})}}
             Assert.True(client.PostAsync("https://api-global.ezypay.com/v2/billing/settlements", New Net.Http.StringContent(settled.ToString(), Text.Encoding.UTF8, "application/json")).Result.IsSuccessStatusCode)
         End Using
