@@ -1,6 +1,5 @@
 Imports System.Net.Http
 Imports System.Net.Http.Formatting
-Imports MySql.Data.MySqlClient
 Imports Newtonsoft.Json
 
 Partial Public Class frmQKFSAcquittal2024
