@@ -25,6 +25,8 @@ Partial Public Class frmQKFSSetup
             ' CreateProgramDays still runs either way and only generates days when none exist.
             If dt.Rows.Count = 0 Then
                 Dim dr As DataRow = ds_ProgramGroup.Tables("table_ForecastsPrograms").NewRow()
+                ' The key is given here, so that Remove Program can delete the row it shows.
+                dr("QKFSForecastProgramsGuid") = Guid.NewGuid.ToString
                 dr("CreatedOn") = DateTime.Now
                 dr("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
                 dr("ModifiedOn") = DateTime.Now
@@ -289,6 +291,9 @@ Partial Public Class frmQKFSSetup
         ' new row instead of editing one.
         If SelectedQKFSProgramGuid = Guid.Empty.ToString OrElse SelectedQKFSProgramGuid = "" Then
             Dim dr As DataRow = ds_ProgramGroup.Tables("table_Programs").NewRow()
+            ' The key is given here: the program list keeps this row, and the database trigger's
+            ' key would not reach it.
+            dr("QKFSProgramsGuid") = Guid.NewGuid.ToString
             dr("CreatedOn") = DateTime.Now
             dr("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
             dr("ModifiedOn") = DateTime.Now

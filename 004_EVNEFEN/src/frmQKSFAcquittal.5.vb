@@ -309,10 +309,8 @@ Partial Public Class frmQKSFAcquittal
     Private Sub butRemoveProgramToForecast_Click(sender As Object, e As EventArgs) Handles butRemoveProgramToForecast.Click
 
         If dgvDisplayProgramsForecast.SelectedRows.Count > 0 Then
-            dgvDisplayProgramsForecast.Rows.Remove(dgvDisplayProgramsForecast.SelectedRows(0))
+            CType(dgvDisplayProgramsForecast.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
-
-        ds_ProgramGroup.AcceptChanges()
 
         Dim cnt As IDbConnection
         Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
