@@ -80,6 +80,8 @@ Partial Public Class frmCentreDetails
         For Each setting In SettingChecks()
             setting.Value.Checked = BoolCheck(settings.GetOrDefault(setting.Key, False))
         Next
+        ' A BCP setting not yet stored reads as on where the fees use it.
+        chkBCPSupport.Checked = CentreSettingsHelper.IsBCPSupportEnabled()
         txtCCSStartWeek.Text = $"{settings.GetOrDefault(KMConstants.CentreSettingsKeys.CCSStartWeek, "")}"
         txtWeeksUploadedOnlineBookings.Text = $"{settings.GetOrDefault("WeeksToUploadOnlineBookings", "")}"
 

@@ -28,20 +28,18 @@ Partial Public Class frmChildren
                         MsgBox("Every Child Must Belong to a Family ", , "No Family Selected")
                         intError = TriState.False
                     Else
-                        ' A row with no ChildrenGuid that is still Unchanged would be skipped by
-                        ' the data adapter. SetAdded marks it for an INSERT, and it only accepts
-                        ' an Unchanged row, hence the RowState test. strChildrenGuid then stays
-                        ' "", so the duplicate check below excludes no existing child.
-                        If String.IsNullOrEmpty($"{dr("ChildrenGuid")}") AndAlso dr.RowState = DataRowState.Unchanged Then
-                            dr.SetAdded()
-                        Else
-                            strChildrenGuid = $"{dr("ChildrenGuid")}"
-                        End If
+                        ' A new child's row has no ChildrenGuid, so strChildrenGuid is "" and the
+                        ' duplicate check below excludes no existing child.
+                        strChildrenGuid = $"{dr("ChildrenGuid")}"
 
                         If NameAlreadyExists(strChildrenGuid, Me.txtChildFirstname.Text, Me.txtChildSurname.Text) Then
                             MsgBox($"There is already a '{Me.txtChildFirstname.Text} {Me.txtChildSurname.Text}' in the system.", , "Duplicate Child")
                             intError = TriState.False
                         Else
+                            ' A row with no ChildrenGuid that is still Unchanged would be skipped by
+                            ' the data adapter. SetAdded marks it for an INSERT, and it only accepts
+                            ' an Unchanged row, hence the RowState test.
+                            If strChildrenGuid = "" AndAlso dr.RowState = DataRowState.Unchanged Then dr.SetAdded()
                             ' Nothing is written to dr until the family and duplicate checks pass,
                             ' so a failed check leaves the row as it was.
                             dr("CRN") = Trim(Me.txtCRN.Text)

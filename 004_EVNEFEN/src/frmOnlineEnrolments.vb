@@ -225,11 +225,14 @@ Public Class frmOnlineEnrolments
         Dim drFead As DataTable = Vars.gblDBConnector.GetDataTable("Select * From Families")
         Dim drFoundAr As DataRow() = drFead.Select("CRN = '" & txtCRN.Text.Replace("'", "''") & "'")
         Dim FamilyGUID As String = ""
+        ' The family's number, which the child's FamilyID joins on.
+        Dim FamilyID As Long
 
         Dim ChildGUID As String = ""
         If drFoundAr.Length > 0 Then
             'we have found a matching family
             FamilyGUID = drFoundAr(0)("FamilyGuid").ToString()
+            FamilyID = NumCheck(drFoundAr(0)("ID"))
             Dim FOundFamilyMessage As String = drFoundAr(0)("GuardiansFirstname").ToString() & "  " & drFoundAr(0)("GuardiansSurname").ToString()
             ' The family is restored from the recycle bin before the dialog appears, so pressing
             ' Cancel does not undo it.
@@ -255,6 +258,8 @@ Public Class frmOnlineEnrolments
 
                 ' A fresh guid is made only for a new family. An existing family keeps its own.
                 FamilyGUID = Guid.NewGuid().ToString()
+                FamilyID = NumCheck(Vars.gblDBConnector.GetSQLValue("Select Max(ID) From Families")) + 1
+                command.Parameters.AddWithValue("@FamilyID", FamilyID)
 
 
                 InsSql = "insert into Families ({0}) values({1})"
@@ -266,6 +271,7 @@ Public Class frmOnlineEnrolments
                 MakeSql(InsSql, "CentreGuid", "'" & clsCentreDetails.CentreGUID & "'", False)
                 MakeSql(InsSql, "Visible", True, False)
                 MakeSql(InsSql, "FamilyGuid", "'" & FamilyGUID.ToString & "'", False)
+                MakeSql(InsSql, "ID", "@FamilyID", False)
                 MakeSql(InsSql, "GuardiansSurname", "'" & MySqlHelper.EscapeString(txtGuardianSurname.Text) & "'", False)
                 MakeSql(InsSql, "GuardiansFirstName", "'" & MySqlHelper.EscapeString(txtGuardianFirstname.Text) & "'", False)
                 MakeSql(InsSql, "CRN", "'" & MySqlHelper.EscapeString(txtCRN.Text) & "'", False)
@@ -421,6 +427,8 @@ Public Class frmOnlineEnrolments
                 MakeSql(InsSql, "ChildrenGuid", "'" & ChildGUID.ToString & "'", False)
                 ' Links the child to the family that was found or just created.
                 MakeSql(InsSql, "FamilyGuid", "'" & FamilyGUID & "'", False)
+                MakeSql(InsSql, "FamilyID", "@FamilyID", False)
+                command.Parameters.AddWithValue("@FamilyID", FamilyID)
                 MakeSql(InsSql, "Firstname", "'" & MySqlHelper.EscapeString(txtChildFirstname.Text) & "'", False)
                 MakeSql(InsSql, "Surname", "'" & MySqlHelper.EscapeString(txtChildSurname.Text) & "'", False)
                 MakeSql(InsSql, "CRN", "'" & MySqlHelper.EscapeString(txtChildCrn.Text) & "'", False)

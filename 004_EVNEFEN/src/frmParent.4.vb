@@ -278,6 +278,12 @@ Partial Public Class frmParent
         End If
     End Sub
 
+    ' Mono's grid raises RowLeave but never RowValidating before another family is shown, so the
+    ' prompt is asked from here as well (the row change then goes ahead).
+    Private Sub DataGridView1_RowLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.RowLeave
+        DataGridView1_RowValidating(sender, New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex))
+    End Sub
+
     Private Sub DataGridView1_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView1.SelectionChanged
         Dim dr As DataRow = Nothing
         If DataGridView1.SelectedRows.Count > 0 Then

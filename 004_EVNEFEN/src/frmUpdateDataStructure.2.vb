@@ -1368,7 +1368,7 @@ Partial Public Class frmUpdateDataStructure
     ' columns allow 100.
     gblDBConnector.CreateTable("UserDetails", "UserDetailsGuid")
     gblDBConnector.AddField("Login", "UserDetails", ColType.VarChar, 15)             'Changed
-    gblDBConnector.AddField("Password1", "UserDetails", ColType.VarChar, 15)
+    gblDBConnector.AddField("Password1", "UserDetails", ColType.VarChar, 20)
     gblDBConnector.AddField("Firstname", "UserDetails", ColType.VarChar, 25)
     gblDBConnector.AddField("Surname", "UserDetails", ColType.VarChar, 25)
     gblDBConnector.AddField("Supervisor", "UserDetails", ColType.Boolean, 0)

@@ -1752,7 +1752,7 @@ Partial Public Class frmUpdateDataStructure
             Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE UserDetails
                 ADD COLUMN      UserGuid                    VarChar(50)  ,
                 ADD COLUMN      Login                       VarChar(15)  ,
-                ADD COLUMN      Password1                   VarChar(15)  ,
+                ADD COLUMN      Password1                   VarChar(20)  ,
                 ADD COLUMN      Firstname                   VarChar(25)  ,
                 ADD COLUMN      Surname                     VarChar(25)  ,
                 ADD COLUMN      Supervisor                  TinyInt(1) NULL DEFAULT '0' ,

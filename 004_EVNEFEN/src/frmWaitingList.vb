@@ -448,6 +448,7 @@ Public Class frmWaitingList
                     rwChild("Surname") = $"{drPendingChild("ChildLastName")}"
                     rwChild("FirstName") = $"{drPendingChild("ChildFirstName")}"
                     rwChild("DOB") = DateCheck(drPendingChild("ChildDOB"))
+                    rwChild("Gender") = $"{drPendingChild("ChildGender")}"
                     rwChild("CRN") = $"{drPendingChild("ChildCRN")}"
                     rwChild("WaitListDateApplied") = DateCheck(drPendingChild("DateApplied"))
                     rwChild("WaitListDateRequired") = DateCheck(drPendingChild("DateRequired"))

@@ -179,8 +179,8 @@ Namespace FamilyStatementSummaryTableAdapters
                 "lies.GuardiansTitle & ' ' & Families.GuardiansFirstName & ' ' & Families.Guardian"& _ 
                 "sSurname, Children.Surname & ' ' & Children.FirstName, Transactions.TransDate"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TransDate", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TransDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TransDate1", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TransDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("TransDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "TransDate"))
+            Me._commandCollection(0).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("TransDate1", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "TransDate"))
             Me._commandCollection(1) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT SelectedID FROM ReportSelection"
@@ -211,9 +211,9 @@ Namespace FamilyStatementSummaryTableAdapters
                 " ' ' & Families.GuardiansFirstName & ' ' & Families.GuardiansSurname, Children.Su"& _ 
                 "rname & ' ' & Children.FirstName, Transactions.TransDate"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TransDate", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TransDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TransDate1", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TransDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(2).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("ID", Global.MySql.Data.MySqlClient.MySqlDbType.Int32, 0, "ID"))
+            Me._commandCollection(2).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("TransDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "TransDate"))
+            Me._commandCollection(2).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("TransDate1", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "TransDate"))
             Me._commandCollection(3) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "SELECT        Families.ID, Families.GuardiansTitle, Families.GuardiansFirstName, Famili"& _ 
@@ -241,9 +241,9 @@ Namespace FamilyStatementSummaryTableAdapters
                 "ies.GuardiansSurname, Children.Surname & ' ' & Children.FirstName, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "          "& _ 
                 "               Transactions.TransDate"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TransDate", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TransDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TransDate1", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TransDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(3).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("ID", Global.MySql.Data.MySqlClient.MySqlDbType.Int32, 0, "ID"))
+            Me._commandCollection(3).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("TransDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "TransDate"))
+            Me._commandCollection(3).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("TransDate1", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "TransDate"))
             Me._commandCollection(4) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(4).Connection = Me.Connection
             Me._commandCollection(4).CommandText = "SELECT        Families.ID, Families.GuardiansTitle, Families.GuardiansFirstName, Famili"& _ 
@@ -271,8 +271,8 @@ Namespace FamilyStatementSummaryTableAdapters
                 "ies.GuardiansSurname, Children.Surname & ' ' & Children.FirstName, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "          "& _ 
                 "               Transactions.TransDate"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TransDate", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TransDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("TransDate1", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "TransDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(4).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("TransDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "TransDate"))
+            Me._commandCollection(4).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("TransDate1", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "TransDate"))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

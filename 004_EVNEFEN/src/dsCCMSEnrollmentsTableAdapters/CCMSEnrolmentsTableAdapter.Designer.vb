@@ -239,7 +239,7 @@ Namespace dsCCMSEnrollmentsTableAdapters
                 ".ID = CCMSEnrolments.ChildID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (CCMSEnrolments.CCBApprovalID = ?) AND (Children.Visible "& _ 
                 "= True) AND (Children.Active = True)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY Children.Surname, Children.FirstName"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CCBApprovalID", Global.System.Data.OleDb.OleDbType.WChar, 15, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "CCBApprovalID", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("CCBApprovalID", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 15, "CCBApprovalID"))
             Me._commandCollection(2) = New Global.MySql.Data.MySqlClient.MySqlCommand
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT        CCMSEnrolments.ID, CCMSEnrolments.ChgDate, CCMSEnrolments.ChgUser, CCM"& _ 
@@ -308,7 +308,7 @@ Namespace dsCCMSEnrollmentsTableAdapters
                 ".ID = CCMSEnrolments.ChildID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (CCMSEnrolments.Status = ?) AND (Children.Visible = "& _ 
                 "True) AND (Children.Active = True)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY Children.Surname, Children.FirstName"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Status", Global.System.Data.OleDb.OleDbType.WChar, 30, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Status", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(3).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("Status", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 30, "Status"))
             Me._commandCollection(4) = New Global.MySql.Data.MySqlClient.MySqlCommand
             Me._commandCollection(4).Connection = Me.Connection
             Me._commandCollection(4).CommandText = "SELECT        CCMSEnrolments.ID, CCMSEnrolments.ChgDate, CCMSEnrolments.ChgUser, CCM"& _ 
@@ -344,8 +344,8 @@ Namespace dsCCMSEnrollmentsTableAdapters
                 "ovalID = ?) AND (Children.Visible = True) AND (Children.Active = True)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY Children.Surna"& _ 
                 "me, Children.FirstName"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Status", Global.System.Data.OleDb.OleDbType.WChar, 30, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Status", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CCBApprovalID", Global.System.Data.OleDb.OleDbType.WChar, 15, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "CCBApprovalID", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(4).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("Status", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 30, "Status"))
+            Me._commandCollection(4).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("CCBApprovalID", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 15, "CCBApprovalID"))
             Me._commandCollection(5) = New Global.MySql.Data.MySqlClient.MySqlCommand
             Me._commandCollection(5).Connection = Me.Connection
             Me._commandCollection(5).CommandText = "SELECT        CCMSEnrolments.ID, CCMSEnrolments.ChgDate, CCMSEnrolments.ChgUser, CCM"& _ 
@@ -380,7 +380,7 @@ Namespace dsCCMSEnrollmentsTableAdapters
                 ".ID = CCMSEnrolments.ChildID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (CCMSEnrolments.Type = ?) AND (Children.Visible = True"& _ 
                 ") AND (Children.Active = True)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY Children.Surname, Children.FirstName"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Type", Global.System.Data.OleDb.OleDbType.WChar, 15, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Type", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(5).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("Type", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 15, "Type"))
             Me._commandCollection(6) = New Global.MySql.Data.MySqlClient.MySqlCommand
             Me._commandCollection(6).Connection = Me.Connection
             Me._commandCollection(6).CommandText = "SELECT        CCMSEnrolments.ID, CCMSEnrolments.ChgDate, CCMSEnrolments.ChgUser, CCM"& _ 
@@ -416,8 +416,8 @@ Namespace dsCCMSEnrollmentsTableAdapters
                 "?) AND (Children.Visible = True) AND (Children.Active = True)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER"& _ 
                 " BY Children.Surname, Children.FirstName"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Type", Global.System.Data.OleDb.OleDbType.WChar, 15, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Type", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(6).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Status", Global.System.Data.OleDb.OleDbType.WChar, 30, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Status", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(6).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("Type", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 15, "Type"))
+            Me._commandCollection(6).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("Status", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 30, "Status"))
             Me._commandCollection(7) = New Global.MySql.Data.MySqlClient.MySqlCommand
             Me._commandCollection(7).Connection = Me.Connection
             Me._commandCollection(7).CommandText = "SELECT        CCMSEnrolments.ID, CCMSEnrolments.ChgDate, CCMSEnrolments.ChgUser, CCM"& _ 
@@ -453,9 +453,9 @@ Namespace dsCCMSEnrollmentsTableAdapters
                 "?) AND (CCMSEnrolments.CCBApprovalID = ?) AND (Children.Visible = True) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         (Childre"& _ 
                 "n.Active = True)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY Children.Surname, Children.FirstName"
             Me._commandCollection(7).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(7).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Type", Global.System.Data.OleDb.OleDbType.WChar, 15, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Type", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(7).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Status", Global.System.Data.OleDb.OleDbType.WChar, 30, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Status", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(7).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CCBApprovalID", Global.System.Data.OleDb.OleDbType.WChar, 15, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "CCBApprovalID", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(7).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("Type", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 15, "Type"))
+            Me._commandCollection(7).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("Status", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 30, "Status"))
+            Me._commandCollection(7).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("CCBApprovalID", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 15, "CCBApprovalID"))
             Me._commandCollection(8) = New Global.MySql.Data.MySqlClient.MySqlCommand
             Me._commandCollection(8).Connection = Me.Connection
             Me._commandCollection(8).CommandText = "SELECT        CCMSEnrolments.ID, CCMSEnrolments.ChgDate, CCMSEnrolments.ChgUser, CCM"& _ 
@@ -491,8 +491,8 @@ Namespace dsCCMSEnrollmentsTableAdapters
                 "valID = ?) AND (Children.Visible = True) AND (Children.Active = True)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY Children.Surname, "& _ 
                 "Children.FirstName"
             Me._commandCollection(8).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(8).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Type", Global.System.Data.OleDb.OleDbType.WChar, 15, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Type", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(8).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CCBApprovalID", Global.System.Data.OleDb.OleDbType.WChar, 15, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "CCBApprovalID", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(8).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("Type", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 15, "Type"))
+            Me._commandCollection(8).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("CCBApprovalID", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 15, "CCBApprovalID"))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -150,7 +150,7 @@ Namespace dsEnrolmentsTableAdapters
                 "WHERE     (Children.Active = - 1)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "ORDER BY Children.Surname & '  ' & Children.FirstName, Families.GuardiansSurname & '  ' & Families.GuardiansFirstName, Enrolments.StartDate"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Param1", Global.System.Data.OleDb.OleDbType.VarWChar, 30, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("Param1", Global.MySql.Data.MySqlClient.MySqlDbType.VarChar, 30, ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

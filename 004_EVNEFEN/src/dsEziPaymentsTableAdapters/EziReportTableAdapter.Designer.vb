@@ -336,8 +336,8 @@ Namespace dsEziPaymentsTableAdapters
                 "WHERE        (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate <= ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY EziPayment.EziUploadDate, Families.GuardiansSurname, Families.GuardiansFirstName"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EziUploadDate", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EziUploadDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EziUploadDate1", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EziUploadDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
+            Me._commandCollection(1).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate1", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
             Me._commandCollection(2) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT        EziPayment.ID, EziPayment.ChgDate, EziPayment.ChgUser, EziPayment.EziPaymentGUID, EziPayment.EziPaymentReference, EziPayment.EziUploadDate, EziPayment.EziPaymentAmount, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -364,8 +364,8 @@ Namespace dsEziPaymentsTableAdapters
                 "WHERE        (EziPayment.EziPaymentStatus IS NOT NULL) AND (EziPayment.EziPaymentStatus <> '') AND (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate <= ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY EziPayment.EziUploadDate, Families.GuardiansSurname, Families.GuardiansFirstName"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EziUploadDate", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EziUploadDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EziUploadDate1", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EziUploadDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(2).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
+            Me._commandCollection(2).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate1", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
             Me._commandCollection(3) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "SELECT        EziPayment.ID, EziPayment.ChgDate, EziPayment.ChgUser, EziPayment.EziPaymentGUID, EziPayment.EziPaymentReference, EziPayment.EziUploadDate, EziPayment.EziPaymentAmount, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -396,8 +396,8 @@ Namespace dsEziPaymentsTableAdapters
                 "                         (EziPayment.EziBankReturnCode = 92)) AND (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate <= ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY EziPayment.EziUploadDate, Families.GuardiansSurname, Families.GuardiansFirstName"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EziUploadDate", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EziUploadDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EziUploadDate1", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EziUploadDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(3).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
+            Me._commandCollection(3).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate1", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
             Me._commandCollection(4) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(4).Connection = Me.Connection
             Me._commandCollection(4).CommandText = "SELECT        EziPayment.ID, EziPayment.ChgDate, EziPayment.ChgUser, EziPayment.EziPaymentGUID, EziPayment.EziPaymentReference, EziPayment.EziUploadDate, EziPayment.EziPaymentAmount, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -426,8 +426,8 @@ Namespace dsEziPaymentsTableAdapters
                 "                          AND (EziPayment.EziBankReturnCode <> 90) AND (EziPayment.EziBankReturnCode <> 92)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY EziPayment.EziUploadDate, Families.GuardiansSurname, Families.GuardiansFirstName"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EziUploadDate", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EziUploadDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
-            Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("EziUploadDate1", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "EziUploadDate", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(4).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
+            Me._commandCollection(4).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate1", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
