@@ -152,11 +152,18 @@ Public Class JobsFamiliesTests
             Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{ChildGuid}', '{newFamily}', 'Minh', 'Nguyen', 1)")
 
             ' Found in the list, edited and saved.
-            form.DataGridView1.CurrentCell = form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) $"{r.Cells(0).Value}" = "Nguyen Anh").Cells(0)
+            Dim pick = Sub(name As String) form.DataGridView1.CurrentCell = form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) $"{r.Cells(0).Value}" = name).Cells(0)
+            pick("Nguyen Anh")
             Assert.Equal("ASHGROVE", form.txtGuardianSuburb.Text)
             form.txtGuardianPhone.Text = "07 3366 1234"
             form.btnSave.PerformClick()
             Assert.Equal("07 3366 1234", Scalar($"Select GuardiansHomePhone From Families Where FamilyGuid = '{newFamily}'"))
+            ' Another family picked in the list asks first to save an edit (answered Yes).
+            form.txtGuardianPhone.Text = "07 3366 9999"
+            form.DataGridView1.Focus()
+            pick("Tran Van")
+            Assert.Equal("07 3366 9999", Scalar($"Select GuardiansHomePhone From Families Where FamilyGuid = '{newFamily}'"))
+            pick("Nguyen Anh")
 
             ' Deleted (a family listed after it moves up): the family leaves the list, and it and its
             ' child are hidden.
@@ -180,6 +187,13 @@ Public Class JobsFamiliesTests
             form.rdoFemale.Checked = True
             form.btnSave.PerformClick()
             Dim newChild = CStr(Scalar($"Select ChildrenGuid From Children Where FamilyGuid = '{FamilyGuid}' And FirstName = 'Minh' And Gender = 'F'"))
+            ' The same name again is refused ("already ... in the system") and leaves no row to save.
+            form.btnAddNew.PerformClick()
+            form.cmbFamily.SelectedValue = FamilyGuid
+            form.txtChildSurname.Text = "Nguyen"
+            form.txtChildFirstname.Text = "Minh"
+            form.txtDOB.Text = "2022-06-01"
+            form.btnSave.PerformClick()
 
             gblChildGuid = New Guid(newChild)
             form.SyncWithChildID()
@@ -191,6 +205,7 @@ Public Class JobsFamiliesTests
             row.Cells("ImmunisationStatus").Value = "Yes"
             form.btnSave.PerformClick()
             Assert.Equal("Yes", Scalar($"Select ImmunisationStatus From Child_Immunisations Where ChildGuid = '{newChild}' And ClassificationGuid = '{ImmGuid}'"))
+            Assert.Equal(1L, CLng(Scalar("Select Count(*) From Children")))
         End Using
     End Sub
 
@@ -245,6 +260,7 @@ Public Class JobsFamiliesTests
             form.txtChildSurname.Text = "Lee"
             form.txtChildFirstname.Text = "Lily"
             form.txtDOB.Text = "2022-03-03"
+            form.rdoFemale.Checked = True
             form.btnSave.PerformClick()
         End Using
 
@@ -297,7 +313,7 @@ Public Class JobsFamiliesTests
             form.GridEX2.SelectedItems.Add(0)
             form.butTransferToExisting.PerformClick()
         End Using
-        Assert.Equal("Lee|Lily|1|1", Scalar("Select concat_ws('|', f.GuardiansSurname, c.FirstName, c.FamilyID = f.ID, b.DayOfWeekNo) From Families f Join Children c On c.FamilyGuid = f.FamilyGuid Join BookingsTemplate b On b.ChildGuid = c.ChildrenGuid"))
+        Assert.Equal("Lee|Lily|F|1|1", Scalar("Select concat_ws('|', f.GuardiansSurname, c.FirstName, c.Gender, c.FamilyID = f.ID, b.DayOfWeekNo) From Families f Join Children c On c.FamilyGuid = f.FamilyGuid Join BookingsTemplate b On b.ChildGuid = c.ChildrenGuid"))
     End Sub
 
     <Fact>
@@ -316,6 +332,8 @@ Public Class JobsFamiliesTests
         End Using
         Dim imported = CStr(Scalar("Select FamilyGuid From Families Where CRN = '555666777A' And GuardiansSurname = 'Patel' And PartnersFirstName = 'Raj'"))
         Assert.Equal(imported & "|Asha|F|Eggs", Scalar("Select concat_ws('|', FamilyGuid, FirstName, Gender, Allergies) From Children Where CRN = '777888999B'"))
+        ' The new family has its number, which the child's FamilyID joins on.
+        Assert.Equal("1|1", Scalar("Select concat_ws('|', f.ID, c.FamilyID = f.ID) From Families f Join Children c On c.FamilyGuid = f.FamilyGuid Where c.CRN = '777888999B'"))
         Assert.Equal("Approved|" & imported, Scalar($"Select concat_ws('|', EnrolmentStatus, FamilyGuid) From Enrolment_Details Where CentreGuid = '{clsCentreDetails.CentreGUID}'", Admin))
     End Sub
 

@@ -160,7 +160,7 @@ Public Class JobsStartTests
     <Fact>
     Public Sub J02_TheMainWindowShowsTheSettingsToASupervisorOnly()
         NewCentre("j02")
-        Execute(gblConnectionString, "INSERT INTO UserDetails (UserDetailsGuid, Firstname, Surname, Login, Password1, Supervisor, Visible) VALUES (UUID(), 'Ben', 'Ng', 'ben', 'gum2', 0, 1)")
+        Execute(gblConnectionString, "INSERT INTO UserDetails (UserDetailsGuid, Firstname, Surname, Login, Password1, Supervisor, Visible) VALUES (UUID(), 'Ben', 'Ng', 'ben', 'gum2', 0, 1), (UUID(), 'Vic', 'Ng', 'vic', '<master_password>', 0, 1)")
         Using modal As New ModalHandler(AddressOf KeepAndAnswerYes)
             LogIn("ann", "wattle1")
             Using main = OpenMainWindow()
@@ -171,6 +171,11 @@ Public Class JobsStartTests
             Using main = OpenMainWindow()
                 Assert.False(main.tsbSettings1.Available)
                 Assert.True(main.tsbFamilies.Available)
+            End Using
+            ' The master password (17 characters) shows the maintenance menus.
+            LogIn("vic", "<master_password>")
+            Using main = OpenMainWindow()
+                Assert.True(main.UpdateDatabaseToolStripMenuItem.Available)
             End Using
         End Using
     End Sub
@@ -242,6 +247,8 @@ Public Class JobsStartTests
                                         End Sub),
               details As New frmCentreDetails()
             details.Show()
+            ' BCP payments not yet set are on, as the fees read them.
+            Assert.True(details.chkBCPSupport.Checked)
             ' The Email tab.
             Dim page As Control = details.btnSendTestEmail
             While Not TypeOf page Is TabPage
