@@ -343,7 +343,7 @@ Public Module modPublicVars
 
 #Region "Public Constant Definitions - Database Version Numbering"
 
-    Public DefaultDatabaseVersion As Decimal = 8.01D
+    Public DefaultDatabaseVersion As Decimal = 8
 
     Public Const KIOSK_TYPE_OASIS_V2 As String = "oasis_v2"
     Public Const KIOSK_TYPE_DORDANIA As String = "dordania"

@@ -287,8 +287,6 @@ Namespace My
                 'Create the Forecast Transaction Table
                 AddForecastTransactions()
             End If
-            ' Password1 was made 15 wide, too few for the 17 characters of the master password.
-            If clsCentreDetails.DatabaseVersion < 8.01D Then gblDBConnector.ModifyField("Password1", "UserDetails", ColType.VarChar, 20)
 
             ' This is written only after every step has returned. An exception part way through
             ' leaves the old version stored, so the next start repeats the whole set. It is also
