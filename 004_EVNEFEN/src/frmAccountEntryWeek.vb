@@ -96,6 +96,8 @@ Public Class frmAccountEntryWeek
 
         dt = gblDBConnector.GetDataTable("Select ThirdPartiesGuid as ThirdPartyGuid, organisation as ThirdPartyName from ThirdParties ")
         Me.grdTransactions.DropDowns("DropDownThirdParty").DataSource = dt
+        ' The layout's lost lists (third party, additional fee) are the DropDowns' rows here.
+        Me.grdTransactions.RootTable.Columns("ThirdPartyGuid").ValueList.PopulateValueList(dt.DefaultView, "ThirdPartyGuid", "ThirdPartyName")
 
         Dim lstReason As List(Of clsMetadataValue) = modCCSMetadata.GetReasonsForChange
         Dim selectReason As New clsMetadataValue(" ", " ")
@@ -148,6 +150,7 @@ Public Class frmAccountEntryWeek
 
         dtAdditionalFees = gblDBConnector.GetDataTable("Select ClassificationsGuid, Code, concat_ws(' ',Code, '-',Name) as Name, SubsidyValue From Classifications Where TypeID = 21  and Visible = True  Order By Name")
         Me.grdTransactions.DropDowns("ddAdditionalFees").DataSource = dtAdditionalFees
+        Me.grdTransactions.RootTable.Columns("AdditionalFeeGuid").ValueList.PopulateValueList(dtAdditionalFees.DefaultView, "ClassificationsGuid", "Name")
 
         Me.grdTransactions.DataSource = ds.Tables.Item("AccountTransactions")
 

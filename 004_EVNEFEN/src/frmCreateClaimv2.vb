@@ -58,6 +58,8 @@ Public Class frmCreateClaimv2
             CType(Me.grdChildren.DropDowns("DropDownStaffName"), Janus.Windows.GridEX.GridEX).SetDataBinding(DropDownDataSet, dtEducators.TableName)
             CType(Me.grdChildren.DropDowns("DropDownStaffName"), Janus.Windows.GridEX.GridEX).AutoSizeColumns()
         End If
+        ' The educator column took its list from DropDownStaffName in the lost layout.
+        Me.grdChildren.RootTable.Columns("ISEducatorID").ValueList.PopulateValueList(dtEducators.DefaultView, "ISEducatorID", "StaffName")
 
     End Sub
 
@@ -343,7 +345,7 @@ Public Class frmCreateClaimv2
             Dim staffFirstName = String.Format("{0}", foundRecord?("Firstname"))
             Dim staffLastName = String.Format("{0}", foundRecord?("Surname"))
 
-            Dim groupedRows = row.GroupBy(Function(r) DateCheck(r.Cells("Date").Value))
+            Dim groupedRows = row.GroupBy(Function(r) DateCheck(r.Cells("TransDate").Value))
 
             For Each rr In groupedRows
 

@@ -300,9 +300,9 @@ Public Class frmExcursionsByChildCCS
                 ' never flagged eligible.
                 Dim eligibleForFeeRelief As Boolean = excursionRow.Select(Function(exRow) BoolCheck(exRow("CCSEligible"))).FirstOrDefault
                 If Row.Cells("RowStatus").Value = "New-Update" Then
-                    ' TransDate takes the row's BookingDate. AllocateBookings finds the day's
-                    ' bookings by that date.
-                    bookingFormReceivedOn = CDate(Row.Cells("BookingDate").Value)
+                    ' TransDate takes the row's date. AllocateBookings finds the day's bookings
+                    ' by that date.
+                    bookingFormReceivedOn = CDate(Row.Cells("TransDate").Value)
                     entrygUID = GuidCheck(Row.Cells("EntryGuid").Value)
                     ' A new row is inserted only once a session has been picked for it.
                     If entrygUID <> Guid.Empty Then                            'Do an Insert
@@ -451,7 +451,7 @@ Public Class frmExcursionsByChildCCS
                 whereClause = " and EntryGuid in (" & whereClause.TrimEnd(New Char() {","c}) & ")"
                 ' With no sessions in the class, "in (0)" keeps the SQL valid and matches no rows.
                 If whereClause = " and EntryGuid in ()" Then whereClause = " and EntryGuid in (0)"
-                BookingDate = DateCheck(Row.Cells("BookingDate").Value)
+                BookingDate = DateCheck(Row.Cells("TransDate").Value)
                 Using cn As MySqlConnection = New MySqlConnection(gblConnectionString)
                     cn.Open()
 
@@ -490,7 +490,7 @@ Public Class frmExcursionsByChildCCS
             ' whereClause is reused from the session step and is reset only when a row has a
             ' session. The excursion count is therefore limited to the sessions of that class.
             If ExcursionGuid <> Guid.Empty Then
-				BookingDate = DateCheck(Row.Cells("BookingDate").Value)
+				BookingDate = DateCheck(Row.Cells("TransDate").Value)
                 Using cn As MySqlConnection = New MySqlConnection(gblConnectionString)
                     cn.Open()
                     'Update ExcursionAllocation

@@ -346,9 +346,9 @@ Public Class frmGlobalExcursionsAdd
 
     Private Sub cmbExcursion_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbExcursion.SelectionChangeCommitted
 
-        ' Fills the fee from the chosen excursion's SubsidyValue. Any other value clears the fee
+        ' Fills the fee from the chosen excursion's SubsidyValue. The blank entry clears the fee
         ' box.
-        If NumCheck(cmbExcursion.SelectedValue) > 0 Then
+        If Not IsDBNull(cmbExcursion.SelectedValue) Then
             Dim dt As DataTable = Vars.gblDBConnector.GetDataTable("Select * from Classifications where ClassificationsGuid = '" _
                                                               & cmbExcursion.SelectedValue & "'  and Visible = True ")
             If Not IsNothing(dt) AndAlso dt.Rows.Count > 0 Then

@@ -182,6 +182,12 @@ Public Class frmGlobalQKFSOptions
         GridEXQKSFOptions.DataSource = dtChildren
 
         GridEXQKSFOptions.DropDowns("DropDownVisaCodes").DataSource = dtVisaCodes
+        ' The lost layout showed each column once, with the visa list: the SELECT's copies after
+        ' ChildsName (named Name1) stay hidden.
+        GridEXQKSFOptions.RootTable.Columns("QKFSVisaTypeCode").ValueList.PopulateValueList(dtVisaCodes.DefaultView, "QKFSVisaTypeCode", "QKFSVisaName")
+        For i = dtChildren.Columns("ChildsName").Ordinal + 1 To dtChildren.Columns.Count - 1
+            GridEXQKSFOptions.RootTable.Columns(dtChildren.Columns(i).ColumnName).Visible = False
+        Next
 
     End Sub
 

@@ -67,6 +67,7 @@ Public Class frmNSWVouchers
 
         grdVouchers.DropDowns("DropDownChildren").DataSource = dtChildren
         CType(grdVouchers.DropDowns("DropDownChildren"), Janus.Windows.GridEX.GridEX).AutoSizeColumns()
+        grdVouchers.RootTable.Columns("ChildrenGuid").ValueList.PopulateValueList(dtChildren.DefaultView, "ChildrenGuid", "Childsname")   ' the layout's list, lost
 
         '--
         Dim strSql = "Select  Children.Surname,Children.Firstname, Sum(sess.VoucherAmount) as VAmount
@@ -521,7 +522,7 @@ Public Class frmNSWVouchers
         For Each row As Janus.Windows.GridEX.GridEXRow In grdVouchers.GetRows
             If IsNothing(NewChildGuid) And EditState = "Add" Then
                 MessageBox.Show("No New Entrys")
-                Exit For
+                Exit Sub
             End If
             If IsDBNull(row.Cells("ChildrenGuid").Value) Then
                 row.Delete()

@@ -118,6 +118,7 @@ Public Class frmThirdPartyPayments
         Dim PayTypes = Vars.gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PayType FROM Classifications WHERE TypeID = " & 3 & " ORDER BY Name")
         ' The "DropDownPayments" drop-down must exist in the grid's design-time layout.
         GridEX1.DropDowns("DropDownPayments").DataSource = PayTypes
+        GridEX1.RootTable.Columns("EntryGuid").ValueList.PopulateValueList(PayTypes.DefaultView, "ClassificationsGuid", "PayType")   ' the layout's list, lost
     End Sub
 
     Private Sub butInsert_Click(sender As Object, e As EventArgs) Handles butInsert.Click

@@ -58,6 +58,7 @@ Public Class frmTransportBookings
         mDataset.Tables.Add(ds)
         grdBookings.DropDowns("DropDownChildren").SetDataBinding(mDataset, ds.TableName)
         grdBookings.DropDowns("DropDownChildren").AutoSizeColumns()
+        grdBookings.RootTable.Columns("ChildGuid").ValueList.PopulateValueList(ds.DefaultView, "ChildrenGuid", "lupChildsFullName")   ' the layout's list, lost
 
     End Sub
 
@@ -190,6 +191,7 @@ Public Class frmTransportBookings
         ' that school is reloaded.
         If Not String.IsNullOrEmpty(sId) Then
             SelectedSchoolGuid = cmbSchools.SelectedValue
+            SelectedSchoolID = NumCheck(CType(cmbSchools.SelectedItem, DataRowView)("ID"))
 
         End If
 

@@ -104,6 +104,13 @@ namespace Janus.Windows.GridEX
         public GridEXValueListItem Add(object value, string text) => Add(new GridEXValueListItem(value, text));
         public GridEXValueListItem Add(GridEXValueListItem item) { items.Add(item); Changed?.Invoke(this, EventArgs.Empty); return item; }
         public void Clear() { items.Clear(); Changed?.Invoke(this, EventArgs.Empty); }
+        /// <summary>Makes the list that of the rows given: each row's value and text fields.</summary>
+        public void PopulateValueList(IList dataSource, string valueMember, string displayMember)
+        {
+            items.Clear();
+            foreach (object row in dataSource) { var p = TypeDescriptor.GetProperties(row); items.Add(new GridEXValueListItem(p[valueMember].GetValue(row), Convert.ToString(p[displayMember].GetValue(row)))); }
+            Changed?.Invoke(this, EventArgs.Empty);
+        }
         internal string TextOf(object value) => items.FirstOrDefault(i => Conditions.Same(value, i.Value))?.Text;
         /// <summary>The item whose text this is, when it is no item's value.</summary>
         internal GridEXValueListItem ValueOfText(object text) =>
