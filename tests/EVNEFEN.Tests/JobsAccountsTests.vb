@@ -335,6 +335,10 @@ Public Class JobsAccountsTests
                     ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '{Week}', '2026-03-17', 2, '{SessionGuid}', 100, '{council}', 50, 'Full day', 1)")
         Dim since = Date.Now.AddSeconds(-1)
         Using modal = CloseAndKeep()
+            Using entry As New frmAccountEntryWeek(Guid.Parse(ChildGuid), Week, TypeOfCare.LongDayCare)
+                entry.Show()
+                Assert.Contains("Shire Council", entry.grdTransactions.GetRows().Select(Function(r) r.Cells("ThirdPartyGuid").Text))
+            End Using
             ' The council pays 30 in cash for Bella.
             Using form As New frmThirdPartyPayments()
                 form.Show()
@@ -344,6 +348,7 @@ Public Class JobsAccountsTests
                 Raise(form, "cmbThirdParty_DropDownClosed")
                 form.butInsert.PerformClick()
                 Edit(form.GridEX1, 0, "EntryGuid", CashGuid)
+                Assert.Equal("Cash", form.GridEX1.GetRow(0).Cells("EntryGuid").Text)
                 Edit(form.GridEX1, 0, "Amount", 30D)
                 form.butSave.PerformClick()
             End Using

@@ -256,8 +256,9 @@ Public Class JobsBookingsTests
                 form.RadioButtonMonday.Checked = True
                 form.butRefreshGrid.PerformClick()
                 Assert.Equal(1, form.grdDisplay.RowCount)
-                form.cmbExcursion.SelectedIndex = 1
-                form.txtExcursionAmount.Text = "15"
+                form.cmbExcursion.SelectedIndex = 1   ' picked by the user: the Zoo's $15 is filled in
+                form.GetType().GetMethod("cmbExcursion_SelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form.cmbExcursion, EventArgs.Empty})
+                Assert.Equal(15D, CDec(form.txtExcursionAmount.Text))
                 form.butSelectAllChildren.PerformClick()
                 form.butAllocate.PerformClick()
                 Assert.Equal(15D.ToString("C2"), form.lblTotalSurchargeAmount.Text)
@@ -295,23 +296,44 @@ Public Class JobsBookingsTests
         Assert.NotEqual("", CStr(absences(1)("AbsenceReason")))
     End Sub
 
+    ' Excursions by child: Bella's Full day on the Monday, with the Zoo, is saved on that day and
+    ' given its place in the class and on the excursion.
+    <Fact>
+    Public Sub J17_ABookingWithAnExcursionAddedForAChildIsSavedOnItsDay()
+        NewCentre("j17child")
+        Dim zoo = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, $"UPDATE Classifications SET Maximum = 20 WHERE ClassificationsGuid = '{ClassGuid}'",
+                $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, SubsidyValue, Maximum) VALUES ('{zoo}', 11, 'ZOO', 'Zoo', 1, 15, 10)")
+        Using modal = CloseAndKeep(), form As New frmExcursionsByChildCCS()
+            form.Show()
+            form.cmbChildren.SelectedIndex = 1
+            Edit(form.gridexBookings, 0, "EntryGuid", SessionGuid)
+            Edit(form.gridexBookings, 0, "ExcursionGuid", zoo)
+            form.butSaveSessions.PerformClick()
+        End Using
+        Assert.Empty(Messages)
+        Dim booking = Rows($"Select TransDate, BookingAllocation, ExcursionAllocation From AccountTransactions Where ChildGuid = '{ChildGuid}'").Single()
+        Assert.Equal({$"{Monday:d}", "1", "1"}, {$"{CDate(booking("TransDate")):d}", $"{booking("BookingAllocation")}", $"{booking("ExcursionAllocation")}"})
+    End Sub
+
     <Fact>
     Public Sub J18_ATransportBookingForASchoolIsSavedWithItsChildAndDays()
         NewCentre("j18")
         Dim school = Guid.NewGuid().ToString()
-        Execute(gblConnectionString, $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible) VALUES ('{school}', 9, 'WPS', 'Wattle Primary', 1)")
+        Execute(gblConnectionString, $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible, ID) VALUES ('{school}', 9, 'WPS', 'Wattle Primary', 1, 7)")
         Using modal = CloseAndKeep(), form As New frmTransportBookings()
             form.Show()
             form.cmbSchools.SelectedIndex = 1
             form.btnBookingInsert.PerformClick()
             Edit(form.grdBookings, 0, "ChildGuid", ChildGuid)
+            Assert.Equal("Smith Bella", form.grdBookings.GetRow(0).Cells("ChildGuid").Text)
             Edit(form.grdBookings, 0, "AMMon", True)
             Edit(form.grdBookings, 0, "PMWed", True)
             form.btnSave.PerformClick()
             form.Close()
         End Using
-        Dim booking = Rows($"Select ChildGuid, AMMon, AMTue, PMWed, CentreGuid From SchoolTransport Where SchoolGuid = '{school}'").Single()
-        Assert.Equal(ChildGuid, CStr(booking("ChildGuid")))
+        Dim booking = Rows($"Select ChildGuid, AMMon, AMTue, PMWed, CentreGuid, SchoolID From SchoolTransport Where SchoolGuid = '{school}'").Single()
+        Assert.Equal({ChildGuid, "7"}, {CStr(booking("ChildGuid")), CStr(booking("SchoolID"))})
         Assert.Equal({True, False, True}, {CBool(booking("AMMon")), CBool(booking("AMTue")), CBool(booking("PMWed"))})
         Assert.Equal(clsCentreDetails.CentreGUID, CStr(booking("CentreGuid")))
     End Sub

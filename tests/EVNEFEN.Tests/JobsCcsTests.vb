@@ -299,6 +299,24 @@ Public Class JobsCcsTests
         Assert.EndsWith(Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("wattleccms:secret1")),
                         Directory.GetFiles(Path.Combine(StandInServers.DataDir, "requests"), "*ccms*").Select(Function(f) File.ReadAllText(f)).
                             Last(Function(t) t.Contains("ApprovalId=" & ServiceId)).Split({vbLf}, StringSplitOptions.None).First(Function(l) l.StartsWith("Authorization")).Trim())
+
+        ' The claim screen: Erin, the centre's IS educator, 2 hours on the Monday and 3 on the
+        ' Tuesday of week 2650 make 5 hours claimed.
+        AddEnrolment("5000000028")
+        Execute(gblConnectionString, "INSERT INTO CentreEmployees (CentreEmployeesGuid, Firstname, Surname, ISSEducator, Visible) VALUES ('6a6c2a1e-0000-4000-8000-0000000000ed', 'Erin', 'Ward', 1, 1)",
+                $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, YearWeek, TransDate, EntryType, EntryGuid, EnrolmentGuid, ISCaseID, SessionHours, Absent) SELECT uuid(), '{ChildGuid}', '2650', d, 2, '{SessionGuid}', CCSEnrolmentsGuid, 'IS-{ServiceId}', 8, 0 FROM CCSEnrolments, (SELECT '2026-12-14' d UNION SELECT '2026-12-15') days")
+        Using form As New frmCreateClaimv2(), modal As New ModalHandler(Sub(f) f.Close())
+            form.Show()
+            form.txtYW.Text = "2650"
+            Dim view = form.grdChildren.Controls.OfType(Of DataGridView)().Single()
+            For Each day In {0, 1}
+                view.CurrentCell = view(view.Columns("ISEducatorID").Index, day)
+                view.CurrentCell.Value = "6a6c2a1e-0000-4000-8000-0000000000ed"
+                view.CurrentCell = view(view.Columns("EducatorHours").Index, day)
+                view.CurrentCell.Value = 2D + day
+            Next
+            Assert.Equal({"Ward, Erin", "005:00"}, {form.grdChildren.GetRow(0).Cells("ISEducatorID").Text, form.txtHoursClaimed.Text})
+        End Using
     End Sub
 
     <Fact>

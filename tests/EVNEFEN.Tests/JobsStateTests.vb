@@ -268,9 +268,13 @@ Public Class JobsStateTests
         Using modal = CloseAndKeep(), form As New frmNSWVouchers()
             form.Show()
             form.btnInsert.PerformClick()
+            form.btnSave.PerformClick()
+            Assert.Equal({"No New Entrys", "0"}, {Messages.Single().Split({": "}, StringSplitOptions.None).Last(), $"{Value("SELECT count(*) FROM StateVouchers")}"})
+            Messages.Clear()
             Dim view = form.grdVouchers.Controls.OfType(Of DataGridView)().Single()
             view.CurrentCell = view(view.Columns("ChildrenGuid").Index, view.RowCount - 1)
             view.CurrentCell.Value = ChildGuid
+            Assert.Equal("Lee Mia", form.grdVouchers.GetRow(view.RowCount - 1).Cells("ChildrenGuid").Text)
             form.btnSave.PerformClick()
         End Using
         Assert.Empty(Messages)
@@ -305,8 +309,10 @@ Public Class JobsStateTests
         Using modal = CloseAndKeep(), form As New frmGlobalQKFSOptions()
             form.Show()
             Dim view = form.GridEXQKSFOptions.Controls.OfType(Of DataGridView)().Single()
+            Assert.False(view.Columns("QKFSVisaTypeCode1").Visible)
             view.CurrentCell = view(view.Columns("QKFSVisaTypeCode").Index, 0)
             view.CurrentCell.Value = "8"
+            Assert.Equal("CLASS_866 Protection Visa (subclass 866)", form.GridEXQKSFOptions.GetRow(0).Cells("QKFSVisaTypeCode").Text)
             form.btnSave.PerformClick()
         End Using
         Assert.Empty(Messages)
