@@ -249,10 +249,10 @@ Public Class JobsCcsTests
 
         ' The claim screen: Erin, the centre's IS educator, 2 hours on the Monday and 3 on the
         ' Tuesday of week 2650 make 5 hours claimed.
-        AddEnrolment("5000000028")
         Execute(gblConnectionString, "INSERT INTO CentreEmployees (CentreEmployeesGuid, Firstname, Surname, ISSEducator, Visible) VALUES ('6a6c2a1e-0000-4000-8000-0000000000ed', 'Erin', 'Ward', 1, 1)",
                 $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, YearWeek, TransDate, EntryType, EntryGuid, EnrolmentGuid, ISCaseID, SessionHours, Absent) SELECT uuid(), '{ChildGuid}', '2650', d, 2, '{SessionGuid}', CCSEnrolmentsGuid, 'IS-{ServiceId}', 8, 0 FROM CCSEnrolments, (SELECT '2026-12-14' d UNION SELECT '2026-12-15') days")
-        Using form As New frmCreateClaimv2(), modal As New ModalHandler(Sub(f) f.Close())
+        shown.Clear()
+        Using form As New frmCreateClaimv2(), modal = KeepAndClose(shown)
             form.Show()
             form.txtYW.Text = "2650"
             Dim view = form.grdChildren.Controls.OfType(Of DataGridView)().Single()
@@ -263,7 +263,28 @@ Public Class JobsCcsTests
                 view.CurrentCell.Value = 2D + day
             Next
             Assert.Equal({"Ward, Erin", "005:00"}, {form.grdChildren.GetRow(0).Cells("ISEducatorID").Text, form.txtHoursClaimed.Text})
+            ' Sent as a declared IHC claim (Non Face-to-Face, the one provision offered in BCP mode), it is
+            ' saved as CCMS received it.
+            form.chkDeclaration.Checked = True
+            form.cmbPaymentType.SelectedItem = "IHC-Inclusion Support"
+            form.cmbServiceProvision.SelectedItem = "Non Face-to-Face"
+            form.btnSend.PerformClick()
+            Assert.True(WaitFor(Function() shown.Any()))
         End Using
+        Assert.EndsWith(": Claim Uploaded", shown.Single())
+        Dim claimId = CStr(Scalar($"Select ISCaseClaimID From ISCaseClaim Where ISCaseID = 'IS-{ServiceId}' And YearWeek = '2650' And HoursClaimed = '005:00'"))
+        ' A centre whose database lacks the claim gets it back from CCMS in the week's claims.
+        Execute(gblConnectionString, "DELETE FROM ISCaseClaim")
+        shown.Clear()
+        Using query As New frmQryISSv2(), modal = KeepAndClose(shown)
+            query.Show()
+            query.txtYearWeek.Text = "2650"
+            query.butSynchronizeWithFaHSCIA.PerformClick()
+            Assert.True(WaitFor(Function() shown.Any()))
+            Assert.EndsWith(": Claims Synchronized", shown.Single())
+            Assert.Equal({claimId, "005:00"}, {"ISCaseClaimID", "HoursClaimed"}.Select(Function(c) $"{query.dgvISSClaims.Rows(0).Cells(c).FormattedValue}"))
+        End Using
+        Assert.Equal(claimId, CStr(Scalar("Select ISCaseClaimID From ISCaseClaim")))
     End Sub
 
     <Fact>
