@@ -302,14 +302,8 @@ Public Class JobsAccountsTests
         Return key
     End Function
 
-    <Fact>
-    Public Sub J35_AnEziDebitCustomerIsUploadedTheFamilysBalanceIsDebitedAndTheDownloadedPaymentBecomesAReceipt()
-        NewCentre("j35")
-        BookTuesday()
-        Call New AccountFeeGenerator().SummariseAccount(ChildGuid, FamilyGuid, Week)
-        Dim key = OnEziDebit()
-
-        ' The Smiths with their bank account.
+    ' The Smiths with their bank account, uploaded to the centre's gateway.
+    Private Sub UploadTheSmithsBankAccount()
         Using form As New frmEziDebitCustomers()
             form.Show()
             WaitWhileWorking(Function() form.grdCustomers.RowCount = 1)
@@ -320,6 +314,16 @@ Public Class JobsAccountsTests
             form.btnUpload.PerformClick()
             WaitWhileWorking(Function() form.lblReturnMessage.Text = "Customer Details Updated..." OrElse Messages.Any())
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub J35_AnEziDebitCustomerIsUploadedTheFamilysBalanceIsDebitedAndTheDownloadedPaymentBecomesAReceipt()
+        NewCentre("j35")
+        BookTuesday()
+        Call New AccountFeeGenerator().SummariseAccount(ChildGuid, FamilyGuid, Week)
+        Dim key = OnEziDebit()
+
+        UploadTheSmithsBankAccount()
         Assert.Empty(Messages)
         Dim customer = Rows($"Select CustomerId, KMStatus From FamilyPaymentGateway Where FamilyGuid = '{FamilyGuid}' And GatewayType = 'ezidebit'").Single()
         Dim kept = StandInServers.Kept("ezidebit:customers").Single(Function(c) CStr(c("DigitalKey")) = key)
@@ -362,20 +366,8 @@ Public Class JobsAccountsTests
         Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'", $"UPDATE Families SET EziDebit = 1 WHERE FamilyGuid = '{FamilyGuid}'",
                 $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', 'm-{Guid.NewGuid():N}')")
         Assert.True(clsCentreDetails.RefreshCentreDetails())
-        Try
-            Bootstrap.RegisterPaymentGateways()
-        Catch ex As Exception When frmMDIParent.Instance Is Nothing OrElse Not frmMDIParent.Instance.IsHandleCreated
-        End Try
-        Using form As New frmEziDebitCustomers()
-            form.Show()
-            WaitWhileWorking(Function() form.grdCustomers.RowCount = 1)
-            form.grdCustomers.MoveToRowIndex(0)
-            form.rbBankAccount.Checked = True
-            form.txtBSB.Text = "062000"
-            form.txtBankAccNo.Text = "12345678"
-            form.btnUpload.PerformClick()
-            WaitWhileWorking(Function() form.lblReturnMessage.Text = "Customer Details Updated..." OrElse Messages.Any())
-        End Using
+        RegisterGateways()
+        UploadTheSmithsBankAccount()
         Assert.NotEmpty($"{gblDBConnector.GetSQLValue($"Select PaymentMethod From FamilyPaymentGateway Where FamilyGuid = '{FamilyGuid}'")}")
         Using form As New frmEziDebitUpload()
             form.Show()

@@ -188,7 +188,7 @@ Public Class JobsCcsTests
         Using list As New frmCWBCertificates(),
               modal As New ModalHandler(Sub(f)
                                             Dim details = TryCast(f, frmCWBCertificateDetails)
-                                                                                If details IsNot Nothing Then shown = $"{details.cboxWeekAtRisk.Text}|{details.chkIsEvidenceHeld.Checked}|{details.chkNoticeToStateStateTerritory.Checked}|{details.cboxBodyType.SelectedValue}"
+                                            If details IsNot Nothing Then shown = $"{details.cboxWeekAtRisk.Text}|{details.chkIsEvidenceHeld.Checked}|{details.chkNoticeToStateStateTerritory.Checked}|{details.cboxBodyType.SelectedValue}"
                                             f.Close()
                                         End Sub)
             list.Show()
