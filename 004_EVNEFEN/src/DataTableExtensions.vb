@@ -16,6 +16,17 @@ Module DataTableExtensions
     End Function
 
     ''' <summary>
+    ''' Deletes the added rows with no value in the column given: the untouched new row that Mono's
+    ''' grids leave in their bound table, which nobody typed into.
+    ''' </summary>
+    <Extension>
+    Public Sub DeleteUntouchedRows(table As DataTable, column As String)
+        For Each untouched In table.Select($"{column} Is Null", "", DataViewRowState.Added)
+            untouched.Delete()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' The changed rows of a grid's data source (a DataTable or a DataView of one), or Nothing when
     ''' nothing changed. Each row carries the CCS action its change asks for in an "action" column
     ''' (add, update or remove); a removed row keeps the values it had.

@@ -38,10 +38,7 @@ Partial Public Class frmQKFSSetup
                 dr("QKFSForecastName") = txtForecastName.Text
                 ds_ProgramGroup.Tables("table_ForecastsPrograms").Rows.Add(dr)
             End If
-            ' A row with no program is the untouched new row Mono's grids leave in the table: not a link.
-            For Each untouched In ds_ProgramGroup.Tables("table_ForecastsPrograms").Select("QKFSProgramGuid Is Null", "", DataViewRowState.Added)
-                untouched.Delete()
-            Next
+            ds_ProgramGroup.Tables("table_ForecastsPrograms").DeleteUntouchedRows("QKFSProgramGuid")
             Vars.gblDBConnector.GetDataAdapter()
             Dim objConnection As IDbConnection
             objConnection = Vars.gblDBConnector.GetDBConnection()

@@ -422,6 +422,7 @@ Partial Public Class frmQKFSSetup
         gblDBConnector.GetDataAdapter()
         Dim conn As IDbConnection = gblDBConnector.GetDBConnection
 
+        ds_ProgramGroup.Tables("table_ForecastsPrograms").DeleteUntouchedRows("QKFSProgramGuid")
         Dim DA = gblDBConnector.BuildDataAdapter(conn, "select * from QKFSForecastPrograms ", "QKFSForecastPrograms")
         DA.Update(ds_ProgramGroup, "table_ForecastsPrograms")
         ds_ProgramGroup.AcceptChanges()

@@ -442,6 +442,7 @@ Partial Public Class frmQKSFAcquittal
             DBAdapter = gblDBConnector.GetDataAdapter()
             DBConnection = gblDBConnector.GetDBConnection
             DBAdapter = gblDBConnector.BuildDataAdapter(DBConnection, "select * from QKFSForecastPrograms ", "QKFSForecastsPrograms")
+            ds_ProgramGroup.Tables("table_ForecastsPrograms").DeleteUntouchedRows("QKFSProgramGuid")
             ' Update sends every pending change in table_ForecastsPrograms, not only the row added
             ' above. On success it marks those rows unchanged.
             DBAdapter.Update(ds_ProgramGroup, "table_ForecastsPrograms")

@@ -316,6 +316,7 @@ Partial Public Class frmQKSFAcquittal
         Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
         gblDBConnector.GetDataAdapter()
         cnt = gblDBConnector.GetDBConnection()
+        ds_ProgramGroup.Tables("table_ForecastsPrograms").DeleteUntouchedRows("QKFSProgramGuid")
         da = gblDBConnector.BuildDataAdapter(cnt, "select * from QKFSForecastPrograms ", "QKFSForecastPrograms")
         da.Update(ds_ProgramGroup, "table_ForecastsPrograms")
 

@@ -372,7 +372,7 @@ Public Class JobsStateTests
         End Using
         Assert.Empty(Messages)
         Assert.Equal("Acquittal Submitted", Value($"SELECT Status FROM QKFSForecasts WHERE QKFSForecastsGuid = '{term4}'"))
-        Assert.Equal(0, CInt(Value($"SELECT Count(*) FROM QKFSForecastPrograms WHERE QKFSForecastGuid = '{term4}'")))
+        Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))   ' and no empty row
     End Sub
 
     ' The NSW vouchers screen brings the children's CCS entitlements and session subsidies of the
