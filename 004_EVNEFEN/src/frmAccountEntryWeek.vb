@@ -141,12 +141,8 @@ Public Class frmAccountEntryWeek
         Me.grdTransactions.DropDowns("DropDownExcursion").AutoSizeColumns()
         ' The session and excursion columns took their lists from DropDownSessions and
         ' DropDownExcursion in the designer's layout, which is lost: their rows are the lists here.
-        For Each tr As DataRow In ds.Tables("Sessions").Rows
-            Me.grdTransactions.RootTable.Columns("EntryGuid").ValueList.Add(tr("SessionsGuid"), tr("SessionName"))
-        Next
-        For Each tr As DataRow In dt.Rows
-            Me.grdTransactions.RootTable.Columns("ExcursionGuid").ValueList.Add(tr("ExcursionGuid"), tr("ExcursionName"))
-        Next
+        Me.grdTransactions.RootTable.Columns("EntryGuid").ValueList.PopulateValueList(ds.Tables("Sessions").DefaultView, "SessionsGuid", "SessionName")
+        Me.grdTransactions.RootTable.Columns("ExcursionGuid").ValueList.PopulateValueList(dt.DefaultView, "ExcursionGuid", "ExcursionName")
 
         dtAdditionalFees = gblDBConnector.GetDataTable("Select ClassificationsGuid, Code, concat_ws(' ',Code, '-',Name) as Name, SubsidyValue From Classifications Where TypeID = 21  and Visible = True  Order By Name")
         Me.grdTransactions.DropDowns("ddAdditionalFees").DataSource = dtAdditionalFees

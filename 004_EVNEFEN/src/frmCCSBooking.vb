@@ -465,10 +465,8 @@ Public Class frmCCSBooking
         DirectCast(grdTemplate.DropDowns("DropDownSessions"), Janus.Windows.GridEX.GridEX).AutoSizeColumns()
         ' The session columns took their list from DropDownSessions in the designer's layout, which
         ' is lost: the sessions are their list here.
-        For Each row As DataRow In dtSessions.Rows
-            grdBooking.RootTable.Columns("EntryGuid").ValueList.Add(row("SessionsGuid"), row("SessionName"))
-            grdTemplate.RootTable.Columns("SessionGuid").ValueList.Add(row("SessionsGuid"), row("SessionName"))
-        Next
+        grdBooking.RootTable.Columns("EntryGuid").ValueList.PopulateValueList(dtSessions.DefaultView, "SessionsGuid", "SessionName")
+        grdTemplate.RootTable.Columns("SessionGuid").ValueList.PopulateValueList(dtSessions.DefaultView, "SessionsGuid", "SessionName")
     End Sub
 
 

@@ -104,9 +104,7 @@ Public Class frmCCSEstimator
         GridEXDisplay.DropDowns("DropDownSessions").AutoSizeColumns()
         ' The session column took its list from DropDownSessions in the designer's layout, which is
         ' lost: the sessions are its list here.
-        For Each dr As DataRow In dt.Rows
-            GridEXDisplay.RootTable.Columns("EntryGuid").ValueList.Add(dr("SessionsGuid"), dr("SessionName"))
-        Next
+        GridEXDisplay.RootTable.Columns("EntryGuid").ValueList.PopulateValueList(dt.DefaultView, "SessionsGuid", "SessionName")
 
         ' The grid starts with one empty row so a session can be picked straight away.
         GridEXDisplay.AddItem()

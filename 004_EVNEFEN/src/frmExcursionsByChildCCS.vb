@@ -135,14 +135,8 @@ Public Class frmExcursionsByChildCCS
             CType(gridexBookings.DropDowns("DropDownExcursions"), Janus.Windows.GridEX.GridEX).AutoSizeColumns()
             ' The session and excursion columns took their lists from DropDownSessions and
             ' DropDownExcursions in the designer's layout, which is lost: their rows are the lists here.
-            gridexBookings.RootTable.Columns("EntryGuid").ValueList.Clear()
-            gridexBookings.RootTable.Columns("ExcursionGuid").ValueList.Clear()
-            For Each row As DataRow In dtSessions.Rows
-                gridexBookings.RootTable.Columns("EntryGuid").ValueList.Add(row("SessionGuid"), row("SessionName"))
-            Next
-            For Each row As DataRow In dtExcursions.Rows
-                gridexBookings.RootTable.Columns("ExcursionGuid").ValueList.Add(row("ExcursionGuid"), row("ExcursionName"))
-            Next
+            gridexBookings.RootTable.Columns("EntryGuid").ValueList.PopulateValueList(dtSessions.DefaultView, "SessionGuid", "SessionName")
+            gridexBookings.RootTable.Columns("ExcursionGuid").ValueList.PopulateValueList(dtExcursions.DefaultView, "ExcursionGuid", "ExcursionName")
             'Generate Rows In A WeekDay - so that blank days can be imported
             Dim dtBlanks As DataTable = dsExcursions.Tables("ExistingBookingsTable").Clone
             Dim fromdate As Date = GetMondayDateFromYW(fromYW)
