@@ -16,12 +16,12 @@ Module DataTableExtensions
     End Function
 
     ''' <summary>
-    ''' Deletes the added rows with no value in the column given: the untouched new row that Mono's
-    ''' grids leave in their bound table, which nobody typed into.
+    ''' Deletes the added rows with no value (or an empty one) in the column given: the untouched new
+    ''' row that Mono's grids leave in their bound table, which nobody typed into.
     ''' </summary>
     <Extension>
     Public Sub DeleteUntouchedRows(table As DataTable, column As String)
-        For Each untouched In table.Select($"{column} Is Null", "", DataViewRowState.Added)
+        For Each untouched In table.Select($"IsNull({column}, '') = ''", "", DataViewRowState.Added)
             untouched.Delete()
         Next
     End Sub

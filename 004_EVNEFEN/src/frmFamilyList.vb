@@ -134,9 +134,7 @@ Public Class frmFamilyList
             ' And the row's edit, which Mono's grid leaves open when the button takes the focus.
             BindingContext(DsReports.List).EndCurrentEdit()
             ' Only rows given a name are new lists.
-            For Each row In DsReports.List.Select("IsNull(Name, '') = ''", "", DataViewRowState.Added)
-                row.Delete()
-            Next
+            DsReports.List.DeleteUntouchedRows("Name")
             Using sqlConn As New MySqlConnection(Vars.gblDBConnector.GetConnectionString)
                 sqlConn.Open()
                 Using sqlAdapter As New MySqlDataAdapter("Select * From List", sqlConn)
