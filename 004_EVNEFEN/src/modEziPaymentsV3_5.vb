@@ -105,7 +105,7 @@ Module modEziPaymentsV3_5
             ' AddCustomer takes the SMS flags as "YES"/"NO" text and the start date as
             ' zero-padded year-month-day text. EditCustomerDetails below takes the flags as
             ' Booleans.
-            Resp = EziPayments.AddCustomer(clsCentreDetails.EziDigitalKey, KMGuid, EziYourGeneralReference, LastName, FirstName, AddressLine2, "", AddressSuburb, AddressState,
+            Resp = EziPayments.AddCustomer(clsCentreDetails.EziDigitalKey, KMGuid, EziYourGeneralReference, LastName, FirstName, AddressLine1, AddressLine2, AddressSuburb, AddressState,
                                             AddressPostCode, EmailAddress, MobilePhoneNumber, StartDate.ToString("yyyy-MM-dd"),
                                             If(IsSMSPaymentReminder = True, "YES", "NO"), If(IsSmsFailedNotification = True, "YES", "NO"),
                                             If(IsSmsExpiredCard = True, "YES", "NO"), LoginName)
@@ -129,7 +129,7 @@ Module modEziPaymentsV3_5
                 EziCustRef = EziCustomerID
             End If
 
-            UpdateResp = EziPayments.EditCustomerDetails(clsCentreDetails.EziDigitalKey, EziCustRef, EziYourSystemRef, "", EziYourGeneralReference, LastName, FirstName, AddressLine2, "", AddressSuburb, AddressState, AddressPostCode, EmailAddress, MobilePhoneNumber,
+            UpdateResp = EziPayments.EditCustomerDetails(clsCentreDetails.EziDigitalKey, EziCustRef, EziYourSystemRef, "", EziYourGeneralReference, LastName, FirstName, AddressLine1, AddressLine2, AddressSuburb, AddressState, AddressPostCode, EmailAddress, MobilePhoneNumber,
                                                   IsSMSPaymentReminder, IsSmsFailedNotification, IsSmsExpiredCard, LoginName)
 
             If UpdateResp.Error > 0 Then

@@ -119,6 +119,19 @@ namespace Servers
         }
 
         /// <summary>
+        /// An EzyPay invoice stays unpaid until a test's own call settles it (paid) or fails it (past_due): billing answers unpaid.
+        /// </summary>
+        public static Reply SetInvoice(string id, JObject sent)
+        {
+            var invoice = Store.Find("ezypay:/v2/billing/invoices", new[] { ("id", "eq", id) });
+            var status = (string)sent["status"];
+            if (invoice == null || (status != "paid" && status != "past_due")) return Reply.Json(404, new JObject { { "message", "No invoice with that id, or a status other than paid or past_due." } });
+            invoice["status"] = status;
+            Store.Changed();
+            return Reply.Json(200, invoice);
+        }
+
+        /// <summary>
         /// /things lists or adds things; /things/{id} reads, changes or removes one; /things/{id}/part reads
         /// or changes a part of it (a refund, a profile, an account, an action sent to it).
         /// </summary>
@@ -143,6 +156,8 @@ namespace Servers
                 {
                     var criteria = Store.Equal(request.Query.AllKeys.Where(k => k != null).Select(k => new KeyValuePair<string, string>(k, request.Query[k]))).ToList();
                     var items = Store.Items(set).Where(x => Store.Matches(x, criteria)).ToList();
+                    // EzyPay lists the asking merchant's own.
+                    if (request.Service == "ezypay") items = items.Where(x => $"{x["merchant"]}" == $"{request.Headers["merchant"]}").ToList();
                     if (request.Service == "qkfs")
                     {
                         // The API lists the lodgements of the caller (not the ones only validated) under "value", with their
@@ -167,6 +182,8 @@ namespace Servers
                 if (Store.Field(added, "id") == null) added["id"] = Guid.NewGuid().ToString();
                 // EzyPay keeps the merchant each thing is made for, and its vault answers a payment method with its token.
                 if (request.Service == "ezypay") { added["merchant"] = request.Headers["merchant"]; if (path.StartsWith("/v2/vault/")) added["paymentMethodToken"] = added["id"]; }
+                // An invoice it makes on demand is unpaid, its lines on_demand_payment, until a test's own call settles it (SetInvoice).
+                if (request.Service == "ezypay" && path == "/v2/billing/invoices") { added["status"] = "unpaid"; foreach (var line in added["items"] as JArray ?? new JArray()) line["type"] = "on_demand_payment"; }
                 added["createdOn"] = Program.Stamp();
                 if (request.Service != "qkfs") return Reply.Json(201, Store.Add(set, added));
                 // The QKFS API refuses a forecast or acquittal that lacks what it needs, naming each field (400), and answers

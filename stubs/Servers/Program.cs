@@ -234,14 +234,15 @@ namespace Servers
 
         /// <summary>
         /// The calls only a test makes (nothing in the program does), setting what the vendor or a gateway decides:
-        /// POST /stub/vendor/centre/{centreId} (KMKioskKey, OnlineBookingsEnabled) and POST /stub/ezidebit/payment/{reference}
-        /// ({"status": "S"} settled or "F" failed).
+        /// POST /stub/vendor/centre/{centreId} (KMKioskKey, OnlineBookingsEnabled), POST /stub/ezidebit/payment/{reference}
+        /// ({"status": "S"} settled or "F" failed) and POST /stub/ezypay/invoice/{id} ({"status": "paid"} or "past_due").
         /// </summary>
         private static Reply TestCall(Request request)
         {
-            var m = System.Text.RegularExpressions.Regex.Match(request.Path, "^/stub/(?<what>vendor/centre|ezidebit/payment)/(?<id>[^/]+)$");
+            var m = System.Text.RegularExpressions.Regex.Match(request.Path, "^/stub/(?<what>vendor/centre|ezidebit/payment|ezypay/invoice)/(?<id>[^/]+)$");
             if (!m.Success || request.Method != "POST" || !(request.Json() is JObject sent)) return Reply.Json(404, new JObject { { "message", "Unknown test call." } });
-            return m.Groups["what"].Value == "vendor/centre" ? Vendor.SetCentre(m.Groups["id"].Value, sent) : Soap.SetPayment(m.Groups["id"].Value, sent);
+            return m.Groups["what"].Value == "vendor/centre" ? Vendor.SetCentre(m.Groups["id"].Value, sent)
+                : m.Groups["what"].Value == "ezypay/invoice" ? Billing.SetInvoice(m.Groups["id"].Value, sent) : Soap.SetPayment(m.Groups["id"].Value, sent);
         }
 
         private static void Record(Request request, Reply reply)

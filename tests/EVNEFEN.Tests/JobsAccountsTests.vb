@@ -329,6 +329,11 @@ Public Class JobsAccountsTests
         Dim kept = StandInServers.Kept("ezidebit:customers").Single(Function(c) CStr(c("DigitalKey")) = key)
         Assert.Equal(CStr(kept("EzidebitCustomerID")), CStr(customer("CustomerId")))
         Assert.Equal("DR", CStr(kept("PaymentMethod")))
+        Assert.Equal("1 Main St", CStr(kept("AddressLine1")))
+        ' The street changed and uploaded again goes to the customer kept.
+        Execute(gblConnectionString, $"UPDATE Families SET GuardiansStreet = '2 Side St' WHERE FamilyGuid = '{FamilyGuid}'")
+        UploadTheSmithsBankAccount()
+        Assert.Equal("2 Side St", CStr(StandInServers.Kept("ezidebit:customers").Single(Function(c) CStr(c("DigitalKey")) = key)("AddressLine1")))
 
         ' The 100 Bella owes, debited.
         Using form As New frmEziDebitUpload()
@@ -356,19 +361,23 @@ Public Class JobsAccountsTests
         Assert.Equal(0D, Owing())
     End Sub
 
-    ' The Smiths on EzyPay (a merchant of this run's own): their bank account kept in the vault as
-    ' their payment method, and the 100 Bella owes invoiced under the reference the centre keeps.
+    ' The Smiths of Ashgrove on EzyPay (a merchant of this run's own): their bank account kept in the
+    ' vault as their payment method, the 100 Bella owes invoiced under the reference the centre keeps,
+    ' and, once EzyPay has collected it, downloaded as paid (no fee) and receipted.
     <Fact>
     Public Sub J35_AnEzyPayCustomersBalanceIsInvoicedUnderTheReferenceTheCentreKeeps()
         NewCentre("ezypay")
         BookTuesday()
         Call New AccountFeeGenerator().SummariseAccount(ChildGuid, FamilyGuid, Week)
-        Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'", $"UPDATE Families SET EziDebit = 1 WHERE FamilyGuid = '{FamilyGuid}'",
+        Dim suburb = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'", $"UPDATE Families SET EziDebit = 1, GuardiansSuburbGuid = '{suburb}' WHERE FamilyGuid = '{FamilyGuid}'",
+                $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Name, Text1, Text2, Visible) VALUES ('{suburb}', 14, 'ASHGROVE', 'QLD', '4060', 1)",
                 $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', 'm-{Guid.NewGuid():N}')")
         Assert.True(clsCentreDetails.RefreshCentreDetails())
         RegisterGateways()
         UploadTheSmithsBankAccount()
         Assert.NotEmpty($"{gblDBConnector.GetSQLValue($"Select PaymentMethod From FamilyPaymentGateway Where FamilyGuid = '{FamilyGuid}'")}")
+        Assert.Equal("ASHGROVE", CStr(StandInServers.Kept("ezypay:/v2/billing/customers").Single(Function(c) CStr(c("referenceCode")) = FamilyGuid)("address")("city")))
         Using form As New frmEziDebitUpload()
             form.Show()
             WaitWhileWorking(Function() form.txtYearWeekNo.RowCount = 1)
@@ -379,6 +388,18 @@ Public Class JobsAccountsTests
         Assert.Empty(Messages)
         Dim reference = CStr(gblDBConnector.GetSQLValue($"Select EziKmReference From EziDebitTransactions Where ChildGuid = '{ChildGuid}'"))
         Assert.Equal(100D, CDec(StandInServers.Kept("ezypay:/v2/billing/invoices").Single(Function(i) CStr(i("memo")) = reference)("items")(0)("amount")("value")))
+
+        StandInServers.TestCall($"/stub/ezypay/invoice/{gblDBConnector.GetSQLValue($"Select EziPaymentId From EziDebitTransactions Where EziKmReference = '{reference}'")}", "{""status"": ""paid""}")
+        Using form As New frmEziDebitPayments()
+            form.Show()
+            WaitWhileWorking(Function() form.grdPayments.RowCount = 1)
+            form.btnDownloadPayments.PerformClick()
+            WaitWhileWorking(Function() form.btnDownloadPayments.Enabled AndAlso Not IsDBNull(gblDBConnector.GetSQLValue($"Select KMReceiptId From EziDebitTransactions Where EziKmReference = '{reference}'")))
+        End Using
+        Assert.Empty(Messages)
+        Dim paid = Rows($"Select EziPaymentStatus, EziPaymentAmount, GatewayTransactionFee From EziDebitTransactions Where EziKmReference = '{reference}'").Single()
+        Assert.Equal({"paid", "100", "0"}, {CStr(paid(0)), CDec(paid(1)).ToString("0"), CDec(paid(2)).ToString("0")})
+        Assert.Equal(0D, Owing())
     End Sub
 
     <Fact>

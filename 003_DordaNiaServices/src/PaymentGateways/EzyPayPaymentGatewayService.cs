@@ -541,7 +541,7 @@ namespace DordaNia.Services.PaymentGateways
                 { "address1", customer.Address.StreetLine1 },
                 { "address2", customer.Address.StreetLine2 },
                 { "postalCode", customer.Address.PostCode },
-                { "city", customer.Address.City },
+                { "city", customer.Address.Suburb },
                 { "state", customer.Address.State },
             };
 
