@@ -193,6 +193,7 @@ namespace Servers
                 added["createdAt"] = added["modifiedAt"] = DateTime.UtcNow.ToString("yyyy-MM-ddTHH:mm:ss.fffZ");
                 added["createdBy"] = added["modifiedBy"] = QkfsClient(request);
                 added["status"] = 0;
+                foreach (var program in added["programs"] as JArray ?? new JArray()) program["id"] = Guid.NewGuid().ToString();
                 Store.Add(set, added);
                 return QkfsError(200, "QG-000", (bool?)added["simulate"] == true ? "Validated" : "Lodged", "", new JArray());
             }

@@ -129,6 +129,14 @@ Public Class JobsStateTests
             form.butSendForecasts2.PerformClick()
             WaitFor(Function() form.lblUploadComplete.Visible)
             Assert.Equal("False", $"{LastSent("/QGK4A/v2/k4a/Forecast")("simulate")}")
+
+            ' The Forecast Query tab: the lodged forecast double-clicked lists P001 with the id QKFS gave it.
+            form.QKFSSetup.SelectedTab = form.tpForecastQuery
+            form.btnQueryForecast.PerformClick()
+            WaitFor(Function() form.DgvForecastResult.DataSource IsNot Nothing)
+            Dim lodged = form.DgvForecastResult.Rows.Cast(Of DataGridViewRow)().Last(Function(r) $"{r.Cells("Agreement").Value}" = Agreement).Index
+            GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.DgvForecastResult, {New DataGridViewCellMouseEventArgs(0, lodged, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+            Assert.Equal(CStr(LastSent("/QGK4A/v2/k4a/Forecast")("programs")(0)("id")), $"{form.DgvPrograms.Rows(0).Cells("ProgramGuid").Value}")
         End Using
         Assert.Equal("Forecast Submitted", Value($"SELECT Status FROM QKFSForecasts WHERE QKFSForecastsGuid = '{term4}'"))
         Assert.True(CBool(Value("SELECT ForecastLodged FROM QKFSProgramEnrolments")))
