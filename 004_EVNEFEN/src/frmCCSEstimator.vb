@@ -327,7 +327,7 @@ Public Class frmCCSEstimator
     ''' Re-reads the caps for the chosen year and age group, then refreshes both the grid and the
     ''' quick quote.
     ''' </summary>
-    Private Sub cmbFinancialYear_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbFinancialYear_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFinancialYear.SelectedIndexChanged
         'Hourly Rate Caps
         Dim objHoursOfCare
 

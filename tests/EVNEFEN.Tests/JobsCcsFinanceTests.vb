@@ -151,6 +151,7 @@ Public Class JobsCcsFinanceTests
     <Fact>
     Public Sub J32_TheEstimatorShowsItsCcsPageAndEstimatesAPickedSessionAtTheYearsCap()
         NewCentre("quote")
+        clsCCSCalculator.CCSHourlyRateCaps("2023-2024") = New AdminCCSHourlyRateCap With {.FinancialYear = "2023-2024", .NonSchoolAgeCap = 13.73D, .SchoolAgeCap = 12.02D}
         RateCaps()
         Execute(gblConnectionString, $"UPDATE Sessions SET Cost = 160 WHERE SessionsGuid = '{SessionGuid}'")
         Using form As New frmCCSEstimator(), modal As New ModalHandler(Sub(f) f.Close())
@@ -163,6 +164,9 @@ Public Class JobsCcsFinanceTests
             ' $20 an hour is subsidised at the cap: 8 hours at $15.04, 85%.
             Dim row = form.GridEXDisplay.GetRow(0)
             Assert.Equal("160|102.272", $"{row.Cells("Amount").Value:0.##}|{row.Cells("FeeRelief").Value:0.###}")
+            ' An earlier year picked estimates at its own cap: 8 hours at $13.73, 85%.
+            form.cmbFinancialYear.SelectedItem = "2023-2024"
+            Assert.Equal("13.73|93.364", $"{form.txtGovHourlyRateCap.Text}|{form.GridEXDisplay.GetRow(0).Cells("FeeRelief").Value:0.###}")
         End Using
     End Sub
 End Class
