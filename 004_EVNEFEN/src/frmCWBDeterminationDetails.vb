@@ -110,6 +110,10 @@ Public Class frmCWBDeterminationDetails
         txtStateEmail.Text = mDeterminationDetails.StateContactEmail
         txtStatePhoneNumber.Text = $"{mDeterminationDetails.StateContactPhone}"
         txtStateReferenceNumber.Text = mDeterminationDetails.StateReferenceNumber
+        If mDeterminationDetails.WeeksAtRisk > 0 Then cboxWeekAtRisk.SelectedValue = $"{mDeterminationDetails.WeeksAtRisk}"
+        chkNotifiedByStateTerritory.Checked = mDeterminationDetails.WasProviderNotifiedByState
+        chkNoticeToStateStateTerritory.Checked = mDeterminationDetails.WasStateNotifiedByProvider
+        cboxBodyType.SelectedValue = $"{mDeterminationDetails.StateBodyType}"
         ' An unset Date equals Date.MinValue, which is below the DateTimePicker MinDate and would
         ' throw. Only real dates are copied into the pickers.
         If mDeterminationDetails.DeterminationStartDate <> Nothing Then

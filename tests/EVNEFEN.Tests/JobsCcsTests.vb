@@ -162,12 +162,14 @@ Public Class JobsCcsTests
         NewCentre("j27")
         ' CCS stamps each determination with the time it was last updated.
         AtCcs("/rest/ccs/v3.0/accs/determinations", New JObject From {{"providerID", ProviderId}, {"serviceID", ServiceId}, {"childFirstName", "Ava"}, {"childLastName", "Nguyen"},
-                  {"childCRN", "222222222B"}, {"determinationStartDate", "2026-12-21"}, {"weeksAtRisk", 1}, {"additionalInfo", "Bruising reported by the carer."}})
+                  {"childCRN", "222222222B"}, {"determinationStartDate", "2026-12-21"}, {"weeksAtRisk", 4}, {"additionalInfo", "Bruising reported by the carer."},
+                  {"StateTerritory", New JObject From {{"isNoticeToStateTerritory", True}, {"dateNoticeGiven", "2026-12-14"}, {"bodyType", "CODE12"}}}})
         Dim summary As String = Nothing
         Using list As New frmCWBDeterminations(),
               modal As New ModalHandler(Sub(f)
                                             Dim details = TryCast(f, frmCWBDeterminationDetails)
-                                            If details IsNot Nothing Then summary = $"{details.txtChildName.Text}|{details.txtChildCrn.Text}|{details.txtAdditionalInfo.Text}"
+                                            If details IsNot Nothing Then summary = $"{details.txtChildName.Text}|{details.txtChildCrn.Text}|{details.txtAdditionalInfo.Text}|" &
+                                                                                    $"{details.cboxWeekAtRisk.Text}|{details.chkNoticeToStateStateTerritory.Checked}|{details.cboxBodyType.SelectedValue}"
                                             f.Close()
                                         End Sub)
             list.Show()
@@ -175,7 +177,7 @@ Public Class JobsCcsTests
             list.btnDetails.PerformClick()
             Assert.True(WaitFor(Function() summary IsNot Nothing))
         End Using
-        Assert.Equal("Nguyen, Ava|222222222B|Bruising reported by the carer.", summary)
+        Assert.Equal("Nguyen, Ava|222222222B|Bruising reported by the carer.|4 Weeks|True|CODE12", summary)
     End Sub
 
     <Fact>
