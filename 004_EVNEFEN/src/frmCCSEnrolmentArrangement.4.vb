@@ -371,6 +371,8 @@ Partial Public Class frmCCSEnrolmentArrangement
         occurrenceNumber = 0
         txtEnrolmentID.Text = ""
         cboxNoticeType.SelectedValue = NoticeTypeInitialNotice
+        ' The new enrolment starts on the start date on the form and has no end date.
+        txtEndDate.Text = ""
         ' The new enrolment is a row of its own, with copies of the sessions shown.
         enrolmentGUID = Guid.NewGuid().ToString()
         Dim previous = enrolmentDataRow

@@ -113,6 +113,18 @@ Public Class JobsCcsTests
         End Using
         Assert.Equal($"{enrolmentId}|1|PENDIN|1", Scalar($"Select concat_ws('|', enrolmentID, OccurrenceNumber, latestStatus, count(*)) From CCSEnrolments Where enrolmentID = '{enrolmentId}'"))
         Assert.Equal(2, ChildWellbeingFormHelpers.LoadChildrenLookupTableWithEnrolmentId().Rows.Count)
+
+        ' Ceased at CCS, the enrolment is enrolled again from the start date on the form, with no end date.
+        Execute(gblConnectionString, $"UPDATE CCSEnrolments SET latestStatus = 'CEASED', arrangementEndDate = '{Date.Today.AddDays(14):yyyy-MM-dd}' WHERE enrolmentID = '{enrolmentId}'")
+        Using form As New frmCCSEnrolmentArrangement(ChildGuid, CStr(Scalar($"Select CCSEnrolmentsGuid From CCSEnrolments Where enrolmentID = '{enrolmentId}'"))),
+              modal As New ModalHandler(AddressOf AnswerYes)
+            form.Show()
+            form.txtStartDate.Text = Date.Today.AddDays(7).ToShortDateString()
+            form.btnReenrol.PerformClick()
+            Assert.True(WaitFor(Function() form.lblProcessStatus.Text = "Submitted"), form.lblProcessStatus.Text)
+        End Using
+        Dim again = StandInServers.Kept("ccs:/rest/ccs/v3.0/enrolments").Last(Function(e) CStr(e("serviceID")) = ServiceId AndAlso CStr(e("childCRN")) = "222222222B")
+        Assert.Equal($"{Date.Today.AddDays(7):yyyy-MM-dd}|", $"{CDate(again("startDate")):yyyy-MM-dd}|{again("endDate")}")
     End Sub
 
     <Fact>
