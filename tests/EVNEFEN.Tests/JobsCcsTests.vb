@@ -113,6 +113,18 @@ Public Class JobsCcsTests
         End Using
         Assert.Equal($"{enrolmentId}|1|PENDIN|1", Scalar($"Select concat_ws('|', enrolmentID, OccurrenceNumber, latestStatus, count(*)) From CCSEnrolments Where enrolmentID = '{enrolmentId}'"))
         Assert.Equal(2, ChildWellbeingFormHelpers.LoadChildrenLookupTableWithEnrolmentId().Rows.Count)
+
+        ' Ceased at CCS, the enrolment is enrolled again from the start date on the form, with no end date.
+        Execute(gblConnectionString, $"UPDATE CCSEnrolments SET latestStatus = 'CEASED', arrangementEndDate = '{Date.Today.AddDays(14):yyyy-MM-dd}' WHERE enrolmentID = '{enrolmentId}'")
+        Using form As New frmCCSEnrolmentArrangement(ChildGuid, CStr(Scalar($"Select CCSEnrolmentsGuid From CCSEnrolments Where enrolmentID = '{enrolmentId}'"))),
+              modal As New ModalHandler(AddressOf AnswerYes)
+            form.Show()
+            form.txtStartDate.Text = Date.Today.AddDays(7).ToShortDateString()
+            form.btnReenrol.PerformClick()
+            Assert.True(WaitFor(Function() form.lblProcessStatus.Text = "Submitted"), form.lblProcessStatus.Text)
+        End Using
+        Dim again = StandInServers.Kept("ccs:/rest/ccs/v3.0/enrolments").Last(Function(e) CStr(e("serviceID")) = ServiceId AndAlso CStr(e("childCRN")) = "222222222B")
+        Assert.Equal($"{Date.Today.AddDays(7):yyyy-MM-dd}|", $"{CDate(again("startDate")):yyyy-MM-dd}|{again("endDate")}")
     End Sub
 
     <Fact>
@@ -162,12 +174,14 @@ Public Class JobsCcsTests
         NewCentre("j27")
         ' CCS stamps each determination with the time it was last updated.
         AtCcs("/rest/ccs/v3.0/accs/determinations", New JObject From {{"providerID", ProviderId}, {"serviceID", ServiceId}, {"childFirstName", "Ava"}, {"childLastName", "Nguyen"},
-                  {"childCRN", "222222222B"}, {"determinationStartDate", "2026-12-21"}, {"weeksAtRisk", 1}, {"additionalInfo", "Bruising reported by the carer."}})
+                  {"childCRN", "222222222B"}, {"determinationStartDate", "2026-12-21"}, {"weeksAtRisk", 4}, {"additionalInfo", "Bruising reported by the carer."},
+                  {"StateTerritory", New JObject From {{"isNoticeToStateTerritory", True}, {"dateNoticeGiven", "2026-12-14"}, {"bodyType", "CODE12"}}}})
         Dim summary As String = Nothing
         Using list As New frmCWBDeterminations(),
               modal As New ModalHandler(Sub(f)
                                             Dim details = TryCast(f, frmCWBDeterminationDetails)
-                                            If details IsNot Nothing Then summary = $"{details.txtChildName.Text}|{details.txtChildCrn.Text}|{details.txtAdditionalInfo.Text}"
+                                            If details IsNot Nothing Then summary = $"{details.txtChildName.Text}|{details.txtChildCrn.Text}|{details.txtAdditionalInfo.Text}|" &
+                                                                                    $"{details.cboxWeekAtRisk.Text}|{details.chkNoticeToStateStateTerritory.Checked}|{details.cboxBodyType.SelectedValue}"
                                             f.Close()
                                         End Sub)
             list.Show()
@@ -175,7 +189,7 @@ Public Class JobsCcsTests
             list.btnDetails.PerformClick()
             Assert.True(WaitFor(Function() summary IsNot Nothing))
         End Using
-        Assert.Equal("Nguyen, Ava|222222222B|Bruising reported by the carer.", summary)
+        Assert.Equal("Nguyen, Ava|222222222B|Bruising reported by the carer.|4 Weeks|True|CODE12", summary)
     End Sub
 
     <Fact>
