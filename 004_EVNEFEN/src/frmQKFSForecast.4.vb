@@ -405,6 +405,7 @@ Partial Public Class frmQKFSForecast
 
             ' Update writes every pending change in table_ForecastsPrograms, not just the row
             ' added here.
+            ds_ProgramGroup.Tables("table_ForecastsPrograms").DeleteUntouchedRows("QKFSProgramGuid")
             da1.Update(ds_ProgramGroup, "table_ForecastsPrograms")
 
             CreateProgramDays(SelectedQKFSForecastGuid, QKFSProgramGuid)
