@@ -175,7 +175,7 @@ Partial Public Class frmQKFSAcquittal2024
             .childNameLast = $"{row("Surname")}".Replace("*", ""),
             .childDateOfBirth = Format(row("DOB"), "yyyy-MM-dd"),
             .childGender = If($"{row("Gender")}" = "M", "1", If($"{row("Gender")}" = "F", "2", "3")),
-            .childNonEnglishSpeakingBackground = Not IsDBNull(row("NonEnglishBackground")),
+            .childNonEnglishSpeakingBackground = $"{row("NonEnglishBackground")}" = "Yes",
             .childDisability = Not String.IsNullOrWhiteSpace($"{row("Disabilities")}") AndAlso $"{row("Disabilities")}" <> "No",
             .childRepeating = BoolCheck(row("QKFSChildRepeating")),
             .childKfs = True,

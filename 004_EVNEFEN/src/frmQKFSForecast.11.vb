@@ -263,7 +263,7 @@ Partial Public Class frmQKFSForecast
                     Case Else
                         ChildDetailAttributes.childGender = "3"
                 End Select
-                ChildDetailAttributes.childNonEnglishSpeakingBackground = Not IsDBNull(row_table_ProgramEnrolments.Item("NonEnglishBackground"))
+                ChildDetailAttributes.childNonEnglishSpeakingBackground = $"{row_table_ProgramEnrolments.Item("NonEnglishBackground")}" = "Yes"
                 ChildDetailAttributes.childDisability = If(String.IsNullOrWhiteSpace(row_table_ProgramEnrolments.Item("Disabilities")) OrElse row_table_ProgramEnrolments.Item("Disabilities") = "No", 0, 1)
                 ChildDetailAttributes.childRepeating = BoolCheck(row_table_ProgramEnrolments.Item("QKFSChildRepeating"))
                 ChildDetailAttributes.childKfs = True
