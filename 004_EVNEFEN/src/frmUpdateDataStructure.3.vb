@@ -1514,8 +1514,6 @@ Partial Public Class frmUpdateDataStructure
 
         Try
             Vars.gblDBConnector.CreateTable("QKFSProgramTeachers", "QKFSProgramTeachersGuid")
-            ' teacherQualificationStatus is a single character, while
-            ' CentreEmployees.QualificationStatus allows 50.
             Vars.gblDBConnector.ExecuteNonQuery("ALTER TABLE QKFSProgramTeachers 
                 ADD COLUMN  CentreGuid                          Varchar(50)       ,
                 ADD COLUMN  CentreEmployeesGuid                 Varchar(50)       ,
@@ -1523,7 +1521,7 @@ Partial Public Class frmUpdateDataStructure
                 ADD COLUMN  teacherNameFirst                    Varchar(50)       ,
                 ADD COLUMN  teacherNameLast                     Varchar(50)       ,
                 ADD COLUMN  teacherFullName                     Varchar(50)       ,
-                ADD COLUMN  teacherQualificationStatus          Varchar(1)       ,
+                ADD COLUMN  teacherQualificationStatus          Varchar(50)       ,
                 ADD COLUMN  teacherQualificationDescription     Varchar(50)       ")
             txtUpdateMessage.Text &= vbCrLf & "QKFSProgramTeachers Tables"
         Catch ex As Exception

@@ -722,7 +722,7 @@ Namespace My
             gblDBConnector.AddField("teacherNameFirst", "QKFSProgramTeachers", ColType.VarChar, 50)
             gblDBConnector.AddField("teacherNameLast", "QKFSProgramTeachers", ColType.VarChar, 50)
             gblDBConnector.AddField("teacherFullName", "QKFSProgramTeachers", ColType.VarChar, 50)
-            gblDBConnector.AddField("teacherQualificationStatus", "QKFSProgramTeachers", ColType.VarChar, 1)
+            gblDBConnector.AddField("teacherQualificationStatus", "QKFSProgramTeachers", ColType.VarChar, 50)
             gblDBConnector.AddField("teacherQualificationDescription", "QKFSProgramTeachers", ColType.VarChar, 50)
 
 
