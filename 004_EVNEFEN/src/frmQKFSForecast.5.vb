@@ -414,6 +414,8 @@ Partial Public Class frmQKFSForecast
         End If
 
         Dim drChild As DataRow = ds_ProgramGroup.Tables("table_Teachers").NewRow
+        ' The key is given here, so that Remove Teacher can delete the row it shows.
+        drChild("QKFSProgramTeachersGuid") = Guid.NewGuid.ToString
         drChild("CentreGuid") = clsCentreDetails.CentreGUID.ToString
         drChild("CentreEmployeesGuid") = cboTeachers.SelectedValue.ToString
         drChild("QKFSProgramGuid") = SelectedQKFSProgramsGuid
