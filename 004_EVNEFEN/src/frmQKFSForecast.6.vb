@@ -36,7 +36,7 @@ Partial Public Class frmQKFSForecast
 
     Private Sub dgvDisplayProgramsEnrolments_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvDisplayProgramsEnrolments.CellClick
 
-        SelectedQKFSForecastGuid = cboForecastsTerms.SelectedValue.ToString
+        SelectedQKFSForecastGuid = cboForecastsEnrolments.SelectedValue.ToString
         SelectedQKFSProgramsGuid = dgvDisplayProgramsEnrolments.SelectedRows.Item(0).Cells(1).Value.ToString
 
         RefreshEnroledChildren()
