@@ -107,6 +107,7 @@ Public Class JobsStateTests
     Public Sub J36_ATermIsForecastThenAcquittedWithItsProgramChildAndTeacher()
         NewCentre("j36")
         Dim term4 = Term4Forecast()
+        Execute(gblConnectionString, "UPDATE Children SET NonEnglishBackground = 'No'")
 
         Using modal = CloseAndKeep(), form As New frmQKFSForecast()
             form.Show()
@@ -120,7 +121,7 @@ Public Class JobsStateTests
             Assert.Equal("P001", $"{program("programId")}")
             Assert.Equal("Tess", $"{program("teachers")(0)("teacherNameFirst")}")
             Dim child = program("children")(0)
-            Assert.Equal({"Mia", "2", "ASHGROVE"}, {$"{child("childNameFirst")}", $"{child("childGender")}", $"{child("childAddresses")(0)("childAddressSuburb")}"})
+            Assert.Equal({"Mia", "2", "ASHGROVE", "False"}, {$"{child("childNameFirst")}", $"{child("childGender")}", $"{child("childAddresses")(0)("childAddressSuburb")}", $"{child("childNonEnglishSpeakingBackground")}"})
             ' Week 1 is 5 October: Monday and Tuesday booked, at 85% CCS and 5% withheld.
             Assert.Equal(85D, CDec(child("cgsd")("childCcsPercentWeek1Mon")))
             Assert.Equal(5D, CDec(child("cgsd")("childWithholdingPercentWeek1Tue")))
@@ -139,7 +140,7 @@ Public Class JobsStateTests
             form.butSendAcquittal1.PerformClick()
             WaitFor(Function() form.lblReturnMessage.Text = "Validation Complete")
             Dim acquittal = LastSent("/QGK4A/v2/k4a/Acquittal")
-            Assert.Equal({"P001", "Mia", "True"}, {$"{acquittal("programs")(0)("programId")}", $"{acquittal("programs")(0)("children")(0)("childNameFirst")}", $"{acquittal("simulate")}"})
+            Assert.Equal({"P001", "Mia", "True", "False"}, {$"{acquittal("programs")(0)("programId")}", $"{acquittal("programs")(0)("children")(0)("childNameFirst")}", $"{acquittal("simulate")}", $"{acquittal("programs")(0)("children")(0)("childNonEnglishSpeakingBackground")}"})
             Assert.Equal(85D, CDec(acquittal("programs")(0)("children")(0)("cgsd")("childCcsPercentWeek2Tue")))
             form.butSendAcquittal2.PerformClick()
             WaitFor(Function() form.lblUploadComplete.Visible)
@@ -396,17 +397,41 @@ Public Class JobsStateTests
     End Sub
 
     ' The QKFS forecast screen opened the first time makes the terms from 2024, and P001 added
-    ' to 2026 term 4 there gets its 13 weeks.
+    ' to 2026 term 4 there gets its 13 weeks and no empty link. Tess (FQ) is added to P001 and
+    ' removed again, which leaves both term combos unselected; Mia is then added on the
+    ' Enrolments tab, its own combo picked again, the Terms tab's not.
     <Fact>
     Public Sub J36_AProgramIsAddedToATermTheForecastScreenHasJustMade()
         NewCentre("forecastterms")
+        Dim tess = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, $"INSERT INTO CentreEmployees (CentreEmployeesGuid, Firstname, Surname, QualificationStatus, Visible, KindergartenTeacher) VALUES ('{tess}', 'Tess', 'Tan', 'FQ', 1, 1)")
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Using modal = CloseAndKeep(), form As New frmQKFSForecast()
             form.Show()
             Dim term4 = $"{Value("SELECT QKFSForecastsGuid FROM QKFSForecasts WHERE Year = '2026' AND Period = '4'")}"
             SelectForecast(form.dgvForecasts, term4)
+            GetType(Control).GetMethod("OnClick", flags).Invoke(form.dgvForecasts, {EventArgs.Empty})
             form.cboAddProgram.SelectedValue = ProgramGuid
             form.butAddProgramToForecast.PerformClick()
             Assert.Equal(13, CInt(Value($"SELECT Count(*) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term4}' AND QKFSProgramGuid = '{ProgramGuid}'")))
+            Assert.Equal(1, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))
+
+            form.QKFSSetup.SelectedTab = form.tpProgramTeachers
+            form.cboTeachers.SelectedValue = tess
+            form.butAddTeacher.PerformClick()
+            Assert.Equal("FQ", Value("SELECT teacherQualificationStatus FROM QKFSProgramTeachers"))
+            form.dgvQKFSTeachersAllocated.Rows(0).Selected = True
+            form.butRemoveTeacher.PerformClick()
+            Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSProgramTeachers")))
+
+            form.QKFSSetup.SelectedTab = form.tpProgramEnrolments
+            form.cboForecastsEnrolments.SelectedValue = term4
+            Assert.Null(form.cboForecastsTerms.SelectedValue)
+            form.dgvDisplayProgramsEnrolments.Rows(0).Selected = True
+            GetType(DataGridView).GetMethod("OnCellClick", flags).Invoke(form.dgvDisplayProgramsEnrolments, {New DataGridViewCellEventArgs(0, 0)})
+            form.cboChildren.SelectedValue = ChildGuid
+            form.butAddChild.PerformClick()
+            Assert.Equal(term4, Value($"SELECT QKFSForecastsGuid FROM QKFSProgramEnrolments WHERE ChildrenGuid = '{ChildGuid}'"))
         End Using
         Assert.Empty(Messages)
     End Sub
