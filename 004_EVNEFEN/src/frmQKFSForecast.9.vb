@@ -319,7 +319,7 @@ Partial Public Class frmQKFSForecast
         DgvChildSummaries.Visible = True
         DgvChildSummaries.DataSource = ChildSummaryTab
 
-        DgvChildSummaries.Columns("Qfunding").DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
+        DgvChildSummaries.Columns("QFunding").DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
 
         DgvChildSummaries.Columns("No").Width = 40
         DgvChildSummaries.Columns("Child").Width = 160
@@ -359,7 +359,7 @@ Partial Public Class frmQKFSForecast
         DgvChildSummaries2.Sort(DgvChildSummaries2.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
 
 
-        DgvChildSummaries2.Columns("Qfunding").DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
+        DgvChildSummaries2.Columns("QFunding").DefaultCellStyle.Alignment = DataGridViewContentAlignment.BottomRight
 
         DgvChildSummaries2.Columns("No").Width = 40
         DgvChildSummaries2.Columns("Child").Width = 160

@@ -275,8 +275,7 @@ Partial Public Class frmQKFSSetup
                 ' Asterisks are stripped from names before they are shown or sent.
                 childs.childNameFirst = drEnrolments.Item("Firstname").ToString().Replace("*", "")
                 childs.childNameLast = drEnrolments.Item("Surname").ToString().Replace("*", "")
-                ' This is True for any non-null value in the column, whatever that value is.
-                childs.childNonEnglishSpeakingBackground = Not (IsDBNull(drEnrolments.Item("NonEnglishBackground")))
+                childs.childNonEnglishSpeakingBackground = $"{drEnrolments.Item("NonEnglishBackground")}" = "Yes"
                 childs.childRepeating = BoolCheck(drEnrolments.Item("QKFSChildRepeating"))
 
 

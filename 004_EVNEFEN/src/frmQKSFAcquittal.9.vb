@@ -279,7 +279,7 @@ Partial Public Class frmQKSFAcquittal
                 ' treatment below.
                 QKFSChildDetail.childNameFirst = row.item("Firstname").ToString.Replace("*", "")
                 QKFSChildDetail.childNameLast = row.item("Surname").ToString.Replace("*", "")
-                QKFSChildDetail.childNonEnglishSpeakingBackground = If(IsDBNull(row.item("NonEnglishBackground")), False, True)
+                QKFSChildDetail.childNonEnglishSpeakingBackground = $"{row.item("NonEnglishBackground")}" = "Yes"
                 QKFSChildDetail.childRepeating = BoolCheck(row.item("QKFSChildRepeating"))
 
                 Dim childAddressList As New List(Of QKFSChildDetailsFields_Acquittal.ChildsAddress)

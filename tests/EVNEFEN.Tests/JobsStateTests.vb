@@ -131,13 +131,16 @@ Public Class JobsStateTests
             WaitFor(Function() form.lblUploadComplete.Visible)
             Assert.Equal("False", $"{LastSent("/QGK4A/v2/k4a/Forecast")("simulate")}")
 
-            ' The Forecast Query tab: the lodged forecast double-clicked lists P001 with the id QKFS gave it.
+            ' The Forecast Query tab: the lodged forecast double-clicked lists P001 with the id QKFS gave it,
             form.QKFSSetup.SelectedTab = form.tpForecastQuery
             form.btnQueryForecast.PerformClick()
             WaitFor(Function() form.DgvForecastResult.DataSource IsNot Nothing)
             Dim lodged = form.DgvForecastResult.Rows.Cast(Of DataGridViewRow)().Last(Function(r) $"{r.Cells("Agreement").Value}" = Agreement).Index
-            GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.DgvForecastResult, {New DataGridViewCellMouseEventArgs(0, lodged, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+            Dim doubleClick = Sub(grid As DataGridView, row As Integer) GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellMouseEventArgs(0, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+            doubleClick(form.DgvForecastResult, lodged)
             Assert.Equal(CStr(LastSent("/QGK4A/v2/k4a/Forecast")("programs")(0)("id")), $"{form.DgvPrograms.Rows(0).Cells("ProgramGuid").Value}")
+            doubleClick(form.DgvPrograms, 0)   ' and P001 double-clicked lists its child
+            Assert.Equal("Lee Mia", $"{form.DgvChildSummaries.Rows(0).Cells("Child").Value}")
         End Using
         Assert.Equal("Forecast Submitted", Value($"SELECT Status FROM QKFSForecasts WHERE QKFSForecastsGuid = '{term4}'"))
         Assert.True(CBool(Value("SELECT ForecastLodged FROM QKFSProgramEnrolments")))
@@ -357,11 +360,21 @@ Public Class JobsStateTests
         Assert.Equal({"invoice,customer,amount", $"{invoice.Result.Id},lee-{Agreement},100"}, File.ReadAllLines(saved(1)))
     End Sub
 
-    ' The 2023 acquittal screen: term 4 with P001, Mia and Tess validated, then submitted.
+    ' The 2023 setup and acquittal screens: term 4 with P001, Mia (of English-speaking background)
+    ' and Tess validated as a forecast, then as an acquittal, then submitted.
     <Fact>
     Public Sub J36_TheAcquittalScreenValidatesThenSubmitsATerm()
         NewCentre("acquittal")
         Dim term4 = Term4Forecast()
+        Execute(gblConnectionString, "UPDATE Children SET NonEnglishBackground = 'No'", $"UPDATE QKFSForecasts SET Year = '2023' WHERE QKFSForecastsGuid = '{term4}'")
+        Using modal = CloseAndKeep(), form As New frmQKFSSetup()
+            form.Show()
+            SelectForecast(form.dgvForecasts, term4)
+            form.butSendForecasts1.PerformClick()
+            WaitFor(Function() form.lblReturnMessage.Text = "Validation Complete" OrElse Messages.Any())
+            Assert.Equal("False", $"{LastSent("/QGK4A/kindy4-all/Forecast")("programs")(0)("children")(0)("childNonEnglishSpeakingBackground")}")
+        End Using
+        Execute(gblConnectionString, $"UPDATE QKFSForecasts SET Year = '2026' WHERE QKFSForecastsGuid = '{term4}'")
         Using modal = CloseAndKeep(), form As New frmQKSFAcquittal()
             form.Show()
             SelectForecast(form.dgvForecasts, term4)
@@ -369,7 +382,7 @@ Public Class JobsStateTests
             WaitFor(Function() form.lblReturnMessage.Text = "Validation Complete" OrElse Messages.Any())
             Assert.Empty(Messages)
             Dim acquittal = LastSent("/QGK4A/kindy4-all/Acquittal")
-            Assert.Equal({"P001", "Mia", "True"}, {$"{acquittal("programs")(0)("programId")}", $"{acquittal("programs")(0)("children")(0)("childNameFirst")}", $"{acquittal("simulate")}"})
+            Assert.Equal({"P001", "Mia", "True", "False"}, {$"{acquittal("programs")(0)("programId")}", $"{acquittal("programs")(0)("children")(0)("childNameFirst")}", $"{acquittal("simulate")}", $"{acquittal("programs")(0)("children")(0)("childNonEnglishSpeakingBackground")}"})
             form.butSendForecasts2.PerformClick()
             WaitFor(Function() form.lblUploadComplete.Visible OrElse Messages.Any())
             ' Remove Program takes P001 off the term, also once it is added there again.
