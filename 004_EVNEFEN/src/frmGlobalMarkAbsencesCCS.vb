@@ -148,16 +148,14 @@ Public Class frmGlobalMarkAbsencesCCS
                             comment = Mid(txtComments.Text, 1, 50)
                         End If
 
-                        ' TriState.True is -1, so these flag columns receive -1 as SQL text; the
-                        ' clear handler writes TriState.False, which is 0.
                         cmd.CommandText = " Update AccountTransactions set  Description = @Description, " &
                           " UserName = @UserName, " &
-                          " KioskLock = " & TriState.True & ", " &
+                          " KioskLock = 1, " &
                           " ModifiedOn = " & SqlDate(Now) & ", " &
                           " ModifiedBy = @UserName, " &
                           " AbsenceReason = @AbsenceReason, " &
-                          " Absent = " & TriState.True & ", " &
-                          " AbsenceDocumentHeld = " & TriState.True & " Where AccountTransactionsGuid = @AccountTransactionsGuid"
+                          " Absent = 1, " &
+                          " AbsenceDocumentHeld = 1 Where AccountTransactionsGuid = @AccountTransactionsGuid"
                         recCount += 1
                     End If
                     If cmd.CommandText > "" Then

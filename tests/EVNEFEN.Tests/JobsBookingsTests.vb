@@ -206,7 +206,7 @@ Public Class JobsBookingsTests
             End Using
             Assert.Equal(0D, CDec(Rows(mondayBooking).Single()(0)))
 
-            ' Global mark absences: the Wednesday of the week, with a reason.
+            ' Global mark absences: the Wednesday of the week, with a reason, found as the CCS reports find it (Absent = True).
             Using form As New frmGlobalMarkAbsencesCCS()
                 form.Show()
                 form.txtFromWeekNo.Text = Week
@@ -215,7 +215,7 @@ Public Class JobsBookingsTests
                 Edit(form.GridEX1, IndexOf(form.GridEX1, "TransDate", Monday.AddDays(2)), "Selected", True)
                 form.cmbAbsenceReasons.SelectedIndex = 1
                 form.btnUpdate.PerformClick()
-                Dim absences = Function() Rows($"Select TransDate, Absent, AbsenceReason From AccountTransactions Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}' Order By TransDate")
+                Dim absences = Function() Rows($"Select TransDate, Absent = True As Absent, AbsenceReason From AccountTransactions Where ChildGuid = '{ChildGuid}' And YearWeek = '{Week}' Order By TransDate")
                 Assert.Equal({False, True}, absences().Select(Function(r) CBool(r("Absent"))))
                 Assert.NotEqual("", CStr(absences()(1)("AbsenceReason")))
                 ' ... and cleared again.
