@@ -71,6 +71,11 @@ namespace Servers
         }
 
         /// <summary>
+        /// Whether an EzyPay thing was made for the merchant asking (its "merchant" header).
+        /// </summary>
+        private static bool OwnMerchant(Request request, JObject item) => $"{item["merchant"]}" == $"{request.Headers["merchant"]}";
+
+        /// <summary>
         /// EzyPay's reports: the outstanding collections of a period (its invoices not paid or written off) as CSV, and the
         /// settlements of a period, the file of each made at once from the transactions the settlement lists and read at its url.
         /// </summary>
@@ -79,19 +84,18 @@ namespace Servers
             string Day(JToken value) => $"{value}".Length >= 10 ? $"{value}".Substring(0, 10) : null;
             bool Within(JObject item, JToken from, JToken until) =>
                 Day(item["createdOn"]) is string made && string.CompareOrdinal(made, Day(from) ?? made) >= 0 && string.CompareOrdinal(made, Day(until) ?? made) <= 0;
-            bool Own(JObject item) => $"{item["merchant"]}" == $"{request.Headers["merchant"]}";
             string Csv(IEnumerable<JObject> rows, params string[] fields) =>
                 string.Join("\r\n", new[] { string.Join(",", fields) }.Concat(rows.Select(r => string.Join(",", fields.Select(f => $"{r.SelectToken(f)}".Replace(",", " "))))));
 
             if (request.Method == "POST" && path == "/v2/billing/reports/outstandingcollectionsreport")
             {
                 var period = request.Json() as JObject ?? new JObject();
-                var open = Store.Items("ezypay:/v2/billing/invoices").Where(i => Own(i) && !new[] { "paid", "written_off" }.Contains($"{i["status"]}") && Within(i, period["from"], period["until"]));
+                var open = Store.Items("ezypay:/v2/billing/invoices").Where(i => OwnMerchant(request, i) && !new[] { "paid", "written_off" }.Contains($"{i["status"]}") && Within(i, period["from"], period["until"]));
                 return Reply.Text(200, "text/csv", Csv(open.Select(i => new JObject(i) { ["amount"] = i["items"]?.Sum(x => (decimal?)x.SelectToken("amount.value") ?? 0) }), "id", "customerId", "memo", "amount", "status", "createdOn"));
             }
 
             if (request.Method == "GET" && path == "/v2/billing/settlements")
-                return Reply.Json(200, new JArray(Store.Items("ezypay:/v2/billing/settlements").Where(s => Own(s) && Within(s, request.Query["from"], request.Query["until"]))));
+                return Reply.Json(200, new JArray(Store.Items("ezypay:/v2/billing/settlements").Where(s => OwnMerchant(request, s) && Within(s, request.Query["from"], request.Query["until"]))));
 
             var segments = path.Split(new[] { '/' }, StringSplitOptions.RemoveEmptyEntries);
             if (request.Method == "POST" && segments.Length == 5 && path.StartsWith("/v2/billing/settlements/") && segments[4] == "file")
@@ -157,7 +161,7 @@ namespace Servers
                     var criteria = Store.Equal(request.Query.AllKeys.Where(k => k != null).Select(k => new KeyValuePair<string, string>(k, request.Query[k]))).ToList();
                     var items = Store.Items(set).Where(x => Store.Matches(x, criteria)).ToList();
                     // EzyPay lists the asking merchant's own.
-                    if (request.Service == "ezypay") items = items.Where(x => $"{x["merchant"]}" == $"{request.Headers["merchant"]}").ToList();
+                    if (request.Service == "ezypay") items = items.Where(x => OwnMerchant(request, x)).ToList();
                     if (request.Service == "qkfs")
                     {
                         // The API lists the lodgements of the caller (not the ones only validated) under "value", with their
