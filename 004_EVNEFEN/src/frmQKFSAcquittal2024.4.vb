@@ -260,7 +260,7 @@ Partial Public Class frmQKFSAcquittal2024
     Private Sub btnDeleteForecast_Click(sender As Object, e As EventArgs)
         If dgvForecasts.SelectedRows.Count > 0 Then
             Dim ForecastGuid = dgvForecasts.SelectedRows(0).Cells("").Value
-            dgvForecasts.Rows.Remove(dgvForecasts.SelectedRows(0))
+            CType(dgvForecasts.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
 
         gblDBConnector.GetDataAdapter()
@@ -407,6 +407,7 @@ Partial Public Class frmQKFSAcquittal2024
         Select Case SelectedQKFSProgramGuid
             Case Guid.Empty.ToString, ""
                 NewProgramRow = ds_ProgramGroup.Tables("table_Programs").NewRow
+                NewProgramRow("QKFSProgramsGuid") = Guid.NewGuid.ToString
                 NewProgramRow("CreatedOn") = Date.Now()
                 NewProgramRow("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
                 NewProgramRow("ModifiedOn") = Date.Now()
@@ -474,9 +475,9 @@ Partial Public Class frmQKFSAcquittal2024
                 deleteCommand.ExecuteNonQuery()
             End Using
 
-            ' Removing the bound grid row deletes its DataRow, and that pending delete is what the
+            ' Deleting the selected grid row's bound DataRow leaves the pending delete that the
             ' Update below sends to QKFSPrograms.
-            dgvQKFSPrograms.Rows.Remove(dgvQKFSPrograms.SelectedRows(0))
+            CType(dgvQKFSPrograms.SelectedRows(0).DataBoundItem, DataRowView).Delete()
             gblDBConnector.GetDataAdapter()
             Dim dbconn = gblDBConnector.GetDBConnection()
 

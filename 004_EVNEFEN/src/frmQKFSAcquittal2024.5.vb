@@ -154,6 +154,7 @@ Partial Public Class frmQKFSAcquittal2024
 
                     Dim dtChilddt As DataTable = gblDBConnector.GetDataTable(String.Format("Select * From Children Where ChildrenGuid = '{0}'", NewCentreChild))
                     Dim NewChildRow = ds_ProgramGroup.Tables("table_Enrolments").NewRow
+                    NewChildRow.Item("QKFSProgramEnrolmentsGuid") = Guid.NewGuid.ToString
                     NewChildRow.Item("CentreGuid") = clsCentreDetails.CentreGUID.ToString
                     NewChildRow.Item("ChildrenGuid") = cboChildren.SelectedValue.ToString
                     NewChildRow.Item("QKFSProgramGuid") = SelectedQKFSProgramsGuid
@@ -265,6 +266,7 @@ Partial Public Class frmQKFSAcquittal2024
             Exit Sub
         End If
         Dim NewProgramTeacherRow = ds_ProgramGroup.Tables("table_Teachers").NewRow
+        NewProgramTeacherRow.Item("QKFSProgramTeachersGuid") = Guid.NewGuid.ToString
 
 
         NewProgramTeacherRow.Item("CentreGuid") = clsCentreDetails.CentreGUID.ToString
@@ -293,10 +295,10 @@ Partial Public Class frmQKFSAcquittal2024
             Dim SelectedProgramGUID = dgvQKFSTeachersAllocated.SelectedRows.Item(0).Cells("QKFSProgramTeachersGuid").Value
             Dim SQLCommandString As String = String.Format("Delete From QKFSProgramTeachers Where QKFSProgramTeachersGuid = '{0}' ", SelectedProgramGUID)
             gblDBConnector.ExecuteNonQuery(SQLCommandString)
-            dgvQKFSTeachersAllocated.Rows.Remove(dgvQKFSTeachersAllocated.SelectedRows.Item(0))
+            CType(dgvQKFSTeachersAllocated.SelectedRows.Item(0).DataBoundItem, DataRowView).Delete()
         End If
-        ' The helper delete has already removed this row from the database, and the grid removal
-        ' may have marked the bound DataRow as deleted. AcceptChanges commits that locally so the
+        ' The helper delete has already removed this row from the database, and the bound DataRow
+        ' has been marked as deleted. AcceptChanges commits that locally so the
         ' following adapter Update does not send a second DELETE for it.
         ds_ProgramGroup.AcceptChanges()
 
@@ -319,10 +321,10 @@ Partial Public Class frmQKFSAcquittal2024
             Dim SelectedProgramEnrolemntGUID = dgvQKFSEnrolmentsAllocation.SelectedRows.Item(0).Cells("QKFSProgramEnrolmentsGuid").Value
             Dim SQLCommandString As String = String.Format("Delete From QKFSProgramEnrolments Where QKFSProgramEnrolmentsGuid = '{0}' ", SelectedProgramEnrolemntGUID)
             gblDBConnector.ExecuteNonQuery(SQLCommandString)
-            dgvQKFSEnrolmentsAllocation.Rows.Remove(dgvQKFSEnrolmentsAllocation.SelectedRows.Item(0))
+            CType(dgvQKFSEnrolmentsAllocation.SelectedRows.Item(0).DataBoundItem, DataRowView).Delete()
         End If
         ' The helper delete has already removed this enrolment from the database. Committing the
-        ' DataSet here keeps the removed grid row from reaching the adapter Update as a pending
+        ' DataSet here keeps the deleted bound row from reaching the adapter Update as a pending
         ' change.
         ds_ProgramGroup.AcceptChanges()
 

@@ -42,7 +42,7 @@ Partial Public Class frmQKFSAcquittal2024
             ' other periods stay.
             Dim strSQLDelete1 As String = String.Format("Delete From QKFSProgramDays Where QKFSProgramGuid = '{0}' and PeriodNumber = '{1}' ", MySqlHelper.EscapeString(Convert.ToString(QKFSForecastPRogramGuid)), MySqlHelper.EscapeString(Convert.ToString(period)))
             gblDBConnector.ExecuteNonQuery(strSQLDelete1)
-            dgvDisplayProgramsForecast.Rows.Remove(dgvDisplayProgramsForecast.SelectedRows(0))
+            CType(dgvDisplayProgramsForecast.SelectedRows(0).DataBoundItem, DataRowView).Delete()
             ds_ProgramGroup.AcceptChanges()
 
             gblDBConnector.GetDataAdapter()

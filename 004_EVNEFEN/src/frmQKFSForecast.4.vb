@@ -582,9 +582,9 @@ Partial Public Class frmQKFSForecast
             Dim dgvForecastsGuid As Object
 
             dgvForecastsGuid = dgvForecasts.SelectedRows(0).Cells("").Value
-            ' Removing a bound grid row deletes its DataRow, so the Update below issues the
+            ' Deleting the selected row's bound DataRow means the Update below issues the
             ' delete. Linked forecast programs and program days are not touched.
-            dgvForecasts.Rows.Remove(dgvForecasts.SelectedRows(0))
+            CType(dgvForecasts.SelectedRows(0).DataBoundItem, DataRowView).Delete()
 
         End If
 

@@ -43,6 +43,8 @@ Partial Public Class frmQKFSForecast
             Case System.Guid.Empty.ToString, ""
                 'add row
                 Dim drNew As DataRow = ds_ProgramGroup.Tables("table_Programs").NewRow
+                ' The key is given here, so that Delete can remove the program the list shows.
+                drNew("QKFSProgramsGuid") = Guid.NewGuid.ToString
                 drNew("CreatedOn") = Date.Now
                 drNew("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
                 drNew("ModifiedOn") = Date.Now
@@ -96,7 +98,7 @@ Partial Public Class frmQKFSForecast
 
             Dim aSql As String = String.Format("Delete From QKFSProgramTeachers Where QKFSProgramTeachersGuid = '{0}' ", aProgramGuid)
             gblDBConnector.ExecuteNonQuery(aSql)
-            dgvQKFSPrograms.Rows.Remove(dgvQKFSPrograms.SelectedRows(0))
+            CType(dgvQKFSPrograms.SelectedRows(0).DataBoundItem, DataRowView).Delete()
 
             gblDBConnector.GetDataAdapter()
             Dim cnN As IDbConnection = gblDBConnector.GetDBConnection()
@@ -307,6 +309,8 @@ Partial Public Class frmQKFSForecast
             MsgBox("Child Already Enrolled", , "Opps - No Change")
         Else
             Dim drChild As DataRow = ds_ProgramGroup.Tables("table_Enrolments").NewRow
+            ' The key is given here, so that Remove Child from Program can delete the row it shows.
+            drChild("QKFSProgramEnrolmentsGuid") = Guid.NewGuid.ToString
             drChild("CentreGuid") = clsCentreDetails.CentreGUID.ToString
             drChild("ChildrenGuid") = cboChildren.SelectedValue.ToString
             drChild("QKFSProgramGuid") = SelectedQKFSProgramsGuid
@@ -441,7 +445,7 @@ Partial Public Class frmQKFSForecast
             Dim aProgramTeachersGuid = dgvQKFSTeachersAllocated.SelectedRows(0).Cells("QKFSProgramTeachersGuid").Value
             Dim aSql As String = String.Format("Delete From QKFSProgramTeachers Where QKFSProgramTeachersGuid = '{0}' ", aProgramTeachersGuid)
             gblDBConnector.ExecuteNonQuery(aSql)
-            dgvQKFSTeachersAllocated.Rows.Remove(dgvQKFSTeachersAllocated.SelectedRows(0))
+            CType(dgvQKFSTeachersAllocated.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
         ' The row was already deleted by SQL above. Accepting changes first leaves no pending row
         ' changes, so the Update below does not send that removal to the database a second time.
@@ -465,7 +469,7 @@ Partial Public Class frmQKFSForecast
             Dim aProgramEnrolmentsGuid = dgvQKFSEnrolmentsAllocation.SelectedRows(0).Cells("QKFSProgramEnrolmentsGuid").Value
             Dim aSql As String = String.Format("Delete From QKFSProgramEnrolments Where QKFSProgramEnrolmentsGuid = '{0}' ", aProgramEnrolmentsGuid)
             gblDBConnector.ExecuteNonQuery(aSql)
-            dgvQKFSEnrolmentsAllocation.Rows.Remove(dgvQKFSEnrolmentsAllocation.SelectedRows(0))
+            CType(dgvQKFSEnrolmentsAllocation.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
         ' The enrolment was already deleted by SQL above. Accepting changes here leaves nothing
         ' pending for the Update below to send.

@@ -255,7 +255,7 @@ Partial Public Class frmQKFSForecast
             End Using
 
             ' The grid row is removed only after both deletes have run.
-            dgvDisplayProgramsForecast.Rows.Remove(dgvDisplayProgramsForecast.SelectedRows(0))
+            CType(dgvDisplayProgramsForecast.SelectedRows(0).DataBoundItem, DataRowView).Delete()
             ds_ProgramGroup.AcceptChanges()
 
             gblDBConnector.GetDataAdapter()

@@ -183,9 +183,9 @@ Partial Public Class frmQKFSSetup
     Private Sub btnDeleteForecast_Click(sender As Object, e As EventArgs)
         If Me.dgvForecasts.SelectedRows.Count > 0 Then
             Dim ForecastGuid = dgvForecasts.SelectedRows(0).Cells("").Value
-            ' Removing a bound grid row marks its DataRow as deleted, and the Update below sends
+            ' The selected row's bound DataRow is marked as deleted, and the Update below sends
             ' that as a delete.
-            dgvForecasts.Rows.Remove(dgvForecasts.SelectedRows(0))
+            CType(dgvForecasts.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
 
         Vars.gblDBConnector.GetDataAdapter()
@@ -326,9 +326,9 @@ Partial Public Class frmQKFSSetup
     End Sub
     Private Sub butDeleteProgram_Click(sender As Object, e As EventArgs) Handles butDeleteProgram.Click
         If dgvQKFSPrograms.SelectedRows.Count > 0 Then
-            ' Removing the bound row marks the program DataRow as deleted, so the following Update
+            ' The selected row's bound program DataRow is marked as deleted, so the following Update
             ' removes it from QKFSPrograms.
-            dgvQKFSPrograms.Rows.Remove(dgvQKFSPrograms.SelectedRows(0))
+            CType(dgvQKFSPrograms.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
 
         Vars.gblDBConnector.GetDataAdapter()

@@ -51,6 +51,7 @@ Partial Public Class frmQKFSSetup
                     Exit Sub
                 Else
                     Dim NewRow As DataRow = ds_ProgramGroup.Tables("table_Enrolments").NewRow
+                    NewRow("QKFSProgramEnrolmentsGuid") = Guid.NewGuid.ToString
                     NewRow("CentreGuid") = clsCentreDetails.CentreGUID.ToString
                     NewRow("ChildrenGuid") = cboChildren.SelectedValue.ToString
                     NewRow("QKFSProgramGuid") = SelectedQKFSProgramsGuid
@@ -158,6 +159,7 @@ Partial Public Class frmQKFSSetup
                 Exit Sub
             Else
             Dim NewRow As DataRow = ds_ProgramGroup.Tables("table_Teachers").NewRow
+            NewRow("QKFSProgramTeachersGuid") = Guid.NewGuid.ToString
             NewRow("CentreGuid") = clsCentreDetails.CentreGUID.ToString
             NewRow("CentreEmployeesGuid") = cboTeachers.SelectedValue.ToString
             NewRow("QKFSProgramGuid") = SelectedQKFSProgramsGuid
@@ -191,7 +193,7 @@ Partial Public Class frmQKFSSetup
             Dim sqlDeleteTeacher As String = String.Format("Delete From QKFSProgramTeachers Where QKFSProgramTeachersGuid = '{0}' ", QKFSProgramTeachersGuid)
             gblDBConnector.ExecuteNonQuery(sqlDeleteTeacher)
 
-            dgvQKFSTeachersAllocated.Rows.Remove(dgvQKFSTeachersAllocated.SelectedRows(0))
+            CType(dgvQKFSTeachersAllocated.SelectedRows(0).DataBoundItem, DataRowView).Delete()
 
         End If
 
@@ -223,7 +225,7 @@ Partial Public Class frmQKFSSetup
 
             Dim sqlDeleteEnrolement As String = String.Format("Delete From QKFSProgramEnrolments Where QKFSProgramEnrolmentsGuid = '{0}' ", QKFSProgramEnrolmentsGuid)
             gblDBConnector.ExecuteNonQuery(sqlDeleteEnrolement)
-            dgvQKFSEnrolmentsAllocation.Rows.Remove(dgvQKFSEnrolmentsAllocation.SelectedRows(0))
+            CType(dgvQKFSEnrolmentsAllocation.SelectedRows(0).DataBoundItem, DataRowView).Delete()
 
         End If
 

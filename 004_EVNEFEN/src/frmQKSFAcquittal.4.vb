@@ -91,7 +91,7 @@ Partial Public Class frmQKSFAcquittal
         If dgvForecasts.SelectedRows.Count > 0 Then
 
             Dim ForecastId = dgvForecasts.SelectedRows(0).Cells.Item("").Value
-            dgvForecasts.Rows.Remove(dgvForecasts.SelectedRows(0))
+            CType(dgvForecasts.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
 
         gblDBConnector.GetDataAdapter()
@@ -194,6 +194,7 @@ Partial Public Class frmQKSFAcquittal
         If SelectedQKFSProgramGuid = Guid.Empty.ToString OrElse SelectedQKFSProgramGuid = "" Then
 
             Dim newrow As DataRow = ds_ProgramGroup.Tables("table_Programs").NewRow
+            newrow("QKFSProgramsGuid") = Guid.NewGuid.ToString
             With newrow
                 .Item("CreatedOn") = Format(Date.Now, "yyyy/MM/ddThh:mm:ssZ")
                 .Item("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
@@ -236,10 +237,10 @@ Partial Public Class frmQKSFAcquittal
 
     Private Sub butDeleteProgram_Click(sender As Object, e As EventArgs) Handles butDeleteProgram.Click
         If dgvQKFSPrograms.SelectedRows.Count > 0 Then
-            ' Removing the bound grid row marks its DataRow deleted, and the Update below sends
+            ' The selected row's bound DataRow is marked deleted, and the Update below sends
             ' the delete. Update runs even when nothing is selected, sending only what is already
             ' pending.
-            dgvQKFSPrograms.Rows.Remove(dgvQKFSPrograms.SelectedRows(0))
+            CType(dgvQKFSPrograms.SelectedRows(0).DataBoundItem, DataRowView).Delete()
         End If
 
         gblDBConnector.GetDataAdapter()
@@ -474,6 +475,7 @@ Partial Public Class frmQKSFAcquittal
         End If
 
         Dim newEnrolledChildRow As DataRow = ds_ProgramGroup.Tables("table_Enrolments").NewRow
+        newEnrolledChildRow.Item("QKFSProgramEnrolmentsGuid") = Guid.NewGuid.ToString
         newEnrolledChildRow.Item("CentreGuid") = clsCentreDetails.CentreGUID.ToString
         newEnrolledChildRow.Item("ChildrenGuid") = cboChildren.SelectedValue.ToString
         newEnrolledChildRow.Item("QKFSProgramGuid") = SelectedQKFSProgramsGuid

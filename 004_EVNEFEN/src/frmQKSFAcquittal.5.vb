@@ -38,6 +38,7 @@ Partial Public Class frmQKSFAcquittal
         Dim newRow As DataRow
 
         newRow = ds_ProgramGroup.Tables("table_Teachers").NewRow()
+        newRow("QKFSProgramTeachersGuid") = Guid.NewGuid.ToString
         newRow("CentreGuid") = clsCentreDetails.CentreGUID.ToString
         newRow("CentreEmployeesGuid") = cboTeachers.SelectedValue.ToString
         newRow("QKFSProgramGuid") = SelectedQKFSProgramsGuid
@@ -72,7 +73,7 @@ Partial Public Class frmQKSFAcquittal
             Dim strSQL As String = String.Format("Delete From QKFSProgramTeachers Where QKFSProgramTeachersGuid = '{0}' ", QKFSProgramTeachersGuid)
 
             gblDBConnector.ExecuteNonQuery(strSQL)
-            dgvQKFSTeachersAllocated.Rows.Remove(dgvQKFSTeachersAllocated.SelectedRows(0))
+            CType(dgvQKFSTeachersAllocated.SelectedRows(0).DataBoundItem, DataRowView).Delete()
 
         End If
 
@@ -110,7 +111,7 @@ Partial Public Class frmQKSFAcquittal
             Dim strSQL As String = String.Format("Delete From QKFSProgramEnrolments Where QKFSProgramEnrolmentsGuid = '{0}' ", QKFSProgramEnrolmentsGuid)
 
             gblDBConnector.ExecuteNonQuery(strSQL)
-            dgvQKFSEnrolmentsAllocation.Rows.Remove(dgvQKFSEnrolmentsAllocation.SelectedRows(0))
+            CType(dgvQKFSEnrolmentsAllocation.SelectedRows(0).DataBoundItem, DataRowView).Delete()
 
         End If
 

@@ -418,9 +418,10 @@ Public Class JobsStateTests
     End Sub
 
     ' The QKFS forecast screen opened the first time makes the terms from 2024, and P001 added
-    ' to 2026 term 4 there gets its 13 weeks and no empty link. Tess (FQ) is added to P001 and
-    ' removed again, which leaves both term combos unselected; Mia is then added on the
-    ' Enrolments tab, its own combo picked again, the Terms tab's not.
+    ' to 2026 term 4 there gets its 13 weeks and no empty link. Tess (FQ) is added to P001,
+    ' removed, which leaves both term combos unselected, and added again; Mia is then added on the
+    ' Enrolments tab, its own combo picked again, the Terms tab's not, and removed. Each removal
+    ' reaches the database in the same opening.
     <Fact>
     Public Sub J36_AProgramIsAddedToATermTheForecastScreenHasJustMade()
         NewCentre("forecastterms")
@@ -444,6 +445,8 @@ Public Class JobsStateTests
             form.dgvQKFSTeachersAllocated.Rows(0).Selected = True
             form.butRemoveTeacher.PerformClick()
             Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSProgramTeachers")))
+            form.butAddTeacher.PerformClick()   ' she can be added again
+            Assert.Equal(1, CInt(Value("SELECT Count(*) FROM QKFSProgramTeachers")))
 
             form.QKFSSetup.SelectedTab = form.tpProgramEnrolments
             form.cboForecastsEnrolments.SelectedValue = term4
@@ -453,6 +456,20 @@ Public Class JobsStateTests
             form.cboChildren.SelectedValue = ChildGuid
             form.butAddChild.PerformClick()
             Assert.Equal(term4, Value($"SELECT QKFSForecastsGuid FROM QKFSProgramEnrolments WHERE ChildrenGuid = '{ChildGuid}'"))
+            form.dgvQKFSEnrolmentsAllocation.Rows(0).Selected = True
+            form.butRemoveChildFromProgram.PerformClick()
+            Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSProgramEnrolments")))
+
+            ' A program of no term, WTK-C Kindy, is saved and deleted on the Programs tab.
+            form.QKFSSetup.SelectedTab = form.tpPrograms
+            form.butNewProgram.PerformClick()
+            form.txtProgramID.Text = "WTK-C Kindy"
+            form.dtpStartTime.Value = #1/1/2026 9:00#
+            form.dtpEndTime.Value = #1/1/2026 15:00#
+            form.butSaveProgram.PerformClick()
+            form.dgvQKFSPrograms.Rows.Cast(Of DataGridViewRow)().Single(Function(r) $"{CType(r.DataBoundItem, DataRowView)("ProgramID")}" = "WTK-C Kindy").Selected = True
+            form.butDeleteProgram.PerformClick()
+            Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSPrograms WHERE ProgramID = 'WTK-C Kindy'")))
         End Using
         Assert.Empty(Messages)
     End Sub
