@@ -97,6 +97,7 @@ Partial Public Class frmQKFSAcquittal2024
         If cboAddProgram.SelectedIndex > -1 Then
             If dtForecastPrograms.Rows.Count = 0 Then
                 Dim NewForecastsProgramRow = ds_ProgramGroup.Tables("table_ForecastsPrograms").NewRow
+                NewForecastsProgramRow("QKFSForecastProgramsGuid") = Guid.NewGuid.ToString
                 NewForecastsProgramRow("CreatedOn") = Date.Now()
                 NewForecastsProgramRow("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
                 NewForecastsProgramRow("ModifiedOn") = Date.Now()

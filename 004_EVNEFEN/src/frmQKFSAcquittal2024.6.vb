@@ -36,7 +36,7 @@ Partial Public Class frmQKFSAcquittal2024
             Dim QKFSForecastPRogramGuid = dgvDisplayProgramsForecast.SelectedRows(0).Cells("QKFSProgramGuid").Value
 
             ' Values are escaped because they are placed inside quoted SQL text.
-            Dim strSQLDelete As String = String.Format("Delete From QKFSForecastPrograms Where QKFSForecastProgramsGuid = '{0}' ", MySqlHelper.EscapeString(Convert.ToString(QKFSForecastPRogramGuid)))
+            Dim strSQLDelete As String = String.Format("Delete From QKFSForecastPrograms Where QKFSForecastProgramsGuid = '{0}' ", MySqlHelper.EscapeString(Convert.ToString(dgvDisplayProgramsForecast.SelectedRows(0).Cells("QKFSForecastProgramsGuid").Value)))
             gblDBConnector.ExecuteNonQuery(strSQLDelete)
             ' The day rows are removed only for this forecast's period. The program's days in
             ' other periods stay.
