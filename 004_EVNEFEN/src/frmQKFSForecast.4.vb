@@ -377,6 +377,7 @@ Partial Public Class frmQKFSForecast
             ' pair. The save and CreateProgramDays below still run when it already existed.
             If dt.Rows.Count = 0 Then
                 dr = ds_ProgramGroup.Tables("table_ForecastsPrograms").NewRow
+                dr("QKFSForecastProgramsGuid") = Guid.NewGuid.ToString
                 dr("CreatedOn") = Date.Now()
                 dr("CreatedBy") = clsCentreDetails.KMCurrentUserGuid
                 dr("ModifiedOn") = Date.Now()

@@ -240,7 +240,7 @@ Partial Public Class frmQKFSForecast
                 strSQL = "Delete From QKFSForecastPrograms Where QKFSForecastProgramsGuid = @QKFSForecastProgramsGuid "
                 Using cmdDeleteProgram As New MySqlCommand(strSQL, mySQLConn)
                     ' A missing or null grid value is sent as an empty string, not as DBNull.
-                    cmdDeleteProgram.Parameters.AddWithValue("@QKFSForecastProgramsGuid", If(QKFSForecastProgramsGuid Is Nothing OrElse IsDBNull(QKFSForecastProgramsGuid), "", QKFSForecastProgramsGuid.ToString))
+                    cmdDeleteProgram.Parameters.AddWithValue("@QKFSForecastProgramsGuid", $"{dgvDisplayProgramsForecast.SelectedRows.Item(0).Cells("QKFSForecastProgramsGuid").Value}")
                     cmdDeleteProgram.ExecuteNonQuery()
                 End Using
 

@@ -420,8 +420,8 @@ Public Class JobsStateTests
     ' The QKFS forecast screen opened the first time makes the terms from 2024, and P001 added
     ' to 2026 term 4 there gets its 13 weeks and no empty link. Tess (FQ) is added to P001,
     ' removed, which leaves both term combos unselected, and added again; Mia is then added on the
-    ' Enrolments tab, its own combo picked again, the Terms tab's not, and removed. Each removal
-    ' reaches the database in the same opening.
+    ' Enrolments tab, its own combo picked again, the Terms tab's not, and removed; P001 is taken
+    ' off the term. Each removal reaches the database in the same opening.
     <Fact>
     Public Sub J36_AProgramIsAddedToATermTheForecastScreenHasJustMade()
         NewCentre("forecastterms")
@@ -459,6 +459,11 @@ Public Class JobsStateTests
             form.dgvQKFSEnrolmentsAllocation.Rows(0).Selected = True
             form.butRemoveChildFromProgram.PerformClick()
             Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSProgramEnrolments")))
+
+            form.QKFSSetup.SelectedTab = form.tpForescasts   ' P001 taken off term 4
+            form.dgvDisplayProgramsForecast.Rows(0).Selected = True
+            form.butRemoveProgramToForecast.PerformClick()
+            Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))
 
             ' A program of no term, WTK-C Kindy, is saved and deleted on the Programs tab.
             form.QKFSSetup.SelectedTab = form.tpPrograms
