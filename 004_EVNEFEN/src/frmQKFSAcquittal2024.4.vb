@@ -485,10 +485,9 @@ Partial Public Class frmQKFSAcquittal2024
 
             Dim da = gblDBConnector.BuildDataAdapter(dbconn, "select * from QKFSPrograms ", "QKFSPrograms")
             da.Update(ds_ProgramGroup, "table_Programs")
-            ' AcceptChanges clears the pending state of every table in ds_ProgramGroup, not just
-            ' table_Programs, so unsaved edits elsewhere in the set are marked unchanged and no
-            ' later Update will send them.
-            ds_ProgramGroup.AcceptChanges()
+            ' AcceptChanges on table_Programs alone: accepting the whole set would clear the
+            ' selection of the combos bound to its other tables under Mono.
+            ds_ProgramGroup.Tables("table_Programs").AcceptChanges()
 
             txtProgramID.Text = ""
 

@@ -300,7 +300,7 @@ Partial Public Class frmQKFSAcquittal2024
         ' The helper delete has already removed this row from the database, and the bound DataRow
         ' has been marked as deleted. AcceptChanges commits that locally so the
         ' following adapter Update does not send a second DELETE for it.
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Teachers").AcceptChanges()
 
         gblDBConnector.GetDataAdapter()
         Dim holdConn As IDbConnection = gblDBConnector.GetDBConnection
@@ -308,7 +308,7 @@ Partial Public Class frmQKFSAcquittal2024
                                                                               "select * from QKFSProgramTeachers ",
                                                                               "table_Teachers")
         holdAdapter.Update(ds_ProgramGroup, "table_Teachers")
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Teachers").AcceptChanges()
     End Sub
 
     Private Sub butRemoveChildFromProgram_Click(sender As Object, e As EventArgs) Handles butRemoveChildFromProgram.Click
@@ -324,9 +324,9 @@ Partial Public Class frmQKFSAcquittal2024
             CType(dgvQKFSEnrolmentsAllocation.SelectedRows.Item(0).DataBoundItem, DataRowView).Delete()
         End If
         ' The helper delete has already removed this enrolment from the database. Committing the
-        ' DataSet here keeps the deleted bound row from reaching the adapter Update as a pending
+        ' enrolments here keeps the deleted bound row from reaching the adapter Update as a pending
         ' change.
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Enrolments").AcceptChanges()
 
         gblDBConnector.GetDataAdapter()
         Dim holdConn As IDbConnection = gblDBConnector.GetDBConnection
@@ -334,7 +334,7 @@ Partial Public Class frmQKFSAcquittal2024
                                                                               "select * from QKFSProgramEnrolments ",
                                                                               "table_Enrolments")
         holdAdapter.Update(ds_ProgramGroup, "table_Teachers")
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Enrolments").AcceptChanges()
     End Sub
 
     Private Sub dgvQKFSProgramsEnrolments_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)

@@ -43,13 +43,13 @@ Partial Public Class frmQKFSAcquittal2024
             Dim strSQLDelete1 As String = String.Format("Delete From QKFSProgramDays Where QKFSProgramGuid = '{0}' and PeriodNumber = '{1}' ", MySqlHelper.EscapeString(Convert.ToString(QKFSForecastPRogramGuid)), MySqlHelper.EscapeString(Convert.ToString(period)))
             gblDBConnector.ExecuteNonQuery(strSQLDelete1)
             CType(dgvDisplayProgramsForecast.SelectedRows(0).DataBoundItem, DataRowView).Delete()
-            ds_ProgramGroup.AcceptChanges()
+            ds_ProgramGroup.Tables("table_ForecastsPrograms").AcceptChanges()
 
             gblDBConnector.GetDataAdapter()
             Dim DBCon = gblDBConnector.GetDBConnection
             Dim dataAdapter As System.Data.Common.DbDataAdapter = gblDBConnector.BuildDataAdapter(DBCon, "select * from QKFSForecastPrograms ", "QKFSForecastPrograms")
             dataAdapter.Update(ds_ProgramGroup, "table_ForecastsPrograms")
-            ds_ProgramGroup.AcceptChanges()
+            ds_ProgramGroup.Tables("table_ForecastsPrograms").AcceptChanges()
         End If
     End Sub
 

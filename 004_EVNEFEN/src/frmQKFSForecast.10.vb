@@ -303,7 +303,7 @@ Partial Public Class frmQKFSForecast
                     ' AcceptChanges then marks them unchanged so a later Update does not insert
                     ' them again.
                     da.Update(ds_ProgramGroup, "table_Enrolments")
-                    ds_ProgramGroup.AcceptChanges()
+                    ds_ProgramGroup.Tables("table_Enrolments").AcceptChanges()
                 End Using
             End Using
         End Using

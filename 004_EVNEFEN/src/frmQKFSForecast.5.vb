@@ -105,7 +105,7 @@ Partial Public Class frmQKFSForecast
             Dim daPG As System.Data.Common.DbDataAdapter = gblDBConnector.BuildDataAdapter(cnN, "select * from QKFSPrograms ", "QKFSPrograms")
             daPG.Update(ds_ProgramGroup, "table_Programs")
             ' Marks the rows just written as unchanged so a later Update does not send them again.
-            ds_ProgramGroup.AcceptChanges()
+            ds_ProgramGroup.Tables("table_Programs").AcceptChanges()
 
             txtProgramID.Text = ""
             txtprogramOutOfPocketFee.Text = ""
@@ -449,12 +449,12 @@ Partial Public Class frmQKFSForecast
         End If
         ' The row was already deleted by SQL above. Accepting changes first leaves no pending row
         ' changes, so the Update below does not send that removal to the database a second time.
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Teachers").AcceptChanges()
         gblDBConnector.GetDataAdapter()
         Dim cnN As IDbConnection = gblDBConnector.GetDBConnection()
         Dim daPG As System.Data.Common.DbDataAdapter = gblDBConnector.BuildDataAdapter(cnN, "select * from QKFSProgramTeachers ", "table_Teachers")
         daPG.Update(ds_ProgramGroup, "table_Teachers")
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Teachers").AcceptChanges()
 
     End Sub
 
@@ -473,12 +473,12 @@ Partial Public Class frmQKFSForecast
         End If
         ' The enrolment was already deleted by SQL above. Accepting changes here leaves nothing
         ' pending for the Update below to send.
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Enrolments").AcceptChanges()
         gblDBConnector.GetDataAdapter()
         Dim cnN As IDbConnection = gblDBConnector.GetDBConnection()
         Dim daPG As System.Data.Common.DbDataAdapter = gblDBConnector.BuildDataAdapter(cnN, "select * from QKFSProgramEnrolments ", "table_Enrolments")
         daPG.Update(ds_ProgramGroup, "table_Teachers")
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Enrolments").AcceptChanges()
 
     End Sub
 

@@ -256,12 +256,12 @@ Partial Public Class frmQKFSForecast
 
             ' The grid row is removed only after both deletes have run.
             CType(dgvDisplayProgramsForecast.SelectedRows(0).DataBoundItem, DataRowView).Delete()
-            ds_ProgramGroup.AcceptChanges()
+            ds_ProgramGroup.Tables("table_ForecastsPrograms").AcceptChanges()
 
             gblDBConnector.GetDataAdapter()
             Dim mdbconnX As IDbConnection = gblDBConnector.GetDBConnection()
             gblDBConnector.BuildDataAdapter(CType(mdbconnX, MySqlConnection), "select * from QKFSForecastPrograms ", "QKFSForecastPrograms").Update(ds_ProgramGroup, "table_ForecastsPrograms")
-            ds_ProgramGroup.AcceptChanges()
+            ds_ProgramGroup.Tables("table_ForecastsPrograms").AcceptChanges()
 
 
         End If

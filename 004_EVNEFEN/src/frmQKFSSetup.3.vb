@@ -262,6 +262,7 @@ Partial Public Class frmQKFSSetup
         txtProgramID.Text = dbNullCheck(dr("ProgramID"))
         txtprogramKnownEnrolments.Text = dbNullCheck(dr("programKnownEnrolments"))
         txtprogramUnknownEnrolments.Text = dbNullCheck(dr("programUnknownEnrolments"))
+        txtprogramOutOfPocketFee.Text = dbNullCheck(dr("programOutOfPocketFee"))
         txtprogramUnknownFTB.Text = dbNullCheck(dr("programUnknownFTB"))
         txtprogramUnknownKFSPlus.Text = dbNullCheck(dr("programUnknownKindyPlus"))
         ' Hours are shown with two decimals.
@@ -336,7 +337,7 @@ Partial Public Class frmQKFSSetup
         objConnection = Vars.gblDBConnector.GetDBConnection()
         Vars.gblDBConnector.BuildDataAdapter(objConnection, "select * from QKFSPrograms ", "QKFSPrograms").Update(ds_ProgramGroup, "table_Programs")
         ' AcceptChanges runs after the Update so the rows just written no longer count as pending.
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Programs").AcceptChanges()
         txtProgramID.Text = ""
         txtprogramOutOfPocketFee.Text = ""
         txtprogramKnownEnrolments.Text = ""

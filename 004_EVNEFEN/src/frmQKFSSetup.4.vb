@@ -198,13 +198,13 @@ Partial Public Class frmQKFSSetup
         End If
 
         ' This block runs even when no row is selected.
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Teachers").AcceptChanges()
         gblDBConnector.GetDataAdapter()
         Dim conn As IDbConnection = gblDBConnector.GetDBConnection
 
         Dim DA = gblDBConnector.BuildDataAdapter(conn, "select * from QKFSProgramTeachers ", "table_Teachers")
         DA.Update(ds_ProgramGroup, "table_Teachers")
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Teachers").AcceptChanges()
 
     End Sub
 
@@ -229,13 +229,13 @@ Partial Public Class frmQKFSSetup
 
         End If
 
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Enrolments").AcceptChanges()
         gblDBConnector.GetDataAdapter()
         Dim conn As IDbConnection = gblDBConnector.GetDBConnection
 
         Dim DA = gblDBConnector.BuildDataAdapter(conn, "select * from QKFSProgramEnrolments ", "table_Enrolments")
         DA.Update(ds_ProgramGroup, "table_Teachers")
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Enrolments").AcceptChanges()
 
     End Sub
 
@@ -427,7 +427,7 @@ Partial Public Class frmQKFSSetup
         ds_ProgramGroup.Tables("table_ForecastsPrograms").DeleteUntouchedRows("QKFSProgramGuid")
         Dim DA = gblDBConnector.BuildDataAdapter(conn, "select * from QKFSForecastPrograms ", "QKFSForecastPrograms")
         DA.Update(ds_ProgramGroup, "table_ForecastsPrograms")
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_ForecastsPrograms").AcceptChanges()
     End Sub
 
     Private Sub dgvQKFSProgramsTerms_Click(sender As Object, e As EventArgs) Handles dgvQKFSProgramsTerms.Click

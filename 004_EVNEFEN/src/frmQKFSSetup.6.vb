@@ -369,9 +369,8 @@ Partial Public Class frmQKFSSetup
                     ' Sends every pending change in table_Enrolments, including edits made
                     ' elsewhere on the form, not only the rows added above.
                     adp.Update(ds_ProgramGroup, "table_Enrolments")
-                    ' Marks every table in the DataSet unchanged, not only table_Enrolments, so
-                    ' pending edits in other tables will no longer be sent by a later Update.
-                    ds_ProgramGroup.AcceptChanges()
+                    ' Marks only table_Enrolments unchanged.
+                    ds_ProgramGroup.Tables("table_Enrolments").AcceptChanges()
                 End Using
             End Using
         End Using

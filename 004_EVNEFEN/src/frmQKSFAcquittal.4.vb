@@ -247,9 +247,9 @@ Partial Public Class frmQKSFAcquittal
         Dim dbcon As IDbConnection = gblDBConnector.GetDBConnection()
         gblDBConnector.BuildDataAdapter(dbcon, "select * from QKFSPrograms ", "QKFSPrograms").Update(ds_ProgramGroup, "table_Programs")
 
-        ' AcceptChanges covers every table in ds_ProgramGroup, so edits still pending in other
-        ' tables are marked unchanged and a later Update will not send them.
-        ds_ProgramGroup.AcceptChanges()
+        ' AcceptChanges on table_Programs alone: accepting the whole set would clear the
+        ' selection of the combos bound to its other tables under Mono.
+        ds_ProgramGroup.Tables("table_Programs").AcceptChanges()
 
         txtProgramID.text = ""
         txtprogramOutOfPocketFee.text = ""

@@ -79,7 +79,7 @@ Partial Public Class frmQKSFAcquittal
 
         ' The delete has already run as a direct statement, so accepting changes first clears the
         ' removed row's pending state and the adapter does not send that removal again.
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Teachers").AcceptChanges()
 
         Dim cnt As IDbConnection
         Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
@@ -88,7 +88,7 @@ Partial Public Class frmQKSFAcquittal
         da = gblDBConnector.BuildDataAdapter(cnt, "select * from QKFSProgramTeachers ", "table_Teachers")
         da.Update(ds_ProgramGroup, "table_Teachers")
 
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Teachers").AcceptChanges()
 
 
     End Sub
@@ -115,7 +115,7 @@ Partial Public Class frmQKSFAcquittal
 
         End If
 
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Enrolments").AcceptChanges()
 
         Dim cnt As IDbConnection
         Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
@@ -124,7 +124,7 @@ Partial Public Class frmQKSFAcquittal
         da = gblDBConnector.BuildDataAdapter(cnt, "select * from QKFSProgramEnrolments ", "table_Enrolments")
         da.Update(ds_ProgramGroup, "table_Teachers")
 
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_Enrolments").AcceptChanges()
 
 
     End Sub
@@ -321,7 +321,7 @@ Partial Public Class frmQKSFAcquittal
         da = gblDBConnector.BuildDataAdapter(cnt, "select * from QKFSForecastPrograms ", "QKFSForecastPrograms")
         da.Update(ds_ProgramGroup, "table_ForecastsPrograms")
 
-        ds_ProgramGroup.AcceptChanges()
+        ds_ProgramGroup.Tables("table_ForecastsPrograms").AcceptChanges()
 
     End Sub
 

@@ -161,8 +161,8 @@ Public Class JobsStateTests
         Assert.Empty(Messages)
     End Sub
 
-    ' The 2023 QKFS screen opened the first time makes the 2023 terms, and the P002 program saved
-    ' there is added to term 2, the second forecast of the list.
+    ' The 2023 QKFS screen opened the first time makes the 2023 terms; P001 picked and saved again
+    ' keeps its cost, and the P002 program saved there is added to term 2, the second forecast.
     <Fact>
     Public Sub J36_TheQkfsSetupMakesThe2023TermsAndAddsAProgramToTheTermPicked()
         NewCentre("setup")
@@ -172,6 +172,9 @@ Public Class JobsStateTests
             Assert.Equal(4, CInt(Value("SELECT Count(*) FROM QKFSForecasts WHERE Year = '2023'")))
             term2 = $"{Value("SELECT QKFSForecastsGuid FROM QKFSForecasts WHERE Year = '2023' AND Period = '2'")}"
             form.QKFSSetup.SelectedTab = form.tpPrograms
+            form.dgvQKFSPrograms.Rows.Cast(Of DataGridViewRow)().Single(Function(r) $"{CType(r.DataBoundItem, DataRowView)("ProgramID")}" = "P001").Selected = True
+            form.butSaveProgram.PerformClick()
+            Assert.Equal(80D, CDec(Value("SELECT programOutOfPocketFee FROM QKFSPrograms WHERE ProgramID = 'P001'")))
             form.butNewProgram.PerformClick()
             form.txtProgramID.Text = "P002"
             form.butSaveProgram.PerformClick()
@@ -418,14 +421,15 @@ Public Class JobsStateTests
     End Sub
 
     ' The QKFS forecast screen opened the first time makes the terms from 2024, and P001 added
-    ' to 2026 term 4 there gets its 13 weeks and no empty link. Tess (FQ) is added to P001,
-    ' removed, which leaves both term combos unselected, and added again; Mia is then added on the
-    ' Enrolments tab, its own combo picked again, the Terms tab's not, and removed; P001 is taken
-    ' off the term. Each removal reaches the database in the same opening.
+    ' to 2026 term 4 there gets its 13 weeks and no empty link. The Enrolments tab's term is
+    ' picked once; Tess (FQ) is added to P001, removed and added again; Mia is added and removed,
+    ' and Leo is then added with no new pick; P001 is taken off the term. Each removal reaches
+    ' the database in the same opening and leaves the term picked.
     <Fact>
     Public Sub J36_AProgramIsAddedToATermTheForecastScreenHasJustMade()
         NewCentre("forecastterms")
-        Dim tess = Guid.NewGuid().ToString()
+        Dim tess = Guid.NewGuid().ToString(), leo = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{leo}', '{FamilyGuid}', 'Leo', 'Lee', 1)")
         Execute(gblConnectionString, $"INSERT INTO CentreEmployees (CentreEmployeesGuid, Firstname, Surname, QualificationStatus, Visible, KindergartenTeacher) VALUES ('{tess}', 'Tess', 'Tan', 'FQ', 1, 1)")
         Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Using modal = CloseAndKeep(), form As New frmQKFSForecast()
@@ -438,6 +442,8 @@ Public Class JobsStateTests
             Assert.Equal(13, CInt(Value($"SELECT Count(*) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term4}' AND QKFSProgramGuid = '{ProgramGuid}'")))
             Assert.Equal(1, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))
 
+            form.QKFSSetup.SelectedTab = form.tpProgramEnrolments
+            form.cboForecastsEnrolments.SelectedValue = term4
             form.QKFSSetup.SelectedTab = form.tpProgramTeachers
             form.cboTeachers.SelectedValue = tess
             form.butAddTeacher.PerformClick()
@@ -449,8 +455,7 @@ Public Class JobsStateTests
             Assert.Equal(1, CInt(Value("SELECT Count(*) FROM QKFSProgramTeachers")))
 
             form.QKFSSetup.SelectedTab = form.tpProgramEnrolments
-            form.cboForecastsEnrolments.SelectedValue = term4
-            Assert.Null(form.cboForecastsTerms.SelectedValue)
+            Assert.Equal(term4, form.cboForecastsEnrolments.SelectedValue)
             form.dgvDisplayProgramsEnrolments.Rows(0).Selected = True
             GetType(DataGridView).GetMethod("OnCellClick", flags).Invoke(form.dgvDisplayProgramsEnrolments, {New DataGridViewCellEventArgs(0, 0)})
             form.cboChildren.SelectedValue = ChildGuid
@@ -459,6 +464,9 @@ Public Class JobsStateTests
             form.dgvQKFSEnrolmentsAllocation.Rows(0).Selected = True
             form.butRemoveChildFromProgram.PerformClick()
             Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSProgramEnrolments")))
+            form.cboChildren.SelectedValue = leo
+            form.butAddChild.PerformClick()
+            Assert.Equal(term4, Value($"SELECT QKFSForecastsGuid FROM QKFSProgramEnrolments WHERE ChildrenGuid = '{leo}'"))
 
             form.QKFSSetup.SelectedTab = form.tpForescasts   ' P001 taken off term 4
             form.dgvDisplayProgramsForecast.Rows(0).Selected = True
