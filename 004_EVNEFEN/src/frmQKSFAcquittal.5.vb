@@ -163,7 +163,8 @@ Partial Public Class frmQKSFAcquittal
 
     Private Sub dgvDisplayProgramsEnrolments_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvDisplayProgramsEnrolments.CellClick
         SelectedQKFSForecastGuid = cboForecastsTerms.SelectedValue.ToString
-        SelectedQKFSProgramsGuid = dgvDisplayProgramsEnrolments.SelectedRows(0).Cells(1).Value.ToString
+        ' The current row is the one clicked: where no row was selected, Mono raises CellClick before it selects one.
+        SelectedQKFSProgramsGuid = dgvDisplayProgramsEnrolments.CurrentRow.Cells(1).Value.ToString
         RefreshEnroledChildren()
     End Sub
 

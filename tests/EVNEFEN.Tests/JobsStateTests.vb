@@ -422,9 +422,10 @@ Public Class JobsStateTests
 
     ' The QKFS forecast screen opened the first time makes the terms from 2024, and P001 added
     ' to 2026 term 4 there gets its 13 weeks and no empty link. The Enrolments tab's term is
-    ' picked once; Tess (FQ) is added to P001, removed and added again; Mia is added and removed,
-    ' and Leo is then added with no new pick; P001 is taken off the term. Each removal reaches
-    ' the database in the same opening and leaves the term picked.
+    ' picked once; P001 is taken off the term and added again; Tess (FQ) is added to P001, removed
+    ' and added again; P001 is clicked as the mouse does; Mia is added and removed, and Leo is then
+    ' added with no new pick. Each removal reaches the database in the same opening and leaves the
+    ' term picked.
     <Fact>
     Public Sub J36_AProgramIsAddedToATermTheForecastScreenHasJustMade()
         NewCentre("forecastterms")
@@ -444,6 +445,12 @@ Public Class JobsStateTests
 
             form.QKFSSetup.SelectedTab = form.tpProgramEnrolments
             form.cboForecastsEnrolments.SelectedValue = term4
+            form.QKFSSetup.SelectedTab = form.tpForescasts
+            form.dgvDisplayProgramsForecast.Rows(0).Selected = True
+            form.butRemoveProgramToForecast.PerformClick()
+            Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))
+            form.butAddProgramToForecast.PerformClick()
+            Assert.Equal(1, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))
             form.QKFSSetup.SelectedTab = form.tpProgramTeachers
             form.cboTeachers.SelectedValue = tess
             form.butAddTeacher.PerformClick()
@@ -456,8 +463,8 @@ Public Class JobsStateTests
 
             form.QKFSSetup.SelectedTab = form.tpProgramEnrolments
             Assert.Equal(term4, form.cboForecastsEnrolments.SelectedValue)
-            form.dgvDisplayProgramsEnrolments.Rows(0).Selected = True
-            GetType(DataGridView).GetMethod("OnCellClick", flags).Invoke(form.dgvDisplayProgramsEnrolments, {New DataGridViewCellEventArgs(0, 0)})
+            Dim p001 = form.dgvDisplayProgramsEnrolments.GetCellDisplayRectangle(0, 0, False)
+            GetType(DataGridView).GetMethod("OnMouseDown", flags, Nothing, {GetType(MouseEventArgs)}, Nothing).Invoke(form.dgvDisplayProgramsEnrolments, {New MouseEventArgs(MouseButtons.Left, 1, p001.X + 5, p001.Y + 5, 0)})
             form.cboChildren.SelectedValue = ChildGuid
             form.butAddChild.PerformClick()
             Assert.Equal(term4, Value($"SELECT QKFSForecastsGuid FROM QKFSProgramEnrolments WHERE ChildrenGuid = '{ChildGuid}'"))
@@ -467,11 +474,6 @@ Public Class JobsStateTests
             form.cboChildren.SelectedValue = leo
             form.butAddChild.PerformClick()
             Assert.Equal(term4, Value($"SELECT QKFSForecastsGuid FROM QKFSProgramEnrolments WHERE ChildrenGuid = '{leo}'"))
-
-            form.QKFSSetup.SelectedTab = form.tpForescasts   ' P001 taken off term 4
-            form.dgvDisplayProgramsForecast.Rows(0).Selected = True
-            form.butRemoveProgramToForecast.PerformClick()
-            Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))
 
             ' A program of no term, WTK-C Kindy, is saved and deleted on the Programs tab.
             form.QKFSSetup.SelectedTab = form.tpPrograms
