@@ -45,7 +45,9 @@ namespace Libraries.Tests
                 {
                     new SessionSummary { ChildId = jane.Id, Date = new DateTime(2024, 3, 5), Description = "Long day", SessionHours = 10, UsualFee = 100, ActualFeeCharged = 100, ChildCareSubsidyAmount = 40, ActualFeeLessSubsidyPaid = 60 },
                     new SessionSummary { ChildId = tom.Id, Date = new DateTime(2024, 3, 6), Description = "Long day", SessionHours = 10, UsualFee = 50, ActualFeeCharged = 50, ChildCareSubsidyAmount = 25, ActualFeeLessSubsidyPaid = 25 }
-                }
+                },
+                // An attendance of a child not on the statement prints under a blank name.
+                CareSummary = { new CareSummary { ChildId = Guid.NewGuid(), Date = new DateTime(2024, 3, 7), TimeIn = TimeSpan.FromHours(8), TimeOut = TimeSpan.FromHours(15), SessionStart = TimeSpan.FromHours(7), SessionEnd = TimeSpan.FromHours(18) } }
             };
             var options = new SubsidyReportOptions { PrintAccountSummary = true, PrintStatementOfEntitlement = true, ReportTitle = "Family Statement" };
 
@@ -63,6 +65,7 @@ namespace Libraries.Tests
             Assert.Contains("$ 70.00", text);
             Assert.Contains("Total (all children)", text);
             Assert.Contains("$ 150.00", text);
+            Assert.Contains("Daily Attendances", text);
         }
 
         [Fact]

@@ -1097,7 +1097,7 @@ namespace DordaNia.Reports.SubsidyReport
 
                 var row = tbl.AddRow();
                 tbl[0, 0].MergeRight = tbl.Columns.Count - 1;
-                tbl[0, 0].AddParagraph(child.Name).Style = "Header";
+                tbl[0, 0].AddParagraph(child?.Name ?? "").Style = "Header";
                 row.Height = "1cm";
                 row.Borders.Width = 0;
                 row.KeepWith = Math.Min(5, careSummary.Count() + 1);
