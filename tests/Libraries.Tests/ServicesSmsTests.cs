@@ -24,7 +24,7 @@ namespace Libraries.Tests
             Assert.Matches("^/v1/Account/[^/]+/Message/$", request.Uri.AbsolutePath);
             Assert.StartsWith("Basic ", request.Authorization);
             var body = JObject.Parse(request.Body);
-            Assert.Equal("610412345678<61498765432", (string)body["dst"]);
+            Assert.Equal("61412345678<61498765432", (string)body["dst"]);
             Assert.Equal("Centre closed today", (string)body["text"]);
         }
 

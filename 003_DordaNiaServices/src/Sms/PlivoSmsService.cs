@@ -166,14 +166,20 @@ namespace DordaNia.Services.Sms
         private static string NormalizeNumber(string input)
         {
             // Numbers that already start with "61" are left as they are apart from spaces. A local
-            // "0412 345 678" becomes "610412345678", because the leading zero is kept. The prefix
+            // "0412 345 678" becomes "61412345678", because the leading zero is dropped. The prefix
             // check happens before spaces are removed, so " 61..." gets a second prefix.
             if (input.StartsWith(AusCountryCode))
             {
                 return input.Replace(" ", "").Trim();
             }
 
-            return AusCountryCode + input.Replace(" ", "").Trim();
+            string number = input.Replace(" ", "").Trim();
+            if (number.StartsWith("0"))
+            {
+                number = number.Substring(1);
+            }
+
+            return AusCountryCode + number;
         }
 
         /// <summary>
