@@ -233,8 +233,8 @@ namespace VALLANOR.CCS.Client.Constants
                 public static bool IsOtherReason(string reason) => reason == OtherForeseeable || reason == OtherUnforeseeable;
                 
                 /// <summary>
-                /// FOTH is not a key in this table, although IsOtherReason accepts it. A
-                /// description lookup for FOTH therefore finds nothing.
+                /// Both "other" reasons that IsOtherReason accepts, FOTH and UOTH, are keys in this
+                /// table.
                 /// </summary>
                 public static IReadOnlyDictionary<string, string> All { get; } = new Dictionary<string, string>
                 {
@@ -253,6 +253,7 @@ namespace VALLANOR.CCS.Client.Constants
                     { "STDA", "Storm damage"},
                     { "TOFU", "Toxic fumes"},
                     { "UTIN", "Utility interruption"},
+                    { "FOTH", "Other - Foreseeable"},
                     { "UOTH", "Other - Unforeseeable"},
                 }.AsReadOnly();
             }
