@@ -143,9 +143,13 @@ namespace VALLANOR.CCS.Client
             // Runs before every request; the auth client normally answers from its cache, so a new
             // token is only requested once the cached one expires.
             var token = await AuthClient.GetAccessTokenAsync(cancellationToken: cancellationToken);
-            // Sets the shared default header, so any concurrent request on the same HttpClient
-            // will use whichever token was set last.
-            BaseHttpClient.DefaultRequestHeaders.Authorization = new AuthenticationHeaderValue("Bearer", token);
+            // Sets the shared default header only when the token has changed, so concurrent
+            // requests on the same HttpClient do not rewrite it with the same value.
+            var authorization = new AuthenticationHeaderValue("Bearer", token);
+            if (!Equals(BaseHttpClient.DefaultRequestHeaders.Authorization, authorization))
+            {
+                BaseHttpClient.DefaultRequestHeaders.Authorization = authorization;
+            }
         }
 
         private async Task BeforeSendRequest(CancellationToken cancellationToken)
@@ -296,9 +300,9 @@ namespace VALLANOR.CCS.Client
                 Func<int, Task<IEnumerable<T>>> retrieve = async index =>
                 {
                     // Examples with pageSize 100: index 0 gives skip 0 and top 100; index 1 gives
-                    // skip 101 and top 200; index 2 gives skip 201 and top 300.
-                    var skip = index == 0 ? 0 : (index * pageSize) + 1;
-                    var top = (index * pageSize) + pageSize;
+                    // skip 100 and top 100; index 2 gives skip 200 and top 100.
+                    var skip = index * pageSize;
+                    var top = pageSize;
                     var pageQueryString = $"{baseQueryString}&$top={top}&$skip={skip}";
 
                     return await GetEntitiesAsync<T>(pageQueryString, cancellationToken);

@@ -83,6 +83,14 @@ Public Class JobsCcsFinanceTests
             ' Downloaded again, the line is known and the week's estimate is not made again.
             form.btnDownload.PerformClick()
             Assert.True(WaitFor(Function() form.lblStatus.Text = "0 new payment line(s) saved."), form.lblStatus.Text)
+            ' 100 more payments fill more than one page of 100, and every line arrives.
+            For i = 2 To 101
+                AtCcs("/rest/ccs/v2.0/payments", New JObject From {{"serviceID", ServiceId}, {"clearingDocumentNumber", $"{7000000000 + i}"}, {"clearingDocumentDate", Date.Today.ToString("yyyy-MM-dd")},
+                    {"totalAmount", "1.00"}, {"Items", New JObject From {{"results", New JArray(New JObject From {{"enrolmentID", "5000000099"}, {"sessionReportStartDate", "2026-12-07"},
+                    {"documentNumber", "9000000001"}, {"lineItemNumber", "1"}, {"postingDate", Date.Today.ToString("yyyy-MM-dd")}, {"mainTransactionCode", "Z401"}, {"amount", "1.00"}, {"status", "PAID"}})}}}})
+            Next
+            form.btnDownload.PerformClick()
+            Assert.True(WaitFor(Function() form.lblStatus.Text = "100 new payment line(s) saved."), form.lblStatus.Text)
         End Using
         Assert.Equal("204.0000|7000000001-9000000001-1|0", Scalar("Select concat_ws('|', Sum(Amount), GROUP_CONCAT(GeneralReference), Max(IsEstimatedFeeRelief)) From AccountTransactions Where EntryType = 4"))
         Assert.Equal("204.0000", $"{Scalar("Select CCSAmount From AccountSummary Where YearWeek = '2649'")}")
