@@ -73,7 +73,7 @@ namespace VALLANOR.CCS.Client.Http
             if (disposing)
             {
                 // Nested contents are owned by the batch and are disposed with it.
-                foreach (var HttpContent in nested_content)
+                foreach (var HttpContent in nested_content ?? new List<HttpContent>())
                 {
                     HttpContent.Dispose();
                 }
