@@ -32,8 +32,11 @@ namespace VALLANOR.CCS.Client.Json
             var property = base.CreateProperty(member, memberSerialization);
             var behaviour = member.GetCustomAttribute<VALLANOR.CCS.Client.JsonPropertyBehaviourAttribute>() ?? _defaultPropertyBehaviour;
             var propertyInfo = member as PropertyInfo;
+            var defaultValueProvider = property.ValueProvider;
 
-            property.ShouldSerialize = instance => this.ShouldSerialize(instance, propertyInfo, behaviour);
+            property.ShouldSerialize = instance => propertyInfo != null
+                ? this.ShouldSerialize(instance, propertyInfo, behaviour)
+                : this.ShouldSerialize(instance, defaultValueProvider, behaviour);
             // Whether a member is read back depends only on its behaviour, never on the incoming
             // value.
             property.ShouldDeserialize = value => behaviour.CanBeDeserialised();
@@ -68,6 +71,25 @@ namespace VALLANOR.CCS.Client.Json
 
             // Null or whitespace strings are omitted only when IgnoreIfNullOrEmpty is set;
             // otherwise a null string is written as "" by the value provider.
+            return value != null && !(value is string && string.IsNullOrWhiteSpace((string)value));
+        }
+
+        /// <summary>
+        /// Same rules for fields, read through the default value provider.
+        /// </summary>
+        private bool ShouldSerialize(object instance, IValueProvider valueProvider, VALLANOR.CCS.Client.JsonPropertyBehaviourAttribute behaviourAttribute)
+        {
+            if (!behaviourAttribute.CanBeSerialized())
+            {
+                return false;
+            }
+
+            if (!behaviourAttribute.IgnoreIfNullOrEmpty)
+            {
+                return true;
+            }
+
+            var value = valueProvider.GetValue(instance);
             return value != null && !(value is string && string.IsNullOrWhiteSpace((string)value));
         }
 
