@@ -40,9 +40,16 @@ namespace VALLANOR.CCS.Client
             // MemberwiseClone copies the string and flag settings by value.
             var copy = (CCSServiceConfiguration)this.MemberwiseClone();
 
-            // The catalog is shared between original and copy, so changing an URL on either
-            // affects both.
-            copy.UrlCatalog = UrlCatalog;
+            // The catalog is copied, so changing an URL on either
+            // leaves the other as it is.
+            copy.UrlCatalog = new ServiceUrlCatalog
+            {
+                SOAPEndpointUrl = UrlCatalog.SOAPEndpointUrl,
+                AccessTokenEndpointUrl = UrlCatalog.AccessTokenEndpointUrl,
+                DeviceRegistrationEndpointUrl = UrlCatalog.DeviceRegistrationEndpointUrl,
+                CCMSRestEndpointUrl = UrlCatalog.CCMSRestEndpointUrl,
+                RestEndpointUrl = UrlCatalog.RestEndpointUrl
+            };
             // Only the dictionary is new; the objects stored in it are still shared.
             copy.Extra = new Dictionary<string, object>(this.Extra);
 
