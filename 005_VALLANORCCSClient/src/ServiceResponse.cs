@@ -26,7 +26,7 @@ namespace VALLANOR.CCS.Client
         public ServiceResponse(bool success, IEnumerable<ErrorDetails> errors = null, string responseContentString = null)
         {
             this.Success = success;
-            this.Errors = errors;
+            this.Errors = errors ?? Enumerable.Empty<ErrorDetails>();
             ResponseContentString = responseContentString;
         }
 
