@@ -29,9 +29,9 @@ namespace VALLANOR.CCS.Client.Utils
             {
                 return dt1;
             }
-            // Wednesday (3) moves 1 - 3 = -2 days back; Sunday (0) moves one day forward to the
-            // following Monday.
-            return dt1.AddDays(1 - (int)dt1.DayOfWeek);
+            // Wednesday (3) moves 1 - 3 = -2 days back; Sunday (0) moves six days back to the
+            // preceding Monday.
+            return dt1.AddDays(dt1.DayOfWeek == DayOfWeek.Sunday ? -6 : 1 - (int)dt1.DayOfWeek);
         }
     }
 }
