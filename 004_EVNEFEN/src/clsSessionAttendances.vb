@@ -178,7 +178,6 @@ Public Class clsSessionAttendances
         Dim strSessionNumber As String = ""
 
         'Keep the same format for pandemic support
-        'CCMS-4088 & CCMS-4249
         If sessionName.Contains("COVID-19 service update") Or sessionName.Contains("COVID-19 last day of care") Then
             strSessionNumber = $"{sessionName?.Substring(0, Math.Min(sessionName.Length, 120))}"
         Else

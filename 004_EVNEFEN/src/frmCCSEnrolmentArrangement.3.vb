@@ -192,7 +192,7 @@ Partial Public Class frmCCSEnrolmentArrangement
 
             notice.NoticeType = $"{cboxNoticeType.SelectedValue}"
 
-            ' fix for KMF-1047, this defaults the enrolment notice type code to 200D when modifying a 200A that has been submitted.
+            ' This defaults the enrolment notice type code to 200D when modifying a 200A that has been submitted.
             ' will not change if the user has chosen a notice type code. If the user wants a 200A then specify it explicitly
             ' IsNoticeTypeChangedByUser is used to determine if the user has selected a different notice code to use
             If Not IsNoticeTypeChangedByUser AndAlso Not reEnrol Then
