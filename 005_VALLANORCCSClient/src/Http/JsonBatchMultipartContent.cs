@@ -73,9 +73,9 @@ namespace VALLANOR.CCS.Client.Http
             if (disposing)
             {
                 // Nested contents are owned by the batch and are disposed with it.
-                foreach (var HttpContent in nested_content ?? new List<HttpContent>())
+                foreach (var content in nested_content ?? new List<HttpContent>())
                 {
-                    HttpContent.Dispose();
+                    content.Dispose();
                 }
                 nested_content = null;
             }
