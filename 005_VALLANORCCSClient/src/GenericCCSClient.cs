@@ -274,9 +274,7 @@ namespace VALLANOR.CCS.Client
                 throw new ServerErrorException(await ServiceResponseHelpers.ParseErrorAsync(response));
             }
 
-            var results = EntityJsonConvert.ParseCollection<T>(await response.Content.ReadAsStreamAsync());
-            
-            return results;
+            return EntityJsonConvert.ParseCollection<T>(await response.Content.ReadAsStreamAsync());
         }
 
         /// <summary>
@@ -453,9 +451,7 @@ namespace VALLANOR.CCS.Client
                 return (await Task.WhenAll(entitiesList.Select(async (e, index) =>
                 {
                     var httpResponseMsg = await provider.Contents[index].ReadAsResponseMessageAsync();
-                    var result = await httpResponseMsg.ToServiceResponseAsync<TResponse>(e);
-
-                    return result;
+                    return await httpResponseMsg.ToServiceResponseAsync<TResponse>(e);
                 }))).AsEnumerable();
             }
             catch (Exception ex)
@@ -479,7 +475,7 @@ namespace VALLANOR.CCS.Client
 
             // All documents are posted at the same time; results keep the order of the input
             // documents because Task.WhenAll does.
-            var serviceResponse = DocumentsUploadServiceResponse.CreateResponse((await Task.WhenAll(documents.Select(async document =>
+            return DocumentsUploadServiceResponse.CreateResponse((await Task.WhenAll(documents.Select(async document =>
             {
                 var content = EntityJsonConvert.Serialize(document);
                 var response = await SendRequestAsync(HttpMethod.Post, endpoint, content, cancellationToken);
@@ -489,8 +485,6 @@ namespace VALLANOR.CCS.Client
 
                 return svcResponse;
             }))).AsEnumerable());
-
-            return serviceResponse;
         }
 
         /// <summary>
