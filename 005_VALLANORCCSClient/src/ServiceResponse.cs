@@ -48,8 +48,7 @@ namespace VALLANOR.CCS.Client
                 {
                     var json = await response.Content.ReadAsStringAsync();
                     ResponseContentString = json;
-                    var parsed = TryParseErrorContentString(json);
-                    if (!parsed)
+                    if (!TryParseErrorContentString(json))
                     {
                         // A body that is not the expected error shape is kept whole as the message
                         // under code "unknown".
