@@ -49,7 +49,7 @@ namespace DordaNia.Reports.GenericReports
                 reportTitle.Style.Font.Size = 18;
                 reportTitle.Style.Border.BorderAround(ExcelBorderStyle.Medium);
 
-                ws.Row(2).Height = 38;
+                ws.Row(ReportTitleRowIndex).Height = 38;
 
                 table.Headers.Each((s, i) =>
                 {
@@ -68,11 +68,11 @@ namespace DordaNia.Reports.GenericReports
                     headerRange.Style.Border.BorderAround(ExcelBorderStyle.Medium);
                     headerRange.AutoFilter = true;
                 }
-                ws.Row(3).Height = 19;
+                ws.Row(HeaderRowIndex).Height = 19;
 
                 // Starts on the header row and is incremented before each write, so the first data
                 // row is 4 and an empty table leaves it at 3.
-                var rowIndex = 3;
+                var rowIndex = HeaderRowIndex;
                 foreach (var row in table.Rows)
                 {
                     rowIndex++;
