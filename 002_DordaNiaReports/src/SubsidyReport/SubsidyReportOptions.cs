@@ -33,8 +33,7 @@ namespace DordaNia.Reports.SubsidyReport {
             if (!PrintAccountSummary &&
                 !PrintAccountTransactions &&
                 !PrintStatementOfEntitlement) {
-                InvalidOperationException ex = new InvalidOperationException("At least one print option should be selected.");
-                throw ex;
+                throw new InvalidOperationException("At least one print option should be selected.");
             }
         }
     }
