@@ -725,8 +725,7 @@ namespace DordaNia.Reports.SubsidyReport
                 balance = balance + (totalAmount - stateFoundingAmount);
                 row[8].AddBoldParagraph(ReportUtils.FormatCurrency(balance, 2, "-")).Format.Alignment = ParagraphAlignment.Right;
 
-                Color backgriund = index % 2 == 0 ? ColorPalette.TableRowOdd : ColorPalette.TableRowEven;
-                row.Shading.Color = backgriund;
+                row.Shading.Color = index % 2 == 0 ? ColorPalette.TableRowOdd : ColorPalette.TableRowEven;
                 index++;
             }
 
@@ -825,8 +824,7 @@ namespace DordaNia.Reports.SubsidyReport
                 balance = balance + (totalAmount - paymentAmount - stateFoundingAmount);
                 row[9].AddBoldParagraph(ReportUtils.FormatCurrency(balance, 2, "-")).Format.Alignment = ParagraphAlignment.Right;
 
-                Color backgriund = index % 2 == 0 ? ColorPalette.TableRowOdd : ColorPalette.TableRowEven;
-                row.Shading.Color = backgriund;
+                row.Shading.Color = index % 2 == 0 ? ColorPalette.TableRowOdd : ColorPalette.TableRowEven;
                 index++;
             }
 
@@ -1004,8 +1002,7 @@ namespace DordaNia.Reports.SubsidyReport
                 row[7].AddParagraph(ReportUtils.FormatCurrency(s.AdditionalCCSAmount, 3, "-")).Format.Alignment = ParagraphAlignment.Right;
                 row[8].AddBoldParagraph(ReportUtils.FormatCurrency(s.ActualFeeLessSubsidyPaid, 3, "-")).Format.Alignment = ParagraphAlignment.Right;
 
-                Color backgriund = index % 2 == 0 ? ColorPalette.TableRowEven : ColorPalette.TableRowOdd;
-                row.Shading.Color = backgriund;
+                row.Shading.Color = index % 2 == 0 ? ColorPalette.TableRowEven : ColorPalette.TableRowOdd;
                 index++;
             }
 
@@ -1132,8 +1129,7 @@ namespace DordaNia.Reports.SubsidyReport
                 row[5].AddParagraph(c.SessionEnd.ToString("hh':'mm")).Format.Alignment = ParagraphAlignment.Center;
                 row[6].AddParagraph((c.SessionEnd - c.SessionStart).TotalHours.ToString("n1")).Format.Alignment = ParagraphAlignment.Center;
 
-                Color backgriund = index % 2 == 0 ? ColorPalette.TableRowEven : ColorPalette.TableRowOdd;
-                row.Shading.Color = backgriund;
+                row.Shading.Color = index % 2 == 0 ? ColorPalette.TableRowEven : ColorPalette.TableRowOdd;
                 index++;
 
                 // Compares with the next row's date. No separator follows the last row.
@@ -1221,8 +1217,7 @@ namespace DordaNia.Reports.SubsidyReport
                 // Paid = charged - CCS - ACCS. Example: 300 - 180 - 40 = 80.
                 row[7].AddParagraph(ReportUtils.FormatCurrency((double)(item.ActualFeeCharged - item.ChildCareSubsidyAmount - item.AdditionalCCSAmount), 2, "-")).Format.Alignment = ParagraphAlignment.Right;
 
-                Color backgriund = index % 2 == 0 ? ColorPalette.TableRowEven : ColorPalette.TableRowOdd;
-                row.Shading.Color = backgriund;
+                row.Shading.Color = index % 2 == 0 ? ColorPalette.TableRowEven : ColorPalette.TableRowOdd;
                 index++;
             }
 
@@ -1303,8 +1298,7 @@ namespace DordaNia.Reports.SubsidyReport
                 row[1].AddBoldParagraph(item.AbsencesForStatementPeriod.ToString()).Format.Alignment = ParagraphAlignment.Center;
                 row[2].AddBoldParagraph($"{child?.AbsenceCountYearToDate}").Format.Alignment = ParagraphAlignment.Center;
 
-                Color backgriund = index % 2 == 0 ? ColorPalette.TableRowEven : ColorPalette.TableRowOdd;
-                row.Shading.Color = backgriund;
+                row.Shading.Color = index % 2 == 0 ? ColorPalette.TableRowEven : ColorPalette.TableRowOdd;
                 index++;
             }
 
