@@ -179,7 +179,7 @@ namespace DordaNia.Reports.SubsidyReport
 
             var records = transaction.Records.OrderBy(t => t.Date);
             DateTime allowedDate = DateTime.MinValue;
-            Color backgriund = ColorPalette.TableRowOdd;
+            Color background = ColorPalette.TableRowOdd;
             decimal balance = transaction.OpenningBalance;
             var rowOpenningBalance = table.AddRow();
             rowOpenningBalance.Style = "TableRow";
@@ -198,12 +198,12 @@ namespace DordaNia.Reports.SubsidyReport
                     // Remembering the date makes the first detail row of a multi-record day skip
                     // repeating the date already shown on the group row.
                     allowedDate = groupByDate.Key;
-                    backgriund = backgriund == ColorPalette.TableRowEven ? ColorPalette.TableRowOdd : ColorPalette.TableRowEven;
+                    background = background == ColorPalette.TableRowEven ? ColorPalette.TableRowOdd : ColorPalette.TableRowEven;
                     row = table.AddRow();
                     row.Style = "TableRowSmall";
                     row.VerticalAlignment = VerticalAlignment.Center;
                     row.Borders.Top.Width = 0.7;
-                    row.Shading.Color = backgriund;
+                    row.Shading.Color = background;
                     row[0].AddParagraph(keyDate.ToString("dd/MM/yyyy"));
                     row[2].AddBoldParagraph(ReportUtils.FormatNumber(groupByDate.Sum(t => t.SessionHours), 2, "-")).Format.Alignment = ParagraphAlignment.Center;
                     row[4].AddBoldParagraph(ReportUtils.FormatCurrency(groupByDate.Sum(t => t.AdditionalFee), 2, "")).Format.Alignment = ParagraphAlignment.Right;
@@ -228,7 +228,7 @@ namespace DordaNia.Reports.SubsidyReport
                     {
                         allowedDate = keyDate;
                         row[0].AddParagraph(transactionRecord.Date.ToString("dd/MM/yyyy"));
-                        backgriund = backgriund == ColorPalette.TableRowEven ? ColorPalette.TableRowOdd : ColorPalette.TableRowEven;
+                        background = background == ColorPalette.TableRowEven ? ColorPalette.TableRowOdd : ColorPalette.TableRowEven;
                     }
 
                     decimal amountToSum = default;
@@ -263,7 +263,7 @@ namespace DordaNia.Reports.SubsidyReport
                         balance += amountToSum;
                         row[8].AddBoldParagraph(ReportUtils.FormatCurrency(balance)).Format.Alignment = ParagraphAlignment.Right;
                     }
-                    row.Shading.Color = backgriund;
+                    row.Shading.Color = background;
                 }
                 if (addGroupedRow)
                 {
