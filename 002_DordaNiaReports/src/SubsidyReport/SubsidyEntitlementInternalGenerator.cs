@@ -931,8 +931,8 @@ namespace DordaNia.Reports.SubsidyReport
                 // Totals cover every session in the entity, including those of children not
                 // listed.
                 totalRow[2].AddBoldParagraph(CurrentEntity.SessionsSummary.Sum(s => s.SessionHours).ToString("n1")).Format.Alignment = ParagraphAlignment.Center;
-                totalRow[3].AddBoldParagraph(ReportUtils.FormatCurrency((double)CurrentEntity.SessionsSummary.Sum(s => s.UsualFee), 2, "-")).Format.Alignment = ParagraphAlignment.Right;
-                totalRow[4].AddBoldParagraph(ReportUtils.FormatCurrency((double)CurrentEntity.SessionsSummary.Sum(s => s.ActualFeeCharged), 2, "-")).Format.Alignment = ParagraphAlignment.Right;
+                totalRow[3].AddBoldParagraph(ReportUtils.FormatCurrency(CurrentEntity.SessionsSummary.Sum(s => s.UsualFee), 2, "-")).Format.Alignment = ParagraphAlignment.Right;
+                totalRow[4].AddBoldParagraph(ReportUtils.FormatCurrency(CurrentEntity.SessionsSummary.Sum(s => s.ActualFeeCharged), 2, "-")).Format.Alignment = ParagraphAlignment.Right;
 
                 totalRow[6].AddBoldParagraph(ReportUtils.FormatCurrency(CurrentEntity.SessionsSummary.Sum(s => s.ChildCareSubsidyAmount), 2, "-", true)).Format.Alignment = ParagraphAlignment.Right;
                 totalRow[7].AddBoldParagraph(ReportUtils.FormatCurrency(CurrentEntity.SessionsSummary.Sum(s => s.AdditionalCCSAmount), 2, "-", true)).Format.Alignment = ParagraphAlignment.Right;
@@ -1022,8 +1022,8 @@ namespace DordaNia.Reports.SubsidyReport
             totalRow[1].AddBoldParagraph("Total").AddLineBreak();
             totalRow[1].AddBoldParagraph(child.Name);
             totalRow[2].AddBoldParagraph(sessions.Sum(s => s.SessionHours).ToString("n1")).Format.Alignment = ParagraphAlignment.Center;
-            totalRow[3].AddBoldParagraph(ReportUtils.FormatCurrency((double)sessions.Sum(s => s.UsualFee), 2, "-")).Format.Alignment = ParagraphAlignment.Right;
-            totalRow[4].AddBoldParagraph(ReportUtils.FormatCurrency((double)sessions.Sum(s => s.ActualFeeCharged), 2, "-")).Format.Alignment = ParagraphAlignment.Right;
+            totalRow[3].AddBoldParagraph(ReportUtils.FormatCurrency(sessions.Sum(s => s.UsualFee), 2, "-")).Format.Alignment = ParagraphAlignment.Right;
+            totalRow[4].AddBoldParagraph(ReportUtils.FormatCurrency(sessions.Sum(s => s.ActualFeeCharged), 2, "-")).Format.Alignment = ParagraphAlignment.Right;
 
             totalRow[6].AddBoldParagraph(ReportUtils.FormatCurrency(sessions.Sum(s => s.ChildCareSubsidyAmount), 2, "-", true)).Format.Alignment = ParagraphAlignment.Right;
             totalRow[7].AddBoldParagraph(ReportUtils.FormatCurrency(sessions.Sum(s => s.AdditionalCCSAmount), 2, "-", true)).Format.Alignment = ParagraphAlignment.Right;
