@@ -897,8 +897,7 @@ namespace DordaNia.Reports.SubsidyReport
             bool isMutipleChildren = CurrentEntity.Children.Count > 1;
             foreach (var child in CurrentEntity.Children)
             {
-                var childSessions = CurrentEntity.SessionsSummary.Where(s => s.ChildId == child.Id).OrderBy(s => s.Date);
-                var sessions = childSessions.ToList();
+                var sessions = CurrentEntity.SessionsSummary.Where(s => s.ChildId == child.Id).OrderBy(s => s.Date).ToList();
 
                 if (sessions.Any())
                 {
@@ -1041,8 +1040,7 @@ namespace DordaNia.Reports.SubsidyReport
         {
             section.AddParagraph("Daily Attendances", "GroupHeader");
 
-            var dict = CurrentEntity.CareSummary.GroupBy(c => c.ChildId);
-            foreach (var item in dict)
+            foreach (var item in CurrentEntity.CareSummary.GroupBy(c => c.ChildId))
             {
                 var child = CurrentEntity.Children.FirstOrDefault(t => t.Id == item.Key);
                 AddChildCareSummary(child, item.OrderBy(c => c, CareSummaryComparer).ToList());
