@@ -715,14 +715,14 @@ namespace DordaNia.Reports.SubsidyReport
                 var totalAmount = SumTotal(group, false);
                 row[5].AddParagraph(ReportUtils.FormatCurrency(totalAmount, 2, "-")).Format.Alignment = ParagraphAlignment.Right;
 
-                var stateFoundingAmount = group.Where(t => t.Type == AccountTransactionType.Payment || t.Type == AccountTransactionType.Credit || t.Type == AccountTransactionType.StateFunding).Sum(t => t.Amount);
-                row[6].AddBoldParagraph(ReportUtils.FormatCurrency(stateFoundingAmount, 2, "-")).Format.Alignment = ParagraphAlignment.Right;
+                var paymentAmount = group.Where(t => t.Type == AccountTransactionType.Payment || t.Type == AccountTransactionType.Credit || t.Type == AccountTransactionType.StateFunding).Sum(t => t.Amount);
+                row[6].AddBoldParagraph(ReportUtils.FormatCurrency(paymentAmount, 2, "-")).Format.Alignment = ParagraphAlignment.Right;
                 // Receipt shows the short description of the week's first payment, if there is
                 // one.
                 row[7].AddParagraphIfNotEmpty(group.FirstOrDefault(t => t.Type == AccountTransactionType.Payment)?.ShortDescription);
 
                 // Example: opening 0, week total 150, payments 100 gives a balance of 50.
-                balance = balance + (totalAmount - stateFoundingAmount);
+                balance = balance + (totalAmount - paymentAmount);
                 row[8].AddBoldParagraph(ReportUtils.FormatCurrency(balance, 2, "-")).Format.Alignment = ParagraphAlignment.Right;
 
                 row.Shading.Color = index % 2 == 0 ? ColorPalette.TableRowOdd : ColorPalette.TableRowEven;
