@@ -102,9 +102,9 @@ namespace DordaNia.Services.EmailServices
             }
 
             // Attachments are not null-checked here, unlike the recipient lists.
-            foreach (var emailMessage in message.Attachments)
+            foreach (var attachment in message.Attachments)
             {
-                mailMessage.Attachments.Add(ParseAttachment(emailMessage));
+                mailMessage.Attachments.Add(ParseAttachment(attachment));
             }
 
             return mailMessage;
