@@ -133,11 +133,11 @@ namespace CCSServiceProxy.Interceptors
             if (auditField == null)
                 return;
 
-            var subjectSettings = this.Settings;
+            var auditSettings = this.Settings;
 
             // The check runs only when the header has an audit field, so headers without one go
             // out even when PersonnelId is empty.
-            if (string.IsNullOrEmpty(subjectSettings.PersonnelId))
+            if (string.IsNullOrEmpty(auditSettings.PersonnelId))
                 throw new InvalidOperationException("The current user does not have access to the CCS system.");
 
             // TransactionId is a new GUID on every call, so two calls never share an audit
@@ -150,13 +150,13 @@ namespace CCSServiceProxy.Interceptors
                         Type = "APPU",
                         Id = new
                         {
-                            Id = subjectSettings.ServiceId ?? "0",
+                            Id = auditSettings.ServiceId ?? "0",
                             Qualifier = "http://ns.humanservices.gov.au/qualifier/app/prod/org"
                         }
                     },
                 TransactionId = Guid.NewGuid().ToString(),
                 TracingHeader = new[]
-                {new {Key = "authPersonId", Value = subjectSettings.PersonnelId}}
+                {new {Key = "authPersonId", Value = auditSettings.PersonnelId}}
             };
 
             var audit = Activator.CreateInstance(auditField.FieldType);
