@@ -212,9 +212,9 @@ namespace DordaNia.Services.PaymentGateways
 
             if (response.IsSuccessStatusCode)
             {
-                var createdPayment = await response.ReadAsJObjectAsync();
+                var paymentJson = await response.ReadAsJObjectAsync();
 
-                return GatewayResult.Success(PaymentFromJson(createdPayment));
+                return GatewayResult.Success(PaymentFromJson(paymentJson));
             }
 
             return await ParseResponseErrorAsync<Payment>(response);
@@ -222,9 +222,9 @@ namespace DordaNia.Services.PaymentGateways
 
         public async Task<GatewayResult<IEnumerable<Payment>>> GetPaymentsAsync(ListPaymentsFilter filter)
         {
-            var uri = ListPaymentsFilterToQueryString(filter);
+            var queryString = ListPaymentsFilterToQueryString(filter);
 
-            return GatewayResult.Success(await GetPaymentsReaderInstance().GetPaymentsAsync(uri));
+            return GatewayResult.Success(await GetPaymentsReaderInstance().GetPaymentsAsync(queryString));
         }
 
         public IEntityValidator GetValidator()
@@ -281,11 +281,11 @@ namespace DordaNia.Services.PaymentGateways
 
             var cardProxy = result.Result;
 
-            var collection = await UpdateCreditCardDetails(creditCardPaymentMethod.GatewayCustomerId, cardProxy);
+            var updateResult = await UpdateCreditCardDetails(creditCardPaymentMethod.GatewayCustomerId, cardProxy);
 
-            if (!collection.WasSuccessful)
+            if (!updateResult.WasSuccessful)
             {
-                return GatewayResult.Error<CreatePaymentMethodResult>(collection.ErrorReason, collection.ErrorCode);
+                return GatewayResult.Error<CreatePaymentMethodResult>(updateResult.ErrorReason, updateResult.ErrorCode);
             }
 
             return GatewayResult.Success(
