@@ -115,7 +115,7 @@ namespace CCSServiceProxy.CCMS
         /// <summary>
         /// Queries the payments.
         /// </summary>
-        public async Task<PaymentsOutput> QueryISCases(PaymentsInput input)
+        public async Task<PaymentsOutput> QueryPayments(PaymentsInput input)
         {
             input.UpdateSettings(serviceSettings);
             var request = CreateRequest(HttpMethod.Get, QUERY_PAYMENTS, input);
