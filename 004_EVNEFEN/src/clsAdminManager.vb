@@ -180,21 +180,21 @@ Public Class clsAdminManager
 	End Function
 	Public Shared Function OnLineEnrol_GetDataTable(sql As String) As DataTable
 
-		Using OleDbDataAdapter As New MySqlDataAdapter(sql, CStr(AdminManagerConnectionString))
+		Using dbDataAdapter As New MySqlDataAdapter(sql, CStr(AdminManagerConnectionString))
 			Dim dbDataSet As New DataTable()
-			OleDbDataAdapter.Fill(dbDataSet)
+			dbDataAdapter.Fill(dbDataSet)
 			Return dbDataSet
 		End Using
 	End Function
 	Public Shared Function ExecuteNonQuery_Admin(ByVal qry As String) As Integer
 
 		Using objConnmsSql As New MySqlConnection(AdminManagerConnectionString)
-			Dim rowaAectet As Integer = 0
+			Dim rowsAffected As Integer = 0
 			Dim mcmd As MySqlCommand
 			Try
 				objConnmsSql.Open()
 				mcmd = New MySqlCommand(qry, objConnmsSql)
-				rowaAectet = mcmd.ExecuteNonQuery()
+				rowsAffected = mcmd.ExecuteNonQuery()
 			Catch ex As Exception
 
 				' The exception is rethrown unchanged. The Finally block still closes the
@@ -206,7 +206,7 @@ Public Class clsAdminManager
 			End Try
 
 			' This is the number of rows the statement affected.
-			Return rowaAectet
+			Return rowsAffected
 		End Using
 
 	End Function
