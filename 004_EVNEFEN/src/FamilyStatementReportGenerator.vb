@@ -87,8 +87,8 @@ Public MustInherit Class FamilyStatementReportGenerator
                 End Try
             Next
             'Document must be created in a unified manner so headers are not duplicated for the first two items.
-            Dim uimifeddoc = SubsidyEntitlementGenerator.GenerateDocument(entitlements, helpers.GetCentreDetails, options)
-            Return uimifeddoc
+            Dim unifiedDoc = SubsidyEntitlementGenerator.GenerateDocument(entitlements, helpers.GetCentreDetails, options)
+            Return unifiedDoc
         End Function))
 
         ' Returns at once; the preview document is built by the task handed to the dialog, not
