@@ -330,7 +330,7 @@ Public Class clsCCSCalculator
         Dim currentSessionHours As Decimal = 0 ' --- total hours for the current session
         Dim currentSessionAmount As Decimal = 0 '--- total fee for a particular session
         Dim sessionHourlyRate As Decimal = 0 ' --- the *effective hourly rate for a session (as opposed to current hourly rate or child hourly rate)
-        Dim remainingHours = CDec(estimatedHours)
+        Dim remainingHours = estimatedHours
         Dim totalFRThisWeek As Decimal = 0 '--- All the FR for this week
         Dim totalFRNextWeek As Decimal = 0 '--- All the FR for next week (We need this for PreSchoolHours SK is processed in other week)
 
@@ -570,7 +570,7 @@ Public Class clsCCSCalculator
         ' A single hour budget covers both weeks of the cycle and is consumed in cycle order, so
         ' the first week gets first claim on the entitlement hours.
         Dim relevantHoursToBeReduced As Decimal
-        relevantHoursToBeReduced = CDec(estimatedHours)
+        relevantHoursToBeReduced = estimatedHours
 
         ' --- ITERATE THROUGH THE PRIOR WEEKS FIRST & THEN THE REQUESTED WEEK ([0] or last element in 'relevantYearWeeks')
         For Each element As String In relevantYearWeeks
