@@ -84,7 +84,7 @@ Partial Public Class frmQKFSAcquittal2024
                                 ' 14:30, so 90 minutes fall outside CCS; a 6-hour program leaves
                                 ' 4.5 CCS-covered hours and 1.5 uncovered hours.
                                 Dim KindyMins As Long = DateDiff(DateInterval.Minute, CcsHrsTime, ProgFinTime)
-                                KindyFundingHours = CDec(ProgramHours) - KindyMins / 60
+                                KindyFundingHours = ProgramHours - KindyMins / 60
                                 ' A negative result is floored at zero, and then all program hours
                                 ' count as uncovered.
                                 KindyFundingHours = If(KindyFundingHours > 0, KindyFundingHours, 0)

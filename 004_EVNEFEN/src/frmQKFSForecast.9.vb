@@ -127,12 +127,12 @@ Partial Public Class frmQKFSForecast
                                 ' which is 7 hours. That leaves 150 minutes, so kindy hours are 7
                                 ' - 2.5 = 4.5.
                                 Dim difference As Long = DateDiff(DateInterval.Minute, SessionEndTimeAfterEligibleCCS, baseProgramEndTime)
-                                KindyFundingHours = CDec(CDec(ProgramHours) - (difference / 60))
+                                KindyFundingHours = CDec(ProgramHours - (difference / 60))
 
                                 'finally to safe gaurd against unlikely event ProgramHours <  ChildCCSEligibleHours 
                                 KindyFundingHours = If(KindyFundingHours > 0, KindyFundingHours, 0)
 
-                                blsKindyFundingHours = CDec(ProgramHours - KindyFundingHours)
+                                blsKindyFundingHours = ProgramHours - KindyFundingHours
                             End If
 
                         End If
