@@ -178,7 +178,7 @@ Public Class CCSStatementMakerSummary
                         ' AmountPaid 50, no state funding and a prior balance of 100, the new
                         ' RunningBalance is 180.
                         AmountDue = Fees - FeeRelief + Surcharges
-                        RunningBalance = RunningBalance + (AmountDue - (CDec(AmountPaid) + FmlyStateFnding))
+                        RunningBalance = RunningBalance + (AmountDue - (AmountPaid + FmlyStateFnding))
                         dRow2.Item("GuardiansName") = GuardiansName
                         dRow2.Item("GuardiansAddress1") = GuardiansAddress1
                         dRow2.Item("GuardiansAddress2") = GuardiansAddress2

@@ -252,7 +252,7 @@ Public Class frmAttendanceByChild
 
                 ' Records whose TransDate gives Date.MinValue from DateCheck get no day marker and
                 ' are not counted.
-                If Not CDate(dteTransDate) = Date.MinValue Then
+                If Not dteTransDate = Date.MinValue Then
 
                     If OldEnrollType Then
                         strStatsMarker = If(BoolCheck(dr("Absent")), "A", "")
