@@ -61,7 +61,7 @@ Public Class CtrlExcursionRoll
                 lblWeekEndingDate.Text = ""
                 Exit Sub
             End If
-            dtDate = DateCheck(GetMondayDateFromYW(CStr(txtWeekNo.Text)))
+            dtDate = DateCheck(GetMondayDateFromYW(txtWeekNo.Text))
 
             lblWeekEndingDate.Text = CStr(dtDate)
             isNewTransactionsTable = False

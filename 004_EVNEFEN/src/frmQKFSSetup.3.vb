@@ -409,7 +409,7 @@ Partial Public Class frmQKFSSetup
         Dim dDate = clsYearWeekDates.GetMondayDateFromYW(iYearWeek)
         ' The label runs from the week's Monday to the Friday four days later, written as
         ' dd/MM/yy.
-        Dim sDisplayDate = CStr(Format(dDate, "dd/MM/yy")).ToString & " - " & CStr(Format(dDate.AddDays(4), "dd/MM/yy")).ToString
+        Dim sDisplayDate = Format(dDate, "dd/MM/yy") & " - " & Format(dDate.AddDays(4), "dd/MM/yy")
 
         aTable.TableName = "dt_Days"
 
@@ -454,7 +454,7 @@ Partial Public Class frmQKFSSetup
                             iYearWeek = Str(Int(iYearWeek) + 1).Trim()
                             dDate = dDate.AddDays(7)
 
-                            sDisplayDate = CStr(Format(dDate, "dd/MM/yy")).ToString & " - " & CStr(Format(dDate.AddDays(4), "dd/MM/yy")).ToString
+                            sDisplayDate = Format(dDate, "dd/MM/yy") & " - " & Format(dDate.AddDays(4), "dd/MM/yy")
                         Next
                         ' The command builder supplies the insert command that writes the thirteen
                         ' new rows.
