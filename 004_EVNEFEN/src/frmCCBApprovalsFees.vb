@@ -629,7 +629,7 @@ Public Class frmCCBApprovalsFees
 						NewRow("LastUpdatedOn") = eachFeeHeader.LastUpdatedOn.ToShortDateString
 						NewRow("AdditionalComments") = eachFeeHeader.AdditionalComments
 						NewRow("AdditionalCommentsForPublication") = eachFeeHeader.AdditionalCommentsForPublication
-						NewRow("AdditionalLevy") = eachFeeHeader.AdditionalLevy.ToString.ToString = "Y"
+						NewRow("AdditionalLevy") = eachFeeHeader.AdditionalLevy.ToString = "Y"
 						NewRow("ExpiryDate") = eachFeeHeader.ExpiryDate
 						NewRow("MyChildContactEmail") = eachFeeHeader.MyChildContactEmail
 						NewRow("Phone") = eachFeeHeader.Phone
