@@ -296,7 +296,7 @@ Partial Public Class frmChildren
     ''' the form is "Loading".
     ''' </summary>
     Private Sub dtpWaitingListApplied_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpWaitingListApplied.ValueChanged
-        txtDateApplied.Text = CStr(dtpWaitingListApplied.Value.ToShortDateString)
+        txtDateApplied.Text = dtpWaitingListApplied.Value.ToShortDateString
 
     End Sub
 
@@ -305,7 +305,7 @@ Partial Public Class frmChildren
     ''' "Loading".
     ''' </summary>
     Private Sub dtpWaitingListRequired_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpWaitingListRequired.ValueChanged
-        txtDateRequired.Text = CStr(dtpWaitingListRequired.Value.ToShortDateString)
+        txtDateRequired.Text = dtpWaitingListRequired.Value.ToShortDateString
 
     End Sub
 

@@ -365,7 +365,7 @@ Public Class frmGlobalMarkAbsencesCCS
 
             DataRow = absenceTable.NewMarkAbsenceReportRow
             DataRow.Item("Child") = Row.Cells("ChildFullName").Value
-            DataRow.Item("TransDate") = CStr(Format(Row.Cells("TransDate").Value, "dd/MM/yyyy"))
+            DataRow.Item("TransDate") = Format(Row.Cells("TransDate").Value, "dd/MM/yyyy")
             DataRow.Item("ClassName") = Row.Cells("ClassName").Value
             DataRow.Item("KioskLock") = Row.Cells("KioskLock").Value
             DataRow.Item("EnrolmentID") = Row.Cells("EnrolmentID").Value
