@@ -1668,7 +1668,7 @@ Youcantgoforward:
         If cFYW <= cTYW Then
             Do Until CInt(cFYW) > cTYW
 
-                If CInt(CStr(cFYW).Substring(CStr(cFYW).Length - 2, 2)) <= 53 Then
+                If CInt(cFYW.Substring(cFYW.Length - 2, 2)) <= 53 Then
                     UpdateAccountWeek(ZeroFill(cFYW, 4))
                 End If
 
