@@ -245,10 +245,10 @@ Public Class ucDatabaseCleanupRoutines
                     reviewedStoredKeys.Add(acctKey)
                     UpdateStatus($"Recalculating Account {ctr} of {result.Rows.Count}: {childId}#{yearWeek}")
 
-                    Dim feeReliefList As List(Of FeeReliefCalculationResult) = clsCCSCalculator.CalculateFeeRelief(childId.ToString(), yearWeek)
+                    Dim feeReliefList As List(Of FeeReliefCalculationResult) = clsCCSCalculator.CalculateFeeRelief(childId, yearWeek)
 
                     For Each fr As FeeReliefCalculationResult In feeReliefList
-                        accountGen.SummariseAccount(childId.ToString(), familyId.ToString(), fr.YearWeek)
+                        accountGen.SummariseAccount(childId, familyId, fr.YearWeek)
                     Next
 
                 End If
