@@ -273,14 +273,14 @@ Public Class ImmunisationReport
                     ' can replace an earlier Yes with No once the child is past that age.
                     For Each drowR As DataRow In drowsR
                         For Each AgeHeading As String In listOfAges
-                            Dim Ageking As String = AgeHeading
+                            Dim AgeColumn As String = AgeHeading
                             ' A heading with no Classifications row for this disease is off that
                             ' disease's schedule and is marked " X ".
                             If dtAges.Select("Disease = '" & drowDisease & "' and AgeGroup = '" & AgeHeading & "'").Length > 0 Then
-                                If Ageking = drowR("ImmAge").ToString Then
+                                If AgeColumn = drowR("ImmAge").ToString Then
                                     If String.Format("{0}", drowR("ImmunisationStatus")) = "Yes" _
                                         Or String.Format("{0}", drowR("ImmunisationStatus")) = "N/A" Then
-                                        dtrowR(Ageking) = drowR("ImmunisationStatus")
+                                        dtrowR(AgeColumn) = drowR("ImmunisationStatus")
                                     Else
                                         Try
                                             ' CDbl treats the heading as a plain number of months.
@@ -290,7 +290,7 @@ Public Class ImmunisationReport
                                             ' child exactly at the heading age is not overdue
                                             ' here, while the reminder check below uses <=.
                                             If intChildAgeInMonths > CDbl(AgeHeading) Then
-                                                dtrowR(Ageking) = "No"
+                                                dtrowR(AgeColumn) = "No"
                                             End If
                                         Catch ex As Exception
 
@@ -298,7 +298,7 @@ Public Class ImmunisationReport
                                     End If
                                 End If
                             Else
-                                dtrowR(Ageking) = " X "
+                                dtrowR(AgeColumn) = " X "
                             End If
 
                         Next
@@ -306,12 +306,12 @@ Public Class ImmunisationReport
                 Else
                     'add x for each heading as child has no history for this disease
                     For Each AgeHeading As String In listOfAges
-                        Dim Ageking As String = AgeHeading
+                        Dim AgeColumn As String = AgeHeading
                         ' Headings on this disease's schedule stay DBNull (blank) because the
                         ' child has no record. Only headings off the schedule get " X ".
                         If dtAges.Select("Disease = '" & drowDisease & "' and AgeGroup = '" & AgeHeading & "'").Length > 0 Then
                         Else
-                            dtrowR(Ageking) = " X "
+                            dtrowR(AgeColumn) = " X "
                         End If
                     Next
                 End If
