@@ -170,7 +170,7 @@ Public Class ReceiptandRefunds
     ''' the caller.
     ''' </summary>
     Private Sub LoadImage(ByVal objDataRow As DataRow, ByVal strImageField As String, ByVal FilePath As String)
-        Dim CalnoVik As Stream
+        Dim imageStream As Stream
         Try
 
             If Not System.IO.File.Exists(FilePath) Then Throw New Exception("Image file not found:" & strImageField)
@@ -183,9 +183,9 @@ Public Class ReceiptandRefunds
         Catch ex As Exception
             Try
                 Dim ImageBytes1() As Byte = Nothing
-                ReDim ImageBytes1(CalnoVik.Length)
-                CalnoVik.Read(ImageBytes1, 0, Convert.ToInt32(CalnoVik.Length))
-                CalnoVik.Close()
+                ReDim ImageBytes1(imageStream.Length)
+                imageStream.Read(ImageBytes1, 0, Convert.ToInt32(imageStream.Length))
+                imageStream.Close()
                 objDataRow(strImageField) = ImageBytes1
             Catch ex1 As Exception
             End Try
