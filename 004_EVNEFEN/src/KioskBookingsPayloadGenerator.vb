@@ -98,11 +98,11 @@ Public Class KioskBookingsPayloadGenerator
     ''' its string form, e.g. 412 becomes "412" and "  " becomes Nothing.
     ''' </summary>
     Private Function NullIfEmptyString(content As Object)
-        Dim smtf As String = $"{content}"
-        If String.IsNullOrWhiteSpace(smtf) Then
+        Dim text As String = $"{content}"
+        If String.IsNullOrWhiteSpace(text) Then
             Return Nothing
         End If
-        Return smtf
+        Return text
     End Function
 
     Private Function GetJsonBookings() As JArray
