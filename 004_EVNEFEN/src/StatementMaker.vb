@@ -1307,8 +1307,8 @@ Public Class StatementMaker
             FillDataAllSelectedFamily()
 
             'Show Viewer
-            Dim zx As New frmFamilyStatementsViewer(Rpt)
-            zx.Show()
+            Dim viewer As New frmFamilyStatementsViewer(Rpt)
+            viewer.Show()
         End If
 
 
