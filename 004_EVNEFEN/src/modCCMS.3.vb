@@ -344,38 +344,38 @@ Partial Module modCCMS
             sCount += 1
             Dim sess As New EVNEFEN.CCMSAttendanceInterface.Session
             ' Work out how many hours
-            Dim trfntTS As TimeSpan
+            Dim sessionTS As TimeSpan
             ' Vacation care ("1") carves sessions backwards from the departure time, so the capped
             ' first session is the last part of the day. For example, 07:00-19:00 gives
             ' 17:00-19:00 (2h), then 07:00-17:00 (10h).
             If typeOfCareCode = "1" Then
-                trfntTS = sEnd.Subtract(startTime)
+                sessionTS = sEnd.Subtract(startTime)
             Else
-                trfntTS = endTime.Subtract(sStart)
+                sessionTS = endTime.Subtract(sStart)
             End If
-            Dim rliv As Decimal
+            Dim hoursCap As Decimal
             With sess
 
                 If sCount = 1 Then
                     .SessionType = SessionType
-                    rliv = BasicHrsAllow
+                    hoursCap = BasicHrsAllow
                 Else
                     .SessionType = BasicType
-                    rliv = BasicHrsAllowAdditional
+                    hoursCap = BasicHrsAllowAdditional
                 End If
 
-                If trfntTS.TotalHours > rliv Then
-                    trfntTS = TimeSpan.FromHours(rliv)
+                If sessionTS.TotalHours > hoursCap Then
+                    sessionTS = TimeSpan.FromHours(hoursCap)
                 End If
                 If typeOfCareCode = "1" Then
-                    .SessionStartTime = sEnd.Subtract(trfntTS)
+                    .SessionStartTime = sEnd.Subtract(sessionTS)
                     .SessionEndTime = sEnd
                 Else
                     .SessionStartTime = sStart
-                    .SessionEndTime = sStart.Add(trfntTS)
+                    .SessionEndTime = sStart.Add(sessionTS)
                 End If
 
-                .SessionHours = ReturnHourAsString(trfntTS)
+                .SessionHours = ReturnHourAsString(sessionTS)
 
                 If Not BoolCheck(reader.Item("Absent")) Then
                     .AttendedHours = .SessionHours
@@ -390,7 +390,7 @@ Partial Module modCCMS
                     sStart = .SessionEndTime
                 End If
 
-                periodTS = periodTS.Subtract(trfntTS)
+                periodTS = periodTS.Subtract(sessionTS)
 
                 If BoolCheck(reader.Item("JET")) Then
                     .JFASession = "Y"
@@ -402,7 +402,7 @@ Partial Module modCCMS
                 ' and the final session takes the remainder so the fees add up to Amount exactly.
                 ' For example, 60.00 over 720 minutes gives 17.50 for 210 minutes, then 42.50.
                 If periodTS.TotalMinutes > 0 Then
-                    .FeeCharged = CDec(Math.Round(((TransAmount / totalTS.TotalMinutes) * trfntTS.TotalMinutes), 2))
+                    .FeeCharged = CDec(Math.Round(((TransAmount / totalTS.TotalMinutes) * sessionTS.TotalMinutes), 2))
                     TransAmountRem = TransAmountRem - .FeeCharged
                 Else
                     .FeeCharged = TransAmountRem
