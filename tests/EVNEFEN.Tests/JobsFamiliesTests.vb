@@ -385,7 +385,7 @@ Public Class JobsFamiliesTests
             Dim confirm = Application.OpenForms.OfType(Of frmEmptyBinConfirmation)().Single()
             confirm.txtAnswer.Text = "remove"
             confirm.butConfirm.PerformClick()
-            Assert.EndsWith("Child Found", CStr(form.GridEX1.GetRow(0).Cells("GuardiansFirstName").Text))
+            Assert.EndsWith("Child Found", form.GridEX1.GetRow(0).Cells("GuardiansFirstName").Text)
         End Using
         Assert.Equal("1|1", Scalar($"Select concat_ws('|', f.Visible, c.Visible) From Families f Join Children c On c.FamilyGuid = f.FamilyGuid Where f.FamilyGuid = '{FamilyGuid}'"))
     End Sub
