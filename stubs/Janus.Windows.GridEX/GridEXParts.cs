@@ -379,8 +379,7 @@ namespace Janus.Windows.GridEX
         public GridEXRow[] GetChildRecords()
         {
             if (!(item is DataRowView drv) || drv.Row.Table.ChildRelations.Count == 0) return new GridEXRow[0];
-            DataView child = drv.CreateChildView(drv.Row.Table.ChildRelations[0]);
-            return child.Cast<DataRowView>().Select(r => GridEX.ChildRow(r)).ToArray();
+            return drv.CreateChildView(drv.Row.Table.ChildRelations[0]).Cast<DataRowView>().Select(r => GridEX.ChildRow(r)).ToArray();
         }
         public GridEXRow[] GetChildRows() => GetChildRecords();
     }
