@@ -353,10 +353,10 @@ namespace Janus.Windows.GridEX
         {
             if (c.grid != this || RootTable.Columns.IndexOf(c) < 0) return;
             bool readOnly = c.EditType == EditType.NoEdit || c.prop?.IsReadOnly == true;
-            if (c.view is DataGridViewComboBoxColumn list && c.HasValueList)
+            if (c.view is DataGridViewComboBoxColumn combo && c.HasValueList)
             {   // Mono's column hands a new list to its template only: the rows already shown keep the old one
-                list.DataSource = c.ValueList.ToList(); list.ReadOnly = readOnly;
-                foreach (DataGridViewRow row in view.Rows) if (row.Cells[list.Index] is DataGridViewComboBoxCell cell) cell.DataSource = list.DataSource;
+                combo.DataSource = c.ValueList.ToList(); combo.ReadOnly = readOnly;
+                foreach (DataGridViewRow row in view.Rows) if (row.Cells[combo.Index] is DataGridViewComboBoxCell cell) cell.DataSource = combo.DataSource;
                 return;
             }
             DataGridViewColumn v;
