@@ -34,9 +34,7 @@ namespace VALLANOR.CCS.Client.Json
             var propertyInfo = member as PropertyInfo;
             var defaultValueProvider = property.ValueProvider;
 
-            property.ShouldSerialize = instance => propertyInfo != null
-                ? this.ShouldSerialize(instance, propertyInfo, behaviour)
-                : this.ShouldSerialize(instance, defaultValueProvider, behaviour);
+            property.ShouldSerialize = instance => this.ShouldSerialize(instance, defaultValueProvider, behaviour);
             // Whether a member is read back depends only on its behaviour, never on the incoming
             // value.
             property.ShouldDeserialize = value => behaviour.CanBeDeserialised();
@@ -52,30 +50,8 @@ namespace VALLANOR.CCS.Client.Json
         }
 
         /// <summary>
-        /// Reads the property directly rather than through the value provider, so a null string is
-        /// still seen as null here.
-        /// </summary>
-        private bool ShouldSerialize(object instance, PropertyInfo property, VALLANOR.CCS.Client.JsonPropertyBehaviourAttribute behaviourAttribute)
-        {
-            if (!behaviourAttribute.CanBeSerialized())
-            {
-                return false;
-            }
-
-            if (!behaviourAttribute.IgnoreIfNullOrEmpty)
-            {
-                return true;
-            }
-
-            var value = property.GetValue(instance);
-
-            // Null or whitespace strings are omitted only when IgnoreIfNullOrEmpty is set;
-            // otherwise a null string is written as "" by the value provider.
-            return value != null && !(value is string && string.IsNullOrWhiteSpace((string)value));
-        }
-
-        /// <summary>
-        /// Same rules for fields, read through the default value provider.
+        /// Reads the member through its default value provider rather than the null-to-empty one,
+        /// so a null string is still seen as null here. Fields and properties alike.
         /// </summary>
         private bool ShouldSerialize(object instance, IValueProvider valueProvider, VALLANOR.CCS.Client.JsonPropertyBehaviourAttribute behaviourAttribute)
         {
@@ -90,6 +66,9 @@ namespace VALLANOR.CCS.Client.Json
             }
 
             var value = valueProvider.GetValue(instance);
+
+            // Null or whitespace strings are omitted only when IgnoreIfNullOrEmpty is set;
+            // otherwise a null string is written as "" by the value provider.
             return value != null && !(value is string && string.IsNullOrWhiteSpace((string)value));
         }
 
