@@ -487,6 +487,7 @@ Public Class AccessDB
 
         Dim objWrk As DAO.Workspace = CType(CreateObject(EngineName), DAO.DBEngine).Workspaces(0)
         Dim objDB As DAO.Database = objWrk.OpenDatabase(dbPath, True)
+        Try
 
         Dim dt As DAO.DataTypeEnum
 
@@ -562,8 +563,10 @@ Public Class AccessDB
 
         End If
 
+        Finally
         objDB.Close()
         objWrk.Close()
+        End Try
 
     End Sub
 
@@ -571,6 +574,7 @@ Public Class AccessDB
 
         Dim objWrk As DAO.Workspace = CType(CreateObject(EngineName), DAO.DBEngine).Workspaces(0)
         Dim objDB As DAO.Database = objWrk.OpenDatabase(dbPath, True)
+        Try
         Dim objTable As DAO.TableDef = Nothing
         Try
             objTable = objDB.TableDefs(tblName)
@@ -587,13 +591,6 @@ Public Class AccessDB
         Catch ex As Exception
         End Try
         If objField IsNot Nothing Then
-            Try
-                ' Errors deleting the column are ignored. The code still goes on to drop an index
-                ' of the same name.
-                objTable.Fields.Delete(colName)
-            Catch ex As Exception
-            End Try
-
             Dim objIndex As DAO.Index = Nothing
             Try
                 ' This only finds indexes named after the column, as AddField creates them.
@@ -605,10 +602,19 @@ Public Class AccessDB
             If objIndex IsNot Nothing Then
                 objTable.Indexes.Delete(objIndex.Name)
             End If
+
+            Try
+                ' Errors deleting the column are ignored. An index of the same name has already
+                ' been dropped above.
+                objTable.Fields.Delete(colName)
+            Catch ex As Exception
+            End Try
         End If
 
+        Finally
         objDB.Close()
         objWrk.Close()
+        End Try
 
     End Sub
 
@@ -688,7 +694,9 @@ Public Class AccessDB
         End If
         cmd.Connection = conn
         Try
-            Return cmd.ExecuteReader()
+            Dim reader As IDataReader = cmd.ExecuteReader(If(connectionWasUsed, CommandBehavior.CloseConnection, CommandBehavior.Default))
+            connectionWasUsed = False
+            Return reader
         Catch ex As Exception
             Throw
         Finally
@@ -709,7 +717,9 @@ Public Class AccessDB
         End If
         Dim cmd As New MySqlCommand(str, conn)
         Try
-            Return cmd.ExecuteReader()
+            Dim reader As IDataReader = cmd.ExecuteReader(If(connectionWasUsed, CommandBehavior.CloseConnection, CommandBehavior.Default))
+            connectionWasUsed = False
+            Return reader
         Catch ex As Exception
             Throw
         Finally
