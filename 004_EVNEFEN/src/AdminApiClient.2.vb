@@ -33,14 +33,14 @@ Partial Public Class AdminApiClient
             {"centreId", clsCentreDetails.CentreGUID}
         }
 
-        Dim httpClient As New HttpClient
+        Using httpClient As New HttpClient
         httpClient.AddAuthorizationHeader(token)
 
         ' StringContent defaults to text/plain, so the JSON media type has to be set explicitly.
         Dim content As New StringContent(data.ToString)
         content.Headers.ContentType = New MediaTypeHeaderValue("application/json")
 
-        Dim response = Await httpClient.PostAsync(url, content)
+        Using response = Await httpClient.PostAsync(url, content)
         If response.IsSuccessStatusCode Then
             Using stream As New System.IO.StreamReader(Await response.Content.ReadAsStreamAsync)
                 Dim responsePayload = JObject.Parse(Await stream.ReadToEndAsync)
@@ -65,6 +65,8 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. {response.ReasonPhrase}")
             End Select
         End If
+        End Using
+        End Using
     End Function
 
     Public Async Function UpdateCentreDetails(centreDetails As AdminCentrePayloadUpload) As Task
@@ -104,16 +106,16 @@ Partial Public Class AdminApiClient
             Throw New ArgumentNullException(NameOf(centreGuid))
         End If
 
-        Dim httpClient As New HttpClient()
+        Using httpClient As New HttpClient()
 
         Dim token As String = AdminAuthenticate()
         httpClient.AddAuthorizationHeader(token)
 
         ' MessageTimeStamp is sent as the "lastnotification" query value exactly as passed.
         Dim url As String = $"{serverUrl}{API_DOWNLOAD_CENTRE_MESSAGES}?centreid={centreGuid}&lastnotification={MessageTimeStamp}"
-        Dim requestMessage As New HttpRequestMessage(HttpMethod.Get, url)
+        Using requestMessage As New HttpRequestMessage(HttpMethod.Get, url)
 
-        Dim response As HttpResponseMessage = Await httpClient.SendAsync(requestMessage)
+        Using response As HttpResponseMessage = Await httpClient.SendAsync(requestMessage)
 
         ' Only an exact 200 is parsed. Any other status, including other 2xx codes or auth
         ' failures, falls through to an empty list, so callers can't tell a failure from no new
@@ -127,6 +129,9 @@ Partial Public Class AdminApiClient
 
         Return New List(Of AdminMessagePayloadDownload)
 
+        End Using
+        End Using
+        End Using
     End Function
 
     Public Async Function FetchCentreDetails(centreGuid As String) As Task(Of AdminCentreDetailsResponse)
@@ -144,10 +149,14 @@ Partial Public Class AdminApiClient
 
         Dim response As HttpResponseMessage = Await httpClient.SendAsync(requestMessage)
 
-        ' Only 404 maps to Nothing. Every other status has its body deserialized as centre
-        ' details.
+        ' Only 404 maps to Nothing. Any other error status throws, and a success body is
+        ' deserialized as centre details.
         If response.StatusCode = Net.HttpStatusCode.NotFound Then
             Return Nothing
+        End If
+
+        If Not response.IsSuccessStatusCode Then
+            Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
         End If
 
         Dim responseContent As String = Await response.Content.ReadAsStringAsync
