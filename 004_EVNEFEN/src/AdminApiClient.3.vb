@@ -17,14 +17,14 @@ Partial Public Class AdminApiClient
 
         Dim requestUri As String = String.Format("{0}{1}?centreid={2}", serverUrl, API_GET_KIOSK_SETTINGS, centreId)
 
-        Dim client As New HttpClient
+        Using client As New HttpClient
         client.AddAuthorizationHeader(token)
 
         ' A new HttpRequestMessage defaults to GET.
         Dim request As New HttpRequestMessage()
         request.RequestUri = New Uri(requestUri)
 
-        Dim response As HttpResponseMessage = Await client.SendAsync(request)
+        Using response As HttpResponseMessage = Await client.SendAsync(request)
         ' Any 2xx status counts as success.
         If response.IsSuccessStatusCode Then
             Try
@@ -47,6 +47,8 @@ Partial Public Class AdminApiClient
 
             Throw New Exception(String.Format("Error to communicate with the server. Please try again. ({0})", response.ReasonPhrase))
         End If
+        End Using
+        End Using
     End Function
 
     ''' <summary>
@@ -58,13 +60,13 @@ Partial Public Class AdminApiClient
 
         Dim requestUri As String = String.Format("{0}{1}?centreid={2}", serverUrl, API_UPDATE_KIOSK_DEVICE_SETTINGS, centreId)
 
-        Dim client As New System.Net.Http.HttpClient()
+        Using client As New System.Net.Http.HttpClient()
         client.AddAuthorizationHeader(token)
 
         ' The anonymous property names become the JSON keys exactly as written, so renaming one
         ' changes what the server receives. Settings is not checked here; Nothing fails before any
         ' request is sent.
-        Dim content As New StringContent(JsonConvert.SerializeObject(New With {
+        Using content As New StringContent(JsonConvert.SerializeObject(New With {
                     .newPinNumber = settings.SettingsPinNumber,
                     .allowSkipPendingSignature = settings.AllowSkipPendingSignature,
                     .notification = New With {
@@ -78,7 +80,7 @@ Partial Public Class AdminApiClient
         content.Headers.ContentType = New MediaTypeHeaderValue("application/json")
 
 
-        Dim response As HttpResponseMessage = Await client.PostAsync(requestUri, content)
+        Using response As HttpResponseMessage = Await client.PostAsync(requestUri, content)
         If response.IsSuccessStatusCode Then
             ' This body is read outside any Try, so a malformed response surfaces as the raw
             ' Json.NET exception.
@@ -99,6 +101,9 @@ Partial Public Class AdminApiClient
                 Case Else : Throw New Exception(String.Format("Error to communicate with the server. Please try again. ({0})", response.ReasonPhrase))
             End Select
         End If
+        End Using
+        End Using
+        End Using
 
         Return Nothing
     End Function
@@ -114,18 +119,18 @@ Partial Public Class AdminApiClient
 
         Dim requestUri As String = String.Format("{0}{1}?centreid={2}", serverUrl, API_UPDATE_KIOSK_USER_PASSWORD, centreId)
 
-        Dim client As New System.Net.Http.HttpClient()
+        Using client As New System.Net.Http.HttpClient()
         client.AddAuthorizationHeader(token)
 
         ' The credentials travel in the JSON body, not in the query string.
-        Dim content As New StringContent(JsonConvert.SerializeObject(New With {
+        Using content As New StringContent(JsonConvert.SerializeObject(New With {
                     .userName = userName,
                     .newPassword = newPassword
                     }))
 
         content.Headers.ContentType = New MediaTypeHeaderValue("application/json")
 
-        Dim response As HttpResponseMessage = Await client.PostAsync(requestUri, content)
+        Using response As HttpResponseMessage = Await client.PostAsync(requestUri, content)
         If response.IsSuccessStatusCode Then
             Dim result As Stream = Await response.Content.ReadAsStreamAsync()
             Using reader As New StreamReader(result)
@@ -141,6 +146,9 @@ Partial Public Class AdminApiClient
                 Case Else : Throw New Exception(String.Format("Error to communicate with the server. Please try again. ({0})", response.ReasonPhrase))
             End Select
         End If
+        End Using
+        End Using
+        End Using
 
         Return Nothing
     End Function
@@ -154,13 +162,13 @@ Partial Public Class AdminApiClient
 
         Dim requestUri As String = String.Format("{0}{1}?centreid={2}", serverUrl, API_GET_CONNECTED_DEVICES, centreId)
 
-        Dim client As New HttpClient
+        Using client As New HttpClient
         client.AddAuthorizationHeader(token)
 
         Dim request As New HttpRequestMessage()
         request.RequestUri = New Uri(requestUri)
 
-        Dim response As HttpResponseMessage = Await client.SendAsync(request)
+        Using response As HttpResponseMessage = Await client.SendAsync(request)
         If response.IsSuccessStatusCode Then
             Try
                 Dim content As Stream = Await response.Content.ReadAsStreamAsync()
@@ -179,6 +187,8 @@ Partial Public Class AdminApiClient
 
             Throw New Exception(String.Format("Error to communicate with the server. Please try again. ({0})", response.ReasonPhrase))
         End If
+        End Using
+        End Using
     End Function
 
 End Class
