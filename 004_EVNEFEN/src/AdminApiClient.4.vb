@@ -30,10 +30,11 @@ Partial Public Class AdminApiClient
 
         ' Allows up to ten minutes, against the 100-second HttpClient default the download calls
         ' keep.
-        Dim client As New HttpClient With {.Timeout = TimeSpan.FromMinutes(10)}
+        Using client As New HttpClient With {.Timeout = TimeSpan.FromMinutes(10)}
         client.AddAuthorizationHeader(token)
         Dim request = New HttpRequestMessage With {.RequestUri = New Uri(url)}
         response = Await client.SendAsync(request)
+        Using response
 
         If response.IsSuccessStatusCode Then
             Try
@@ -52,11 +53,13 @@ Partial Public Class AdminApiClient
 
         ' Reached for every non-success status except 401.
         Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
+        End Using
+        End Using
     End Function
 
     ''' <summary>Descargar la imagen png de la firma</summary>
     Public Async Function DownloadSignature(token As String, url As String) As Task(Of Byte())
-        Dim client = New HttpClient()
+        Using client = New HttpClient()
         Dim request = New HttpRequestMessage()
         Dim response As HttpResponseMessage
 
@@ -74,6 +77,7 @@ Partial Public Class AdminApiClient
         End If
 
         response = Await client.SendAsync(request)
+        Using response
 
         If response.IsSuccessStatusCode Then
 
@@ -91,6 +95,8 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
             End Select
         End If
+        End Using
+        End Using
     End Function
 
     Private Async Function DownloadSignatureAsByteArray(token As String, endpoint As String) As Task(Of Byte())
@@ -104,10 +110,11 @@ Partial Public Class AdminApiClient
 
         Dim response As HttpResponseMessage
 
-        Dim client As New HttpClient
+        Using client As New HttpClient
         client.AddAuthorizationHeader(token)
         Dim request = New HttpRequestMessage With {.RequestUri = New Uri(url)}
         response = Await client.SendAsync(request)
+        Using response
 
         If response.IsSuccessStatusCode Then
 
@@ -128,5 +135,7 @@ Partial Public Class AdminApiClient
             End Select
 
         End If
+        End Using
+        End Using
     End Function
 End Class
