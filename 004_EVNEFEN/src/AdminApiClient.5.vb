@@ -124,7 +124,7 @@ Partial Public Class AdminApiClient
 
         Dim endpoint = $"{serverUrl}{API_UPLOAD_BOOKINGS}?uploadHash={uploadHash}"
 
-        Dim client As New HttpClient()
+        Using client As New HttpClient()
         client.AddAuthorizationHeader(token)
         ' This replaces HttpClient's default 100-second limit because the whole table is streamed
         ' in one request; a timeout surfaces as a TaskCanceledException rather than the messages
@@ -152,7 +152,7 @@ Partial Public Class AdminApiClient
                                              End Sub)
         content.Headers.ContentType = New MediaTypeHeaderValue("application/json")
 
-        Dim response As HttpResponseMessage = Await client.PostAsync(endpoint, content)
+        Using response As HttpResponseMessage = Await client.PostAsync(endpoint, content)
 
         ' A success body must be a JSON object, or JObject.Parse throws.
         If response.IsSuccessStatusCode Then
@@ -171,6 +171,8 @@ Partial Public Class AdminApiClient
 
             Throw New Exception(String.Format("Error to communicate with the server. Please try again. ({0})", response.ReasonPhrase))
         End If
+        End Using
+        End Using
     End Function
 
 #End Region
