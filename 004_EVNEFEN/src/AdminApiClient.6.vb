@@ -34,7 +34,7 @@ Partial Public Class AdminApiClient
 
 				Dim uploadUrl As String = $"{serverUrl}{API_UPLOAD_BOOKINGS_V2}?uploadHash={uploadHash}"
 
-				Dim client As New HttpClient()
+				Using client As New HttpClient()
 				client.AddAuthorizationHeader(token)
 				' HttpClient defaults to a 100-second timeout, which large uploads may exceed.
 				client.Timeout = TimeSpan.FromMinutes(7)
@@ -49,7 +49,7 @@ Partial Public Class AdminApiClient
 													 End Sub)
 				content.Headers.ContentType = New MediaTypeHeaderValue("application/json")
 
-				Dim response As HttpResponseMessage = Await client.PostAsync(uploadUrl, content)
+				Using response As HttpResponseMessage = Await client.PostAsync(uploadUrl, content)
 
 				If response.IsSuccessStatusCode Then
 					Dim stream = Await response.Content.ReadAsStreamAsync()
@@ -73,6 +73,8 @@ Partial Public Class AdminApiClient
 				End Select
 
 				Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
+				End Using
+				End Using
 			End Using
 		End Using
 	End Function
