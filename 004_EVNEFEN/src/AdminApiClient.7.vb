@@ -12,7 +12,7 @@ Partial Public Class AdminApiClient
     ''' status throws, and a JSON body of "null" yields Nothing.
     ''' </summary>
     Public Async Function FetchCentreEmployees() As Threading.Tasks.Task(Of List(Of CentreEmployeePayload))
-        Dim httpClient As New HttpClient()
+        Using httpClient As New HttpClient()
 
         ' A new key is requested on every call, and any failure there propagates before a request
         ' is sent.
@@ -22,9 +22,9 @@ Partial Public Class AdminApiClient
 
         Dim url = $"{serverUrl}{API_UPDATE_CENTRE_EMPLOYEE_DETAILS}"
 
-        Dim request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Get, url)
+        Using request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Get, url)
 
-        Dim response As HttpResponseMessage = Await httpClient.SendAsync(request)
+        Using response As HttpResponseMessage = Await httpClient.SendAsync(request)
 
         If response.IsSuccessStatusCode Then
             Dim responseContent As String = Await response.Content.ReadAsStringAsync()
@@ -41,11 +41,14 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
             End Select
         End If
+        End Using
+        End Using
+        End Using
 
     End Function
 
     Public Async Function FetchVisitors(FromDate As String, ToDate As String) As Threading.Tasks.Task(Of List(Of VisitorsPayloadDownload))
-        Dim httpClient As New HttpClient()
+        Using httpClient As New HttpClient()
 
         Dim apiKey As String = Await KioskAuthenticate()
 
@@ -55,9 +58,9 @@ Partial Public Class AdminApiClient
         ' expected format and contain no '&' or '#'.
         Dim url = $"{serverUrl}{API_Fetch_VISITORS}?dateFrom={FromDate}&dateTo={ToDate}"
 
-        Dim request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Get, url)
+        Using request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Get, url)
 
-        Dim response As HttpResponseMessage = Await httpClient.SendAsync(request)
+        Using response As HttpResponseMessage = Await httpClient.SendAsync(request)
 
         If response.IsSuccessStatusCode Then
             Dim responseContent As String = Await response.Content.ReadAsStringAsync()
@@ -72,11 +75,14 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
             End Select
         End If
+        End Using
+        End Using
+        End Using
 
     End Function
 
     Public Async Function BookingsByDate(CentreGuid As String, FromDate As String, ToDate As String) As Threading.Tasks.Task(Of DataTable)
-        Dim httpClient As New HttpClient()
+        Using httpClient As New HttpClient()
 
         ' Unlike the other calls, this one does not use KioskAuthenticate. The token travels in
         ' the query string instead of a header.
@@ -84,9 +90,9 @@ Partial Public Class AdminApiClient
 
         Dim url = $"https://api.example/api/KMMobile/GetBookingsByDateRange?centreId={CentreGuid}&token={apiKey}&from={FromDate}&to={ToDate}"
 
-        Dim request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Get, url)
+        Using request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Get, url)
 
-        Dim response As HttpResponseMessage = Await httpClient.SendAsync(request)
+        Using response As HttpResponseMessage = Await httpClient.SendAsync(request)
 
         If response.IsSuccessStatusCode Then
             Dim responseContent As String = Await response.Content.ReadAsStringAsync()
@@ -105,6 +111,9 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
             End Select
         End If
+        End Using
+        End Using
+        End Using
     End Function
 
     ''' <summary>
@@ -112,7 +121,7 @@ Partial Public Class AdminApiClient
     ''' gives an empty list and other failures throw.
     ''' </summary>
     Public Async Function FetchEmployeeTimesheets(FromDate As String, ToDate As String) As Threading.Tasks.Task(Of List(Of EmployeesTimesheetPayloadDownload))
-        Dim httpClient As New HttpClient()
+        Using httpClient As New HttpClient()
 
         Dim apiKey As String = Await KioskAuthenticate()
 
@@ -120,9 +129,9 @@ Partial Public Class AdminApiClient
 
         Dim url = $"{serverUrl}{API_Fetch_EMPLOYEES_TIMESHEET}?dateFrom={FromDate}&dateTo={ToDate}"
 
-        Dim request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Get, url)
+        Using request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Get, url)
 
-        Dim response As HttpResponseMessage = Await httpClient.SendAsync(request)
+        Using response As HttpResponseMessage = Await httpClient.SendAsync(request)
 
         If response.IsSuccessStatusCode Then
             Dim responseContent As String = Await response.Content.ReadAsStringAsync()
@@ -137,6 +146,9 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
             End Select
         End If
+        End Using
+        End Using
+        End Using
     End Function
 
 End Class
