@@ -13,12 +13,12 @@ Partial Public Class AdminApiClient
         Dim token = Await KioskAuthenticate()
         Dim uri = $"{serverUrl}{API_UPLOAD_EMPLOYEE_TIMESHEET}/{tsId}"
 
-        Dim _httpClient As New HttpClient()
+        Using _httpClient As New HttpClient()
         _httpClient.AddAuthorizationHeader(token)
 
         Dim jsonContent As New StringContent(JsonConvert.SerializeObject(timeSheet))
         jsonContent.Headers.ContentType = New Headers.MediaTypeHeaderValue("application/json")
-        Dim response = Await _httpClient.PostAsync(uri, jsonContent)
+        Using response = Await _httpClient.PostAsync(uri, jsonContent)
 
         ' A 400 reply is read as well because its body carries the server's errorMessage. A reply
         ' that is not a JSON object, or lacks wasSuccessful, throws from parsing instead of
@@ -39,6 +39,8 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
             End Select
         End If
+        End Using
+        End Using
 
     End Function
 
@@ -46,12 +48,12 @@ Partial Public Class AdminApiClient
         Dim token = Await KioskAuthenticate()
         Dim uri = $"{serverUrl}{API_SMS_SEND}"
 
-        Dim _httpClient As New HttpClient()
+        Using _httpClient As New HttpClient()
         _httpClient.AddAuthorizationHeader(token)
 
         Dim jsonContent As New StringContent(JsonConvert.SerializeObject(New With {.Destinations = destinations, .Message = text}))
         jsonContent.Headers.ContentType = New Headers.MediaTypeHeaderValue("application/json")
-        Dim response = Await _httpClient.PostAsync(uri, jsonContent)
+        Using response = Await _httpClient.PostAsync(uri, jsonContent)
 
         ' Any 2xx status counts as sent; the body is never inspected.
         If Not response.IsSuccessStatusCode Then
@@ -66,6 +68,8 @@ Partial Public Class AdminApiClient
             End Select
 
         End If
+        End Using
+        End Using
 
     End Function
 
@@ -73,14 +77,15 @@ Partial Public Class AdminApiClient
         Dim response As HttpResponseMessage = Nothing
         Dim smsServiceBalance As ICollection(Of SmsServiceBalance) = Nothing
 
-        Dim _httpClient As New HttpClient()
+        Using _httpClient As New HttpClient()
         Dim token = Await KioskAuthenticate()
 
         _httpClient.AddAuthorizationHeader(token)
 
         Dim url = $"{serverUrl}{API_SMS_BALANCE}"
-        Dim request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Get, url)
+        Using request As HttpRequestMessage = New HttpRequestMessage(HttpMethod.Get, url)
         response = Await _httpClient.SendAsync(request)
+        Using response
 
         If response.IsSuccessStatusCode Then
             Dim json = Await response.Content.ReadAsStringAsync()
@@ -98,6 +103,9 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
             End Select
         End If
+        End Using
+        End Using
+        End Using
 
         Return smsServiceBalance
     End Function
