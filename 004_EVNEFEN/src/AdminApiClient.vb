@@ -42,8 +42,8 @@ Partial Public Class AdminApiClient
     Private Const ApiReportsStudentAttendances As String = "/api/reports/kiosk/student-attendances"
     Private Const API_UPDATE_CENTRE_EMPLOYEE_DETAILS = "/api/centre-employee"
     Private Const API_Fetch_VISITORS = "/api/centre-visitors"
-    Private Const API_Fetch_VISITORS_SINGLE = "​/api/centre-visitors/{visitorId}"
-    Private Const API_EMAIL_VISITORS = "​/api/centre-visitors/report/send"
+    Private Const API_Fetch_VISITORS_SINGLE = "/api/centre-visitors/{visitorId}"
+    Private Const API_EMAIL_VISITORS = "/api/centre-visitors/report/send"
     Private Const API_Fetch_EMPLOYEES_TIMESHEET = "/api/centre-employee-timesheet"
     Private Const API_UPLOAD_EMPLOYEE_TIMESHEET = "/api/centre-employee-timesheet/register"
     Private Const API_SMS_SEND = "/api/sms/send"
@@ -113,7 +113,7 @@ Partial Public Class AdminApiClient
     Public Async Function KioskAuthenticate() As Task(Of String)
         ' This uses the kiosk's own key and never reads or fills the shared admin token, so
         ' each call sends a fresh token request.
-        Dim clientToken As New HttpClient
+        Using clientToken As New HttpClient
         Dim requestTokenContent = New JObject From {
             New JProperty("apikey", clsCentreDetails.KmKioskDigitalKey)
         }
@@ -134,6 +134,7 @@ Partial Public Class AdminApiClient
         Else
             Throw New Exception($"Error to authenticate with the server. Please contact our support.")
         End If
+        End Using
     End Function
 
 
@@ -193,7 +194,7 @@ Partial Public Class AdminApiClient
             {"bookingId", bookingId},
             {"centreId", clsCentreDetails.CentreGUID}
         }
-        Dim client As New HttpClient()
+        Using client As New HttpClient()
 
         client.AddAuthorizationHeader(token)
 
@@ -202,7 +203,7 @@ Partial Public Class AdminApiClient
         Dim content = New StringContent(requestContent.ToString())
         content.Headers.ContentType = New MediaTypeHeaderValue("application/json")
 
-        Dim response As HttpResponseMessage = Await client.PostAsync(fetchWeekWithoutSignature, content)
+        Using response As HttpResponseMessage = Await client.PostAsync(fetchWeekWithoutSignature, content)
 
         If response.IsSuccessStatusCode Then
             Dim responseBodyStream = Await response.Content.ReadAsStreamAsync()
@@ -233,6 +234,8 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. {response.ReasonPhrase}")
             End Select
         End If
+        End Using
+        End Using
 
     End Function
 
