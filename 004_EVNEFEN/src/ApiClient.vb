@@ -15,9 +15,10 @@ Public Class ApiClient
 
     Public Sub New(UseTestLink As Boolean)
         _WorkWithTestLinks = UseTestLink
-        _httpClient = New HttpClient()
+        If _httpClient Is Nothing Then _httpClient = New HttpClient()
+        _httpClient.DefaultRequestHeaders.Remove("accessToken")
         Dim accessTokenValue As String = AuthTOKEN()
-        _httpClient.DefaultRequestHeaders.Add("accessToken", $"{accessTokenValue}")
+        If Not String.IsNullOrEmpty(accessTokenValue) Then _httpClient.DefaultRequestHeaders.Add("accessToken", $"{accessTokenValue}")
     End Sub
 
     Public Function AuthTOKEN() As String
@@ -26,7 +27,7 @@ Public Class ApiClient
             If _WorkWithTestLinks Then
                 TestPath = "https://qgrants-test-apps.apimanagement.ap10.hana.ondemand.com:443"
             End If
-            Dim Token_HttpClient As HttpClient = New HttpClient()
+            Using Token_HttpClient As HttpClient = New HttpClient()
             Dim Dict As Dictionary(Of String, String) = New Dictionary(Of String, String)()
 
             If _WorkWithTestLinks Then
@@ -43,16 +44,19 @@ Public Class ApiClient
                 Dict.Add("client_secret", clsCentreDetails.QKFSSecretKey)
             End If
 
-            Dim Response As HttpResponseMessage = Token_HttpClient.PostAsync(TestPath & "/QGK4A_Token/token", New FormUrlEncodedContent(Dict)).Result
+            Using Response As HttpResponseMessage = Token_HttpClient.PostAsync(TestPath & "/QGK4A_Token/token", New FormUrlEncodedContent(Dict)).Result
+            Response.EnsureSuccessStatusCode()
 
             Dim Token As Token = Response.Content.ReadAsAsync(Of Token)(New MediaTypeFormatter() {New JsonMediaTypeFormatter()}).Result
             Valid_Credentials = True
 
             Return Token.AccessToken
+            End Using
+            End Using
         Catch ex As Exception
             MsgBox("Settings - Centre Details - QKFS", MsgBoxStyle.OkOnly, "Check QKFS Login Credentials")
             Valid_Credentials = False
-            Return ex.ToString()
+            Return Nothing
         End Try
     End Function
 
@@ -68,6 +72,9 @@ Public Class ApiClient
                 _BaseEndPoint = "https://qgrants-test-apps.apimanagement.ap10.hana.ondemand.com:443/QGK4A/v2/k4a/"
             Else
                 _BaseEndPoint = "https://qgrants-test-apps.apimanagement.ap10.hana.ondemand.com:443/QGK4A/kindy4-all/"
+            End If
+            If Ver = "2024 Results" Then
+                _BaseEndPoint = "https://qgrants-test-apps.apimanagement.ap10.hana.ondemand.com:443/QGK4A/v2/getresults/"
             End If
         Else
             If Ver = "2024" Then
