@@ -155,9 +155,8 @@ Public Class BirthdayListReport
 
 
     Public Sub CreateReport(Optional ExportToExcelSpreadsheet As Boolean = False)
-        ' ProcessBookings takes the first row here whose month limit is at least the child's age
-        ' in months. Because rows stay in this Name order, Name decides which group wins when
-        ' several limits qualify. A non-numeric Code throws at the CInt below.
+        ' ProcessBookings takes the row here with the smallest month limit that is at least the
+        ' child's age in months. A non-numeric Code throws at the CInt below.
         AgeGroupDataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 16 & " order by Name")
         AgeGroupDataTable.Columns.Add("intNumberOfMonths", GetType(Integer))
         If AgeGroupDataTable.Rows.Count = 0 Then
@@ -285,6 +284,7 @@ Public Class BirthdayListReport
 
 
             excel = New Microsoft.Office.Interop.Excel.Application
+            Try
             ' Prompts are turned off so the workbook can close and Excel can quit without waiting
             ' on a dialog.
             excel.AlertBeforeOverwriting = False
@@ -339,8 +339,8 @@ Public Class BirthdayListReport
 
             wkBk.SaveAs("C:\KMData\BirthdaytoExcel.xls")
 
-            ' Errors while closing or quitting are ignored; the file has already been saved by
-            ' then.
+            Finally
+            ' Errors while closing or quitting are ignored.
             Try
 
                 If Not wkBk Is Nothing Then
@@ -352,6 +352,7 @@ Public Class BirthdayListReport
                 excel.Quit()
 
             Catch ex As Exception
+            End Try
             End Try
 
             xlSheet = Nothing
@@ -579,9 +580,9 @@ Public Class BirthdayListReport
                 Absent = BoolCheck(dr("Absent"))
             End If
 
-            If Trim(SelectedWeekNo) <> "" Then
-                ' In week mode newWeekNo holds ClassRoomGuid, so one child booked in two classes
-                ' that week gets one row per class.
+            If Trim(SelectedWeekNo) <> "" AndAlso PrintByAgeGroup = False Then
+                ' In week mode outside age groups newWeekNo holds ClassRoomGuid, so one child
+                ' booked in two classes that week gets one row per class.
                 newWeekNo = dr("ClassRoomGuid")
             End If
 
@@ -665,7 +666,7 @@ Public Class BirthdayListReport
                     Months = DateDiff(DateInterval.Month, dob, WeekStartDate)
                     Dim str As String
                     str = ""
-                    Dim dra() As DataRow = AgeGroupDataTable.Select("intNumberOfMonths >= " & Months)
+                    Dim dra() As DataRow = AgeGroupDataTable.Select("intNumberOfMonths >= " & Months, "intNumberOfMonths")
                     If dra.Length > 0 Then
                         str = dra(0)("Name")
                     Else
@@ -731,7 +732,7 @@ Public Class BirthdayListReport
                         Case 4
                             a(4) = " F "
                         Case Else
-                            a(0) = Space(5)
+                            a(dr("DayOfWeekNo")) = Space(5)
                     End Select
                 End If
 
@@ -956,9 +957,9 @@ Public Class BirthdayListReport
                 sql += "))"
             End If
             ' ProcessBookings starts a new output row whenever the child or ClassRoomGuid changes
-            ' from the previous row. Ordering by name only keeps a child's rows together if no two
-            ' children share the same surname and first name.
-            sql += " order by Children.Surname, Children.FirstName "
+            ' from the previous row. Ordering by name, then child and class, keeps each child's rows
+            ' for one class together.
+            sql += " order by Children.Surname, Children.FirstName, Children.ChildrenGuid, Classifications.ClassificationsGuid "
         End If
 
         If PrintByAgeGroup = True Then
@@ -967,9 +968,9 @@ Public Class BirthdayListReport
                 & "   From Children, AccountTransactions, Sessions, Classifications "
             sql += " Where AccountTransactions.ChildGuid = Children.ChildrenGuid And  AccountTransactions.YearWeek = '{0}' and AccountTransactions.EntryGuid = Sessions.SessionsGuid and Sessions.ClassGuid = Classifications.ClassificationsGuid and AccountTransactions.EntryType = " & 2
             sql = String.Format(sql, MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(SelectedWeekNo, "")))
-            ' Rows come grouped by child and then by day. If a child's class changes between days,
-            ' each change starts a new row. Monday in one class, Tuesday in another and Wednesday
-            ' back in the first gives three rows. SelectedClasses is not applied in this mode.
+            ' Rows come grouped by child and then by day. The class does not start a new row in
+            ' this mode, so a child whose class changes between days still gets one row.
+            ' SelectedClasses is not applied in this mode.
             sql += " order by Children.ChildrenGuid, AccountTransactions.TransDate, Sessions.ClassGuid "
         End If
         Return sql
