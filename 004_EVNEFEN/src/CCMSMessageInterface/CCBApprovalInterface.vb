@@ -1019,7 +1019,7 @@ Namespace CCMSRemittanceInterface
         ''' Unlike DatePaid, there is no date data type here, so this is read as a full date and
         ''' time. When missing, it reads Date.MinValue.
         ''' </summary>
-        <System.Xml.Serialization.XmlElementAttribute(DataType:="date")>  _
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="dateTime")>  _
         Public Property ProcessingDate() As Date
             Get
                 Return Me.processingDateField
