@@ -127,7 +127,7 @@ Public Class CCMSv2Operations
                 ' page.
                 blnlastpage = objResults.LastPage = "true"
                 For Each iSS In objResults.ListOfISCaseClaims.ISCaseClaim
-                    If iSS.WeekEnding = WeekEndingDate.Date Then
+                    If WeekEndingDate = Nothing OrElse iSS.WeekEnding = WeekEndingDate.Date Then
                         SyncProcessISCaseClaim(dt, iSS)
                     End If
                 Next
@@ -238,7 +238,7 @@ Public Class CCMSv2Operations
         Dim Messages As CCSServiceProxy.CCMS.Entities.Messages.Message
         Dim i As Integer
 
-        Dim mySQlConnection As New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString)
+        Using mySQlConnection As New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString)
 
         mySQlConnection.Open()
         Dim MessageCount As Integer = 0
@@ -302,6 +302,7 @@ Public Class CCMSv2Operations
             ' Any non-OK reply shows this text. The server's message is not shown.
             MsgBox("No New Messages ", MsgBoxStyle.Information, "Messages")
         End If
+        End Using
 
     End Function
     ''' <summary>
@@ -329,7 +330,7 @@ Public Class CCMSv2Operations
         Dim Messages As CCSServiceProxy.CCMS.Entities.Messages.Message
         Dim i As Integer
 
-        Dim mySQlConnection As New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString)
+        Using mySQlConnection As New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString)
 
         mySQlConnection.Open()
         Dim MessageCount As Integer = 0
@@ -376,6 +377,7 @@ Public Class CCMSv2Operations
         Else 'not ok
             MsgBox("No New Messages ", MsgBoxStyle.Information, TOC)
         End If
+        End Using
 
     End Function
 
