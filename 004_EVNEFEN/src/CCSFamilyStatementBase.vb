@@ -40,7 +40,7 @@ Public Class CCSFamilyStatementBase
         ' The formula text is wrapped in single quotes to make it a Crystal string literal. It is
         ' set only for centre types 0 and 1.
         If clsCentreDetails.CentreType = 0 Or clsCentreDetails.CentreType = 1 Then
-            Rpt.DataDefinition.FormulaFields("NoFeeReliefMessage").Text = "'" & NoFeeReliefMessage & "'"
+            Rpt.DataDefinition.FormulaFields("NoFeeReliefMessage").Text = "'" & Replace(NoFeeReliefMessage, "'", "''") & "'"
         End If
 
         ' Any other destination builds one report for all families and shows it in the viewer.
@@ -127,6 +127,8 @@ Public Class CCSFamilyStatementBase
 
 
             Next
+            Rpt.Close()
+            Rpt.Dispose()
         Else
             SetLayout()
             GetCentreDetailsData()
@@ -263,8 +265,8 @@ Public Class CCSFamilyStatementBase
         Dim filter = String.Join("','", FamilyIds.Select(Function(x) x.ToString).ToList)
         Dim strSQLCommand = ""
         strSQLCommand &= " SELECT Families.FamilyGuid, Families.GuardiansTitle, Families.GuardiansFirstName, Families.GuardiansSurname, Families.GuardiansStreet, "
-        strSQLCommand &= " Families.GuardiansTitle & ' ' & Families.GuardiansFirstName & ' ' & Families.GuardiansSurname AS InvoiceTo, Families.BPayReferenceNumber, Families.Email, Families.Email2, IncludeEmail1 ,IncludeEmail2, "
-        strSQLCommand &= " Classifications.Name & ' ' & Classifications.Text1 & ' ' & Classifications.Text2 AS Address2, Classifications.Name as Suburb, Classifications.Text1 as State, Classifications.Text2  as PostCode "
+        strSQLCommand &= " concat_ws(' ', Families.GuardiansTitle, Families.GuardiansFirstName, Families.GuardiansSurname) AS InvoiceTo, Families.BPayReferenceNumber, Families.Email, Families.Email2, IncludeEmail1 ,IncludeEmail2, "
+        strSQLCommand &= " concat_ws(' ', Classifications.Name, Classifications.Text1, Classifications.Text2) AS Address2, Classifications.Name as Suburb, Classifications.Text1 as State, Classifications.Text2  as PostCode "
 
         strSQLCommand &= " FROM Families LEFT OUTER JOIN " & _
                          String.Format(" Classifications ON Families.GuardiansSuburbGuid = Classifications.ClassificationsGuid where Families.FamilyGuid In ('{0}') ", filter)
