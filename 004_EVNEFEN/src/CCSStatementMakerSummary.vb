@@ -66,8 +66,8 @@ Public Class CCSStatementMakerSummary
             Dim drFamilyData As DataRow = gblDBConnector.GetDataTable(qryFamilies).Rows(0)
 
             'shift the family data into local variables for more efficient transferring to in-memory table
-            GuardiansName = $"{drFamilyData.Item("GuardiansSurname")}".Replace("'", "''") & " " & $"{drFamilyData.Item("GuardiansFirstName")}".Replace("'", "''")
-            GuardiansAddress1 = $"{drFamilyData.Item("GuardiansStreet")}".Replace("'", "''")
+            GuardiansName = $"{drFamilyData.Item("GuardiansSurname")}" & " " & $"{drFamilyData.Item("GuardiansFirstName")}"
+            GuardiansAddress1 = $"{drFamilyData.Item("GuardiansStreet")}"
             GuardiansAddress2 = $"{drFamilyData.Item("Suburb")}" & "  " &
                  $"{drFamilyData.Item("State")}" & "  " &
                  $"{drFamilyData.Item("PostCode")}"
@@ -113,7 +113,8 @@ Public Class CCSStatementMakerSummary
                  " Where ChildGuid = '" & ChildGuid & "' " &
                  " AND IF(FeeGenerated = True, 20, 0)+ EntryType  <> " & modPublicVars.EntryTypes.Fees &
                  " GROUP BY AccountTransactions.ChildGUID, AccountTransactions.YearWeek, AccountTransactions.EntryType " &
-                 " HAVING AccountTransactions.YearWeek  Between '" & MySqlHelper.EscapeString(If(startWeek, "")) & "' And '" & MySqlHelper.EscapeString(If(endWeek, "")) & "'"
+                 " HAVING AccountTransactions.YearWeek  Between '" & MySqlHelper.EscapeString(If(startWeek, "")) & "' And '" & MySqlHelper.EscapeString(If(endWeek, "")) & "'" &
+                 " ORDER BY AccountTransactions.YearWeek"
 
                 ' The walk below writes a week's row when YearWeek changes, so all rows for one
                 ' week must arrive together.
@@ -256,7 +257,7 @@ Public Class CCSStatementMakerSummary
                         & "LIMIT 1")
                     End If
                     AmountDue = Fees - FeeRelief + Surcharges
-                    RunningBalance = RunningBalance + (AmountDue - AmountPaid)
+                    RunningBalance = RunningBalance + (AmountDue - (CDec(AmountPaid) + FmlyStateFnding))
                     Dim dRow2 As DataRow = ReportData.Tables("dtTransactionSummary").NewRow
                     dRow2.Item("GuardiansName") = GuardiansName
                     dRow2.Item("GuardiansAddress1") = GuardiansAddress1
