@@ -223,11 +223,12 @@ Public Module CcsEntitlementClientExtensions
 
         End Using
 
-        ' A failed enrolment save is only reported, and the method still returns True.
+        ' A failed enrolment save is reported, and the method returns False.
         Try
             DatabaseUtils.UpdateTableData(dtenrolments, "CCSEnrolments", Nothing)
         Catch ex As Exception
             progressAction?.Invoke($"Fail to update the CCS Enrolments: {ex.Message}")
+            Return False
         End Try
 
         Return True
