@@ -22,10 +22,15 @@ Public MustInherit Class CentreSettingsManager
                     "Select SettingsKey, SettingsValue From CentreSettings").AsEnumerable().ToDictionary(Function(row) $"{row.Item("SettingsKey")}", Function(row) row.Item("SettingsValue"))
             End If
         Catch ex As Exception
-            ' The catch assumes the columns are missing and adds them, but does not reload, so the
-            ' cache stays as before until the next forced refresh.
+            ' The catch assumes the columns are missing, adds them and reloads once; if that also
+            ' fails, the previous cache is kept, or the error is raised when there is none.
             gblDBConnector.AddField("SettingsKey", "CentreSettings", ColType.VarChar, 250)
             gblDBConnector.AddField("SettingsValue", "CentreSettings", ColType.VarChar, 250)
+            Try
+                _allSettings = gblDBConnector.GetDataTable(
+                    "Select SettingsKey, SettingsValue From CentreSettings").AsEnumerable().ToDictionary(Function(row) $"{row.Item("SettingsKey")}", Function(row) row.Item("SettingsValue"))
+            Catch When _allSettings IsNot Nothing
+            End Try
         End Try
 
         Return _allSettings.AsReadOnly()
