@@ -679,7 +679,7 @@ Public Class ChildDetailsFields
     ''' </summary>
     Public Class childSummariesFields
         Public Property childIdentifier As String
-        Public Property childFullTimeEquivalent As Integer
+        Public Property childFullTimeEquivalent As Decimal
         Public Property childKfsEligible As Boolean
         ''' <summary>
         ''' This is a whole number of weeks, and it reads 0 when absent.
