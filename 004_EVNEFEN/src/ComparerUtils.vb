@@ -34,13 +34,13 @@ Public MustInherit Class ComparerUtils
 
                 Return False
             ElseIf GetType(IEnumerable).IsAssignableFrom(propertyInfo.PropertyType) Then
-                If IsArrayEquals(CType(leftObjectValue, IEnumerable(Of Object)), CType(rightObjectValue, IEnumerable(Of Object))) Then
+                If IsArrayEquals(AsObjectSequence(leftObjectValue), AsObjectSequence(rightObjectValue)) Then
                     Continue For
                 End If
 
                 Return False
             ElseIf propertyInfo.PropertyType.Name <> "String" AndAlso propertyInfo.PropertyType.IsClass Then
-                If IsObjectsEquals(Of Object)(leftObjectValue, rightObjectValue) Then
+                If IsObjectsEqualsInternal(leftObjectValue, rightObjectValue) Then
                     Continue For
                 End If
                 Return False
@@ -69,6 +69,8 @@ Public MustInherit Class ComparerUtils
             Return True
         ElseIf leftObject Is Nothing OrElse rightObject Is Nothing Then
             Return False
+        ElseIf leftObject.GetType().IsValueType Then
+            Return Object.Equals(leftObject, rightObject)
         End If
 
         Dim properties = leftObject.GetType().GetProperties()
@@ -81,12 +83,12 @@ Public MustInherit Class ComparerUtils
             End If
 
             If propertyInfo.PropertyType.Name <> "String" AndAlso GetType(IEnumerable).IsAssignableFrom(propertyInfo.PropertyType) Then
-                If IsArrayEquals(CType(leftObjectValue, IEnumerable(Of Object)), CType(rightObjectValue, IEnumerable(Of Object))) Then
+                If IsArrayEquals(AsObjectSequence(leftObjectValue), AsObjectSequence(rightObjectValue)) Then
                     Continue For
                 End If
                 Return False
             ElseIf propertyInfo.PropertyType.Name <> "String" AndAlso propertyInfo.PropertyType.IsClass Then
-                If IsObjectsEquals(Of Object)(leftObjectValue, rightObjectValue) Then
+                If IsObjectsEqualsInternal(leftObjectValue, rightObjectValue) Then
                     Continue For
                 End If
                 Return False
@@ -154,6 +156,13 @@ Public MustInherit Class ComparerUtils
 
         Return True
 
+    End Function
+
+    Private Shared Function AsObjectSequence(value As Object) As IEnumerable(Of Object)
+        If value Is Nothing Then
+            Return Nothing
+        End If
+        Return CType(value, IEnumerable).Cast(Of Object)()
     End Function
 
 End Class
