@@ -49,6 +49,10 @@ Public Class CrtlExcursionConfirmationsSelection : Implements IPrint
 
         ' Between compares the quoted year-week text, so week values must sort as text in date
         ' order. Both ends of the range are included.
+        If SelectedStartWeek = "" Then
+            DataGridView1.DataSource = Nothing
+            Exit Sub
+        End If
         SQL = " Select DISTINCT concat_ws(' ', Families.GuardiansSurname, Families.GuardiansFirstName) as FamilyName," &
               "Families.ID, Families.FamilyGUID, Families.GuardiansSurname, Families.GuardiansFirstName " &
               "  From AccountTransactions INNER Join Families On AccountTransactions.FamilyGUID = Families.FamilyGUID  " &
@@ -89,7 +93,7 @@ Public Class CrtlExcursionConfirmationsSelection : Implements IPrint
             ' With a week count of zero, the end week keeps its earlier value.
             If NoOfWeeks > 0 Then
                 MondaysDate = theDate
-                SelectedEndWeek = clsYearWeekDates.AddToYW(SelectedStartWeek, NoOfWeeks)
+                SelectedEndWeek = clsYearWeekDates.AddToYW(SelectedStartWeek, NoOfWeeks - 1)
             End If
             Me.BackColor = SystemColors.Control
         End If
@@ -104,7 +108,7 @@ Public Class CrtlExcursionConfirmationsSelection : Implements IPrint
 
             lblWeekEndingDate.Text = MondaysDate & " - " & DateAdd(DateInterval.Day, (NoOfWeeks - 1) * 7 + 6, MondaysDate)
 
-            SelectedEndWeek = clsYearWeekDates.AddToYW(SelectedStartWeek, NoOfWeeks)
+            SelectedEndWeek = clsYearWeekDates.AddToYW(SelectedStartWeek, NoOfWeeks - 1)
         End If
 
     End Sub
@@ -140,8 +144,8 @@ Public Class CrtlExcursionConfirmationsSelection : Implements IPrint
         End If
         ' The end week is worked out again from the text boxes with AddToYearWeek rather than
         ' taken from SelectedEndWeek. It must give the same week as AddToYW, or the letters cover
-        ' a different range from the grid. CInt throws if the box does not hold a whole number.
-        Dim strEndWeek As String = clsYearWeekDates.AddToYearWeek(strStartWeek, CInt(txtNoOfWeeks.Text))
+        ' a different range from the grid. Text that is not a number counts as zero weeks.
+        Dim strEndWeek As String = clsYearWeekDates.AddToYearWeek(strStartWeek, CInt(NumCheck(txtNoOfWeeks.Text)) - 1)
 
         Dim SQL As String
         SQL = " Select Transactions.ID, Children.ID As ChildID, concat_ws(' ',Children.Surname, Children.FirstName) AS ChildsFullName, Transactions.EntryType, Transactions.TransDate, Transactions.BookingAllocation, " & _
@@ -242,7 +246,7 @@ Public Class CrtlExcursionConfirmationsSelection : Implements IPrint
             dtReportDataTable = New dsExcursions.dtConfirmationsDataTable
             Exit Sub
         End If
-        Dim strEndWeek As String = clsYearWeekDates.AddToYearWeek(strStartWeek, CInt(txtNoOfWeeks.Text))
+        Dim strEndWeek As String = clsYearWeekDates.AddToYearWeek(strStartWeek, CInt(NumCheck(txtNoOfWeeks.Text)) - 1)
 
         Dim SQL As String
 
