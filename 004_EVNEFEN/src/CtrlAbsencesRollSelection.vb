@@ -54,9 +54,9 @@ Public Class CtrlAbsencesRollSelection
 
     Public Sub Print() Implements IPrint.Print
 
-        ' Only the length is checked here. Week validity is checked as the user types in
+        ' Length and week validity are checked here, as well as while the user types in
         ' txtWeekNo_TextChanged.
-        If Len(txtWeekNo.Text) <> 4 Then
+        If Len(txtWeekNo.Text) <> 4 OrElse clsYearWeekDates.ValidateYearWeek(txtWeekNo.Text) = False Then
             MsgBox("Hey - Dont forget to enter a valid week number.", , "Week Number 1st")
             Exit Sub
         End If
@@ -71,6 +71,7 @@ Public Class CtrlAbsencesRollSelection
 
         SelectedWeek = txtWeekNo.Text
         CreateReportDataAccount()
+        If dtReportDataTable Is Nothing Then Exit Sub
         Dim rptABS As CrystalDecisions.CrystalReports.Engine.ReportDocument = New crtAbsencedRoll
 
         rptABS.SetDataSource(dtReportDataTable)
@@ -130,6 +131,7 @@ Public Class CtrlAbsencesRollSelection
 
         If strWeekDayClause = "()" Then
             MsgBox("Please select at least one weekday")
+            dtReportDataTable = Nothing
             Exit Sub
         End If
 
@@ -154,6 +156,11 @@ Public Class CtrlAbsencesRollSelection
         strOrderByClause = ""
 
         If chkByClass.Checked Then
+            If Me.lbClasses.SelectedItems.Count = 0 Then
+                MsgBox("Please select at least one class")
+                dtReportDataTable = Nothing
+                Exit Sub
+            End If
             For Each rowss In Me.lbClasses.SelectedItems
                 strAndClassGuidClause = strAndClassGuidClause & "'" & rowss.Item("ClassificationsGUID") & "',"
             Next
