@@ -106,7 +106,7 @@ Public Class CtrlBookingsSelection
             sClasses &= "'" & drClass("ClassificationsGUID") & "',"
         Next
         ' Removes the trailing comma left by the loop above.
-        sClasses = " and ClassGUID in (" & sClasses.TrimEnd(",") & ")"
+        If sClasses <> "" Then sClasses = " and ClassGUID in (" & sClasses.TrimEnd(",") & ")"
         sClassGUID = Guid.Empty.ToString
         sChildGUID = Guid.Empty.ToString
 
