@@ -31,7 +31,7 @@ Public Class CtrlBookingsVsEntitlements
     Public Sub Print() Implements IPrint.Print
         ' The query range comes from YearWeek1 and YearWeek2, which only Load or a valid entry in
         ' TextChanged sets. It is not read from the box text here.
-        If Len(txtWeekNo.Text) <> 4 Then
+        If Len(txtWeekNo.Text) <> 4 OrElse Not clsYearWeekDates.ValidateYearWeek(txtWeekNo.Text) Then
             MsgBox("Hey - Dont forget to enter a valid week number.", MsgBoxStyle.OkOnly, "Week Number 1st")
             Exit Sub
         End If
@@ -107,7 +107,7 @@ Public Class CtrlBookingsVsEntitlements
                         "INNER Join Classifications On Sessions.ClassGuid = Classifications.ClassificationsGuid) ON Children.ChildrenGuid = AccountTransactions.ChildGuid " &
                     " WHERE AccountTransactions.EntryType = 2 and AccountTransactions.YearWeek between '" & YearWeek1 & "' and '" & YearWeek2 & "' " &
                     " and Children.Visible = True " &
-                    " ORDER BY Children.Surname, Children.FirstName, AccountTransactions.YearWeek "
+                    " ORDER BY Children.Surname, Children.FirstName, Children.ChildrenGuid, AccountTransactions.YearWeek "
 
         ldtChildHours = gblDBConnector.GetDataTable(lstrSQL)
 
