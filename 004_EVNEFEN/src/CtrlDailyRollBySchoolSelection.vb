@@ -53,7 +53,7 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
     Public Sub Print() Implements IPrint.Print
 
         'Validate Data
-        If Len(txtWeekNo.Text) <> 4 Then
+        If Len(txtWeekNo.Text) <> 4 OrElse String.IsNullOrEmpty(SelectedWeek) Then
             MsgBox("Hey - Dont forget to enter a valid week number.", vbOKOnly, "Week Number 1st")
             Exit Sub
         End If
@@ -112,10 +112,10 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
             weekdays &= "'" & dtMonday.AddDays(4).ToString("yyyy-MM-dd") & "',"
         End If
         If bSaturdaySelected Then
-            weekdays &= "#" & dtMonday.AddDays(5).ToString("yyyy-MM-dd") & "#,"
+            weekdays &= "'" & dtMonday.AddDays(5).ToString("yyyy-MM-dd") & "',"
         End If
         If bSundaySelected Then
-            weekdays &= "#" & dtMonday.AddDays(6).ToString("yyyy-MM-dd") & "#,"
+            weekdays &= "'" & dtMonday.AddDays(6).ToString("yyyy-MM-dd") & "',"
         End If
         weekdays = weekdays.TrimEnd(",")
         weekdays &= ")"
@@ -236,7 +236,7 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
 
             ' Consecutive rows for the same child are collapsed into one roll line, so a child
             ' with two sessions that day appears once and the first row's absence flag is kept.
-            If strChildID <> row.Item("ChildrenGUID") Then
+            If strChildID <> row.Item("ChildrenGUID") OrElse strClassName <> row.Item("SchoolName") & " - " & Format(tester, "ddd  dd/MM/yyyy") Then
                 'NEW CLASS / DATE
                 If strClassName <> row.Item("SchoolName") & " - " & Format(tester, "ddd  dd/MM/yyyy") Then
                     If strClassName <> "New" Then
@@ -275,7 +275,7 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
 
                 ' Surname and first name are joined by two spaces; Trim removes only outer spaces.
                 strChildsFullName = Trim($"{row.Item("Surname")}" & "  " & $"{row.Item("FirstName")}")
-                strSchoolMessage = row.Item("SchoolMessage")
+                strSchoolMessage = row.Item("SchoolMessage").ToString
                 bAbsent = row.Item("Absent")
                 dtr1 = dtReportDataTable.NewRow
                 dtr1.Item("ClassMessage") = strSchoolMessage
