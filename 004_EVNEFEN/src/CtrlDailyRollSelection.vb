@@ -86,6 +86,9 @@ Public Class CtrlDailyRollSelection : Implements IPrint, IExcelExport
         End If
 
         CreateReportDataAccountTransaction()
+        If dtReportDataTable Is Nothing Then
+            Exit Sub
+        End If
         Dim crp As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         If rdoPortrait.Checked Then
             crp = New crtDailyRoll
@@ -665,6 +668,7 @@ Public Class CtrlDailyRollSelection : Implements IPrint, IExcelExport
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            dtReportDataTable = Nothing
         End Try
     End Sub
 
@@ -850,6 +854,8 @@ Public Class CtrlDailyRollSelection : Implements IPrint, IExcelExport
     ''' column.
     ''' </summary>
     Private Sub CreateDataTableForExcelExport_ByDateByClassByChild()
+        Dim ExcelApp As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim workbook As Microsoft.Office.Interop.Excel.Workbook = Nothing
         Try
             Dim dtTEMP As DataTable
             Dim strSQL As String
@@ -949,12 +955,12 @@ Public Class CtrlDailyRollSelection : Implements IPrint, IExcelExport
                 RowCount = RowCount + 1
                 dtReportDataTableEx.Rows.Add(dr)
             Next
-            Dim ExcelApp As New Microsoft.Office.Interop.Excel.Application
+            ExcelApp = New Microsoft.Office.Interop.Excel.Application
             ' Alerts are off so deleting sheets and saving do not stop for confirmation dialogs.
             ExcelApp.DisplayAlerts = False
             ' The workbook must already exist at this path. If Open fails, the outer Catch shows
             ' the error and no sheet is written.
-            Dim workbook As Microsoft.Office.Interop.Excel.Workbook = ExcelApp.Workbooks.Open("C:\KMData\Children_ByDateClassChild.xlsx")
+            workbook = ExcelApp.Workbooks.Open("C:\KMData\Children_ByDateClassChild.xlsx")
 
             ExcelApp.Visible = True
             Dim sheet As Microsoft.Office.Interop.Excel.Worksheet
@@ -967,7 +973,7 @@ Public Class CtrlDailyRollSelection : Implements IPrint, IExcelExport
             ExcelApp.DisplayAlerts = False
             Try
                 Dim bSheetExists As Boolean = False
-                ' Any existing Monday to Friday sheets are removed first so the weekday sheets can
+                ' Any existing Monday to Sunday sheets are removed first so the weekday sheets can
                 ' be added again under the same names.
                 For Each sheet In workbook.Worksheets
                     If (sheet.Name = "Monday") Then
@@ -1012,6 +1018,24 @@ Public Class CtrlDailyRollSelection : Implements IPrint, IExcelExport
                     End If
                 Next
                 If bSheetExists = True Then workbook.Sheets("Friday").delete
+
+                bSheetExists = False
+                For Each sheet In workbook.Worksheets
+                    If (sheet.Name = "Saturday") Then
+                        bSheetExists = True
+                        Exit For
+                    End If
+                Next
+                If bSheetExists = True Then workbook.Sheets("Saturday").delete
+
+                bSheetExists = False
+                For Each sheet In workbook.Worksheets
+                    If (sheet.Name = "Sunday") Then
+                        bSheetExists = True
+                        Exit For
+                    End If
+                Next
+                If bSheetExists = True Then workbook.Sheets("Sunday").delete
             Catch ex As Exception
                 MsgBox(ex.Message)
 
@@ -1035,6 +1059,7 @@ Public Class CtrlDailyRollSelection : Implements IPrint, IExcelExport
                     sheet.Cells(1, 3).value = xlDateIndex
                     sheet.Range("C1", "C1").Font.Size = 20
                     bSheetExists2 = True
+                    xlClassName = ""
                 End If
                 If xlClassName <> (xlDataRow.item("ClassName")) Then
                     ' On a fresh sheet the first class goes in column 3. Each later class moves 3
@@ -1074,6 +1099,20 @@ Public Class CtrlDailyRollSelection : Implements IPrint, IExcelExport
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            If Not IsNothing(workbook) Then
+                Try
+                    workbook.Close(False)
+                Catch
+                End Try
+                NAR(workbook)
+            End If
+            If Not IsNothing(ExcelApp) Then
+                Try
+                    ExcelApp.Quit()
+                Catch
+                End Try
+                NAR(ExcelApp)
+            End If
 
         End Try
     End Sub
