@@ -24,7 +24,7 @@ Public Class CtrlDailyRollSelectionTest
 
         ' The week must be exactly four numeric characters before any query runs, because the
         ' value is placed straight into the YearWeek filter.
-        If Len(txtWeekNo.Text) <> 4 OrElse Not IsNumeric(txtWeekNo.Text) Then
+        If Len(txtWeekNo.Text) <> 4 OrElse Not IsNumeric(txtWeekNo.Text) OrElse Not clsYearWeekDates.ValidateYearWeek(txtWeekNo.Text) Then
             MsgBox("Hey - Dont forget to enter a valid week number.", MsgBoxStyle.OkOnly, "Week Number 1st")
             Exit Sub
         End If
@@ -481,6 +481,7 @@ Public Class CtrlDailyRollSelectionTest
             CPLineCounter = 0
 
         Catch ex As Exception
+            dtReportDataTable = New dsReportsRolls.DailyRollDataTable()
             MsgBox(ex.Message)
 
         End Try
