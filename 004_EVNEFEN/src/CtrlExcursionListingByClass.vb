@@ -44,7 +44,7 @@ Public Class CtrlExcursionListingByClass
 
         ' Print requires exactly four characters before anything else runs, so shorter or longer
         ' week numbers never reach the query builders.
-        If Len(txtWeekNo.Text) <> 4 Then
+        If Len(txtWeekNo.Text) <> 4 OrElse SelectedWeek = "" Then
             MsgBox("Hey - Dont forget to enter a valid week number.", ,
                            "Week Number 1st")
             Exit Sub
@@ -225,7 +225,7 @@ Public Class CtrlExcursionListingByClass
             ssql = " Select concat_ws(' ',Classifications.Name, ' Max-', Classifications.Maximum, DATE_FORMAT(AccountTransactions.Transdate,'%W %D %b %Y')) as GroupName, AccountTransactions.TransDate, AccountTransactions.ExcursionAllocation as Allocation, " _
                  & "concat_ws(' ',Children.Surname, Children.FirstName) as ChildsName, AccountTransactions.EntryType  " _
                  & "FROM (AccountTransactions INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) INNER JOIN Classifications ON AccountTransactions.ExcursionGuid = Classifications.ClassificationsGuid  WHERE AccountTransactions.EntryType = " & 2 & " And " _
-                 & "AccountTransactions.YearWeek = '" & SelectedWeek & "' and AccountTransactions.TransDate In " & sDaysOfWeek & "  And " & sClassWhereClause & " And Children.Visible = True  ORDER BY Classifications.Name, AccountTransactions.TransDate, AccountTransactions.BookingAllocation, Children.Surname, Children.FirstName "
+                 & "AccountTransactions.YearWeek = '" & SelectedWeek & "' and AccountTransactions.TransDate In " & sDaysOfWeek & "  And " & sClassWhereClause & " And Children.Visible = True  ORDER BY Classifications.Name, AccountTransactions.TransDate, AccountTransactions.ExcursionAllocation, Children.Surname, Children.FirstName "
         End If
 
 
