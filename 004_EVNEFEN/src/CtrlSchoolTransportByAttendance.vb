@@ -85,9 +85,9 @@ Public Class CtrlSchoolTransportByAttendance
 
 	Public Sub Print() Implements IPrint.Print
 
-		' Only the length is checked here. The week itself comes from SelectedWeek, which the
+		' The length is checked here along with SelectedWeek, which the
 		' TextChanged handler sets only after the text validates.
-		If Len(txtWeekNo.Text) <> 4 Then
+		If Len(txtWeekNo.Text) <> 4 OrElse String.IsNullOrEmpty(SelectedWeek) Then
 			MsgBox("Hey - Dont forget to enter a valid week number.", MsgBoxStyle.OkOnly, "Week Number 1st")
 			Exit Sub
 		End If
@@ -322,7 +322,7 @@ Public Class CtrlSchoolTransportByAttendance
 
 		rpt.DataDefinition.FormulaFields("CentreName").Text = "'" & clsCentreDetails.CentreName.Replace("'", "''") & "'"
 
-		If dtReportDataTable Is Nothing = False Then
+		If dtReportDataTable Is Nothing = False AndAlso dtReportDataTable.Rows.Count > 0 Then
 			Try
 				Dim frm As New frmReportsViewer(rpt, strReportFormat)
 				frm.ShowDialog()
@@ -330,6 +330,8 @@ Public Class CtrlSchoolTransportByAttendance
 			Catch ex As Exception
 				MsgBox(ex.Message)
 			End Try
+		Else
+			MsgBox("No Bookings Found for Selection", MsgBoxStyle.OkOnly, "Try Another Range")
 		End If
 	End Sub
 
@@ -528,8 +530,8 @@ Public Class CtrlSchoolTransportByAttendance
 			' DayNumber in the transport report.
 			sDayOfWeekNo = Weekday(CDate(rtRow("BookingDate")), FirstDayOfWeek.Monday)
 
-			If currentClassGuid <> New Guid().ToString Then
-				CurrentNumberOfRecordsPrinted = PadItVarMultiplyFactor - (RowCount Mod PadItVarMultiplyFactor)
+			If currentClassGuid <> New Guid().ToString AndAlso (currentClassGuid <> rtRow("ClassGuid").ToString OrElse CurrentBookingDate <> CDate(rtRow("BookingDate"))) Then
+				CurrentNumberOfRecordsPrinted = (PadItVarMultiplyFactor - (RowCount Mod PadItVarMultiplyFactor)) Mod PadItVarMultiplyFactor
 
 				While CurrentNumberOfRecordsPrinted > 0
 
@@ -581,9 +583,9 @@ Public Class CtrlSchoolTransportByAttendance
 		Next
 
 		' Pads the last group up to the next multiple of 33 rows. For example, 40 rows gives 33 -
-		' (40 Mod 33) = 26 filler rows, 66 in all. An exact multiple such as 33 still adds a full
-		' 33.
-		CurrentNumberOfRecordsPrinted = PadItVarMultiplyFactor - (RowCount Mod PadItVarMultiplyFactor)
+		' (40 Mod 33) = 26 filler rows, 66 in all. An exact multiple such as 33, or no rows,
+		' adds none.
+		CurrentNumberOfRecordsPrinted = (PadItVarMultiplyFactor - (RowCount Mod PadItVarMultiplyFactor)) Mod PadItVarMultiplyFactor
 
 		While CurrentNumberOfRecordsPrinted > 0
 
