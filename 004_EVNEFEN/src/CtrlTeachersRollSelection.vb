@@ -53,7 +53,9 @@ Public Class CtrlTeachersRollSelection
         bSaturdaySelected = chkSaturday.Checked
         bSundaySelected = chkSunday.Checked
         SelectedWeek = txtWeekNo.Text
+        dtReportDataTable = Nothing
         CreateReportDataAccount()
+        If dtReportDataTable Is Nothing Then Exit Sub
 
         Dim TheReportToRun As ReportDocument
 
@@ -142,6 +144,10 @@ Public Class CtrlTeachersRollSelection
             For Each selected As DataRowView In lbClasses.SelectedItems
                 If_aryClasses &= "'" & selected("ClassificationsGUID") & "',"
             Next
+            If If_aryClasses = "" Then
+                MsgBox("Please select at least one class")
+                Exit Sub
+            End If
             If_aryClasses = " and ClassGUID in (" & If_aryClasses.TrimEnd(","c) & ")"
             OrderBy_str = " Order by AccountTransactions.TransDate, Classifications.Name, Children.Surname, Children.Firstname"
             If chkByAge.Checked Then
@@ -174,7 +180,7 @@ Public Class CtrlTeachersRollSelection
             If chkByClass.Checked And (ClassGuidCheck <> dr("ClassGuid")) Or
                chkByClass.Checked And Not (RowNo = DayOfWeekNo) Then
                 If ClassGuidCheck <> Guid.Empty.ToString Then
-                    RowsForThisDay = RowsMax - (RowsShown Mod RowsMax)
+                    RowsForThisDay = (RowsMax - (RowsShown Mod RowsMax)) Mod RowsMax
                     While RowsForThisDay > 0
                         drNew = CType(dtReportDataTable.NewRow, dsReportsRolls.DailyRollRow)
 
@@ -236,7 +242,7 @@ Public Class CtrlTeachersRollSelection
             dtReportDataTable.Rows.Add(drCurrentRecord)
         Next
 
-        RowsForThisDay = RowsMax - (RowsShown Mod RowsMax)
+        RowsForThisDay = (RowsMax - (RowsShown Mod RowsMax)) Mod RowsMax
         While RowsForThisDay > 0
             drNew = CType(dtReportDataTable.NewRow, dsReportsRolls.DailyRollRow)
 
