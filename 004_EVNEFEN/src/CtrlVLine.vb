@@ -6,6 +6,5 @@ Public Class CtrlVLine
         MyBase.OnPaint(e)
         ' Draws one black line down the left edge, full height.
         e.Graphics.DrawLine(Pens.Black, 0, 0, 0, Me.Height)
-        e.Dispose()
     End Sub
 End Class
