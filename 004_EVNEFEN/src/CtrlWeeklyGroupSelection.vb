@@ -92,6 +92,11 @@ Public Class CtrlWeeklyGroupSelection
             Exit Sub
         End If
 
+        If SelectedWeek2 = "" Then
+            MsgBox("Hey - Dont forget to enter a valid end week number.", MsgBoxStyle.OkOnly, "Week Number ")
+            Exit Sub
+        End If
+
         CreateReportDataForCheckList()
         CR = New crtWeeklyRollCheckList
         CR.SetDataSource(dtReportDataTable)
@@ -436,7 +441,7 @@ Public Class CtrlWeeklyGroupSelection
         For Each drSource In Source.Rows
             ' Over a range of weeks, all of a child's transactions in one class fold into a single
             ' row. A later week's entry for the same weekday overwrites an earlier one.
-            If ChildLastGUID <> drSource!ChildGuid Then
+            If ChildLastGUID <> drSource!ChildGuid OrElse ClassLastName <> drSource!ClassName & " Weekly Check List" Then
                 If ClassLastName <> drSource!ClassName & " Weekly Check List" Then    ' New class
                     If ClassLastName <> "New" Then  ' new existing class -- fil out
                         dtReportDataTable.Rows.Add(drData)
