@@ -68,9 +68,9 @@ Public Class CtrlWeeklyRollByGroupSelection
             Return
         End If
 
-        ' Only the length is checked here; the query filters on SelectedWeek, which is empty
-        ' unless the text also passed ValidateYearWeek.
-        If Len(txtWeekNo.Text) <> 4 Then
+        ' The query filters on SelectedWeek, which is empty unless the text also passed
+        ' ValidateYearWeek, so both the length and SelectedWeek are checked here.
+        If Len(txtWeekNo.Text) <> 4 OrElse SelectedWeek = "" Then
             MsgBox("Hey - Dont forget to enter a valid week number.", MsgBoxStyle.OkOnly, "Week Number 1st")
             Exit Sub
         End If
@@ -88,6 +88,8 @@ Public Class CtrlWeeklyRollByGroupSelection
 
         ' List format replaces whichever roll layout was picked above.
         If chkListFormat.Checked Then
+            rptDOC.Close()
+            rptDOC.Dispose()
             rptDOC = New crtWeeklyRollListFormat
         End If
 
@@ -129,7 +131,7 @@ Public Class CtrlWeeklyRollByGroupSelection
     ''' </summary>
     Private Sub PrintCheckListOnly()
 
-        If Len(txtWeekNo.Text) <> 4 Then
+        If Len(txtWeekNo.Text) <> 4 OrElse SelectedWeek = "" OrElse SelectedWeek2 = "" Then
             MsgBox("Hey - Dont forget to enter a valid week number.", MsgBoxStyle.OkOnly, "Week Number ")
             Exit Sub
         End If
@@ -175,8 +177,9 @@ Public Class CtrlWeeklyRollByGroupSelection
             End If
 
             DisplayStartDate = DateCheck(GetMondayDateFromYW(txtWeekNo.Text))
-            ' The label runs from the Monday to Monday plus 6 days.
-            lblWeekEndingDate.Text = DisplayStartDate & " - " & DateAdd(DateInterval.Day, 6, DisplayStartDate)
+            ' The label runs from the Monday to the end Monday plus 6 days; in check-list mode with
+            ' a valid second week the end Monday is the second box's.
+            lblWeekEndingDate.Text = DisplayStartDate & " - " & DateAdd(DateInterval.Day, 6, If(chkCheckListOnly.Checked AndAlso SelectedWeek2 <> "", DisplayEndDate, DisplayStartDate))
             SelectedWeek = txtWeekNo.Text
         End If
 
