@@ -19,7 +19,7 @@ Public Class CustomJwtTokenGenerator
 		' immediately.
 		Dim exp As Long = New DateTimeOffset(issuedAt.AddMinutes(15)).ToUnixTimeSeconds()
 
-		Dim rsaNs As RSA = RSA.Create()
+		Using rsaNs As RSA = RSA.Create()
 		' privateKey must be an RSA key in XML form.
 		rsaNs.FromXmlString(privateKey)
 
@@ -28,6 +28,7 @@ Public Class CustomJwtTokenGenerator
 
 		' The work is synchronous and is returned as a completed task.
 		Return Task.FromResult(Of String)(token)
+		End Using
 	End Function
 
 End Class
