@@ -27,22 +27,17 @@ Public MustInherit Class DataTableUtils
             End If
         Next
 
-        Dim fc = ds.Relations(0).ChildKeyConstraint
-        Dim relationFilter As String
+        Dim fc = ds.Relations(0)
 
         ' With child rows, the output has one row per child, and parents with no children are left
         ' out. With no child rows at all, each parent appears once and the child columns are
         ' DBNull.
         If chidTable.Rows.Count > 0 Then
             For Each chidRow As DataRow In chidTable.Rows
-                ' Key values are quoted as text, e.g. ParentId = '5', one clause per relation
-                ' column joined by AND.
-                relationFilter = String.Join(" AND ", fc.Columns.Select(Function(column As DataColumn, index As Integer) $"{fc.RelatedColumns(index).ColumnName} = '{chidRow(column.ColumnName)}'"))
-
-                Dim parentRow = parentTable.Select(relationFilter).FirstOrDefault()
+                Dim parentRow = chidRow.GetParentRow(fc)
                 Dim flattenRow = flatTable.NewRow()
                 For Each column As DataColumn In flatTable.Columns
-                    flattenRow(column.ColumnName) = If(parentTable.Columns.Contains(column.ColumnName), parentRow(column.ColumnName), chidRow(column.ColumnName))
+                    flattenRow(column.ColumnName) = If(parentTable.Columns.Contains(column.ColumnName), If(parentRow Is Nothing, DBNull.Value, parentRow(column.ColumnName)), chidRow(column.ColumnName))
                 Next
                 flatTable.Rows.Add(flattenRow)
             Next
