@@ -46,8 +46,12 @@ Public MustInherit Class DatabaseUtils
                 ' Adding fails if the table already belongs to another DataSet. The Clear
                 ' afterwards detaches it so the caller can reuse the table.
                 dataSet.Tables.Add(dataTable)
-                Dim rowsAffected As Integer = dataAdapter.Update(dataSet)
-                dataSet.Tables.Clear()
+                Dim rowsAffected As Integer
+                Try
+                    rowsAffected = dataAdapter.Update(dataSet)
+                Finally
+                    dataSet.Tables.Clear()
+                End Try
 
                 Return rowsAffected
 
@@ -66,7 +70,7 @@ Public MustInherit Class DatabaseUtils
         If primaryKeyColumns.Any() Then
 
             Dim deleteClause = String.Join(" AND ", (From pkCol In primaryKeyColumns Select $"{pkCol} = @{pkCol}").ToList())
-            dataAdapter.DeleteCommand = New MySqlCommand($"Delete From {tableName} Where {deleteClause}")
+            dataAdapter.DeleteCommand = New MySqlCommand($"Delete From {tableName} Where {deleteClause}", dataAdapter.SelectCommand?.Connection)
             For Each column In primaryKeyColumns
                 dataAdapter.DeleteCommand.Parameters.
                     Add($"@{column}", MySqlDbType.String, 50, column).SourceVersion = DataRowVersion.Original
