@@ -81,6 +81,7 @@ Public Class EziDebitPaymentGateway
     End Function
 
     Public Async Function GetPaymentsAsync(filter As ListPaymentsFilter) As Task(Of GatewayResult(Of IEnumerable(Of Payment))) Implements IPaymentGatewayService.GetPaymentsAsync
+        Try
         Dim startDate = filter.StartDate
         Dim endDate = filter.EndDate
         Dim payments = Await Task.Run(Function() modEziPaymentsV3_5.GetScheduledPayments(startDate.Value, endDate.Value))
@@ -92,6 +93,9 @@ Public Class EziDebitPaymentGateway
         ' re-running Select and MergePayments on every enumeration, which would create new Payment
         ' objects each time.
         Return GatewayResult.Success(paymentsAsDomain.ToList().AsEnumerable())
+        Catch ex As Exception
+            Return GatewayResult.Error(Of IEnumerable(Of Payment))(ex.Message, Nothing)
+        End Try
     End Function
 
     Public Function GetPaymentAsync(filter As GetPaymentFilter) As Task(Of GatewayResult(Of Payment)) Implements IPaymentGatewayService.GetPaymentAsync
