@@ -161,7 +161,6 @@ Public MustInherit Class FamilyStatementReportGenerator
         If mailSubject = "SendToPortal" Then
             pdfPath = Await FamilyStatementReportGenerator.SaveToLocal(familyDetails, yearWeekStart, yearWeekEnd, reportOptionsCreator, "Upload")
             source = pdfPath
-            Await UploadPdfToParentPortal(source)
         Else
             pdfPath = Await FamilyStatementReportGenerator.SaveToLocal(familyDetails, yearWeekStart, yearWeekEnd, reportOptionsCreator, "Email")
 
@@ -202,13 +201,14 @@ Public MustInherit Class FamilyStatementReportGenerator
             If response.IsSuccessStatusCode Then
                 Console.WriteLine("File uploaded successfully.")
             Else
-                ' A non-success status is only written to the console. No exception is raised, so
-                ' callers see the upload task complete normally.
+                ' A non-success status is written to the console and then raised as an exception, so
+                ' callers see the upload task fail.
                 Console.WriteLine("Error uploading file. Status code: " & response.StatusCode)
 
                 ' Read the response content for more details
                 Dim responseBody As String = Await response.Content.ReadAsStringAsync()
                 Console.WriteLine("Response content: " & responseBody)
+                response.EnsureSuccessStatusCode()
 
 
             End If
