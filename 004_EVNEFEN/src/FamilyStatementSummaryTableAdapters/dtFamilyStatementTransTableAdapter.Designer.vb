@@ -192,7 +192,7 @@ Namespace FamilyStatementSummaryTableAdapters
                 "GuardiansTitle & ' ' & Families.GuardiansFirstName & ' ' & Families.GuardiansSurn"& _ 
                 "ame AS InvoiceTo, Classifications.Name & ' ' & Classifications.Text1 & ' ' & Clas"& _ 
                 "sifications.Text2 AS Address2, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Classifications.Name AS Suburb, "& _ 
-                "Classifications.Text1 AS State, Classifications.Text1 AS PostCode, Transactions.Se"& _ 
+                "Classifications.Text1 AS State, Classifications.Text2 AS PostCode, Transactions.Se"& _ 
                 "ssionName, Children.Surname & ' ' & Children.FirstName AS ChildsName, Transaction"& _ 
                 "s.YearWeek, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         Transactions.TransDate, Transactions.Hours, T"& _ 
                 "ransactions.HoursBefore, Transactions.HoursAfter, Transactions.HoursVac, Transacti"& _ 
