@@ -4,7 +4,7 @@ Public Class IdRetriever
     Public Conn As MySqlConnection
     Sub OnRowUpdated(ByVal sender As Object, ByVal args As OleDbRowUpdatedEventArgs)
         Dim lastId As Integer = 0
-        Dim cmdGetIdentity As New MySqlCommand("SELECT @@IDENTITY", Conn)
+        Dim cmdGetIdentity As New OleDbCommand("SELECT @@IDENTITY", args.Command.Connection)
 
         ' Only inserts get a new id written back to the row's ID column; updates and deletes leave
         ' the row unchanged.
