@@ -155,7 +155,7 @@ Public Class ImmunisationReport
                 '=== KM3 or earlier
 
                 strCommand = " SELECT DISTINCT concat_ws(' ',Surname, Firstname) AS ChildName, " &
-                                              "Children.ID, " &
+                                              "Children.ChildrenGuid, " &
                                               "Children.DOB,  " &
                                               "Children.Visible, " &
                                               "Children.ImmNotes,  " &
@@ -213,7 +213,7 @@ Public Class ImmunisationReport
             ' Each child must join to a Families row. With none, FirstOrDefault gives Nothing and
             ' the column lookup throws.
             Str1 = String.Format("Ph:({0})", dtFamilies.Select().FirstOrDefault()("GuardiansMobilePhone").ToString)
-            If Str1.Length < 3 Then
+            If dtFamilies.Select().FirstOrDefault()("GuardiansMobilePhone").ToString.Trim.Length = 0 Then
                 Str1 = String.Format("Ph:({0})", dtFamilies.Select().FirstOrDefault()("GuardiansHomePhone").ToString)
             End If
             ' Guardian name and phone, shown after the child's name on every report row for this
@@ -283,13 +283,11 @@ Public Class ImmunisationReport
                                         dtrowR(AgeColumn) = drowR("ImmunisationStatus")
                                     Else
                                         Try
-                                            ' CDbl treats the heading as a plain number of months.
-                                            ' A heading such as "4 Years" fails to convert, the
-                                            ' exception is swallowed and the cell stays blank
-                                            ' rather than "No". The test is strictly greater, so a
+                                            ' CalcHeadingAgeInMonths reads the heading as months.
+                                            ' The test is strictly greater, so a
                                             ' child exactly at the heading age is not overdue
                                             ' here, while the reminder check below uses <=.
-                                            If intChildAgeInMonths > CDbl(AgeHeading) Then
+                                            If intChildAgeInMonths > CalcHeadingAgeInMonths(AgeHeading) Then
                                                 dtrowR(AgeColumn) = "No"
                                             End If
                                         Catch ex As Exception
@@ -642,19 +640,22 @@ nextbit11:
 
         End If
 
+        rptReport.Close()
+        rptReport.Dispose()
+
     End Sub
 
     ''' <summary>
-    ''' Builds the display text from the absolute year difference and absolute month difference,
-    ''' ignoring days. Str adds a leading space to each number, so born in March and shown in June
+    ''' Builds the display text from the whole months between the two dates, split into years and
+    ''' months, ignoring days. Str adds a leading space to each number, so born in March and shown in June
     ''' two years later gives "( 2Yrs  3M)".
     ''' </summary>
     Private Function DisplayNoOfMonths(ByVal inDate As Date) As String
         Dim d1 As New Date(inDate.Year, inDate.Month, inDate.Day)
         Dim d2 As New Date(Today.Year, Today.Month, Today.Day)
-        Dim Yrs As Integer = Math.Abs(d2.Year - d1.Year)
-        Dim TotalMos As Integer = Yrs * 12 + Math.Abs(d2.Month - d1.Month)
-        DisplayNoOfMonths = "(" & Str(Yrs) & "Yrs " & Str(Math.Abs(d2.Month - d1.Month)) & "M)"
+        Dim TotalMos As Integer = (d2.Year - d1.Year) * 12 + d2.Month - d1.Month
+        Dim Yrs As Integer = TotalMos \ 12
+        DisplayNoOfMonths = "(" & Str(Yrs) & "Yrs " & Str(TotalMos Mod 12) & "M)"
 
     End Function
 
