@@ -12,6 +12,7 @@ Public Class KioskBookingListProvider
     Dim authToken As String
     Dim lastChangesLogId As Long
     Shared settingsHandlerAdded As Boolean = False
+    Shared activeProvider As KioskBookingListProvider
 
     ''' <summary>
     ''' The server is chosen from the training-mode setting, replacing the default client created by
@@ -20,9 +21,17 @@ Public Class KioskBookingListProvider
     Public Sub New()
         kioskClient = New AdminApiClient(If(My.Settings.KM_KioskTrainingModeActivated,
             "https://admin-testing.kiosk.example", "https://admin.kiosk.example"))
-        ' Each settings save rebuilds the client, so switching training mode changes the server
-        ' without restarting.
-        AddHandler My.Settings.SettingsSaving, AddressOf OnSettingsSaving
+        ' Each settings save rebuilds the client of the most recently created provider, so switching
+        ' training mode changes the server without restarting.
+        activeProvider = Me
+        If Not settingsHandlerAdded Then
+            AddHandler My.Settings.SettingsSaving, AddressOf OnSharedSettingsSaving
+            settingsHandlerAdded = True
+        End If
+    End Sub
+
+    Private Shared Sub OnSharedSettingsSaving()
+        activeProvider?.OnSettingsSaving()
     End Sub
 
     Public ReadOnly Property BackgroundColor As Color Implements IBookingListFormProvider.BackgroundColor
