@@ -21,7 +21,7 @@ Public Class Http
         ' A slash is always inserted, so baseUrl should not end with one and url should not start
         ' with one.
         Dim fullUrl As String = $"{baseUrl}/{url}"
-        Dim client As HttpClient = New HttpClient()
+        Using client As HttpClient = New HttpClient()
 
         If apiToken IsNot Nothing Then
             client.AddAuthorizationHeader(apiToken)
@@ -42,6 +42,8 @@ Public Class Http
             Case Else
                 respoonse = Await client.PostAsync(fullUrl, content)
         End Select
+
+        Using respoonse
 
         If respoonse.IsSuccessStatusCode Then
 
@@ -68,6 +70,8 @@ Public Class Http
             End Select
         End If
 
+        End Using
+        End Using
     End Function
 
 
