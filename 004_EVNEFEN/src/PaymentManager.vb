@@ -152,6 +152,8 @@ Public Class PaymentManager : Implements IDisposable
     ''' must run after it.
     ''' </summary>
     Private Sub InitializeConnection()
+        mTransaction?.Dispose()
+        mConnection?.Dispose()
         mConnection = New MySqlConnection(gblConnectionString)
         mConnection.Open()
         mTransaction = mConnection.BeginTransaction()
@@ -294,9 +296,9 @@ Public Class PaymentManager : Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Try
-            ' A committed or rolled-back transaction has no connection, so this commits only work
+            ' A committed or rolled-back transaction has no connection, so this rolls back only work
             ' still pending when the manager is disposed.
-            If mTransaction?.Connection IsNot Nothing Then mTransaction.Commit()
+            If mTransaction?.Connection IsNot Nothing Then mTransaction.Rollback()
             If mConnection IsNot Nothing AndAlso mConnection.State = ConnectionState.Open Then mConnection.Close()
             mTransaction?.Dispose()
             mConnection?.Dispose()
