@@ -110,7 +110,7 @@ Public Class ReceiptandRefunds
         ' Formula text is wrapped in single quotes so Crystal reads each value as a string
         ' constant.
         rptReport.DataDefinition.FormulaFields("txtReceiptNo").Text = "'" & ReceiptNo & "'"
-        rptReport.DataDefinition.FormulaFields("Suburb").Text = "'" & Suburb & "'"
+        rptReport.DataDefinition.FormulaFields("Suburb").Text = "'" & Suburb.Replace("'", "''") & "'"
         rptReport.DataDefinition.FormulaFields("RegCareNo").Text = "'ServiceID: " & clsCentreDetails.CCSServiceID & "'"
         rptReport.DataDefinition.FormulaFields("CentreABN2").Text = "'ABN:      " & clsCentreDetails.CentreABN & "'"
         Dim dtFamily As DataTable
@@ -163,6 +163,8 @@ Public Class ReceiptandRefunds
                 MsgBox(ex.Message, , "Partner Email Failed")
             End Try
         End If
+        rptReport.Close()
+        rptReport.Dispose()
 
     End Sub
     ''' <summary>
