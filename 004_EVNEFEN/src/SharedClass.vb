@@ -49,7 +49,7 @@ Public Class CachedcrtBookingsWithGuardian
     ''' Each report keeps its own database logon rather than sharing one.
     ''' </summary>
     Public Overridable Property ShareDBLogonInfo() As Boolean _
-    Implements CrystalDecisions.ReportSource.IReportSource.ShareDBLogonInfo
+    Implements CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
         Get
             Return False
         End Get
@@ -100,7 +100,7 @@ Public Class CachedcrtBookings
     End Property
 
     Public Overridable Property ShareDBLogonInfo() As Boolean _
-    Implements CrystalDecisions.ReportSource.IReportSource.ShareDBLogonInfo
+    Implements CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
         Get
             Return False
         End Get
