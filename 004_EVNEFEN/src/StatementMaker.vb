@@ -27,6 +27,7 @@ Public Class StatementMaker
     Private mShowBond As Boolean
     Private mShowClass As Boolean
     Private mEmailErrors As Boolean
+    Private mExportSucceeded As Boolean
 
     Public Property EnvelopLayout() As Boolean
         Get
@@ -342,11 +343,11 @@ Public Class StatementMaker
             SignatoryTitle = "Authorized Signature"
         End If
         ' Wrapped in single quotes so Crystal reads the formula as a string literal.
-        Rpt.DataDefinition.FormulaFields("SignatureTitle").Text = "'" + SignatoryTitle + "'"
+        Rpt.DataDefinition.FormulaFields("SignatureTitle").Text = "'" + Replace(SignatoryTitle, "'", "''") + "'"
 
 
         ''Add the family statement messge
-        Rpt.DataDefinition.FormulaFields("FamilyStatement").Text = "'" + Me.FamilyStatementHeader + "'"
+        Rpt.DataDefinition.FormulaFields("FamilyStatement").Text = "'" + Replace(Me.FamilyStatementHeader, "'", "''") + "'"
 
     End Sub
 
@@ -1159,9 +1160,11 @@ Public Class StatementMaker
             .FormatOptions = formatOpts
         End With
 
-        ' An export failure only shows a message. Print still goes on to email the path.
+        ' An export failure shows a message, and Print then skips emailing that file.
+        mExportSucceeded = False
         Try
             Rpt.Export()
+            mExportSucceeded = True
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -1234,7 +1237,7 @@ Public Class StatementMaker
                             ' share surname and first name get the same path.
                             strPDFPath = FolderToSave & GetFileName()
                             PrintReport(strPDFPath)
-                            If ExportOption = "ToEmail" Then
+                            If ExportOption = "ToEmail" AndAlso mExportSucceeded Then
 
                                 Dim theEmail As String
 
@@ -1271,6 +1274,7 @@ Public Class StatementMaker
 
                                 Catch ex As Exception
                                     EmailErrorsFlag = True
+                                    mEmailErrors = True
                                     Dim DataRows() As DataRow
                                     DataRows = FamiliesTable.Select("ID = " & dr("SelectedID"))
                                     If DataRows.Length = 1 Then
@@ -1278,7 +1282,6 @@ Public Class StatementMaker
                                         ' otherwise the outer message.
                                         If ex.InnerException IsNot Nothing Then
                                             DataRows(0)("Message") = ex.InnerException.Message
-                                            mEmailErrors = True
                                         Else
                                             DataRows(0)("Message") = ex.Message
                                         End If
