@@ -141,9 +141,9 @@ Public Class StatementMakerSummary
 
 
         ' The text is wrapped in single quotes so Crystal reads the formula as a string literal.
-        Rpt.DataDefinition.FormulaFields.Item("SignatureTitle").Text = "'" & SignatoryText & "'"
+        Rpt.DataDefinition.FormulaFields.Item("SignatureTitle").Text = "'" & SignatoryText.Replace("'", "''") & "'"
 
-        Rpt.DataDefinition.FormulaFields.Item("FamilyStatement").Text = "'" & FamilyStatementHeader & "'"
+        Rpt.DataDefinition.FormulaFields.Item("FamilyStatement").Text = "'" & Replace(FamilyStatementHeader, "'", "''") & "'"
 
     End Sub
 
@@ -620,13 +620,16 @@ Public Class StatementMakerSummary
                 Dim Fees As Decimal = 0
                 Dim HoursFees As Decimal = 0
 
-                ' In the by-family path only Amount counts as the fee; ExcursionCost is not added.
+                ' In the by-family path the fee is Amount plus ExcursionCost when ExcursionCost is present.
                 ' There is no per-row Try here, so a conversion error jumps to the outer Catch and
                 ' ends the whole pass.
                 If IsDBNull(a.Row.Item("Amount")) Then
                     Fees = 0
                 Else
                     Fees = DecCheck(CurrentRecord.Amount)
+                    If Not IsDBNull(a.Row.Item("ExcursionCost")) Then
+                        Fees += DecCheck(CurrentRecord.ExcursionCost)
+                    End If
                 End If
 
                 If IsDBNull(a.Row.Item("Hours")) Then
@@ -642,10 +645,9 @@ Public Class StatementMakerSummary
                         SummaryRecord.CCB += Fees
                         BalanceS -= Fees
                         SummaryRecord.Total -= Fees
-                    ' Only EntryType 2 is handled here. EntryType 15 rows still open a week row
-                    ' but add no fees, hours or absences in this path. The ShowClass lookup above
-                    ' still looks at EntryType 15.
-                    Case 2
+                    ' EntryType 2 and 15 both add fees, hours and absences in this path. The
+                    ' ShowClass lookup above also looks at EntryType 15.
+                    Case 2, 15
 
                         SummaryRecord.Fees += Fees
                         SummaryRecord.Hours += HoursFees
