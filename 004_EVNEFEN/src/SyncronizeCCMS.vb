@@ -1160,23 +1160,22 @@ Youcantgoforward:
                             Dim strSQL As String
                             Dim ChildId As Long
                             ' Only Processed, Processing and Submitted attendances pass their ID
-                            ' on. For any other status the ID is empty, so the child lookup below
-                            ' finds nothing.
+                            ' on. For any other status the ID is empty, so the summary link below
+                            ' is cleared.
                             If strStatus = "Processed" Or strStatus = "Processing" Or strStatus = "Submitted" Then
                                 strNewAttendanceID = dbNullCheck(QueryOutput.ListOfAttendances(x).FaCSIAAttendanceId)
                             Else
                                 strNewAttendanceID = ""
                             End If
                             ' get the child ID
-                            strSQL = "SELECT CCMSEnrolments.ChildID FROM (CCMSAttendance INNER JOIN CCMSEnrolments ON CCMSAttendance.FaCSIAEnrolmentID = CCMSEnrolments.FaCSIAEnrolmentID) INNER JOIN Children ON CCMSEnrolments.ChildID = Children.ID " &
-                                " Where CCMSAttendance.FaCSIAAttendanceID = @AttendanceID "
+                            strSQL = "SELECT CCMSEnrolments.ChildID FROM CCMSEnrolments INNER JOIN Children ON CCMSEnrolments.ChildID = Children.ID " &
+                                " Where CCMSEnrolments.FaCSIAEnrolmentID = @EnrolmentID "
 
-                            ' The child is looked up through the live CCMSAttendance table, not
-                            ' CCMSAttendanceTemp. An attendance first seen in this run reaches the
-                            ' live table only later, in UpdateAttendances, so this lookup finds no
-                            ' row for it. When no row is found, ChildId becomes 0 and the
+                            ' The child is looked up through the attendance's enrolment, so an
+                            ' attendance first seen in this run, or one of any status, finds its
+                            ' child. When no row is found, ChildId becomes 0 and the
                             ' CCBSummary update below matches no child.
-                            ChildId = GetScalar(strSQL, "@AttendanceID", AsText(strNewAttendanceID))
+                            ChildId = NumCheck(GetScalar(strSQL, "@EnrolmentID", AsText(QueryOutput.ListOfAttendances(x).FaCSIAEnrolmentId)))
 
                             Dim sExtra As String = ""
                             ' Percentage and part-time loading are written only when
@@ -1213,7 +1212,7 @@ Youcantgoforward:
                                     ApprovalType = ""
                             End Select
                             If ApprovalType > "" Then
-                                ' A failed summary update is ignored, and the attendance is still
+                                ' A failed summary update is shown, and the attendance is still
                                 ' processed.
                                 Try
                                     Dim cmd_01 As New MySqlCommand(strSQL, New MySqlConnection(gblConnectionString))
@@ -1227,7 +1226,7 @@ Youcantgoforward:
                                     cmd_01.Connection.Dispose()
                                     cmd_01.Dispose()
                                 Catch ex As Exception
-
+                                    MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Updating CCB Summary " & x)
                                 End Try
                             End If
                             ' Download Sessions
@@ -1426,7 +1425,7 @@ Youcantgoforward:
 
                 Dim x As Integer
 
-                Dim connn As New MySqlConnection(gblConnectionString)
+                Using connn As New MySqlConnection(gblConnectionString)
                 connn.Open()
 
                 Dim dataAdapt As New MySqlDataAdapter("Select * From CCMSPayments", connn)
@@ -1455,7 +1454,7 @@ Youcantgoforward:
                                 Dim bResult = cmdCount.ExecuteScalar()
 
                                 ' One stored copy gets its clearing number and paid date updated.
-                                ' Several copies are all deleted and not reinserted in this pass.
+                                ' Several copies are all deleted and the payment is inserted again.
                                 ' None means the payment is inserted.
                                 If Not IsDBNull(bResult) AndAlso CInt(bResult) = 1 Then  'Record exists- need to update
 
@@ -1481,7 +1480,8 @@ Youcantgoforward:
                                         cmdDelete.ExecuteNonQuery()
                                     End Using
 
-                                Else
+                                End If
+                                If IsDBNull(bResult) OrElse CInt(bResult) <> 1 Then
                                     Dim dr As DataRow
                                     dr = dt.NewRow
 
@@ -1542,12 +1542,14 @@ Youcantgoforward:
 
                         Catch ex As Exception
 
-                            ' An error inside a page is shown, and paging continues.
+                            ' An error inside a page is shown, and the download stops.
                             MsgBox(ex.Message & " " & ex.Source, MsgBoxStyle.OkOnly)
+                            Throw
                         End Try
 
                         dt.Dispose()
                     End Using
+                End Using
                 End Using
 
             Catch ex As Exception
@@ -1657,7 +1659,7 @@ Youcantgoforward:
     Private Sub UpdateAccounts(fromYW As String, toYW As String)
 
         'Check that yearweek is not last week or any week after that
-        If clsYearWeekDates.GetYWFromDate(Today) <= fromYW OrElse clsYearWeekDates.GetYWFromDate(Today) <= fromYW Then
+        If clsYearWeekDates.GetYWFromDate(Today) <= fromYW OrElse clsYearWeekDates.GetYWFromDate(Today) <= toYW Then
             Throw New Exception("Invalid year week. You cannot download payment for current or future week.")
         End If
 
