@@ -6,9 +6,9 @@ Public MustInherit Class Utils
     End Sub
 
     Public Shared Function Truncate(value As Decimal, Optional decimalDigits As Integer = 2) As Decimal
-        Dim power = Math.Pow(10, decimalDigits)
-        ' Works through Double and cuts toward zero. 1.239 gives 123.9, then 123, then 1.23.
-        Return CDec(Math.Truncate(CDbl(value) * power) / power)
+        Dim power As Decimal = CDec(Math.Pow(10, decimalDigits))
+        ' Works in Decimal and cuts toward zero. 1.239 gives 123.9, then 123, then 1.23.
+        Return Math.Truncate(value * power) / power
     End Function
 
     Public Shared Function RemoveSpecialCharacters(input As String) As String
