@@ -131,6 +131,7 @@ Public Module Vars
     End Function
 
     Public Function GetSuburbRowByName(ByVal suburb As String) As DataRow
+        If dsSuburb Is Nothing Then GetSuburbList()
         Return GetSuburbRowByName(suburb, dsSuburb.Tables("Suburbs"))
     End Function
 
@@ -148,6 +149,7 @@ Public Module Vars
     End Function
 
     Public Function GetSuburbID(ByVal suburb As String, ByVal [state] As String, ByVal postcode As String) As Integer
+        If dsSuburb Is Nothing Then GetSuburbList()
         Return GetSuburbID(suburb, [state], postcode, dsSuburb, "Suburbs")
     End Function
 
@@ -189,7 +191,7 @@ Public Module Vars
 
 
     Public Function GetReligionID(ByVal religion As String) As String
-        Return GetReligionID(religion, dsReligion, "Religions")
+        Return GetReligionID(religion, GetReligionList(), "Religions")
     End Function
 
     Public Function GetReligionID(ByVal religion As String, ByVal ds As DataSet, ByVal tableName As String) As String
@@ -237,7 +239,7 @@ Public Module Vars
 
     Public Function IsUnique(ByVal tableName As String, ByVal fldName As String, ByVal value As String) As Boolean
         Dim dt As New DataTable()
-        dt = gblDBConnector.GetDataTable(String.Format("select {0} from {1} where {0} = {2}", fldName, tableName, value))
+        dt = gblDBConnector.GetDataTable(String.Format("select {0} from {1} where {0} = '{2}'", fldName, tableName, Replace(Replace(value, "\", "\\"), "'", "''")))
         Return dt Is Nothing OrElse dt.Rows.Count = 0
     End Function
 
