@@ -411,15 +411,15 @@ Public Class clsAccountGenerator
         richiesta.StartWeek = tempStartWeek
         richiesta.EndWeek = clsYearWeekDates.AddToYW(tempStartWeek, pageSize)
 
-        ' Weeks after 27 start a block at week 27 of the same year. Weeks up to and including 27
+        ' Weeks from 27 on start a block at week 27 of the same year. Weeks up to and including 26
         ' fall in the block that starts at week 27 of the year before. For example, a start week
         ' of 1930 gives a FinancialStartWeek of "1927".
-        If Mid(richiesta.StartWeek, 3, 2) > "27" Then
+        If Mid(richiesta.StartWeek, 3, 2) >= "27" Then
             richiesta.FinancialStartWeek = Mid(tempStartWeek, 1, 2) & "27"
-            richiesta.FinancialEndWeek = Str(Int(CDbl(Mid(tempStartWeek, 1, 2)) + 1)) & "26"
+            richiesta.FinancialEndWeek = Format(Int(CDbl(Mid(tempStartWeek, 1, 2)) + 1), "00") & "26"
         Else
-            richiesta.FinancialStartWeek = Str(Int(CDbl(Mid(tempStartWeek, 1, 2)) - 1)) & "27"
-            richiesta.FinancialEndWeek = Str(Mid(tempStartWeek, 1, 2)) & "26"
+            richiesta.FinancialStartWeek = Format(Int(CDbl(Mid(tempStartWeek, 1, 2)) - 1), "00") & "27"
+            richiesta.FinancialEndWeek = Mid(tempStartWeek, 1, 2) & "26"
         End If
         Return richiesta
     End Function
