@@ -275,8 +275,8 @@ Public Class clsCentreDetails
             End If
             Exit Function
         End Try
-        ' These reads sit outside any Try, so an error reading these columns propagates to the
-        ' caller instead of returning False.
+        ' An error reading these columns closes the connection and still propagates to the caller.
+        Try
         ShowCCSToolbar = BoolCheck(rsCentre("ShowCCSToolbar"))
         EstimateCCS = BoolCheck(rsCentre("EstimateCCS"))
         CCMSPassword = dbNullCheck(rsCentre("CCMSPassword"))
@@ -296,6 +296,14 @@ Public Class clsCentreDetails
         EnableInclusionSupport = BoolCheck(rsCentre("EnableInclusionSupport"))
         SupportExpiryDate = DateCheck(rsCentre("SupportExpiryDate"))
         CentreName = dbNullCheck(rsCentre("Name"))
+        Catch ex As Exception
+            rsCentre.Close()
+            If Not conn Is Nothing Then
+                conn.Close()
+                conn = Nothing
+            End If
+            Throw
+        End Try
         Try
             ' Interpolation turns DBNull into "", so a null or empty column leaves ServiceType and
             ' CCSServiceID unchanged.
