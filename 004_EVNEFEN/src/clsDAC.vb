@@ -46,7 +46,7 @@ Public Class clsDAC
                 '    
                 .ExecuteNonQuery()
             End With
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         ' oComm still holds the command created at the top of this call, so this closes the
@@ -89,7 +89,7 @@ Public Class clsDAC
                 '    
                 .ExecuteNonQuery()
             End With
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -134,7 +134,7 @@ Public Class clsDAC
                 '    
                 .ExecuteNonQuery()
             End With
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -173,7 +173,7 @@ Public Class clsDAC
                 ' fails on the first row.
                 cb.Items.Add(oRead(ReturnVal).ToString)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -206,7 +206,7 @@ Public Class clsDAC
             Do While oRead.Read()
                 cb.Items.Add(oRead(ReturnVal).ToString)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -244,7 +244,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -292,7 +292,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -333,7 +333,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -378,7 +378,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -425,7 +425,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -469,7 +469,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -520,7 +520,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -565,7 +565,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -610,7 +610,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -657,7 +657,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -708,7 +708,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -761,7 +761,8 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
+            MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
     End Function
@@ -817,7 +818,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -877,7 +878,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -938,7 +939,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -1002,7 +1003,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
@@ -1068,7 +1069,7 @@ Public Class clsDAC
                 '
                 lv.Items.Add(li)
             Loop
-        Catch slqex As OleDb.OleDbException
+        Catch slqex As MySqlException
             MsgBox(slqex.ErrorCode & " " & slqex.Message)
         End Try
         oComm.Connection.Close()
