@@ -39,15 +39,15 @@ Public Class DateRanges
     End Sub
     Private Function Subtract(ByVal main As DateRange, ByVal curr As DateRange) As System.Collections.ArrayList
         Dim rslt As New System.Collections.ArrayList
-        If main.StartDate < curr.StartDate AndAlso _
+        If main.StartDate <= curr.StartDate AndAlso _
            main.EndDate > curr.StartDate AndAlso _
-           main.EndDate > curr.EndDate Then
-            ' Main strictly covers curr: a zero-length range at curr's start remains, adding no
+           main.EndDate >= curr.EndDate Then
+            ' Main covers curr: a zero-length range at curr's start remains, adding no
             ' hours.
             Dim dtr As New DateRange(curr.StartDate, curr.StartDate, curr.StartDate)
             rslt.Add(dtr)
             Return rslt
-        ElseIf main.StartDate < curr.StartDate AndAlso _
+        ElseIf main.StartDate <= curr.StartDate AndAlso _
            main.EndDate > curr.StartDate AndAlso _
            main.EndDate < curr.EndDate Then
             ' Main overlaps curr's start: keep the part after main ends.
