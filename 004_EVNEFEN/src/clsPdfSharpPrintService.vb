@@ -67,7 +67,7 @@ Public Class PdfSharpPrintDocument
         ' Clamps the requested range to the rendered pages. For example, FromPage 0 becomes 1, and
         ' ToPage 10 on a 3-page document becomes 3.
         fromPage = If(printerSettings.FromPage < 1, 1, printerSettings.FromPage)
-        toPage = If(printerSettings.ToPage > mRender.PageCount, mRender.PageCount, printerSettings.ToPage)
+        toPage = If(printerSettings.ToPage < 1 OrElse printerSettings.ToPage > mRender.PageCount, mRender.PageCount, printerSettings.ToPage)
         currentPage = fromPage
 
         Dim printDoc = New PrintDocument
