@@ -24,13 +24,15 @@ Public Class clsRubishBinRoutines
 
             Dim ChildID As Long = 0
             Cn.Open()
+            Using Cn2 As MySqlConnection = Vars.gblDBConnector.GetDBConnection()
+            Cn2.Open()
 
             Dim Dr As MySqlDataReader
             Dim Dr2 As MySqlDataReader
             Dr = Vars.gblDBConnector.GetDataReader(sSQL, Cn)
             Do While Dr.Read
                 ChildID = Dr("ID")
-                Dr2 = Vars.gblDBConnector.GetDataReader("Select * from CCMSEnrolments Where ChildID = " & ChildID & " Order By StartDate ", Cn)
+                Dr2 = Vars.gblDBConnector.GetDataReader("Select * from CCMSEnrolments Where ChildID = " & ChildID & " Order By StartDate ", Cn2)
                 Do While Dr2.Read()
                     If Dr2("Status") <> "Cancelled" Then
                         ' An end date that is blank, Date.MinValue or before 1900 is treated as
@@ -43,7 +45,9 @@ Public Class clsRubishBinRoutines
                         End If
                     End If
                 Loop
+                Dr2.Close()
             Loop
+            End Using
 
         End Using
         Return ChildrenFound
