@@ -112,18 +112,8 @@ Public Class clsSMSManager
         '
         ' renew the Admin and Kiosk token and refresh the auth tokens...
         '
-        adminClient = New AdminApiClient("https://admin.smsportal.example")
         Try
-            '
-            ' call the Admin authenticate
-            '
-            Await LoadAdminToken()
-            Dim KioskToken As String = Await adminClient.KioskAuthenticate()
-            Dim valLoginSettings = Await adminClient.FetchKioskSettingsAsync(KioskToken, clsCentreDetails.CentreGUID)
-            KioskUserName = String.Format("{0}", valLoginSettings("userName"))
-            KioskPassword = String.Format("{0}", valLoginSettings("password"))
-            KioskPinNumber = String.Format("{0}", valLoginSettings("settingsPinNumber"))
-
+            Await FetchKioskSettingsAsync()
         Catch ex As Exception
 
         End Try
@@ -131,11 +121,26 @@ Public Class clsSMSManager
 
     End Sub
 
+    Private Async Function FetchKioskSettingsAsync() As Task
+        adminClient = New AdminApiClient("https://admin.smsportal.example")
+        '
+        ' call the Admin authenticate
+        '
+        Await LoadAdminToken()
+        Dim KioskToken As String = Await adminClient.KioskAuthenticate()
+        Dim valLoginSettings = Await adminClient.FetchKioskSettingsAsync(KioskToken, clsCentreDetails.CentreGUID)
+        KioskUserName = String.Format("{0}", valLoginSettings("userName"))
+        KioskPassword = String.Format("{0}", valLoginSettings("password"))
+        KioskPinNumber = String.Format("{0}", valLoginSettings("settingsPinNumber"))
+    End Function
+
     Public Async Sub AddCentreDetails()
+        Dim KioskSettingsLoaded As Boolean = False
         Try
-            RefreshSettings()
+            Await FetchKioskSettingsAsync()
+            KioskSettingsLoaded = True
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            ' A centre without the kiosk add-on is refused here. Its kiosk fields are left as they are.
         End Try
         Try
             Dim s = Vars.gblDBConnector.GetSQLValue("Select Useroption1 From UserDefaults Where UserCurrentLocation = 'WebLoginDetails' ")
@@ -160,9 +165,11 @@ Public Class clsSMSManager
                             dr2("Postcode") = clsCentreDetails.PostCode
                             dr2("LastLogin") = Today
                             dr2("ConnectionString") = gblConnectionString
-                            dr2("KioskUsername") = KioskUserName
-                            dr2("KioskPassword") = KioskPassword
-                            dr2("KioskPinNumber") = KioskPinNumber
+                            If KioskSettingsLoaded Then
+                                dr2("KioskUsername") = KioskUserName
+                                dr2("KioskPassword") = KioskPassword
+                                dr2("KioskPinNumber") = KioskPinNumber
+                            End If
                             dr2("KioskExpiryDate") = clsCentreDetails.KioskExpiryDate
                             dr2("SupportExpiryDate") = clsCentreDetails.SupportExpiryDate
                             dt2.Rows.Add(dr2)
@@ -187,9 +194,11 @@ Public Class clsSMSManager
                                 .Item("DatabaseName") = Vars.gblXMLDB.DatabaseName
                                 .Item("YearWeek") = clsCentreDetails.CentreYearWeek
                                 .Item("ServiceID") = clsCentreDetails.CCSServiceID
-                                .Item("KioskUsername") = KioskUserName
-                                .Item("KioskPassword") = KioskPassword
-                                .Item("KioskPinNumber") = KioskPinNumber
+                                If KioskSettingsLoaded Then
+                                    .Item("KioskUsername") = KioskUserName
+                                    .Item("KioskPassword") = KioskPassword
+                                    .Item("KioskPinNumber") = KioskPinNumber
+                                End If
                                 .Item("KioskExpiryDate") = clsCentreDetails.KioskExpiryDate
                                 .Item("SupportExpiryDate") = clsCentreDetails.SupportExpiryDate
                                 Dim OtherDetails As String = clsCentreDetails.KMLoginFullName
