@@ -90,10 +90,6 @@ Public Class clsTransportRoutines
         If pageNo <> 0 Then
             startWeek = clsYearWeekDates.AddToYW(startWeek, pageSize * pageNo)
         End If
-        If startWeek > 2020 Then
-            startWeek = 2020
-        End If
-
         endWeek = clsYearWeekDates.AddToYW(startWeek, pageSize)
 
         transPage.StartWeek = startWeek
