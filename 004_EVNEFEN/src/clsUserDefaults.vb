@@ -165,17 +165,17 @@ Public Class clsUserDefaults
             'Set return value
             InsertDefault = True
 
+        Catch ex As Exception
+            InsertDefault = False
+        Finally
             'Close objects
             myMySqlCommand.Dispose()
             myMySqlConnection.Dispose()
-
-        Catch ex As Exception
-            InsertDefault = False
         End Try
     End Function
 
     ''' <summary>
-    ''' Writes all seven options back to every row with this location. There is no Try block, so
+    ''' Writes all seven options back to every row with this location. There is no Catch block, so
     ''' connection and SQL errors reach the caller. It returns True even when no row matched.
     ''' </summary>
     Public Function UpdateDefault() As Boolean
@@ -197,6 +197,7 @@ Public Class clsUserDefaults
                                 "Where UserCurrentLocation = @UserCurrentLocation "
 
 
+        Try
         'Open database connection
         myMySqlConnection.Open()
 
@@ -225,9 +226,11 @@ Public Class clsUserDefaults
         'Set return value
         UpdateDefault = True
 
+        Finally
         'Close objects
         myMySqlCommand.Dispose()
         myMySqlConnection.Dispose()
+        End Try
 
     End Function
 
