@@ -472,7 +472,7 @@ Public Class clsYearWeekDates
                 flag = False
             End If
             ' Len(Nothing) is 0, so a null code is rejected.
-            If Len(inYearWeek) = 0 Then
+            If Len(inYearWeek) < 4 Then
                 flag = False
             End If
         End If
@@ -569,9 +569,9 @@ Public Class clsYearWeekDates
         End If
 
         Dim startDate = GetMondayDateFromYW(inYearWeek)
-        ' The end is Friday, or Saturday when includeWeekEnd is set. For example, "2410" gives
+        ' The end is Friday, or Sunday when includeWeekEnd is set. For example, "2410" gives
         ' "04/03/2024 - 08/03/2024".
-        Dim endDate = startDate.AddDays(If(includeWeekEnd, 5, 4))
+        Dim endDate = startDate.AddDays(If(includeWeekEnd, 6, 4))
 
         ' In .NET format strings, "/" is replaced by the current culture's date separator.
         Return String.Format("{0} - {1}", startDate.ToString(dateFormatString), endDate.ToString(dateFormatString))
@@ -663,12 +663,12 @@ Public Class clsYearWeekDates
         Dim intWeekA = 0
         Dim intWeekB = 0
 
-        Integer.TryParse(weekA, intWeekA)
-        Integer.TryParse(weekB, intWeekB)
+        If Not Integer.TryParse(weekA, intWeekA) Then Return weekB
+        If Not Integer.TryParse(weekB, intWeekB) Then Return weekA
 
-        ' This compares as numbers, so leading zeros are lost: Min("0750", "1001") returns "750".
-        ' An unparsable code becomes 0 and always wins.
-        Return Math.Min(intWeekA, intWeekB).ToString()
+        ' This compares as numbers but returns the original code, so Min("0750", "1001") returns
+        ' "0750". An unparsable code gives way to the other code.
+        Return If(intWeekA <= intWeekB, weekA, weekB)
     End Function
 
 End Class
