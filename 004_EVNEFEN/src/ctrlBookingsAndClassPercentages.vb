@@ -99,7 +99,7 @@ Public Class CtrlBookingsAndClassPercentages
 
         ' The grouping loop below depends on this order: all rows for one week, class and child
         ' must arrive together, or the same child gets several report rows.
-        strSQL &= " Order By T.YearWeek, Classifications.Name, Children.Surname, Children.FirstName, T.TransDate "
+        strSQL &= " Order By T.YearWeek, Classifications.Name, Children.Surname, Children.FirstName, T.ChildGuid, T.TransDate "
 
         Dim dt As DataTable = Vars.gblDBConnector.GetDataTable(strSQL)
         ProgressBar1.Visible = True
@@ -114,6 +114,7 @@ Public Class CtrlBookingsAndClassPercentages
         Dim strWeek As String = ""
         Dim strClass As String = ""
         Dim strChildsFullName As String = ""
+        Dim strChildGuid As String = ""
         Dim blnWeekChange As Boolean = False
         Dim blnClassChange As Boolean = False
         Dim blnChildChange As Boolean = False
@@ -141,9 +142,9 @@ Public Class CtrlBookingsAndClassPercentages
                 blnClassChange = False
             End If
 
-            ' Within a week and class, children are told apart here by surname and first name, not
+            ' Within a week and class, children are told apart here by surname and first name, and
             ' by ChildGuid.
-            If strChildsFullName <> row.Item("Surname") & " " & row.Item("FirstName") Then
+            If strChildsFullName <> row.Item("Surname") & " " & row.Item("FirstName") OrElse strChildGuid <> row.Item("ChildGuid").ToString Then
                 blnChildChange = True
             Else
                 blnChildChange = False
@@ -198,6 +199,7 @@ Public Class CtrlBookingsAndClassPercentages
             strWeek = dr.YearWeek
             strClass = dr.ClassName
             strChildsFullName = dr.ChildsFullName
+            strChildGuid = row.Item("ChildGuid").ToString
 
             'Put the attendances into the columns for the days here.
             dtAt = DateCheck(row.Item("TransDate"))
