@@ -68,7 +68,7 @@ Public Class DBManager
 
     Public Shared Function ReadCompanyXMLFile() As XMLDB
         Dim serializer As XmlSerializer
-        Dim reader As StreamReader
+        Dim reader As StreamReader = Nothing
         Dim xmldb As XMLDB
 
         'Check file exists
@@ -87,6 +87,7 @@ Public Class DBManager
 
             ' A missing file or bad XML gives Nothing with no message, so callers must check for
             ' it.
+            If reader IsNot Nothing Then reader.Close()
             Return Nothing
 
         End Try
@@ -95,7 +96,7 @@ Public Class DBManager
 
     Public Shared Function WriteCompanyXMLFile() As Boolean
         Dim serializer As XmlSerializer
-        Dim writer As StreamWriter
+        Dim writer As StreamWriter = Nothing
 
         'Check file exists
         Try
@@ -108,6 +109,7 @@ Public Class DBManager
             Return True
 
         Catch ex As Exception
+            If writer IsNot Nothing Then writer.Close()
             MsgBox(ex.Message, , "Error Writting File")
             Return False
         End Try
