@@ -56,7 +56,7 @@ Public Class frmAbsencesReport
     Private Sub butPrintRegister_Click(sender As Object, e As EventArgs) Handles butPrintRegister.Click
         Dim SQL_Where As String = ""
 
-        For Each r As DataRow In ds.ChildrenParent.Rows
+        For Each r As DataRow In ds_CCS.ChildrenParent.Rows
             r("Selected") = False
         Next
 
@@ -75,6 +75,7 @@ Public Class frmAbsencesReport
         End With
         ' Two kept children give " and Children.ChildrenGUID in ('a','b')". TrimEnd removes the
         ' comma left after the last GUID.
+        If SQL_Where = "" Then SQL_Where = "'',"
         SQL_Where = " and Children.ChildrenGUID in (" & SQL_Where.TrimEnd(",") & ")"
 
         Dim rpt As crtAbsenceReport
@@ -170,7 +171,7 @@ Public Class frmAbsencesReport
                 sChild = r("ChildrenGuid")
                 With dgvChildGuardian
                     For Each dRow As DataGridViewRow In .SelectedRows
-                        If dRow.DataBoundItem.item("ChildrenGuid") = sChild Then
+                        If dRow.DataBoundItem IsNot Nothing AndAlso dRow.DataBoundItem.item("ChildrenGuid") = sChild Then
                             selected = True
                             Exit For
                         End If
@@ -273,7 +274,7 @@ Public Class frmAbsencesReport
             If Not sNew Then
                 With dgvChildGuardian
                     For Each dRow As DataGridViewRow In .SelectedRows
-                        If dRow.DataBoundItem.item("ChildrenGuid") = sChild Then
+                        If dRow.DataBoundItem IsNot Nothing AndAlso dRow.DataBoundItem.item("ChildrenGuid") = sChild Then
                             selected = True
                             Exit For
                         End If
