@@ -165,6 +165,7 @@ Public Class frmAccountEntryPrintOptions
     Private Async Sub but_Print_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butPrint.Click, butEmail.Click, butUpload.Click
         butPrint.Enabled = False
         butEmail.Enabled = False
+        butUpload.Enabled = False
         Application.DoEvents()
 
         Dim destination As String = "Printer"
@@ -177,6 +178,7 @@ Public Class frmAccountEntryPrintOptions
         If Not IsFormValid(destination) Then
             butPrint.Enabled = True
             butEmail.Enabled = True
+            butUpload.Enabled = True
             Exit Sub
         End If
 
@@ -204,6 +206,7 @@ Public Class frmAccountEntryPrintOptions
         Finally
             butPrint.Enabled = True
             butEmail.Enabled = True
+            butUpload.Enabled = True
         End Try
 
     End Sub
