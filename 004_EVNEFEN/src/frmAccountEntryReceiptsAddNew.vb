@@ -249,6 +249,7 @@ Public Class frmAccountEntryReceiptsAddNew
                 mRefundNo += 1
             End If
             MyDataReaderRef.Close()
+            conRecNoSelect.Close()
             ' Str reserves a leading space for the sign, so the box shows " 1024" rather than
             ' "1024". PrintReceipt reads it back through NumCheck.
             txtReceiptNo.Text = Str(mReceiptNo)
@@ -355,6 +356,8 @@ Public Class frmAccountEntryReceiptsAddNew
                     con.Open()
                     Dim my_command As New MySqlCommand
                     my_command.Connection = con
+                    Dim receiptTrans As MySqlTransaction = con.BeginTransaction()
+                    my_command.Transaction = receiptTrans
                     Dim ReceiptGUID As String
                     Dim ParentsName As String
                     ReceiptGUID = Guid.NewGuid.ToString
@@ -388,6 +391,8 @@ Public Class frmAccountEntryReceiptsAddNew
                     Catch ex As Exception
                         lblSaving.Visible = False
                         MsgBox("Receipt Table Not Updated" & vbNewLine & ex.Message.ToString, Title:="Error Rec-22")
+                        SaveError = True
+                        btnSave.Enabled = True
                         Exit Sub
                     End Try
                     'NSW State Voucher Return data
@@ -435,6 +440,9 @@ Public Class frmAccountEntryReceiptsAddNew
                             Catch ex As Exception
                                 lblSaving.Visible = False
                                 MsgBox("Transaction Table Not Updated" & vbNewLine & ex.Message.ToString, Title:=strChildName)
+                                receiptTrans.Rollback()
+                                SaveError = True
+                                btnSave.Enabled = True
                                 Exit Sub
                             End Try
 
@@ -442,6 +450,7 @@ Public Class frmAccountEntryReceiptsAddNew
                         End If
                     Next
 
+                    receiptTrans.Commit()
                 End Using
 
                 'now refresh Account Summary
@@ -524,6 +533,8 @@ Public Class frmAccountEntryReceiptsAddNew
                     con.Open()
                     Dim my_command As New MySqlCommand
                     my_command.Connection = con
+                    Dim refundTrans As MySqlTransaction = con.BeginTransaction()
+                    my_command.Transaction = refundTrans
                     Dim RefundsGuid As String
                     RefundsGuid = Guid.NewGuid.ToString
                     'save Refund Header
@@ -552,6 +563,8 @@ Public Class frmAccountEntryReceiptsAddNew
                     Catch ex As Exception
                         lblSaving.Visible = False
                         MsgBox("Refund Table Not Updated" & vbNewLine & ex.Message.ToString, Title:="Error Ref-22")
+                        SaveError = True
+                        btnSave.Enabled = True
                         Exit Sub
                     End Try
 
@@ -594,6 +607,7 @@ Public Class frmAccountEntryReceiptsAddNew
 
                     Next
 
+                    refundTrans.Commit()
                 End Using
 
                 'now refresh Account Summary
