@@ -285,7 +285,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                         sUser = "*"
                     End If
 
-                    SelectedFamily = SelectedFamily.Replace("'", "''")
+                    Dim sFamily As String = SelectedFamily.Replace("'", "''")
                     sChildName = sChildName.Replace("'", "''")
                     sUser = sUser.Replace("'", "''")
                     sReference = sReference.Replace("'", "''")
@@ -299,7 +299,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                     MakeSql(strSQL, "ReceiptDate", "'" & DateCheck(CurrRow("TransDate")).ToString("yyyy-MM-dd") & "'", False)
                     MakeSql(strSQL, "ReceiptAmount", RemAmt, False)
                     MakeSql(strSQL, "ChildAmount", CurrRow("Amount"), False)
-                    MakeSql(strSQL, "FamilyName", "'" & Mid(SelectedFamily, 1, 50) & "'", False)
+                    MakeSql(strSQL, "FamilyName", "'" & Mid(sFamily, 1, 50) & "'", False)
                     MakeSql(strSQL, "ChildName", "'" & Mid(sChildName, 1, 50) & "'", False)
                     MakeSql(strSQL, "Reference", "'" & sReference & "'", False)
                     MakeSql(strSQL, "DeletedReceiptsGUID", "'" & strGUID & "'", False)
@@ -345,7 +345,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                     Dim sChildName As String = gblDBConnector.GetSQLValue("select concat_ws(' ',Surname, Firstname) from Children where ChildrenGuid = '" & CurrRow("ChildGuid") & "'")
                     Dim sUser As String = clsCentreDetails.KMLoginFullName
                     If sUser.Trim.Length < 1 Then sUser = "*"
-                    SelectedFamily = SelectedFamily.Replace("'", "''")
+                    Dim sFamily As String = SelectedFamily.Replace("'", "''")
                     sChildName = sChildName.Replace("'", "''")
                     sUser = sUser.Replace("'", "''")
                     Dim sReference As String = Mid(String.Format("{0}", CurrRow("Description")), 1, 50)
@@ -359,7 +359,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                     MakeSql(strSQL, "RefundDate", "'" & DateCheck(CurrRow("TransDate")).ToString("yyyy-MM-dd") & "'", False)
                     MakeSql(strSQL, "RefundAmount", RemAmt, False)
                     MakeSql(strSQL, "ChildAmount", CurrRow("Amount"), False)
-                    MakeSql(strSQL, "FamilyName", "'" & Mid(SelectedFamily, 1, 50) & "'", False)
+                    MakeSql(strSQL, "FamilyName", "'" & Mid(sFamily, 1, 50) & "'", False)
                     MakeSql(strSQL, "ChildName", "'" & Mid(sChildName, 1, 50) & "'", False)
                     MakeSql(strSQL, "Reference", "'" & sReference & "'", False)
                     MakeSql(strSQL, "DeletedRefundsGUID", "'" & strGUID & "'", False)
@@ -485,7 +485,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                     gblDBConnector.ExecuteNonQuery(strSQL)
                     Application.DoEvents()
                 Catch ex As Exception
-
+                    MsgBox("Error - Transaction Not Recovered " & vbCrLf & ex.Message.ToString, , FixType)
                 End Try
             End If
 
@@ -524,7 +524,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                         ReceiptNumber = ReceiptNumber + 1
                         Dim PaymentType As String = ""
                         Dim Code As String = "AutoFix"
-                        Dim Narration As String = "Refund Auto Recovery"
+                        Dim Narration As String = "Receipt Auto Recovery"
                         PaymentType = gblDBConnector.GetSQLValue(String.Format("Select ClassificationsGuid From Classifications Where Code = '{0}' and TypeID = 3", Code))
                         If PaymentType = "" Then
                             ' Make a Classification then
@@ -549,7 +549,8 @@ Partial Public Class frmAccountEntryReceiptsViewer
                             gblDBConnector.ExecuteNonQuery(strSQL)
                             Application.DoEvents()
                         Catch ex As Exception
-
+                            MsgBox("Error - Receipt Not Recovered " & vbCrLf & ex.Message.ToString, , "Receipt")
+                            Exit Sub
                         End Try
                         gblDBConnector.ExecuteNonQuery("Update AccountTransactions Set EntryGuid = '" & NewReceiptGuid & "' Where AccountTransactionsGuid = '" & TransactionRow & "'")
 
@@ -578,8 +579,6 @@ Partial Public Class frmAccountEntryReceiptsViewer
                             gblDBConnector.ExecuteNonQuery(String.Format("Insert Into Classifications  (ClassificationsGuid, Name, Code, TypeID, CentreGuid, Visible) Values ('{0}', '{1}', '{2}', 13, '{3}', {4} ) ", PaymentType, Narration, Code, CentreGuid, True))
                         End If
 
-                    End If
-
                     Dim RefundNumber As Object = gblDBConnector.GetSQLValue("Select Max(RefundNo) From Refunds")
                     RefundNumber += 1
 
@@ -600,9 +599,11 @@ Partial Public Class frmAccountEntryReceiptsViewer
                         gblDBConnector.ExecuteNonQuery(strSQL)
                         Application.DoEvents()
                     Catch ex As Exception
-
+                        MsgBox("Error - Refund Not Recovered " & vbCrLf & ex.Message.ToString, , "Refund")
+                        Exit Sub
                     End Try
                     gblDBConnector.ExecuteNonQuery("Update AccountTransactions Set EntryGuid = '" & NewRefundsGUID & "' Where AccountTransactionsGuid = '" & TransactionRow & "'")
+                    End If
 
                 End If
             End If
