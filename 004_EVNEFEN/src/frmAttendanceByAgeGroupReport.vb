@@ -165,6 +165,18 @@ Public Class frmAttendanceByAgeGroupReport
         ' same group is split across several output rows.
         dvView.Sort = "YearWeek, AgeGroup, ClassName, SessionName, TransDate "
 
+        ' When the age group list is in use and has a selection, only those groups are kept.
+        If chkShowByClass.Checked AndAlso lbAgeGroup.SelectedItems.Count > 0 Then
+            Dim strAgeFilter As String = ""
+            For Each objItem As Object In lbAgeGroup.SelectedItems
+                If strAgeFilter <> "" Then
+                    strAgeFilter = strAgeFilter & ", "
+                End If
+                strAgeFilter = strAgeFilter & "'" & lbAgeGroup.GetItemText(objItem).Replace("'", "''") & "'"
+            Next
+            dvView.RowFilter = "AgeGroup IN (" & strAgeFilter & ")"
+        End If
+
         Dim dt01WeeklyTransactions_SORTED As System.Data.DataTable
         dt01WeeklyTransactions_SORTED = dvView.ToTable()
 
