@@ -361,6 +361,7 @@ Public Class frmAttendanceByChild
 
             Dim frmre As New frmReportsViewer(crist7, "Attendance Report")
             frmre.ShowDialog()
+            frmre.Dispose()
 
         Else
             MsgBox("Not a Valid Week Number", , "Year Week Number")
