@@ -155,7 +155,7 @@ Public Class frmAttendanceByClassReport
                     ' Without sessions, blnSessionChange stays False, so sessions of one class
                     ' share a single row.
                     If chkShowSessions.Checked Then
-                        If strSession <> row("SessionName") Then
+                        If strSession <> dbNullCheck(row("SessionName")) Then
                             blnSessionChange = True
                         Else
                             blnSessionChange = False
@@ -307,6 +307,7 @@ Public Class frmAttendanceByClassReport
         End If
         Dim lform As New frmReportsViewer(rpt, "Attendance Report")
         lform.ShowDialog()
+        lform.Dispose()
     End Sub
 
     Private Sub chkShowByClass_CheckedChanged(sender As Object, e As EventArgs) Handles chkShowByClass.CheckedChanged
