@@ -43,10 +43,10 @@ Public Class frmAttendancesByHour
         ' separate reads could straddle a change of hour.
         Dim TimeNow As DateTime = Now()
         lblDateRange.Text = Now.ToShortTimeString
-        ' The minute is rounded down to a half-hour slot label. Only minutes above 30 give "30",
-        ' so 10:30 shows "10:00" and 10:31 shows "10:30". The hour is not zero-padded, so 9:45
+        ' The minute is rounded down to a half-hour slot label. Minutes of 30 and above give "30",
+        ' so 10:29 shows "10:00" and 10:30 shows "10:30". The hour is not zero-padded, so 9:45
         ' shows "9:30", not the "0930" form used in the chart column names.
-        lblOpeningClosingTimes.Text = DatePart(DateInterval.Hour, TimeNow).ToString & ":" & If(DatePart(DateInterval.Minute, TimeNow) > 30, "30", "00")
+        lblOpeningClosingTimes.Text = DatePart(DateInterval.Hour, TimeNow).ToString & ":" & If(DatePart(DateInterval.Minute, TimeNow) >= 30, "30", "00")
 
 
         Dim dt As New DataTable
