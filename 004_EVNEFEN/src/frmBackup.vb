@@ -101,9 +101,9 @@ Public Class frmBackup
                 ' on the same day gets a name stamped to hundredths of a second.
                 zipDestFileName = Path.Combine(strDistinationFolder, $"{strFileName}_{DateTime.Now:yyyyMMddHHmmssff}.zip")
                 Try
-                    Dim zip As ZipArchive = ZipFile.Open(zipDestFileName, ZipArchiveMode.Create)
-                    zip.CreateEntryFromFile(gblXMLDB.DatabaseLocation, Path.GetFileName(gblXMLDB.DatabaseName), CompressionLevel.Fastest)
-                    zip.Dispose()
+                    Using zip As ZipArchive = ZipFile.Open(zipDestFileName, ZipArchiveMode.Create)
+                        zip.CreateEntryFromFile(gblXMLDB.DatabaseLocation, Path.GetFileName(gblXMLDB.DatabaseName), CompressionLevel.Fastest)
+                    End Using
                 Catch ex As Exception
                     lblPleaseWait.Visible = False
                     bolBackupWasSuccessful = False
@@ -113,9 +113,9 @@ Public Class frmBackup
             Else
 
                 Try
-                    Dim zip As ZipArchive = ZipFile.Open(zipDestFileName, ZipArchiveMode.Create)
-                    zip.CreateEntryFromFile(gblXMLDB.DatabaseLocation, Path.GetFileName(gblXMLDB.DatabaseName), CompressionLevel.Fastest)
-                    zip.Dispose()
+                    Using zip As ZipArchive = ZipFile.Open(zipDestFileName, ZipArchiveMode.Create)
+                        zip.CreateEntryFromFile(gblXMLDB.DatabaseLocation, Path.GetFileName(gblXMLDB.DatabaseName), CompressionLevel.Fastest)
+                    End Using
                 Catch ex As Exception
                     lblPleaseWait.Visible = False
                     bolBackupWasSuccessful = False
@@ -131,7 +131,9 @@ Public Class frmBackup
                 ' True overwrites an earlier copy of the same name in the destination.
                 My.Computer.FileSystem.CopyFile(gblXMLDB.DatabaseLocation, dest, True)
             Catch ex As Exception
+                lblPleaseWait.Visible = False
                 bolBackupWasSuccessful = False
+                MsgBox("There was a problem backing up your Database" & vbNewLine & ex.Message, MsgBoxStyle.OkOnly, "Backup Not Successful")
             End Try
 
         End If
