@@ -38,18 +38,18 @@ Public Class frmBankDetails
 
         Dim dt As DataTable = ds.Tables("Classifications")
 
+        ' Four characters pass; three or fewer are refused.
+        If Len(txtDescription.Text) < 4 Then
+            MsgBox("Please enter a valid name greater than 4 characters")
+            Exit Sub
+        End If
+
         If selectedRow Is Nothing Then
             Me.selectedRow = dt.NewRow
             Me.selectedRow.Item("ClassificationsGuid") = Guid.NewGuid.ToString
             Me.selectedRow.Item("CentreGuid") = clsCentreDetails.CentreGUID
             Me.selectedRow.Item("Visible") = True
             dt.Rows.Add(Me.selectedRow)
-        End If
-
-        ' Four characters pass; three or fewer are refused.
-        If Len(txtDescription.Text) < 4 Then
-            MsgBox("Please enter a valid name greater than 4 characters")
-            Exit Sub
         End If
         Me.selectedRow.Item("Code") = txtShortCode.Text
         Me.selectedRow.Item("Name") = txtDescription.Text
