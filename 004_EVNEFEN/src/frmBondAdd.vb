@@ -14,6 +14,7 @@ Public Class frmBondAdd
     Dim FamilyGuid As String
 
     Dim DeleteBondGuid As Guid
+    Dim BondSaveFailed As Boolean = False
 
     ''' <summary>
     ''' Must be set before the form loads when CallType is "Bond Delete". Load reads BondsDate,
@@ -150,10 +151,10 @@ Public Class frmBondAdd
             DeleteBondRecord()
         Else
             SaveBond()
-            ' SaveBond catches its own insert error and returns normally, so this receipt runs
-            ' even when the bond row was not written. The combos it reads are only filled once the
+            ' SaveBond catches its own insert error and returns normally, so this receipt is
+            ' skipped when the bond row was not written. The combos it reads are only filled once the
             ' checkbox has been ticked.
-            If chkCreateAccountReceipt.Checked Then
+            If chkCreateAccountReceipt.Checked AndAlso Not BondSaveFailed Then
                 SaveAccountReceipt()
             End If
         End If
@@ -356,7 +357,7 @@ Public Class frmBondAdd
                 MakeSql(sqlString, "EntryGuid", "'" & RefundID & "'")
                 MakeSql(sqlString, "EntryType", 3)
                 MakeSql(sqlString, "Amount", RecAmount)
-                MakeSql(sqlString, "Description", "'" & SqlEscape(RecDesc) & "'")
+                MakeSql(sqlString, "Description", "'" & SqlEscape(RefDesc) & "'")
                 MakeSql(sqlString, "TransDate",
                         "'" & DateCheck(txtDate.Text).ToString("yyyy-MM-dd") & "'")
 
@@ -496,6 +497,7 @@ Public Class frmBondAdd
 
         End If
         MaxReader.Close()
+        ConnectionLoc.Close()
 
 
         'NEW Connection 
@@ -557,6 +559,7 @@ Public Class frmBondAdd
                 RownSql.ExecuteNonQuery()
             Catch ex As Exception
                 MsgBox("Bond Record Not Successful", , "Update Error Err-B01")
+                BondSaveFailed = True
             End Try
             System.Windows.Forms.Application.DoEvents()
         End Using
@@ -611,6 +614,7 @@ Public Class frmBondAdd
             BondRefund = NumCheck(maxReader(0)) + 1
         End If
         maxReader.Close()
+        ConnectionLoc.Close()
 
         'NEW Connection 
         Using LocalConnection2 As New MySqlConnection(gblConnectionString)
@@ -646,6 +650,7 @@ Public Class frmBondAdd
                 RownSql.ExecuteNonQuery()
             Catch ex As Exception
                 MsgBox("Bond Record Not Successful", , "Update Error Err-BT02")
+                Exit Sub
             End Try
             System.Windows.Forms.Application.DoEvents()
 
