@@ -51,6 +51,7 @@ Public Class frmBondReport
     End Sub
 
     Private Function RunLongTask(queryStatement As String) As Task(Of DataSet)
+        Dim includeZeroBalances As Boolean = chkZeroBalances.Checked OrElse cmbChildren.SelectedIndex > 0
         Return Task.Run(Function()
                             Dim ds As New DataSet
                             Dim dt As New dsMySql.BondsDataTable
@@ -58,11 +59,11 @@ Public Class frmBondReport
                             dt.TableName = "BondsReport"
                             Dim statDt As DataTable = gblDBConnector.GetDataTable(queryStatement)
                             Dim lastGuid As String = ""
-                            Dim runningBalance As Integer = 0
+                            Dim runningBalance As Decimal = 0
                             ' Creates the record for the payment
                             For Each detRow In statDt.Rows
                                 'check if this child has a zero balance
-                                If Not chkZeroBalances.Checked Then
+                                If Not includeZeroBalances Then
                                     ' This queries one child's whole bond history, across all
                                     ' dates and ignoring the report filters, and runs once per row
                                     ' rather than once per child. A child whose balance nets to
@@ -264,6 +265,7 @@ Public Class frmBondReport
         ' ShowDialog blocks until the viewer is closed, and the button's Finally block runs only
         ' after that.
         frmV1.ShowDialog()
+        frmV1.Dispose()
 
     End Function
 
