@@ -159,14 +159,14 @@ Public Class frmBonds
                 mChildGuid = Guid.Empty
                 mChildsName = ""
             End If
-            ' Here Delete follows only the child selection, not the supervisor or password rule
-            ' used on load.
+            ' Here Delete follows the child selection and the supervisor or password rule used on
+            ' load.
             butBondInvoice.Visible = (mChildGuid <> Guid.Empty)
             butBondPayment.Visible = (mChildGuid <> Guid.Empty)
             butBondCredits.Visible = (mChildGuid <> Guid.Empty)
             butBondRefund.Visible = (mChildGuid <> Guid.Empty)
             butTransfer.Visible = (mChildGuid <> Guid.Empty)
-            butDelete.Visible = (mChildGuid <> Guid.Empty)
+            butDelete.Visible = (mChildGuid <> Guid.Empty) AndAlso (clsCentreDetails.IsIxririoPassword OrElse clsCentreDetails.KMSupervisor)
             LoadGrid()
         End If
     End Sub
@@ -174,7 +174,8 @@ Public Class frmBonds
     Private Sub GridEX1_DoubleClick(sender As Object, e As EventArgs) Handles GridEX1.DoubleClick
         Dim mdrCurrent As Janus.Windows.GridEX.GridEXRow = GridEX1.GetRow
 
-        mChildGuid = mdrCurrent.Cells("ChildID").Value
+        If IsNothing(mdrCurrent) OrElse mdrCurrent.RowType <> Janus.Windows.GridEX.RowType.Record Then Exit Sub
+        Guid.TryParse(mdrCurrent.Cells("ChildrenGuid").Value.ToString, mChildGuid)
         ' Setting SelectedValue fires the change handler, which reloads the grid for that child.
         cmbChildren.SelectedValue = mChildGuid
     End Sub
@@ -207,7 +208,7 @@ Public Class frmBonds
         Dim mSQL1 As String
         Dim mChildID As Long = 0
         Dim mFamilyID As Long = 0
-        Dim mBonds As Integer
+        Dim mBonds As Decimal
         Dim mMaxDate As Date
         Dim mRecNo As Long
 
@@ -244,14 +245,14 @@ Public Class frmBonds
                                         mBonds = 0
                                         mMaxDate = CDate(Nothing)
                                         While Reader1.Read
-                                            ' Only the first row read sets the date. The query has
+                                            ' The latest date among the rows is kept. The query has
                                             ' no ORDER BY.
-                                            If mMaxDate = CDate(Nothing) Then
+                                            If mMaxDate = CDate(Nothing) OrElse DateCheck(Reader1("BondsDate")) > mMaxDate Then
                                                 mMaxDate = DateCheck(Reader1("BondsDate"))
                                             End If
                                             ' Type 1 adds and type 2 subtracts. For example, 300 +
-                                            ' 200 - 100 gives 400. mBonds is Integer, so each
-                                            ' running total is rounded to a whole number.
+                                            ' 200 - 100 gives 400. mBonds is Decimal, so cents are
+                                            ' kept in each running total.
                                             If Reader1("EntryType") = 1 Then mBonds = mBonds + DecCheck(Reader1("Amount"))
                                             If Reader1("EntryType") = 2 Then mBonds = mBonds - DecCheck(Reader1("Amount"))
                                         End While
@@ -271,8 +272,8 @@ Public Class frmBonds
 
 
                                 gblDBConnector.ExecuteNonQuery("Insert into Bonds (ModifiedBy,ModifiedOn,ChildID, EntryType, BondsDate, Comments, FamilyID, Payments, BondPaymentNo, Visible )  " &
-                                                           "Values  ( '" & Replace(clsCentreDetails.KMLoginFullName, "'", "''") & "', '" & Date.Now.ToString & "', " & mChildID & "," & 13 & ", #" & Format(mMaxDate, "dd/MM/yyyy") & "#, " &
-                                                           "'Bond Invoice - Inv #  " & Str(mRecNo) & "', " & mFamilyID & ", " & mBonds & ", " & mRecNo & ", True )")
+                                                           "Values  ( '" & Replace(clsCentreDetails.KMLoginFullName, "'", "''") & "', '" & Date.Now.ToString("yyyy-MM-dd HH:mm:ss") & "', " & mChildID & "," & 13 & ", '" & Format(mMaxDate, "yyyy-MM-dd") & "', " &
+                                                           "'Bond Invoice - Inv #  " & Str(mRecNo) & "', " & mFamilyID & ", " & mBonds.ToString(Globalization.CultureInfo.InvariantCulture) & ", " & mRecNo & ", True )")
                             End If
                             ' A negative net is written with its sign flipped. For example, -50 is
                             ' stored as Payments 50 with type 12.
@@ -286,8 +287,8 @@ Public Class frmBonds
 
 
                                 gblDBConnector.ExecuteNonQuery("Insert into Bonds (ModifiedBy,ModifiedOn, ChildID, EntryType, BondsDate, Comments, FamilyID, Payments, BondRefundNo, Visible)  " &
-                                                           "Values  ( '" & Replace(clsCentreDetails.KMLoginFullName, "'", "''") & "', '" & Date.Now.ToString & "', " & mChildID & ", " & 12 & " , #" & Format(mMaxDate, "dd/MM/yyyy") & "#, " &
-                                                           "'Bond Payment - Rec# # " & Str(mRecNo) & "', " & mFamilyID & ", " & mBonds * -1 & ", " & mRecNo & ", True )")
+                                                           "Values  ( '" & Replace(clsCentreDetails.KMLoginFullName, "'", "''") & "', '" & Date.Now.ToString("yyyy-MM-dd HH:mm:ss") & "', " & mChildID & ", " & 12 & " , '" & Format(mMaxDate, "yyyy-MM-dd") & "', " &
+                                                           "'Bond Payment - Rec# # " & Str(mRecNo) & "', " & mFamilyID & ", " & (mBonds * -1).ToString(Globalization.CultureInfo.InvariantCulture) & ", " & mRecNo & ", True )")
                             End If
 
                         End While
