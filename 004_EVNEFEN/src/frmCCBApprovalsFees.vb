@@ -76,10 +76,10 @@ Public Class frmCCBApprovalsFees
                 SetAuthorisedPersonDetails(txtCCBApprovalID.Text.ToString, Nothing)
                 Try
                     SetAuthorisedPersonDetails(txtCCBApprovalID.Text.ToString, Nothing)
-                    ' The boxes show the logged-on name. The upload sends
-                    ' AuthorisedPersonnelFirstName and LastName instead.
-                    txtAuthorisedPersonFirstname.Text = clsCentreDetails.KMLoginFirstName
-                    txtAuthorisedPersonLastname.Text = clsCentreDetails.KMLoginLastName
+                    ' The boxes show AuthorisedPersonnelFirstName and LastName,
+                    ' the same names the upload sends.
+                    txtAuthorisedPersonFirstname.Text = clsCentreDetails.AuthorisedPersonnelFirstName
+                    txtAuthorisedPersonLastname.Text = clsCentreDetails.AuthorisedPersonnelLastName
                     txtAuthorisedPersonID.Text = clsCentreDetails.AuthorisedPersonnelID
                 Catch ex As Exception
                     MsgBox("Had a problem retrieving Authorised Personnel Details", MsgBoxStyle.OkOnly, "Are You Authorised?")
@@ -183,7 +183,7 @@ Public Class frmCCBApprovalsFees
         dtPersonals.Rows.Clear()
         ' Only current personnel flagged -1 as authorised or key personnel are offered as the
         ' contact.
-        Vars.gblDBConnector.FillDataTable(dtPersonals, " Select CCMSPersonnelId,Firstname,Lastname,EmailAddress,PhoneNumber, concat_ws(' ',Firstname,Lastname) as FullName from Approvals_Users Where CCBApprovalID = '" & MySqlHelper.EscapeString(Me.txtCCBApprovalID.Text) & " ' and IsCurrent = -1  and (IsAuthorisedPerson = -1 or IsKeyPersonnel = -1) ")
+        Vars.gblDBConnector.FillDataTable(dtPersonals, " Select CCMSPersonnelId,Firstname,Lastname,EmailAddress,PhoneNumber, concat_ws(' ',Firstname,Lastname) as FullName from Approvals_Users Where CCBApprovalID = '" & MySqlHelper.EscapeString(Me.txtCCBApprovalID.Text) & "' and IsCurrent = -1  and (IsAuthorisedPerson = -1 or IsKeyPersonnel = -1) ")
         ' DisplayMember and ValueMember are set before DataSource so the binding uses them from
         ' the start.
         Me.cmbMyChildContactPersonnelId.DisplayMember = "FullName"
@@ -240,8 +240,8 @@ Public Class frmCCBApprovalsFees
             SetAuthorisedPersonDetails(txtCCBApprovalID.Text.ToString, Nothing)
             Try
                 SetAuthorisedPersonDetails(txtCCBApprovalID.Text.ToString, Nothing)
-                txtAuthorisedPersonFirstname.Text = clsCentreDetails.KMLoginFirstName
-                txtAuthorisedPersonLastname.Text = clsCentreDetails.KMLoginLastName
+                txtAuthorisedPersonFirstname.Text = clsCentreDetails.AuthorisedPersonnelFirstName
+                txtAuthorisedPersonLastname.Text = clsCentreDetails.AuthorisedPersonnelLastName
                 txtAuthorisedPersonID.Text = clsCentreDetails.AuthorisedPersonnelID
             Catch ex As Exception
                 MsgBox("Had a problem retrieving Authorised Personnel Details", MsgBoxStyle.OkOnly, "Are You Authorised?")
@@ -338,9 +338,9 @@ Public Class frmCCBApprovalsFees
         UserInput.AuthorisedPersonFirstName = clsCentreDetails.AuthorisedPersonnelFirstName
         UserInput.AuthorisedPersonLastName = clsCentreDetails.AuthorisedPersonnelLastName
         UserInput.AuthorisedPersonId = clsCentreDetails.AuthorisedPersonnelID
-        ' Formatting to dd/MM/yyyy and converting back drops the time of day. CDate then reads
-        ' that string in the current culture's date order.
-        FeeHeaderInput.DoE = CDate(dtpDOE.Value.ToString("dd\/MM\/yyyy"))
+        ' Taking the Date part drops the time of day without any culture-dependent string
+        ' conversion.
+        FeeHeaderInput.DoE = dtpDOE.Value.Date
         ' With the date box unchecked, DoESpecified is False and the serializer omits DoE. The
         ' expiry date is never sent.
         FeeHeaderInput.DoESpecified = dtpDOE.Checked
@@ -370,7 +370,7 @@ Public Class frmCCBApprovalsFees
         Dim CurrentRow As GridEXRow
         ' A row is sent only when AgeGroup, Period and RateMin all have text; partly filled rows
         ' are dropped without warning. FeeDetailRowId is not sent, so every upload carries the
-        ' whole visible list. RateMin must convert to Decimal, outside the Try.
+        ' whole visible list. RateMin must convert to Decimal or the upload is abandoned.
         For Each CurrentRow In GridFees.GetRows
             Dim FeeItem As New CCBApprovalInterface.Fees
             Dim isGood As Boolean = False
@@ -382,7 +382,12 @@ Public Class frmCCBApprovalsFees
                 Dim UpdateFeeItem As New CCBApprovalInterface.UpdateFees
                 UpdateFeeItem.AgeGroup = CurrentRow.Cells("AgeGroup").Text.ToString
                 UpdateFeeItem.Period = CurrentRow.Cells("Period").Text.ToString
-                UpdateFeeItem.RateMin = CType(CurrentRow.Cells("RateMin").Text.ToString, Decimal)
+                Try
+                    UpdateFeeItem.RateMin = CType(CurrentRow.Cells("RateMin").Text.ToString, Decimal)
+                Catch ex As Exception
+                    MsgBox("Rate must be a number: " & CurrentRow.Cells("RateMin").Text.ToString, MsgBoxStyle.OkOnly, "Uploading Failed")
+                    Exit Sub
+                End Try
                 ' RateMax is hidden for centre types 0 to 3. For every type except 4 the upload
                 ' sends RateMin as both minimum and maximum.
                 If clsCentreDetails.CentreType = 4 Then
@@ -468,7 +473,7 @@ Public Class frmCCBApprovalsFees
 
 
             'If no icom don't process any further
-            If IsNothing(CCBApprovalFeeHeader) Then
+            If IsNothing(CCBApproval) Then
                 MsgBox("No Records Found")
                 Exit Sub
             End If
@@ -503,6 +508,7 @@ Public Class frmCCBApprovalsFees
                     txtAdditionalComments.Text = eachFeeHeader.AdditionalCommentsForPublication
                     Dim RowIndex As Integer = 0
                     GridFees.ClearItems()
+                    GridFees.AutomaticSort = False
                     For Each eachFee In eachFeeHeader.ListOfFees
                         GridFees.AddItem()
                         GridFees.Refresh()
