@@ -185,6 +185,7 @@ Public Class frmCCBEstimator
 
             'Calculate JET Amount
             'Subtract Jet from CCB - Only Required when 3 and 4 Year Olds are covered by JETCCB
+            dJet = 0
             If dCentreFee > 0 And dHours > 0 Then
                 ' Centre fee per hour times the capped JET hours, less the JET-hours CCB, less one
                 ' dollar per JET hour. For example, a fee of 100 for 10 hours, 10 JET hours, a
@@ -363,6 +364,7 @@ Public Class frmCCBEstimator
         ' The report opens modally, so this handler waits until the viewer is closed.
         Dim frmBlaBla As New frmReportsViewer(crv, "CCB Estimation")
         frmBlaBla.ShowDialog()
+        frmBlaBla.Dispose()
 
     End Sub
 
