@@ -144,8 +144,11 @@ Public Class frmCCEasyPayPaymentDetails
                     If Not batchRes.WasSuccessful Then _
                         Throw New InvalidOperationException("Payment could not be found.")
 
-                    ' Only the first payment of the batch is shown.
-                    _paymentObject = batchRes.Result.FirstOrDefault()
+                    ' Only the batch payment whose reference code matches is shown.
+                    _paymentObject = batchRes.Result.FirstOrDefault(Function(p) $"{p("merchantUniquePaymentId")}" = _paymentReferenceCode)
+
+                    If _paymentObject Is Nothing Then _
+                        Throw New InvalidOperationException("Payment could not be found.")
                 Else
                     Throw New InvalidOperationException("Payment could not be found.")
                 End If
