@@ -381,6 +381,7 @@ Public Class frmCCMSApprovalCentre
         txtCCBApprovalID.Text = dr.Item("CCBApprovalID").ToString
         txtServiceType.Text = dr.Item("ServiceType").ToString
         txtApprovalSourceSystemCode.Text = dr.Item("ApprovalSourceSystemCode").ToString
+        txtCCBStartDate.Text = dr.Item("CCBStartDate").ToString
         txtCCBEndDate.Text = dr.Item("CCBEndDate").ToString
         txtCCBApprovalStatus.Text = dr.Item("CCBApprovalStatus").ToString
         txtPendingClosureDate.Text = dr.Item("CCBPendingClosureDate").ToString
@@ -463,8 +464,12 @@ Public Class frmCCMSApprovalCentre
         Dim UpdateProfiles As New ArrayList
         ' Exactly one operational profile is sent per update.
         UpdateProfiles.Add(UpdateOperationalProfile)
-        ' txtDateOfEffect must hold a date CDate can parse. Blank or invalid text raises here,
-        ' outside any Try.
+        ' txtDateOfEffect must hold a date CDate can parse. Blank or invalid text shows a message
+        ' and nothing is sent.
+        If Not IsDate(Me.txtDateOfEffect.Text) Then
+            MsgBox("Please enter a valid Date of Effect", , "Date of Effect")
+            Exit Sub
+        End If
         UpdateOperationalProfile.DoE = CDate(Me.txtDateOfEffect.Text)
         UpdateOperationalProfile.DoESpecified = True
 
