@@ -144,7 +144,7 @@ Public Class frmCCMSEnrolmentAdv
         Dim cryRpt As New crtCCMSPaymentsByWeek
         cryRpt.SetDataSource(dsPayments)
         cryRpt.DataDefinition.FormulaFields("CenterName").Text = "'" + clsCentreDetails.CentreName.Replace("'", "''") + "'"
-        cryRpt.DataDefinition.FormulaFields("WeekNumber").Text = "For Week Number:  '" + txtYearWeek.Text + "   (" + lblDates.Text + ")'"
+        cryRpt.DataDefinition.FormulaFields("WeekNumber").Text = "'For Week Number:  " + txtYearWeek.Text + "   (" + lblDates.Text + ")'"
         cryRpt.DataDefinition.FormulaFields("TypeOfCare").Text = "''"
 
         Dim frm As New frmReportsViewer(cryRpt, "CCMS Enrolment Advance")
@@ -354,6 +354,7 @@ Public Class frmCCMSEnrolmentAdv
                     cmbClearingNumbers.DataSource = dsPay.Tables("ClearingNumbers")
                     cmbClearingNumbers.DisplayMember = "ClearingNumber"
                 Catch ex As Exception
+                    dsPay = Nothing
                     MsgBox(ex.Message, vbOKOnly, "Error Reading From Payments Table")
                 End Try
             End If
@@ -420,6 +421,7 @@ Public Class frmCCMSEnrolmentAdv
                     cmbChild.DisplayMember = "ChildFullName"
                     cmbChild.ValueMember = "ID"
                 Catch ex As Exception
+                    dsChildren = Nothing
                     MsgBox(ex.Message, vbOKOnly, "Error Reading From Children Table")
                 End Try
             End If
