@@ -78,7 +78,7 @@ Public Class frmCCMSInclusionSupportValidation
                 ' Find the IS cases that contains a specific date
                 Dim isCasesMatchingAttendanceDate = listOfISCasesForChild.Where(Function(row) $"{row.Item("ISCaseType")}".Equals(careType) AndAlso
                                                                                                 DateCheck(row.Item("ISCaseStartDate")) <= transDate AndAlso
-                                                                                                DateCheck(row.Item("ISCaseEndDate")) > transDate)
+                                                                                                DateCheck(row.Item("ISCaseEndDate")) >= transDate)
                 If isCasesMatchingAttendanceDate.Count = 0 Then
                     AddProgressMessage($"Child does not have any valid IS Cases for {transDate:dd/MM/yyyy}")
                     ' Clearing the value means a case ID from an earlier run is overwritten when
