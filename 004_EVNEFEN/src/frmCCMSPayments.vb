@@ -22,7 +22,7 @@ Public Class frmCCMSPayments
     ''' </summary>
     Private Sub txtWeekNumber_TextChanged(sender As Object, e As EventArgs) Handles txtYearWeek.TextChanged
         If Not clsYearWeekDates.ValidateYearWeek(txtYearWeek.Text) Then
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtYearWeek.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             lblDates.Text = ""
             Exit Sub
         End If
