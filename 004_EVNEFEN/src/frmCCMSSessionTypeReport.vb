@@ -35,7 +35,7 @@ Public Class frmCCMSSessionTypeReport
         Dim MyCommand As New MySqlDataAdapter
         Dim strSQL As String
 
-        strSQL = "Select ID,FirstName + ' ' + Surname as ChildName from Children order by FirstName,Surname"
+        strSQL = "Select ID,concat_ws(' ', FirstName, Surname) as ChildName from Children order by FirstName,Surname"
         MyCommand = New MySqlDataAdapter(strSQL, MyConnection)
 
         Dim myreader As DataTable = New DataTable
@@ -55,7 +55,7 @@ Public Class frmCCMSSessionTypeReport
 
     Private Sub btnDisplay_Click(sender As Object, e As EventArgs) Handles btnDisplay.Click
         ' Joins each session to its child through attendance and enrolment.
-        Dim strSQL As String = "select CCMSSessions.*, Children.FirstName + ' ' + Children.Surname As ChildName, CCMSEnrolments.ServiceType from CCMSSessions,CCMSAttendance,CCMSEnrolments,Children where CCMSSessions.AttendanceID = CCMSAttendance.FacSIAAttendanceID and CCMSAttendance.FacSIAEnrolmentID = CCMSEnrolments.FacSIAEnrolmentID and CCMSEnrolments.ChildID = Children.ID"
+        Dim strSQL As String = "select CCMSSessions.*, concat_ws(' ', Children.FirstName, Children.Surname) As ChildName, CCMSEnrolments.ServiceType from CCMSSessions,CCMSAttendance,CCMSEnrolments,Children where CCMSSessions.AttendanceID = CCMSAttendance.FacSIAAttendanceID and CCMSAttendance.FacSIAEnrolmentID = CCMSEnrolments.FacSIAEnrolmentID and CCMSEnrolments.ChildID = Children.ID"
         Dim strSessions As String = ""
         Dim sessionParams As New List(Of MySqlParameter)
         For Each selItem As String In lstSessions.SelectedItems
