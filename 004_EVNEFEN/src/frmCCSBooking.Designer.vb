@@ -140,7 +140,7 @@ Partial Class frmCCSBooking
         'lblStartWeek
         '
         Me.lblStartWeek.AutoSize = True
-        Me.lblStartWeek.Location = New System.Drawing.Point(-115, 388)
+        Me.lblStartWeek.Location = New System.Drawing.Point(18, 388)
         Me.lblStartWeek.Name = "lblStartWeek"
         Me.lblStartWeek.Size = New System.Drawing.Size(31, 13)
         Me.lblStartWeek.TabIndex = 56
