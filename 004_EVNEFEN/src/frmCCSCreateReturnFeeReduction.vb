@@ -81,9 +81,10 @@ Public Class frmCCSCreateReturnFeeReduction
     End Sub
 
     Public Shared Function ShowCreateDialog(payload As CreateReturnFeeReductionPayload) As DialogResult
-        Dim f As New frmCCSCreateReturnFeeReduction()
-        f.mPayload = payload
-        Return f.ShowDialog()
+        Using f As New frmCCSCreateReturnFeeReduction()
+            f.mPayload = payload
+            Return f.ShowDialog()
+        End Using
     End Function
 
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
@@ -96,7 +97,7 @@ Public Class frmCCSCreateReturnFeeReduction
 
         ' Checking bounds to set correct values.
         If amountPassedOn >= totalFeeReduction Then
-            amountPassedOn = 0D
+            amountPassedOn = totalFeeReduction
         End If
 
         If amountNotPassedOn >= totalFeeReduction Then
