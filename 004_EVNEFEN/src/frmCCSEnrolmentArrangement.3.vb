@@ -153,10 +153,6 @@ Partial Public Class frmCCSEnrolmentArrangement
                 results.Add(" - Sessions with type Casual must have the Session Description specified.")
             End If
 
-            If notice.Sessions.Any(Function(s) s.SessionType = "CASUAL" AndAlso String.IsNullOrEmpty(s.CasualSessionDescription)) Then
-                results.Add(" - Sessions with type Casual must have the Session Description specified.")
-            End If
-
         Else
             If Not String.IsNullOrWhiteSpace(notice.SessionIndicator) Then
                 results.Add(" - When session indicator is provided, need to add at least one session.")
