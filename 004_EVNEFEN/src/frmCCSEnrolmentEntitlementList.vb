@@ -223,6 +223,7 @@ Public Class frmCCSEnrolmentEntitlementList
         For Each R As DataRow In CurrentChildrenTable.Rows
 
             Dim TempRow As DataRow = TempEligible.Select($"ChildrenGUID = '{R("ChildrenGUID")}'").FirstOrDefault
+            If TempRow Is Nothing Then Continue For
 
             ' A child is dropped only when both hours and percentage are unchanged; a change in
             ' either keeps the row.
@@ -258,6 +259,8 @@ Public Class frmCCSEnrolmentEntitlementList
     End Sub
 
     Private Sub PrintReport()
+
+        If ReportTable Is Nothing Then Return
 
         Dim ReportsDataSet As New DataSet
 
