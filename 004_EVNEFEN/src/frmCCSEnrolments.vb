@@ -247,7 +247,7 @@ Public Class frmCCSEnrolments
         Next
         oDSCCMSEnrollments.Tables.Add(dtEnrolments)
 
-        Dim mainReport = New CrystalDecisions.CrystalReports.Engine.ReportDocument()
+        Dim mainReport As CrystalDecisions.CrystalReports.Engine.ReportDocument
         mainReport = New crtCCSEnrolmentsFromScreen
         mainReport.SetDataSource(oDSCCMSEnrollments)
         ' Single quotes are doubled so the centre name stays a valid Crystal formula string.
