@@ -181,10 +181,11 @@ Public Class frmCCSEstimator
         Dim schoolAgeChecked As Boolean
 
         schoolAgeChecked = chkSchoolAge.Checked
+        IsSchoolAge = schoolAgeChecked
 
         If IsNothing(objHourlyRate) = False Then
-            ' Only the cap text and the totals change here. The IsSchoolAge field is not updated,
-            ' so CalculateQKFS still uses the value set at load.
+            ' The cap text and the totals are refreshed here. The IsSchoolAge field is updated
+            ' above, so CalculateQKFS uses the current checkbox state.
             GovHourlyRateCap = If(schoolAgeChecked = True, objHourlyRate.SchoolAgeCap, objHourlyRate.NonSchoolAgeCap)
             txtGovHourlyRateCap.Text = GovHourlyRateCap
             CalculateCCS()
@@ -264,7 +265,6 @@ Public Class frmCCSEstimator
                 '
                 row.BeginEdit()
 
-                row.Cells("EntryGuid").Value = row.Cells("SessionName").Text
                 row.Cells("TotalCost").Value = totCost
                 row.Cells("FeeRelief").Value = CCS
                 row.Cells("WithHolding").Value = WithHolding
@@ -383,7 +383,9 @@ Public Class frmCCSEstimator
         End If
 
         'Default value
-        cmbFinancialYear.SelectedIndex = 0
+        If cmbFinancialYear.SelectedIndex < 0 AndAlso cmbFinancialYear.Items.Count > 0 Then
+            cmbFinancialYear.SelectedIndex = 0
+        End If
 
         'Get the Centre Hourly Rate
         QKFSCentreHours = DecCheck(txtCentreHours.Text)
@@ -412,8 +414,7 @@ Public Class frmCCSEstimator
             End If
 
             objHourlyRate = clsCCSCalculator.CCSHourlyRateCaps(financialYear)
-            ' Uses the IsSchoolAge field, set at load or in the year handler, not the current
-            ' checkbox state.
+            ' Uses the IsSchoolAge field, set at load and kept in step with the checkbox.
             QKFSGovHourlyRate = If(IsSchoolAge = True, objHourlyRate.SchoolAgeCap, objHourlyRate.NonSchoolAgeCap)
 
             'Is the hourlyrate less than the cap?
