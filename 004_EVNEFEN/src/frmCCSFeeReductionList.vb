@@ -108,6 +108,7 @@ Public Class frmCCSFeeReductionList
                 Return
             End If
 
+            Dim refreshing As Boolean = False
             Try
                 Dim row As DataRowView = grdFeeReduction.GetRow().DataRow
                 Dim returnFeeReductionId = $"{row("feeReductionId")}"
@@ -117,14 +118,17 @@ Public Class frmCCSFeeReductionList
                 result.ShowMessage()
 
                 If result.Success Then
-                    ' An Async Sub cannot be awaited, so this returns at the refresh's first Await
-                    ' and the Finally below runs straight after.
+                    ' An Async Sub cannot be awaited, so this returns at the refresh's first Await;
+                    ' the refresh restores the controls in its own Finally.
+                    refreshing = True
                     RefreshFeeReductions()
                 End If
             Catch ex As Exception
                 Me.ShowErrorMessage(ex, "Unsuccessful")
             Finally
-                FinishLongTask()
+                If Not refreshing Then
+                    FinishLongTask()
+                End If
             End Try
         End If
     End Sub
