@@ -7,6 +7,7 @@ Imports Microsoft.Extensions.DependencyInjection
 Public Class frmCCSListSessionReports
 
   Private LatestSessionReports As IList(Of SessionReport)
+  Private LatestSessionReportsYearWeek As String
   Private _ccsClient As VALLANOR.CCS.Client.ICCSClient
 
   Private Sub frmCCSListSessionReports_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -37,6 +38,9 @@ Public Class frmCCSListSessionReports
       End If
       Dim row As DataRowView = e.Row.DataRow
       Dim encid As String = $"{row("EnrolmentId")}"
+      If IsDBNull(row("sessionStartDate")) Then
+        Exit Sub
+      End If
       Dim reportstartDate As Date = row("sessionStartDate")
       Dim sessiondetails As New frmCCSSessionReportDetailsDialog.SessionDetails() With {
         .ChildName = $"{row("ChildName")}",
@@ -95,7 +99,7 @@ Public Class frmCCSListSessionReports
       gblDBConnector.GetDataTable($"Select t.Id, t.TransDate, t.EntryGuid, t.LatestAttendanceUploadToGovDate
                                                             ,t.AccountTransactionsGuid, t.ChildGuid, t.FamilyGuid
                                                             ,(Select EnrolmentId From CCSEnrolments Where CCSEnrolmentsGuid = t.EnrolmentGuid) as EnrolmentId
-                                                    From AccountTransactions as t Where t.EntryType = 2 And t.YearWeek = '{txtYearWeek.Text}' And t.FeeGenerated = True")
+                                                    From AccountTransactions as t Where t.EntryType = 2 And t.YearWeek = '{LatestSessionReportsYearWeek}' And t.FeeGenerated = True")
 
     Dim accountFeeGenerator As New AccountFeeGenerator()
     Dim accountsToSummarise As New List(Of Tuple(Of String, String, String))
@@ -167,7 +171,7 @@ Public Class frmCCSListSessionReports
 
     For Each accountKey In accountsToSummarise
       UpdateStatusMessage($"Summaring account for {accountKey.Item3}..")
-      accountFeeGenerator.SummariseAccount(accountKey.Item1, accountKey.Item2, txtYearWeek.Text)
+      accountFeeGenerator.SummariseAccount(accountKey.Item1, accountKey.Item2, LatestSessionReportsYearWeek)
     Next
 
     UpdateStatusMessage("Accounts Synchronised successfully.")
@@ -227,8 +231,10 @@ Public Class frmCCSListSessionReports
     'loading session reports for year week
 
     UpdateStatusMessage($"Downloading session reports for week {txtYearWeek.Text}")
-    Dim sessionReports = Await DownloadCurrentSessionsReportForYearWeek(txtYearWeek.Text)
+    Dim loadedYearWeek As String = txtYearWeek.Text
+    Dim sessionReports = Await DownloadCurrentSessionsReportForYearWeek(loadedYearWeek)
     LatestSessionReports = sessionReports
+    LatestSessionReportsYearWeek = loadedYearWeek
     UpdateStatusMessage("Loading enrolment details.")
 
     dt = CreateDataTemplate()
