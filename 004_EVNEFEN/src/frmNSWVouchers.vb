@@ -1157,9 +1157,7 @@ Public Class frmNSWVouchers
                                                 Dim NewRow As DataRow = dt.NewRow
 
                                                 NewRow("StateVouchersSessionsGuid") = Guid.NewGuid.ToString
-                                                ' Date.Today has no time part, so with "hh" the
-                                                ' stored time is always 12:00:00.
-                                                NewRow("ModifiedOn") = Date.Today.ToString("yyyy-MM-dd hh:mm:ss")
+                                                NewRow("ModifiedOn") = Date.Today.ToString("yyyy-MM-dd HH:mm:ss")
                                                 NewRow("ModifiedBy") = clsCentreDetails.KMLoginFullName
                                                 NewRow("ChildrenGuid") = row.Cells("ChildGuid").Value
                                                 NewRow("SessionDate") = row.Cells("TransDate").Value
