@@ -843,6 +843,7 @@ Public Class frmEziDebitPayments
         Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
         Dim xlWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         xlApp = New Microsoft.Office.Interop.Excel.Application
+        Try
 
         xlApp.AlertBeforeOverwriting = False
         xlApp.DisplayAlerts = False
@@ -887,7 +888,7 @@ Public Class frmEziDebitPayments
         If System.IO.File.Exists("C:\KMData\Payments.xls") = True Then System.IO.File.Delete("C:\KMData\Payments.xls")
         xlWorkBook.SaveAs("C:\KMData\Payments.xls", , , , , , , , , )
 
-
+        Finally
         Try
             If xlWorkBook IsNot Nothing Then
                 xlWorkBook.Close()
@@ -896,6 +897,7 @@ Public Class frmEziDebitPayments
             xlApp.Workbooks.Close()
             xlApp.Quit()
         Catch eEndExcept As Exception
+        End Try
         End Try
 
         xlWorkSheet = Nothing
