@@ -117,10 +117,8 @@ Public Class CCSStatementMaker
                 ' text.
                 Dim row = gblDBConnector.GetDataTable(strSQL).Rows(0)
 
-                ' Apostrophes in the guardian name and street are doubled in the text that reaches
-                ' the report.
-                GuardiansName = ($"{row("GuardiansSurname")}").Replace("'", "''") & " " & ($"{row("GuardiansFirstName")}").Replace("'", "''")
-                GuardiansAddress1 = ($"{row("GuardiansStreet")}").Replace("'", "''")
+                GuardiansName = $"{row("GuardiansSurname")}" & " " & $"{row("GuardiansFirstName")}"
+                GuardiansAddress1 = $"{row("GuardiansStreet")}"
                 GuardiansAddress2 = $"{row("Suburb")}" & "  " & $"{row("State")}" & "  " & $"{row("PostCode")}"
                 GuardiansBpay = $"{row("BPayReferenceNumber")}"
 
