@@ -84,7 +84,7 @@ Public Class CrtlQuaterlyRollSelection : Implements IPrint
         If SelectedStartWeek > "" And NoOfWeeks > 0 Then
             MondaysDate = DateCheck(GetMondayDateFromYW(txtWeekNo.Text))
             lblWeekEndingDate.Text = MondaysDate & " - " & DateAdd(DateInterval.Day, (NoOfWeeks - 1) * 7 + 6, MondaysDate)
-            SelectedEndWeek = clsYearWeekDates.AddToYW(SelectedStartWeek, NoOfWeeks)
+            SelectedEndWeek = clsYearWeekDates.AddToYW(SelectedStartWeek, NoOfWeeks - 1)
         End If
     End Sub
 
