@@ -278,7 +278,7 @@ Public Class CtrlWeeklyRollByGroupSelection
         For Each drChildren In dtChildren.Rows
             ' Source rows are one per booked session, so consecutive rows of one child fold into a
             ' single output row with a mark per day.
-            If strCurrentChildID <> drChildren("ChildGuid") Then  'The Child Guid is different so we have a new child on our hands
+            If strCurrentChildID <> drChildren("ChildGuid") OrElse strCurrentClass <> drChildren("ClassName") & " Weekly Sign On Sheet" Then  'The Child Guid is different so we have a new child on our hands
                 'Copy this to the Data Table for Output
                 If strCurrentClass <> drChildren("ClassName") & " Weekly Sign On Sheet" Then
                     If strCurrentClass <> "New" Then
@@ -478,7 +478,7 @@ Public Class CtrlWeeklyRollByGroupSelection
         Dim drNewEmptyRow As dsReportsRolls.WeeklyRollRow = dtReportDataTable.NewRow
 
         For Each drChildren In dtChildren.Rows
-            If strCurrentChildID <> drChildren("ChildGuid") Then  'The Child Guid is different so we have a new child on our hands
+            If strCurrentChildID <> drChildren("ChildGuid") OrElse strCurrentClass <> drChildren("ClassName") & " Weekly Check List" Then  'The Child Guid is different so we have a new child on our hands
                 'Copy this to the Data Table for Output
                 If strCurrentClass <> drChildren("ClassName") & " Weekly Check List" Then
                     ' Same flush, pad and blank-page sequence as the sign-on sheet, keyed on the
