@@ -122,7 +122,7 @@ Public Class CtrlBookingsSelection
             " On Sessions.ClassGuid = Classifications.ClassificationsGuid) On Children.ChildrenGuid = AccountTransactions.ChildGuid)" &
             " INNER JOIN Families On Children.FamilyGuid = Families.FamilyGuid " &
             " WHERE AccountTransactions.EntryType = 2 and AccountTransactions.YearWeek = '" & MySqlHelper.EscapeString(If(SelectedWeek, "")) & "'  " & sClasses & " and Children.Visible = True " &
-            " ORDER BY Classifications.Name, Children.Surname, Children.FirstName "
+            " ORDER BY Classifications.Name, Children.Surname, Children.FirstName, Children.ChildrenGuid "
         dtbReportData = gblDBConnector.GetDataTable(WeekSQL)
 
 

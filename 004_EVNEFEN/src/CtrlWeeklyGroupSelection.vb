@@ -196,7 +196,7 @@ Public Class CtrlWeeklyGroupSelection
                                 " AccountTransactions.TransDate, AccountTransactions.EntryType, AccountTransactions.Absent, Children.DOB as ChildDOB   " & vbCrLf &
                                 "                                  FROM     (Children INNER JOIN Classifications ON Children.ChildGroupGuid = Classifications.ClassificationsGUID) INNER JOIN AccountTransactions ON Children.ChildrenGUID = AccountTransactions.ChildGUID" & vbCrLf &
                                 "                                  WHERE  (((AccountTransactions.YearWeek)='{0}') AND ((AccountTransactions.EntryType)=2))" & vbCrLf &
-                                "                                  ORDER BY Classifications.Name, Children.Surname, Children.FirstName, AccountTransactions.TransDate ", SelectedWeek)
+                                "                                  ORDER BY Classifications.Name, Children.Surname, Children.FirstName, Children.ChildrenGuid, AccountTransactions.TransDate ", SelectedWeek)
 
         Dim Source As DataTable = gblDBConnector.GetDataTable(SQL)
 
@@ -205,7 +205,7 @@ Public Class CtrlWeeklyGroupSelection
         Dim drClass As dsReportsRolls.WeeklyRollRow = dtReportDataTable.NewRow
 
         For Each drSource In Source.Rows
-            ' Rows arrive ordered by class, surname, first name and TransDate, so all of one
+            ' Rows arrive ordered by class, surname, first name, child and TransDate, so all of one
             ' child's transactions come together. A new row starts only when the child GUID
             ' changes. Changing the ORDER BY would split a child over several rows.
             If ChildLastGUID <> drSource!ChildrenGuid Then
@@ -399,7 +399,7 @@ Public Class CtrlWeeklyGroupSelection
         Dim WeekStartDate As Date = GetMondayDateFromYW(txtWeekNo.Text)
         Dim WhereOrderBy As String = ""
 
-        WhereOrderBy = " ORDER BY Classifications.Name, Children.Surname, Children.Firstname, AccountTransactions.TransDate  "
+        WhereOrderBy = " ORDER BY Classifications.Name, Children.Surname, Children.Firstname, Children.ChildrenGuid, AccountTransactions.TransDate  "
 
         For Each row As DataRowView In lbClasses.SelectedItems
             ClassSelected &= "'" & row("ClassificationsGUID") & "',"

@@ -228,7 +228,7 @@ Public Class CtrlWeeklyRollByGroupSelection
             ' class.
             strOrderBy = " ORDER BY Classifications.Name, Children.DOB Desc, Children.Surname, Children.Firstname  "
         Else
-            strOrderBy = " ORDER BY Classifications.Name, Children.Surname, Children.Firstname  "
+            strOrderBy = " ORDER BY Classifications.Name, Children.Surname, Children.Firstname, Children.ChildrenGuid  "
 
         End If
 
@@ -438,7 +438,7 @@ Public Class CtrlWeeklyRollByGroupSelection
 
         ' TransDate last in the order means that when several weeks give the same weekday, the
         ' latest transaction's mark is the one kept.
-        strOrderBy = " ORDER BY Classifications.Name, Children.Surname, Children.Firstname, AccountTransactions.TransDate  "
+        strOrderBy = " ORDER BY Classifications.Name, Children.Surname, Children.Firstname, Children.ChildrenGuid, AccountTransactions.TransDate  "
 
         For Each row As DataRowView In lbClasses.SelectedItems
             strClassGuids = strClassGuids & "'" & row("ClassificationsGUID") & "',"
