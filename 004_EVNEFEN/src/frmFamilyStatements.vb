@@ -8,6 +8,7 @@ Public Class frmFamilyStatements
     Private dFromDate As Date
     Private dToDate As Date
     Private rpt As crtFamilyStatements
+    Private mExportSucceeded As Boolean
 
     Dim conn As MySqlConnection
     Private MyUserSettings As clsUserDefaults
@@ -446,7 +447,7 @@ Public Class frmFamilyStatements
 
                             ' Print report to PDF 
                             PrintReport(strReportName)
-                            If ExportOption = "ToEmail" Then
+                            If ExportOption = "ToEmail" AndAlso mExportSucceeded Then
 
                                 ' Check the email to ensure that it is valid 
                                 Dim bSendEmail As Boolean = False
@@ -622,8 +623,7 @@ Public Class frmFamilyStatements
 
 
     ''' <summary>
-    ''' An export failure is only shown in a message box. The caller carries on and may try to
-    ''' attach a file that was never written.
+    ''' An export failure is shown in a message box, and the caller then skips emailing that file.
     ''' </summary>
     Private Sub PrintReport(ByVal strPDFPath As String)
         Dim diskOpts As New DiskFileDestinationOptions
@@ -642,9 +642,11 @@ Public Class frmFamilyStatements
             .DestinationOptions = diskOpts
             .FormatOptions = xlsOpts
         End With
+        mExportSucceeded = False
         Try
 
             rpt.Export()
+            mExportSucceeded = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -14,6 +14,7 @@ Public Class frmThirdPartyStatements
     Dim EmailFolder = FileManager.Instance.GetRootFolder & IO.Path.DirectorySeparatorChar
     Dim dtThirdParties As DataTable = Nothing
     Dim mEmailErrors As Boolean
+    Dim mExportSucceeded As Boolean
     Dim Rpt As crtThirdPartyStatements
 
 
@@ -230,7 +231,7 @@ Public Class frmThirdPartyStatements
 
                 newFileName = strOutputFolder & dr("Organisation") & ".pdf"
                 PrintToPDF(newFileName)
-                If Destination = "Email" Then
+                If Destination = "Email" AndAlso mExportSucceeded Then
                     Dim emailAddress As String = String.Format("{0}", dr("Email"))
                     emailAddress = Trim(emailAddress).ToLower
 
@@ -445,8 +446,8 @@ Public Class frmThirdPartyStatements
     End Sub
 
     ''' <summary>
-    ''' Creates the output folder if needed. An export error is shown and not rethrown, so the
-    ''' caller goes on to the send step.
+    ''' Creates the output folder if needed. An export error is shown and not rethrown, and the
+    ''' caller then skips the send step.
     ''' </summary>
     Private Sub PrintToPDF(strPDFPath As String)
         Dim dskOptions As New CrystalDecisions.Shared.DiskFileDestinationOptions
@@ -464,9 +465,10 @@ Public Class frmThirdPartyStatements
             .FormatOptions = rtfWrdFrmtFrmt
         End With
 
+        mExportSucceeded = False
         Try
             Rpt.Export()
-
+            mExportSucceeded = True
 
         Catch ex As Exception
             MsgBox(ex.Message)
