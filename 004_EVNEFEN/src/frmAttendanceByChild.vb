@@ -120,7 +120,7 @@ Public Class frmAttendanceByChild
                 End If
 
                 sSQLQuery = sSQLQuery & " Order By T.YearWeek, Classifications.Name, " _
-                       & "Children.Surname, Children.FirstName, T.TransDate "
+                       & "Children.Surname, Children.FirstName, T.ChildGuid, T.TransDate "
 
             End If
 
@@ -138,6 +138,7 @@ Public Class frmAttendanceByChild
             Dim strOldWeekNum As String = ""
             Dim strOldClassName As String = ""
             Dim strOldChildFullName As String = ""
+            Dim strOldChildGuid As String = ""
             Dim blnChangeWeek As Boolean = False
             Dim blnChangeClass As Boolean = False
             Dim blnChangeChild As Boolean = False
@@ -148,7 +149,7 @@ Public Class frmAttendanceByChild
             Dim dtTemp As DataTable = dsReportData.Tables("dtWeekChildCounter")
 
             ' Report rows are built by comparing each record with the one before it, so this loop
-            ' relies on the Order By above (week, class, surname, first name). If that order
+            ' relies on the Order By above (week, class, surname, first name, child). If that order
             ' changes, one child's sessions in a week split across several report rows.
             For Each dr In dtReportDS.Rows
 
@@ -166,7 +167,7 @@ Public Class frmAttendanceByChild
                     blnChangeClass = False
                 End If
 
-                If strOldChildFullName <> dr("Surname") & " " & dr("FirstName") Then
+                If strOldChildFullName <> dr("Surname") & " " & dr("FirstName") OrElse strOldChildGuid <> dr("ChildGuid").ToString Then
                     blnChangeChild = True
                 Else
                     blnChangeChild = False
@@ -207,9 +208,8 @@ Public Class frmAttendanceByChild
                     End If
                 End If
 
-                ' A new report row starts when the week, class or child name differs from the
-                ' previous record. Two children with the same full name in the same class and week
-                ' share one row.
+                ' A new report row starts when the week, class or child differs from the previous
+                ' record.
                 If blnChangeWeek Or blnChangeClass Or blnChangeChild Then
 
                     'we are onto a new week or class or child so initialise all counters
@@ -243,6 +243,7 @@ Public Class frmAttendanceByChild
                 strOldWeekNum = dtrStatsDataRow.YearWeek
                 strOldClassName = dtrStatsDataRow.ClassName
                 strOldChildFullName = dtrStatsDataRow.ChildsFullName
+                strOldChildGuid = dr("ChildGuid").ToString
 
                 Dim dteTransDate As Date = DateCheck(dr("TransDate"))
 
