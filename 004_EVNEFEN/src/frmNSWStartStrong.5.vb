@@ -50,7 +50,7 @@ Partial Public Class frmNSWStartStrong
                 "                From AccountTransactions inner Join Children on AccountTransactions.ChildGuid = Children.ChildrenGuid " & _
                 "where EntryType = 17 and {0} " & _
                 "group by ChildrenGuid, ChildsFullName, YearWeek " & _
-                "Order By Children.Surname, Children.Firstname", BetweenRange))
+                "Order By Children.Surname, Children.Firstname, Children.ChildrenGuid", BetweenRange))
 
         DTBPresLookUp = gblDBConnector.GetDataTable(String.Format("SELECT Trim(concat_ws(' ',Trim(Children.Surname), Trim(Children.FirstName))) as ChildsFullName, YearWeek, Sum(PreSchoolHours) as PreSchoolHours " & _
          "From AccountTransactions inner Join Children on AccountTransactions.ChildGuid = Children.ChildrenGuid " & _
@@ -62,7 +62,7 @@ Partial Public Class frmNSWStartStrong
 
         For Each row In DTBlook.Rows
             ' Put all the Child Transactions on the one row
-            If ChildsFullName <> row.Item("ChildsFullName") Then
+            If ChildsFullName <> row.Item("ChildsFullName") OrElse ChildGuid <> row.Item("ChildrenGuid").ToString Then
                 If ChildsFullName > "" Then 'New record has a different Child name but it is not the first one.
                     'Write completed dbrow to DataTable
                     dbrow("ChildTotal") = ChildTotal
