@@ -19,9 +19,9 @@ Module modXMLRoutines
 				Dim x1 As New XmlSerializer(GetType(XMLDBNEW))
 				' When the file can't be opened, the in-memory settings are written out so the
 				' file exists before it is read back.
-				Dim y As New IO.StreamWriter(gblXMLFileName & ".xml")
-				x1.Serialize(y, Vars.gblXMLDB)
-				y.Close()
+				Using y As New IO.StreamWriter(gblXMLFileName & ".xml")
+					x1.Serialize(y, Vars.gblXMLDB)
+				End Using
 				x = New StreamReader(gblXMLFileName & ".xml")
 				ReadCompanyXMLFile = True
 			End Try
@@ -96,9 +96,9 @@ Module modXMLRoutines
 			' create a UpperClass () object and populate and
 			' serializa it
 			Dim listSerializer As New XmlSerializer(GetType(XMLDB))
-			Dim y As New StreamWriter(gblXMLFileName & ".xml")
-			listSerializer.Serialize(y, tempXMLDB)
-			y.Close()
+			Using y As New StreamWriter(gblXMLFileName & ".xml")
+				listSerializer.Serialize(y, tempXMLDB)
+			End Using
 			' Reading back a file just written in the old format fails the current-format read and
 			' routes through the legacy conversion.
 			WriteCompanyXMLFileOld = ReadCompanyXMLFile()
@@ -110,10 +110,10 @@ Module modXMLRoutines
 	Function WriteCompanyXMLFile() As Boolean
 		Try
 			Dim listSerializer As New XmlSerializer(GetType(XMLDBNEW))
-			Dim y As New StreamWriter(gblXMLFileName & ".xml")
-			listSerializer.Serialize(y, Vars.gblXMLDB)
-			' Closing flushes the writer; without it the file may be left incomplete.
-			y.Close()
+			Using y As New StreamWriter(gblXMLFileName & ".xml")
+				listSerializer.Serialize(y, Vars.gblXMLDB)
+				' Closing flushes the writer; without it the file may be left incomplete.
+			End Using
 			WriteCompanyXMLFile = True
 		Catch ex As Exception
 			MsgBox(ex.Message, , "Error Writting File")
