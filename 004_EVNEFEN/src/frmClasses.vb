@@ -66,19 +66,11 @@ Partial Public Class frmClasses
     End Sub
 
     ''' <summary>
-    ''' A new row joins the table before the checks run; once dr is set, a later click edits that
-    ''' same row instead of adding another.
+    ''' A new row joins the table only once the checks pass.
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim dt As DataTable
         dt = ds.Tables.Item("Class")
-        If dr Is Nothing Then
-            dr = dt.NewRow
-            dr("ClassificationsGuid") = System.Guid.NewGuid.ToString
-            dr("CentreGuid") = clsCentreDetails.CentreGUID
-            dr("Visible") = True
-            dt.Rows.Add(dr)
-        End If
         ' Names of 4 or more characters pass.
         If Len(txtDescription.Text) < 4 Then
             MsgBox("Please enter a valid name greater than 4 characters")
@@ -93,6 +85,13 @@ Partial Public Class frmClasses
         If Val(txtMaximum.Text) <= 1 Then
             MsgBox("Please enter a valid maximum greater than 1")
             Exit Sub
+        End If
+        If dr Is Nothing Then
+            dr = dt.NewRow
+            dr("ClassificationsGuid") = System.Guid.NewGuid.ToString
+            dr("CentreGuid") = clsCentreDetails.CentreGUID
+            dr("Visible") = True
+            dt.Rows.Add(dr)
         End If
         dr("Code") = txtShortCode.Text
         dr("Name") = txtDescription.Text

@@ -72,16 +72,6 @@ Public Class frmImmunisation
 
         Dim ClassesDT As DataTable = ds.Tables("Classifications")
 
-        ' The new row joins the table before validation, so a later Save on this form reuses it
-        ' through selectedRow.
-        If selectedRow Is Nothing Then
-            selectedRow = ClassesDT.NewRow
-            selectedRow("ClassificationsGuid") = Guid.NewGuid.ToString()
-            selectedRow("CentreGuid") = clsCentreDetails.CentreGUID
-            selectedRow("Visible") = True
-            ClassesDT.Rows.Add(selectedRow)
-        End If
-
         Dim ErrToReport As String = vbNullString
 
         If Len(Trim(txtShortCode.Text)) = 0 Then
@@ -135,6 +125,15 @@ Public Class frmImmunisation
                 MsgBox("The Code is Already in Use", Title:="Immunisation Code Check")
             End If
             Exit Sub
+        End If
+
+        ' The new row joins the table only after validation passes.
+        If selectedRow Is Nothing Then
+            selectedRow = ClassesDT.NewRow
+            selectedRow("ClassificationsGuid") = Guid.NewGuid.ToString()
+            selectedRow("CentreGuid") = clsCentreDetails.CentreGUID
+            selectedRow("Visible") = True
+            ClassesDT.Rows.Add(selectedRow)
         End If
 
         selectedRow("Code") = txtShortCode.Text

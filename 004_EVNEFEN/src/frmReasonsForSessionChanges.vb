@@ -34,17 +34,17 @@ Public Class frmReasonsForSessionChanges
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim dt As DataTable = ds.Tables("Classifications")
+        ' Four or more characters pass; an empty box has length 0 and is refused.
+        If Len(txtDescription.Text) < 4 Then
+            MsgBox("Please enter a valid name greater than 4 characters")
+            Exit Sub
+        End If
         If selectedRow Is Nothing Then
             selectedRow = dt.NewRow
             selectedRow.Item("ClassificationsGuid") = System.Guid.NewGuid.ToString
             selectedRow.Item("CentreGuid") = clsCentreDetails.CentreGUID
             selectedRow.Item("Visible") = True
             dt.Rows.Add(selectedRow)
-        End If
-        ' Four or more characters pass; an empty box has length 0 and is refused.
-        If Len(txtDescription.Text) < 4 Then
-            MsgBox("Please enter a valid name greater than 4 characters")
-            Exit Sub
         End If
         selectedRow.Item("Code") = txtShortCode.Text
         selectedRow.Item("Name") = txtDescription.Text

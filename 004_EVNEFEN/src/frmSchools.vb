@@ -33,8 +33,14 @@ Public Class frmSchools
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim dt As DataTable = ds.Tables("Classifications")
-        ' The new row joins the table before the name check, so after a rejected save selectedRow
-        ' is already set and the next click edits that row instead of adding another.
+        ' Names of exactly four characters pass; an empty box gives 0 and is rejected.
+        If (Len(txtDescription.Text) < 4) Then
+            MsgBox("Please enter a valid name greater than 4 characters")
+            Exit Sub
+        End If
+
+
+        ' The new row joins the table only after the name check passes.
         If (selectedRow Is Nothing) Then
             selectedRow = dt.NewRow()
             selectedRow("ClassificationsGuid") = Guid.NewGuid().ToString()
@@ -42,13 +48,6 @@ Public Class frmSchools
             selectedRow("Visible") = True
             dt.Rows.Add(selectedRow)
         End If
-
-        ' Names of exactly four characters pass; an empty box gives 0 and is rejected.
-        If (Len(txtDescription.Text) < 4) Then
-            MsgBox("Please enter a valid name greater than 4 characters")
-            Exit Sub
-        End If
-
 
         selectedRow("Code") = txtShortCode.Text
         selectedRow("Name") = txtDescription.Text

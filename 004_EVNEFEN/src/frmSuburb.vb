@@ -39,20 +39,19 @@ Public Class frmSuburb
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim tbl = ds.Tables("Classifications")
-        If selectedRow Is Nothing Then
-            selectedRow = tbl.NewRow
-            selectedRow("ClassificationsGuid") = System.Guid.NewGuid.ToString
-            selectedRow("CentreGuid") = clsCentreDetails.CentreGUID
-            selectedRow("Visible") = True
-            tbl.Rows.Add(selectedRow)
-        End If
-
         ' Len gives 0 for an empty box, so a 3-character name is rejected and a 4-character name
         ' is accepted.
         If Len(txtSuburb.Text) < 4 Then
             MsgBox("Please enter a valid name greater than 4 characters")
             Exit Sub
         Else
+            If selectedRow Is Nothing Then
+                selectedRow = tbl.NewRow
+                selectedRow("ClassificationsGuid") = System.Guid.NewGuid.ToString
+                selectedRow("CentreGuid") = clsCentreDetails.CentreGUID
+                selectedRow("Visible") = True
+                tbl.Rows.Add(selectedRow)
+            End If
             selectedRow("Name") = txtSuburb.Text
         End If
         ' State and postcode go into the generic Text1 and Text2 columns of the shared table.

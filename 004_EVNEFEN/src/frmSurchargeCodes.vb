@@ -40,19 +40,18 @@ Public Class frmSurchargeCodes
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim tbl = ds.Tables("Classifications")
-        If selectedRow Is Nothing Then
-            selectedRow = tbl.NewRow
-            selectedRow("ClassificationsGuid") = System.Guid.NewGuid.ToString
-            selectedRow("CentreGuid") = clsCentreDetails.CentreGUID
-            selectedRow("Visible") = True
-            tbl.Rows.Add(selectedRow)
-        End If
-
         ' Only the description is length-checked, so the short code may be saved empty.
         If Len(txtDescription.Text) < 4 Then
             MsgBox("Please enter a valid name greater than 4 characters")
             Exit Sub
         Else
+            If selectedRow Is Nothing Then
+                selectedRow = tbl.NewRow
+                selectedRow("ClassificationsGuid") = System.Guid.NewGuid.ToString
+                selectedRow("CentreGuid") = clsCentreDetails.CentreGUID
+                selectedRow("Visible") = True
+                tbl.Rows.Add(selectedRow)
+            End If
             selectedRow("Code") = txtShortCode.Text
             selectedRow("Name") = txtDescription.Text
         End If

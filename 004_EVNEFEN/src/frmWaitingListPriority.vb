@@ -32,16 +32,6 @@ Public Class frmWaitingListPriority
         ' Create new row for table if it is new
         Dim tblWaitListPriority As DataTable = ds.Tables("Classifications")
 
-        ' The new row is added before validation. selectedRow keeps pointing at it, so a retry
-        ' after a failed check fills the same row instead of adding another.
-        If selectedRow Is Nothing Then
-            selectedRow = tblWaitListPriority.NewRow
-            selectedRow("ClassificationsGuid") = Guid.NewGuid.ToString
-            selectedRow("CentreGuid") = clsCentreDetails.CentreGUID
-            selectedRow("Visible") = True
-            tblWaitListPriority.Rows.Add(selectedRow)
-        End If
-
         ' Validate the input
         Dim sErr As String = Nothing
         If Len(Trim(txtShortCode.Text)) = 0 Then sErr = sErr + "Please enter a priority number. e.g. 20, 30, 40" + ControlChars.NewLine
@@ -54,6 +44,15 @@ Public Class frmWaitingListPriority
         If Len(sErr) > 0 Then
             MsgBox(sErr)
             Return
+        End If
+
+        ' The new row is added only after validation passes.
+        If selectedRow Is Nothing Then
+            selectedRow = tblWaitListPriority.NewRow
+            selectedRow("ClassificationsGuid") = Guid.NewGuid.ToString
+            selectedRow("CentreGuid") = clsCentreDetails.CentreGUID
+            selectedRow("Visible") = True
+            tblWaitListPriority.Rows.Add(selectedRow)
         End If
 
         ' Save the values

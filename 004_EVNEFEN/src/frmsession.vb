@@ -68,16 +68,6 @@ Public Class frmSession
 	Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
 		Dim dt As DataTable = ds.Tables("Sessions")
 
-		' Once created, selSession is set, so later saves from this dialog update that same row.
-		If selSession Is Nothing Then
-			selSession = dt.NewRow
-			selSession("SessionsGuid") = System.Guid.NewGuid.ToString
-			selSession("CentreGuid") = EVNEFEN.clsCentreDetails.CentreGUID
-			selSession("Visible") = True
-			selSession("ExcludeFromKiosk") = False
-			dt.Rows.Add(selSession)
-		End If
-
 		If Len(txtName.Text) < 4 Then
 			MsgBox("Please enter a valid name greater than 4 characters")
 			Exit Sub
@@ -125,6 +115,16 @@ Public Class frmSession
 			Dim diff As TimeSpan = dtpEndTime.Value.Subtract(dtpStartTime.Value)
 			txtHours.Text = Math.Round(diff.TotalHours, 2)
 
+		End If
+
+		' Once created, selSession is set, so later saves from this dialog update that same row.
+		If selSession Is Nothing Then
+			selSession = dt.NewRow
+			selSession("SessionsGuid") = System.Guid.NewGuid.ToString
+			selSession("CentreGuid") = EVNEFEN.clsCentreDetails.CentreGUID
+			selSession("Visible") = True
+			selSession("ExcludeFromKiosk") = False
+			dt.Rows.Add(selSession)
 		End If
 
 		selSession("Name") = txtName.Text
