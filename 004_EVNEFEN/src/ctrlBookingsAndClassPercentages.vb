@@ -26,7 +26,7 @@ Public Class CtrlBookingsAndClassPercentages
 
     Private Sub txtStartYW_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtStartYW.TextChanged
         If Not clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) Then
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblStartDate.Text = ""
         Else
             lblStartDate.Text = DateAdd(DateInterval.Day, 0, DateCheck(GetMondayDateFromYW(txtStartYW.Text)))
@@ -35,7 +35,7 @@ Public Class CtrlBookingsAndClassPercentages
 
     Private Sub txtEndYW_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtEndYW.TextChanged
         If Not clsYearWeekDates.ValidateYearWeek(txtEndYW.Text) Then
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtEndYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblEndDate.Text = ""
         Else
             lblEndDate.Text = DateAdd(DateInterval.Day, 6, DateCheck(GetMondayDateFromYW(txtEndYW.Text)))

@@ -22,7 +22,7 @@ Public Class frmAttendanceByClassReport
 
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
         If Not clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) Then
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             lblStartDate.Text = ""
             Exit Sub
         End If
@@ -31,7 +31,7 @@ Public Class frmAttendanceByClassReport
 
     Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs) Handles txtEndYW.TextChanged
         If Not clsYearWeekDates.ValidateYearWeek(txtEndYW.Text) Then
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtEndYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             lblEndDate.Text = ""
             Exit Sub
         End If

@@ -18,7 +18,7 @@ Public Class frmCCMSEnrolmentAdv
     Private Sub txtWeekNumber_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYearWeek.TextChanged
         If clsYearWeekDates.ValidateYearWeek(txtYearWeek.Text) = False Then
 
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtYearWeek.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblDates.Text = ""
             Exit Sub
 

@@ -138,7 +138,7 @@ Public Class frmCreateClaim
 
         If txtYW.Text <> "" Then
             If Not clsYearWeekDates.ValidateYearWeek(txtYW.Text) Then
-                MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+                If txtYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
                 txtWeekEndingDate.Clear()
 
             Else
@@ -148,8 +148,8 @@ Public Class frmCreateClaim
                 txtWeekEndingDate.Text = DateAdd(DateInterval.Day, 6, DateCheck(GetMondayDateFromYW(txtYW.Text)))
 
                 ' Grid and payment types load only when the text is exactly 4 characters long.
-                ' Validation and the week-ending date run on every change, so a partial entry that
-                ' fails shows the message.
+                ' Validation and the week-ending date run on every change; the message shows only once
+                ' four or more characters fail.
                 If txtYW.Text.Length = 4 Then
                     LoadISHoursIntoGrid()
                     LoadISPaymentTypesIntoComboBox()

@@ -121,7 +121,7 @@ Public Class frmCreateClaimv2
     Private Sub txtYearWeek_TextChanged(sender As Object, e As EventArgs) Handles txtYW.TextChanged
         If txtYW.Text = "" Then Exit Sub
         If Not clsYearWeekDates.ValidateYearWeek(txtYW.Text) Then
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             txtWeekEndingDate.Clear()
         Else
             txtWeekEndingDate.Text = DateAdd(DateInterval.Day, 6, DateCheck(GetMondayDateFromYW(txtYW.Text)))

@@ -264,9 +264,9 @@ Public Class frmExcursionsByChild
     End Sub
 
     Private Sub txtYearWeek_TextChanged(sender As Object, e As EventArgs) Handles txtYearWeek.TextChanged
-        ' This runs on every change, so a partly typed week also shows the message.
+        ' This runs on every change; a partly typed week only clears the label.
         If Not clsYearWeekDates.ValidateYearWeek(txtYearWeek.Text) Then
-            MsgBox("Not a Valid Week Number", , "Year Week Number")
+            If txtYearWeek.Text.Length > 3 Then MsgBox("Not a Valid Week Number", , "Year Week Number")
             lblYearWeek.Text = ""
         Else
             ' Week ending is the Sunday, six days after the week's Monday.

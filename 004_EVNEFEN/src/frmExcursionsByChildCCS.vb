@@ -241,7 +241,7 @@ Public Class frmExcursionsByChildCCS
     ''' </summary>
     Private Sub txtYearWeek_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYearWeek.TextChanged
         If Not clsYearWeekDates.ValidateYearWeek(txtYearWeek.Text) Then
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtYearWeek.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblYearWeek.Text = ""
             Exit Sub
         End If

@@ -23,9 +23,9 @@ Public Class frmFinancialSummaryCCS
 
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
         ' This runs on every edit, including partial input. An invalid value clears the date label
-        ' and shows a message.
+        ' and, once four characters are typed, shows a message.
         If Not clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) Then
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             lblStartDate.Text = ""
             Exit Sub
         End If
@@ -34,7 +34,7 @@ Public Class frmFinancialSummaryCCS
 
     Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs) Handles txtEndYW.TextChanged
         If Not clsYearWeekDates.ValidateYearWeek(txtEndYW.Text) Then
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtEndYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             lblEndDate.Text = ""
             Exit Sub
         End If

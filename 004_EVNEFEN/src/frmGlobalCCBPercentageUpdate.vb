@@ -39,7 +39,7 @@ Public Class frmGlobalCCBPercentageUpdate
 
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
         If clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) = False Then
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblDateDisplay.Text = ""
         Else
             lblDateDisplay.Text = CStr(DateCheck(GetMondayDateFromYW(txtStartYW.Text))) & " - " & CStr(DateAdd(DateInterval.Day, 6, DateCheck(GetMondayDateFromYW(txtStartYW.Text))))

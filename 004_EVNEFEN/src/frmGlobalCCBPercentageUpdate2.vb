@@ -49,9 +49,9 @@ Public Class frmGlobalCCBPercentageUpdate2
     '* Procedure:	txtStartYW_TextChanged
     '*********************************************************************************************
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
-        ' This runs on every keystroke, so a partly typed week number brings up the message.
+        ' This runs on every keystroke; a partly typed week number only clears the label.
         If Not clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) Then
-            MsgBox("Not a Valid Week Number", , "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", , "Year Week Number")
             lblDateDisplay.Text = ""
         Else
             lblDateDisplay.Text = modLibrary.DateCheck(GetMondayDateFromYW(txtStartYW.Text)) & " - " & DateAdd(DateInterval.Day, 6, modLibrary.DateCheck(GetMondayDateFromYW(txtStartYW.Text)))

@@ -303,7 +303,7 @@ Partial Public Class frmNSWStartStrong
 
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
         If clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) = False Then
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblStartDate.Text = ""
             Exit Sub
         End If
@@ -315,7 +315,7 @@ Partial Public Class frmNSWStartStrong
     ''' </summary>
     Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs) Handles txtEndYW.TextChanged
         If clsYearWeekDates.ValidateYearWeek(txtEndYW.Text) = False Then
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtEndYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblEndDate.Text = ""
             Exit Sub
         End If

@@ -157,12 +157,12 @@ Public Class frmNSWVouchers
     End Sub
 
     ''' <summary>
-    ''' This runs on every keystroke, so a partly typed week shows the message and clears the label
-    ''' until it is valid.
+    ''' This runs on every keystroke, so a partly typed week clears the label until it is valid; the
+    ''' message shows only once four characters are typed.
     ''' </summary>
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
         If clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) = False Then
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             lblStartDate.Text = ""
 
             Exit Sub
@@ -175,7 +175,7 @@ Public Class frmNSWVouchers
 
     Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs) Handles txtEndYW.TextChanged
         If clsYearWeekDates.ValidateYearWeek(txtEndYW.Text) = False Then
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtEndYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             lblEndDate.Text = ""
 
             Exit Sub

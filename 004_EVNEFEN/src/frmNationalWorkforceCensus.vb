@@ -72,7 +72,7 @@ Public Class frmNationalWorkforceCensus
 
             lblDisplayDates.Text = SelectWeekStartDate & " - " & SelectWeekEndingDate
         Else
-            MsgBox("Not a Valid Week Number", , "Year Week Number")
+            If txtReferenceWeek.Text.Length > 3 Then MsgBox("Not a Valid Week Number", , "Year Week Number")
             lblDisplayDates.Text = ""
         End If
 

@@ -210,11 +210,11 @@ Partial Public Class frmQKFSAcquittal2024
         End If
     End Sub
     ''' <summary>
-    ''' This runs on every keystroke, so a partly typed value is checked and reported too.
+    ''' This runs on every keystroke, so a partly typed value is checked but not reported.
     ''' </summary>
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
         If clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) = False Then
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblStartDate.Text = ""
             Exit Sub
         End If
@@ -226,7 +226,7 @@ Partial Public Class frmQKFSAcquittal2024
     End Sub
     Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs) Handles txtEndYW.TextChanged
         If clsYearWeekDates.ValidateYearWeek(txtEndYW.Text) = False Then
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtEndYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblEndDate.Text = ""
             Exit Sub
         End If

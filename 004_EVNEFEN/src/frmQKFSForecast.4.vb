@@ -226,7 +226,7 @@ Partial Public Class frmQKFSForecast
         ' still being typed. The label shows the Sunday of the week; a Monday of 2024-01-01
         ' shows 2024-01-07.
         If (clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) = False) Then
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblStartDate.Text = ""
             Exit Sub
         End If
@@ -238,7 +238,7 @@ Partial Public Class frmQKFSForecast
 
     Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs) Handles txtEndYW.TextChanged
         If (clsYearWeekDates.ValidateYearWeek(txtEndYW.Text) = False) Then
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtEndYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             lblEndDate.Text = ""
             Exit Sub
         End If

@@ -265,8 +265,8 @@ Partial Public Class frmQKFSSetup
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
 
 
-        ' Runs on every keystroke and on every change made in code, so each intermediate text that
-        ' ValidateYearWeek rejects raises its own message box.
+        ' Runs on every keystroke and on every change made in code, so the message box is kept for
+        ' texts of four or more characters that ValidateYearWeek rejects.
         If clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) Then
 
             ' Six days after the week's Monday is that week's Sunday. The Date is turned into
@@ -275,7 +275,7 @@ Partial Public Class frmQKFSSetup
 
 
         Else
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             lblStartDate.Text = ""
         End If
     End Sub
@@ -287,7 +287,7 @@ Partial Public Class frmQKFSSetup
 
             lblEndDate.Text = DateAdd(DateInterval.Day, 6, DateCheck(GetMondayDateFromYW(txtEndYW.Text)))
         Else
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtEndYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             lblEndDate.Text = ""
         End If
 

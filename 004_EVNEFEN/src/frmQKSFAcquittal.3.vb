@@ -250,7 +250,7 @@ Partial Public Class frmQKSFAcquittal
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
 
         If clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) = False Then
-            MsgBox("Not a Valid Week Number", 0, "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", 0, "Year Week Number")
             lblStartDate.Text = ""
             Exit Sub
         Else
@@ -264,7 +264,7 @@ Partial Public Class frmQKSFAcquittal
     End Sub
     Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs) Handles txtEndYW.TextChanged
         If clsYearWeekDates.ValidateYearWeek(txtEndYW.Text) = False Then
-            MsgBox("Not a Valid Week Number", 0, "Year Week Number")
+            If txtEndYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", 0, "Year Week Number")
             lblEndDate.Text = ""
             Exit Sub
         Else

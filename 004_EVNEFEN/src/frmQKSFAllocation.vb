@@ -842,7 +842,7 @@ Public Class frmQKSFAllocation
 
     Private Sub txtStartYW_TextChanged(sender As Object, e As EventArgs) Handles txtStartYW.TextChanged
         If Not clsYearWeekDates.ValidateYearWeek(txtStartYW.Text) Then
-            MsgBox("Not a Valid Week Number", , "Year Week Number")
+            If txtStartYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", , "Year Week Number")
             lblStartDate.Text = ""
             Exit Sub
         Else
@@ -852,7 +852,7 @@ Public Class frmQKSFAllocation
 
     Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs) Handles txtEndYW.TextChanged
         If Not clsYearWeekDates.ValidateYearWeek(txtEndYW.Text) Then
-            MsgBox("Not a Valid Week Number", , "Year Week Number")
+            If txtEndYW.Text.Length > 3 Then MsgBox("Not a Valid Week Number", , "Year Week Number")
             lblEndDate.Text = ""
             Exit Sub
         Else

@@ -48,9 +48,9 @@ Public Class frmQryISS
     End Sub
 
     Private Sub txtYearWeek_TextChanged(sender As Object, e As EventArgs) Handles txtYearWeek.TextChanged
-        ' This runs on every keystroke, so the message also shows for a partly typed year-week.
+        ' This runs on every keystroke; a partly typed year-week only clears the date.
         If clsYearWeekDates.ValidateYearWeek(txtYearWeek.Text) = False Then
-            MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
+            If txtYearWeek.Text.Length > 3 Then MsgBox("Not a Valid Week Number", vbOKOnly, "Year Week Number")
             txtWeekEndingDate.Clear()
         Else
             ' The week ending is the week's Monday plus 6 days.

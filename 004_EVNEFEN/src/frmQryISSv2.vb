@@ -64,7 +64,7 @@ Public Class frmQryISSv2
             txtWeekEndingDate.Text = CType(DateAdd(DateInterval.Day, 6, DateCheck(modDateRoutines.GetMondayDateFromYW(txtYearWeek.Text))), String)
 
         Else
-            MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+            If txtYearWeek.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
             txtWeekEndingDate.Clear()
         End If
 

@@ -1118,14 +1118,14 @@ Public Class frmQueryPaymentsCCBApprovals
     End Sub
 
     ''' <summary>
-    ''' This runs on every change to the text, so a partly typed week raises the message and clears
-    ''' the ending date.
+    ''' This runs on every change to the text, so a partly typed week clears the ending date; the
+    ''' message shows only once four characters are typed.
     ''' </summary>
     Private Sub txtYearWeek_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYearWeek.TextChanged, txtYearWeek2.TextChanged
         Select Case sender.name.ToString
             Case "txtYearWeek"
                 If clsYearWeekDates.ValidateYearWeek(txtYearWeek.Text) = False Then
-                    MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+                    If txtYearWeek.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
                     txtEndingDate.Clear()
                     Exit Sub
                 Else
@@ -1133,7 +1133,7 @@ Public Class frmQueryPaymentsCCBApprovals
                 End If
             Case "txtYearWeek2"
                 If clsYearWeekDates.ValidateYearWeek(txtYearWeek2.Text) = False Then
-                    MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
+                    If txtYearWeek2.Text.Length > 3 Then MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
                     txtEndingDate2.Clear()
                     Exit Sub
                 Else

@@ -445,7 +445,7 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
     Private Sub txtYearWeek_TextChanged(sender As Object, e As EventArgs) Handles txtYearWeek.TextChanged
 
         If Not clsYearWeekDates.ValidateYearWeek(txtYearWeek.Text) Then
-            MsgBox("Not a Valid Week Number", , "Year Week Number")
+            If txtYearWeek.Text.Length > 3 Then MsgBox("Not a Valid Week Number", , "Year Week Number")
             txtWeekEndingDate.Text = ""
             Return
         End If
