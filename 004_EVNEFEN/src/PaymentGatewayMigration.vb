@@ -11,7 +11,7 @@ Public MustInherit Class PaymentGatewayMigration
         onUpdateStatus("Loading families")
 
         ' Only visible families with an EziDebit reference and EziDebit enabled are migrated.
-        Dim families = gblDBConnector.GetDataTable("Select f.GuardiansSurname + ', ' + f.GuardiansFirstName as FamilyName
+        Dim families = gblDBConnector.GetDataTable("Select concat_ws(', ', f.GuardiansSurname, f.GuardiansFirstName) as FamilyName
 	                                                           ,f.FamilyGuid
 	                                                           ,f.EziReference as GatewayCustomerId
 	                                                           ,f.EziYourGeneralReference as GeneralReference

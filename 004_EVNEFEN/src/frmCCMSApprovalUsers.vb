@@ -114,7 +114,7 @@ Public Class frmCCMSApprovalUsers
         dt_CCMSUsers = New DataTable
         ' The grid's only column binds to Name; AutoGenerateColumns is off below, so no other
         ' columns appear.
-        gblDBConnector.FillDataTable(dt_CCMSUsers, "Select Lastname + '  ' + Firstname as Name, * from Approvals_Users Order by Lastname, Firstname ")
+        gblDBConnector.FillDataTable(dt_CCMSUsers, "Select concat_ws('  ', Lastname, Firstname) as Name, * from Approvals_Users Order by Lastname, Firstname ")
         dt_CCMSUsers.TableName = "CCMSUsers"
         ds.Tables.Add(dt_CCMSUsers)
 

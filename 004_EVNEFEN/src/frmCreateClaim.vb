@@ -39,7 +39,7 @@ Public Class frmCreateClaim
 
 
     Private Sub LoadAdditionalEducators()
-        DropDownTable = Vars.gblDBConnector.GetDataTable("Select ID as StaffID, Firstname + '  ' + Lastname as StaffName, CCMSPersonnelId  from Approvals_Users" & _
+        DropDownTable = Vars.gblDBConnector.GetDataTable("Select ID as StaffID, concat_ws('  ', Firstname, Lastname) as StaffName, CCMSPersonnelId  from Approvals_Users" & _
                                                          " Where CCBApprovalID = '" & Replace(SelectedCCBApprovalID, "'", "''") & "' and IsCurrent = -1" & _
                                                          " Order by Firstname, Lastname desc ")
         DropDownDataSet.Tables.Add(DropDownTable)

@@ -91,7 +91,7 @@ Public Class frmExcursionByExcursion
 
     Private Sub LoadChildrenCombo()
         If mDataSet.Tables.Contains("ChildrensTable") Then mDataSet.Tables.Remove("ChildrensTable")
-        Dim dt As DataTable = gblDBConnector.GetDataTable("Select Children.ID as ChildID, Surname + '  ' & FirstName as ChildsFullName " &
+        Dim dt As DataTable = gblDBConnector.GetDataTable("Select Children.ID as ChildID, concat_ws('  ', Surname, FirstName) as ChildsFullName " &
         "From Children Where Visible = True Order By Surname, FirstName")
         dt.TableName = "ChildrensTable"
         mDataSet.Tables.Add(dt)

@@ -17,7 +17,7 @@ Public Class frmFamiliesList
     Private Sub LoadData()
         ds.Tables.Clear()
 
-        dt = gblDBConnector.GetDataTable("select GuardiansSurname + ' ' + GuardiansFirstName as GuardianName, Families.* from Families where Visible = " & gblDBConnector.GetBool(True) & " order by GuardiansFirstName,GuardiansSurname")
+        dt = gblDBConnector.GetDataTable("select concat_ws(' ', GuardiansSurname, GuardiansFirstName) as GuardianName, Families.* from Families where Visible = " & gblDBConnector.GetBool(True) & " order by GuardiansFirstName,GuardiansSurname")
 
         dt.TableName = "Families"
         ds.Tables.Add(dt)

@@ -20,7 +20,7 @@ Public Class frmResummariseChildAccount
     End Sub
 
     Private Function GetChildrenTable() As DataTable
-        Return Vars.gblDBConnector.GetDataTable("Select c.Surname + ', ' + c.FirstName as ChildName, c.Surname, c.Firstname, c.CRN, c.DOB, c.ChildrenGuid, c.FamilyGuid
+        Return Vars.gblDBConnector.GetDataTable("Select concat_ws(', ', c.Surname, c.FirstName) as ChildName, c.Surname, c.Firstname, c.CRN, c.DOB, c.ChildrenGuid, c.FamilyGuid
                         From Children as c
                         Where c.Visible = True
                           And c.ChildrenGuid in (Select Distinct ChildGuid From AccountTransactions Where FeeGenerated = True And EntryType = 2)

@@ -5,7 +5,7 @@ Public Class frmSelectChildGuardian
     Private Const FamilyQuery = "Select GuardiansFirstName as GuardianFirstName,
 	                                               GuardiansSurname as GuardianLastName,
 	                                               CRN as GuardianCRN,
-	                                               GuardiansSurname + ', ' + GuardiansFirstName as GuardianName,
+	                                               concat_ws(', ', GuardiansSurname, GuardiansFirstName) as GuardianName,
                                                    GuardiansDOB as GuardianDOB,
 	                                               FamilyGuid
                                             From Families "

@@ -66,8 +66,8 @@ Public Class frmWaitingListTransferPending
         Try
             SQL = "SELECT " _
                 & "wlpc.ID AS PendingChildID, " _
-                & "wlpc.ChildFirstName + ' ' + wlpc.ChildLastName AS ChildName, " _
-                & "wlpf.ParentFirstName + ' ' + wlpf.ParentLastName AS FamilyName, " _
+                & "concat_ws(' ', wlpc.ChildFirstName, wlpc.ChildLastName) AS ChildName, " _
+                & "concat_ws(' ', wlpf.ParentFirstName, wlpf.ParentLastName) AS FamilyName, " _
                 & "wlpc.PendingFamilyID " _
                 & "FROM " _
                 & "WaitingListPendingChildren wlpc, " _
@@ -99,7 +99,7 @@ Public Class frmWaitingListTransferPending
         ' dropped before the fresh one is added.
         If ds.Tables.Contains("Families") = True Then ds.Tables.Remove("Families")
 
-        Dim rs As DataTable = gblDBConnector.GetDataTable("select GuardiansSurname + ' ' + GuardiansFirstName  as GuardianName,ID from Families order by GuardiansSurname,GuardiansFirstName")
+        Dim rs As DataTable = gblDBConnector.GetDataTable("select concat_ws(' ', GuardiansSurname, GuardiansFirstName)  as GuardianName,ID from Families order by GuardiansSurname,GuardiansFirstName")
         rs.TableName = "Families"
         ds.Tables.Add(rs)
         'add in a row to alow for no selection

@@ -87,7 +87,7 @@ Public Class ucDatabaseCleanupRoutines
         ' Falls back to the same default week as LoadForm when the entered week fails validation.
         Dim receiptStartWeek As String = If(clsYearWeekDates.ValidateYearWeek(txtReceiptDateStartWeek.Text.Trim), txtReceiptDateStartWeek.Text.Trim, "1827")
 
-        Dim sql As String = $"Select t.Id, t.YearWeek, t.TransDate, t.Amount, t.EntryGuid, c.Surname + ', ' + c.FirstName as ChildName, t.FamilyGuid, t.ChildGuid
+        Dim sql As String = $"Select t.Id, t.YearWeek, t.TransDate, t.Amount, t.EntryGuid, concat_ws(', ', c.Surname, c.FirstName) as ChildName, t.FamilyGuid, t.ChildGuid
                 From AccountTransactions as t
                 Inner Join Children as c on t.ChildGuid = c.ChildrenGuid
                 Where c.Visible = True And t.EntryType = 1 And t.YearWeek >= '{receiptStartWeek}'"
