@@ -149,7 +149,7 @@ Module modReceipts
         ' Each value is wrapped in single quotes so that Crystal reads it as a string literal
         ' rather than as formula text.
         rpt.DataDefinition.FormulaFields("txtReceiptNo").Text = "'" & rptTitle & "'"
-        rpt.DataDefinition.FormulaFields("Suburb").Text = "'" & strSuburb & "'"
+        rpt.DataDefinition.FormulaFields("Suburb").Text = "'" & strSuburb.Replace("'", "''") & "'"
         rpt.DataDefinition.FormulaFields("RegCareNo").Text = "'ServiceID: " & clsCentreDetails.CCSServiceID & "'"
         rpt.DataDefinition.FormulaFields("CentreABN2").Text = "'ABN:      " & clsCentreDetails.CentreABN & "'"
 
@@ -280,7 +280,7 @@ Module modReceipts
         End If
         rpt.DataDefinition.FormulaFields("CentreABN").Text = "'ABN: " & clsCentreDetails.CentreABN & "'"
         rpt.DataDefinition.FormulaFields("txtReceiptNo").Text = "'" & rptTitle & "'"
-        rpt.DataDefinition.FormulaFields("Suburb").Text = "'" & strSuburb & "'"
+        rpt.DataDefinition.FormulaFields("Suburb").Text = "'" & strSuburb.Replace("'", "''") & "'"
         ' OSHC fills three approval slots and the other types fill only the first. Centre types not
         ' listed here leave the AppID and Approval fields unset by this code.
         Select Case clsCentreDetails.CentreType
