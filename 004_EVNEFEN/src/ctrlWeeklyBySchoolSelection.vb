@@ -44,9 +44,9 @@ Public Class ctrlWeeklyBySchoolSelection
     Public Sub Print() Implements IPrint.Print
         Dim rptDoc As CrystalDecisions.CrystalReports.Engine.ReportDocument
 
-        ' Only the length is checked here. The queries use SelectedWeek, which is set only by
-        ' txtWeekNo_TextChanged after ValidateYearWeek accepts the text.
-        If Len(txtWeekNo.Text) <> 4 Then
+        ' The queries use SelectedWeek, and the check list SelectedWeek2, which are set only once
+        ' ValidateYearWeek accepts the text, so they are checked as well as the length.
+        If Len(txtWeekNo.Text) <> 4 OrElse SelectedWeek = "" OrElse (chkCheckListOnly.Checked AndAlso SelectedWeek2 = "") Then
             MsgBox("Hey - Dont forget to enter a valid week number.", , "Week Number 1st")
             Exit Sub
         End If
@@ -107,9 +107,9 @@ Public Class ctrlWeeklyBySchoolSelection
             End If
 
             DisplayStartDate = DateCheck(GetMondayDateFromYW(txtWeekNo.Text))
-            ' Shows a seven-day span, the start date plus 6 days; e.g. a start on the 3rd shows
-            ' the 3rd to the 9th.
-            lblWeekEndingDate.Text = DisplayStartDate & " - " & DateAdd(DateInterval.Day, 6, DisplayStartDate)
+            ' Shows the start date to the end Monday plus 6 days; e.g. a start on the 3rd shows the
+            ' 3rd to the 9th. In check-list mode with a valid end week the end Monday is its own.
+            lblWeekEndingDate.Text = DisplayStartDate & " - " & DateAdd(DateInterval.Day, 6, If(chkCheckListOnly.Checked AndAlso SelectedWeek2 <> "", DisplayEndDate, DisplayStartDate))
             SelectedWeek = txtWeekNo.Text
         End If
 
