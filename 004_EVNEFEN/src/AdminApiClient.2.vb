@@ -75,13 +75,13 @@ Partial Public Class AdminApiClient
 
         Dim url As String = $"{serverUrl}{API_UPDATE_CENTRE_DETAILS}"
 
-        Dim httpClient As New HttpClient
+        Using httpClient As New HttpClient
         httpClient.AddAuthorizationHeader(token)
 
         Dim content As New StringContent(JsonConvert.SerializeObject(centreDetails))
         content.Headers.ContentType = New MediaTypeHeaderValue("application/json")
 
-        Dim response = Await httpClient.PostAsync(url, content)
+        Using response = Await httpClient.PostAsync(url, content)
         If response.IsSuccessStatusCode Then
             Using stream As New System.IO.StreamReader(Await response.Content.ReadAsStreamAsync)
                 Dim responsePayload = JObject.Parse(Await stream.ReadToEndAsync)
@@ -99,6 +99,8 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
             End Select
         End If
+        End Using
+        End Using
     End Function
 
     Public Async Function FetchCentreMessage(centreGuid As String, MessageTimeStamp As Long) As Task(Of List(Of AdminMessagePayloadDownload))
@@ -139,7 +141,7 @@ Partial Public Class AdminApiClient
             Throw New ArgumentNullException(NameOf(centreGuid))
         End If
 
-        Dim httpClient As New HttpClient()
+        Using httpClient As New HttpClient()
 
         Dim token As String = AdminAuthenticate()
         httpClient.AddAuthorizationHeader(token)
@@ -147,7 +149,7 @@ Partial Public Class AdminApiClient
         Dim url As String = $"{Me.serverUrl}{API_DOWNLOAD_CENTRE_DETAILS}/{centreGuid}"
         Dim requestMessage As New HttpRequestMessage(HttpMethod.Get, url)
 
-        Dim response As HttpResponseMessage = Await httpClient.SendAsync(requestMessage)
+        Using response As HttpResponseMessage = Await httpClient.SendAsync(requestMessage)
 
         ' Only 404 maps to Nothing. Any other error status throws, and a success body is
         ' deserialized as centre details.
@@ -161,6 +163,8 @@ Partial Public Class AdminApiClient
 
         Dim responseContent As String = Await response.Content.ReadAsStringAsync
         Return JsonConvert.DeserializeObject(Of AdminCentreDetailsResponse)(responseContent)
+        End Using
+        End Using
 
     End Function
 
@@ -174,13 +178,13 @@ Partial Public Class AdminApiClient
         ' renaming them changes the request.
         Dim payload = New With {.CustomerId = paymentCustomerId, .Reference = paymentCustomerReference}
 
-        Dim httpClient As New HttpClient
+        Using httpClient As New HttpClient
         httpClient.AddAuthorizationHeader(token)
 
         Dim content As New StringContent(JsonConvert.SerializeObject(payload))
         content.Headers.ContentType = New MediaTypeHeaderValue("application/json")
 
-        Dim response = Await httpClient.PostAsync(url, content)
+        Using response = Await httpClient.PostAsync(url, content)
         If response.IsSuccessStatusCode Then
             Using stream As New System.IO.StreamReader(Await response.Content.ReadAsStreamAsync)
                 Dim responsePayload = JObject.Parse(Await stream.ReadToEndAsync)
@@ -198,6 +202,8 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
             End Select
         End If
+        End Using
+        End Using
     End Function
 
 End Class

@@ -19,12 +19,12 @@ Partial Public Class AdminApiClient
     Public Async Function UpdateBookingDetails(token As String, bookingId As String, bookingPayload As JObject) As Task
         Dim endpoint As String = String.Format(API_UPDATE_BOOKING_DETAILS, bookingId)
 
-        Dim client As New HttpClient()
+        Using client As New HttpClient()
         client.AddAuthorizationHeader(token)
         client.BaseAddress = New Uri(serverUrl)
 
         Dim content As New StringContent(bookingPayload.ToString, Encoding.UTF8, "application/json")
-        Dim response As HttpResponseMessage = Await client.PostAsync(endpoint, content)
+        Using response As HttpResponseMessage = Await client.PostAsync(endpoint, content)
 
         If response.IsSuccessStatusCode Then Return
 
@@ -39,6 +39,8 @@ Partial Public Class AdminApiClient
             Case Else
                 Throw New InvalidOperationException(String.Format("The booking could not be upload, please try again or contact our support. Status Code: {0}", response.StatusCode))
         End Select
+        End Using
+        End Using
     End Function
 
 #End Region
@@ -50,7 +52,7 @@ Partial Public Class AdminApiClient
 
         Dim endpoint As String = String.Format("{0}{1}", serverUrl, ApiReportsStudentAttendances)
 
-        Dim client As New HttpClient
+        Using client As New HttpClient
         client.AddAuthorizationHeader(token)
 
         ' Serializza il payload in JSON
@@ -60,7 +62,7 @@ Partial Public Class AdminApiClient
             "application/json"
         )
 
-        Dim response As HttpResponseMessage = Await client.PostAsync(endpoint, jsonContent)
+        Using response As HttpResponseMessage = Await client.PostAsync(endpoint, jsonContent)
 
         If Not response.IsSuccessStatusCode Then
             Select Case response.StatusCode
@@ -81,6 +83,8 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error: ({If(errorMessage, response.ReasonPhrase)})")
             End Select
         End If
+        End Using
+        End Using
     End Function
 
     Public Async Function RequestWeeklyBookingReport(yearWeek As String) As Task
@@ -89,7 +93,7 @@ Partial Public Class AdminApiClient
         ' Compose the endpoint using the serverUrl and yearWeek
         Dim endpoint As String = $"{serverUrl}/api/reports/kiosk/weekly-bookings/{yearWeek}/send"
 
-        Dim client As New HttpClient
+        Using client As New HttpClient
         client.AddAuthorizationHeader(token)
 
         ' Create a POST request
@@ -97,7 +101,7 @@ Partial Public Class AdminApiClient
         ' The request has no body, so the centre is identified only by this header.
         request.Headers.Add("centre-id", clsCentreDetails.CentreGUID)
 
-        Dim response As HttpResponseMessage = Await client.SendAsync(request)
+        Using response As HttpResponseMessage = Await client.SendAsync(request)
 
         If Not response.IsSuccessStatusCode Then
             Select Case response.StatusCode
@@ -111,6 +115,8 @@ Partial Public Class AdminApiClient
                     Throw New Exception($"Error: ({If(errorMessage, response.ReasonPhrase)})")
             End Select
         End If
+        End Using
+        End Using
     End Function
 
 #End Region

@@ -96,7 +96,7 @@ Partial Public Class AdminApiClient
 
 				Dim uploadUrl As String = $"{serverUrl}{API_UPLOAD_3RD_INTEGRATION_DATA}?uploadHash={uploadHash}"
 
-				Dim client As New HttpClient()
+				Using client As New HttpClient()
 				' This endpoint is authorised by the centre's key header, not a bearer token.
 				client.DefaultRequestHeaders.Add("x-api-key", clsCentreDetails.KmKioskDigitalKey)
 				client.Timeout = TimeSpan.FromMinutes(7)
@@ -108,7 +108,7 @@ Partial Public Class AdminApiClient
 													 End Sub)
 				content.Headers.ContentType = New MediaTypeHeaderValue("application/json")
 
-				Dim response As HttpResponseMessage = Await client.PostAsync(uploadUrl, content)
+				Using response As HttpResponseMessage = Await client.PostAsync(uploadUrl, content)
 
 				If response.IsSuccessStatusCode Then
 					Dim stream = Await response.Content.ReadAsStreamAsync()
@@ -130,6 +130,8 @@ Partial Public Class AdminApiClient
 				End Select
 
 				Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
+				End Using
+				End Using
 			End Using
 		End Using
 	End Function
@@ -142,13 +144,13 @@ Partial Public Class AdminApiClient
 		Dim kioskToken As String = Await KioskAuthenticate()
 		Dim EmployeesUrl As String = $"{serverUrl}{API_UPDATE_CENTRE_EMPLOYEE_DETAILS}"
 
-		Dim client As New HttpClient()
+		Using client As New HttpClient()
 		client.AddAuthorizationHeader(kioskToken)
 
 		Dim stringContent = New StringContent(JsonConvert.SerializeObject(staffDetails))
 		stringContent.Headers.ContentType = New MediaTypeHeaderValue("application/json")
 
-		Dim response = Await client.PostAsync(EmployeesUrl, stringContent)
+		Using response = Await client.PostAsync(EmployeesUrl, stringContent)
 
 		' Both success and 400 replies carry a JSON body with wasSuccessful and data.errorMessage.
 		If response.IsSuccessStatusCode Or response.StatusCode = Net.HttpStatusCode.BadRequest Then
@@ -173,6 +175,8 @@ Partial Public Class AdminApiClient
 		End Select
 
 		Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
+		End Using
+		End Using
 	End Function
 
 #End Region

@@ -77,12 +77,12 @@ Partial Public Class AdminApiClient
         SyncLock LockObject
             If Not String.IsNullOrEmpty(CurrentAdminToken) Then Return CurrentAdminToken
 
-            Dim clientToken As New HttpClient
+            Using clientToken As New HttpClient
             Dim requestTokenContent = New JObject From {
                 New JProperty("apikey", APP_TOKEN_KEY)
             }
             Dim postContent = New StringContent(requestTokenContent.ToString(), Encoding.UTF8, "application/json")
-            Dim response = clientToken.PostAsync($"{serverUrl}{API_REQUEST_TOKEN}", postContent).GetAwaiter().GetResult()
+            Using response = clientToken.PostAsync($"{serverUrl}{API_REQUEST_TOKEN}", postContent).GetAwaiter().GetResult()
 
             If response.IsSuccessStatusCode Then
                 Dim responseContent = response.Content.ReadAsStringAsync.GetAwaiter.GetResult
@@ -102,6 +102,8 @@ Partial Public Class AdminApiClient
 
             ' This covers every non-success status other than 401.
             Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
+            End Using
+            End Using
         End SyncLock
     End Function
 
@@ -148,7 +150,7 @@ Partial Public Class AdminApiClient
         Dim fetchWeekWithoutSignature = $"{serverUrl}{API_FETCH_WEEK_WITHOUT_SIGNATURES}/{yearWeek}"
         ' The timeout is raised from HttpClient's 100-second default because this response
         ' holds a whole week of bookings.
-        Dim client As New HttpClient() With {.Timeout = TimeSpan.FromMinutes(10)}
+        Using client As New HttpClient() With {.Timeout = TimeSpan.FromMinutes(10)}
 
         client.AddAuthorizationHeader(token)
 
@@ -156,7 +158,7 @@ Partial Public Class AdminApiClient
         Dim request As New HttpRequestMessage()
         request.RequestUri = New Uri(fetchWeekWithoutSignature)
 
-        Dim response As HttpResponseMessage = Await client.SendAsync(request)
+        Using response As HttpResponseMessage = Await client.SendAsync(request)
 
         If response.IsSuccessStatusCode Then
 
@@ -178,6 +180,8 @@ Partial Public Class AdminApiClient
         Else
             Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
         End If
+        End Using
+        End Using
     End Function
 
     ''' <summary>
