@@ -148,6 +148,18 @@ Public Class JobsBookingsTests
         Assert.Equal("2612", CStr(gblDBConnector.GetSQLValue("Select YearWeek From CentreDetails")))
     End Sub
 
+    <Fact>
+    Public Sub J16_GeneratingTheWeekAgainKeepsTheChildsLastDay()
+        NewCentre("lastday")
+        BookMondayAndWednesday()
+        Using modal = CloseAndKeep()
+            GenerateFees(Week)
+            GenerateFees(Week)
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal(Monday.AddDays(2), CDate(Rows($"Select LastDay From Children Where ChildrenGuid = '{ChildGuid}'").Single()(0)))
+    End Sub
+
     ' The week's fees, generated as frmGenerateFeeCCS does for every day.
     Private Shared Sub GenerateFees(yearWeek As String)
         Call New AccountFeeGenerator With {.Monday = True, .Tuesday = True, .Wednesday = True, .Thursday = True, .Friday = True}.GenerateFeesForYearWeek(yearWeek)

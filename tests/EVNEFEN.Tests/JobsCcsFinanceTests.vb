@@ -175,6 +175,9 @@ Public Class JobsCcsFinanceTests
             ' An earlier year picked estimates at its own cap: 8 hours at $13.73, 85%.
             form.cmbFinancialYear.SelectedItem = "2023-2024"
             Assert.Equal("13.73|93.364", $"{form.txtGovHourlyRateCap.Text}|{form.GridEXDisplay.GetRow(0).Cells("FeeRelief").Value:0.###}")
+            ' Another family percentage keeps the year picked, its cap and the session picked.
+            form.txtFamilyPercentage.Text = "80"
+            Assert.Equal($"2023-2024|13.73|{SessionGuid}", $"{form.cmbFinancialYear.SelectedItem}|{form.txtGovHourlyRateCap.Text}|{form.GridEXDisplay.GetRow(0).Cells("EntryGuid").Value}")
         End Using
     End Sub
 End Class

@@ -151,6 +151,20 @@ Public Class JobsReportsTests
     End Sub
 
     <Fact>
+    Public Sub J39_TheSummaryStatementsLastWeekTakesTheStateFundingOffWhatIsOwed()
+        NewCentre("sumstate")
+        PaymentsAndAdjustments()
+        Execute(gblConnectionString, $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, Amount, Description) VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '{Week}', '2026-03-13', 17, 30, 'State funding')")
+        Dim pdf As String
+        Using modal = CloseBoxes()
+            pdf = StatementPdf(True)
+        End Using
+        Assert.Empty(Messages)
+        ' 175 due less 100 paid and 30 of state funding leaves 45.
+        Assert.Contains("| 15/03/2026 | 16.0000 | 240.0000 | 80.0000 | 0 | 15.0000 | 175.0000 | 100.0000 | 30.0000 | 1 | 45.0000", pdf)
+    End Sub
+
+    <Fact>
     Public Sub J39_TheStatementOfAccountKeepsPaymentsReliefAndCreditsApart()
         NewCentre("soa")
         PaymentsAndAdjustments()
@@ -162,6 +176,12 @@ Public Class JobsReportsTests
         Assert.Equal(AccountTransactionType.Payment, kind(100D))
         Assert.Equal(AccountTransactionType.FeeRelief, kind(80D))
         Assert.Equal(AccountTransactionType.Credit, kind(10D))
+    End Sub
+
+    <Fact>
+    Public Sub J39_SubsidyAmountsAreCutToWholeCentsWithoutLosingACent()
+        Assert.Equal(8.2D, Utils.Truncate(8.2D))
+        Assert.Equal(1.23D, Utils.Truncate(1.239D))
     End Sub
 
     <Fact>

@@ -537,4 +537,23 @@ Public Class JobsStateTests
         End Using
         Assert.Empty(Messages)
     End Sub
+
+    <Fact>
+    Public Sub J41_TheAbsenceRegisterWithNoChildPickedPrintsNoDays()
+        NewCentre("noabsences")
+        Execute(gblConnectionString, "UPDATE AccountTransactions SET Absent = 1, Description = 'Kindy Day' WHERE TransDate = '2026-10-13'")
+        Using modal = CloseAndKeep(), form As New frmAbsencesReport()
+            form.Show()
+            form.dtpStart.Value = #7/2/2026#
+            form.dtpEnd.Value = #6/30/2027#
+            form.dgvChildGuardian.ClearSelection()
+            form.butPrintRegister.PerformClick()
+            Dim viewer = Application.OpenForms.OfType(Of frmReportsViewer)().Single()
+            Application.DoEvents()
+            Dim grid = viewer.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single()
+            Assert.Empty(grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow))
+            viewer.Close()
+        End Using
+        Assert.Empty(Messages)
+    End Sub
 End Class
