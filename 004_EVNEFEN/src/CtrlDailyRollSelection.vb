@@ -972,70 +972,18 @@ Public Class CtrlDailyRollSelection : Implements IPrint, IExcelExport
             ExcelApp.AlertBeforeOverwriting = False
             ExcelApp.DisplayAlerts = False
             Try
-                Dim bSheetExists As Boolean = False
                 ' Any existing Monday to Sunday sheets are removed first so the weekday sheets can
                 ' be added again under the same names.
-                For Each sheet In workbook.Worksheets
-                    If (sheet.Name = "Monday") Then
-                        bSheetExists = True
-                        Exit For
-                    End If
+                For Each dayName In {"Monday", "Tuesday", "Wednesday", "Thursday", "Friday", "Saturday", "Sunday"}
+                    Dim bSheetExists As Boolean = False
+                    For Each sheet In workbook.Worksheets
+                        If (sheet.Name = dayName) Then
+                            bSheetExists = True
+                            Exit For
+                        End If
+                    Next
+                    If bSheetExists = True Then workbook.Sheets(dayName).delete
                 Next
-                If bSheetExists = True Then workbook.Sheets("Monday").delete
-
-                bSheetExists = False
-                For Each sheet In workbook.Worksheets
-                    If (sheet.Name = "Tuesday") Then
-                        bSheetExists = True
-                        Exit For
-                    End If
-                Next
-                If bSheetExists = True Then workbook.Sheets("Tuesday").delete
-
-                bSheetExists = False
-                For Each sheet In workbook.Worksheets
-                    If (sheet.Name = "Wednesday") Then
-                        bSheetExists = True
-                        Exit For
-                    End If
-                Next
-                If bSheetExists = True Then workbook.Sheets("Wednesday").delete
-
-                bSheetExists = False
-                For Each sheet In workbook.Worksheets
-                    If (sheet.Name = "Thursday") Then
-                        bSheetExists = True
-                        Exit For
-                    End If
-                Next
-                If bSheetExists = True Then workbook.Sheets("Thursday").delete
-
-                bSheetExists = False
-                For Each sheet In workbook.Worksheets
-                    If (sheet.Name = "Friday") Then
-                        bSheetExists = True
-                        Exit For
-                    End If
-                Next
-                If bSheetExists = True Then workbook.Sheets("Friday").delete
-
-                bSheetExists = False
-                For Each sheet In workbook.Worksheets
-                    If (sheet.Name = "Saturday") Then
-                        bSheetExists = True
-                        Exit For
-                    End If
-                Next
-                If bSheetExists = True Then workbook.Sheets("Saturday").delete
-
-                bSheetExists = False
-                For Each sheet In workbook.Worksheets
-                    If (sheet.Name = "Sunday") Then
-                        bSheetExists = True
-                        Exit For
-                    End If
-                Next
-                If bSheetExists = True Then workbook.Sheets("Sunday").delete
             Catch ex As Exception
                 MsgBox(ex.Message)
 
