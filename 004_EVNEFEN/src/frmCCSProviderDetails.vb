@@ -65,8 +65,8 @@ Public Class frmCCSProviderDetails
         chkIsCharitable.Checked = If(isForProfitIsCharitable?.IsCharitable, False)
 
         'Provider Implementation
-        dgvCCSApprovals.DataSource = ProviderResponse.ApprovalStatuses
         dgvCCSApprovals.AutoGenerateColumns = False
+        dgvCCSApprovals.DataSource = ProviderResponse.ApprovalStatuses
 
         'Address
         Dim addressPhysical = ProviderResponse.Addresses? _
@@ -98,8 +98,8 @@ Public Class frmCCSProviderDetails
                 txtAddressStreet2Postal.Text = .StreetLine2
                 txtStatePostal.Text = .State
                 txtPostcodePostal.Text = .Postcode
-                txtAddressStartDatePostal.Text = $"{ .StartDate}"
-                txtAddressEndDatePostal.Text = $"{ .EndDate}"
+                txtAddressStartDatePostal.Text = $"{ .StartDate:dd/MM/yyyy}"
+                txtAddressEndDatePostal.Text = $"{ .EndDate:dd/MM/yyyy}"
                 txtAddressPostalSuburb.Text = .Suburb
             End With
         End If
@@ -121,12 +121,12 @@ Public Class frmCCSProviderDetails
         txtFinancialAccountNumber.Text = $"{providerFinancialDetail?.AccountNumber}"
 
         'Ultimate Holding Entity
-        dgvUHE.DataSource = ProviderResponse.UltimateHoldingEntity
         dgvUHE.AutoGenerateColumns = False
+        dgvUHE.DataSource = ProviderResponse.UltimateHoldingEntity
 
         'Partner Details
-        dgvPartnerDetails.DataSource = ProviderResponse.Partners
         dgvPartnerDetails.AutoGenerateColumns = False
+        dgvPartnerDetails.DataSource = ProviderResponse.Partners
 
         'Service Details
         dgvServiceDetails.AutoGenerateColumns = False
@@ -385,13 +385,15 @@ Public Class frmCCSProviderDetails
             ' documentType and fileName, so other columns keep their defaults.
             If (response.Success) Then
                 ctrlSupportingDocuments.ResetNewDocumentsUI()
-                For Each newDoc As DataRow In newDocuments.Rows
-                    Dim row = providerSupportingDocuments.NewRow()
-                    row("documentType") = newDoc.Item("documentTypeId")
-                    row("fileName") = newDoc.Item("fileName")
-                    providerSupportingDocuments.Rows.Add(row)
-                Next
-                ctrlSupportingDocuments.LoadDocuments(providerSupportingDocuments)
+                If (providerSupportingDocuments IsNot Nothing) Then
+                    For Each newDoc As DataRow In newDocuments.Rows
+                        Dim row = providerSupportingDocuments.NewRow()
+                        row("documentType") = newDoc.Item("documentTypeId")
+                        row("fileName") = newDoc.Item("fileName")
+                        providerSupportingDocuments.Rows.Add(row)
+                    Next
+                    ctrlSupportingDocuments.LoadDocuments(providerSupportingDocuments)
+                End If
             End If
         Catch ex As Exception
             FormExtensions.ShowErrorMessage(Me, ex, "Unsuccessful")
