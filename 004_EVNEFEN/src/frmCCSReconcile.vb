@@ -8,7 +8,7 @@ Public Class frmCCSReconcile
             Try
                 ' Blank clearing numbers are excluded, and grouping gives one row per clearing
                 ' number.
-                Dim query As String = " SELECT distinct CCSPayments.ClearingDocumentNumber, Amount, DatePaid FROM CCSPayments where ClearingDocumentNumber <> '' Group By ClearingDocumentNumber "
+                Dim query As String = " SELECT distinct CCSPayments.ClearingDocumentNumber, SUM(Amount) AS Amount, MAX(DatePaid) AS DatePaid FROM CCSPayments where ClearingDocumentNumber <> '' Group By ClearingDocumentNumber "
                 Using da As New MySqlDataAdapter(
                                             query,
                                             New MySqlConnection(gblConnectionString)
@@ -28,6 +28,7 @@ Public Class frmCCSReconcile
 
                 cmbClearingNumbers.DisplayMember = "ClearingDocumentNumber"
                 ListBox1.DataSource = dsCCSPayments.Tables("ClearingNumbers")
+                ListBox1.DisplayMember = "ClearingDocumentNumber"
                 DataGridView1.DataSource = dsCCSPayments.Tables("ClearingNumbers")
             Catch ex As Exception
                 MsgBox(ex.Message, vbOKOnly, "Error Reading From Payments Table")
