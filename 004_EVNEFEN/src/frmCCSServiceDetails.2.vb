@@ -357,11 +357,10 @@ Partial Public Class frmCCSServiceDetails
         End If
 
         Dim capPercentage As Decimal
-        ' Text that does not parse leaves capPercentage at 0, which falls inside the range.
+        ' Text that does not parse is rejected with the range message.
         ' Parsing uses the current culture.
-        Decimal.TryParse(txtAccsCapPercentage.Text, capPercentage)
         ' Both bounds are inclusive, so 0 and 100 are accepted.
-        If capPercentage < 0 OrElse capPercentage > 100 Then
+        If Not Decimal.TryParse(txtAccsCapPercentage.Text, capPercentage) OrElse capPercentage < 0 OrElse capPercentage > 100 Then
             validationSummary.Add(" - Percentage must be between 0 and 100.")
         End If
 
