@@ -130,6 +130,7 @@ Partial Public Class frmCCSServiceDetails
 
             Dim response = Await _ccsClient.AccountManagement.SubmitServiceAsync(request)
             response.ShowMessage()
+            result = response.Success
 
         Catch ex As Exception
             Me.ShowErrorMessage(ex, "Unsuccessful")
