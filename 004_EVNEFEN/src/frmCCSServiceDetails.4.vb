@@ -71,12 +71,12 @@ Partial Public Class frmCCSServiceDetails
                 Continue For
             End If
 
-            addition.Amount = Convert.ToDecimal(row("amount"))
+            addition.Amount = If(IsDBNull(row("amount")), 0D, Convert.ToDecimal(row("amount")))
             addition.Description = String.Format("{0}", row("description"))
             addition.UnitOfMeasure = String.Format("{0}", row("unitOfMeasure"))
 
-            ' Only an amount of exactly zero is flagged here.
-            If addition.Amount = 0 Then
+            ' Only an amount of zero or less is flagged here.
+            If addition.Amount <= 0 Then
                 row.SetColumnError("amount", "The amount must be greater than zero.")
             End If
             If String.IsNullOrEmpty(addition.Description) Then
