@@ -59,6 +59,7 @@ Public Class frmCCSServiceTemporarilyCeasingDialog
             .serviceName = serviceName
         }
         dlg.ShowDialog()
+        dlg.Dispose()
     End Sub
 
     Public Shared Sub ShowUpdateNotificationDialog(serviceId As String, serviceName As String, currentRecord As ServiceTemporarilyCeasing)
@@ -70,6 +71,7 @@ Public Class frmCCSServiceTemporarilyCeasingDialog
         ' This must be set before ShowDialog, because Load reads it to fill the fields.
         dlg.currentRecord = currentRecord
         dlg.ShowDialog()
+        dlg.Dispose()
     End Sub
 
     Private Sub BeginLongTask()
@@ -106,7 +108,7 @@ Public Class frmCCSServiceTemporarilyCeasingDialog
         ' Action "01" adds a notice and "02" changes one. isNewRecord is only set to False by
         ' ShowUpdateNotificationDialog.
         tcInfo.Action = If(isNewRecord, "01", "02")
-        Dim result = Await _ccsClient.AccountManagement.SubmitServiceAsync(New CCSServiceUpdate() With {.ServiceId = clsCentreDetails.CCSServiceID, .ServiceTemporarilyCeasing = New List(Of ServiceTemporarilyCeasing) From {tcInfo}}, CancellationToken.None)
+        Dim result = Await _ccsClient.AccountManagement.SubmitServiceAsync(New CCSServiceUpdate() With {.ServiceId = serviceId, .ServiceTemporarilyCeasing = New List(Of ServiceTemporarilyCeasing) From {tcInfo}}, CancellationToken.None)
         result.ShowMessage()
     End Function
 
