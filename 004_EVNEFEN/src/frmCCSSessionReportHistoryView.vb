@@ -99,13 +99,14 @@ Public Class frmCCSSessionReportHistoryView
         Dim result = DialogResult.None
 
         ' Fields are set before ShowDialog so they are in place when Load starts the fetch.
-        Dim form As New frmCCSSessionReportHistoryView With {
+        Using form As New frmCCSSessionReportHistoryView With {
             .mEnrolmentId = enrolmentId,
             .mSessionStartDate = sessionStartDate,
             .mChildName = childName,
             .mGuardianName = guardianName
         }
-        result = form.ShowDialog()
+            result = form.ShowDialog()
+        End Using
 
         Return result
     End Function
