@@ -76,11 +76,11 @@ Public Class frmCOVID_19Support
 
       'Find the amount the BCP has paid
       Dim decBCPPayment As Decimal = 0
-      ' When several clearing dates fall in the same week, only the first matching row is used.
+      ' When several clearing dates fall in the same week, their payments are added together.
       Dim rsBCP = tblBCPPayments.Select(String.Format("YearWeek = '{0}'", rCentreFees.Item("YearWeek")))
-      If rsBCP.Length > 0 Then
-        decBCPPayment = rsBCP(0).Item("BCPPayment")
-      End If
+      For Each rBCPPayment As DataRow In rsBCP
+        decBCPPayment += CDec(rBCPPayment.Item("BCPPayment"))
+      Next
 
       'See if we have a jobkeeper allowance
       Dim decJobKeeper As Decimal = 0
