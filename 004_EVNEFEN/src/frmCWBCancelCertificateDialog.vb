@@ -49,9 +49,11 @@ Public Class frmCWBCancelCertificateDialog
     ''' factory does that.
     ''' </summary>
     Public Shared Function ShowCancellationDialog(certificate As ACCSCertificate) As DialogResult
-        Return New frmCWBCancelCertificateDialog() With {
+        Using dlg As New frmCWBCancelCertificateDialog() With {
             .mCertificate = certificate
-        }.ShowDialog()
+        }
+            Return dlg.ShowDialog()
+        End Using
     End Function
 
     Private Async Sub btnSubmit_Click(sender As Object, e As EventArgs) Handles btnSubmit.Click
