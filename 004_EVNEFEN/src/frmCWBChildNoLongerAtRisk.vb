@@ -92,13 +92,14 @@ Public Class frmCWBChildNoLongerAtRisk
 #End Region
 
     Public Shared Function ShowNoLongerAtRiskDialog(payload As ChildNoLongerAtRiskPayload) As DialogResult
-        Dim x As New frmCWBChildNoLongerAtRisk
+        Using x As New frmCWBChildNoLongerAtRisk
         ' Load reads mPayload, so it must be assigned before ShowDialog. A form shown without a
         ' payload fails in Load.
         x.mPayload = payload
         Dim r = x.ShowDialog()
 
         Return r
+        End Using
     End Function
 
 
