@@ -90,9 +90,9 @@ Public Class frmCWBDeterminationDetails
 
 
     Private Sub UpdateFormDetails()
-        ' This runs after Load, so for a new determination it re-enables the details panel that
-        ' Load disabled. The state panel and risk reasons stay disabled until a child is located.
-        pnDeterminationdetails.Enabled = mDeterminationDetails.IsNewDetermination
+        ' This runs after Load, so for a new determination it leaves the details panel disabled as
+        ' Load set it. The panels and risk reasons stay disabled until a child is located.
+        If Not mDeterminationDetails.IsNewDetermination Then pnDeterminationdetails.Enabled = False
         chkListRiskReasons.Visible = mDeterminationDetails.IsNewDetermination
         lblRiskReasonsHeader.Visible = mDeterminationDetails.IsNewDetermination
         btnLocateChild.Visible = mDeterminationDetails.IsNewDetermination
@@ -465,14 +465,15 @@ Public Class frmCWBDeterminationDetails
             BeginLongTask()
             ' The exceptional reason is mapped by matching the combo's display text exactly,
             ' including the typographic apostrophe. Renaming that text in the constants stops the
-            ' code from being set. ExceptionalCircumstanceText carries the combo's display text.
+            ' code from being set. ExceptionalCircumstanceText carries the combo's display text,
+            ' or the typed explanation for Other.
             If cboxExceptionalCircumstanceReason.Text = "Delay in evidence beyond Provider’s control" Then
                 request.ExceptionalCircumstanceReason = "BEYOND"
                 request.ExceptionalCircumstanceText = cboxExceptionalCircumstanceReason.Text
             End If
             If cboxExceptionalCircumstanceReason.Text = "Other" Then
                 request.ExceptionalCircumstanceReason = "OTHER"
-                request.ExceptionalCircumstanceText = cboxExceptionalCircumstanceReason.Text
+                request.ExceptionalCircumstanceText = txtExceptionalReasonOther.Text
             End If
 
             Dim response = Await _ccsClient.ChildWellbeing.ApplyForDeterminationAsync(request, CancellationToken.None)
