@@ -32,9 +32,14 @@ Partial Public Class frmChildren
 
                 End If
 
-                ' This is reached whether the user answered Yes or No, so declining the save drops
-                ' the changed state and lets the form close.
-                FormStatus = "Unchanged"
+                ' Declining the save drops the changed state and lets the form close; a record that
+                ' fails validation keeps its changes and the form stays open.
+                If FormStatus = "Validating" Then
+                    FormStatus = "Changed"
+                    CancelRow = 0
+                Else
+                    FormStatus = "Unchanged"
+                End If
 
                 ' CancelRow was just set to -1, so the form closes unless validating or saving set
                 ' it back to 0.
