@@ -207,10 +207,10 @@ Partial Public Class frmChildren
                                     dr("QKFSChildFormalProtectionCare") = True
                                 Else
                                     MsgBox("Valid Start Date Required for Protection.", , "Protection Date Required")
-                                    dr("ChildFormalProtectionCareStartDate") = DBNull.Value
+                                    dr("QKFSChildFormalProtectionCareStartDate") = DBNull.Value
                                 End If
                             Else
-                                dr("ChildFormalProtectionCareStartDate") = DBNull.Value
+                                dr("QKFSChildFormalProtectionCareStartDate") = DBNull.Value
                                 dr("QKFSChildFormalProtectionCare") = False
                                 Me.txtchildFormalProtectionCareStartDate.Clear()
                             End If
