@@ -395,6 +395,7 @@ Partial Public Class frmChildren
                     DataGridView1.FirstDisplayedScrollingRowIndex = 0
 
                 Catch ex As Exception
+                    If FormStatus = "Deleting" OrElse FormStatus = "Loading" Then FormStatus = "Unchanged"
                     Me.ShowErrorMessage(ex, "Unsuccessful")
                 End Try
             End If
