@@ -69,7 +69,8 @@ Partial Public Class frmChildren
             End If
 
         Catch ex As Exception
-            ' Any failure, including a failed query, reads as "no duplicate found".
+            ' Any failure, including a failed query, is shown to the user and then reads as "no duplicate found".
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Unexpected Error")
             Return False
         End Try
 
@@ -91,7 +92,7 @@ Partial Public Class frmChildren
 
             If ds.Tables.Contains("Child_immunisations") Then
                 Try
-                    For Each dr In ds.Tables("Child_immunisations").Rows
+                    For Each dr In ds.Tables("Child_immunisations").Select()
                         If dr("ChildGuid") = gblChildGuid.ToString Then
                             dr.Delete()  ' mark it for deletion, so Update doesn't have to use a select statement
                         End If
@@ -325,6 +326,8 @@ Partial Public Class frmChildren
                         FormStatus = "Saving"
                         SaveToDB()
                         FormStatus = "Unchanged"
+                    Else
+                        FormStatus = "Changed"
                     End If
                 End If
             End If
@@ -333,7 +336,7 @@ Partial Public Class frmChildren
         ' Change selection to new row
         Dim intCount As Integer = DataGridView1.SelectedRows.Count
         ' Details move to the new row only when status is "Unchanged" or "Loaded". If the save
-        ' prompt is declined, status stays "Changed". If validation fails, it stays "Validating".
+        ' prompt is declined, status stays "Changed". If validation fails, it returns to "Changed".
         ' In both cases the details panel keeps the previous child while the grid shows another
         ' row.
         If (FormStatus = "Unchanged" Or FormStatus = "Loaded") And intCount > 0 Then
@@ -381,11 +384,11 @@ Partial Public Class frmChildren
     End Sub
 
     ''' <summary>
-    ''' FormattingRow fires whenever the bookings grid formats a row, including on redraw. Just
-    ''' displaying bookings outside "Loading" marks the form as changed.
+    ''' FormattingRow fires whenever the bookings grid formats a row, including on redraw. Outside
+    ''' "Loading", only a row whose bound data has pending changes marks the form as changed.
     ''' </summary>
     Private Sub gdxImmunisations_FormattingRow(ByVal sender As System.Object, ByVal e As Janus.Windows.GridEX.RowLoadEventArgs) Handles grdBookings.FormattingRow
-        If FormStatus <> "Loading" And FormStatus <> "Changed" Then
+        If FormStatus <> "Loading" And FormStatus <> "Changed" AndAlso TypeOf e.Row.DataRow Is DataRowView AndAlso CType(e.Row.DataRow, DataRowView).Row.RowState <> DataRowState.Unchanged Then
             FormStatus = "Changed"
         End If
     End Sub
@@ -502,8 +505,7 @@ Partial Public Class frmChildren
         With frmChildrenImmPrintOptions
             .SingleFamilyGuid = txtFamilyGuid.Text.ToString
             .SingleChildGuid = gblChildGuid.ToString
-            ' Needs a selected grid row; SelectedRows(0) throws when none is selected.
-            .ChildsFullName = DataGridView1.SelectedRows(0).DataBoundItem("ChildName").ToString
+            .ChildsFullName = $"{dr("ChildName")}"
 
             ' The email log is reloaded only when the print options dialog returns OK.
             If .ShowDialog = System.Windows.Forms.DialogResult.OK Then
@@ -554,13 +556,16 @@ Partial Public Class frmChildren
 
         ' Blocks until the viewer is closed.
         frmReportsViewer1.ShowDialog()
+        frmReportsViewer1.Dispose()
 
     End Sub
 
     Private Sub butCopyChildGuid_Click(sender As Object, e As EventArgs) Handles butCopyChildGuid.Click
 
         ' Clipboard.SetText throws when the text is empty, as when the label has not been filled.
-        Clipboard.SetText(lblDisplayChildGuid.Text)
+        If Not String.IsNullOrEmpty(lblDisplayChildGuid.Text) Then
+            Clipboard.SetText(lblDisplayChildGuid.Text)
+        End If
 
     End Sub
 
