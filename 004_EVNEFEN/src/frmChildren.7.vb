@@ -25,10 +25,9 @@ Partial Public Class frmChildren
         Dim strUid As String = "centre_db"
         Dim strPwd As String = "PASSWORD_PLACEHOLDER"
 
-        ' The copy works from these fixed values, not from the selected row. The check above only
-        ' decides whether to go on.
-        Dim ChildGuid As String = "5052b41e-4ebd-4331-af50-33b2e644193f"
-        Dim FamilyGuid As String = "b332b17e-f1be-47ec-9c18-545df87d3887"
+        ' The copy works from the selected row's child and family.
+        Dim ChildGuid As String = dr.Item("ChildrenGuid").ToString()
+        Dim FamilyGuid As String = dr.Item("FamilyGuid").ToString()
         Dim strDestinationCentre As String = "5b5d6dd9-1894-4322-8336-bffb64158696"
 
         ' "convert zero datetime=True" makes Connector/NET return DateTime.MinValue for MySQL zero
@@ -78,10 +77,9 @@ Partial Public Class frmChildren
                                 ' destination lacks throws, and the Catch below reports it.
                                 Dim dr As DataRow = ds.Tables("DestinationFamily").NewRow
 
-                                ' A fresh GUID is made for each source row, so the inserted
-                                ' family's FamilyGuid differs from FamilyGuid. strNewFamilyGUID
-                                ' keeps only the last one generated.
-                                strNewFamilyGUID = System.Guid.NewGuid().ToString()
+                                ' The source FamilyGuid is kept, so the child and transactions
+                                ' copied below point at this family.
+                                strNewFamilyGUID = FamilyGuid
                                 dr("FamilyGuid") = strNewFamilyGUID
                                 dr("CentreGuid") = strDestinationCentre
 
@@ -188,6 +186,7 @@ Partial Public Class frmChildren
                     If ds.Tables("DestinationChild").Rows.Count > 0 Then
                         boolChildExists = True
                         Dim displayMessage As String = String.Format("Child: {0}  {1}  Already exists ", ds.Tables("DestinationChild").Rows(0).Item("FirstName"), ds.Tables("DestinationChild").Rows(0).Item("Surname"))
+                        MessageBox.Show(displayMessage)
                     End If
 
                     If Not boolChildExists Then
@@ -279,6 +278,7 @@ Partial Public Class frmChildren
                                 dr("CentreGuid") = strDestinationCentre
                                 dr("FamilyGuid") = FamilyGuid
 
+                                dr("AccountTransactionsGuid") = mRow.Item("AccountTransactionsGuid")
                                 dr("ModifiedOn") = mRow.Item("ModifiedOn")
                                 dr("ModifiedBy") = mRow.Item("ModifiedBy")
                                 dr("UserName") = mRow.Item("UserName")
