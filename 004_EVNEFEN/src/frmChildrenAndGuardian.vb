@@ -188,7 +188,11 @@ Public Class frmChildrenAndGuardian
         rptStandard.DataDefinition.FormulaFields("ReportSelection").Text = "'Children Booked for Week (" & SelectedWeek & ") " & lblWeekEndingDate.Text & "'"
         Dim RF As frmReportsViewer
         RF = New frmReportsViewer(rptStandard, "Child and Guardian List")
-        RF.ShowDialog()
+        Try
+            RF.ShowDialog()
+        Finally
+            RF.Dispose()
+        End Try
 
     End Sub
 
