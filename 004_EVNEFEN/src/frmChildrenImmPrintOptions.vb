@@ -39,7 +39,7 @@ Public Class frmChildrenImmPrintOptions
                     chkIncludeEmail2.Checked = BoolCheck(drAddress.Item("IncludeEmail2"))
 
                     ' set subject  text for email
-                    txtEmailSubject.Text = ChildsFullName.Replace("'", "''") & " Immunisation Report"
+                    txtEmailSubject.Text = ChildsFullName & " Immunisation Report"
 
                 End Sub
             ))
