@@ -37,6 +37,7 @@ Public Class frmClassesAndSessionsReport
             ' literal, e.g. a'b becomes 'a''b',.
             ClassIDs &= "'" & row.Item("ClassificationsGUID").ToString().Replace("\", "\\").Replace("'", "''") & "',"
         Next
+        If ClassIDs = "" Then Exit Sub
         ClassIDs = " ClassificationsGUID in (" & ClassIDs.TrimEnd(",") & ")"
 
         ' The inner join leaves out classes with no sessions; rows group by class name, then by
