@@ -8,6 +8,7 @@ Public Class frmCreateClaimv2
     Private dtEducators As DataTable
     Private TotalHr As Decimal
     Private serviceConfigurationAccessor As ICCSServiceConfigurationAccessor
+    Private isSending As Boolean
 
     Private Sub frmCreateClaimv2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         serviceConfigurationAccessor = Bootstrap.ServiceProvider.GetService(Of ICCSServiceConfigurationAccessor)()
@@ -172,11 +173,11 @@ Public Class frmCreateClaimv2
         ' The grid is cleared first, so a blank case leaves it empty.
         Me.grdChildren.DataSource = Nothing
         If Trim(caseId) = "" Then Exit Sub
-        txtDetails.Text = GetCaseData(caseId)
         If txtYW.Text.Length = 4 Then
             LoadISHoursIntoGrid()
             LoadISPaymentTypesIntoComboBox()
         End If
+        txtDetails.Text = GetCaseData(caseId)
 
         LoadAdditionalEducators()
     End Sub
@@ -394,6 +395,10 @@ Public Class frmCreateClaimv2
     ''' </summary>
     Private Async Sub btnSend_Click(sender As Object, e As EventArgs) Handles btnSend.Click
 
+        If isSending Then Exit Sub
+        isSending = True
+        btnSend.Enabled = False
+        Try
         ' Commits the cell under edit before validation reads the grid.
         grdChildren.UpdateData()
 
@@ -503,6 +508,10 @@ Public Class frmCreateClaimv2
             End Try
 
         End If
+        Finally
+            isSending = False
+            btnSend.Enabled = True
+        End Try
 
     End Sub
 
