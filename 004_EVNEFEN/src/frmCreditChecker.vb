@@ -218,7 +218,7 @@ Public Class frmCreditChecker
         Dim objcmdInsChildenRec As New MySqlDataAdapter
         Dim tblBalances As New DataTable()
         Dim objBalanceCmd As MySqlCommand
-        Dim objBalanceReader As MySqlDataReader
+        Dim objBalanceReader As MySqlDataReader = Nothing
         Dim objConn As New MySqlConnection
         Dim lngcntr As Long = 0
         Dim datac As DataColumn
@@ -237,6 +237,7 @@ Public Class frmCreditChecker
 
         objConn.ConnectionString = gblConnectionString
         objConn.Open()
+        Try
 
         ' The FamID alias keeps the family key apart from Classifications.ID, which the * also
         ' returns. ParentSurname gives the grid and the validators a fixed name for the guardian
@@ -322,8 +323,11 @@ Public Class frmCreditChecker
             progBarLoad.Value = lngcntr
         Next
         progBarLoad.Visible = False
-        objConn.Close()
-        objConn.Dispose()
+        Finally
+            If objBalanceReader IsNot Nothing Then objBalanceReader.Close()
+            objConn.Close()
+            objConn.Dispose()
+        End Try
 
         With DataGridViewFamilies
             .DataSource = tblBalances
@@ -389,7 +393,7 @@ Public Class frmCreditChecker
     End Sub
 
     ''' <summary>
-    ''' Email, Medicare, health care and licence numbers go through dbNullCheck. The other cells are
+    ''' Phone, email, Medicare, health care and licence numbers go through dbNullCheck. The other cells are
     ''' assigned directly; CRN, names, DOB, street, suburb, state and postcode are the fields the
     ''' validators require.
     ''' </summary>
@@ -397,8 +401,8 @@ Public Class frmCreditChecker
         parent.crn = row.Cells("CRN").Value
         parent.first_name = row.Cells("GuardiansFirstName").Value
         parent.last_name = row.Cells("ParentSurname").Value
-        parent.home_phone = row.Cells("GuardiansHomePhone").Value
-        parent.mobile_phone = row.Cells("GuardiansMobilePhone").Value
+        parent.home_phone = dbNullCheck(row.Cells("GuardiansHomePhone").Value)
+        parent.mobile_phone = dbNullCheck(row.Cells("GuardiansMobilePhone").Value)
         parent.email = dbNullCheck(row.Cells("EMail").Value)
         parent.medicare_number = dbNullCheck(row.Cells("MedicareNo").Value)
         parent.health_care_number = dbNullCheck(row.Cells("HealthCareNo").Value)
@@ -671,9 +675,14 @@ Public Class frmCreditChecker
                 ' Update repaints the label now, since the service call that follows blocks the UI
                 ' thread.
                 lblMsg.Update()
-                ' This call sits outside the Try used for the final flush, so an exception from
-                ' the service here leaves Upload.
-                bc = Not UploadRows(rowCollection)
+                ' An exception from the service here is reported and ends the loop like a
+                ' failed batch.
+                Try
+                    bc = Not UploadRows(rowCollection)
+                Catch ex As Exception
+                    bc = True
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
+                End Try
                 rowCollection.Clear()
                 If bc Then
                     Exit For
