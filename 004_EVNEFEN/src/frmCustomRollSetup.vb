@@ -16,7 +16,7 @@ Public Class frmCustomRollSetup
     ''' Only the exact value "Print Rolls Screen" shows the excursion tab. Any other value shows the
     ''' daily roll tab.
     ''' </summary>
-    Sub New(Optional FormCalledFrom As String = "")
+    Sub New(FormCalledFrom As String)
         CalledFrom = FormCalledFrom
     End Sub
 
@@ -149,12 +149,13 @@ Public Class frmCustomRollSetup
                 ' Every save resets RowHeight to 350, whatever is stored.
                 CustomReportRow.Item("RowHeight") = 350
 
-                ' Any error from the update is caught here, and the form still closes afterwards.
+                ' Any error from the update is reported here, and the form stays open so the edits are kept.
                 Try
                     adpCustomReportTableAdapter.Update(dtCustomReportDataTable)
                     dtCustomReportDataTable.AcceptChanges()
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+                    Exit Sub
                 End Try
             End If
         Else
@@ -190,7 +191,8 @@ Public Class frmCustomRollSetup
                     adpCustomReportTableAdapter.Update(dtCustomReportDataTable)
                     dtCustomReportDataTable.AcceptChanges()
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+                    Exit Sub
                 End Try
             End If
 
