@@ -102,6 +102,7 @@ Public Class frmDailyFeesReport
             report.SetDataSource(ds)
             Dim viewer As New frmReportsViewer(report, "Daily Fees Report")
             viewer.ShowDialog()
+            viewer.Dispose()
             ' Keeps the date branch from also running.
             Return
         End If
@@ -131,6 +132,7 @@ Public Class frmDailyFeesReport
         report1.SetDataSource(ds)
         Dim viewer1 As New frmReportsViewer(report1, "Daily Fees Report")
         viewer1.ShowDialog()
+        viewer1.Dispose()
     End Sub
 
 End Class
