@@ -30,10 +30,11 @@ Public Class frmDebtAltPaymentUploadDocumentDialog
     End Function
 
     Public Shared Sub ShowUploadDialog(documentId As String)
-        Dim dialog As New frmDebtAltPaymentUploadDocumentDialog
-        ' Set before ShowDialog because ReadDocuments passes it when parsing documents.
-        dialog.mDocumentID = documentId
-        dialog.ShowDialog()
+        Using dialog As New frmDebtAltPaymentUploadDocumentDialog
+            ' Set before ShowDialog because ReadDocuments passes it when parsing documents.
+            dialog.mDocumentID = documentId
+            dialog.ShowDialog()
+        End Using
     End Sub
 
     Private Async Sub ctrlSupportingDocuments_UploadDocumentsRequested() Handles ctrlSupportingDocuments.UploadDocumentsRequested
