@@ -102,8 +102,12 @@ Public Class frmECECContactDetails
         End If
 
         ' Strips the trailing "or" from the last fragment, e.g. " ... LIKE '%5%' or" becomes " ...
-        ' LIKE '%5%' ". At least one day must be checked: with none, the text is empty, the length
-        ' passed to Mid is negative and Mid raises an error.
+        ' LIKE '%5%' ". At least one day must be checked: with none, the refresh stops here with a
+        ' message.
+        If ConditionText = "" Then
+            MsgBox("Select at least one day", , "ECEC Contact Details")
+            Exit Sub
+        End If
         ConditionText = Mid(ConditionText, 1, Len(ConditionText) - 2)
 
         ReportTable = New DataTable
@@ -115,7 +119,7 @@ Public Class frmECECContactDetails
          & " YearWeek, GuardiansFirstName, GuardiansSurname, GuardiansMobilePhone as Phone, EMail as EmailAddress, TransDate, DATE_FORMAT(SignedTimeIn,'%H:%i') as TimeIn, DATE_FORMAT(SignedTimeOut,'%H:%i') as TimeOut, Children.ChildrenGuid, DATE_FORMAT(TransDate,'%w') as DOW" & vbNewLine _
          & "                        From   (Children inner join Families on Children.FamilyGuid =  Families.FamilyGuid ) inner join AccountTransactions on Children.ChildrenGuid  = AccountTransactions.ChildGuid " & vbNewLine _
          & "                        Where  EntryType = 2 and FeeGenerated = 1 and AccountTransactions.YearWeek = '{0}'  and Absent = 0  and ( {1} )" & vbNewLine _
-         & "                        Order By Surname, Firstname ", MySql.Data.MySqlClient.MySqlHelper.EscapeString(SelectedWeek), ConditionText)
+         & "                        Order By Surname, Firstname, Children.ChildrenGuid ", MySql.Data.MySqlClient.MySqlHelper.EscapeString(SelectedWeek), ConditionText)
 
         ReportTable = Vars.gblDBConnector.GetDataTable(sSQL)
 
@@ -187,7 +191,7 @@ Public Class frmECECContactDetails
         Dim FilePath As String = "\KM_QLDCensus"
         Dim FileName As String = "\QLDCensus_UploadFile.xls"
 
-        FileName = lblDisplayFilePath.Text
+        FileName = "\" & System.IO.Path.GetFileName(lblDisplayFilePath.Text)
 
         Try
             Dim oXL As Microsoft.Office.Interop.Excel.Application
@@ -257,7 +261,9 @@ Public Class frmECECContactDetails
 
                 oWB.SaveAs(RootPath & FilePath & FileName)
             Catch ex As Runtime.InteropServices.COMException
+                Throw
             Catch ex As Exception
+                Throw
             Finally
                 ' This cleanup has its own Try so that a failure while closing Excel does not
                 ' reach the outer handler.
@@ -319,8 +325,8 @@ Public Class frmECECContactDetails
             Worksheet.Cells(ExcelRow, SurnameColumn).value = oDR("Surname")
             Worksheet.Cells(ExcelRow, SexColumn).value = oDR("Sex")
             ' CDate parses the dd/mm/yyyy text with the current culture, so the culture must be
-            ' day-first. An empty or null DateOfBirth makes CDate raise an error.
-            Worksheet.Cells(ExcelRow, DateOfBirthColumn).value = CDate(oDR("DateOfBirth"))
+            ' day-first. An empty DateOfBirth makes CDate raise an error; a null one leaves the cell blank.
+            Worksheet.Cells(ExcelRow, DateOfBirthColumn).value = If(IsDBNull(oDR("DateOfBirth")), CObj(""), CObj(CDate(oDR("DateOfBirth"))))
             Worksheet.Cells(ExcelRow, GuardianFirstNameColumn).value = oDR("GuardiansFirstName")
             Worksheet.Cells(ExcelRow, GuardianSurnameColumn).value = oDR("GuardiansSurname")
             Worksheet.Cells(ExcelRow, PhoneColumn).value = oDR("Phone")
