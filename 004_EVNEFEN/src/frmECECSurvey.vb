@@ -116,7 +116,7 @@ Public Class frmECECSurvey
 
         ' Without this the last day read would never reach the grid, as only a date change writes
         ' a row.
-        If numberOfAbsences > 0 Or numberOfSessions > 0 Then
+        If numberOfSessions > 0 Then
             ' Write last Entry here
             Dim newRow As DataRow = dtb.NewRow()
             newRow.Item("Day") = previousDay
@@ -131,12 +131,13 @@ Public Class frmECECSurvey
         txtSessionsCharged.Text = numberOfSessions.ToString
         txtSessionsAbsent.Text = numberOfAbsences.ToString
         txtSessionsTotal.Text = (numberOfSessions + numberOfAbsences)
+        txtApprox.Text = 0
 
         If numberOfSessions > 0 And numberOfAbsences > 0 Then
             If numberOfSessions > 0 And numberOfAbsences > 0 Then
                 If (numberOfSessions > 0) And (numberOfAbsences > 0) Then
                     ' For example, 18 sessions and 2 absences give 2 / 20 = 0.10, shown as
-                    ' "10.00%". When either count is zero, txtApprox keeps its earlier text.
+                    ' "10.00%". When either count is zero, txtApprox shows 0.
                     percentAbsences = numberOfAbsences / (numberOfSessions + numberOfAbsences)
                     txtApprox.Text = Format(percentAbsences, "#0.00%")
                 Else
