@@ -31,6 +31,7 @@ Public Class frmEOW
                 StartFromDate = ReturnSaturdayDate(DateAdd(DateInterval.Day, -6, StartToDate))
                 StartToDate = (EOW.ReturnFriday(Now))
         End Select
+        clsEventLog.CloseConnection()
 
         ' The range is the six weeks ending the week before the chosen one: week 10 gives week 4
         ' to week 9.
@@ -118,7 +119,7 @@ Public Class frmEOW
             Dim ClassDetailsDT As DataTable = WriteLog.ClassDetails
             ' With no class details the function returns False, so the caller logs the failure and
             ' closes the form.
-            If ClassDetailsDT.Rows.Count = 0 Then Exit Function
+            If ClassDetailsDT.Rows.Count = 0 Then WriteLog.CloseConnection() : Exit Function
             Dim Name = ClassDetailsDT.Rows(0)("Name")
 
             .Name = Name
