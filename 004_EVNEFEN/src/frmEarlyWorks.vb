@@ -2,14 +2,14 @@ Public Class frmEarlyWorks
 
     ''' <summary>
     ''' Replaces the EW_Families view on each click, so repeated clicks overwrite it rather than
-    ''' fail. The inner join to Children gives one row per visible, flagged child, so a family with
-    ''' two such children appears twice.
+    ''' fail. Each family with at least one visible, flagged child is listed once, however many
+    ''' such children it has.
     ''' </summary>
     Private Sub butFamilyIntegration_Click(sender As Object, e As EventArgs) Handles butFamilyIntegration.Click
 
         Try
             Dim sqlText As String = "Create or REPLACE View EW_Families as 
-                                   Select Families.ModifiedOn,  Families.FamilyGuid, GuardiansSurname, GuardiansFirstname, GuardiansDOB, GuardiansMobilePhone, GuardiansStreet, Email,
+                                   Select Distinct Families.ModifiedOn,  Families.FamilyGuid, GuardiansSurname, GuardiansFirstname, GuardiansDOB, GuardiansMobilePhone, GuardiansStreet, Email,
                                           PartnersSurname, PartnersFirstName, PartnersMobilePhone, Email2
                                    From Families inner join Children on Families.FamilyGuid = Children.FamilyGuid
                                    Where Children.Visible = True and EarlyWorks = True
@@ -58,13 +58,13 @@ Public Class frmEarlyWorks
             ' Inner joins drop any transaction without a matching session, classification or
             ' child.
             Dim sqlText As String = "Select AccountTransactions.ModifiedOn, AccountTransactions.ChildGuid, AccountTransactions.FamilyGuid, Surname, Firstname, YearWeek, Transdate, DAYNAME(TransDate) as DayBooked, 
-                           Absent, FeeGenerated,  Classifications.Name as Class, Transdate , DATE_Add(Transdate, INTERVAL -3 MONTH) as calcDatePlus, DATE_Add(Transdate, INTERVAL 3 MONTH) as calcDateMinus
+                           Absent, FeeGenerated,  Classifications.Name as Class, DATE_Add(Transdate, INTERVAL -3 MONTH) as calcDatePlus, DATE_Add(Transdate, INTERVAL 3 MONTH) as calcDateMinus
                    From   ((AccountTransactions 
                           Inner JOIN Sessions        on Sessions.SessionsGuid               = AccountTransactions.EntryGuid)
                           Inner JOIN Classifications on Classifications.ClassificationsGuid = Sessions.ClassGuid)
                           INNER JOIN Children on Children.ChildrenGuid = AccountTransactions.ChildGuid  
                    Where  EntryType = 2  and Children.Visible = True  and EarlyWorks = True and
-                   		Transdate between DATE_Add(Transdate, INTERVAL -3 MONTH) and DATE_Add(Transdate, INTERVAL 3 MONTH)
+                   		Transdate between DATE_Add(CURDATE(), INTERVAL -3 MONTH) and DATE_Add(CURDATE(), INTERVAL 3 MONTH)
                    Order By  Surname, Firstname, YearWeek, Transdate "
 
             ' The select is wrapped as a view definition, so running it returns no rows here and
