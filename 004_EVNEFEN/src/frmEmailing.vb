@@ -79,6 +79,7 @@ Public Class frmEmailing
             Dim row = g.FirstOrDefault()
 
             Dim nr As DataRow = dtFamilyList.NewRow
+            nr!ID = row!ID
             nr!FamilyGuid = row("FamilyGuid")
             nr!ListGuid = ""
             nr!GuardiansSurname = row!GuardiansSurname
@@ -178,7 +179,7 @@ Public Class frmEmailing
 
         progbarUpdate.Visible = True
         progbarUpdate.Value = 0
-        progbarUpdate.Maximum = DsReports.Families.Rows.Count
+        progbarUpdate.Maximum = dtFamilyList.Rows.Count
         ' Walks the bound table rather than the grid rows, so grid sorting does not change which
         ' families are mailed.
         For Each row As DataRow In dtFamilyList.Rows
@@ -189,7 +190,7 @@ Public Class frmEmailing
             If Not IsDBNull(row!PrintStatement) AndAlso row!PrintStatement Then
 
                 Dim sendOK As Boolean = False
-                Dim toEmail As String = LCase(row!Email)
+                Dim toEmail As String = LCase(row!Email.ToString)
                 ' Any address containing "@" is used here, a looser test than the one Select All
                 ' applies.
                 If toEmail.Length > 0 Then
@@ -209,7 +210,7 @@ Public Class frmEmailing
                 If chkIncludePartnersEmail.Checked Then
                     sendOK = False
                     If BoolCheck(row!IncludeEmail2) Then
-                        Dim toEmail2 As String = LCase(row!Email2)
+                        Dim toEmail2 As String = LCase(row!Email2.ToString)
                         If toEmail2.Length > 0 Then
                             If InStr(toEmail2, "@", CompareMethod.Text) <> 0 Then sendOK = True
                         End If
@@ -355,6 +356,7 @@ Public Class frmEmailing
                     dtListTypes.Rows.Add(r)
 
                     daListTypes.Fill(dtListTypes)
+                    dtListTypes.TableName = "List"
                     dsLists.Tables.Add(dtListTypes)
                 End Using
             End Using
@@ -512,7 +514,7 @@ Public Class frmEmailing
             If cmbList.SelectedItem IsNot Nothing Then
                 Dim drv As DataRowView = cmbList.SelectedItem
                 ListGuid = drv!ListGuid
-                If ListGuid > "000" Then
+                If ListGuid.Length > 3 Then
                     With DgvFamilies
                         Dim id As Object
                         Dim dr As DataRowView
@@ -583,7 +585,7 @@ Public Class frmEmailing
 
     Private Sub btnPrintSelected_Click(sender As Object, e As EventArgs) Handles btnPrintSelected.Click
         Dim crt As New crtSelectedList
-        Dim view As DataView = dtFamilyList.DefaultView
+        Dim view As DataView = New DataView(dtFamilyList)
 
         view.RowFilter = "PrintStatement = True"
         ' ToTable copies only the ticked rows into a new table for the report.
@@ -600,9 +602,9 @@ Public Class frmEmailing
     Private Sub butRetryEmails_Click(sender As Object, e As EventArgs) Handles butRetryEmails.Click
         For Each rw As DataGridViewRow In DgvFamilies.Rows
             If Not IsNothing(rw.Cells!Message.Value) Then
-                ' Any non-empty message other than exactly "Sent", "Sent x2" included, counts as
+                ' Any non-empty message other than exactly "Sent" or "Sent x2" counts as
                 ' needing a retry.
-                If dbNullCheck(rw.Cells!Message.Value.ToString) > "" AndAlso rw.Cells!Message.Value <> "Sent" Then
+                If dbNullCheck(rw.Cells!Message.Value.ToString) > "" AndAlso rw.Cells!Message.Value <> "Sent" AndAlso rw.Cells!Message.Value <> "Sent x2" Then
                     rw.Cells(4).Value = True
                 Else
                     rw.Cells(4).Value = False
