@@ -60,7 +60,7 @@ Public Class frmEmergencyList
             ' marked bookings for one date and type.
             Dim SQLString As String = " SELECT count(*) as Count,  format(Bookings.Date,'dd/MM/yyyy') as EmergencyDate, Bookings.EmergencyType
                                 From Bookings
-                                Where Bookings.CentreId = @CentreId and Bookings.EmergencyCheck = 1 and EmergencyType > ''
+                                Where Bookings.CentreId = @CentreId and Bookings.EmergencyCheck = 1 and EmergencyType > '' and Bookings.Date >= @FromDate and Bookings.Date < @ToDate
                                 GROUP BY Date, EmergencyType
                                 ORDER BY Date, EmergencyType "
             Using conn As New SqlClient.SqlConnection(clsAdminManager.KM_SQLConnectionString)
@@ -69,6 +69,8 @@ Public Class frmEmergencyList
                     ' A Nothing value would leave @CentreId unsupplied and fail the query, so it
                     ' is replaced with "".
                     sqladapt.SelectCommand.Parameters.AddWithValue("@CentreId", If(clsCentreDetails.CentreGUID, ""))
+                    sqladapt.SelectCommand.Parameters.AddWithValue("@FromDate", CDate(FromDate).Date)
+                    sqladapt.SelectCommand.Parameters.AddWithValue("@ToDate", CDate(ToDate).Date.AddDays(1))
                     'Here you build a command for the specific sql statement and connection
                     Using cb As New SqlClient.SqlCommandBuilder(sqladapt)
                         'Here you fill the data table based on your adapter
@@ -107,6 +109,7 @@ Public Class frmEmergencyList
             reader.Close()
         Catch ex As Exception
             Console.WriteLine(ex.ToString())
+            MsgBox(ex.Message.ToString)
         End Try
 
         conn.Close()
