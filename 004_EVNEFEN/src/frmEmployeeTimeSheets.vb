@@ -112,7 +112,7 @@ Public Class frmEmployeeTimeSheets
 
             Dim row As DataRow = TimeSheetDetails.NewRow
             row("id") = timesheet.id
-            row("DateWorked") = timesheet.date.ToString("dd/MM/yyyy")
+            row("DateWorked") = timesheet.date.Date
             row("FirstName") = If(employee?("FirstName"), "(Deleted)")
             row("Surname") = If(employee?("Surname"), "(Deleted)")
             row("Department") = If(employee?("DepartmentName"), DBNull.Value)
