@@ -36,8 +36,9 @@ Public Class frmEnrolmentHistoryDialog
     End Sub
 
     Public Shared Sub ShowHistoryDialog(enrolmentId As String, childName As String)
-        Dim frmEnrolmentHistoryDialog = New frmEnrolmentHistoryDialog With {.enrolmentId = enrolmentId, .childName = childName}
-        frmEnrolmentHistoryDialog.ShowDialog()
+        Using frmEnrolmentHistoryDialog = New frmEnrolmentHistoryDialog With {.enrolmentId = enrolmentId, .childName = childName}
+            frmEnrolmentHistoryDialog.ShowDialog()
+        End Using
 
     End Sub
 
@@ -80,6 +81,8 @@ Public Class frmEnrolmentHistoryDialog
         Try
             Dim enrolmentsHistory = Await New CCSEnrolmentClient().GetEnrolmentsAsync(enrolmentId, DateTime.MinValue, DateTime.MinValue, True)
             SetEnrolmentsToGrid(enrolmentsHistory)
+        Catch ex As Exception
+            Me.Invoke(New MethodInvoker(Sub() Me.ShowErrorMessage(ex, "Unsuccessful")))
         Finally
             FinishLongTask()
             Me.Invoke(New MethodInvoker(Sub() pgbLoading.Visible = False))
