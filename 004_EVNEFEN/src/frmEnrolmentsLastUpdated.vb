@@ -48,8 +48,8 @@ Public Class frmEnrolmentsLastUpdated
 
         dtChildrenDisplay = GblDBConnector.GetDatatable(String.Format("SELECT Children.ID, Children.Surname, Children.FirstName, Children.Visible, Children.DOB, Children.EnrolmentLastUpdated, Children.childrenguid
                                                          FROM Children 
-                                                         WHERE Children.Visible = True  AND (Not Children.EnrolmentLastUpdated Is Null) 
-                                                         and {0}", NewFilter))
+                                                         WHERE Children.Visible = True 
+                                                         {0}", If(NewFilter = "", "", "and " & NewFilter)))
         DataGridView1.DataSource = dtChildrenDisplay
 
     End Sub
@@ -69,7 +69,7 @@ Public Class frmEnrolmentsLastUpdated
         If Len(NewFilter) > 3 Then
             NewFilter = Mid(NewFilter, 1, Len(NewFilter) - 4)
         End If
-        ChildrenDisplayBindingSource.Filter = NewFilter
+        butRefresh_Click(sender, e)
 
     End Sub
 
