@@ -340,7 +340,7 @@ Public Class frmEnrolmentsQuery
 
                 MakeSql(SQL, "CCBParentChildStartDate", DateCheckDB(.CCBParentChildStartDate, False, False), False, False)
                 If .CCBDetailsUpdated > Date.MinValue Then
-                    MakeSql(SQL, "CCBDetailsUpdated", "'" & .CCBDetailsUpdated.ToString & "'", False, False)
+                    MakeSql(SQL, "CCBDetailsUpdated", "'" & .CCBDetailsUpdated.ToString("yyyy\/MM\/dd HH\:mm\:ss") & "'", False, False)
                 End If
                 ' Val reads the leading number, e.g. "3 days" gives 3 and "" gives 0.
                 MakeSql(SQL, "YTDAbsences", CStr(Val(.YTDAbsences)), False, False)
