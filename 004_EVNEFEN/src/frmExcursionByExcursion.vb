@@ -137,6 +137,7 @@ Public Class frmExcursionByExcursion
         Dim MyID As Long = 0
         Dim Frm As New frmExcursionByExcursionAdd(SelectedDate, ExcursionID, MyAction, MyID)
         Frm.ShowDialog()
+        Frm.Dispose()
         RefreshGrid()
     End Sub
 
@@ -144,9 +145,11 @@ Public Class frmExcursionByExcursion
         Dim MyAction As String = "Update"
         ' Takes the booking key from the current row's ID column and passes it to the form for
         ' editing.
+        If gridexBookings.GetRow() Is Nothing Then Exit Sub
         Dim MyID As Long = CLng(gridexBookings.GetRow().Cells.Item("ID").Value)
         Dim Frm As New frmExcursionByExcursionAdd(SelectedDate, ExcursionID, MyAction, MyID)
         Frm.ShowDialog()
+        Frm.Dispose()
         Application.DoEvents()
 
         RefreshGrid()
