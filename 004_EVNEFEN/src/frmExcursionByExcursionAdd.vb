@@ -52,6 +52,7 @@ Public Class frmExcursionByExcursionAdd
         Dim dtRecord As DataTable
         Dim ExcursionName As String
         Dim ExcursionMaximum As Integer
+        Dim StoredSessionID As Long = 0
 
         ' This gives the picker a value before Load reads any record. Update mode replaces it with
         ' the stored applied date further down.
@@ -65,6 +66,7 @@ Public Class frmExcursionByExcursionAdd
             ChildID = dtRecord.Rows(0).Item("ChildID")
             FamilyID = dtRecord.Rows(0).Item("FamilyID")
             SessionID = dtRecord.Rows(0).Item("EntryID")
+            StoredSessionID = SessionID
             ExcursionAppliedDate = DateCheck(dtRecord.Rows(0).Item("ExcursionAppliedDate"))
         End If
 
@@ -95,7 +97,7 @@ Public Class frmExcursionByExcursionAdd
         If FormMode = "Update" Then
             ' Setting SelectedValue raises cmbSessions_SelectedIndexChanged when the index
             ' changes. That handler sets SessionID, cost, times and name from the chosen session.
-            cmbSessions.SelectedValue = SessionID
+            cmbSessions.SelectedValue = StoredSessionID
             cmbChildren.SelectedValue = ChildID
             cmbChildren.Enabled = False
             dtpDateOfExcursion.Enabled = False
@@ -117,7 +119,7 @@ Public Class frmExcursionByExcursionAdd
         ' Note '- Database field names-' are overridden and given new names ('Surname' & 'Firstname' to 'ChildsName')
         '       This is done to make them unique to avoid conflicts with other fields in the select (overkill)
 
-        dtChildren = gblDBConnector.GetDataTable("select Surname, ' ', Firstname  as ChildsName,ID from Children where Visible = True order by Surname,FirstName")
+        dtChildren = gblDBConnector.GetDataTable("select concat_ws(' ', Surname, Firstname)  as ChildsName,ID from Children where Visible = True order by Surname,FirstName")
         dtChildren.TableName = "Children"
 
         ' Add the 'NULL' entry to the start of the table
@@ -134,7 +136,7 @@ Public Class frmExcursionByExcursionAdd
         ' Data combo to be bound, filled and named to the above
 
         cmbChildren.DataSource = dtChildren
-        ' The alias belongs to Firstname alone, so the list shows first names ordered by surname.
+        ' The alias holds surname and first name together, ordered by surname.
         cmbChildren.DisplayMember = "ChildsName"   ' You can only see what is in your DisplayMember
         cmbChildren.ValueMember = "ID"
 
@@ -185,11 +187,13 @@ Public Class frmExcursionByExcursionAdd
         Dim ChangeDateTime As Date
 
         ' Need to check that a child and session are selected before saving
-        If cmbChildren.SelectedValue = 0 Then
+        If ChildID = 0 Then
             MsgBox(cmbChildren.SelectedValue.ToString)
+            Exit Sub
         End If
-        If cmbSessions.SelectedValue = 0 Then
+        If SessionID = 0 Then
             MsgBox(cmbSessions.SelectedValue.ToString)
+            Exit Sub
         End If
         If dtpDateOfExcursion.Text = "" OrElse CType(dtpDateOfExcursion.Text, Date) = #12:00:00 AM# Then
             MsgBox(dtpDateOfExcursion.Text)
@@ -277,8 +281,8 @@ Public Class frmExcursionByExcursionAdd
             Exit Sub
         End If
 
-        ' Index 0 counts as no session in both modes.
-        If cmbSessions.SelectedIndex > 0 Then  ' If Not selecting the 'NULL' entry
+        ' Index 0 counts as no session only in Add mode.
+        If cmbSessions.SelectedIndex > 0 OrElse (FormMode = "Update" AndAlso cmbSessions.SelectedIndex = 0) Then  ' If Not selecting the 'NULL' entry
             SessionID = cmbSessions.SelectedValue
             TransactionDescription = cmbSessions.Text
 
