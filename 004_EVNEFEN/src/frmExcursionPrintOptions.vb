@@ -361,6 +361,14 @@ Public Class frmExcursionPrintOptions
         Next
 
 
+        If strAction = "Email" AndAlso dtReportDataTable.Rows.Count = 0 Then
+            MsgBox("No bookings found for the selected weeks", MsgBoxStyle.OkOnly, "No Bookings")
+            dtReportDataTable.Dispose()
+            butPrint.Enabled = True
+            butEmail.Enabled = True
+            Exit Sub
+        End If
+
         Dim rptConfirmationNoties As ReportDocument = New crtExcursionConfirmation
         rptConfirmationNoties.SetDataSource(dtReportDataTable)
 
@@ -374,8 +382,8 @@ Public Class frmExcursionPrintOptions
 
         Dim strCentreSuburb As String = clsCentreDetails.Suburb & " " & clsCentreDetails.State & " " & clsCentreDetails.PostCode
         ' The formula text is wrapped in quotes because Crystal formulas need a string literal.
-        rptConfirmationNoties.DataDefinition.FormulaFields("CentreSuburb").Text = "'" & strCentreSuburb & "'"
-        rptConfirmationNoties.DataDefinition.FormulaFields("CentrePhone").Text = "' Phone: " & clsCentreDetails.Phone & "'"
+        rptConfirmationNoties.DataDefinition.FormulaFields("CentreSuburb").Text = "'" & strCentreSuburb.Replace("'", "''") & "'"
+        rptConfirmationNoties.DataDefinition.FormulaFields("CentrePhone").Text = "' Phone: " & clsCentreDetails.Phone.Replace("'", "''") & "'"
 
 
         If dtReportDataTable IsNot Nothing Then
@@ -425,6 +433,8 @@ Public Class frmExcursionPrintOptions
                         MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Partner Email Failed")
                     End Try
                 End If
+                rptConfirmationNoties.Close()
+                rptConfirmationNoties.Dispose()
             Else
                 ' The print path shows the report in a modal viewer and disposes it once the
                 ' viewer closes.
