@@ -254,7 +254,7 @@ Public Class frmExcursionsByChild
                     dtNewData.ImportRow(dr2)
                     ' currentDate moves to the day after the imported row, so that date is not
                     ' filled in again.
-                    currentDate = DateAdd(DateInterval.Day, 1, currentDate)
+                    currentDate = DateAdd(DateInterval.Day, 1, DateCheck(dr2.Item("TransDate")).Date)
                 Next
                 ' The grid edits dtNewData, not ExistingBookingsTable.
                 gridexBookings.DataSource = dtNewData
@@ -356,6 +356,7 @@ Public Class frmExcursionsByChild
                         ' Excursion fields are only written when the row has an excursion chosen.
                         If ExcursionEntryID > 0 Then
                             MakeSql(strSql, "ExcursionID", ExcursionEntryID, False, False)
+                            MakeSql(strSql, "ExcursionCost", DecCheck(grp.Cells("ExcursionCost").Value), False, False)
 
                             ExcursionFormDateTimeSaved = Format(grp.Cells("ExcursionFormReceivedOnDate").Value, "dd/MM/yyyy") & " " & Format(grp.Cells("ExcursionFormReceivedOnTime").Value, "HH: mm: ss tt")
 
@@ -397,6 +398,7 @@ Public Class frmExcursionsByChild
                     MakeSql(strSql, "Arrival", "'" & MySqlHelper.EscapeString(grp.Cells("Arrival").Value & "") & "'", True, False)
                     MakeSql(strSql, "Departure", "'" & MySqlHelper.EscapeString(grp.Cells("Departure").Value & "") & "'", True, False)
                     MakeSql(strSql, "Hours", grp.Cells("Hours").Value, True, False)
+                    MakeSql(strSql, "BookingFormReceivedOn", "'" & BookingFormDateTimeSaved.ToString("yyyy\/MM\/dd HH:mm:ss tt") & "'", True, False)
                     If ExcursionEntryID > 0 Then
                         MakeSql(strSql, "ExcursionID", ExcursionEntryID, True, False)
                         MakeSql(strSql, "ExcursionCost", DecCheck(grp.Cells("ExcursionCost").Value), True, False)
@@ -587,6 +589,8 @@ Public Class frmExcursionsByChild
                 If grp.DataRow IsNot Nothing AndAlso TypeOf (grp.DataRow) Is Data.DataRowView AndAlso IsDBNull(DirectCast(grp.DataRow, Data.DataRowView)("EntryID")) Then
                     If r.Item("SessionName").ToString.Contains("ISS ") Then
                         MsgBox("ISS Session Should Not be Allocated Here", , "Not a Valid Session")
+                        gridexBookings.SetValue(gridexBookings.RootTable.Columns("RowStatus"), "New")
+                        Exit Sub
                     Else
                         gridexBookings.SetValue(gridexBookings.RootTable.Columns("SessionType"), "Hrs")
                     End If
@@ -604,7 +608,7 @@ Public Class frmExcursionsByChild
             gridexBookings.SetValue(gridexBookings.RootTable.Columns("BookingFormReceivedOnTime"), celCurrentBookingFormTime)
 
             '' Set RowStatus for Changed Records. ( Update and Save )
-            If grp.Cells("RowStatus").Value = "Existing" Then
+            If grp.Cells("RowStatus").Value = "Existing" OrElse grp.Cells("RowStatus").Value = "Existing-Update" Then
                 gridexBookings.SetValue(gridexBookings.RootTable.Columns("RowStatus"), "Existing-Update")
             Else
                 gridexBookings.SetValue(gridexBookings.RootTable.Columns("RowStatus"), "New-Update")
@@ -645,8 +649,10 @@ Public Class frmExcursionsByChild
     Private Sub butRemoveExcursion_Click(sender As Object, e As EventArgs) Handles butRemoveExcursion.Click
         For Each grp As Janus.Windows.GridEX.GridEXRow In gridexBookings.GetRows
             If grp.Selected Then
-                gridexBookings.SetValue(gridexBookings.RootTable.Columns("ExcursionID"), 0)
-                Dim TransID As Long = grp.Cells("ID").Value
+                grp.BeginEdit()
+                grp.Cells("ExcursionID").Value = 0
+                grp.EndEdit()
+                Dim TransID As Long = NumCheck(grp.Cells("ID").Value)
                 gblDBConnector.ExecuteNonQuery(" Update Transactions Set " _
                         & " ExcursionID = null, " _
                         & " ExcursionAllocation = null, " _
