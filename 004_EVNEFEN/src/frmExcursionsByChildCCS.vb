@@ -85,6 +85,8 @@ Public Class frmExcursionsByChildCCS
             Dim comparisonWeeks As Integer = CInt(NumCheck(txtWeeks.Text) - 1)
             Dim fromYW As String = txtYearWeek.Text
             Dim toYW As String = clsYearWeekDates.AddToYearWeek(fromYW, comparisonWeeks)
+            FromYearWeek = fromYW
+            ToYearWeek = toYW
             ' EntryType 2 marks booking rows. The inserts, updates and allocation queries below
             ' use the same value, so they must change together.
             SQLstring = " Select * From AccountTransactions " &
@@ -330,6 +332,7 @@ Public Class frmExcursionsByChildCCS
                         '''''''''''''''''''''''''''''''''''''
                         If ExcursionGuid <> Guid.Empty Then
                             MakeSql(sqlstring, "ExcursionGuid", "'" & ExcursionGuid.ToString & "'", False, False)
+                            MakeSql(sqlstring, "ExcursionCost", CStr(DecCheck(Row.Cells("ExcursionCost").Value)), False, False)
                             eXcursionFormReceivedOn = CDate(Format(Row.Cells("ExcursionFormReceivedOnDate").Value, "yyyy-MM-dd") & " " & Format(Row.Cells("ExcursionFormReceivedOnTime").Value, "HH:mm:ss"))
                             MakeSql(sqlstring, "ExcursionFormReceivedOn", "'" & (eXcursionFormReceivedOn.ToString("yyyy-MM-dd HH:mm:ss")) & "'", False, False)
                             MakeSql(sqlstring, "Description", "'" & SqlText(Row.Cells("ExcursionName").Value) & "'", False, False)
@@ -367,6 +370,7 @@ Public Class frmExcursionsByChildCCS
                     MakeSql(sqlstring, "SessionTimeOut", SqlDate(Row.Cells("SessionTimeOut").Value), True, False)
                     MakeSql(sqlstring, "SessionHours", CStr(Row.Cells("SessionHours").Value), True, False)
                     MakeSql(sqlstring, "EligibleForFeeRelief", CStr(eligibleForFeeRelief), True, False)
+                    MakeSql(sqlstring, "BookingFormReceivedOn", "'" & (bookingFormReceivedOn.ToString("yyyy-MM-dd HH:mm:ss")) & "'", True, False)
                     ' Without an excursion, the excursion columns are left as stored. Remove
                     ' Excursion nulls them directly.
                     If ExcursionGuid <> Guid.Empty Then
@@ -560,16 +564,16 @@ Public Class frmExcursionsByChildCCS
                 gridexBookings.SetValue(gridexBookings.RootTable.Columns("BookingFormReceivedOnDate"), Dt)
                 gridexBookings.SetValue(gridexBookings.RootTable.Columns("BookingFormReceivedOnTime"), tym)
 
-                If row.Cells("RowStatus").Value = "Existing" Then
+                If row.Cells("RowStatus").Value = "Existing" OrElse row.Cells("RowStatus").Value = "Existing-Update" Then
                     gridexBookings.SetValue(gridexBookings.RootTable.Columns("RowStatus"), "Existing-Update")
                 Else
                     gridexBookings.SetValue(gridexBookings.RootTable.Columns("RowStatus"), "New-Update")
                 End If
             End If
-            ' Editing the received time on a row that has a key marks it for update.
+            ' Editing the received time on a stored row that has a key marks it for update.
             If e.Column.Key = "BookingFormReceivedOnTime" Then
                 Dim row As Janus.Windows.GridEX.GridEXRow = gridexBookings.GetRow
-                If GuidCheck(row.Cells("AccountTransactionsGUID").Value) <> Guid.Empty Then
+                If GuidCheck(row.Cells("AccountTransactionsGUID").Value) <> Guid.Empty AndAlso row.Cells("RowStatus").Value = "Existing" Then
                     gridexBookings.SetValue(gridexBookings.RootTable.Columns("RowStatus"), "Existing-Update")
                 End If
             End If
