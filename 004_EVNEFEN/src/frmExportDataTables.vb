@@ -98,6 +98,7 @@ Public Class frmExportDataTables
             Exit Sub
         End Try
         butCreateDB.Enabled = False
+        Try
         CreateNewTable("AccountTransactions")
         AddField("UserName", "AccountTransactions", ColType.VarChar, 50)
         AddField("ChildGUID", "AccountTransactions", ColType.VarChar, 50)
@@ -251,6 +252,11 @@ Public Class frmExportDataTables
 
         txtLog.Text &= "CCSPayments Table Created" & vbCrLf
         Application.DoEvents()
+        Catch ex As Exception
+            txtLog.Text &= ex.Message & vbCrLf
+            butCreateDB.Enabled = True
+            Exit Sub
+        End Try
         butCreateDB.Text = "Complete"
         ' The update controls appear only after all four tables exist, so exporting always targets
         ' the file just created.
@@ -411,8 +417,8 @@ Public Class frmExportDataTables
 
             Catch ex As Exception
                 ' The rethrow reaches the outer catch, so a failure shows two messages and the
-                ' table is not created. The next AddField then stops the create handler with
-                ' "Table Not Found".
+                ' table is not created. The outer catch passes it on, which stops the create
+                ' handler.
                 MsgBox(ex.Message.ToString() & vbCrLf & ex.InnerException?.ToString(), MsgBoxStyle.OkOnly, "")
                 Throw
             Finally
@@ -421,6 +427,7 @@ Public Class frmExportDataTables
             End Try
         Catch ex As Exception
             MsgBox("Database needs to be opened Exclusively ", MsgBoxStyle.OkOnly, "DB Error ")
+            Throw
         End Try
     End Sub
 
@@ -460,6 +467,8 @@ Public Class frmExportDataTables
         End Try
 
         If tdef Is Nothing Then
+            db.Close()
+            da.Close()
             Throw New Exception("Table Not Found")
         End If
 
