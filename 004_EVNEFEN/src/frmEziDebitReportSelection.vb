@@ -71,14 +71,14 @@ Public Class frmEziDebitReportSelection
 
         sCriteria = "SELECT 
                         EziDebitTransactions.KMStatus, EziDebitTransactions.UploadedDate, EziDebitTransactions.UploadedAmount, EziDebitTransactions.EziDebitDate, EziDebitTransactions.EziSettlementDate, EziDebitTransactions.EziPaymentStatus, EziDebitTransactions.EziBankFailedReason, EziDebitTransactions.EziScheduledAmount, EziDebitTransactions.EziPaymentAmount, EziDebitTransactions.KMReceiptId, 
-                        Families.GuardiansSurname, Families.GuardiansFirstName, 
+                        Families.GuardiansSurname, Families.GuardiansFirstName, Families.FamilyGUID, 
                         Children.Surname, Children.FirstName
                     FROM 
                         (EziDebitTransactions LEFT Outer JOIN 
                         Families ON EziDebitTransactions.FamilyGuid = Families.FamilyGUID) 
                         INNER JOIN Children ON EziDebitTransactions.ChildGuid = Children.ChildrenGUID 
                     Where  
-                        EziDebitTransactions.UploadedDate >= " + SqlDate(dtFrom) + " and    EziDebitTransactions.UploadedDate <= " + SqlDate(dtTo) + "
+                        EziDebitTransactions.UploadedDate >= " + SqlDate(dtFrom) + " and    EziDebitTransactions.UploadedDate < " + SqlDate(dtTo) + "
                     Order By 
                         EziDebitTransactions.UploadedDate, Families.GuardiansSurname, Families.GuardiansFirstName "
 
@@ -97,7 +97,7 @@ Public Class frmEziDebitReportSelection
         ' Rows of other families are marked deleted after fetching, not excluded in the query.
         If cmbFamily.Text <> "All" Then
             For Each dr As DataRow In dt.Rows
-                If dr("FamilyGUID") <> cmbFamily.SelectedValue Then
+                If IsDBNull(dr("FamilyGUID")) OrElse dr("FamilyGUID") <> cmbFamily.SelectedValue Then
                     dr.Delete()
                 End If
             Next
