@@ -29,6 +29,7 @@ Public Class frmEziReportSelection
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         lblGatheringData.Visible = True
+        lblGatheringData.Refresh()
         Dim dsTx As New dsEziPayments
         Dim daTx As New dsEziPaymentsTableAdapters.EziReportTableAdapter
         Dim fromDate, toDate As DateTime
@@ -112,7 +113,7 @@ Public Class frmEziReportSelection
             End If
             ' A non-S status with no reason leaves "* ", which is not blank, so only a null status
             ' with a blank reason falls back here.
-            If Trim(dr.EziBankFailedReason) = "" Then
+            If Trim(dr.EziBankFailedReason) = "" AndAlso Not dr.IsEziKMStatusNull Then
                 dr.EziBankFailedReason = dr.EziKMStatus
             End If
         Next
