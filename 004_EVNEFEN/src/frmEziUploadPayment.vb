@@ -154,8 +154,8 @@ Public Class frmEziUploadPayment
 
     ''' <summary>
     ''' Commits any pending grid edit first, then groups the ticked rows by Families.ID. Each family
-    ''' is sent when the ID changes, and the last family is sent after the loop. Errors here are
-    ''' swallowed, and "Upload Complete" is shown either way.
+    ''' is sent when the ID changes, and the last family is sent after the loop. An error here
+    ''' stops the upload and is shown instead of "Upload Complete".
     ''' </summary>
     Private Sub UpLoadAmountsOwingV3_5()
         FamiliesDataGridView.EndEdit()
@@ -212,10 +212,10 @@ Public Class frmEziUploadPayment
                     If pcount = 0 Then
 
                         ' The prefix is the last two characters of the login ID followed by the
-                        ' upload time. "hh" is the 12-hour clock without AM or PM, so uploads made
-                        ' twelve hours apart in the same minute get the same prefix.
+                        ' upload time. "HH" is the 24-hour clock, so uploads made twelve hours
+                        ' apart in the same minute get different prefixes.
                         ezirefKM = Mid(clsCentreDetails.CCMSLoginID, Len(clsCentreDetails.CCMSLoginID) - 1, 2)
-                        ezirefKM = ezirefKM & Now.ToString("yyMMddhhmm")
+                        ezirefKM = ezirefKM & Now.ToString("yyMMddHHmm")
                     End If
                     pcount += 1
                     ezirefKM = ezirefKM & "C" & pcount & "=" & row("ChildID").ToString & "$" & Format(row("UploadAmount"), "N2")
@@ -236,7 +236,9 @@ Public Class frmEziUploadPayment
                 UploadFamilyPaymentsV3_5(currentFamilyID, familyColl, currentFamilyRef, TotalAmount, ezirefKM, conn)
             End If
         Catch ex As Exception
-
+            MsgBox("Upload stopped: " & ex.Message)
+            FamiliesDataGridView.Refresh()
+            Exit Sub
         Finally
             conn.Close()
         End Try
@@ -561,14 +563,19 @@ Public Class frmEziUploadPayment
                                 & " Children ON Children.FamilyID = Families.ID) Where EZIReference <> '" _
                                 & "' and EZIReference  is not null and Families.EziDebit = True and Families.Visible = True and Children.Visible = True" _
                                 & " Order by Families.ID "
-        da.SelectCommand = New MySqlCommand(SQL, New MySqlConnection(gblConnectionString))
-        da.Fill(data, "Children")
-        data.Tables("Children").Columns.Add("Balance", GetType(Decimal))
-        data.Tables("Children").Columns.Add("UploadAmount", GetType(Decimal))
-        data.Tables("Children").Columns.Add("OriginalUploadAmount", GetType(Decimal))
-        data.Tables("Children").Columns.Add("Status", GetType(String))
-        data.Tables("Children").Columns.Add("Selected", GetType(Boolean))
-        CalculateBalance()
+        Try
+            da.SelectCommand = New MySqlCommand(SQL, New MySqlConnection(gblConnectionString))
+            da.Fill(data, "Children")
+            data.Tables("Children").Columns.Add("Balance", GetType(Decimal))
+            data.Tables("Children").Columns.Add("UploadAmount", GetType(Decimal))
+            data.Tables("Children").Columns.Add("OriginalUploadAmount", GetType(Decimal))
+            data.Tables("Children").Columns.Add("Status", GetType(String))
+            data.Tables("Children").Columns.Add("Selected", GetType(Boolean))
+            CalculateBalance()
+        Catch ex As Exception
+            If Not mClosed Then MsgBox("Error loading data: " & ex.Message)
+            Exit Sub
+        End Try
         ' After the form has closed, the grid is not bound. Any failure to marshal the call back
         ' to the form is ignored.
         If Not mClosed Then
@@ -761,9 +768,9 @@ Public Class frmEziUploadPayment
         If Not cmbList.SelectedItem Is Nothing AndAlso cmbList.Text <> "None" Then
             ' Formula text is a quoted string literal, so the list name is wrapped in single
             ' quotes.
-            crt.DataDefinition.FormulaFields.Item("SelectedList").Text = "'" & cmbList.Text & "'"
+            crt.DataDefinition.FormulaFields.Item("SelectedList").Text = "'" & Replace(cmbList.Text, "'", "''") & "'"
         End If
-        crt.DataDefinition.FormulaFields.Item("CentreName").Text = "'" & clsCentreDetails.CentreName & "'"
+        crt.DataDefinition.FormulaFields.Item("CentreName").Text = "'" & Replace(clsCentreDetails.CentreName, "'", "''") & "'"
         Dim frm As New frmReportsViewer(crt, "Ezi Debit Customers Upload List")
         frm.ShowDialog()
         frm.Dispose()
