@@ -101,7 +101,7 @@ Public Class frmFamilyList
             DsReports.List.AcceptChanges()
 
             'delete the list and all families from it
-            Dim conn As New MySqlConnection(gblConnectionString)
+            conn = New MySqlConnection(gblConnectionString)
             conn.Open()
 
             Dim cmd As New MySqlCommand("delete from List where ListGuid = @ListGuid; delete from ListFamily where ListGuid = @ListGuid", conn)
