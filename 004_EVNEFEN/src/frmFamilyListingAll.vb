@@ -288,6 +288,7 @@ Public Class frmFamilyListingAll
             Handles chkPersonalDetails.CheckedChanged
         radList1.Enabled = chkPersonalDetails.Checked
         radList2.Enabled = chkPersonalDetails.Checked
+        dgvFamilies.Enabled = Not (radList2.Checked And chkPersonalDetails.Checked)
     End Sub
 
     ''' <summary>
@@ -295,6 +296,6 @@ Public Class frmFamilyListingAll
     ''' avoid suggesting that the selection applies.
     ''' </summary>
     Private Sub radList2_CheckedChanged(sender As Object, e As EventArgs) Handles radList2.CheckedChanged
-        dgvFamilies.Enabled = Not (radList2.Checked)
+        dgvFamilies.Enabled = Not (radList2.Checked And chkPersonalDetails.Checked)
     End Sub
 End Class
