@@ -168,6 +168,7 @@ Public Class frmFamilyListingByClass
             Dim f As New frmReportsViewer(rpt, "Family Listing")
             ' Modal, so the report and dataset stay in use until the viewer closes.
             f.ShowDialog()
+            f.Dispose()
         Else
             MsgBox("Hey - Dont forget to enter a valid week number.", MsgBoxStyle.OkOnly, "Week Number 1st")
         End If
