@@ -157,6 +157,10 @@ Public Class frmFamilyStatements
 
         dFromDate = DateCheck(Me.lblFromDate.Text)
         dToDate = DateCheck(Me.lblToDate.Text)
+        If dFromDate <= #12:00:00 AM# OrElse dToDate <= #12:00:00 AM# Then
+            MsgBox("Not a valid date", , "Date")
+            Return
+        End If
 
 
         Dim sm As StatementMaker
@@ -175,7 +179,11 @@ Public Class frmFamilyStatements
         sm.FamiliesTable = Me.DsReports.Families
         sm.FromDate = dFromDate
         sm.ShowBPAY = chkBpay.Checked
+        sm.ShowEasyPay = chkEasyPay.Checked
         sm.ToDate = dToDate
+        sm.ShowClass = chkClass.Checked
+        sm.ShowFamilyReference = chkShowFamilyReference.Checked
+        sm.FamilyStatementHeader = butReportHeading.Text
 
         sm.Print("ToPDF")
 
@@ -223,7 +231,11 @@ Public Class frmFamilyStatements
                 sm.FamiliesTable = Me.DsReports.Families
                 sm.FromDate = dFromDate
                 sm.ShowBPAY = chkBpay.Checked
+                sm.ShowEasyPay = chkEasyPay.Checked
                 sm.ToDate = dToDate
+                sm.ShowBond = chkBond.Checked
+                sm.ShowClass = chkClass.Checked
+                sm.ShowFamilyReference = chkShowFamilyReference.Checked
                 sm.FamilyStatementHeader = butReportHeading.Text
 
                 ' The maker's events drive the progress bar and label during the send.
@@ -402,10 +414,10 @@ Public Class frmFamilyStatements
         If SignaturePosition = "" Then
             SignaturePosition = "Authorized Signature"
         End If
-        ' Crystal formula strings need single quotes, so a quote inside the title text would end
-        ' the literal early. Example: only a signatory name set gives " : name", because the
+        ' Crystal formula strings need single quotes, so a quote inside the title text is doubled
+        ' to stay inside the literal. Example: only a signatory name set gives " : name", because the
         ' separator is always prepended.
-        rpt.DataDefinition.FormulaFields("SignatureTitle").Text = "'" & SignaturePosition & "'"
+        rpt.DataDefinition.FormulaFields("SignatureTitle").Text = "'" & SignaturePosition.Replace("'", "''") & "'"
 
         ' The report is bound once to the whole DataSet. Each family's rows are refilled into the
         ' same tables before Refresh and export.
@@ -495,8 +507,11 @@ Public Class frmFamilyStatements
                                             .Attachments.Add(New System.Net.Mail.Attachment(strReportName))
 
                                         End With
-                                        SmtpMail.Send(MyMailMessage)
-                                        MyMailMessage.Dispose()
+                                        Try
+                                            SmtpMail.Send(MyMailMessage)
+                                        Finally
+                                            MyMailMessage.Dispose()
+                                        End Try
 
                                         ' Select is expected to match exactly one Families row by
                                         ' ID. With no match or several, Message is left untouched.
@@ -519,7 +534,8 @@ Public Class frmFamilyStatements
                                                 Me.butRetryEmails.Visible = True
 
                                             Else
-                                                tblr(0)("Message") = "Sent"
+                                                tblr(0)("Message") = ex.Message
+                                                Me.butRetryEmails.Visible = True
                                             End If
 
                                         End If
@@ -539,7 +555,7 @@ Public Class frmFamilyStatements
                 Me.FamiliesTableAdapter.DeleteReportSelection()
 
                 For Each dgr As DataGridViewRow In Me.DgvFamilies.Rows
-                    If dgr.Cells("Message").Value > "" Then
+                    If Not IsDBNull(dgr.Cells("Message").Value) AndAlso dgr.Cells("Message").Value > "" Then
                         ' add it to the table rs   InsertIntoReportSelection(  @Date  DATE,  @ReportType  INT,  @SelectedID  INT)
                         Me.FamiliesTableAdapter.InsertIntoReportSelection(Now.Date, 0, DirectCast(dgr.Cells("ID").Value, Integer?))
                     End If
