@@ -74,12 +74,13 @@ Public Class frmFeeReliefSummaryDialog
     ''' reload.
     ''' </summary>
     Public Shared Function ShowFeeReliefSummary(childGuid As String, familyGuid As String, yearWeek As String) As DialogResult
-        Dim dialog As New frmFeeReliefSummaryDialog With {
+        Using dialog As New frmFeeReliefSummaryDialog With {
             .childGuid = childGuid,
             .yearWeek = yearWeek,
             .familyGuid = familyGuid
         }
-        Return dialog.ShowDialog()
+            Return dialog.ShowDialog()
+        End Using
     End Function
 
     Private Sub btnDeleteRecord_Click(sender As Object, e As EventArgs) Handles btnDeleteRecord.Click
