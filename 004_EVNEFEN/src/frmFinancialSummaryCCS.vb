@@ -29,7 +29,7 @@ Public Class frmFinancialSummaryCCS
             lblStartDate.Text = ""
             Exit Sub
         End If
-        lblStartDate.Text = DateAdd(DateInterval.Day, 6, DateCheck(GetMondayDateFromYW(txtStartYW.Text)))
+        lblStartDate.Text = DateCheck(GetMondayDateFromYW(txtStartYW.Text))
     End Sub
 
     Private Sub txtEndYW_TextChanged(sender As Object, e As EventArgs) Handles txtEndYW.TextChanged
