@@ -188,7 +188,7 @@ Public Class frmGapFeeAuditReports
         For Each dr In dtFamily.Rows
             Dim FamilyGuid = dr.item("FamilyGuid")
             WeekCount += 1
-            GuardiansName = String.Format("{0}", dr.Item("GuardiansSurname")).Replace("'", "''") & " " & String.Format("{0}", dr.Item("GuardiansFirstName")).Replace("'", "''")
+            GuardiansName = String.Format("{0}", dr.Item("GuardiansSurname")) & " " & String.Format("{0}", dr.Item("GuardiansFirstName"))
             lblFamilyName.Text = GuardiansName
             ' Handles pending window messages so the family name repaints between families; other
             ' queued UI events also run at this point.
@@ -221,7 +221,8 @@ Public Class frmGapFeeAuditReports
                       " Where ChildGuid = '" & SqlText(ChildrenGuid.ToString) & "' " &
                       " AND IF(FeeGenerated = True, 20, 0)+ EntryType  <> " & modPublicVars.EntryTypes.Fees &
                       " GROUP BY AccountTransactions.ChildGUID, AccountTransactions.YearWeek, AccountTransactions.EntryType " &
-                      " HAVING AccountTransactions.YearWeek  Between '" & SqlText(txtFromWeekNo.Text) & "' And '" & SqlText(txtToWeekNo.Text) & "'"
+                      " HAVING AccountTransactions.YearWeek  Between '" & SqlText(txtFromWeekNo.Text) & "' And '" & SqlText(txtToWeekNo.Text) & "'" &
+                      " ORDER BY AccountTransactions.YearWeek, AccountTransactions.EntryType"
 
                 Dim dtTrans As DataTable = gblDBConnector.GetDataTable(Sql)
                 Dim NewWeek As Boolean
@@ -266,7 +267,7 @@ Public Class frmGapFeeAuditReports
                     WeekEnding = DateAdd(DateInterval.Day, 6, clsYearWeekDates.GetMondayDateFromYW(week)).ToShortDateString
 
                     ' A change of YearWeek closes the previous week and writes its row, so all
-                    ' rows of one week must arrive next to each other; the query has no ORDER BY.
+                    ' rows of one week must arrive next to each other; the query orders by YearWeek.
                     ' The week > "" test stops a row being written before the first week has any
                     ' totals.
                     If week <> tr("YearWeek") And week > "" Then
@@ -298,6 +299,7 @@ Public Class frmGapFeeAuditReports
                         newr("AmountDue") = Format(AmountDue, "N2")
                         newr("AmountPaid") = Format(AmountPaid, "N2")
                         newr("ThirdPartyAmount") = Format(ThirdPartyPayment, "N2")
+                        newr("StateFunding") = Format(StateFunding, "N2")
                         newr("Receipt") = Receipt
                         newr("RunningBalance") = Format(AccountBalance, "N2")
                         ReportData.Tables("dtTransactionSummaryCCSAudit").Rows.Add(newr)
@@ -361,7 +363,7 @@ Public Class frmGapFeeAuditReports
                         Receipt = CStr(gblDBConnector.GetSQLValue("Select Description from Receipt Where FamilyGuid = '" & SqlText(FamilyGuid.ToString) & "' and YearWeek = '" & SqlText(week) & "' LIMIT 1"))
                     End If
                     AmountDue = Fees - FeeRelief + Surcharges
-                    AccountBalance = AccountBalance + (AmountDue - AmountPaid)
+                    AccountBalance = AccountBalance + (AmountDue - (AmountPaid + StateFunding))
                     Dim newr = ReportData.Tables("dtTransactionSummaryCCSAudit").NewRow
                     newr("GuardiansName") = GuardiansName
                     newr("ChildsName") = ChildsName
@@ -373,6 +375,7 @@ Public Class frmGapFeeAuditReports
                     newr("AmountDue") = Format(AmountDue, "N2")
                     newr("AmountPaid") = Format(AmountPaid, "N2")
                     newr("ThirdPartyAmount") = Format(ThirdPartyPayment, "N2")
+                    newr("StateFunding") = Format(StateFunding, "N2")
                     newr("Receipt") = Receipt
                     newr("RunningBalance") = Format(AccountBalance, "N2")
                     ReportData.Tables("dtTransactionSummaryCCSAudit").Rows.Add(newr)
@@ -409,9 +412,9 @@ Public Class frmGapFeeAuditReports
         ' characters.
         rd.DataDefinition.FormulaFields("ReportTitle").Text = String.Format("'Enrolments and Sessions From: {0}   To: {1}'", lblFromDate.Text, lblToDate.Text)
         Try
-            Dim viewer As New frmReportsViewer(rd, "Enrolments and Sessions Audit Report")
-            viewer.ShowDialog()
-            viewer.Dispose()
+            Using viewer As New frmReportsViewer(rd, "Enrolments and Sessions Audit Report")
+                viewer.ShowDialog()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -423,7 +426,7 @@ Public Class frmGapFeeAuditReports
         Dim rd As New crtTransactionsSummaryAudit()
         rd.SetDataSource(ReportData)
         rd.DataDefinition.FormulaFields("CentreName").Text = "'" & clsCentreDetails.CentreName.Replace("'", "''") & "'"
-        rd.DataDefinition.FormulaFields("ReportTitle").Text = String.Format("'Enrolments and Sessions From: {0}   To: {1}'", lblFromDate.Text, lblToDate.Text)
+        rd.DataDefinition.FormulaFields("ReportTitle").Text = String.Format("'Fees and Payments From: {0}   To: {1}'", lblFromDate.Text, lblToDate.Text)
 
         Try
             Dim viewer As New frmReportsViewer(rd, "Fees and Payments Audit Report")
