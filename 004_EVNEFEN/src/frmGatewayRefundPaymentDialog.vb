@@ -63,11 +63,13 @@ Public Class frmGatewayRefundPaymentDialog
 
         ' One update per refund item, matched on the payment reference and on the item's
         ' ReferenceCode as ChildGuid. A null comment or reference becomes an empty string.
+        Dim refundDescription As String = Nothing
+        Me.Invoke(New MethodInvoker(Sub() refundDescription = txtRefundDescription.Text))
         For Each item In refundRequest.Items
             Dim updateTransactionSql = $"Update EziDebitTransactions 
                     Set RefundAmount = {item.Amount}
                         ,KMStatus = 'pending'
-                        ,RefundDescription = '{MySqlHelper.EscapeString(If(txtRefundDescription.Text, ""))}'
+                        ,RefundDescription = '{MySqlHelper.EscapeString(If(refundDescription, ""))}'
                     Where EziKmReference = '{MySqlHelper.EscapeString(If(paymentReferenceCode, ""))}' And ChildGuid = '{item.ReferenceCode}'"
 
             gblDBConnector.ExecuteNonQuery(updateTransactionSql)
