@@ -56,30 +56,34 @@ Public Class frmGenerateFeeCCS
 
     Private Sub Generate(processEvent As String)
         Dim generator As New AccountFeeGenerator
-        generator.Monday = chkMonday.Checked
-        generator.Tuesday = chkTuesday.Checked
-        generator.Wednesday = chkWednesday.Checked
-        generator.Thursday = chkThursday.Checked
-        generator.Friday = chkFriday.Checked
-        generator.Saturday = chkSaturday.Checked
-        generator.Sunday = chkSunday.Checked
-        generator.Weekno = Trim(txtYearWeek.Text)
+        Dim yearWeek As String = ""
+        Me.Invoke(New MethodInvoker(Sub()
+                                generator.Monday = chkMonday.Checked
+                                generator.Tuesday = chkTuesday.Checked
+                                generator.Wednesday = chkWednesday.Checked
+                                generator.Thursday = chkThursday.Checked
+                                generator.Friday = chkFriday.Checked
+                                generator.Saturday = chkSaturday.Checked
+                                generator.Sunday = chkSunday.Checked
+                                generator.Weekno = Trim(txtYearWeek.Text)
+                                yearWeek = txtYearWeek.Text
+                            End Sub))
         ' These events are raised on the worker thread, so both handlers marshal through the
         ' form's Invoke (Mono's WPF Dispatcher does not run with the WinForms message loop).
         AddHandler generator.GenerateProgress, AddressOf HandleProgressEvent
         AddHandler generator.GenerateMessage, AddressOf HandleProgressMessageEvent
         Try
             If processEvent = "RemoveFees" Then
-                generator.RemoveFeesForYearWeek(txtYearWeek.Text)
+                generator.RemoveFeesForYearWeek(yearWeek)
             Else
-                generator.GenerateFeesForYearWeek(txtYearWeek.Text)
+                generator.GenerateFeesForYearWeek(yearWeek)
             End If
             ' The centre moves on one week only when the run returns without an exception. The
             ' catch skips both this line and the database update.
             clsCentreDetails.CentreYearWeek = clsYearWeekDates.AddToYearWeek(generator.Weekno, 1)
             gblDBConnector.ExecuteNonQuery("update CentreDetails set YearWeek = " & clsCentreDetails.CentreYearWeek)
         Catch ex As Exception
-            Me.ShowErrorMessage(ex, "Unsuccessful")
+            Me.Invoke(New MethodInvoker(Sub() Me.ShowErrorMessage(ex, "Unsuccessful")))
         End Try
     End Sub
 
