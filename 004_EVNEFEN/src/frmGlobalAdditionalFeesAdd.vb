@@ -9,6 +9,7 @@ Public Class frmGlobalAdditionalFeesAdd
     Private dtReportDataTable As DataTable
     Private MondaysDate As DateTime
     Private SelectedWeek As String
+    Private GridWeek As String
 
     Private Sub frmGlobalAdditionalFeesAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim tblClasses As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & " order by Name")
@@ -64,6 +65,7 @@ Public Class frmGlobalAdditionalFeesAdd
         If CreateReportData() = False Then
             Exit Sub
         End If
+        GridWeek = txtWeekNo.Text
 
         For Each row As DataRow In dtReportDataTable.Rows
             With grdDisplay.AddItem
@@ -355,7 +357,7 @@ Public Class frmGlobalAdditionalFeesAdd
         butAllocate.Enabled = False
 
         'Next get the year week ending of the earliest date selected
-        AlphaYearWeek = txtWeekNo.Text
+        AlphaYearWeek = GridWeek
 
         Dim strSQL As String = ""
         Dim AdditionalFeeGuid As Guid = GuidCheck(cmbAdditionalFee.SelectedValue)
@@ -418,7 +420,7 @@ Public Class frmGlobalAdditionalFeesAdd
 
                 rowAS("ModifiedOn") = Now()
                 rowAS("ModifiedBy") = clsCentreDetails.KMLoginFullName
-                rowAS("AccountSummaryGUID") = Guid.NewGuid.ToString
+                If rowAS.RowState = DataRowState.Added Then rowAS("AccountSummaryGUID") = Guid.NewGuid.ToString
                 rowAS("YearWeek") = AlphaYearWeek
                 rowAS("ChildGUID") = ChildGuid.ToString
                 rowAS("FamilyGUID") = FamilyGuid.ToString
@@ -440,7 +442,7 @@ Public Class frmGlobalAdditionalFeesAdd
                                     & ", AdditionalFeeGuid = @AdditionalFeeGuid" _
                                     & " Where AccountTransactionsGUID = @AccountTransactionsGuid"
 
-                            Dim ccnamend As New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString)
+                            Using ccnamend As New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString)
 
                             ccnamend.Open()
                             Dim cmdamend As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand(strSQL, ccnamend)
@@ -451,16 +453,18 @@ Public Class frmGlobalAdditionalFeesAdd
                             Dim rResult As Integer = cmdamend.ExecuteNonQuery
 
                             ccnamend.Close()
+                            End Using
                             ' The total grows only after ExecuteNonQuery returns. A failed update
                             ' shows an error and leaves the total unchanged.
                             decSurchargevalue += DecCheck(txtAmount.Text)
                             lblTotalSurchargeAmount.Text = Format(decSurchargevalue, "C2")
                         Catch ex As Exception
                             Me.ShowErrorMessage(ex, "Unsuccessful")
+                            Continue For
                         End Try
 
-                        ' Runs after the transaction update and even when that update failed. The
-                        ' summary row is still rebuilt and saved.
+                        ' Runs only after the transaction update succeeded. The
+                        ' summary row is then rebuilt and saved.
                         SummariseAccountTransactions(AlphaYearWeek, ChildGuid, FamilyGuid, rowAS)
                         ' Works from the row SummariseAccountTransactions just filled, so it must
                         ' come second.
