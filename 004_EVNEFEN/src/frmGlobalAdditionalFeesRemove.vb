@@ -55,9 +55,9 @@ Public Class frmGlobalAdditionalFeesRemove
         butRemove.Enabled = False
 
         Dim myYW As String
-        ' The year-week comes from the picker's displayed text, which is in the dd/MM/yyyy format
-        ' set on load.
-        myYW = clsYearWeekDates.GetYWFromDate(CDate(dtpDate.Text))
+        ' The year-week comes from the picker's value, not its dd/MM/yyyy display text set on
+        ' load.
+        myYW = clsYearWeekDates.GetYWFromDate(dtpDate.Value.Date)
 
         Dim myAccSummaryDS As New DataSet
         Dim accsumDR As DataRow
@@ -105,8 +105,9 @@ Public Class frmGlobalAdditionalFeesRemove
                 End If
                 myAccSummaryDS.Tables.Add(dt)
 
-                ' If the child has no summary row for this week, Item(0) throws and rows already
-                ' handled stay written.
+                ' If the child has no summary row for this week there is nothing to recalculate,
+                ' so move on to the next row.
+                If dt.Rows.Count = 0 Then Continue For
                 accsumDR = dt.Rows.Item(0)
                 SummariseAccountTransactions(myYW, tmpChildGuid, tmpFamilyGuid, accsumDR)
                 ' Now need to calculate amount due
