@@ -115,6 +115,10 @@ Public Class frmGlobalBookingsUpdate
             Me.Close()
             Exit Sub
         End If
+        If String.IsNullOrEmpty(SelectedWeekNo) Then
+            MsgBox("Select a template week and click Refresh first", MsgBoxStyle.OkOnly, "Template Week")
+            Exit Sub
+        End If
 
         ' Disabled to stop a second click while DoEvents lets events run. Each validation exit
         ' enables it again.
@@ -241,7 +245,7 @@ Public Class frmGlobalBookingsUpdate
                                 Dim sr As DataRow
                                 sr = srw(0)
                                 bookingrw("TOC") = sr("TypeOfCare")
-                                bookingrw("CCBApprovalID") = GetCCBAprovalID(rw("TOC"))
+                                bookingrw("CCBApprovalID") = GetCCBAprovalID(sr("TypeOfCare"))
                                 bookingrw("SessionName") = sr("SessName")
                                 bookingrw("Hours") = sr("Hours")
                                 bookingrw("Arrival") = sr("Start")
@@ -255,10 +259,10 @@ Public Class frmGlobalBookingsUpdate
                     currentwk = clsYearWeekDates.AddToYW(currentwk, 1)
                     ' "Some Days Generated" wins, because "Updated" below is only written into a
                     ' blank Comments. The text must match the format conditions set up above.
-                    If ThisChildHasGeneratedRows Then dtListOfChildren.Rows(row.RowIndex).Item("Comments") = "Some Days Generated"
-                    ' RowIndex is used as an index into dtListOfChildren, which assumes the grid
-                    ' rows are in the same order as the table rows.
-                    If dbNullCheck(dtListOfChildren.Rows(row.RowIndex).Item("Comments")) = "" Then dtListOfChildren.Rows(row.RowIndex).Item("Comments") = "Updated"
+                    If ThisChildHasGeneratedRows Then CType(row.DataRow, DataRowView).Row.Item("Comments") = "Some Days Generated"
+                    ' The grid row's own bound table row is used, so the grid's sort order does
+                    ' not matter.
+                    If dbNullCheck(CType(row.DataRow, DataRowView).Row.Item("Comments")) = "" Then CType(row.DataRow, DataRowView).Row.Item("Comments") = "Updated"
                     Application.DoEvents()
                 End While
 
