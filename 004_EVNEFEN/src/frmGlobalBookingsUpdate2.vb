@@ -208,6 +208,7 @@ Public Class frmGlobalBookingsUpdate2
             System.Windows.Forms.Application.DoEvents()
             If GridChildrenRow.Selected Then
                 ChildID = GridChildrenRow.Cells("ChildID").Value
+                If CInt(NumCheck(gblDBConnector.GetSQLValue(" Select Count(ID) as NoOfGenerateFess From Transactions Where ChildID = " & ChildID & "  and YearWeek = '" & strFromWeekStart & "' and FeeGenerated = -1 "))) > 0 Then GoTo NextChild
 
                 'Delete Transactions not yet generated
                 strSQL = "Delete From Transactions Where ChildID = " & ChildID & "  and YearWeek Between @FromWeek and @ToWeek and FeeGenerated = 0 and EntryType = " & EntryTypes.Fees
@@ -235,8 +236,8 @@ Public Class frmGlobalBookingsUpdate2
 
                 System.Windows.Forms.Application.DoEvents()
                 ' Only the From week is checked for generated fees (FeeGenerated = -1). If that
-                ' week has any, the child is skipped for the whole range, even though the delete
-                ' above has already run.
+                ' week has any, the child is skipped for the whole range, and the delete above
+                ' does not run.
                 If CInt(NumCheck(gblDBConnector.GetSQLValue(" Select Count(ID) as NoOfGenerateFess From Transactions Where ChildID = " & ChildID & "  and YearWeek = '" & strProcessingWeek & "' and FeeGenerated = -1 "))) <= 0 Then
                     'Generate Fees
                     Using cn As MySqlConnection = New MySqlConnection(gblConnectionString)
@@ -306,11 +307,12 @@ Public Class frmGlobalBookingsUpdate2
                                         da.Update(ds, "Transactions")
                                         strProcessingWeek = clsYearWeekDates.AddToYW(strProcessingWeek, 1)
                                         ' A child is marked Updated only while Comments is still
-                                        ' empty. Grid RowIndex is used to index dtListOfChildren,
-                                        ' so grid and table rows must stay in the same order.
+                                        ' empty. The row in dtListOfChildren is found by ChildID,
+                                        ' so the grid's sort order does not matter.
                                         System.Windows.Forms.Application.DoEvents()
                                         'Mark as "Updated"
-                                        If dbNullCheck(dtListOfChildren.Rows(GridChildrenRow.RowIndex)("Comments")) = "" Then dtListOfChildren.Rows(GridChildrenRow.RowIndex)("Comments") = "Updated"
+                                        Dim drChildRow As DataRow = dtListOfChildren.Select("ChildID = " & ChildID)(0)
+                                        If dbNullCheck(drChildRow("Comments")) = "" Then drChildRow("Comments") = "Updated"
                                     Loop
                                 End Using
                             End Using
