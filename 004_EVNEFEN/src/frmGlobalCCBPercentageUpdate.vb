@@ -166,6 +166,16 @@ Public Class frmGlobalCCBPercentageUpdate
                     drGridDataTable("Child") = dr("Child")
                     ' Only the Attended cell is greyed, in FormattingRow.
                     drGridDataTable("Attended") = "N"  ' displayed in gray
+                    If prevEstimate = 0 Then
+                        drGridDataTable("EstimatedCCB") = DBNull.Value
+                    Else
+                        drGridDataTable("EstimatedCCB") = prevEstimate
+                    End If
+                    If prevMaxHours = 0 Then
+                        drGridDataTable("EstMaxHours") = DBNull.Value
+                    Else
+                        drGridDataTable("EstMaxHours") = prevMaxHours
+                    End If
                     drLookup = dtEnrolmentTable.Select("ChildID = " & dr("ChildID"))
                     If drLookup.Length > 0 Then
                         If Not IsDBNull(drLookup(0)("CCBEligibleHours")) Then
@@ -275,7 +285,8 @@ Public Class frmGlobalCCBPercentageUpdate
                         End If
                         childrenDataSet.Tables("tblChildren").AcceptChanges()
                     Catch ex As Exception
-
+                        MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Saving Changes")
+                        Return
                     End Try
                 End Using
             End Using
