@@ -53,9 +53,9 @@ Public Class frmGlobalExcursionsRemove
         ' another run.
         butRemove.Enabled = False
 
-        ' The picker text is parsed as-is, so the dd/MM/yyyy format set on load decides what
-        ' GetYWFromDate receives.
-        Dim YearWeek As String = clsYearWeekDates.GetYWFromDate(dtpDate.Text)
+        ' The date loaded by the last refresh is used, so the week matches the transactions
+        ' shown in the grid.
+        Dim YearWeek As String = clsYearWeekDates.GetYWFromDate(DateOfExcursion)
         Dim ds As New DataSet
         Dim ChildGuid As Guid
         Dim FamilyGuid As Guid
@@ -91,7 +91,8 @@ Public Class frmGlobalExcursionsRemove
                     ds.Tables.Clear()
                 End If
                 ds.Tables.Add(DT)
-                ' Expects a summary row for this child and week; with none, Rows(0) throws.
+                ' Expects a summary row for this child and week; with none, the summary update is skipped.
+                If DT.Rows.Count = 0 Then Continue For
                 dr = DT.Rows(0)
                 SummariseAccountTransactions(YearWeek, ChildGuid, FamilyGuid, dr)
                 ' Runs after the summary is rebuilt because it reads the updated row.
