@@ -383,7 +383,7 @@ Public Class frmGlobalMarkAbsencesCCS
         ' Formula text is a Crystal string literal, so single quotes in the centre name are
         ' doubled.
         report.DataDefinition.FormulaFields.Item("CentreName").Text = "'" & CentreName.Replace("'", "''") & "'"
-        report.DataDefinition.FormulaFields.Item("ReportSelection").Text = "'Children Booked for Week (" & SelectedWeek & ") "
+        report.DataDefinition.FormulaFields.Item("ReportSelection").Text = "'Children Booked for Week (" & SelectedWeek.Replace("'", "''") & ")'"
         Dim mth As New frmReportsViewer(report, "Absences Report")
         mth.ShowDialog()
 
