@@ -101,12 +101,13 @@ Public Class frmGlobalPayemtnsAdd
         _mysqlCom.CommandText = "Select max(Receiptno) from Receipt"
         mySqlRd = _mysqlCom.ExecuteReader
         If mySqlRd.Read Then
-            ' This number is read once before the loop and never incremented inside it, so every
-            ' receipt written in one click carries the same ReceiptNo.
+            ' This number is read once before the loop and incremented after each receipt written,
+            ' so every receipt in one click carries its own ReceiptNo.
             intRecNumber = NumCheck(mySqlRd(0))
             intRecNumber += 1
         End If
         mySqlRd.Close()
+        mysqlCon.Close()
         '-------------------------------------------------------------------
         Dim dr As GridEXRow
         Dim dec As Decimal
@@ -240,6 +241,7 @@ Public Class frmGlobalPayemtnsAdd
                         End Using
                     End Using
                 End Using
+                intRecNumber += 1
             End If
         Next
         ' This shows even when some summary updates failed inside the loop.
