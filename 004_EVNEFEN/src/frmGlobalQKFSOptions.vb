@@ -152,8 +152,8 @@ Public Class frmGlobalQKFSOptions
         ' and bound below.
         MyBase.OnLoad(e)
 
-        ' The inner join lists only children with at least one enrolment row, and a child with
-        ' several enrolments appears once per enrolment. ChildsName joins the names with a space
+        ' The subquery lists only children with at least one enrolment row, and a child with
+        ' several enrolments appears once. ChildsName joins the names with a space
         ' and skips NULLs: Surname "Smith" with FirstName NULL gives "Smith".
         dtChildren = gblDBConnector.GetDataTable("Select Children.*, concat_ws(' ' ,Surname , FirstName) as ChildsName,
                                                     Children.ChildrenGuid                   ,
@@ -172,7 +172,7 @@ Public Class frmGlobalQKFSOptions
                                                     childFamilyTaxBenefitB                  ,
                                                     QKFSVisaTypeCode                        ,
                                                     QKFSChildIsRefugeeOrHumanitarianVisaHolder
-                                          From      Children Inner join QKFSProgramEnrolments on Children.ChildrenGuid = QKFSProgramEnrolments.ChildrenGuid
+                                          From      (Select * From Children Where ChildrenGuid In (Select ChildrenGuid From QKFSProgramEnrolments)) As Children
                                           Where     Visible = 1 
                                           Order by   Surname, Firstname")
 
