@@ -181,7 +181,7 @@ Public Class frmGlobalRestoreChildren
                     Application.DoEvents()
                 Else
                     ' Only the Children row is deleted. The family record is left as it is.
-                    sql = "Delete from Children Where ChildrenGuid  = @ChildsGuid"
+                    sql = "Delete from Children Where ChildrenGuid  = @ChildsGuid And Visible = " & Vars.gblDBConnector.GetBool(False)
                     SqlCmd.CommandText = sql
                     SqlCmd.Parameters.Clear()
                     SqlCmd.Parameters.AddWithValue("@ChildsGuid", childsGuid)
@@ -266,7 +266,9 @@ Public Class frmGlobalRestoreChildren
                 drSelectedRow.EndEdit()
             Next
         End If
-        If butSelectAll.Text = "Select All" Then
+        If cmbFilter.Text <> "No Transactions" Then
+            butSelectAll.Text = "Select All"
+        ElseIf butSelectAll.Text = "Select All" Then
             butSelectAll.Text = "Deselect All"
         Else
             butSelectAll.Text = "Select All"
