@@ -139,6 +139,10 @@ Public Class frmGlobalRestoreFamilies
                     FamilyGuid = Me.GridEX1.GetRow(SelectedRow.Position).Cells("FamilyGuid").Value
                     MyCommand.Parameters.Clear()
                     MyCommand.Parameters.AddWithValue("@FamilyGuid", FamilyGuid)
+                    ' A family restored since the grid was filled is no longer in the bin and is
+                    ' left as it is.
+                    MyCommand.CommandText = "Select Count(*) From Families Where Visible = " & gblDBConnector.GetBool(False) & " And FamilyGuid = @FamilyGuid"
+                    If CLng(MyCommand.ExecuteScalar()) = 0 Then Continue For
 
                     ' Families whose children have active CCS enrolments are not deleted. They are
                     ' made visible again, so they leave the bin, and the row turns red with a
@@ -148,8 +152,8 @@ Public Class frmGlobalRestoreFamilies
                         MyCommand.CommandText = CMD
                         MyCommand.ExecuteNonQuery()
                         Application.DoEvents()                                                            ' Back to Windows for a bit for quiet time
-                        ' This appends to the cell text each time, so running the bin empty twice
-                        ' on the same row repeats the note.
+                        ' This appends to the cell text. The family is then visible, so a later
+                        ' run of the bin empty skips this row.
                         SelectedRow.Cells("GuardiansFirstName").Text = SelectedRow.Cells("GuardiansFirstName").Text & "   Child Found with Enrolment"
                         DeletedGridRowStyle.BackColor = Color.Red
                         Me.GridEX1.GetRow(SelectedRow.Position).RowStyle = DeletedGridRowStyle
@@ -227,12 +231,15 @@ Public Class frmGlobalRestoreFamilies
 
                 ' The first matching row supplies the count. Only a count of 0 ticks the row. Rows
                 ' already ticked stay ticked, so this adds to the current selection.
-                Select Case dtFamiliesWithChildrenCount.Select(String.Format(" FamilyGuid = '{0}'", ID))(0)("CountOfChildrenGuid")
+                Dim Matches() As DataRow = dtFamiliesWithChildrenCount.Select(String.Format(" FamilyGuid = '{0}'", ID))
+                If Matches.Length > 0 Then
+                Select Case Matches(0)("CountOfChildrenGuid")
                     Case 0
                         GridRow.BeginEdit()
                         GridRow.Cells("Selected").Value = True
                         GridRow.EndEdit()
                 End Select
+                End If
             Next
         Else
             ' Any choice other than "No Children" unticks every row.
@@ -242,8 +249,8 @@ Public Class frmGlobalRestoreFamilies
                 GridRow.EndEdit()
             Next
         End If
-        ' swap the text on button
-        If butSelectAll.Text = "Select All" Then
+        ' set the text on button to match the filter
+        If cmbFilter.Text = "No Children" Then
             butSelectAll.Text = "Deselect All"
         Else
             butSelectAll.Text = "Select All"
