@@ -22,6 +22,7 @@ Public Class frmGlobalSessionType
             lblTypeOfCare.Visible = True
             cmbTypeOfCare.Visible = True
             cmbTypeOfCare.Items.Clear()
+            cmbTypeOfCare.Items.AddRange(New Object() {"ASC", "BSC", "VAC"})
             cmbTypeOfCare.SelectedIndex = -1
         Else
             lblTypeOfCare.Visible = False
