@@ -338,6 +338,8 @@ Public Class frmGlobalSurchargesCCS
                 If RunOldReports() = True Then
                     aInsertReportRow.Item("ChildID") = rowChild("ChildID")
                     aInsertReportRow.Item("FamilyID") = rowChild("FamilyID")
+                Else
+                    aInsertReportRow.Item("EnrolmentGuid") = rowChild("EnrolmentGuid").ToString
                 End If
 
 
@@ -403,7 +405,7 @@ Public Class frmGlobalSurchargesCCS
         Dim aTable As DataTable
 
         ' Populate the surcharge amount when the user selects the standard surcharge to use from the combo box
-        If NumCheck(cmbSurcharge.SelectedValue) > 0 Then
+        If GuidCheck(cmbSurcharge.SelectedValue) <> Guid.Empty Then
             aSQLString = "Select * from Classifications where ClassificationsGuid = '" & cmbSurcharge.SelectedValue & "'"
             aTable = Vars.gblDBConnector.GetDataTable(aSQLString)
 
@@ -566,7 +568,7 @@ Public Class frmGlobalSurchargesCCS
                         ' The first MakeSql call passes True as its last argument and every later
                         ' call passes False. Keep that pattern if the columns are reordered.
                         MakeSql(aSQLString, "ModifiedOn", SqlDate(Now()), False, True)
-                        MakeSql(aSQLString, "ModifiedBy", "'" & clsCentreDetails.KMLoginFullName & "'", False, False)
+                        MakeSql(aSQLString, "ModifiedBy", "'" & clsCentreDetails.KMLoginFullName.Replace("'", "''") & "'", False, False)
                         MakeSql(aSQLString, "ChildGUID", "'" & aChildGuid.ToString() & "'", False, False)
                         MakeSql(aSQLString, "AccountTransactionsGUID", "'" & Guid.NewGuid.ToString() & "'", False, False)
                         MakeSql(aSQLString, "FamilyGUID", "'" & thisRow.Cells("FamilyGuid").Value & "'", False, False)
@@ -593,9 +595,7 @@ Public Class frmGlobalSurchargesCCS
 
                         CleanSql(aSQLString)
 
-                        Dim aSQL As MySqlConnection
-
-                        aSQL = New MySqlConnection(gblConnectionString)
+                        Using aSQL As New MySqlConnection(gblConnectionString)
                         aSQL.Open()
 
                         Dim myCmd As New MySqlCommand(aSQLString, aSQL)
@@ -603,6 +603,7 @@ Public Class frmGlobalSurchargesCCS
                         myCmd.ExecuteNonQuery()
 
                         aSQL.Close()
+                        End Using
 
                         ' The total only grows after ExecuteNonQuery returns, so a failed insert
                         ' is not counted. For example, three children charged 30 each give a total
@@ -680,6 +681,8 @@ Public Class frmGlobalSurchargesCCS
                 bFalse = False
                 ChildID = CLng(thisRow.Cells("ChildID").Value)
                 FamilyID = CLng(thisRow.Cells("FamilyID").Value)
+                aChildGuid = GuidCheck(thisRow.Cells("ChildGuid").Value)
+                aFamilyGuid = GuidCheck(thisRow.Cells("FamilyGuid").Value)
 
                 '  DeleteExcessAccountSummaries
                 Dim aSQLString1 As String
@@ -757,8 +760,7 @@ Public Class frmGlobalSurchargesCCS
 
                         CleanSql(aSQLString)
 
-                        Dim aSQL As MySqlConnection
-                        aSQL = New MySqlConnection(gblConnectionString)
+                        Using aSQL As New MySqlConnection(gblConnectionString)
                         aSQL.Open()
 
                         Dim myCmd As New MySqlCommand(aSQLString, aSQL)
@@ -766,6 +768,7 @@ Public Class frmGlobalSurchargesCCS
                         myCmd.ExecuteNonQuery()
 
                         aSQL.Close()
+                        End Using
 
                         TotalAmount = TotalAmount + DecCheck(txtSurchargeAmount.Text)
                         lblTotalSurchargeAmount.Text = Format(TotalAmount, "C2")
