@@ -109,7 +109,9 @@ Public Class frmISCasesViewer
     Private Sub grdCases_SelectionChanged(sender As Object, e As EventArgs) Handles grdCases.SelectionChanged
 
         ' The detail grids match rows by the text of this cell.
-        Dim caseId As String = grdCases.GetRow.Cells("ISCaseId").Text
+        Dim currentRow As Janus.Windows.GridEX.GridEXRow = grdCases.GetRow()
+        If currentRow Is Nothing Then Return
+        Dim caseId As String = currentRow.Cells("ISCaseId").Text
 
         ' The old case's filter is removed first so each filter is applied on its own.
         grdCareHours.RootTable.RemoveFilter()
