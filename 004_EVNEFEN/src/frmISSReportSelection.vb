@@ -29,7 +29,7 @@ Public Class frmISSReportSelection
             MsgBox("No Payee Username Found", Title:="Payee required Required")
             Exit Sub
         End If
-        If clsCentreDetails.CCMSPayeePassword.Length = 0 Then
+        If clsCentreDetails.CCMSPayeePassword Is Nothing OrElse clsCentreDetails.CCMSPayeePassword.Length = 0 Then
             MsgBox("No User Password", Title:="Password Required")
             Exit Sub
         End If
