@@ -10,8 +10,8 @@ Public Class frmISSViewer
         ' Set after the fill, so the first approved case becomes the current row read below.
         BindingSourceCaseID.Filter = "Status = 'Approved' " 'Show only approved cases
 
-        ' CurrentRow is Nothing when no approved case exists, and the empty Catch then leaves both
-        ' detail grids unfiltered, showing rows for every case.
+        ' CurrentRow is Nothing when no approved case exists, and the Catch then empties both
+        ' detail grids rather than showing rows for every case.
         Try
             Dim CaseID As String = dgvCaseDetails.CurrentRow.Cells("ISCaseID").Value
             Dim EnrolmentID As String = dgvCaseDetails.CurrentRow.Cells("EnrolmentID").Value
@@ -20,7 +20,8 @@ Public Class frmISSViewer
             ISCasePaymentTypeViewerBindingSource.Filter = "ISCaseID = '" & CaseID & "' and FACSIAEnrolmentID = '" & EnrolmentID & "'" 'Show cases based on CaseID and FACSIA Enrolment ID from dgvCases
 
         Catch ex As Exception
-
+            ISCaseDaysViewerBindingSource.Filter = "1 = 0"
+            ISCasePaymentTypeViewerBindingSource.Filter = "1 = 0"
         End Try
 
         'Format datagridview
@@ -38,6 +39,24 @@ Public Class frmISSViewer
             BindingSourceCaseID.Filter = "Status = 'Approved' " 'Show only approved cases
             butAll.Text = "Show All"
         End If
+        FilterCaseDetails()
+    End Sub
+
+    Private Sub dgvCaseDetails_CurrentCellChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvCaseDetails.CurrentCellChanged
+        FilterCaseDetails()
+    End Sub
+
+    Private Sub FilterCaseDetails()
+        Try
+            Dim CaseID As String = dgvCaseDetails.CurrentRow.Cells("ISCaseID").Value
+            Dim EnrolmentID As String = dgvCaseDetails.CurrentRow.Cells("EnrolmentID").Value
+
+            ISCaseDaysViewerBindingSource.Filter = "ISCaseID = '" & CaseID & "' and FACSIAEnrolmentID = '" & EnrolmentID & "'"
+            ISCasePaymentTypeViewerBindingSource.Filter = "ISCaseID = '" & CaseID & "' and FACSIAEnrolmentID = '" & EnrolmentID & "'"
+        Catch ex As Exception
+            ISCaseDaysViewerBindingSource.Filter = "1 = 0"
+            ISCasePaymentTypeViewerBindingSource.Filter = "1 = 0"
+        End Try
     End Sub
 
     Private Sub dgvCases_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCaseDetails.CellContentClick
