@@ -31,7 +31,7 @@ Public Class frmImmunisationReport
         ' Assigning Text raises TextChanged, which sets SelectedWeek. Without it the week stays ""
         ' until the user edits the box.
         txtWeekNo.Text = clsYearWeekDates.GetYWFromDate(NowDate)
-        lblWeekEndingDate.Text = GetMondayDateFromYW(txtWeekNo.Text)
+        lblWeekEndingDate.Text = DateAdd(DateInterval.Day, 6, DateCheck(GetMondayDateFromYW(txtWeekNo.Text)))
         txtWeekNo.Focus()
 
     End Sub
@@ -471,9 +471,10 @@ Public Class frmImmunisationReport
         Dim r As Integer
 
         NoOfYears = Math.Abs(TDOB.Year - CDOB.Year)           'No of Years
-        NoOfMonths = (NoOfYears * 12) + (Math.Abs(TDOB.Month - CDOB.Month)) 'No of Months
+        NoOfMonths = (NoOfYears * 12) + (TDOB.Month - CDOB.Month) 'No of Months
+        NoOfYears = NoOfMonths \ 12
 
-        r = Math.Abs(TDOB.Month - CDOB.Month)
+        r = NoOfMonths Mod 12
         Return "(" & Str(NoOfYears) & "Yrs " & Str(r) & "M)"
 
     End Function
@@ -490,7 +491,7 @@ Public Class frmImmunisationReport
         Dim NoOfYears As Integer
 
         NoOfYears = Math.Abs(TDOB.Year - CDOB.Year)           'No of Years
-        NoOfMonths = (NoOfYears * 12) + (Math.Abs(TDOB.Month - CDOB.Month)) 'No of Months
+        NoOfMonths = (NoOfYears * 12) + (TDOB.Month - CDOB.Month) 'No of Months
 
         Return NoOfMonths
 
