@@ -43,6 +43,8 @@ Public Class frmImportFromAccess
             ' exist on the server can be ticked.
             Dim TableStructure As DataTable = Connection.GetSchema("Tables")
 
+            chkTableNames.Items.Clear()
+
             For Each dRow In TableStructure.Rows
 
                 chkTableNames.Items.Add(dRow("Table_Name"))
@@ -54,6 +56,10 @@ Public Class frmImportFromAccess
     End Sub
 
     Private Sub butImport_Click(sender As Object, e As EventArgs) Handles butImport.Click
+        If AccessDBLocation = "" Then
+            MsgBox("Choose an Access file first.", MsgBoxStyle.OkOnly, "Import")
+            Exit Sub
+        End If
         Dim AccessDB = AccessDBLocation
 
         Dim SQLDataBase As String = gblXMLDB.DatabaseName
@@ -65,6 +71,7 @@ Public Class frmImportFromAccess
         AccessConnection.Open()
 
         Dim MySqlConnection1 As New MySqlConnection(myConnectionString)
+        Try
 
         MySqlConnection1.Open()
 
@@ -235,8 +242,10 @@ Public Class frmImportFromAccess
             End If
 
         Next
-        MySqlConnection1.Close()
-        AccessConnection.Close()
+        Finally
+            MySqlConnection1.Close()
+            AccessConnection.Close()
+        End Try
         MsgBox("Transfer Complete", MsgBoxStyle.OkOnly, "All Done")
     End Sub
     ''' <summary>
