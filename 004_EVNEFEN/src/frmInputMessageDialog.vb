@@ -5,7 +5,7 @@ Public Class frmInputMessageDialog
 
     Public Shared Function ShowMessageDialog(Optional ByVal messageDescription As String = "Type the message:") As String
 
-        Dim dlgMessage As New frmInputMessageDialog
+        Using dlgMessage As New frmInputMessageDialog
 
         dlgMessage.lblMessage.Text = messageDescription
 
@@ -13,6 +13,7 @@ Public Class frmInputMessageDialog
         If dlgMessage.ShowDialog() <> DialogResult.OK Then Return Nothing
 
         Return dlgMessage.txtMessage.Text
+        End Using
 
     End Function
 
