@@ -142,6 +142,7 @@ Public Class frmKioskAttendanceReport
             Dim groupUniqueKey As String = Nothing
             Dim row As DataRow = Nothing
             Dim allRows As New Dictionary(Of String, DataRow)
+            Dim failedDays As New List(Of String)
 
             For Each r In dt.Rows
                 Dim currentUniqueId As String = r("UniqueId")
@@ -185,8 +186,8 @@ Public Class frmKioskAttendanceReport
 
                 Else
 
-                    ' A failure on one day is swallowed so the report still opens. If it happens
-                    ' before InTime is set, that day is later drawn as not booked.
+                    ' A failure on one day is recorded and shown as a warning, and the report still
+                    ' opens. If it happens before InTime is set, that day is later drawn as not booked.
                     Try
                         ' Signatures are keyed by file name. Only "signin.png" and "signout.png"
                         ' are looked up by name.
@@ -249,7 +250,7 @@ Public Class frmKioskAttendanceReport
                             row($"{currentDate}OutTime") = "PENDING"
                         End If
                     Catch ex As Exception
-
+                        failedDays.Add($"{r("ChildName")} ({r("SessionName")}) {currentDate}: {ex.Message}")
                     End Try
                 End If
             Next
@@ -259,6 +260,10 @@ Public Class frmKioskAttendanceReport
             For Each r As DataRow In allRows.Values
                 FillNotBookedColumns(r, mondayDateForWeek)
             Next
+
+            If failedDays.Count > 0 Then
+                MessageBox.Show("Some days could not be fully loaded and may be shown incorrectly:" & Environment.NewLine & String.Join(Environment.NewLine, failedDays))
+            End If
 
             Dim rpt As New rdKisokAttendanceWeekly()
             rpt.SetDataSource(ds)
