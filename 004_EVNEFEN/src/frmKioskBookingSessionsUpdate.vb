@@ -137,13 +137,14 @@ Public Class frmKioskBookingSessionsUpdate
     ''' Open dialog with selected bookings.
     ''' </summary>
     Public Shared Function OpenDialog(bookings As JArray) As IEnumerable(Of KioskBooking)
-        Dim dialog = New frmKioskBookingSessionsUpdate()
+        Using dialog = New frmKioskBookingSessionsUpdate()
 
-        dialog.allBookings = bookings.Select(Function(b) b.ToObject(Of KioskBooking)()).ToList()
-        dialog.ShowDialog()
+            dialog.allBookings = bookings.Select(Function(b) b.ToObject(Of KioskBooking)()).ToList()
+            dialog.ShowDialog()
 
-        ' Empty when nothing was saved or the dialog closed before saving.
-        Return dialog.bookingsUpdated.AsEnumerable()
+            ' Empty when nothing was saved or the dialog closed before saving.
+            Return dialog.bookingsUpdated.AsEnumerable()
+        End Using
     End Function
 
     Private Async Function Init() As Task
@@ -224,7 +225,8 @@ Public Class frmKioskBookingSessionsUpdate
     End Sub
 
     Private Async Function StartProcess() As Task
-        For Each row As Janus.Windows.GridEX.GridEXRow In grdBookings.GetRows()
+        Dim rows As Janus.Windows.GridEX.GridEXRow() = Me.Invoke(New Func(Of Janus.Windows.GridEX.GridEXRow())(Function() grdBookings.GetRows()))
+        For Each row As Janus.Windows.GridEX.GridEXRow In rows
             ' Rows are updated one at a time, in grid order.
             Await ProcessRow(row)
         Next
@@ -239,12 +241,12 @@ Public Class frmKioskBookingSessionsUpdate
         Try
             UpdateRowStatus(row, Status_Processing, "Processing...")
 
-            Dim bookingId As Guid = Guid.Parse($"{row.DataRow("bookingId")}")
+            Dim bookingId As Guid = Guid.Parse(Me.Invoke(New Func(Of String)(Function() $"{row.DataRow("bookingId")}")))
             booking = allBookings.FirstOrDefault(Function(b) b.Id.Equals(bookingId))
 
             UpdateProgress($"Processing booking for {booking.StudentName}")
 
-            Dim sessionId As String = $"{row.Cells("sessionId").Value}"
+            Dim sessionId As String = Me.Invoke(New Func(Of String)(Function() $"{row.Cells("sessionId").Value}"))
 
             ' A row with no session is skipped and never added to bookingsUpdated.
             If String.IsNullOrEmpty(sessionId) Then
