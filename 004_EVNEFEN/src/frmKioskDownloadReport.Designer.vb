@@ -54,7 +54,7 @@ Partial Class frmKioskDownloadReport
         Me.gdReport.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gdReport.GroupByBoxVisible = False
         Me.gdReport.HeaderFormatStyle.Font = New System.Drawing.Font("Segoe UI Semibold", 18.0!, System.Drawing.FontStyle.Bold)
-        Me.gdReport.HeaderFormatStyle.FontStrikeout = Janus.Windows.GridEX.TriState.[True]
+        Me.gdReport.HeaderFormatStyle.FontStrikeout = Janus.Windows.GridEX.TriState.[False]
         Me.gdReport.HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
         Me.gdReport.Location = New System.Drawing.Point(0, 0)
         Me.gdReport.Name = "gdReport"
