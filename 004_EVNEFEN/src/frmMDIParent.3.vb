@@ -175,8 +175,8 @@ Partial Public Class frmMDIParent
     End Sub
 
     Private Sub UpdateDatabaseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateDatabaseToolStripMenuItem.Click
+        frmUpdateDataStructure.MdiParent = Me
         frmUpdateDataStructure.Show()
-        frmFileCleanup.MdiParent = Me
     End Sub
 
     Private Sub tbsCCSEnrolmentsNew_Click(sender As Object, e As EventArgs) Handles tbsCCSEnrolmentsNew.Click
