@@ -58,7 +58,7 @@ Partial Public Class frmMDIParent
             ' The centre details screen is found by its Tag, so a second click brings the open
             ' copy forward instead of opening another. A child tagged "CentreDetails" must be a
             ' frmCentreMaint for the cast below.
-            If TypeOf child Is Form AndAlso child.Tag.ToString() = "CentreDetails" Then
+            If TypeOf child Is Form AndAlso child.Tag IsNot Nothing AndAlso child.Tag.ToString() = "CentreDetails" Then
                 frm = CType(child, frmCentreMaint)
                 Exit For
             End If
