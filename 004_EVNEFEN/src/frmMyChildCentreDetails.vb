@@ -447,6 +447,12 @@ Public Class frmMyChildCentreDetails
 
         Dim otherRows = From gr As GridEXRow In gdOperationDetails.GetDataRows Where Not gr.RowIndex = currentRow.RowIndex
 
+        Dim serviceKey As String = $"{currentRow.Cells("ServiceOffered").Value}"
+        If Not String.IsNullOrEmpty(day) AndAlso Not String.IsNullOrEmpty(serviceKey) AndAlso
+            otherRows.Any(Function(gr) $"{gr.Cells("Day").Value}" = day AndAlso $"{gr.Cells("ServiceOffered").Value}" = serviceKey) Then
+            validationFeedback.Add(" - This service is already listed for the selected day.")
+        End If
+
         If validationFeedback.Count > 0 Then
             e.Cancel = True
 
