@@ -307,7 +307,8 @@ Public Class frmMyChildVacancies
                 Dim vacancyData As DataSet = Nothing
                 Dim vacancyItems As List(Of MyChildVacancyItem) = Nothing
 
-                If VacanciesDataSets.ContainsKey(currentDayOfWeek) Then
+                If VacanciesDataSets.ContainsKey(currentDayOfWeek) AndAlso
+                   String.IsNullOrEmpty(FormUtils.GetCheckedRadioButtonTagValue(Of String)(GetDayOfWeekAvailabilityControl(currentDayOfWeek), "N")) Then
                     vacancyData = VacanciesDataSets(currentDayOfWeek)
                     vacancyItems = ParseDataSetToVacancyItem(vacancyData)
                 End If
@@ -399,7 +400,7 @@ Public Class frmMyChildVacancies
             ' are ignored.
             SetRadioButtonFlagAndTriggerEvent(currentDayOfTheWeek, vacancyFlag)
 
-            If VacanciesDataSets.ContainsKey(currentDayOfTheWeek) Then
+            If VacanciesDataSets.ContainsKey(currentDayOfTheWeek) AndAlso String.IsNullOrEmpty(vacancyFlag) Then
                 ' Get the connected datasource.
                 Dim ds As DataSet = VacanciesDataSets(currentDayOfTheWeek)
                 Dim dtVacancy As DataTable = ds.Tables("Vacancy")
