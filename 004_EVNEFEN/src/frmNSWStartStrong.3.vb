@@ -90,8 +90,8 @@ Partial Public Class frmNSWStartStrong
             Exit Sub
         End If
         ' The first two characters of the week number are the two-digit year, so "2415" gives a
-        ' range of "2401" to "2452". YTD covers that whole range, including any type 17
-        ' transaction already posted for the selected week.
+        ' range of "2401" to "2452". YTD covers that whole range except the selected week,
+        ' whose type 17 transaction is replaced when the week is processed.
         Dim StartYW As String = Mid(YearWeek, 1, 2) & "01"
         Dim EndYW As String = Mid(YearWeek, 1, 2) & "52"
 
@@ -104,6 +104,7 @@ Partial Public Class frmNSWStartStrong
                                 (Select Sum(Amount) From AccountTransactions 
                                     Where AccountTransactions.ChildGuid = Children.ChildrenGuid 
                                     and AccountTransactions.YearWeek between @StartYW and @EndYW
+                                    and AccountTransactions.YearWeek <> @YearWeek
                                     and AccountTransactions.EntryType = 17)  as YTD 
                                  From AccountSummary Right Join Children on AccountSummary.ChildGuid = Children.ChildrenGuid  
                                  Where YearWeek = @YearWeek and (StartStrong = 1 or StartStrong3Years = 1 ) and Visible = 1 
@@ -183,6 +184,11 @@ Partial Public Class frmNSWStartStrong
 
         ' Every type 17 transaction for the week is removed before posting, so processing a week
         ' again replaces its funding instead of adding to it.
+        Dim dtDeletedFamilies As New DataTable
+        Using da As New MySqlDataAdapter("Select Distinct FamilyGuid From AccountTransactions Where YearWeek = @YearWeek and EntryType = 17", gblDBConnector.GetConnectionString)
+            da.SelectCommand.Parameters.AddWithValue("@YearWeek", YearWeek)
+            da.Fill(dtDeletedFamilies)
+        End Using
         gblDBConnector.ExecuteNonQuery($"Delete From AccountTransactions Where YearWeek = '{YearWeek}'  and EntryType = " & 17)
 
         If IsNothing(ClassificationsGuid) Then
@@ -260,6 +266,11 @@ Partial Public Class frmNSWStartStrong
                 End Using
             End Using
         End Using
+
+        '-- Refresh the families whose earlier transactions for the week were removed
+        For Each drFamily As DataRow In dtDeletedFamilies.Rows
+            RefreshAccountSummaryTable(YearWeek, Guid.Parse(drFamily("FamilyGuid").ToString))
+        Next
 
         lblProcessing.Visible = False
         lblUpdateComplete.Visible = True
