@@ -74,6 +74,7 @@ Partial Public Class frmNSWStartStrong
                         ' This deletes every zero-amount entry type 17 transaction in the table,
                         ' not just this child's.
                         gblDBConnector.ExecuteNonQuery(" Delete FROM AccountTransactions where EntryType = 17 And Amount = 0")
+                        ChildTotal = 0
                     End If
                 End If
                 'Initialise New ChildsFullName Row
