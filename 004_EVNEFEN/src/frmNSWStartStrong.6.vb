@@ -146,8 +146,8 @@ Partial Public Class frmNSWStartStrong
             TotalFees = 0
             TotalCCSMain = 0
             TotalCSSAdd = 0
-            HoursAttended = 1.0D
-            NoSessionsAbsent = 2
+            HoursAttended = 0.0D
+            NoSessionsAbsent = 0
             TotalCCSMain = 0.0D
             TotalCSSAdd = 0.0D
             FirstFeeReliefPymtDate = ""
