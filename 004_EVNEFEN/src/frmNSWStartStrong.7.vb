@@ -25,6 +25,7 @@ Partial Public Class frmNSWStartStrong
         Next
 
         ' Drops the leading ", ", e.g. ", 'a', 'b'" becomes "'a', 'b'".
+        If ChildList.Length = 0 Then ChildList = ", ''"
         ChildList = Mid(ChildList, 3, Len(ChildList) - 1)
 
         Dim SQLStatement As String
@@ -195,10 +196,10 @@ Partial Public Class frmNSWStartStrong
             Fee = 0
             CCSPayment = 0
             ACCSPayment = 0
-            ' These values stay as they are for a child with no session rows, who then reports 1
-            ' hour and 2 absences.
-            Hours = 1
-            Absent = 2
+            ' These values stay as they are for a child with no session rows, who then reports 0
+            ' hours and 0 absences.
+            Hours = 0
+            Absent = 0
             CCSPayment = 0
             ACCSPayment = 0
             TotalStartStrong = 0
