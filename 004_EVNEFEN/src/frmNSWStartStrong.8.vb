@@ -28,6 +28,7 @@ Partial Public Class frmNSWStartStrong
 
         ' Drops the leading ", " from the built list, for example ", 'a', 'b'" becomes "'a', 'b'".
         ' The length passed is longer than what remains, so Mid simply returns the rest.
+        If ChildrenGuidList.Length = 0 Then ChildrenGuidList = ", NULL"
         ChildrenGuidList = Mid(ChildrenGuidList, 3, Len(ChildrenGuidList) - 1)
 
 
@@ -48,7 +49,7 @@ Partial Public Class frmNSWStartStrong
         Dim ToMondayDate As Date = clsYearWeekDates.GetMondayDateFromYW(ToWeek)
 
         ' Grouped by EnrolmentID as well, so a child with more than one enrolment ID gets more
-        ' than one row. Only the first returned row is read below.
+        ' than one row. Only the first returned row is read for the enrolment ID; payments are summed.
         Dim Z401Sql As String = " SELECT   ChildGuid, EnrolmentID, Sum(Amount) as Payment 
                                     FROM     CCSPayments     
                                     Where    SessionStartDate Between " & SqlDate(FromMondayDate) & " and " & SqlDate(ToMondayDate) & " and MainTransactionCode = 'Z401' 
@@ -91,10 +92,10 @@ Partial Public Class frmNSWStartStrong
         Dim CCSTotal As Integer = 0
         Dim AbsentTotal As Integer = 0
         Dim PreSchoHoursTotal As Integer = 0
-        Dim ClaimTot As Integer = 0
-        Dim PayTot As Integer = 0
-        Dim ACCSTotal As Integer = 0
-        Dim StartStrongTotal As Integer = 0
+        Dim ClaimTot As Decimal = 0
+        Dim PayTot As Decimal = 0
+        Dim ACCSTotal As Decimal = 0
+        Dim StartStrongTotal As Decimal = 0
         Dim DateFirstPayment As String = ""
         Dim DateLastPayment As String = ""
 
@@ -146,7 +147,7 @@ Partial Public Class frmNSWStartStrong
 
             ' Only a blank value or this exact text gives "N"; any other text, including
             ' unrecognised wording, gives "Y".
-            If childRow("IndigenousStatus") = "" Then
+            If childRow("IndigenousStatus").ToString = "" Then
                 DatarowSW("AboriginalOrTS") = "N"
             ElseIf childRow("IndigenousStatus") = "Not Aboriginal nor TS Islander" Then
                 DatarowSW("AboriginalOrTS") = "N"
@@ -155,7 +156,7 @@ Partial Public Class frmNSWStartStrong
             End If
 
             ' Same rule as above: only blank or exactly "No" gives "N".
-            If childRow("NonEnglishBackground") = "" Then
+            If childRow("NonEnglishBackground").ToString = "" Then
                 DatarowSW("LanguageBackground") = "N"
             ElseIf childRow("NonEnglishBackground") = "No" Then
                 DatarowSW("LanguageBackground") = "N"
@@ -172,8 +173,8 @@ Partial Public Class frmNSWStartStrong
             ClaimTot = 0
             PayTot = 0
             ACCSTotal = 0
-            PreSchoHoursTotal = 1
-            AbsentTotal = 2
+            PreSchoHoursTotal = 0
+            AbsentTotal = 0
             PayTot = 0
             ACCSTotal = 0
             StartStrongTotal = 0
@@ -194,11 +195,11 @@ Partial Public Class frmNSWStartStrong
             End If
 
             If z401Trans.Select(String.Format("ChildGuid = '{0}'", CurrentChild)).Length > 0 Then
-                PayTot = DecCheck(z401Trans.Select(String.Format("ChildGuid = '{0}'", CurrentChild)).FirstOrDefault.Item("Payment"))
+                PayTot = DecCheck(z401Trans.Compute("Sum(Payment)", String.Format("ChildGuid = '{0}'", CurrentChild)))
             End If
 
             If z402Trans.Select(String.Format("ChildGuid = '{0}'", CurrentChild)).Length > 0 Then
-                ACCSTotal = z402Trans.Select(String.Format("ChildGuid = '{0}'", CurrentChild)).FirstOrDefault.Item("Payment")
+                ACCSTotal = DecCheck(z402Trans.Compute("Sum(Payment)", String.Format("ChildGuid = '{0}'", CurrentChild)))
             End If
 
 
