@@ -48,10 +48,13 @@ Public Class frmNationalWorkforceCensus
 
         For Each row In rs.Rows
             If IsDate(row.item("DOB")) = True Then
-                ' Whole years at the week's Sunday: DateDiff counts month boundaries, and Int
+                ' Whole years at the week's Sunday: DateDiff counts month boundaries, less one when
+                ' the birth day of the month is still to come, and Int
                 ' truncates after dividing by 12, so 30 months gives 2 and lands in the "2 - 3"
                 ' row.
-                MonthsDiff = Int(DateDiff(DateInterval.Month, CDate(row.item("DOB")), SelectWeekEndingDate) / 12)
+                MonthsDiff = Int((DateDiff(DateInterval.Month, CDate(row.item("DOB")), SelectWeekEndingDate) - If(CDate(row.item("DOB")).Day > SelectWeekEndingDate.Day, 1, 0)) / 12)
+            Else
+                Continue For
             End If
 
             ' Age 12 also uses row 12, so that row holds every child aged 12 or more.
