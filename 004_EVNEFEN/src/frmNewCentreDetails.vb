@@ -75,6 +75,7 @@ Public Class frmNewCentreDetails
             End Using
         Catch ex As Exception
             MsgBox(ex.Message, , "Failed to Update Centre Details")
+            Exit Sub
         End Try
 
         'Update Users details with new login and password
@@ -94,6 +95,7 @@ Public Class frmNewCentreDetails
                        " )")
         Catch ex As Exception
             MsgBox(ex.Message, , "Failed to Update User Details")
+            Exit Sub
         End Try
 
 
