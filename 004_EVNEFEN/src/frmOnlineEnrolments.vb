@@ -100,7 +100,7 @@ Public Class frmOnlineEnrolments
             ' Child1DOB is converted directly, so the row must hold a date here, because CDate of
             ' DBNull throws. The escaped slash stays "/" whatever the culture's date separator.
             txtChildDOB.Text = CDate(dr("Child1DOB")).ToString("dd\/MM\/yyyy")
-            txtDaysRequired.Text = dr("DaysRequired")
+            txtDaysRequired.Text = dr("DaysRequired").ToString()
             ' Any gender other than "Male" or "Female" leaves both buttons unchecked.
             rdoFemale.Checked = If(dr("Child1Gender").ToString() = "Female", True, False)
             rdoMale.Checked = If(dr("Child1Gender").ToString() = "Male", True, False)
@@ -242,10 +242,11 @@ Public Class frmOnlineEnrolments
 
             End If
             FOundFamilyMessage = FOundFamilyMessage & vbCrLf & "Family details can be manualy updated from this enrolment."
-            ' Import carries on whichever button is pressed. The existing family's details are
+            ' Cancel stops the import. The existing family's details are
             ' left as they are and only its guid is used.
             Dim responce As DialogResult = MessageBox.Show(Me, FOundFamilyMessage, "Family Already on File", MessageBoxButtons.OKCancel)
-            If responce = 0 Then
+            If responce = DialogResult.Cancel Then
+                Return
             End If
         Else
             'save family first
@@ -267,7 +268,7 @@ Public Class frmOnlineEnrolments
                 ' the checkbox flags go in unquoted. Only the first call passes True as the fifth
                 ' argument.
                 MakeSql(InsSql, "ModifiedOn", "'" & Today.ToString("yyyy-MM-dd") & "'", False, True)
-                MakeSql(InsSql, "ModifiedBy", "'" & clsCentreDetails.KMLoginFullName & "'", False)
+                MakeSql(InsSql, "ModifiedBy", "'" & MySqlHelper.EscapeString(clsCentreDetails.KMLoginFullName) & "'", False)
                 MakeSql(InsSql, "CentreGuid", "'" & clsCentreDetails.CentreGUID & "'", False)
                 MakeSql(InsSql, "Visible", True, False)
                 MakeSql(InsSql, "FamilyGuid", "'" & FamilyGUID.ToString & "'", False)
@@ -421,7 +422,7 @@ Public Class frmOnlineEnrolments
 
                 InsSql = "insert into Children ({0}) values({1})"
                 MakeSql(InsSql, "ModifiedOn", "'" & Today.ToString("yyyy-MM-dd") & "'", False, True)
-                MakeSql(InsSql, "ModifiedBy", "'" & clsCentreDetails.KMLoginFullName & "'", False)
+                MakeSql(InsSql, "ModifiedBy", "'" & MySqlHelper.EscapeString(clsCentreDetails.KMLoginFullName) & "'", False)
                 MakeSql(InsSql, "CentreGuid", "'" & clsCentreDetails.CentreGUID & "'", False)
                 MakeSql(InsSql, "Visible", True, False)
                 MakeSql(InsSql, "ChildrenGuid", "'" & ChildGUID.ToString & "'", False)
@@ -549,7 +550,7 @@ Public Class frmOnlineEnrolments
                 ' Here the guid is the first column, so it carries the True flag.
                 MakeSql(InsSql, "WaitingListPendingFamiliesGuid", "'" & PendingFamilyGUID & "'", False, True)
                 MakeSql(InsSql, "ModifiedOn", "'" & Today.ToString("yyyy-MM-dd") & "'", False, False)
-                MakeSql(InsSql, "ModifiedBy", "'" & clsCentreDetails.KMLoginFullName & "'", False, False)
+                MakeSql(InsSql, "ModifiedBy", "'" & MySqlHelper.EscapeString(clsCentreDetails.KMLoginFullName) & "'", False, False)
                 MakeSql(InsSql, "ParentLastName", "'" & MySqlHelper.EscapeString(txtGuardianSurname.Text) & "'", False, False)
                 MakeSql(InsSql, "ParentFirstName", "'" & MySqlHelper.EscapeString(txtGuardianFirstname.Text) & "'", False, False)
                 MakeSql(InsSql, "ParentCRN", "'" & MySqlHelper.EscapeString(txtCRN.Text) & "'", False, False)
@@ -600,17 +601,12 @@ Public Class frmOnlineEnrolments
             End Using
         End If
         'Import Child
-        Dim drChildFead As DataTable = Vars.gblDBConnector.GetDataTable("Select * From Children")
-        Dim drChildFound As DataRow() = drChildFead.Select("CRN = '" & txtChildCrn.Text.Replace("'", "''") & "'")
+        Dim drChildFead As DataTable = Vars.gblDBConnector.GetDataTable("Select * From WaitingListPendingChildren")
+        Dim drChildFound As DataRow() = drChildFead.Select("ChildCRN = '" & txtChildCrn.Text.Replace("'", "''") & "'")
         If drChildFound.Length > 0 Then
             'we have found a matching child 
-            ChildGUID = drChildFound(0)("ChildrenGuid").ToString()
-            Dim FOundChildMessage As String = drChildFound(0)("Firstname").ToString() & "  " & drChildFound(0)("Surname").ToString()
-            If drChildFound(0)("Visible") = False Then
-                Vars.gblDBConnector.ExecuteNonQuery(String.Format("Update Children Set Visible = 1 Where ChildrenGuid = '{0}' ", ChildGUID))
-                FOundChildMessage = FOundChildMessage & vbCrLf & "Child Returned From Recycle Bin"
-            End If
-            FOundChildMessage = FOundChildMessage & vbCrLf & "Child details updated from this enrolment."
+            Dim FOundChildMessage As String = drChildFound(0)("ChildFirstname").ToString() & "  " & drChildFound(0)("ChildLastname").ToString()
+            FOundChildMessage = FOundChildMessage & vbCrLf & "Child Already in Waiting List"
             MessageBox.Show(Me, FOundChildMessage, "Child Already on File", MessageBoxButtons.OKCancel)
         Else
             Using connection As New MySqlConnection(gblConnectionString)
@@ -633,7 +629,7 @@ Public Class frmOnlineEnrolments
 
                 InsSql = "insert into WaitingListPendingChildren ({0}) values({1})"
                 MakeSql(InsSql, "ModifiedOn", "'" & Today.ToString("yyyy-MM-dd") & "'", False, True)
-                MakeSql(InsSql, "ModifiedBy", "'" & clsCentreDetails.KMLoginFullName & "'", False)
+                MakeSql(InsSql, "ModifiedBy", "'" & MySqlHelper.EscapeString(clsCentreDetails.KMLoginFullName) & "'", False)
 
                 MakeSql(InsSql, "PendingFamilyGuid", "'" & PendingFamilyGUID & "'", False)
                 MakeSql(InsSql, "ChildFirstname", "'" & MySqlHelper.EscapeString(txtChildFirstname.Text) & "'", False)
@@ -663,9 +659,9 @@ Public Class frmOnlineEnrolments
             connectionAdmin.Open()
             Dim commandAdmin As New MySqlCommand()
             commandAdmin.Connection = connectionAdmin
-            ' FamilyGuid receives the pending family guid, not a Families guid, and the status is
-            ' set to Approved as in the import.
-            clsAdminManager.ExecuteNonQuery_Admin(String.Format("Update Enrolment_Details Set EnrolmentStatus = 'Approved', FamilyGuid = '{0}',  ChildrenGuid = '{1}' Where Enrolment_DetailsGuid = '{2}' ", PendingFamilyGUID, ChildGUID, txtEnrolmentDetailsGuid.Text.ToString))
+            ' Marks the enrolment as on the waiting list. FamilyGuid and ChildrenGuid are left for
+            ' the later import.
+            clsAdminManager.ExecuteNonQuery_Admin(String.Format("Update Enrolment_Details Set EnrolmentStatus = 'On Waiting List' Where Enrolment_DetailsGuid = '{0}' ", txtEnrolmentDetailsGuid.Text.ToString))
         End Using
         LoadData()
 
