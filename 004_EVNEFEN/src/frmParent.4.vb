@@ -396,7 +396,7 @@ Partial Public Class frmParent
                 'Check Date is recent - 3 months
                 LastTrans = DateCheck(dt.Rows(0).Item("Transdate"))
                 If LastTrans > Date.MinValue Then
-                    If LastTrans > Format(DateAdd(DateInterval.Month, -3, Today.Date), "dd/MM/yyyy") Then
+                    If LastTrans > DateAdd(DateInterval.Month, -3, Today.Date) Then
                         strError = "Transactions on file within last 3 months"
                         FamilyCanBeDeleted = False
                     Else
@@ -410,7 +410,7 @@ Partial Public Class frmParent
 
             'Check no outstanding amount
             Dim blnOutstandingAmount As Boolean = False
-            If FamilyCanBeDeleted = False Then
+            If FamilyCanBeDeleted = True Then
                 Dim dt1 As DataTable = Vars.gblDBConnector.GetDataTable("Select Children.ChildrenGuid , Firstname From Children Where Visible = True and FamilyGuid = '" & FamGuid & "'")
                 For Each dr As DataRow In dt1.Rows
                     If blnOutstandingAmount = False Then
