@@ -18,15 +18,9 @@ Partial Public Class frmParent
 
         '2021-10-15 - New login requires a valid email address to use on the Parent facing website.
         '2021-10-15 - We will run a simple validation on the email before sendng it to the users table on kindyplanner.
-        If (Trim(dr("EMail")).Length > 1 AndAlso Trim(dr("EMail")).Contains("@") AndAlso dr("Email").Contains(".")) = False Then
+        If (Trim(dr("EMail").ToString).Length > 1 AndAlso Trim(dr("EMail").ToString).Contains("@") AndAlso dr("Email").ToString.Contains(".")) = False Then
             MsgBox("Email Address Not Valid", , "EMail Address")
             Exit Sub
-        End If
-        'Update the familytable to indicate that the family has been added to the kindyplanner
-        If String.IsNullOrEmpty(String.Format("{0}", dr("FamilyGuid"))) = False AndAlso dr.RowState <> DataRowState.Added Then
-            gblDBConnector.ExecuteNonQuery(String.Format("Update Families Set ParentPortal = 1 Where FamilyGuid = '{0}' ", dr("FamilyGuid")))
-            butParentPortalAdd.BackColor = Color.LightGreen
-            dr("ParentPortal") = True
         End If
 
         Dim Drow As DataRow = Nothing
@@ -85,7 +79,14 @@ Partial Public Class frmParent
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
+            Exit Sub
         End Try
+        'Update the familytable to indicate that the family has been added to the kindyplanner
+        If String.IsNullOrEmpty(String.Format("{0}", dr("FamilyGuid"))) = False AndAlso dr.RowState <> DataRowState.Added Then
+            gblDBConnector.ExecuteNonQuery(String.Format("Update Families Set ParentPortal = 1 Where FamilyGuid = '{0}' ", dr("FamilyGuid")))
+            butParentPortalAdd.BackColor = Color.LightGreen
+            dr("ParentPortal") = True
+        End If
 
         Try
 
