@@ -642,6 +642,7 @@ Partial Class frmParent
         '
         'txtGuardianPostCode
         '
+        Me.CmpFormChanged1.SetHandleFormChanged(Me.txtGuardianPostCode, True)
         Me.txtGuardianPostCode.Location = New System.Drawing.Point(303, 115)
         Me.txtGuardianPostCode.Name = "txtGuardianPostCode"
         Me.txtGuardianPostCode.Size = New System.Drawing.Size(60, 20)
