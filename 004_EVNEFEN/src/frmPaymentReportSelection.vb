@@ -140,7 +140,7 @@ Public Class frmPaymentReportSelection
                 dt = gblDBConnector.GetDataTable("select MAX(refundno) from Refunds")
             End If
             'so we need the ending to be the last receipt number
-            If dt.Rows.Count > 0 Then
+            If dt.Rows.Count > 0 AndAlso Not IsDBNull(dt.Rows(0).Item(0)) Then
                 txtEnd.Text = dt.Rows(0).Item(0).ToString
             Else
                 txtEnd.Text = 0
@@ -226,7 +226,7 @@ Public Class frmPaymentReportSelection
                     ' with the same name share one total, and all unmatched guids share the
                     ' "DELETED DESCRIPTION" total. For example, cash payments of 50 and 30 and a
                     ' cash refund of 20 give a Cash total of 60.
-                    dr = ds.PaymentSummary.Select("PaymentType = '" & p.PaymentType.ToString & "'")
+                    dr = ds.PaymentSummary.Select("PaymentType = '" & p.PaymentType.ToString.Replace("'", "''") & "'")
                     If dr.Length > 0 Then
                         If IsDBNull(dr(0)("Amount")) Then dr(0)("Amount") = 0
                         dr(0)("Amount") += p.Amount
