@@ -92,10 +92,14 @@ Public Class frmPdfPreviewDialog
     End Sub
 
     Public Shared Sub ShowDocumentDialog(document As Document)
-        Call New frmPdfPreviewDialog With {.document = document}.ShowDialog()
+        Using dialog As New frmPdfPreviewDialog With {.document = document}
+            dialog.ShowDialog()
+        End Using
     End Sub
     Public Shared Sub ShowDocumentDialog(documentGenerator As Task(Of Document))
-        Call New frmPdfPreviewDialog With {.documentGenerator = documentGenerator}.ShowDialog()
+        Using dialog As New frmPdfPreviewDialog With {.documentGenerator = documentGenerator}
+            dialog.ShowDialog()
+        End Using
     End Sub
     Private Sub BeginLongTask()
         isWorking = True
