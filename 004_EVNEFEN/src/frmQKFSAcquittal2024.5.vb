@@ -449,6 +449,7 @@ Partial Public Class frmQKFSAcquittal2024
         If dgvForecasts.SelectedRows.Count > 0 Then
             ' Cell 0 of the forecasts grid holds the forecast guid.
             Dim newForecastsGuid As String = dgvForecasts.SelectedRows.Item(0).Cells(0).Value.ToString
+            SelectedQKFSForecastGuid = newForecastsGuid
             ' Setting both combos keeps the days tab and the enrolments tab on the same forecast.
             ' Their change handlers may refresh again.
             cboForecastsTerms.SelectedValue = newForecastsGuid
