@@ -43,8 +43,9 @@ Partial Public Class frmQKFSAcquittal2024
             End If
             If timeOutformat = TimeSpan.Zero Then
             End If
-            ' Hours are worked out only when both times are present. Otherwise actualHours keeps
-            ' the value it already held.
+            ' Hours are worked out only when both times are present. Otherwise actualHours is
+            ' zero for this row.
+            actualHours = 0
             If timeInformat <> TimeSpan.Zero AndAlso timeOutformat <> TimeSpan.Zero Then
                 ' Format gives a string rounded to two places, which is turned back into a Double.
                 ' For example, in at 08:20 and out at 15:10 gives 6.83.
