@@ -133,6 +133,7 @@ Partial Public Class frmQKFSAcquittal2024
         Dim EndDate As Date = DateCheck(lblEndDate.Text)
 
         ' The date range includes both ends, with one service call per day.
+        Dim FailedDays As String = ""
         Do While StartDate <= EndDate
             Try
                 Dim _CCSEntitlementFilter = New EntitlementDataFilter()
@@ -221,12 +222,18 @@ Partial Public Class frmQKFSAcquittal2024
                 StartDate = StartDate.AddDays(1)
                 Application.DoEvents()
             Catch ex As Exception
-                ' Any error ends the whole sync. Days already saved stay written, and the label
-                ' below still shows completion.
-                Exit Do
+                ' A failed day is recorded and the sync moves on to the next day. Days already
+                ' saved stay written, and the label below reports the failed days.
+                FailedDays &= StartDate.ToShortDateString() & ": " & ex.Message & vbCrLf
+                StartDate = StartDate.AddDays(1)
             End Try
         Loop
-        Me.lblReturnMessage.Text = "Sync Complete"
+        If FailedDays = "" Then
+            Me.lblReturnMessage.Text = "Sync Complete"
+        Else
+            Me.lblReturnMessage.Text = "Sync finished with errors"
+            MessageBox.Show(FailedDays, "Sync errors", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
 
     End Sub
 
