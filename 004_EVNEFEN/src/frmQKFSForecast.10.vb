@@ -65,6 +65,9 @@ Partial Public Class frmQKFSForecast
                             If ResultSet.Length > 0 Then
                                 cs_ChildName = ResultSet.FirstOrDefault()("Childsname")
                                 cs_ChildGuid = ResultSet.FirstOrDefault()("ChildrenGuid")
+                            Else
+                                cs_ChildName = ""
+                                cs_ChildGuid = ""
                             End If
 
                             Dim ds_QFunding As Decimal = child.childEstimatedFreeKindyForecast
@@ -226,6 +229,10 @@ Partial Public Class frmQKFSForecast
         ' The item just before the chosen forecast in the combo is used as the source forecast to
         ' copy from, so this depends on the combo listing forecasts in period order. The selection
         ' is stepped forward again after the copy.
+        If cboForecastsEnrolments.SelectedIndex < 1 Then
+            MsgBox("No earlier forecast to copy from", Title:="Forecast?")
+            Exit Sub
+        End If
         Dim SelectedCBOItem As Integer = cboForecastsEnrolments.SelectedIndex - 1
         cboForecastsEnrolments.SelectedIndex -= 1
 
