@@ -264,7 +264,7 @@ Partial Public Class frmQKFSForecast
                         ChildDetailAttributes.childGender = "3"
                 End Select
                 ChildDetailAttributes.childNonEnglishSpeakingBackground = $"{row_table_ProgramEnrolments.Item("NonEnglishBackground")}" = "Yes"
-                ChildDetailAttributes.childDisability = If(String.IsNullOrWhiteSpace(row_table_ProgramEnrolments.Item("Disabilities")) OrElse row_table_ProgramEnrolments.Item("Disabilities") = "No", 0, 1)
+                ChildDetailAttributes.childDisability = If(String.IsNullOrWhiteSpace(row_table_ProgramEnrolments.Item("Disabilities").ToString) OrElse row_table_ProgramEnrolments.Item("Disabilities").ToString = "No", 0, 1)
                 ChildDetailAttributes.childRepeating = BoolCheck(row_table_ProgramEnrolments.Item("QKFSChildRepeating"))
                 ChildDetailAttributes.childKfs = True
                 ChildDetailAttributes.childHealthCareCard = BoolCheck(row_table_ProgramEnrolments.Item("ChildHealthCareCard"))
@@ -471,7 +471,9 @@ Partial Public Class frmQKFSForecast
                     End Try
                 End If
             Catch ex As Exception
-
+                lblReturnMessage.Text = "Data Not Sent"
+                lblReturnMessage.Visible = True
+                MsgBox(ex.Message, vbOKOnly, "Data Not Sent")
             End Try
         End If
     End Sub
