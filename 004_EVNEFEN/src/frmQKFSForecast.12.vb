@@ -77,7 +77,7 @@ Partial Public Class frmQKFSForecast
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
 
@@ -110,7 +110,7 @@ Partial Public Class frmQKFSForecast
             Dim results As Object = Await api.Get("Forecast(" + cellValue1 + ")", "2024")
             txtForecastDetail.Text = results.ToString()
 
-            Dim json As Object = Await api.Get("Forecast(" + cellValue1 + ")?$expand=programs($expand=,teachers,children($expand=childAddresses,enrolment))", "2024")
+            Dim json As Object = Await api.Get("Forecast(" + cellValue1 + ")?$expand=programs($expand=teachers,children($expand=childAddresses,enrolment))", "2024")
             txtJson.Text = json.ToString()
 
         End If
@@ -265,7 +265,7 @@ Partial Public Class frmQKFSForecast
             DgvForecastResult2.Visible = True
 
         Catch ex As Exception
-            Console.WriteLine("Exception: {0}", ex)
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
