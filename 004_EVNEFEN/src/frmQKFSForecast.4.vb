@@ -582,7 +582,7 @@ Partial Public Class frmQKFSForecast
         If (dgvForecasts.SelectedRows.Count > 0) Then
             Dim dgvForecastsGuid As Object
 
-            dgvForecastsGuid = dgvForecasts.SelectedRows(0).Cells("").Value
+            dgvForecastsGuid = dgvForecasts.SelectedRows(0).Cells(0).Value
             ' Deleting the selected row's bound DataRow means the Update below issues the
             ' delete. Linked forecast programs and program days are not touched.
             CType(dgvForecasts.SelectedRows(0).DataBoundItem, DataRowView).Delete()
