@@ -30,7 +30,7 @@ Partial Public Class frmQKFSForecast
         ' moves past the current cycle's second week.
         For Each drSessionCostandHours In dtSessionCostandHours.Rows
             'Reset RemainingCCSEligibleHours for every new week cycle
-            If drSessionCostandHours.item("YearWeek") > prevYearWeek AndAlso drSessionCostandHours.item("YearWeek") > WeeksCycle(1) Then
+            If prevYearWeek = "" OrElse (drSessionCostandHours.item("YearWeek") > prevYearWeek AndAlso drSessionCostandHours.item("YearWeek") > WeeksCycle(1)) Then
                 'Setup the new cycle
                 WeeksCycle = clsCCSCalculator.GetWeeksCycle(drSessionCostandHours.item("YearWeek"))
                 RemainingCCSEligibleHours = EntitlementMaximumHours
