@@ -187,7 +187,7 @@ Partial Public Class frmQKFSForecast
     End Sub
 
     Private Sub txtprogramUnknownEnrolments_MouseHover(sender As Object, e As EventArgs) Handles txtprogramUnknownEnrolments.MouseHover
-        ToolTip1.SetToolTip(txtprogramOutOfPocketFee, "How many additional" & vbNewLine &
+        ToolTip1.SetToolTip(txtprogramUnknownEnrolments, "How many additional" & vbNewLine &
             "eligible aged children do" & vbNewLine &
             "you expect to be enrolled? ")
     End Sub
@@ -310,9 +310,12 @@ Partial Public Class frmQKFSForecast
         Dim blsProgramGuid As Object = DgvPrograms.Rows(e.RowIndex).Cells("ProgramGuid").Value
 
 
-        ' The year and term are put in front of whatever heading was last set. They are placed
+        ' The year and term are put once in front of the heading last set. They are placed
         ' before the forecast description taken from the forecast grid.
-        PrintForecastHeading = String.Format("Forecast  {0}  Term {1} ", blsYear, blsTerm) + PrintForecastHeading
+        Dim headingPrefix As String = String.Format("Forecast  {0}  Term {1} ", blsYear, blsTerm)
+        If Not CStr(PrintForecastHeading & "").StartsWith(headingPrefix) Then
+            PrintForecastHeading = headingPrefix + PrintForecastHeading
+        End If
         PrintSelectedProgramName = blsProgramName
         Dim ChildSummaryTab As DataTable = PopulateChildsDetails(blsYear, blsTerm, blsForecastGuid, blsProgramGuid)
 
@@ -348,7 +351,10 @@ Partial Public Class frmQKFSForecast
         Dim blsForecastGuid As Object = DgvPrograms2.Rows(e.RowIndex).Cells("ForecastGuid").Value
         Dim blsProgramGuid As Object = DgvPrograms2.Rows(e.RowIndex).Cells("ProgramGuid").Value
 
-        PrintForecastHeading = String.Format("Forecast  {0}  Term {1} ", blsYear, blsTerm) + PrintForecastHeading
+        Dim headingPrefix As String = String.Format("Forecast  {0}  Term {1} ", blsYear, blsTerm)
+        If Not CStr(PrintForecastHeading & "").StartsWith(headingPrefix) Then
+            PrintForecastHeading = headingPrefix + PrintForecastHeading
+        End If
         PrintSelectedProgramName = blsProgramName
         Dim ChildSummaryTab As DataTable = PopulateChildsDetails2(blsYear, blsTerm, blsForecastGuid, blsProgramGuid)
 
@@ -399,6 +405,7 @@ Partial Public Class frmQKFSForecast
         Dim blsChildrenGuid As String = ""
         Dim recID As Integer = 0
         Dim blsTotalQfunding As Decimal = 0.0
+        If SelectedProgramGuid > "" Then lblTotalQFunding.Text = "QFunding for Select Program     " + Format(blsTotalQfunding, "C2")
 
         For idx As Integer = 0 To forecast.value.Count - 1
             If forecast.value(idx).ID = SelectedForecastGuid Then
@@ -424,6 +431,8 @@ Partial Public Class frmQKFSForecast
 
                         For Each Childstruct As ChildDetailsFields In programstruct.Children
 
+                            blsChildsname = ""
+                            blsChildrenGuid = ""
                             Dim ChildRow As DataRow() = ChildTab.Select(String.Format("ChildrenGuid = '{0}'", Childstruct.childIdentifier))
                             If ChildRow.Length > 0 Then
                                 blsChildsname = DirectCast(ChildRow.FirstOrDefault, DataRow)("Childsname")
