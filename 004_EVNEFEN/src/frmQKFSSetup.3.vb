@@ -182,7 +182,7 @@ Partial Public Class frmQKFSSetup
 
     Private Sub btnDeleteForecast_Click(sender As Object, e As EventArgs)
         If Me.dgvForecasts.SelectedRows.Count > 0 Then
-            Dim ForecastGuid = dgvForecasts.SelectedRows(0).Cells("").Value
+            Dim ForecastGuid = dgvForecasts.SelectedRows(0).Cells(0).Value
             ' The selected row's bound DataRow is marked as deleted, and the Update below sends
             ' that as a delete.
             CType(dgvForecasts.SelectedRows(0).DataBoundItem, DataRowView).Delete()
@@ -234,8 +234,8 @@ Partial Public Class frmQKFSSetup
 
     End Sub
     Private Sub txtForecastYear_KeyPress(sender As Object, e As KeyPressEventArgs)
-        ' Only characters Char.IsNumber accepts reach the box.
-        If Not Char.IsNumber(e.KeyChar) Then
+        ' Only characters Char.IsNumber accepts, and control keys, reach the box.
+        If Not Char.IsNumber(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
 
