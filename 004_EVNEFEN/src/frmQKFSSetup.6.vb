@@ -23,6 +23,8 @@ Partial Public Class frmQKFSSetup
 
 #Region "Private Variables"
     ' Track the nested json from the QKFS results
+    ' Index in forecast.value of the forecast whose programs are shown in DgvPrograms.
+    Private programsForecastIndex As Integer = 0
 #End Region
 
     ''' <summary>
@@ -94,6 +96,7 @@ Partial Public Class frmQKFSSetup
         ' Programs Summary
         If e.RowIndex >= 0 AndAlso e.ColumnIndex = 3 Then
             Dim programs As List(Of QKFSChildDetailsFields.Program) = Me.forecast.value.Item(e.RowIndex).programs
+            programsForecastIndex = e.RowIndex
             DgvPrograms.Columns.Clear()
             Dim dtPrograms As New DataTable
             dtPrograms.Columns.Add("ID", GetType(String))
@@ -153,7 +156,7 @@ Partial Public Class frmQKFSSetup
             ' The row index is used as a position in the programs list, which matches only because
             ' DgvPrograms rows were added in the same order as that list and the grid is not
             ' re-sorted.
-            Dim prg As QKFSChildDetailsFields.Program = Me.forecast.value.Item(0).programs.Item(e.RowIndex)
+            Dim prg As QKFSChildDetailsFields.Program = Me.forecast.value.Item(programsForecastIndex).programs.Item(e.RowIndex)
             Dim nowChildName As String
             nowChildName = ""
 
@@ -174,6 +177,7 @@ Partial Public Class frmQKFSSetup
             For Each child In prg.childSummaries
                 ' childIdentifier from the results is matched against the local ChildrenGuid.
                 Dim rows() As DataRow = dtChildren.Select(String.Format("ChildrenGuid = '{0}'", child.childIdentifier))
+                nowChildName = ""
                 If rows.Length > 0 Then
                     nowChildName = rows.FirstOrDefault.Item("Childsname")
                     Dim nowChildsGuid As String = rows.FirstOrDefault.Item("ChildrenGuid")
@@ -315,6 +319,10 @@ Partial Public Class frmQKFSSetup
 
         ' Stepping the combo back one entry is how the previous period is found, so the list must
         ' be ordered by period and the selected forecast must not be the first entry.
+        If cboForecastsEnrolments.SelectedIndex < 1 Then
+            MsgBox("There is no earlier forecast to fill from.", , "Forecast?")
+            Exit Sub
+        End If
         cboForecastsEnrolments.SelectedIndex -= 1
         Dim qkfsForecastSelected2 As String = cboForecastsEnrolments.SelectedValue.ToString
         Dim foreCastRow2() As DataRow = ds_ProgramGroup.Tables("table_Forecasts").Select(String.Format("QKFSForecastsGuid = '{0}'", qkfsForecastSelected2))
@@ -440,6 +448,7 @@ Partial Public Class frmQKFSSetup
         Dim drError As DataRow
         ' Lookup is an exact, case-sensitive match on the six-character code.
         drError = ErrorCodes.Select(String.Format("ErrorCode = '{0}'", errorCode)).FirstOrDefault
+        If drError Is Nothing Then Return tokenErrorMessage
         Return dbNullCheck(drError.Item("ErrorMessage"))
     End Function
     Private Sub butSendForecasts2_ContextMenuChanged(sender As Object, e As EventArgs) Handles butSendForecasts2.ContextMenuChanged
