@@ -221,7 +221,7 @@ Partial Public Class frmQKFSSetup
                 childs.childDeptVeteranAffairsCard = BoolCheck(drEnrolments.Item("childDeptVeteranAffairsCard"))
                 ' A blank value or exactly "No" counts as no disability. Every other text counts
                 ' as a disability.
-                childs.childDisability = If(String.IsNullOrWhiteSpace(drEnrolments.Item("Disabilities")) OrElse drEnrolments.Item("Disabilities") = "No", False, True)
+                childs.childDisability = If(String.IsNullOrWhiteSpace(dbNullCheck(drEnrolments.Item("Disabilities"))) OrElse dbNullCheck(drEnrolments.Item("Disabilities")) = "No", False, True)
                 childs.childFamilyTaxBenefitA = BoolCheck(drEnrolments.Item("childFamilyTaxBenefitA"))
                 childs.childFamilyTaxBenefitB = BoolCheck(drEnrolments.Item("childFamilyTaxBenefitB"))
                 ' Gender letters map to the service codes M=1, F=2, B=3. Any other value,
@@ -508,7 +508,9 @@ Partial Public Class frmQKFSSetup
                 End If
 
             Catch ex As Exception
-
+                lblReturnMessage.Text = ex.Message.ToString()
+                lblReturnMessage.Visible = True
+                MsgBox(ex.Message.ToString(),, "Error")
             End Try
 
         End If
