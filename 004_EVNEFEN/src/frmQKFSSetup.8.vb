@@ -57,7 +57,7 @@ Partial Public Class frmQKFSSetup
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Query Forecasts", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -71,7 +71,7 @@ Partial Public Class frmQKFSSetup
             Dim apiClient = New ApiClient(chkUseTestLinks.Checked)
             Dim json = Await apiClient.Get("Forecast(" + forecastID + ")", "2023")
             Me.txtForecastDetail.Text = json.ToString
-            Dim json2 = Await apiClient.Get("Forecast(" + forecastID + ")?$expand=programs($expand=,teachers,children($expand=childAddresses,enrolment))", "2023")
+            Dim json2 = Await apiClient.Get("Forecast(" + forecastID + ")?$expand=programs($expand=teachers,children($expand=childAddresses,enrolment))", "2023")
             Me.txtJson.Text = json2.ToString
 
 
@@ -121,7 +121,7 @@ Partial Public Class frmQKFSSetup
             'ID, Agreement, Description, Beneficiary, Type, createdAt, createdBy, modifiedAt, modifiedBy 
             Me.DgvForecastResult.Columns("ID").Visible = clsCentreDetails.IsSuperUser
             Me.DgvForecastResult.Columns("Agreement").Visible = clsCentreDetails.IsSuperUser
-            Me.DgvForecastResult.Columns("Description").Width = 0
+            Me.DgvForecastResult.Columns("Description").Visible = False
             Me.DgvForecastResult.Columns("Beneficiary").Visible = clsCentreDetails.IsSuperUser
             Me.DgvForecastResult.Columns("Type").Width = 50
 
@@ -133,6 +133,7 @@ Partial Public Class frmQKFSSetup
             Me.DgvForecastResult.Visible = True
         Catch ex As Exception
             Console.WriteLine("Exception: {0}", ex)
+            MessageBox.Show(ex.Message, "Query Forecast Result", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
