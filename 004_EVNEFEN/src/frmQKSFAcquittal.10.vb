@@ -29,7 +29,7 @@ Partial Public Class frmQKSFAcquittal
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Query Forecasts", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -50,7 +50,7 @@ Partial Public Class frmQKSFAcquittal
 
             ' The expanded request adds programs, teachers and children; its text replaces the raw
             ' response box, while the plain forecast stays in the detail box.
-            Dim forecastDetails = Await apiClient.Get("Forecast(" + forecastID + ")?$expand=programs($expand=,teachers,children($expand=childAddresses,enrolment))", "2023")
+            Dim forecastDetails = Await apiClient.Get("Forecast(" + forecastID + ")?$expand=programs($expand=teachers,children($expand=childAddresses,enrolment))", "2023")
             Dim jsonFilteredForecast = forecastDetails.ToString
             txtJson.Text = jsonFilteredForecast
 
@@ -130,6 +130,7 @@ Partial Public Class frmQKSFAcquittal
             DgvAcquittalResult.Visible = True
         Catch ex As Exception
             Console.WriteLine("Exception: {0}", ex)
+            MessageBox.Show(ex.Message, "Query Acquittal Results", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
