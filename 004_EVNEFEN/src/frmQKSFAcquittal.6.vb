@@ -43,11 +43,10 @@ Partial Public Class frmQKSFAcquittal
                     ' When the child is ineligible for this quarter week, all of its rows are
                     ' skipped, and that week's five day fields keep their default values.
                     If Not Eligible.childIneligibleWk1 Then
-                        ' "ddd" gives the current culture's abbreviated day name. The cases
-                        ' therefore match only where days are abbreviated as "Mon" to "Fri"; under
-                        ' any other culture, every row falls through and nothing is set. Saturday
+                        ' A date is abbreviated with the invariant culture, so the cases match
+                        ' "Mon" to "Fri" whatever the current culture is. Saturday
                         ' and Sunday rows match no case and are always dropped.
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 ' "N2" rounds to two decimal places and adds group separators,
                                 ' both following the current culture. For example, 7.456 becomes
@@ -67,7 +66,7 @@ Partial Public Class frmQKSFAcquittal
                     ' Same pattern as the first week: this ineligibility flag governs weeks 2, 15,
                     ' 28 and 41.
                     If Not Eligible.childIneligibleWk2 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek2Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -84,7 +83,7 @@ Partial Public Class frmQKSFAcquittal
                 ' wins.
                 Case 3, 16, 29, 42 ' third Week
                     If Not Eligible.childIneligibleWk3 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek3Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -101,7 +100,7 @@ Partial Public Class frmQKSFAcquittal
                 ' first value in each Case list.
                 Case 4, 17, 30, 43 ' Week
                     If Not Eligible.childIneligibleWk4 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek4Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -116,7 +115,7 @@ Partial Public Class frmQKSFAcquittal
                     End If
                 Case 5, 18, 31, 44 ' Week
                     If Not Eligible.childIneligibleWk5 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek5Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -131,7 +130,7 @@ Partial Public Class frmQKSFAcquittal
                     End If
                 Case 6, 19, 32, 45 ' Week
                     If Not Eligible.childIneligibleWk6 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek6Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -146,7 +145,7 @@ Partial Public Class frmQKSFAcquittal
                     End If
                 Case 7, 20, 33, 46 ' Week
                     If Not Eligible.childIneligibleWk7 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek7Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -161,7 +160,7 @@ Partial Public Class frmQKSFAcquittal
                     End If
                 Case 8, 21, 34, 47 ' Week
                     If Not Eligible.childIneligibleWk8 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek8Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -176,7 +175,7 @@ Partial Public Class frmQKSFAcquittal
                     End If
                 Case 9, 22, 35, 48 ' Week
                     If Not Eligible.childIneligibleWk9 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek9Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -191,7 +190,7 @@ Partial Public Class frmQKSFAcquittal
                     End If
                 Case 10, 23, 36, 49 ' Week
                     If Not Eligible.childIneligibleWk10 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek10Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -206,7 +205,7 @@ Partial Public Class frmQKSFAcquittal
                     End If
                 Case 11, 24, 37, 50 ' Week
                     If Not Eligible.childIneligibleWk11 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek11Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -221,7 +220,7 @@ Partial Public Class frmQKSFAcquittal
                     End If
                 Case 12, 25, 38, 51 ' Week
                     If Not Eligible.childIneligibleWk12 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek12Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"
@@ -238,7 +237,7 @@ Partial Public Class frmQKSFAcquittal
                 ' onto the thirteen slots.
                 Case 13, 26, 39, 52 ' Week
                     If Not Eligible.childIneligibleWk13 Then
-                        Select Case Format(PreSchoolYearWeekFortnight("TransDate"), "ddd")
+                        Select Case WeekdayAbbreviation(PreSchoolYearWeekFortnight("TransDate"))
                             Case "Mon"
                                 retunEnrolmentHours.childEnrolmentWeek13Mon = Format((DecCheck(PreSchoolYearWeekFortnight("PreSchoolHours"))), "N2")
                             Case "Tue"

@@ -103,6 +103,15 @@ Module modLibrary
         End Try
 
     End Function
+    ''' <summary>
+    ''' The English short day name of a date ("Mon" to "Sun") whatever the current culture is.
+    ''' </summary>
+    Function WeekdayAbbreviation(value As Object) As String
+        If TypeOf value Is Date Then
+            Return CDate(value).ToString("ddd", CultureInfo.InvariantCulture)
+        End If
+        Return Format(value, "ddd")
+    End Function
     Function DateCheck(ByVal inValue As Object) As Date
         Try
             DateCheck = CDate(CDate(inValue).ToString(New CultureInfo("en-AU")))
