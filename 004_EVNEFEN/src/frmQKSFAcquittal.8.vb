@@ -100,6 +100,7 @@ Partial Public Class frmQKSFAcquittal
                 lblSelectedTerm.Text = "Term: " & SelectedAcquittalPeriod
                 Dim programs As List(Of Program)
                 programs = acquittal.value(e.RowIndex).programs
+                programsAcquittalRow = e.RowIndex
 
                 DgvPrograms.Columns.Clear()
                 Dim table As DataTable = New DataTable()
@@ -123,13 +124,17 @@ Partial Public Class frmQKSFAcquittal
         End If
 
     End Sub
+    ' Acquittal row whose programs are currently shown in DgvPrograms.
+    Private programsAcquittalRow As Integer
+
     Private Sub DgvPrograms_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DgvPrograms.CellMouseDoubleClick
 
         Dim dtChildrenList As DataTable
         dtChildrenList = gblDBConnector.GetDataTable("Select ChildrenGuid, concat_ws(' ',Surname,FirstName) AS Childsname From Children Order by Surname, FirstName")
         If e.RowIndex >= 0 Then
             If e.ColumnIndex = 2 Then
-                Dim selectedProgram As Program = acquittal.value(e.RowIndex).programs(0)
+                Dim programRow As DataRow = CType(DgvPrograms.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
+                Dim selectedProgram As Program = acquittal.value(programsAcquittalRow).programs(programRow.Table.Rows.IndexOf(programRow))
                 Dim childName As String = ""
 
                 DgvChildSummaries.Columns.Clear()
@@ -137,6 +142,7 @@ Partial Public Class frmQKSFAcquittal
                 ds = New dsStateFunding
                 Dim dtAcquittalResults As DataTable = ds.Tables("dtAcquittalResults")
                 For Each summaryItem As ChildSummary In selectedProgram.childSummaries
+                    childName = ""
                     Dim children() As DataRow = dtChildrenList.Select(String.Format("ChildrenGuid = '{0}'", summaryItem.childIdentifier))
                     If children.Length > 0 Then
                         ' Only the first matching child is used. concat_ws joins surname and first
