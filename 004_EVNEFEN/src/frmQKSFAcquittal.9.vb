@@ -224,6 +224,7 @@ Partial Public Class frmQKSFAcquittal
                         QKFSChildDetail.childHealthCareCardStartDate = Format(row.item("childHealthCareCardStartDate"), "yyyy-MM-dd")
                     Else
                         lblReturnMessage.Text = "Child:  " & row.item("Surname").ToString & "  " & row.item("Firstname").ToString & "  Healthcare Start Date Required"
+                        Return
                     End If
                 End If
                 QKFSChildDetail.childDeptVeteranAffairsCard = BoolCheck(row.item("childDeptVeteranAffairsCard"))
@@ -522,7 +523,9 @@ Partial Public Class frmQKSFAcquittal
 
                     End If
                 Catch ex As Exception
-
+                    MsgBox(ex.Message.ToString, vbOKOnly, "Data Not Sent")
+                    lblReturnMessage.Text = "Data Not Sent" & " - " & ex.Message
+                    lblReturnMessage.Visible = True
                 End Try
             End If
         End If
