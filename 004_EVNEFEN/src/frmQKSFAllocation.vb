@@ -369,10 +369,10 @@ Public Class frmQKSFAllocation
                         ' transaction is touched, but their grid Amount cell is still set to 0
                         ' below.
                         If DecCheck(row.Cells("QKHours").Value) >= 15 Then
-                            Dim ParentPrePaid = gblDBConnector.GetSQLValue(String.Format(" Select Amount From AccountTransactions Where YearWeek = '{0}' and EntryType = 17 and EntryGuid <> '{1}' and ChildGuid = '{2}'", YW, sTypeGuid, ChildGuid))
+                            Dim ParentPrePaid = gblDBConnector.GetSQLValue(String.Format(" Select IFNULL(Sum(Amount),0) From AccountTransactions Where YearWeek = '{0}' and EntryType = 17 and EntryGuid <> '{1}' and ChildGuid = '{2}'", YW, sTypeGuid, ChildGuid))
                             Dim WeeklyAmount = row.Cells("StateFundingAmount").Value
-                            ' Another funding type's amount for the same child and week is taken
-                            ' off first, leaving room for it. For example, 100.00 due less 30.00
+                            ' The other funding types' amounts for the same child and week are taken
+                            ' off first, leaving room for them. For example, 100.00 due less 30.00
                             ' already funded caps this type at 70.00.
                             Dim AmountDue = row.Cells("AmountDue").Value - ParentPrePaid
                             If AllocateMethod = "Daily" Then
@@ -559,11 +559,11 @@ Public Class frmQKSFAllocation
                 If LastChild > "" Then
                     DR.Item("ChildTotal") = ChildTotal
                     If ChildTotal > 0 Then
-                        ChildTotal = 0
+                        Count += 1
+                        DR.Item("RowCounter") = Count
                         dt.Rows.Add(DR)
                     End If
-                    Count += 1
-                    DR.Item("RowCounter") = Count
+                    ChildTotal = 0
 
                 End If
 
@@ -630,8 +630,7 @@ Public Class frmQKSFAllocation
                 Dim Week = Mid(txtStartingYearWeek.Text, 3, 2)
 
                 ' Weeks fall into blocks of 01-13, 14-26, 27-39 and 40-53. For example, "2415"
-                ' gives " YearWeek Between 2414 and 2426". Week 53 matches no block, so the
-                ' previous range and captions stay.
+                ' gives " YearWeek Between 2414 and 2426". Week 53 falls in the last block.
                 If Week < 14 Then
                     BetweenRange = String.Format(" YearWeek Between {0}01 and {1}13", Year, Year)
 
@@ -682,7 +681,7 @@ Public Class frmQKSFAllocation
                     GridEX1.RootTable.Columns(12).Caption = String.Format("{0}37", Year)
                     GridEX1.RootTable.Columns(13).Caption = String.Format("{0}38", Year)
                     GridEX1.RootTable.Columns(14).Caption = String.Format("{0}39", Year)
-                ElseIf Week < 53 Then
+                ElseIf Week < 54 Then
                     ' The range runs to week 53, but captions stop at 52, and week 53 amounts land
                     ' in Week14.
                     BetweenRange = String.Format(" YearWeek Between {0}40 and {1}53", Year, Year)
