@@ -167,14 +167,16 @@ Partial Public Class frmCCSServiceDetails
 
                 ' Grid rows are added only after a successful submit, mapping documentTypeId to
                 ' documentType.
-                For Each row As DataRow In documentsList.Rows
-                    Dim supportDoc = ServiceSupportingDocuments.NewRow()
-                    supportDoc("documentType") = row("documentTypeId")
-                    supportDoc("fileName") = row("fileName")
-                    ServiceSupportingDocuments.Rows.Add(supportDoc)
-                Next
+                If ServiceSupportingDocuments IsNot Nothing Then
+                    For Each row As DataRow In documentsList.Rows
+                        Dim supportDoc = ServiceSupportingDocuments.NewRow()
+                        supportDoc("documentType") = row("documentTypeId")
+                        supportDoc("fileName") = row("fileName")
+                        ServiceSupportingDocuments.Rows.Add(supportDoc)
+                    Next
 
-                ctrlSupportingDocuments.LoadDocuments(ServiceSupportingDocuments)
+                    ctrlSupportingDocuments.LoadDocuments(ServiceSupportingDocuments)
+                End If
             End If
 
         Catch ex As Exception
