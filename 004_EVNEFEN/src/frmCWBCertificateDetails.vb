@@ -553,7 +553,7 @@ Public Class frmCWBCertificateDetails
         ' The exceptional circumstance is sent only when the combo is shown, that is, for a late
         ' start date. Otherwise both fields go as empty strings.
         If (Me.cboxExceptionalCircumstanceReason.Visible) Then
-            request.ExceptionalCircumstanceText = Me.cboxExceptionalCircumstanceReason.Text
+            request.ExceptionalCircumstanceText = If($"{Me.cboxExceptionalCircumstanceReason.SelectedValue}" = "OTHER", Me.txtExceptionalReasonOther.Text, Me.cboxExceptionalCircumstanceReason.Text)
             request.ExceptionalCircumstanceReason = Me.cboxExceptionalCircumstanceReason.SelectedValue
         End If
 
