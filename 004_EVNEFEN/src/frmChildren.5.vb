@@ -309,8 +309,12 @@ Partial Public Class frmChildren
                 End If
             End If
 
-            ' Reached whether the user saved, declined or failed validation, so unsaved edits are
-            ' dropped in every case.
+            ' Reached whether the user saved or declined, so unsaved edits are dropped; a record
+            ' that fails validation keeps its changes and no new child is started.
+            If FormStatus = "Validating" Then
+                FormStatus = "Changed"
+                Exit Sub
+            End If
             FormStatus = "Unchanged"
         End If
 
@@ -454,8 +458,8 @@ Partial Public Class frmChildren
 
 
     ''' <summary>
-    ''' Does nothing when the grid has no current row. FormStatus ends as "Unchanged" even when
-    ''' validation fails.
+    ''' Does nothing when the grid has no current row. FormStatus ends as "Changed" when validation
+    ''' fails.
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         If DataGridView1.CurrentRow IsNot Nothing Then
@@ -465,7 +469,7 @@ Partial Public Class frmChildren
                 Call SaveToDB()
                 FormStatus = "Saved"
             End If
-            FormStatus = "Unchanged"
+            FormStatus = If(FormStatus = "Validating", "Changed", "Unchanged")
         End If
         Dim currentRowIndex = DataGridView1.CurrentRow?.Index
 
