@@ -70,6 +70,7 @@ Partial Public Class frmClasses
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim dt As DataTable
+        Dim maximum As Integer
         dt = ds.Tables.Item("Class")
         ' Names of 4 or more characters pass.
         If Len(txtDescription.Text) < 4 Then
@@ -80,9 +81,9 @@ Partial Public Class frmClasses
             MsgBox("Please enter a valid maximum greater than 1")
             Exit Sub
         End If
-        ' Val reads only the leading number, so "1" or text with no digits (0) is refused and "2"
-        ' passes.
-        If Val(txtMaximum.Text) <= 1 Then
+        ' The whole text must be a whole number, so "1" or text that is not a number is refused
+        ' and "2" passes.
+        If Not Integer.TryParse(txtMaximum.Text, maximum) OrElse maximum <= 1 Then
             MsgBox("Please enter a valid maximum greater than 1")
             Exit Sub
         End If
@@ -95,7 +96,7 @@ Partial Public Class frmClasses
         End If
         dr("Code") = txtShortCode.Text
         dr("Name") = txtDescription.Text
-        dr("Maximum") = txtMaximum.Text
+        dr("Maximum") = maximum
         dr("Text1") = txtChildrenPer1Staff.Text
         dr("Comments") = txtMessage.Text
         dr("TypeID") = TypeOfClassification.ClassType
