@@ -42,6 +42,7 @@ Public Class frmCreateClaim
         DropDownTable = Vars.gblDBConnector.GetDataTable("Select ID as StaffID, concat_ws('  ', Firstname, Lastname) as StaffName, CCMSPersonnelId  from Approvals_Users" & _
                                                          " Where CCBApprovalID = '" & Replace(SelectedCCBApprovalID, "'", "''") & "' and IsCurrent = -1" & _
                                                          " Order by Firstname, Lastname desc ")
+        DropDownDataSet.Tables.Clear()
         DropDownDataSet.Tables.Add(DropDownTable)
         grdChildren.DropDowns("DropDownStaffName").SetDataBinding(DropDownDataSet, DropDownTable.TableName)
         grdChildren.DropDowns("DropDownStaffName").AutoSizeColumns()
