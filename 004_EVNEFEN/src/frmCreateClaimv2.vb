@@ -55,6 +55,7 @@ Public Class frmCreateClaimv2
             dtEducators = gblDBConnector.GetDataTable(
                 "Select CentreEmployeesGuid as ISEducatorID, concat_ws(', ', Surname, Firstname) as StaffName, Surname, Firstname from CentreEmployees" &
                 " Where ISSEducator = True and Visible = True Order by Firstname, Surname desc")
+            DropDownDataSet.Tables.Clear()
             DropDownDataSet.Tables.Add(dtEducators)
             CType(Me.grdChildren.DropDowns("DropDownStaffName"), Janus.Windows.GridEX.GridEX).SetDataBinding(DropDownDataSet, dtEducators.TableName)
             CType(Me.grdChildren.DropDowns("DropDownStaffName"), Janus.Windows.GridEX.GridEX).AutoSizeColumns()
