@@ -545,8 +545,8 @@ Public Class frmEziDebitPayments
 
             Dim table = gblDBConnector.GetDataTable($"Select t.UploadedAmount, t.ChildGuid
                                                                     ,(select concat_ws(', ', Surname, FirstName) From Children Where ChildrenGuid = t.ChildGuid) as ChildName 
-                                                            From ezidebittransactions as t 
-                                                            Where t.ezikmreference = '{kmReference.EscapeToSql()}'  LIMIT 1")
+                                                            From EziDebitTransactions as t 
+                                                            Where t.ezikmreference = '{kmReference.EscapeToSql()}'")
 
             Dim itens = table.AsEnumerable().Select(Function(row) New DordaNia.Services.PaymentGateways.Primitives.RefundRequestItem() With {
                                                      .Amount = CDbl(DecCheck(row("UploadedAmount"))),
@@ -803,7 +803,7 @@ Public Class frmEziDebitPayments
                 Dim paymentAmount = DecCheck(gblDBConnector.GetDataTable($"Select t.UploadedAmount, t.ChildGuid
                                                                     ,(select concat(', ',Surname, FirstName) From Children Where ChildrenGuid = t.ChildGuid) as ChildName 
                                                             From EziDebitTransactions as t 
-                                                            Where t.ezikmreference = '{kmReference.EscapeToSql()}'  LIMIT 1").Compute("SUM(UploadedAmount)", Nothing))
+                                                            Where t.ezikmreference = '{kmReference.EscapeToSql()}'").Compute("SUM(UploadedAmount)", Nothing))
 
                 Dim request = New Primitives.CancelPaymentRequest() With {.GatewayCustomerId = gatewayCustomerId,
                 .InvoiceId = invoiceId,
