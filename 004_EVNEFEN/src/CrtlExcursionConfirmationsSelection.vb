@@ -351,7 +351,7 @@ Public Class CrtlExcursionConfirmationsSelection : Implements IPrint
 
         rptReportDocument.DataDefinition.FormulaFields("CentreSuburb").Text = "'" & CentreSuburb.Replace("'", "''") & "'"
 
-        rptReportDocument.DataDefinition.FormulaFields("CentrePhone").Text = "' Phone: " & clsCentreDetails.Phone & "'"
+        rptReportDocument.DataDefinition.FormulaFields("CentrePhone").Text = "' Phone: " & clsCentreDetails.Phone.Replace("'", "''") & "'"
 
         If Not dtReportDataTable Is Nothing Then
 

@@ -304,7 +304,7 @@ Public Class frmCCBEstimator
         crv.DataDefinition.FormulaFields("CentreName").Text = "'" + clsCentreDetails.CentreName.Replace("'", "''") + "'"
         crv.DataDefinition.FormulaFields("AddressLine1").Text = "'" + clsCentreDetails.Street.Replace("'", "''") + "'"
         crv.DataDefinition.FormulaFields("AddressLine2").Text = "'" + clsCentreDetails.Suburb.ToString.Replace("'", "''") + "'"
-        crv.DataDefinition.FormulaFields("PhoneNumber").Text = "'" + clsCentreDetails.Phone.ToString + "'"
+        crv.DataDefinition.FormulaFields("PhoneNumber").Text = "'" + clsCentreDetails.Phone.ToString.Replace("'", "''") + "'"
 
         'Update Formula Fields
         crv.DataDefinition.FormulaFields("HoursMon").Text = "'" & If(IsNothing(dgvMain.Rows(0).Cells("colHours").Value), " ", dgvMain.Rows(0).Cells("colHours").Value) & "'"

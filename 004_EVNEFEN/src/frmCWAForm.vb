@@ -195,8 +195,8 @@ Public Class frmCWAForm
         r.DataDefinition.FormulaFields("txtReportHeader").Text = "'" & txtReportHeading.Text.Replace("'", "''") & "'"
         r.DataDefinition.FormulaFields("txtReportFooter").Text = "'" & txtReportFootNote.Text.Replace("'", "''") & "'"
 
-        r.DataDefinition.FormulaFields("CentreAddress").Text = "'" & clsCentreDetails.Street & "  " + clsCentreDetails.Suburb & "  " + clsCentreDetails.State & "  " + clsCentreDetails.PostCode & "'"
-        r.DataDefinition.FormulaFields("PhoneFaxEmail").Text = "' Ph: " & clsCentreDetails.Phone & "    Fax: " & clsCentreDetails.Fax & "   Email: " & clsCentreDetails.EmailAddress & "'"
+        r.DataDefinition.FormulaFields("CentreAddress").Text = "'" & (clsCentreDetails.Street & "  " + clsCentreDetails.Suburb & "  " + clsCentreDetails.State & "  " + clsCentreDetails.PostCode).Replace("'", "''") & "'"
+        r.DataDefinition.FormulaFields("PhoneFaxEmail").Text = "' Ph: " & (clsCentreDetails.Phone & "    Fax: " & clsCentreDetails.Fax & "   Email: " & clsCentreDetails.EmailAddress).Replace("'", "''") & "'"
         r.DataDefinition.FormulaFields("CentreABN").Text = "'" & clsCentreDetails.CentreABN & "'"
         r.DataDefinition.FormulaFields("CWADate").Text = "'" & dtCWADate & "'"
         r.DataDefinition.FormulaFields("SessionCostsOnline").Text = "'" & strPricingOptions.Replace("'", "''") & "'"

@@ -132,8 +132,8 @@ Public Class frmVerifcationForm
         rpt.DataDefinition.FormulaFields("txtReportHeader").Text = "'" & txtReportHeading.Text.Replace("'", "''") & "'"
         rpt.DataDefinition.FormulaFields("txtCWAHeader").Text = "'Compliant Written Agreement Verification'"
         rpt.DataDefinition.FormulaFields("txtReportFooter").Text = "'" & txtReportFootNote.Text.Replace("'", "''") & "'"
-        rpt.DataDefinition.FormulaFields("CentreAddress").Text = "'" & clsCentreDetails.Street & "  " & clsCentreDetails.Suburb & "  " & clsCentreDetails.State & "  " & clsCentreDetails.PostCode & "'"
-        rpt.DataDefinition.FormulaFields("PhoneFaxEmail").Text = "' Ph: " & clsCentreDetails.Phone & "  Email: " & clsCentreDetails.EmailAddress & "'"
+        rpt.DataDefinition.FormulaFields("CentreAddress").Text = "'" & (clsCentreDetails.Street & "  " & clsCentreDetails.Suburb & "  " & clsCentreDetails.State & "  " & clsCentreDetails.PostCode).Replace("'", "''") & "'"
+        rpt.DataDefinition.FormulaFields("PhoneFaxEmail").Text = "' Ph: " & (clsCentreDetails.Phone & "  Email: " & clsCentreDetails.EmailAddress).Replace("'", "''") & "'"
         rpt.DataDefinition.FormulaFields("txtNoteForChanges").Text = "'" & txtNoteForChanges.Text.Replace("'", "''") & "'"
 
 
