@@ -460,10 +460,10 @@ Public Class frmEziDebitUpload
 
         If cmbList.SelectedItem IsNot Nothing AndAlso cmbList.Text <> "None" Then
             ' The values are wrapped in single quotes because the formulas are string literals.
-            crtEziDebitList.DataDefinition.FormulaFields("SelectedList").Text = "'" & cmbList.Text & "'"
+            crtEziDebitList.DataDefinition.FormulaFields("SelectedList").Text = "'" & Replace(cmbList.Text, "'", "''") & "'"
         End If
 
-        crtEziDebitList.DataDefinition.FormulaFields("CentreName").Text = "'" & clsCentreDetails.CentreName & "'"
+        crtEziDebitList.DataDefinition.FormulaFields("CentreName").Text = "'" & Replace(clsCentreDetails.CentreName, "'", "''") & "'"
 
 
         Dim frmReport As New frmReportsViewer(crtEziDebitList, "Customers Upload List")
