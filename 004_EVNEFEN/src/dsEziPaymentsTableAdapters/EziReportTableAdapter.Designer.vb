@@ -333,7 +333,7 @@ Namespace dsEziPaymentsTableAdapters
                 "FROM            ((EziPayment LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Families ON Families.ID = EziPayment.FamilyID) LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Children ON Children.ID = EziPayment.ChildID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "WHERE        (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate <= ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "WHERE        (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate < ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY EziPayment.EziUploadDate, Families.GuardiansSurname, Families.GuardiansFirstName"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
@@ -361,7 +361,7 @@ Namespace dsEziPaymentsTableAdapters
                 "FROM            ((EziPayment LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Families ON Families.ID = EziPayment.FamilyID) LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Children ON Children.ID = EziPayment.ChildID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "WHERE        (EziPayment.EziPaymentStatus IS NOT NULL) AND (EziPayment.EziPaymentStatus <> '') AND (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate <= ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "WHERE        (EziPayment.EziPaymentStatus IS NOT NULL) AND (EziPayment.EziPaymentStatus <> '') AND (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate < ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY EziPayment.EziUploadDate, Families.GuardiansSurname, Families.GuardiansFirstName"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
@@ -393,7 +393,7 @@ Namespace dsEziPaymentsTableAdapters
                 "                         Children ON Children.ID = EziPayment.ChildID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "WHERE        ((EziPayment.EziPaymentStatus = 'S') OR"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         (EziPayment.EziBankReturnCode = 90) OR"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                         (EziPayment.EziBankReturnCode = 92)) AND (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate <= ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                         (EziPayment.EziBankReturnCode = 92)) AND (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate < ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY EziPayment.EziUploadDate, Families.GuardiansSurname, Families.GuardiansFirstName"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(3).Parameters.Add(New Global.MySql.Data.MySqlClient.MySqlParameter("EziUploadDate", Global.MySql.Data.MySqlClient.MySqlDbType.DateTime, 0, "EziUploadDate"))
@@ -422,7 +422,7 @@ Namespace dsEziPaymentsTableAdapters
                 "FROM            ((EziPayment LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Families ON Families.ID = EziPayment.FamilyID) LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                         Children ON Children.ID = EziPayment.ChildID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "WHERE        (EziPayment.EziPaymentStatus IS NOT NULL) AND (EziPayment.EziPaymentStatus <> 'S') AND (EziPayment.EziPaymentStatus <> '') AND (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate <= ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "WHERE        (EziPayment.EziPaymentStatus IS NOT NULL) AND (EziPayment.EziPaymentStatus <> 'S') AND (EziPayment.EziPaymentStatus <> '') AND (EziPayment.EziUploadDate >= ?) AND (EziPayment.EziUploadDate < ?)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                          AND (EziPayment.EziBankReturnCode <> 90) AND (EziPayment.EziBankReturnCode <> 92)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY EziPayment.EziUploadDate, Families.GuardiansSurname, Families.GuardiansFirstName"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
