@@ -335,6 +335,8 @@ Public Class frmGlobalCCBPercentageUpdate2
 
                         EnrolmentsDataSet.Tables("tblChildren").AcceptChanges()
                     Catch ex As Exception
+                        MsgBox(ex.Message.ToString, , "Saving Childrens Table")
+                        Return
                     End Try
 
                 End Using
@@ -343,7 +345,7 @@ Public Class frmGlobalCCBPercentageUpdate2
 
         End Using
 
-        ' Save is hidden again after every attempt, whatever the outcome.
+        ' Save is hidden again after every attempt, unless writing the changes failed.
         butSave.Visible = False
 
 
