@@ -188,7 +188,8 @@ Public Class frmGlobalCCBPercentageUpdate2
             Dim dtChildrenDataTable As DataTable = Vars.gblDBConnector.GetDataTable("Select Surname & ' ' & Firstname AS Child, Children.ID as ChildID, Children.EstimatedCCBPercentage, Children.NominatedCCBHours " &
                                                                                          " From Children Where Visible = True ")
             ' This second pass adds visible children with no processed attendance in the week,
-            ' marked "N". Their percentage columns and payment status stay empty.
+            ' marked "N", with their stored estimates. Their percentage columns and payment status
+            ' stay empty.
             For Each drRow As DataRow In dtChildrenDataTable.Rows
                 'look for children that have not yet been added
                 Dim dr As DataRow()
@@ -204,6 +205,16 @@ Public Class frmGlobalCCBPercentageUpdate2
                     drDataRow.Item("ChildID") = drRow.Item("ChildID")
                     drDataRow.Item("Child") = drRow.Item("Child")
                     drDataRow.Item("Attended") = "N"
+                    If estimatedCCB = 0 Then
+                        drDataRow.Item("EstimatedCCB") = DBNull.Value
+                    Else
+                        drDataRow.Item("EstimatedCCB") = estimatedCCB
+                    End If
+                    If estimatedMaxHours = 0 Then
+                        drDataRow.Item("EstMaxHours") = DBNull.Value
+                    Else
+                        drDataRow.Item("EstMaxHours") = estimatedMaxHours
+                    End If
 
                     'enrolment CCB information
                     drEnrolmentRecords = dtEnrolmentDataTable.Select("ChildID = " & drRow.Item("ChildID"))
