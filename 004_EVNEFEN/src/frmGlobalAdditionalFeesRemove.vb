@@ -55,9 +55,9 @@ Public Class frmGlobalAdditionalFeesRemove
         butRemove.Enabled = False
 
         Dim myYW As String
-        ' The year-week comes from the picker's value, not its dd/MM/yyyy display text set on
-        ' load.
-        myYW = clsYearWeekDates.GetYWFromDate(dtpDate.Value.Date)
+        ' The year-week comes from the date of the last refresh, not the picker's dd/MM/yyyy
+        ' display text set on load, so it matches the transactions shown in the grid.
+        myYW = clsYearWeekDates.GetYWFromDate(DateOfFee)
 
         Dim myAccSummaryDS As New DataSet
         Dim accsumDR As DataRow
