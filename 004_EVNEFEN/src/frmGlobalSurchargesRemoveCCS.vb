@@ -5,13 +5,11 @@
 ''' </summary>
 Public Class frmGlobalSurchargesRemoveCCS
     ''' <summary>
-    ''' Set only on refresh. Removal reads the picker again, so the week it summarises follows the
-    ''' picker's current value.
+    ''' Set only on refresh. Removal summarises this date's week, so it matches the rows shown in
+    ''' the grid.
     ''' </summary>
     Dim SurchargeDate As Date
     Private Sub frmGlobalSurchargesRemove_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The removal routines pass dtpDate.Text to GetYWFromDate, so changing this format changes
-        ' the string that call receives.
         dtpDate.Format = DateTimePickerFormat.Custom
         dtpDate.CustomFormat = "dd/MM/yyyy"
     End Sub
@@ -122,7 +120,7 @@ Public Class frmGlobalSurchargesRemoveCCS
             If GEXrow.Cells("Selected").Value = True Then
                 childGuid = GuidCheck(GEXrow.Cells("ChildGuid").Value)
                 familyGuid = GuidCheck(GEXrow.Cells("FamilyGuid").Value)
-                yearweek = clsYearWeekDates.GetYWFromDate(dtpDate.Text)
+                yearweek = clsYearWeekDates.GetYWFromDate(SurchargeDate)
                 ccDataTable = Vars.gblDBConnector.GetDataTable("select * from AccountSummary where ChildGuid = '" & childGuid.ToString & "' and YearWeek = '" & yearweek & "'")
                 ccDataTable.TableName = "AccountSummary" 'Need to name it to update it.
                 ' A DataSet rejects a second table with the same name, so the previous child's
@@ -213,7 +211,7 @@ Public Class frmGlobalSurchargesRemoveCCS
                 ' These cells are filled only when the refresh ran in old mode.
                 childID = GEXrow.Cells("ChildID").Value
                 familyID = GEXrow.Cells("FamilyID").Value
-                yearweek = clsYearWeekDates.GetYWFromDate(dtpDate.Text)
+                yearweek = clsYearWeekDates.GetYWFromDate(SurchargeDate)
                 ccDataTable = Vars.gblDBConnector.GetDataTable("select * from CCBSummary where ChildID = " & childID & " and YearWeek = '" & yearweek & "'")
                 ' The name must match the one passed to the adapter below, not the CCBSummary
                 ' database table.
