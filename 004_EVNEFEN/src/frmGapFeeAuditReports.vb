@@ -429,9 +429,9 @@ Public Class frmGapFeeAuditReports
         rd.DataDefinition.FormulaFields("ReportTitle").Text = String.Format("'Fees and Payments From: {0}   To: {1}'", lblFromDate.Text, lblToDate.Text)
 
         Try
-            Dim viewer As New frmReportsViewer(rd, "Fees and Payments Audit Report")
-            viewer.ShowDialog()
-            viewer.Dispose()
+            Using viewer As New frmReportsViewer(rd, "Fees and Payments Audit Report")
+                viewer.ShowDialog()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
