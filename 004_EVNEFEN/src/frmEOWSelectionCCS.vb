@@ -16,7 +16,7 @@ Public Class frmEOWSelectionCCS
             lblStartDate.Text = ""
             Exit Sub
         End If
-        lblStartDate.Text = DateAdd(DateInterval.Day, 6, DateCheck(GetMondayDateFromYW(txtStartYW.Text)))
+        lblStartDate.Text = DateCheck(GetMondayDateFromYW(txtStartYW.Text))
     End Sub
 
     Private Sub txtEndYW_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEndYW.TextChanged
@@ -40,8 +40,6 @@ Public Class frmEOWSelectionCCS
         EndWeek = StartWeek
         txtStartYW.Text = StartWeek
         txtEndYW.Text = EndWeek
-        ' Setting txtStartYW.Text fires its TextChanged handler, which shows the week's last day.
-        ' This line runs after it, so the start label ends up showing the Monday instead.
         lblStartDate.Text = GetMondayDateFromYW(StartWeek)
         lblEndDate.Text = DateAdd(DateInterval.Day, 6, GetMondayDateFromYW(EndWeek))
         'Load Accounts Flags
