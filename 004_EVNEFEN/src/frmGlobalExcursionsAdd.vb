@@ -438,7 +438,7 @@ Public Class frmGlobalExcursionsAdd
                     End If
                     dr("ModifiedOn") = Now
                     dr("ModifiedBy") = clsCentreDetails.KMLoginFullName
-                    dr("AccountSummaryGUID") = Guid.NewGuid().ToString()
+                    If dr.RowState = DataRowState.Added Then dr("AccountSummaryGUID") = Guid.NewGuid().ToString()
                     dr("YearWeek") = txtWeekNoText
                     dr("ChildGUID") = selectedChildGuid.ToString()
                     dr("FamilyGUID") = selectedFamilyGuid.ToString()

@@ -553,7 +553,7 @@ Public Class frmGlobalSurchargesCCS
                 aNewRowAccSumm.Item("ModifiedOn") = Now()
                 aNewRowAccSumm.Item("ModifiedBy") = clsCentreDetails.KMLoginFullName
 
-                aNewRowAccSumm.Item("AccountSummaryGUID") = Guid.NewGuid.ToString()
+                If aNewRowAccSumm.RowState = DataRowState.Added Then aNewRowAccSumm.Item("AccountSummaryGUID") = Guid.NewGuid.ToString()
                 aNewRowAccSumm.Item("YearWeek") = aYearWeek
                 aNewRowAccSumm.Item("ChildGUID") = aChildGuid.ToString()
                 aNewRowAccSumm.Item("FamilyGUID") = aFamilyGuid.ToString()
