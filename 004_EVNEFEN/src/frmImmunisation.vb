@@ -14,8 +14,8 @@ Public Class frmImmunisation
         ' Add any initialization after the InitializeComponent() call.
         Me.ds = ds
         selectedRow = dr
+        EditMode = dr IsNot Nothing
         Init()
-        EditMode = True
     End Sub
 
 
@@ -115,6 +115,7 @@ Public Class frmImmunisation
             End Using
         Catch ex As Exception
             MsgBox("Failed when checking for Unique Code", Title:="Immunisation Code Check")
+            Exit Sub
         End Try
 
         ' Edits skip this check because the row's own code would match itself.
