@@ -31,7 +31,6 @@ Public Class frmFamilyListingByClass
         ' Setting Text raises txtWeekNo_TextChanged. That fills SelectedWeek before the user does
         ' anything, and the print query depends on it.
         txtWeekNo.Text = clsYearWeekDates.GetYWFromDate(d)
-        lblWeekEndingDate.Text = GetMondayDateFromYW(txtWeekNo.Text)
         ' Stays hidden until Child Names is ticked, because enrolment rows only print under the
         ' children section.
         chkEnrolmentDetails.Visible = False
