@@ -945,7 +945,7 @@ Public Class clsCCSCalculator
 
                     Dim strSQLBase As String = "Insert into AccountTransactions ({0}) values({1})"
                     MakeSql(strSQLBase, "ModifiedOn", "'" & Today.ToString("yyyy-MM-dd") & "'", , True)
-                    MakeSql(strSQLBase, "ModifiedBy", "'" & clsCentreDetails.KMLoginFullName & "'")
+                    MakeSql(strSQLBase, "ModifiedBy", "'" & clsCentreDetails.KMLoginFullName.Replace("'", "''") & "'")
                     MakeSql(strSQLBase, "FamilyGuid", "'" & FamilyGUID.ToString() & "'")
                     MakeSql(strSQLBase, "ChildGuid", "'" & ChildGUID.ToString() & "'")
                     MakeSql(strSQLBase, "CentreGuid", "'" & $"{clsCentreDetails.CentreGUID}" & "'")
