@@ -119,7 +119,7 @@ Partial Public Class frmNSWStartStrong
 
             tmpRow.Item("ChildsPostCode") = rowChild.Item("Postcode")
 
-            If rowChild.Item("IndigenousStatus") = "" Then
+            If rowChild.Item("IndigenousStatus").ToString = "" Then
                 tmpRow.Item("AboriginalOrTS") = "N"
             Else
                 If rowChild.Item("IndigenousStatus") = "Not Aboriginal nor TS Islander" Then
@@ -129,7 +129,7 @@ Partial Public Class frmNSWStartStrong
                 End If
             End If
 
-            If rowChild.Item("NonEnglishBackground") = "" Then
+            If rowChild.Item("NonEnglishBackground").ToString = "" Then
                 tmpRow.Item("LanguageBackground") = "N"
             Else
                 If rowChild.Item("NonEnglishBackground") = "No" Then
@@ -169,15 +169,13 @@ Partial Public Class frmNSWStartStrong
             End If
 
             If dtCCSMainPayments.Select(String.Format("ChildGuid = '{0}'", strChildGuid)).Length > 0 Then
-                Dim rowMainCCSPayments As DataRow = (From item As DataRow In dtCCSMainPayments.Select(String.Format("ChildGuid = '{0}'", strChildGuid))).FirstOrDefault
-                TotalCCSMain = DecCheck(rowMainCCSPayments.Item("Payment"))
+                TotalCCSMain = DecCheck(dtCCSMainPayments.Compute("Sum(Payment)", String.Format("ChildGuid = '{0}'", strChildGuid)))
 
             End If
 
 
             If dtCCSAddPayments.Select(String.Format("ChildGuid = '{0}'", strChildGuid)).Length > 0 Then
-                Dim rowAddCCSPayments As DataRow = (From item As DataRow In dtCCSAddPayments.Select(String.Format("ChildGuid = '{0}'", strChildGuid))).FirstOrDefault
-                TotalCSSAdd = rowAddCCSPayments.Item("Payment")
+                TotalCSSAdd = DecCheck(dtCCSAddPayments.Compute("Sum(Payment)", String.Format("ChildGuid = '{0}'", strChildGuid)))
 
             End If
 

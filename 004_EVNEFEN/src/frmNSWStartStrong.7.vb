@@ -59,8 +59,8 @@ Partial Public Class frmNSWStartStrong
         ' Monday of the last week.
         LastPaymentDate = clsYearWeekDates.GetMondayDateFromYW(ToYWString)
 
-        ' Z401 totals feed TotalCCS. Grouping by EnrolmentID gives one row per enrolment, and only
-        ' the first row per child is used below.
+        ' Z401 totals feed TotalCCS. Grouping by EnrolmentID gives one row per enrolment; a
+        ' child's rows are summed below.
         SQLStatementReturnPayment = " SELECT   ChildGuid, EnrolmentID, Sum(Amount) as Payment " & vbCrLf &
                                     "                                    FROM     CCSPayments     " & vbCrLf &
                                     "                                    Where    SessionStartDate Between " & SQLDate(FirstPaymentDate) & " and " & SQLDate(LastPaymentDate) & " and MainTransactionCode = 'Z401' " & vbCrLf &
@@ -115,12 +115,10 @@ Partial Public Class frmNSWStartStrong
         Dim Absent As Integer = 0
         Dim TransDate As Date = Nothing
         Dim Hours As Integer = 0
-        ' These are Integers, so decimal sums are rounded on assignment, e.g. 152.50 becomes 152
-        ' and 153.50 becomes 154.
-        Dim Fee As Integer = 0
-        Dim CCSPayment As Integer = 0
-        Dim ACCSPayment As Integer = 0
-        Dim TotalStartStrong As Integer = 0
+        Dim Fee As Decimal = 0
+        Dim CCSPayment As Decimal = 0
+        Dim ACCSPayment As Decimal = 0
+        Dim TotalStartStrong As Decimal = 0
         Dim ListCounter As Integer = 0
         Dim FirstDate As String = ""
         Dim LastDate As String = ""
@@ -169,7 +167,7 @@ Partial Public Class frmNSWStartStrong
             RowCreate("ChildsPostCode") = ChildR("Postcode")
             ' Blank or the explicit negative text maps to "N". Any other value, including
             ' unexpected text, maps to "Y".
-            Select Case ChildR("IndigenousStatus")
+            Select Case ChildR("IndigenousStatus").ToString
                 Case Is = ""
                     RowCreate("AboriginalOrTS") = "N"
                 Case "Not Aboriginal nor TS Islander"
@@ -180,7 +178,7 @@ Partial Public Class frmNSWStartStrong
 
 
             ' Same rule: blank or "No" is "N", anything else is "Y".
-            Select Case ChildR("NonEnglishBackground")
+            Select Case ChildR("NonEnglishBackground").ToString
                 Case Is = ""
                     RowCreate("LanguageBackground") = "N"
                 Case "No"
@@ -219,11 +217,11 @@ Partial Public Class frmNSWStartStrong
             End If
 
             If ReturnPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).Length > 0 Then
-                CCSPayment = DecCheck(ReturnPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).FirstOrDefault.Item("Payment"))
+                CCSPayment = DecCheck(ReturnPaymentsT.Compute("Sum(Payment)", String.Format("ChildGuid = '{0}'", ChildsGple)))
             End If
 
             If StartStrongPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).Length > 0 Then
-                ACCSPayment = StartStrongPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).FirstOrDefault.Item("Payment")
+                ACCSPayment = DecCheck(StartStrongPaymentsT.Compute("Sum(Payment)", String.Format("ChildGuid = '{0}'", ChildsGple)))
             End If
 
             ' FirstDate and LastDate stay empty for children with no relief entries in range, and
