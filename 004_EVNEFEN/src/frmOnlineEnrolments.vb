@@ -397,7 +397,7 @@ Public Class frmOnlineEnrolments
                 FOundChildMessage = FOundChildMessage & vbCrLf & "Child Returned From Recycle Bin"
             End If
             FOundChildMessage = FOundChildMessage & vbCrLf & "Child details updated from this enrolment."
-            MessageBox.Show(Me, FOundChildMessage, "Child Already on File", MessageBoxButtons.OKCancel)
+            If MessageBox.Show(Me, FOundChildMessage, "Child Already on File", MessageBoxButtons.OKCancel) = DialogResult.Cancel Then Return
         Else
             Using connection As New MySqlConnection(gblConnectionString)
                 Dim gender As String = ""
@@ -531,8 +531,8 @@ Public Class frmOnlineEnrolments
         Dim ChildGUID As String = ""
         If drFoundAr.Length > 0 Then
             'we have found a matching family
-            MessageBox.Show(Me, "Family Already in Waiting List", "CRN Found on File", MessageBoxButtons.OKCancel)
-            ' The existing pending family is reused whichever button is pressed.
+            If MessageBox.Show(Me, "Family Already in Waiting List", "CRN Found on File", MessageBoxButtons.OKCancel) = DialogResult.Cancel Then Return
+            ' OK reuses the existing pending family.
             PendingFamilyGUID = drFoundAr(0)("WaitingListPendingFamiliesGuid")
         Else
             'save family first
@@ -607,7 +607,7 @@ Public Class frmOnlineEnrolments
             'we have found a matching child 
             Dim FOundChildMessage As String = drChildFound(0)("ChildFirstname").ToString() & "  " & drChildFound(0)("ChildLastname").ToString()
             FOundChildMessage = FOundChildMessage & vbCrLf & "Child Already in Waiting List"
-            MessageBox.Show(Me, FOundChildMessage, "Child Already on File", MessageBoxButtons.OKCancel)
+            If MessageBox.Show(Me, FOundChildMessage, "Child Already on File", MessageBoxButtons.OKCancel) = DialogResult.Cancel Then Return
         Else
             Using connection As New MySqlConnection(gblConnectionString)
                 Dim gender As String = ""
