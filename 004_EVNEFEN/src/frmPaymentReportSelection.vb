@@ -274,7 +274,7 @@ Public Class frmPaymentReportSelection
                 End If
             End If
 
-            dr = ds.PaymentSummary.Select("PaymentType = '" & p.PaymentType.ToString & "'")
+            dr = ds.PaymentSummary.Select("PaymentType = '" & p.PaymentType.ToString.Replace("'", "''") & "'")
             If dr.Length > 0 Then
                 If IsDBNull(dr(0)("Amount")) Then dr(0)("Amount") = 0
                 dr(0)("Amount") += p.Amount
