@@ -5,8 +5,8 @@ Public Class frmPreSchoolHours
         'Default for text box, one week before current yw
         txtStartYW.Text = GetPreviousYW(clsCentreDetails.CentreYearWeek)
         ' The labels are set after both text boxes because setting Text fires the TextChanged
-        ' handlers. Those handlers write Monday plus six days, and these lines overwrite that
-        ' result.
+        ' handlers. The end handler writes Monday plus six days, and these lines overwrite the
+        ' handlers' results.
         txtEndYW.Text = txtStartYW.Text
         lblStartDate.Text = GetMondayDateFromYW(txtStartYW.Text)
         lblEndDate.Text = DateAdd(DateInterval.Day, 6, GetMondayDateFromYW(txtStartYW.Text))
@@ -18,9 +18,8 @@ Public Class frmPreSchoolHours
             lblStartDate.Text = ""
             Exit Sub
         End If
-        ' After an edit the label shows the week's last day, Monday plus six, not the Monday shown
-        ' on load.
-        lblStartDate.Text = DateAdd(DateInterval.Day, 6, DateCheck(GetMondayDateFromYW(txtStartYW.Text)))
+        ' After an edit the label shows the week's Monday, as on load.
+        lblStartDate.Text = GetMondayDateFromYW(txtStartYW.Text)
     End Sub
 
     Private Sub txtEndYW_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEndYW.TextChanged
@@ -40,9 +39,10 @@ Public Class frmPreSchoolHours
             Dim EndYW As Integer = CInt(NumCheck(txtEndYW.Text))
             Dim wkCount As Integer = 0
             ProgressBar1.Visible = True
-            ' Maximum is End minus Start plus one, a plain integer span. For example, 1201 and
-            ' 1204 give 4.
-            ProgressBar1.Maximum = EndYW - startYW + 1
+            ' Maximum is End minus Start plus one, a plain integer span, and at least one. For
+            ' example, 1201 and 1204 give 4.
+            ProgressBar1.Maximum = Math.Max(1, EndYW - startYW + 1)
+            btnPrint.Enabled = False
             ProgressBar1.Value = 0
             ProgressBar1.Visible = True
             lblProgress.Visible = True
@@ -58,7 +58,6 @@ Public Class frmPreSchoolHours
             FromToDates.ToYW = "(" & txtEndYW.Text & ")"
             dsStatReport.ReportData.AddReportDataRow(FromToDates)
             Dim drData As dsStats_AttendancesReport.dtPreSchoolHoursRow = Nothing
-            Dim dbConn As MySqlConnection = Vars.gblDBConnector.GetDBConnection()
             wkCount = startYW
 
             lblProgress.Text = Str(wkCount)
@@ -85,22 +84,19 @@ Public Class frmPreSchoolHours
             ' Lets the progress label and bar paint before the query blocks the UI thread.
             Application.DoEvents()
 
-            Vars.gblDBConnector.GetDataReader(sSql, dbConn)
-
             Dim ds As DataTable = Vars.gblDBConnector.GetDataTable(sSql)
-            Dim intMon As Integer = 0
-            Dim intTue As Integer = 0
-            Dim intWed As Integer = 0
-            Dim intThu As Integer = 0
-            Dim intFri As Integer = 0
-            Dim intTotal As Integer = 0
+            Dim intMon As Decimal = 0
+            Dim intTue As Decimal = 0
+            Dim intWed As Decimal = 0
+            Dim intThu As Decimal = 0
+            Dim intFri As Decimal = 0
+            Dim intTotal As Decimal = 0
             Dim YWOld = ""
             Dim nameOld = ""
             For Each dr As DataRow In ds.Rows
 
                 ' The first row seeds the group keys so no empty group is written before it. With
-                ' no rows the loop never runs, and the row written after it has an empty year-week
-                ' and name with zero hours.
+                ' no rows the loop never runs, and no row is written after it.
                 If YWOld = "" Then
                     YWOld = CStr(dr.Item("YearWeek"))
                     ' This name-plus-" (Deleted)" expression must match the ones in the group test
@@ -108,8 +104,9 @@ Public Class frmPreSchoolHours
                     nameOld = CStr(dr.Item("ChildFullName") & If(dr.Item("Visible") = True, "", " (Deleted)"))
                 End If
 
+                wkCount = NumCheck(dr.Item("YearWeek"))
                 lblProgress.Text = Str(wkCount)
-                ProgressBar1.Value = 1
+                ProgressBar1.Value = Math.Max(0, Math.Min(ProgressBar1.Maximum, wkCount - startYW + 1))
                 Application.DoEvents()
 
                 ' A group ends when the year-week or the displayed name changes. This relies on
@@ -135,39 +132,42 @@ Public Class frmPreSchoolHours
                     nameOld = CStr(dr.Item("ChildFullName") & If(dr.Item("Visible") = True, "", " (Deleted)"))
                 End If
 
-                ' A weekday column keeps the hours of the last row for that day, rounded by CInt.
+                ' A weekday column sums the hours of all rows for that day.
                 ' Days other than Mon to Fri fall through and count only in the weekly total.
                 Select Case Vars.GetDayOfWeek(CDate(dr.Item("TransDate")))
                     Case "Mon"
-                        intMon = CInt(DecCheck(dr.Item("PreSchoolHours")))
+                        intMon += DecCheck(dr.Item("PreSchoolHours"))
                     Case "Tue"
-                        intTue = CInt(DecCheck(dr.Item("PreSchoolHours")))
+                        intTue += DecCheck(dr.Item("PreSchoolHours"))
                     Case "Wed"
-                        intWed = CInt(DecCheck(dr.Item("PreSchoolHours")))
+                        intWed += DecCheck(dr.Item("PreSchoolHours"))
                     Case "Thu"
-                        intThu = CInt(DecCheck(dr.Item("PreSchoolHours")))
+                        intThu += DecCheck(dr.Item("PreSchoolHours"))
                     Case "Fri"
-                        intFri = CInt(DecCheck(dr.Item("PreSchoolHours")))
+                        intFri += DecCheck(dr.Item("PreSchoolHours"))
                 End Select
                 intTotal += DecCheck(dr.Item("PreSchoolHours"))
             Next
 
             ' Writes the last group, which no later row triggers.
-            drData = dsStatReport.dtPreSchoolHours.NewRow
-            drData.Item("YearWeek") = YWOld
-            drData.Item("ChildName") = nameOld
-            drData.Item("Mon") = intMon
-            drData.Item("Tue") = intTue
-            drData.Item("Wed") = intWed
-            drData.Item("Thu") = intThu
-            drData.Item("Fri") = intFri
-            drData.Item("WeeklyTotal") = intTotal
-            dsStatReport.Tables("dtPreSchoolHours").Rows.Add(drData)
+            If YWOld <> "" Then
+                drData = dsStatReport.dtPreSchoolHours.NewRow
+                drData.Item("YearWeek") = YWOld
+                drData.Item("ChildName") = nameOld
+                drData.Item("Mon") = intMon
+                drData.Item("Tue") = intTue
+                drData.Item("Wed") = intWed
+                drData.Item("Thu") = intThu
+                drData.Item("Fri") = intFri
+                drData.Item("WeeklyTotal") = intTotal
+                dsStatReport.Tables("dtPreSchoolHours").Rows.Add(drData)
+            End If
 
             startYW += 1
 
             ProgressBar1.Visible = False
             lblProgress.Visible = False
+            btnPrint.Enabled = True
             Dim rpStatPreSchoolHours As New crtStatPreSchoolHours
             rpStatPreSchoolHours.SetDataSource(dsStatReport)
             Dim viewer As New frmReportsViewer(rpStatPreSchoolHours, "PreSchool Hours")
@@ -181,6 +181,7 @@ Public Class frmPreSchoolHours
             ' literal.
             rpStatPreSchoolHours.DataDefinition.FormulaFields("blnPrintYearWeek").Text = CStr(Not chkShowChildren.Checked)
             viewer.ShowDialog()
+            viewer.Dispose()
         Else
             MsgBox("Not a Valid Week Number", MsgBoxStyle.OkOnly, "Year Week Number")
         End If
