@@ -115,6 +115,7 @@ Partial Public Class frmQKFSAcquittal2024
             gblDBConnector.GetDataAdapter()
             Dim dbconn = gblDBConnector.GetDBConnection()
             Dim da = gblDBConnector.BuildDataAdapter(dbconn, "select * from QKFSForecastPrograms ", "QKFSForecastsPrograms")
+            ds_ProgramGroup.Tables("table_ForecastsPrograms").DeleteUntouchedRows("QKFSProgramGuid")
             da.Update(ds_ProgramGroup, "table_ForecastsPrograms")
 
             ' Program days are requested whether or not the link was new.
