@@ -35,6 +35,7 @@ Partial Public Class frmQKFSForecast
         Dim cs_ChildGuid As String = ""
         Dim childCounter As Integer = 0
         Dim ds_TotalQFunding2 As Decimal = 0.00
+        If SelectedProgramGuid > "" Then lblTotalQFunding2.Text = "QFunding for Select Program     " & Format(ds_TotalQFunding2, "C2")
 
         For I As Integer = 0 To forecast2.value.Count - 1
             If forecast2.value(I).ID = SelectedForecastGuid Then
