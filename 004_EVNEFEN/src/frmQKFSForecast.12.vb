@@ -196,7 +196,7 @@ Partial Public Class frmQKFSForecast
             DgvForecastResult.Visible = True
 
         Catch ex As Exception
-            Console.WriteLine("Exception: {0}", ex)
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
