@@ -236,7 +236,7 @@ Partial Public Class frmQKSFAcquittal
                     QKFSChildDetail.childAccsChangedDate = Format(row.item("ChildAccsStartDate"), "yyyy-MM-dd")
                 End If
                 ' Any non-blank Disabilities text other than "No" counts as a disability.
-                QKFSChildDetail.childDisability = (Not String.IsNullOrWhiteSpace(row.item("Disabilities")) AndAlso row.item("Disabilities") <> "No")
+                QKFSChildDetail.childDisability = (Not String.IsNullOrWhiteSpace($"{row.item("Disabilities")}") AndAlso $"{row.item("Disabilities")}" <> "No")
                 QKFSChildDetail.childFamilyTaxBenefitA = BoolCheck(row.item("childFamilyTaxBenefitA"))
                 QKFSChildDetail.childFamilyTaxBenefitB = BoolCheck(row.item("childFamilyTaxBenefitB"))
                 ' M, F and B map to 1, 2 and 3. Anything else, including an empty value, maps
