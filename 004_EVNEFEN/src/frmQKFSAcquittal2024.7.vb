@@ -47,11 +47,9 @@ Partial Public Class frmQKFSAcquittal2024
                 ' 13) + 1 = 1. Adding or moving a week number here shifts which column it reports
                 ' under.
                 Case 1, 14, 27, 40
-                    ' "ddd" gives the abbreviated day name for the current culture. The day names
-                    ' below only match where that culture abbreviates to English names. Under
-                    ' another culture every row falls through and the grid is left unfilled.
+                    ' WeekdayAbbreviation gives the English short day name whatever the culture.
                     ' Saturday and Sunday rows never match and are ignored.
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             ' The hours are stored as text formatted with "N2": two decimals, with
@@ -72,7 +70,7 @@ Partial Public Class frmQKFSAcquittal2024
                 ' Slot 2 covers weeks 2, 15, 28 and 41, the second week of each block. The
                 ' remaining cases follow the same pattern up to slot 13.
                 Case 2, 15, 28, 41
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek2Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -87,7 +85,7 @@ Partial Public Class frmQKFSAcquittal2024
                     End Select
 
                 Case 3, 16, 29, 42
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek3Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -102,7 +100,7 @@ Partial Public Class frmQKFSAcquittal2024
                     End Select
 
                 Case 4, 17, 30, 43
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek4Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -117,7 +115,7 @@ Partial Public Class frmQKFSAcquittal2024
                     End Select
 
                 Case 5, 18, 31, 44
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek5Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -132,7 +130,7 @@ Partial Public Class frmQKFSAcquittal2024
                     End Select
 
                 Case 6, 19, 32, 45
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek6Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -147,7 +145,7 @@ Partial Public Class frmQKFSAcquittal2024
                     End Select
 
                 Case 7, 20, 33, 46
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek7Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -162,7 +160,7 @@ Partial Public Class frmQKFSAcquittal2024
                     End Select
 
                 Case 8, 21, 34, 47
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek8Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -177,7 +175,7 @@ Partial Public Class frmQKFSAcquittal2024
                     End Select
 
                 Case 9, 22, 35, 48
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek9Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -192,7 +190,7 @@ Partial Public Class frmQKFSAcquittal2024
                     End Select
 
                 Case 10, 23, 36, 49
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek10Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -207,7 +205,7 @@ Partial Public Class frmQKFSAcquittal2024
                     End Select
 
                 Case 11, 24, 37, 50
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek11Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -222,7 +220,7 @@ Partial Public Class frmQKFSAcquittal2024
                     End Select
 
                 Case 12, 25, 38, 51
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek12Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")
@@ -238,7 +236,7 @@ Partial Public Class frmQKFSAcquittal2024
 
                 ' Slot 13 is the last week of each block, weeks 13, 26, 39 and 52.
                 Case 13, 26, 39, 52
-                    daySelected = Format(drPreSchoolBookedHours("TransDate"), "ddd")
+                    daySelected = WeekdayAbbreviation(drPreSchoolBookedHours("TransDate"))
                     Select Case daySelected
                         Case "Mon"
                             enrolmentHours2024.childEnrolmentWeek13Mon = Format(DecCheck(drPreSchoolBookedHours("SessionHours")), "N2")

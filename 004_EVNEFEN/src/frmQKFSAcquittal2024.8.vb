@@ -59,9 +59,9 @@ Partial Public Class frmQKFSAcquittal2024
 
             Select Case weekNumber
                 Case 1, 14, 27, 40
-                    ' The match relies on the current culture giving the English short day names.
+                    ' WeekdayAbbreviation gives the English short day names whatever the culture.
                     ' Saturday and Sunday fall to Case Else and are not recorded.
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             ' Each slot is assigned, not added to, so a second row for the same
                             ' week and day replaces the first.
@@ -77,7 +77,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 2, 15, 28, 41
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek2Mon = actualHours
                         Case "Tue"
@@ -91,7 +91,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 3, 16, 29, 42
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek3Mon = actualHours
                         Case "Tue"
@@ -105,7 +105,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 4, 17, 30, 43
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek4Mon = actualHours
                         Case "Tue"
@@ -119,7 +119,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 5, 18, 31, 44
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek5Mon = actualHours
                         Case "Tue"
@@ -133,7 +133,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 6, 19, 32, 45
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek6Mon = actualHours
                         Case "Tue"
@@ -147,7 +147,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 7, 20, 33, 46
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek7Mon = actualHours
                         Case "Tue"
@@ -161,7 +161,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 8, 21, 34, 47
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek8Mon = actualHours
                         Case "Tue"
@@ -175,7 +175,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 9, 22, 35, 48
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek9Mon = actualHours
                         Case "Tue"
@@ -189,7 +189,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 10, 23, 36, 49
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek10Mon = actualHours
                         Case "Tue"
@@ -203,7 +203,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 11, 24, 37, 50
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek11Mon = actualHours
                         Case "Tue"
@@ -217,7 +217,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 12, 25, 38, 51
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek12Mon = actualHours
                         Case "Tue"
@@ -231,7 +231,7 @@ Partial Public Class frmQKFSAcquittal2024
                         Case Else
                     End Select
                 Case 13, 26, 39, 52
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             attedancefieldsvalues.childActualHoursWeek13Mon = actualHours
                         Case "Tue"

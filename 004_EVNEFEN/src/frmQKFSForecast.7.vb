@@ -35,10 +35,10 @@ Partial Public Class frmQKFSForecast
             ' = 2. A week of 0 or above 53 matches no case and the row is skipped.
             Select Case weekNumber
                 Case 1, 14, 27, 40
-                    ' The match depends on the current culture giving the English short day names.
+                    ' WeekdayAbbreviation gives the English short day names whatever the culture.
                     ' Saturday and Sunday rows match no case and are dropped, because only Mon–Fri
                     ' slots exist.
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             ' Slots hold formatted text, not numbers: "N2" gives two decimals with
                             ' group separators, so 7.5 hours is stored as "7.50".
@@ -56,7 +56,7 @@ Partial Public Class frmQKFSForecast
                 ' The same weekday in weeks 2, 15, 28 and 41 writes to one slot, so only the last
                 ' of those rows is kept.
                 Case 2, 15, 28, 41
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek2Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -70,7 +70,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 3, 16, 29, 42
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek3Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -84,7 +84,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 4, 17, 30, 43
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek4Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -98,7 +98,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 5, 18, 31, 44
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek5Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -112,7 +112,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 6, 19, 32, 45
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek6Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -126,7 +126,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 7, 20, 33, 46
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek7Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -140,7 +140,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 8, 21, 34, 47
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek8Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -154,7 +154,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 9, 22, 35, 48
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek9Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -168,7 +168,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 10, 23, 36, 49
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek10Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -182,7 +182,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 11, 24, 37, 50
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek11Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -196,7 +196,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 12, 25, 38, 51
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek12Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"
@@ -210,7 +210,7 @@ Partial Public Class frmQKFSForecast
                     End Select
 
                 Case 13, 26, 39, 52
-                    Select Case Format(dr("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(dr("TransDate"))
                         Case "Mon"
                             eh.childEnrolmentWeek13Mon = Format(DecCheck(dr("SessionHours")), "N2")
                         Case "Tue"

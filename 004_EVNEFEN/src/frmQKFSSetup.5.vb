@@ -25,10 +25,9 @@ Partial Public Class frmQKFSSetup
                 ' Mod 13) + 1. For example, weeks 1, 14, 27 and 40 all land in grid week 1, and
                 ' week 29 gives ((29 - 1) Mod 13) + 1 = 3.
                 Case 1, 14, 27, 40 'What day of the week is this row
-                    ' The "ddd" pattern gives the abbreviated day name for the current culture.
-                    ' These cases only match when that culture yields the English names "Mon" to
-                    ' "Fri". Saturday and Sunday rows match no case, so their hours are dropped.
-                    Select Case Format(row("TransDate"), "ddd")
+                    ' WeekdayAbbreviation gives the English names "Mon" to "Fri" whatever the
+                    ' culture. Saturday and Sunday rows match no case, so their hours are dropped.
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             ' The "N2" format stores the hours as text with two decimals and group
                             ' separators, using the current culture. For example, 6.5 becomes
@@ -44,7 +43,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek1Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 2, 15, 28, 41 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek2Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -57,7 +56,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek2Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 3, 16, 29, 42 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek3Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -70,7 +69,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek3Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 4, 17, 30, 43 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek4Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -83,7 +82,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek4Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 5, 18, 31, 44 'What day of the week Is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek5Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -96,7 +95,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek5Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 6, 19, 32, 45 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek6Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -109,7 +108,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek6Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 7, 20, 33, 46 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek7Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -122,7 +121,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek7Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 8, 21, 34, 47 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek8Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -135,7 +134,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek8Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 9, 22, 35, 48 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek9Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -148,7 +147,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek9Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 10, 23, 36, 49 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek10Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -161,7 +160,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek10Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 11, 24, 37, 50 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek11Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -174,7 +173,7 @@ Partial Public Class frmQKFSSetup
                             enroledHours.childEnrolmentWeek11Fri = Format(DecCheck(row("PreSchoolHours")), "N2")
                     End Select
                 Case 12, 25, 38, 51 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek12Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"
@@ -189,7 +188,7 @@ Partial Public Class frmQKFSSetup
                 ' Week 52 gives ((52 - 1) Mod 13) + 1 = 13, so it is the last week that reaches
                 ' the grid.
                 Case 13, 26, 39, 52 'What day of the week is this row
-                    Select Case Format(row("TransDate"), "ddd")
+                    Select Case WeekdayAbbreviation(row("TransDate"))
                         Case "Mon"
                             enroledHours.childEnrolmentWeek13Mon = Format(DecCheck(row("PreSchoolHours")), "N2")
                         Case "Tue"

@@ -27,10 +27,9 @@ Partial Public Class frmQKSFAcquittal
             ' earlier one. Week 0 and weeks above 53 match no case and are skipped.
             Select Case week
                 Case 01, 14, 27, 40
-                    ' The "ddd" abbreviation follows the current culture, so the Mon to Fri labels
-                    ' below match only under an English culture. Under any other culture no day in
-                    ' the week is filled. Saturday and Sunday rows match no case and are ignored.
-                    day = Format(row("TransDate"), "ddd")
+                    ' WeekdayAbbreviation gives the English Mon to Fri labels below whatever the
+                    ' culture. Saturday and Sunday rows match no case and are ignored.
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             ' N2 rounds to two decimals before CDec turns the text back into a
@@ -49,7 +48,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek1Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 02, 15, 28, 41
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek2Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -63,7 +62,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek2Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 03, 16, 29, 42
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek3Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -77,7 +76,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek3Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 04, 17, 30, 43
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek4Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -91,7 +90,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek4Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 05, 18, 31, 44
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek5Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -105,7 +104,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek5Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 06, 19, 32, 45
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek6Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -119,7 +118,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek6Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 07, 20, 33, 46
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek7Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -133,7 +132,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek7Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 08, 21, 34, 47
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek8Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -147,7 +146,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek8Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 09, 22, 35, 48
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek9Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -161,7 +160,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek9Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 10, 23, 36, 49
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek10Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -175,7 +174,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek10Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 11, 24, 37, 50
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek11Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -189,7 +188,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek11Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 12, 25, 38, 51
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek12Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
@@ -203,7 +202,7 @@ Partial Public Class frmQKSFAcquittal
                             objactualHours.childActualHoursWeek12Fri = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
                     End Select
                 Case 13, 26, 39, 52
-                    day = Format(row("TransDate"), "ddd")
+                    day = WeekdayAbbreviation(row("TransDate"))
                     Select Case day
                         Case "Mon"
                             objactualHours.childActualHoursWeek13Mon = CDec(Format(DecCheck(row("AttendedHours")), "N2"))
