@@ -150,10 +150,9 @@ Public Class frmECECContactDetails
                 oDR("EmailAddress") = oDataRow("EmailAddress")
             End If
 
-            ' The "ddd" abbreviations come from the current culture, so these cases match only
-            ' under an English culture. A second transaction for the same child and day overwrites
-            ' the first.
-            Select Case Format(oDataRow("TransDate"), "ddd")
+            ' WeekdayAbbreviation gives the English names whatever the culture. A second
+            ' transaction for the same child and day overwrites the first.
+            Select Case WeekdayAbbreviation(oDataRow("TransDate"))
                 Case "Mon"
                     oDR("Mon") = oDataRow("TimeIn") & " - " & oDataRow("TimeOut")
                 Case "Tue"

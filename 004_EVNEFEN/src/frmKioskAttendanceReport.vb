@@ -168,10 +168,9 @@ Public Class frmKioskAttendanceReport
                 row("ChildGuid") = r("ChildGuid")
 
                 Dim currentDayDateTime As DateTime = DirectCast(r("AttendanceDate"), DateTime)
-                ' Column names such as "<day>InTime" come from the current culture's short day
-                ' name, so they match the dataset columns only under a culture with matching
-                ' abbreviations.
-                Dim currentDate As String = currentDayDateTime.ToString("ddd")
+                ' Column names such as "<day>InTime" come from the English short day name,
+                ' whatever the culture.
+                Dim currentDate As String = WeekdayAbbreviation(currentDayDateTime)
 
                 Dim isAbsent As Boolean = BoolCheck(r("Absent"))
                 Dim kioskAtendanceStatus As String = $"{row("KioskAttendanceStatus")}"
@@ -291,7 +290,7 @@ Public Class frmKioskAttendanceReport
     Private Sub FillNotBookedColumns(row As DataRow, mondayDateForWeek As DateTime)
         ' Offsets 0 to 4 cover Monday to Friday of the week, which matches the weekend skip above.
         For i As Integer = 0 To 4
-            Dim currentDay As String = mondayDateForWeek.AddDays(i).ToString("ddd")
+            Dim currentDay As String = WeekdayAbbreviation(mondayDateForWeek.AddDays(i))
 
             If String.IsNullOrEmpty($"{row($"{currentDay}InTime")}") Then
                 row($"{currentDay}InImage") = GetNotBookedImage()
