@@ -124,6 +124,26 @@ Public Class JobsFamiliesTests
         End Using
     End Sub
 
+    ' A save asked for on closing that fails validation keeps the screen open with the edit.
+    <Fact>
+    Public Sub J10_AChildsEditThatFailsValidationOnClosingIsKeptOnScreen()
+        NewCentre("j10v")
+        AddFamily(FamilyGuid, "Nguyen", "Anh")
+        Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, DOB, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Minh', 'Nguyen', '2021-05-01', 1)")
+        Dim declining = False
+        Using form As New frmChildren(), modal As New ModalHandler(Sub(f) If declining Then f.Close() Else AnswerYes(f))
+            form.Show()
+            gblChildGuid = New Guid(ChildGuid)
+            form.SyncWithChildID()
+            form.txtDOB.Text = "31/02/2021"
+            form.Close()
+            Assert.False(form.IsDisposed)
+            Assert.Equal("31/02/2021", form.txtDOB.Text)
+            declining = True
+            form.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub TheBondScreenOpensOnTheChildAndItsRegisterShowsTheBond()
         NewCentre("bonds")
