@@ -283,6 +283,8 @@ Public Class JobsCcsTests
             form.cmbPaymentType.SelectedItem = "IHC-Inclusion Support"
             form.cmbServiceProvision.SelectedItem = "Non Face-to-Face"
             form.btnSend.PerformClick()
+            ' A second click while the claim is on its way sends no second claim.
+            form.btnSend.PerformClick()
             Assert.True(WaitFor(Function() shown.Any()))
         End Using
         Assert.EndsWith(": Claim Uploaded", shown.Single())
@@ -296,6 +298,7 @@ Public Class JobsCcsTests
             query.butSynchronizeWithFaHSCIA.PerformClick()
             Assert.True(WaitFor(Function() shown.Any()))
             Assert.EndsWith(": Claims Synchronized", shown.Single())
+            Assert.Equal(1, query.dgvISSClaims.Rows.Count)
             Assert.Equal({claimId, "005:00"}, {"ISCaseClaimID", "HoursClaimed"}.Select(Function(c) $"{query.dgvISSClaims.Rows(0).Cells(c).FormattedValue}"))
         End Using
         Assert.Equal(claimId, CStr(Scalar("Select ISCaseClaimID From ISCaseClaim")))
