@@ -402,6 +402,35 @@ Public Class JobsAccountsTests
         Assert.Equal(0D, Owing())
     End Sub
 
+    ' One EzyPay payment of the Smiths, for Bella (60) and Tom (40): its refund asks back both.
+    <Fact>
+    Public Sub J35_TheRefundOfAPaymentForTwoChildrenAsksBackWhatEachWasPaid()
+        NewCentre("refund")
+        Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'",
+                "INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', 'm-refund')",
+                $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES (UUID(), '{FamilyGuid}', 'Tom', 'Smith', 1)",
+                $"INSERT INTO EziDebitTransactions (EziDebitTransactionsGuid, ChildGuid, FamilyGuid, KMStatus, KMReceiptId, UploadedDate, UploadedAmount, EziKmReference, GatewayType)
+                    SELECT UUID(), ChildrenGuid, FamilyGuid, 'paid', '1', CURDATE(), IF(FirstName = 'Bella', 60, 40), 'REF-1', 'ezypay' FROM Children WHERE FamilyGuid = '{FamilyGuid}'")
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        RegisterGateways()
+        Dim asked As String() = Nothing
+        Using form As New frmEziDebitPayments()
+            form.Show()
+            WaitWhileWorking(Function() form.grdPayments.DataSource IsNot Nothing)
+            form.btnFilterAllPayments.PerformClick()
+            form.grdPayments.MoveToRowIndex(0)
+            Using modal As New ModalHandler(Sub(f)
+                                                Dim refund = TryCast(f, frmGatewayRefundPaymentDialog)
+                                                If refund IsNot Nothing Then asked = refund.lstRefundItems.Items.Cast(Of String)().ToArray() Else Messages.Add(MessageText(f))
+                                                f.Close()
+                                            End Sub)
+                form.btnRefundPayment.PerformClick()
+            End Using
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal({" - Smith, Bella: $ 60.00", " - Smith, Tom: $ 40.00"}, asked.OrderBy(Function(s) s))
+    End Sub
+
     <Fact>
     Public Sub J24_APaidEziDebitPaymentOfTheChosenUploadDayIsSetBackToPending()
         NewCentre("j24")
