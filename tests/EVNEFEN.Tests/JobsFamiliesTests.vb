@@ -409,4 +409,21 @@ Public Class JobsFamiliesTests
         End Using
         Assert.Equal("1|1", Scalar($"Select concat_ws('|', f.Visible, c.Visible) From Families f Join Children c On c.FamilyGuid = f.FamilyGuid Where f.FamilyGuid = '{FamilyGuid}'"))
     End Sub
+
+    <Fact>
+    Public Sub EmptyingTheFamilyBinAfterARestoreKeepsTheRestoredFamily()
+        NewCentre("binrestore")
+        Execute(gblConnectionString, $"INSERT INTO Families (FamilyGuid, GuardiansSurname, GuardiansFirstName, Visible) VALUES ('{FamilyGuid}', 'Tran', 'Van', 0)")
+        Using form As New frmGlobalRestoreFamilies(), modal As New ModalHandler(AddressOf AnswerYes)
+            form.Show()
+            form.GridEX1.GetRow(0).Cells("Selected").Value = True
+            form.butRestore.PerformClick()
+            ' The restored family is still ticked when the bin is emptied.
+            form.butEmptyRecycleBin.PerformClick()
+            Dim confirm = Application.OpenForms.OfType(Of frmEmptyBinConfirmation)().Single()
+            confirm.txtAnswer.Text = "remove"
+            confirm.butConfirm.PerformClick()
+        End Using
+        Assert.True(CBool(Scalar($"Select Visible From Families Where FamilyGuid = '{FamilyGuid}'")))
+    End Sub
 End Class
