@@ -175,7 +175,8 @@ Public Class JobsAccountsTests
             End Using
             Assert.Equal(100D, Owing())
 
-            ' A sick day surcharge of 30 on the Tuesday, then taken off.
+            ' A sick day surcharge of 30 on the Tuesday, then taken off, by a user named O'Neill.
+            clsCentreDetails.KMLoginLastName = "O'Neill"
             Using form As New frmGlobalSurchargesCCS()
                 form.Show()
                 form.txtWeekNo.Text = Week
