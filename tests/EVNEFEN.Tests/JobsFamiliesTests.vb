@@ -88,6 +88,28 @@ Public Class JobsFamiliesTests
         End Using
     End Sub
 
+    ' A family paid up but charged last week stays: deleting it is refused while it has
+    ' transactions within the last three months.
+    <Fact>
+    Public Sub J09_AFamilyChargedLastWeekIsNotDeleted()
+        NewCentre("j09recent")
+        AddFamily(FamilyGuid, "Tran", "Van")
+        Dim lastWeek = Today.AddDays(-7).ToString("yyyy-MM-dd")
+        Execute(gblConnectionString, $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Minh', 'Tran', 1)",
+                $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, TransDate, EntryType, Amount, FeeGenerated) VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '{lastWeek}', 2, 95, 1), ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '{lastWeek}', 1, 95, 0)")
+        Dim messages As New List(Of String)
+        Using form As New frmParent(), modal As New ModalHandler(Sub(f)
+                                                                     messages.Add(f.Text & ": " & MessageText(f))
+                                                                     AnswerYes(f)
+                                                                 End Sub)
+            form.Show()
+            form.DataGridView1.CurrentCell = form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) $"{r.Cells(0).Value}" = "Tran Van").Cells(0)
+            form.btnDelete.PerformClick()
+        End Using
+        Assert.Contains("Unable to Delete: Transactions on file within last 3 months", messages)
+        Assert.NotEqual(0, CInt(Scalar($"Select Visible From Families Where FamilyGuid = '{FamilyGuid}'")))
+    End Sub
+
     <Fact>
     Public Sub J10_AChildIsAddedOnTheOpeningRowAndItsImmunisationIsSaved()
         NewCentre("j10")
