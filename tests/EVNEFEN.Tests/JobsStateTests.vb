@@ -215,6 +215,30 @@ Public Class JobsStateTests
         Assert.Empty(Messages)
     End Sub
 
+    ' Mia already has $40 of each of two other funding types in week 2641, so free kindy gives her
+    ' only the $80 left of the $160 due, not the weekly $100.
+    <Fact>
+    Public Sub J37_StateFundingLeavesRoomForEveryOtherFundingTypeOfTheWeek()
+        NewCentre("fundingcap")
+        CheckClassificationDefaults(TypeOfClassification.StateFunding)
+        Dim freeKindy = $"{Value("SELECT ClassificationsGuid FROM Classifications WHERE Code = 'QKFS-Free'")}"
+        Execute(gblConnectionString,
+                $"INSERT INTO StateFundingLists (StateFundingListsGuid, FundingTypeGuid, ChildGuid) VALUES ('{Guid.NewGuid()}', '{freeKindy}', '{ChildGuid}')",
+                $"INSERT INTO AccountSummary (AccountSummaryGuid, ChildGuid, FamilyGuid, YearWeek, WeeklyFee, AmountDue, StateFundingAmount) VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '2641', 160, 160, 80)",
+                $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, EntryGuid, Amount) VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '2641', '2026-10-18', 17, '{Guid.NewGuid()}', 40), ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '2641', '2026-10-18', 17, '{Guid.NewGuid()}', 40)")
+        Using modal = CloseAndKeep(), form As New frmQKSFAllocation()
+            form.Show()
+            form.txtWeekNo.Text = "2641"
+            form.cboFundingType.SelectedValue = freeKindy
+            form.txtFundingAmount.Text = "100"
+            form.butRefreshWeekly.PerformClick()
+            form.cboAllocateMethod.SelectedIndex = 2
+            form.butProcess.PerformClick()
+        End Using
+        Assert.Equal(80D, CDec(Value($"SELECT Amount FROM AccountTransactions WHERE EntryType = 17 AND ChildGuid = '{ChildGuid}' AND EntryGuid = '{freeKindy}'")))
+        Assert.Empty(Messages)
+    End Sub
+
     ' A voucher added for Mia in the NSW vouchers grid (its child column picked, the rest left as
     ' the new row has them) is saved with the $500 a voucher is worth.
     <Fact>
