@@ -259,10 +259,6 @@ Public Class frmECECContactDetails
                 End If
 
                 oWB.SaveAs(RootPath & FilePath & FileName)
-            Catch ex As Runtime.InteropServices.COMException
-                Throw
-            Catch ex As Exception
-                Throw
             Finally
                 ' This cleanup has its own Try so that a failure while closing Excel does not
                 ' reach the outer handler.

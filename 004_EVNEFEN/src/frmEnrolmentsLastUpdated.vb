@@ -64,11 +64,6 @@ Public Class frmEnrolmentsLastUpdated
         Else
             NoDateFilter = " Not EnrolmentLastUpdated IS Null and"
         End If
-        NewFilter = RTrim(ActiveFilter & DateFilter & NoDateFilter)
-        'get rid of extra AND at the end
-        If Len(NewFilter) > 3 Then
-            NewFilter = Mid(NewFilter, 1, Len(NewFilter) - 4)
-        End If
         butRefresh_Click(sender, e)
 
     End Sub

@@ -208,19 +208,6 @@ Public Class frmGlobalBookingsUpdate2
             System.Windows.Forms.Application.DoEvents()
             If GridChildrenRow.Selected Then
                 ChildID = GridChildrenRow.Cells("ChildID").Value
-                If CInt(NumCheck(gblDBConnector.GetSQLValue(" Select Count(ID) as NoOfGenerateFess From Transactions Where ChildID = " & ChildID & "  and YearWeek = '" & strFromWeekStart & "' and FeeGenerated = -1 "))) > 0 Then GoTo NextChild
-
-                'Delete Transactions not yet generated
-                strSQL = "Delete From Transactions Where ChildID = " & ChildID & "  and YearWeek Between @FromWeek and @ToWeek and FeeGenerated = 0 and EntryType = " & EntryTypes.Fees
-                Dim cnSQL As New MySqlConnection(gblConnectionString)
-                cnSQL.Open()
-                Dim mCMD As New MySqlCommand(strSQL, cnSQL)
-                mCMD.Parameters.AddWithValue("@FromWeek", strFromWeekStart)
-                mCMD.Parameters.AddWithValue("@ToWeek", strFromWeekEnd)
-                mCMD.ExecuteNonQuery()
-                mCMD.Dispose()
-                cnSQL.Dispose()
-
                 ' Inner joins drop any booking whose child, family or session row is missing, so
                 ' such days produce no transaction.
                 Dim dtChildTemplate As DataTable = gblDBConnector.GetDataTable("Select b.*, 
@@ -236,9 +223,19 @@ Public Class frmGlobalBookingsUpdate2
 
                 System.Windows.Forms.Application.DoEvents()
                 ' Only the From week is checked for generated fees (FeeGenerated = -1). If that
-                ' week has any, the child is skipped for the whole range, and the delete above
+                ' week has any, the child is skipped for the whole range, and the delete below
                 ' does not run.
                 If CInt(NumCheck(gblDBConnector.GetSQLValue(" Select Count(ID) as NoOfGenerateFess From Transactions Where ChildID = " & ChildID & "  and YearWeek = '" & strProcessingWeek & "' and FeeGenerated = -1 "))) <= 0 Then
+                    'Delete Transactions not yet generated
+                    strSQL = "Delete From Transactions Where ChildID = " & ChildID & "  and YearWeek Between @FromWeek and @ToWeek and FeeGenerated = 0 and EntryType = " & EntryTypes.Fees
+                    Dim cnSQL As New MySqlConnection(gblConnectionString)
+                    cnSQL.Open()
+                    Dim mCMD As New MySqlCommand(strSQL, cnSQL)
+                    mCMD.Parameters.AddWithValue("@FromWeek", strFromWeekStart)
+                    mCMD.Parameters.AddWithValue("@ToWeek", strFromWeekEnd)
+                    mCMD.ExecuteNonQuery()
+                    mCMD.Dispose()
+                    cnSQL.Dispose()
                     'Generate Fees
                     Using cn As MySqlConnection = New MySqlConnection(gblConnectionString)
                         Using ds As DataSet = New DataSet

@@ -10,19 +10,9 @@ Public Class frmISSViewer
         ' Set after the fill, so the first approved case becomes the current row read below.
         BindingSourceCaseID.Filter = "Status = 'Approved' " 'Show only approved cases
 
-        ' CurrentRow is Nothing when no approved case exists, and the Catch then empties both
+        ' CurrentRow is Nothing when no approved case exists, and FilterCaseDetails then empties both
         ' detail grids rather than showing rows for every case.
-        Try
-            Dim CaseID As String = dgvCaseDetails.CurrentRow.Cells("ISCaseID").Value
-            Dim EnrolmentID As String = dgvCaseDetails.CurrentRow.Cells("EnrolmentID").Value
-
-            ISCaseDaysViewerBindingSource.Filter = "ISCaseID = '" & CaseID & "' and FACSIAEnrolmentID = '" & EnrolmentID & "'" 'Show cases based on CaseID and FACSIA Enrolment ID from dgvCases
-            ISCasePaymentTypeViewerBindingSource.Filter = "ISCaseID = '" & CaseID & "' and FACSIAEnrolmentID = '" & EnrolmentID & "'" 'Show cases based on CaseID and FACSIA Enrolment ID from dgvCases
-
-        Catch ex As Exception
-            ISCaseDaysViewerBindingSource.Filter = "1 = 0"
-            ISCasePaymentTypeViewerBindingSource.Filter = "1 = 0"
-        End Try
+        FilterCaseDetails()
 
         'Format datagridview
         dgvCaseHours.Width = 350

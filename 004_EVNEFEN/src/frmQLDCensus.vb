@@ -445,10 +445,6 @@ Public Class frmQLDCensus
                         System.IO.File.Delete(XMLDBLocation & sDirectory & sFilename)
                     End If
                     objWorkBook.SaveAs(XMLDBLocation & sDirectory & sFilename)
-                Catch cex As System.Runtime.InteropServices.COMException
-                    Throw
-                Catch ex As Exception
-                    Throw
                 Finally
                     ' Runs whether or not the save worked, so Excel is closed and quit either way.
                     ' Dropping the references and forcing collection lets the Excel process end
