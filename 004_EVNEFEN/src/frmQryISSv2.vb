@@ -26,8 +26,9 @@ Public Class frmQryISSv2
 
         dgvISSClaims.DataSource = Nothing
 
-        ' The query runs only while the data set has no ISCaseClaim table; later calls rebind the
-        ' grid to the table already held, whatever yw is passed.
+        ' A new data set drops any table held from an earlier call, so the query runs again for
+        ' the yw passed and the grid binds afresh.
+        dsDisplayISSClaims = New DataSet
         If Not dsDisplayISSClaims.Tables.Contains("ISCaseClaim") Then
 
             dt = gblDBConnector.GetDataTable("select * from ISCaseClaim where YearWeek = '" & EscapeSql(yw) & "'")
@@ -35,7 +36,7 @@ Public Class frmQryISSv2
             dt.TableName = "ISCaseClaim"
 
             dsDisplayISSClaims.Tables.Add(dt)
-            ds.Tables.Add("ISCaseClaim")
+            If Not ds.Tables.Contains("ISCaseClaim") Then ds.Tables.Add("ISCaseClaim")
 
         End If
 
@@ -143,7 +144,7 @@ Public Class frmQryISSv2
         connectIn = gblDBConnector.GetDBConnection()
         Dim da As DbDataAdapter
         da = gblDBConnector.BuildDataAdapter(connectIn, "select * from ISCaseClaim", "ISCaseClaim")
-        da.Update(ds)
+        da.Update(dsDisplayISSClaims)
         MsgBox("Claims Synchronized", MsgBoxStyle.OkOnly, Nothing)
 
         LoadDataFromDatabase(txtYearWeek.Text)
@@ -177,8 +178,6 @@ Public Class frmQryISSv2
                         RemoveISHoursUploadedDate(ISCaseID, YearWeek, ISCaseClaimID)
                     End If
 
-                    LoadDataFromDatabase(txtYearWeek.Text)
-
                 Catch ex As Exception
                     Me.ShowErrorMessage(ex, "Unsuccessful")
 
@@ -186,6 +185,8 @@ Public Class frmQryISSv2
             End If
 
         Next
+
+        LoadDataFromDatabase(txtYearWeek.Text)
 
     End Sub
 
