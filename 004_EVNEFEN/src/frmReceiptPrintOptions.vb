@@ -45,9 +45,11 @@ Public Class frmReceiptPrintOptions
                 Me.Invoke(New MethodInvoker(
                         Sub()
                             ' Formatting through "{0}" turns a DBNull column into an empty string.
-                            txtGuardianEmail.Text = String.Format("{0}", drData("EMail"))
-                            txtPartnerEmail.Text = String.Format("{0}", drData("EMail2"))
-                            chkIncludeEmail2.Checked = BoolCheck(drData("IncludeEmail2"))
+                            If drData IsNot Nothing Then
+                                txtGuardianEmail.Text = String.Format("{0}", drData("EMail"))
+                                txtPartnerEmail.Text = String.Format("{0}", drData("EMail2"))
+                                chkIncludeEmail2.Checked = BoolCheck(drData("IncludeEmail2"))
+                            End If
                             Me.txtEmailSubject.Text = SubjectText
                         End Sub))
             End Sub)
@@ -91,7 +93,7 @@ Public Class frmReceiptPrintOptions
             Await Task.Run(
                 Sub()
                     ' The message is trimmed and has its apostrophes removed before sending.
-                    mReceiptandRefunds.EmailFamilyReceipt("Receipt", ReceiptNoToPrint, SingleFamilyGuid, SubjectText, Trim(Me.txtEmailMessage.Text.Replace("'", "")))
+                    mReceiptandRefunds.EmailFamilyReceipt("Receipt", ReceiptNoToPrint, SingleFamilyGuid, Me.txtEmailSubject.Text, Trim(Me.txtEmailMessage.Text.Replace("'", "")))
                 End Sub)
 
         Catch ex As Exception
@@ -103,7 +105,7 @@ Public Class frmReceiptPrintOptions
         End Try
 
         'Display 'Complete'
-        Me.lblProgressText.Text = "Sent"
+        If emailSucceeded = True Then Me.lblProgressText.Text = "Sent"
         ' Lets the label repaint before the modal message box blocks.
         Application.DoEvents()
 
