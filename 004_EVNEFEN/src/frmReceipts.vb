@@ -171,9 +171,9 @@ Public Class frmReceipts
 				Exit Sub
 			End If
 			Dim Rno As Long = NumCheck(txtStart.Text)
-			' The year-week of the starting receipt alone picks the layout for the whole range. It
-			' is compared as text against "1826".
-			If dbNullCheck(gblDBConnector.GetSQLValue("Select YearWeek From Receipt Where ReceiptNo = " & Rno)) > "1826" And Not clsCentreDetails.CentreType = 3 Then
+			' The year-week of the starting receipt or refund alone picks the layout for the whole
+			' range. It is compared as text against "1826".
+			If dbNullCheck(gblDBConnector.GetSQLValue(If(rdoPay.Checked, "Select YearWeek From Receipt Where ReceiptNo = ", "Select YearWeek From Refunds Where RefundNo = ") & Rno)) > "1826" And Not clsCentreDetails.CentreType = 3 Then
 				If rdoPay.Checked Then
 					PrintAccountReceipts("ReceiptByReceipt", txtStart.Text, txtEnd.Text, cmbStartFamily.Text, cmbEndFamily.Text, "Print")
 				Else
