@@ -168,11 +168,15 @@ Public Class frmRemittancev2
             ccmscon = New MySqlConnection(gblConnectionString)
             Dim enrolsDT As New DataTable
             ccmscon.Open()
-            Using daChild As MySqlDataAdapter = New MySqlDataAdapter("Select EnrolmentId as FaCSIAEnrolmentID," _
-                                                                   & "ChildLastName,ChildFirstName From CCSEnrolments",
-                                                                   ccmscon)
-                daChild.Fill(enrolsDT)
-            End Using
+            Try
+                Using daChild As MySqlDataAdapter = New MySqlDataAdapter("Select EnrolmentId as FaCSIAEnrolmentID," _
+                                                                       & "ChildLastName,ChildFirstName From CCSEnrolments",
+                                                                       ccmscon)
+                    daChild.Fill(enrolsDT)
+                End Using
+            Finally
+                ccmscon.Dispose()
+            End Try
             Dim contactDr As DataRow
 
             ' Nothing here means the download failed, so no report is built.
@@ -270,7 +274,7 @@ Public Class frmRemittancev2
                 rptForm.Show()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, , "Error Building Remittance Advice")
         Finally
             btnRemittanceAdvice.Enabled = True
             lblText.Text = ""
