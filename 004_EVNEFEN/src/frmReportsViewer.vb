@@ -17,11 +17,11 @@ Public Class frmReportsViewer
             ' The designer's Dispose later disposes whatever source is set here, so callers should
             ' not reuse the passed report.
             Me.CrystalReportViewer1.ReportSource = mReportSource
-            MyBase.OnLoad(e)
             Me.StartPosition = FormStartPosition.CenterScreen
         Catch ex As Exception
-            MsgBox("Try Again", , "Temporary Error")
+            MsgBox(ex.Message, , "Temporary Error")
         End Try
+        MyBase.OnLoad(e)
     End Sub
 
 End Class
