@@ -52,8 +52,6 @@ Public Class frmRestoreDeletedSessions
                 .Cells("ClassificationsGUID").Value = row.Item("ClassificationsGUID")
                 .EndEdit()
             End With
-            ' Keeps the form painting while a large bin is loaded row by row.
-            Application.DoEvents()
         Next
 
         GridEX1.Refresh()
