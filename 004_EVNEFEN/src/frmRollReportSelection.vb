@@ -199,13 +199,17 @@ Partial Public Class frmRollReportSelection
         If AutoReportName = "Bookings" Then
             Dim I As Integer
             For I = 0 To lbClassificationType.Items.Count - 1
-                If lbClassificationType.Items(I).ToString = "Booking Report" Then
+                If lbClassificationType.Items(I).ToString = "Bookings - Report" Then
                     lbClassificationType.SetSelected(I, True)
                     Exit For
                 End If
             Next
             ' Builds the bookings panel in auto mode for the requested year and week, instead of
             ' through the selection handler.
+            If mCurrCtrl IsNot Nothing Then
+                Panel1.Controls.Remove(mCurrCtrl)
+                mCurrCtrl.Dispose()
+            End If
             mCurrCtrl = New CtrlBookingsSelection(True, AutoYearWeek)
             Panel1.Controls.Add(mCurrCtrl)
             ' Lets pending layout and paint messages run before Load returns.
@@ -222,6 +226,10 @@ Partial Public Class frmRollReportSelection
                 End If
             Next
             ' Teachers roll opened in auto mode for the requested year and week.
+            If mCurrCtrl IsNot Nothing Then
+                Panel1.Controls.Remove(mCurrCtrl)
+                mCurrCtrl.Dispose()
+            End If
             mCurrCtrl = New CtrlTeachersRollSelection("Teachers Roll", True, AutoYearWeek)
             Panel1.Controls.Add(mCurrCtrl)
             Application.DoEvents()
