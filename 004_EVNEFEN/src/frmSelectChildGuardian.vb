@@ -17,7 +17,7 @@ Public Class frmSelectChildGuardian
     ''' Goes through the child's CRN, so every family linked to a child record with that CRN is
     ''' listed.
     ''' </summary>
-    Private Const FamilyWhereByChildGuid = "Where FamilyGuid in (select FamilyGuid from children where CRN in (select CRN from children where ChildrenGuid = '{0}' And visible = True))"
+    Private Const FamilyWhereByChildGuid = "Where FamilyGuid in (select FamilyGuid from children where IF(CRN Is null, 0, length(CRN)) > 0 And CRN in (select CRN from children where ChildrenGuid = '{0}' And visible = True))"
     ''' <summary>
     ''' LIMIT 1 keeps one name when several visible children share the CRN.
     ''' </summary>
@@ -161,15 +161,17 @@ Public Class frmSelectChildGuardian
     ''' Returns Nothing if the user closes the dialog without choosing a guardian.
     ''' </summary>
     Public Shared Function SelectGuardianByChildCRN(ByVal childCrn As String) As GuardianDetails
-        Dim form As New frmSelectChildGuardian
-        form.ShowDialogByChildCrn(childCrn)
-        Return form.SelectedGuardian
+        Using form As New frmSelectChildGuardian
+            form.ShowDialogByChildCrn(childCrn)
+            Return form.SelectedGuardian
+        End Using
     End Function
 
     Public Shared Function SelectGuardianByChildGuid(ByVal childGuid As String) As GuardianDetails
-        Dim form As New frmSelectChildGuardian
-        form.ShowDialogByChildGuid(childGuid)
-        Return form.SelectedGuardian
+        Using form As New frmSelectChildGuardian
+            form.ShowDialogByChildGuid(childGuid)
+            Return form.SelectedGuardian
+        End Using
     End Function
 
 End Class
