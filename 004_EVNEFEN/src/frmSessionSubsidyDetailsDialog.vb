@@ -139,7 +139,7 @@ Public Class frmSessionSubsidyDetailsDialog
         Dim sessionStartTime As TimeSpan = CCSHelpers.ParseHours($"{dr("startTime")}")
         ' Sessions are matched on both date and start time, so two sessions on one day show their
         ' own entitlements, while sessions sharing both values show a combined list.
-        Dim sessionEntitlements = SelectedReport.SessionOfCares.Where(Function(c) c.Date = sessionDate AndAlso c.StartTime = sessionStartTime).SelectMany(Function(s) s.Entitlements)
+        Dim sessionEntitlements = SelectedReport.SessionOfCares.Where(Function(c) c.Date = sessionDate AndAlso c.StartTime = sessionStartTime AndAlso c.Entitlements IsNot Nothing).SelectMany(Function(s) s.Entitlements)
         Dim dt As New DataTable
         dt.Columns.Add("processedDateTime", GetType(Date))
         dt.Columns.Add("type", GetType(String))
@@ -306,7 +306,7 @@ Public Class frmSessionSubsidyDetailsDialog
             pscd.IsAbsent = scd.AbsenceIndicator
             pscd.HourlyAmountCharged = scd.HourlyAmountCharged
             pscd.HoursInSession = scd.TotalHoursInSession
-            For Each e In scd.Entitlements
+            For Each e In If(scd.Entitlements, Enumerable.Empty(Of VALLANOR.CCS.Client.Entities.SessionSubsidies.SubsidyEntitlement)())
                 Dim pe As New DordaNia.Reports.Entities.ProofOfEntitlements.SessionCareEntitlement
                 pe.Amount = e.Amount
                 pe.ProcessedOn = e.ProcessedDateTime
@@ -338,7 +338,7 @@ Public Class frmSessionSubsidyDetailsDialog
             ' With no subsidies the dialog closes instead of showing empty grids and header.
             If Not subsidies.Any() Then
                 Me.ShowErrorMessage("No session subsidy found. Please try again.", "Unsuccessful")
-                Close()
+                Me.Invoke(New MethodInvoker(Sub() Close()))
                 Return
             End If
             ' Newest submission first, so the report selected by default is the latest one.
