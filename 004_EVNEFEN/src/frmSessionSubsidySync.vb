@@ -22,10 +22,16 @@ Public Class frmSessionSubsidySync
     End Sub
 
     Private Function RunSync() As Task
-        Dim dtFirstDate As Date = clsYearWeekDates.GetMondayDateFromYW(txtStartWeek.Text)
+        Dim startWeekText As String = Nothing
+        Dim endWeekText As String = Nothing
+        Me.Invoke(New MethodInvoker(Sub()
+                                startWeekText = txtStartWeek.Text
+                                endWeekText = txtEndWeek.Text
+                            End Sub))
+        Dim dtFirstDate As Date = clsYearWeekDates.GetMondayDateFromYW(startWeekText)
         ' Ends on the Sunday of the end week so that week is included whole, e.g. Monday 3rd plus
         ' 6 days gives Sunday 9th.
-        Dim dtLastDate As Date = clsYearWeekDates.GetMondayDateFromYW(txtEndWeek.Text).AddDays(6)
+        Dim dtLastDate As Date = clsYearWeekDates.GetMondayDateFromYW(endWeekText).AddDays(6)
 
         Return ReportHelper.Synchronise(AddressOf ReportProgress, dtFirstDate, dtLastDate)
     End Function
