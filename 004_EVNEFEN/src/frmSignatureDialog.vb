@@ -10,8 +10,9 @@ Public Class frmSignatureDialog
             Dim imageBytes = Convert.FromBase64String(base64Image)
             Dim inputStream = New MemoryStream(imageBytes)
 
-            Dim pic As Image = Image.FromStream(inputStream)
-            PictureBox1.Image = ImageUtils.ResizeImage(pic, PictureBox1.Width, PictureBox1.Height)
+            Using pic As Image = Image.FromStream(inputStream)
+                PictureBox1.Image = ImageUtils.ResizeImage(pic, PictureBox1.Width, PictureBox1.Height)
+            End Using
         Catch ex As Exception
             PictureBox1.Image = Nothing
             lblUnavailableImage.Visible = True
