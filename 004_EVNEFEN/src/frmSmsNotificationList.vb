@@ -16,7 +16,7 @@ Public Class frmSmsNotificationList
         ' through it, including from Task.Run. It must be set before LoadFormAsync starts.
 
         txtYearWeek.Text = clsYearWeekDates.GetYWFromDate(Today)
-        dtpByDate.Value = CDate(Today.ToString("dd/MM/yyyy"))
+        dtpByDate.Value = Today
 
         dtpByDate.Visible = False
         cmbClasses.Visible = False
@@ -213,6 +213,10 @@ Public Class frmSmsNotificationList
         End If
 
         If rbByWeek.Checked Then
+            If Not IsNumeric(txtYearWeek.Text) OrElse Not clsYearWeekDates.ValidYearWeek(txtYearWeek.Text) Then
+                MessageBox.Show("Invalid Week Number")
+                Exit Sub
+            End If
             sWhere = $" AccountTransactions.YearWeek = '{txtYearWeek.Text}' "
         End If
 
