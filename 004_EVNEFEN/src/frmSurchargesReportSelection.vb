@@ -254,7 +254,7 @@ Public Class frmSurchargesReportSelection
             If rdoWeek.Checked Then
                 dr.GroupField = "Week " & dr.YearWeek
             ElseIf rdoDate.Checked Then
-                dr.GroupField = "Date " & dr.PayDate.ToString("dd\/MM\/yyyy")
+                dr.GroupField = "Date " & dr.PayDate.ToString("yyyy\/MM\/dd")
             End If
         Next
     End Sub
