@@ -59,6 +59,7 @@ Public Class frmThirdPartyPayments
         If Not String.IsNullOrEmpty($"{cmbChild.SelectedValue}") Then
             SelectedChildGuid = cmbChild.SelectedValue.ToString
         Else
+            SelectedChildGuid = ""
             cmbChild.Text = ""
             cmbThirdParty.Text = ""
             Return
@@ -123,7 +124,7 @@ Public Class frmThirdPartyPayments
 
     Private Sub butInsert_Click(sender As Object, e As EventArgs) Handles butInsert.Click
         ' An unset SelectedChildGuid compares equal to "" in VB, so no row is added.
-        If SelectedChildGuid <> "" Then
+        If SelectedChildGuid <> "" AndAlso dsThirdPartyPayments.Tables.Contains("dtThirdPartyPayments") Then
             Dim DR = dsThirdPartyPayments.Tables("dtThirdPartyPayments").NewRow
             DR.Item("ModifiedOn") = Date.Today
             DR.Item("ModifiedBy") = clsCentreDetails.KMLoginUserID
@@ -142,13 +143,14 @@ Public Class frmThirdPartyPayments
     Private Sub butSave_Click(sender As Object, e As EventArgs) Handles butSave.Click
         ' Reading a deleted row's fields throws, so those rows are skipped; the first invalid row
         ' stops the save before anything is written.
+        If dtThirdPartyPayments Is Nothing Then Exit Sub
         For Each row In dtThirdPartyPayments.Rows
             If Not (row.RowState = DataRowState.Deleted) Then
                 If Trim(row("EntryGuid").ToString) = "" Then
                     MessageBox.Show("Entry Needs a Payment Type", "Payment Not Saved")
                     Exit Sub
                 End If
-                If Trim(row("Amount").ToString) = "" Then
+                If Trim(row("Amount").ToString) = "" OrElse CDec(row("Amount")) <= 0 Then
                     MessageBox.Show("Amount needs to be greater than 0", "Payment Not Saved")
                     Exit Sub
                 End If
@@ -161,8 +163,11 @@ Public Class frmThirdPartyPayments
         Dim daThirdParty = Vars.gblDBConnector.BuildDataAdapter(conn, " Select AccountTransactionsGuid, ID, ModifiedOn, ModifiedBy, CentreGuid, UserName, TransDate, YearWeek, EntryGuid, ChildGuid, FamilyGUID, ThirdPartyGUID, Amount, EntryType from AccountTransactions", "dtThirdPartyPayments")
         ' Sends the pending inserts, updates and deletes of the table mapped as
         ' "dtThirdPartyPayments".
-        daThirdParty.Update(dsThirdPartyPayments)
-        conn.Close()
+        Try
+            daThirdParty.Update(dsThirdPartyPayments)
+        Finally
+            conn.Close()
+        End Try
         ' Marks all rows unchanged so they are not sent again.
         dsThirdPartyPayments.AcceptChanges()
     End Sub
