@@ -147,8 +147,11 @@ Public Class frmTransportBookings
             db = gblDBConnector.GetDBConnection()
 
             sSQL = "Select * from SchoolTransport"
-            gblDBConnector.BuildDataAdapter(db, sSQL, "CurrentBookings").Update(mDataset)
-            db.Close()
+            Try
+                gblDBConnector.BuildDataAdapter(db, sSQL, "CurrentBookings").Update(mDataset)
+            Finally
+                db.Close()
+            End Try
         End If
 
         ' Only reached after Update returns, so a failed save leaves the form dirty.
@@ -283,11 +286,10 @@ Public Class frmTransportBookings
                 dr2("AMThu") = BoolCheck(dr("ThuAM"))
                 dr2("AMFri") = BoolCheck(dr("FriAM"))
                 dr2("ChildID") = NumCheck(dr("ID"))
-                dr2("ChildGuid") = NumCheck(dr("ChildGuid"))
+                dr2("ChildGuid") = dr("ChildrenGuid")
 
-                ' One row holds both sessions only when the AM and PM school IDs match. Because PM
-                ' is an ElseIf, a child with different AM and PM schools gets only the AM row, and
-                ' its PM days are not imported.
+                ' One row holds both sessions only when the AM and PM school IDs match. A child with
+                ' different AM and PM schools gets a separate PM row below.
                 If NumCheck(dr("TransportAMID")) = NumCheck(dr("TransportPMID")) Then
                     dr2("SchoolID") = NumCheck(dr("TransportPMID"))
                     dr2("PMMon") = BoolCheck(dr("MonPM"))
@@ -298,7 +300,8 @@ Public Class frmTransportBookings
                 End If
                 dtBooking.Rows.Add(dr2)
 
-            ElseIf BookedPM = True Then
+            End If
+            If BookedPM = True AndAlso Not (BookedAM = True AndAlso NumCheck(dr("TransportAMID")) = NumCheck(dr("TransportPMID"))) Then
 
                 dr3 = dtBooking.NewRow
 
@@ -309,7 +312,7 @@ Public Class frmTransportBookings
                 dr3("PMThu") = BoolCheck(dr("ThuPM"))
                 dr3("PMFri") = BoolCheck(dr("FriPM"))
                 dr3("ChildID") = NumCheck(dr("ID"))
-                dr3("ChildGuid") = NumCheck(dr("ChildGuid"))
+                dr3("ChildGuid") = dr("ChildrenGuid")
                 dtBooking.Rows.Add(dr3)
 
             End If
@@ -318,8 +321,11 @@ Public Class frmTransportBookings
         db = gblDBConnector.GetDBConnection()
 
         sSql = "Select * from SchoolTransport"
-        gblDBConnector.BuildDataAdapter(db, sSql, "Bookings").Update(dsBooking)
-        db.Close()
+        Try
+            gblDBConnector.BuildDataAdapter(db, sSql, "Bookings").Update(dsBooking)
+        Finally
+            db.Close()
+        End Try
 
     End Sub
 
