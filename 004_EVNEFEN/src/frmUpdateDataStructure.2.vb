@@ -82,7 +82,10 @@ Partial Public Class frmUpdateDataStructure
       Dim table As New DataTable
       table.Load(reader)
       lngExistingRecords = table.Rows.Count
+      reader.Close()
     Catch ex As Exception
+    Finally
+      con.Dispose()
     End Try
 
     '#####################################################################################################################
