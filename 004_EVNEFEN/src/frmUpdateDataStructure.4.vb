@@ -125,7 +125,7 @@ Partial Public Class frmUpdateDataStructure
         If gblTempDBVersion < IS_SCHOOLAGE_FLAG_DB_VERSION Then
             txtUpdateMessage.Text += vbCrLf & "Updating Default School Age"
             UpdateDefaultSchoolAge()
-            restartRequired = False
+            restartRequired = True
         End If
 
         If gblTempDBVersion < INCLUDE_SIGNATURES_MIN_DB_VERSION Then
