@@ -117,7 +117,7 @@ Public Class frmUserAllocation
                 Dim dr_Finduser As DataRow()
                 '----Get DataRow ByCCMSPersonnelID
                 dr_Finduser = dt_CCMSUsers.Select("CCMSPersonnelId='" & CCMSUser.CCMSPersonnelId & "'")
-                If dr_Finduser.Length = 0 Then
+                If dr_Finduser.Length = 0 AndAlso Trim(CCMSUser.SPPersonnelId) <> "" Then
                     dr_Finduser = dt_CCMSUsers.Select("SPPersonnelId='" & CCMSUser.SPPersonnelId & "'")
                 End If
 
@@ -218,7 +218,11 @@ Public Class frmUserAllocation
 
     Private Sub butSave_Click(sender As Object, e As EventArgs) Handles butSave.Click
         '--- Save the user allocations from the dataset.
-        SaveToDB()
+        Try
+            SaveToDB()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub cmbTypeOfCare_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTypeOfCare.SelectedIndexChanged
