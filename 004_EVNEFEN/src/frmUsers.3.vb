@@ -281,9 +281,12 @@ Partial Public Class frmUsers
             Dim dr As MySql.Data.MySqlClient.MySqlDataReader = gblDBConnector.GetDataReader("Select  *  From UserDetails Where UCase(Login)  =  '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(UCase(sLogin)) & "' and UCase(Password1) = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(UCase(sPassword)) & "'", oConn)
             While dr.Read = True
                 MsgBox("Username and Password Already In Use", vbInformation, "Select a Different Login")
+                dr.Close()
+                oConn.Close()
                 Exit Sub
             End While
             dr.Close()
+            oConn.Close()
         End If
 
         Dim da As MySql.Data.MySqlClient.MySqlDataAdapter = gblDBConnector.GetDataAdapter
@@ -294,6 +297,7 @@ Partial Public Class frmUsers
             myDBAdapter.Update(ds)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
@@ -497,7 +501,7 @@ Partial Public Class frmUsers
                         Return False
                     End If
 
-                    If txtPhoneNumber.ToString.Length = 0 Then
+                    If txtPhoneNumber.Text.Length = 0 Then
                         txtPhoneNumber.BackColor = ErrorColour()
                         txtPhoneNumber.Focus()
                         Return False
