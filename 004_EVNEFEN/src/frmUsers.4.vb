@@ -226,7 +226,7 @@ Partial Public Class frmUsers
                         If Not _Centre.SPPersonnelId Is Nothing Then
                             dr1.Item("AuthorisedPersonId") = _Centre.SPPersonnelId
                         Else
-                            Dim AuthPersonnelId As String = serviceName & "_" & _Centre.FirstName & UCase(Mid(_Centre.FirstName, 1, 1))
+                            Dim AuthPersonnelId As String = serviceName & "_" & _Centre.FirstName & UCase(Mid(_Centre.LastName, 1, 1))
 
                             If AuthPersonnelId.Length > 16 Then
                                 AuthPersonnelId = AuthPersonnelId.Substring(0, 16)
@@ -332,6 +332,7 @@ Partial Public Class frmUsers
                                         DuplicateRecord = True
                                         counter = counter + 1
                                     Loop
+                                    dr3.Close()
 
                                     If DuplicateRecord = True Then
                                         firstNamelen = firstNamelen & counter.ToString
@@ -384,7 +385,7 @@ NextRecord:
                 Dim getID As Object = getDataTable.Rows(0).Item("ID")
                 Dim getSName As Object = getDataTable.Rows(0).Item("Surname")
                 Dim getFname As Object = getDataTable.Rows(0).Item("Firstname")
-                Vars.gblDBConnector.ExecuteNonQuery("Update Approvals_Users Set KMUserID = " & getID & " Where Lastname = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(Convert.ToString(getSName)) & "'")
+                Vars.gblDBConnector.ExecuteNonQuery("Update Approvals_Users Set KMUserID = " & getID & " Where Lastname = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(Convert.ToString(getSName)) & "' and FirstName = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(Convert.ToString(getFname)) & "'")
             End If
         Next
 
@@ -466,7 +467,7 @@ NextRecord:
                 End Try
 
                 Try
-                    Vars.gblDBConnector.ExecuteNonQuery("Delete From Approvals_Users Where Surname = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(strLastname) & "' and FirstName = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(strFirstName) & "'")
+                    Vars.gblDBConnector.ExecuteNonQuery("Delete From Approvals_Users Where Lastname = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(strLastname) & "' and FirstName = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(strFirstName) & "'")
                 Catch ex As Exception    'Could not delete user = not a user record
                 End Try
             Else
