@@ -292,7 +292,7 @@ Partial Public Class frmUsersDetail
         Else
           Dim serviceRole As New PersonnelRole() With {.Type = roleType, .Action = action, .StartDate = startDate, .EndDate = endDate}
           If "03" = action Then
-            serviceRole.EndDate = DateTimeUtils.Max({serviceRole.EndDate, serviceRole.StartDate, DateTime.Today.AddDays(1)})
+            serviceRole.EndDate = DateTimeUtils.Max({If(serviceRole.EndDate = DateTime.MaxValue, DateTime.MinValue, serviceRole.EndDate), serviceRole.StartDate, DateTime.Today.AddDays(1)})
           End If
           serviceRoles.Add(serviceRole)
         End If
@@ -372,6 +372,7 @@ Partial Public Class frmUsersDetail
 
     Dim serviceRoles As New List(Of PersonnelRole)
     Dim providerRoles As New List(Of PersonnelRole)
+    gdUserRoles.UpdateData()
     Dim rolesChanges As DataTable = GetDataTableChanges(gdUserRoles.DataSource)
 
     ' Process and pull personnel roles
