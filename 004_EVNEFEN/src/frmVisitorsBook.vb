@@ -62,6 +62,7 @@ Public Class frmVisitorsBook
             If dsVisitors.Tables.Contains("Visitors") Then dsVisitors.Tables.Remove("Visitors")
             dsVisitors.Tables.Add(dataTableOfVisitors)
         Catch ex As Exception
+            MsgBox("Unable to refresh visitors: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 End Class
