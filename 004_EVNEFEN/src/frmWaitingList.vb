@@ -96,6 +96,8 @@ Public Class frmWaitingList
             'Bind datagrid to the dataset, using the Children table, within the DropDownChildren drop down.
             GridEX1.DropDowns("DropDownChildren").SetDataBinding(ds, dtChildren.TableName)
             GridEX1.DropDowns("DropDownChildren").AutoSizeColumns()
+            GridEX2.DropDowns("DropDownChildren").SetDataBinding(ds, dtChildren.TableName)
+            GridEX2.DropDowns("DropDownChildren").AutoSizeColumns()
         End If
 
 
