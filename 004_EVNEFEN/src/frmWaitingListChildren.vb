@@ -159,8 +159,10 @@ Public Class frmWaitingListChildren
                         dr("ChildGender") = "M"
                     ElseIf rdoNonBinary.Checked = True Then
                         dr("ChildGender") = "B"
-                    Else
+                    ElseIf rdoFemale.Checked = True Then
                         dr("ChildGender") = "F"
+                    Else
+                        dr("ChildGender") = "N"
                     End If
 
                     dr("WaitingListComments") = txtWaitingListComments.Text
@@ -400,7 +402,7 @@ Public Class frmWaitingListChildren
             ' restored by value once the new list is bound.
             Dim fc As Boolean = formChanged
             If cmbFamily.SelectedIndex > 0 Then
-                ss = Str(cmbFamily.SelectedValue)
+                ss = cmbFamily.SelectedValue.ToString()
             End If
             LoadFamilyDropDown()
 
@@ -409,7 +411,7 @@ Public Class frmWaitingListChildren
 
             formChanged = fc
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -423,7 +425,7 @@ Public Class frmWaitingListChildren
                                                                        Order By c.ChildLastName,c.ChildFirstName ")
         ' This reports only the first flagged child, clears its flag and stops. Any others are
         ' left for later clicks.
-        For Each dr In dt.Rows
+        For Each dr As DataRow In dt.Rows
             If dr("ExistingChild") = True Then
                 MessageBox.Show(dr("ChildLastName") & " " & dr("ChildFirstName"), "Found")
                 gblDBConnector.ExecuteNonQuery(String.Format("Update WaitingListDays Set ExistingChild = False where ChildGuid = '{0}'", MySqlHelper.EscapeString(dr("WaitingListPendingChildrenGuid").ToString())))
