@@ -22,6 +22,7 @@ Partial Public Class frmWaitingListEntry
     Private dtNewPriority As DataRow
     Private UserOption As String
     Private WasCalledFrom As String
+    Private ChildDetailsSaved As Boolean
 
     ''' <summary>
     ''' Sets the caller and action before the combos load, because LoadChildrenCombo picks its query
@@ -117,7 +118,11 @@ Partial Public Class frmWaitingListEntry
         Frm.Panel4.Enabled = Frm.ValidateChildDetails
         Frm.LoadDaysForSelectedChild()
 
-        Return Frm.ShowDialog()
+        Try
+            Return Frm.ShowDialog()
+        Finally
+            Frm.Dispose()
+        End Try
     End Function
 
     Private Sub frmWaitingListEntry_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -143,7 +148,7 @@ Partial Public Class frmWaitingListEntry
             End If
 
             If UserOption = "Modify" Then
-                SQL = "Select   WaitingListPendingChildren.ChildLastName, 
+                SQL = "Select Distinct  WaitingListPendingChildren.ChildLastName, 
                                               WaitingListPendingChildren.ChildFirstName, 
                                               WaitingListPendingChildren.WaitingListPendingChildrenGuid as ChildrenGUID, 
                                               concat_ws(' ',ChildLastName,ChildFirstName) AS ChildsName
@@ -334,6 +339,9 @@ Partial Public Class frmWaitingListEntry
 
     Private Sub butSave_Click(sender As Object, e As EventArgs) Handles butSave.Click
         SaveChildDetails()
+        If Not ChildDetailsSaved Then
+            Exit Sub
+        End If
 
         If IsNothing(dtWaitingListDays) Then
             Exit Sub
@@ -532,6 +540,7 @@ Partial Public Class frmWaitingListEntry
     ''' Each failed check shows a message and leaves the database untouched.
     ''' </summary>
     Private Sub SaveChildDetails()
+        ChildDetailsSaved = False
         If UserOption = "Add" Then
             If Not String.IsNullOrEmpty(cmbChild.SelectedValue) Then
                 SelectedChildGuid = cmbChild.SelectedValue.ToString
@@ -598,6 +607,7 @@ Partial Public Class frmWaitingListEntry
 
 
         SelectedChildGuid = cmbChild.SelectedValue
+        ChildDetailsSaved = True
         Panel4.Enabled = True
         grdDaysRequired.Enabled = True
 
