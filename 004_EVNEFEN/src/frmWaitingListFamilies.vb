@@ -129,10 +129,10 @@ Public Class frmWaitingListFamilies
                     dr("ParentDOB") = System.DBNull.Value
                 End If
 
+                dr("ParentName") = txtParentSurname.Text & " " & txtParentFirstname.Text
                 ' Once the slot has a GUID it becomes a real family, so a fresh blank slot goes
                 ' back to index 0. Without it, Add New would select an existing family.
                 If String.IsNullOrEmpty($"{dr("WaitingListPendingFamiliesGuid")}") Then
-                    dr("ParentName") = txtParentFirstname.Text & " " & txtParentSurname.Text
                     dr("WaitingListPendingFamiliesGuid") = Guid.NewGuid.ToString
                     Dim newRow = dt.NewRow
                     newRow("WaitingListPendingFamiliesGuid") = System.DBNull.Value
@@ -259,6 +259,9 @@ Public Class frmWaitingListFamilies
     End Sub
 
     Private Sub btnAddNew_Click(sender As Object, e As EventArgs) Handles btnAddNew.Click
+        CancelRow = -1
+        SaveRecord(True, 0)
+        If CancelRow >= 0 Then Exit Sub
         ' Row 0 is always the blank add-new slot.
         dgParents.CurrentRow.Selected = False
         dgParents.Rows(0).Selected = True
