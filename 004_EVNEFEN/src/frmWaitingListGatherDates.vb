@@ -132,7 +132,12 @@ Public Class frmWaitingListGatherDates
             'assign entered values to variables
             mstrDateApplied = Trim(txtDateApplied.Text)
             mstrDateRequired = Trim(txtDateRequired.Text)
-            mlngPriority = CType(cmbPriority.SelectedValue, Long)
+            Dim blnNoPriority As Boolean = IsDBNull(cmbPriority.SelectedValue) OrElse cmbPriority.SelectedValue Is Nothing
+            If blnNoPriority Then
+                mlngPriority = 0
+            Else
+                mlngPriority = CType(cmbPriority.SelectedValue, Long)
+            End If
 
             'check we have a decent applied date
             If Len(mstrDateApplied) = 0 Then
@@ -154,7 +159,7 @@ Public Class frmWaitingListGatherDates
 
             If strError.Length = 0 Then
 
-                Dim strSQL As String = "UPDATE Children SET WaitListDateApplied = " & FormatDateForDBEntry(mstrDateApplied) & ", WaitListDateRequired = " & FormatDateForDBEntry(mstrDateRequired) & ", WaitListPriority = " & mlngPriority & " WHERE ID = " & mlngChildID
+                Dim strSQL As String = "UPDATE Children SET WaitListDateApplied = " & FormatDateForDBEntry(mstrDateApplied) & ", WaitListDateRequired = " & FormatDateForDBEntry(mstrDateRequired) & ", WaitListPriority = " & IIf(blnNoPriority, "NULL", CStr(mlngPriority)) & " WHERE ID = " & mlngChildID
 
                 Vars.gblDBConnector.ExecuteNonQuery(strSQL)
 
