@@ -36,6 +36,10 @@ Public Class frmWaitingListReport
         Next
         ' Drops the trailing comma left by the loop, so 'a','b', becomes 'a','b'.
         classguids = classguids.TrimEnd(",")
+        If classguids = "" Then
+            MsgBox("Please select at least one class.")
+            Exit Sub
+        End If
 
         strSQL &= " ClassGuid in (" & classguids & ")"
 
@@ -90,7 +94,7 @@ Public Class frmWaitingListReport
                     CurrentRow("ChildsName") = "(E) " & row("ChildsName")
                     CurrentRow("SessionName") = row("SessionName")
                     CurrentRow("Comments") = row("WaitListComments")
-                    CurrentRow("CurrentAge") = CalcAge(row("DOB"))
+                    If IsDBNull(row("DOB")) = False Then CurrentRow("CurrentAge") = CalcAge(row("DOB"))
 
                 End If
                 'Add the class to the correct column using the DayNumber
@@ -126,16 +130,16 @@ Public Class frmWaitingListReport
                 ' Pending children sort only by date applied or age; any other choice, including
                 ' Date Required, sorts them by priority name and changes the report caption to
                 ' match.
-                strOrderBy = " ORDER BY WaitingListPendingChildren.DateApplied "
+                strOrderBy = " ORDER BY WaitingListPendingChildren.DateApplied, WaitingListPendingChildren.WaitingListPendingChildrenGuid "
                 strFilter = "Order By Date Applied"
             Else
-                strOrderBy = " ORDER BY Classifications.Name "
+                strOrderBy = " ORDER BY Classifications.Name, WaitingListPendingChildren.WaitingListPendingChildrenGuid "
                 strFilter = "Order By Priority"
             End If
 
             ' Age sorting overrides the choice made above.
             If rdoByAge.Checked Then
-                strOrderBy = " ORDER BY WaitingListPendingChildren.ChildDOB "
+                strOrderBy = " ORDER BY WaitingListPendingChildren.ChildDOB, WaitingListPendingChildren.WaitingListPendingChildrenGuid "
                 strFilter = "Order By Date of Birth"
             End If
 
