@@ -250,15 +250,15 @@ Public Class frmWaitingListTransferPending
                         & "Email, " _
                         & "Visible" _
                         & ") VALUES (" _
-                        & NULLValue(ChildRecords.Rows(0)("ParentFirstName")) & ", " _
-                        & NULLValue(ChildRecords.Rows(0)("ParentLastName")) & ", " _
+                        & NULLValue("" & ChildRecords.Rows(0)("ParentFirstName")) & ", " _
+                        & NULLValue("" & ChildRecords.Rows(0)("ParentLastName")) & ", " _
                         & FormatDateForDBEntry("" & ChildRecords.Rows(0)("ParentDOB")) & ", " _
-                        & NULLValue(ChildRecords.Rows(0)("ParentCRN")) & ", " _
-                        & NULLValue(ChildRecords.Rows(0)("ParentStreet")) & ", " _
+                        & NULLValue("" & ChildRecords.Rows(0)("ParentCRN")) & ", " _
+                        & NULLValue("" & ChildRecords.Rows(0)("ParentStreet")) & ", " _
                         & ParentSuburb & ", " _
-                        & NULLValue(ChildRecords.Rows(0)("ParentHomePhone")) & ", " _
-                        & NULLValue(ChildRecords.Rows(0)("ParentMobilePhone")) & ", " _
-                        & NULLValue(ChildRecords.Rows(0)("ParentEmail")) & ", " _
+                        & NULLValue("" & ChildRecords.Rows(0)("ParentHomePhone")) & ", " _
+                        & NULLValue("" & ChildRecords.Rows(0)("ParentMobilePhone")) & ", " _
+                        & NULLValue("" & ChildRecords.Rows(0)("ParentEmail")) & ", " _
                         & "True)"
 
                     gblDBConnector.ExecuteNonQuery(SQL)
@@ -416,7 +416,7 @@ Public Class frmWaitingListTransferPending
         If Len(Value) = 0 Then
             Return "NULL"
         Else
-            Dim Inst As String = Replace(Value, """", "''")
+            Dim Inst As String = Value
             Inst = Replace(Inst, "'", "''")
             Return "'" & Inst & "'"
         End If
