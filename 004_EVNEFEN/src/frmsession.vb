@@ -216,8 +216,8 @@ Public Class frmSession
 			selSession("ModifiedBy") = clsCentreDetails.KMLoginFullName
 			selSession("Visible") = True
 
-			dtpStartTime.Text = "00:01"
-			dtpEndTime.Text = "00:30"
+			dtpStartTime.Text = "06:00"
+			dtpEndTime.Text = "06:15"
 			Dim diff As TimeSpan = dtpEndTime.Value.Subtract(dtpStartTime.Value)
 			selSession("Hours") = Math.Round(diff.TotalHours, 2)
 
