@@ -94,7 +94,7 @@ Module modAccounts
             ' AmountDue starts as charges minus credits, with no subsidy taken off. A child with
             ' no matching payment row is saved with this value. Example: WeeklyFee 100,
             ' SurchargesCCBYes 10, ExcursionsCCBYes 5 and CreditsCCBYes 15 give 100.
-            row.Item("AmountDue") = DecCheck(row.Item("WeeklyFee")) + DecCheck(row.Item("SurchargesCCBYes")) + DecCheck(row.Item("SurchargesCCBNo")) + DecCheck(row.Item("ExcursionsCCBYes")) - DecCheck(row.Item("CreditsCCBYes"))
+            row.Item("AmountDue") = DecCheck(row.Item("WeeklyFee")) + DecCheck(row.Item("SurchargesCCBYes")) + DecCheck(row.Item("SurchargesCCBNo")) + DecCheck(row.Item("ExcursionsCCBYes")) - DecCheck(row.Item("CreditsCCBYes")) - DecCheck(row.Item("CreditsCCBNo"))
             row.Item("AmountDueBSC") = DecCheck(row.Item("WeeklyFeeBSC")) + DecCheck(row.Item("SurchargesCCBYesBSC")) + DecCheck(row.Item("SurchargesCCBNoBSC")) + DecCheck(row.Item("ExcursionsCCBYesBSC")) - DecCheck(row.Item("CreditsCCBYesBSC")) - DecCheck(row.Item("CreditsCCBNoBSC"))
             row.Item("AmountDueASC") = DecCheck(row.Item("WeeklyFeeASC")) + DecCheck(row.Item("SurchargesCCBYesASC")) + DecCheck(row.Item("SurchargesCCBNoASC")) + DecCheck(row.Item("ExcursionsCCBYesASC")) - DecCheck(row.Item("CreditsCCBYesASC")) - DecCheck(row.Item("CreditsCCBNoASC"))
             row.Item("AmountDueVac") = DecCheck(row.Item("WeeklyFeeVac")) + DecCheck(row.Item("SurchargesCCBYesVAC")) + DecCheck(row.Item("SurchargesCCBNoVAC")) + DecCheck(row.Item("ExcursionsCCBYesVac")) - DecCheck(row.Item("CreditsCCBYesVAC")) - DecCheck(row.Item("CreditsCCBNoVAC"))
@@ -149,7 +149,7 @@ Module modAccounts
                         ' UpdateTransactionsFeeRelief inserts. This clears every subsidy
                         ' transaction of those types for the whole week, for all children, so a
                         ' rerun rebuilds them instead of doubling them.
-                        Dim SQL As String = "Delete * From Transactions Where YearWeek = @YearWeek  and (EntryType = 4 or EntryType = 8 or EntryType = 5 or EntryType = 9)"
+                        Dim SQL As String = "Delete From Transactions Where YearWeek = @YearWeek  and (EntryType = 4 or EntryType = 8 or EntryType = 5 or EntryType = 9)"
                         Dim cmd As New MySqlCommand
                         Try
                             cmd.Connection = New MySqlConnection(gblConnectionString)
@@ -436,7 +436,7 @@ Module modAccounts
                     If Not TransactionsProcessed Then
                         lblRecordsProcessed.Text = "Clearing Estimates "
                         Application.DoEvents()
-                        Dim SQL As String = "Delete * From Transactions Where YearWeek = @YearWeek  and (EntryType = 4 or EntryType = 8 or EntryType = 5 or EntryType = 9)"
+                        Dim SQL As String = "Delete From Transactions Where YearWeek = @YearWeek  and (EntryType = 4 or EntryType = 8 or EntryType = 5 or EntryType = 9)"
                         Dim cmd As New MySqlCommand
                         Try
                             cmd.Connection = New MySqlConnection(gblConnectionString)
@@ -753,8 +753,8 @@ Module modAccounts
                 strSql = "update (((CCMSPayments inner join CCMSAttendance on (CCMSAttendance.FaCSIAAttendanceID = CCMSPayments.AttendanceID)) " &
                     "INNER JOIN CCMSEnrolments ON CCMSPayments.EnrolmentID = CCMSEnrolments.FaCSIAEnrolmentID) " &
                     "INNER JOIN Children ON CCMSEnrolments.ChildID = Children.ID) " &
-                    "Set CCMSPayments.CCMSPaymentsLastTransfered = '{0}' where Children.ID = {1} AND CCMSAttendance.WeekEnding = #{2}# and CCMSPayments.AttendanceID = @AttendanceID"
-                strSql = String.Format(strSql, Today.ToString("yyyy\/MM\/dd"), ChildID, EOWDate.ToString("MM\/dd\/yyyy"))
+                    "Set CCMSPayments.CCMSPaymentsLastTransfered = '{0}' where Children.ID = {1} AND CCMSAttendance.WeekEnding = '{2}' and CCMSPayments.AttendanceID = @AttendanceID"
+                strSql = String.Format(strSql, Today.ToString("yyyy\/MM\/dd"), ChildID, EOWDate.ToString("yyyy\/MM\/dd"))
 
                 cnCCMSPayments = New MySqlConnection(gblConnectionString)
                 cnCCMSPayments.Open()
@@ -854,14 +854,14 @@ Module modAccounts
             cnCCMSPayments.Open()
             rdr = cmd.ExecuteReader()
 
-            ' The query returns one row per payment type. SCCB and GCCB both add to totalCCBS, and
-            ' any other type only shows a message.
+            ' The query returns one row per payment type. SCCB, SCCB Service Level and GCCB all add
+            ' to totalCCBS, and any other type only shows a message.
             Do While rdr.Read()
                 tmpCheck = CType(rdr("PaymentType"), String)
                 Select Case tmpCheck
                     Case "CCB Fee Reduction"
                         totalCCB += DecCheck(rdr("Amt"))
-                    Case "SCCB"
+                    Case "SCCB", "SCCB Service Level"
                         totalCCBS += DecCheck(rdr("Amt"))
                     Case "JETCCFA"
                         totalJet += DecCheck(rdr("Amt"))
@@ -891,7 +891,7 @@ Module modAccounts
                          "CCBAmount" & ColumnPostFix & "=" & totalCCB & " " &
                          ",CCBSpecial" & ColumnPostFix & "=" & totalCCBS & " " &
                          ",JetAmount" & ColumnPostFix & "=" & totalJet & " " &
-                         ",AmountDue" & ColumnPostFix & "= WeeklyFee" & ColumnPostFix & " + Surcharges" & ColumnPostFix & " + Excursions" & ColumnPostFix & " - Credits" & ColumnPostFix & " - " & totalCCB & " - " & totalJet & " - " & totalCCBS &
+                         ",AmountDue" & ColumnPostFix & "= WeeklyFee" & ColumnPostFix & " + Surcharges" & ColumnPostFix & " + Excursions" & ColumnPostFix & " - Credits" & ColumnPostFix & " - " & totalCCB & " - " & totalJet & " - " & totalCCBS & " - " & totalCCR &
                          " ,CCMSPaymentReceived" & ColumnPostFix & "= -1" &
                          " ,CCRAmount" & ColumnPostFix & "=" & totalCCR &
                          " where ChildID = " & childID & " and YearWeek = @YearWeek"
@@ -933,9 +933,12 @@ Module modAccounts
         Dim cmd As New MySqlCommand(strSql, cnCCMSPayments)
         cmd.Parameters.AddWithValue("@YearWeek", YearWeekNo)
         cmd.Parameters.AddWithValue("@AttendanceID", AttendanceID)
-        cnCCMSPayments.Open()
-        cmd.ExecuteNonQuery()
-        cnCCMSPayments.Close()
+        Try
+            cnCCMSPayments.Open()
+            cmd.ExecuteNonQuery()
+        Finally
+            cnCCMSPayments.Close()
+        End Try
         UpdateTransactionsFeeRelief(ChildID, FamilyID, YearWeekNo, CCBApprovalID, EOWDate, AttendanceID, EnrolmentID)
     End Sub
     ''' <summary>
