@@ -126,7 +126,7 @@ Module modBondReceipt
             Dim fsBinaryFileStream As New System.IO.FileStream(FilePath, IO.FileMode.Open, IO.FileAccess.Read)
             Dim arrbImage() As Byte = Nothing
 
-            ReDim arrbImage(CInt(fsBinaryFileStream.Length))
+            ReDim arrbImage(CInt(fsBinaryFileStream.Length) - 1)
             fsBinaryFileStream.Read(arrbImage, 0, Convert.ToInt32(fsBinaryFileStream.Length))
 
             fsBinaryFileStream.Close()
