@@ -380,7 +380,7 @@ Module modCCBCalc
 
                                     ' The code that follows deletes all normal system generated transactions for the day in question. 
 
-                                    Dim SqlString As String = "Delete * From Transactions" &
+                                    Dim SqlString As String = "Delete From Transactions" &
                                             " Where YearWeek = '" & PassedIn_YearWeek & "' " &
                                             " and ChildID = " & PassedIn_ChildID &
                                             " and CCBApprovalID = '" & CCBApprovalID & "'" &
@@ -586,11 +586,11 @@ Module modCCBCalc
             If TransactionRow("AttendanceID").ToString <> CumulativeSessionAttendanceID Then TrueCheck = False
             If TransactionRow("TransDate") <> CumulativeSessionDate Then TrueCheck = False
             If NumOfTrans = 1 Then          'If there are more than 1 row then test the times against the later sessions of the day.
-                If Format(TransactionRow("Arrival"), "hh:mm") <> Format(EarlyArrival, "hh:mm") Then TrueCheck = False 'cant test formatting on the database a
-                If Format(TransactionRow("Departure"), "hh:mm") <> Format(LateDepart, "hh:mm") Then TrueCheck = False
+                If Format(TransactionRow("Arrival"), "HH:mm") <> Format(EarlyArrival, "HH:mm") Then TrueCheck = False 'cant test formatting on the database a
+                If Format(TransactionRow("Departure"), "HH:mm") <> Format(LateDepart, "HH:mm") Then TrueCheck = False
             Else
-                If Format(TransactionRow("Arrival"), "hh:mm") <> Format(SplitArrival, "hh:mm") Then TrueCheck = False 'cant test formatting on the database a
-                If Format(TransactionRow("Departure"), "hh:mm") <> Format(SplitDepart, "hh:mm") Then TrueCheck = False
+                If Format(TransactionRow("Arrival"), "HH:mm") <> Format(SplitArrival, "HH:mm") Then TrueCheck = False 'cant test formatting on the database a
+                If Format(TransactionRow("Departure"), "HH:mm") <> Format(SplitDepart, "HH:mm") Then TrueCheck = False
             End If
             If TransactionRow("SessionType").ToString <> CumulativeSessionType Then TrueCheck = False
             If TransactionRow("Jet") <> CumulativeJet Then TrueCheck = False
@@ -665,12 +665,15 @@ Module modCCBCalc
                 " AttendanceID, EnrolmentID, CCBApprovalID, FeeGenerated, " &
                 " ServiceProviderSessionReference )" &
                 " Values (" & SqlDate(Now) & "," & clsCentreDetails.KMLoginUserID & "," & CumulativeSessionChildID & "," & CumulativeSessionFamilyID & "," _
-                & " '" & PassedIn_YearWeek & "', '" & CumulativeSessionDate & "', " & 0 & "," & EntryTypes.Fees & ", " _
+                & " '" & PassedIn_YearWeek & "', @TransDate, " & 0 & "," & EntryTypes.Fees & ", " _
                 & CumulativeSessionFee & ", @SessionType, '" & CumulativeEntryID & "', '" & CumDayOfWeekStr & "', " _
-                & CumDayOfWeekNo & ", " & CumulativeSessionHours & ", '" & EarlyArrival & "', '" & LateDepart & "'," & CumulativeJet & ", '" & Comment & "', @Description, " & PassedIn_CareType & ", @AttendanceID , @EnrolmentID, @CCBApprovalID,   True, @ServiceProviderSessionReference )"
+                & CumDayOfWeekNo & ", " & CumulativeSessionHours & ", @Arrival, @Departure," & CumulativeJet & ", '" & Comment & "', @Description, " & PassedIn_CareType & ", @AttendanceID , @EnrolmentID, @CCBApprovalID,   True, @ServiceProviderSessionReference )"
 
                 connTrans.Open()
                 Dim cmdTras As New MySqlCommand(sqlTrans, connTrans)
+                cmdTras.Parameters.AddWithValue("@TransDate", CumulativeSessionDate)
+                cmdTras.Parameters.AddWithValue("@Arrival", EarlyArrival)
+                cmdTras.Parameters.AddWithValue("@Departure", LateDepart)
                 cmdTras.Parameters.AddWithValue("@SessionType", CumulativeSessionType)
                 cmdTras.Parameters.AddWithValue("@Description", Description)
                 cmdTras.Parameters.AddWithValue("@AttendanceID", CumulativeSessionAttendanceID)
@@ -683,6 +686,7 @@ Module modCCBCalc
                 connTrans.Close()
 
             Catch ex As Exception
+                MsgBox("Inserting Transaction Record While Checking Data Against Session Details", MsgBoxStyle.DefaultButton1, "Insert Failed")
             End Try
 
         End If
@@ -696,7 +700,7 @@ Module modCCBCalc
         '   This subroutine takes the ISS session information for a day from the sesions table 
         '   and creates a transaction for each session that is not yet on the Transactions.
         '
-        '   If more than one ISS transaction is found for the day, the checked ISS transactions of the week are deleted.
+        '   If more than one ISS transaction is found for a session, the checked ISS transactions of the week are deleted.
         '
         '   Note Columns like Chgdate, descriptions attendance enrolment are already created. 
         '
@@ -727,8 +731,8 @@ Module modCCBCalc
             EarlyArrival = DailySessions(ThisSession)("SessionStartTime")
             LateDepart = DailySessions(ThisSession)("SessionEndTime")
 
-            'Accumulate each ISS session into one transaction
-            CumulativeSessionHours += ReturnStringAsHours(DailySessions(ThisSession)("SessionHours").ToString) ' Make the Time String into Hours and store it.
+            'Each ISS session becomes a transaction of its own, with its own hours
+            CumulativeSessionHours = ReturnStringAsHours(DailySessions(ThisSession)("SessionHours").ToString) ' Make the Time String into Hours and store it.
             CumulativeSessionFee = 0
             CumulativeSessionChildID = DailySessions(ThisSession)("ChildsID") ' Load it with a child to avoid crash problems.( If there is a child then there will ne sonething there)
             CumulativeSessionFamilyID = DailySessions(ThisSession)("FamilyID") ' Load it with a childs family to avoid crash problems.( If there is a child then there will ne sonething there)
@@ -751,7 +755,8 @@ Module modCCBCalc
             Dim Description As String = TransDescriptionPreFix & " - ISS Session*"
 
 
-            Dim Sql As String = "Select * From Transactions Where ChildID = " & PassedIn_ChildID & " and TransDate = " & SqlDate(DailySessions(ThisSession)("SessionDate")) & " And " & byISS
+            Dim Sql As String = "Select * From Transactions Where ChildID = " & PassedIn_ChildID & " and TransDate = " & SqlDate(DailySessions(ThisSession)("SessionDate")) & " And " & byISS &
+                " And ServiceProviderSessionReference = '" & Replace(CumulativeServiceProviderSessionReference, "'", "''") & "'"
             Dim TransTable As DataTable = Vars.gblDBConnector.GetDataTable(Sql)
 
             If TransTable.Rows.Count > 0 Then
@@ -1048,7 +1053,6 @@ Module modCCBCalc
                                                 Else
                                                     SummaryRecord("WeeklyHours") += DecCheck(Row("Hours"))
                                                     SummaryRecord("WeeklyFee") += DecCheck(Row("Amount"))
-                                                    SummaryRecord("KFundingSchemeHours") = 0
                                                 End If
 
                                                 If Not IsDBNull(Row("Jet")) AndAlso Row("Jet") Then
@@ -1197,14 +1201,14 @@ Module modCCBCalc
 
             End If
 
-        Next
+            'Delete any transactions that have missing attendances.
+            If DeleteEntryID > 0 Then
+                Vars.gblDBConnector.ExecuteNonQuery("Delete From Transactions Where EntryID = " & DeleteEntryID & " and EntryType = " & DeleteEntryType)
+                DeleteEntryID = 0
+                DeleteEntryType = 0
+            End If
 
-        'Delete any transactions that have missing attendances.
-        If DeleteEntryID > 0 Then
-            Vars.gblDBConnector.ExecuteNonQuery("Delete From Transactions Where EntryID = " & DeleteEntryID & " and EntryType = " & DeleteEntryType)
-            DeleteEntryID = 0
-            DeleteEntryType = 0
-        End If
+        Next
 
         'Summary record is updated  and can be used out side sub.
 
@@ -1262,7 +1266,7 @@ Module modCCBCalc
 
         Select Case inToc
             Case "LDC"
-                deleteText = "Delete * From Transactions" &
+                deleteText = "Delete From Transactions" &
                     " Where YearWeek = '" & SummaryRecord("YearWeek") & "' " &
                     " and ChildID = " & SummaryRecord("ChildID") &
                     " and TOC = " & intTOC &
@@ -1300,7 +1304,7 @@ Module modCCBCalc
 
 
             Case "OCC"
-                deleteText = "Delete * From Transactions" &
+                deleteText = "Delete From Transactions" &
                     " Where YearWeek = '" & SummaryRecord("YearWeek") & "' " &
                     " and ChildID = " & SummaryRecord("ChildID") &
                     " and (EntryType = " & 4 & " or EntryType = " & 8 & " or EntryType = " & 5 & " or EntryType = " & EntryTypes.CCR & ")"
@@ -1312,7 +1316,7 @@ Module modCCBCalc
                         " (ChildID, FamilyID, YearWeek, EntryID, EntryType, Amount, TransDate, Description, ChgDate, CCBApprovalID, TOC ) " &
                         " VALUES (" & SummaryRecord("ChildID") & "," & SummaryRecord("FamilyID") & "," &
                         "'" & SummaryRecord("YearWeek") & "'," & intEntryType & "," & EntryTypes.CCB & "," & SummaryRecord("CCBAmount") & "," & SqlDate(SundayDate) & "," & "'" & strDescription & "'," &
-                        SqlDate(Now) & "," & "'" & clsCentreDetails.ServiceCCBApprovalIDLDC & "'," & intTOC & ")"
+                        SqlDate(Now) & "," & "'" & clsCentreDetails.ServiceCCBApprovalIDOCC & "'," & intTOC & ")"
                 End If
 
                 If DecCheck(SummaryRecord("CCRAmount")) > 0 Then
@@ -1322,7 +1326,7 @@ Module modCCBCalc
                         " (ChildID, FamilyID, YearWeek, EntryID, EntryType, Amount, TransDate, Description, ChgDate, CCBApprovalID,  TOC ) " &
                         " VALUES (" & SummaryRecord("ChildID") & "," & SummaryRecord("FamilyID") & "," &
                         "'" & SummaryRecord("YearWeek") & "'," & intEntryType & "," & EntryTypes.CCR & "," & SummaryRecord("CCRAmount") & "," & SqlDate(SundayDate) & "," & "'" & strDescription & "'," &
-                        SqlDate(Now) & "," & "'" & clsCentreDetails.ServiceCCBApprovalIDLDC & "'," & intTOC & ")"
+                        SqlDate(Now) & "," & "'" & clsCentreDetails.ServiceCCBApprovalIDOCC & "'," & intTOC & ")"
                 End If
 
                 If DecCheck(SummaryRecord("JetAmount")) > 0 Then
@@ -1332,12 +1336,12 @@ Module modCCBCalc
                         " (ChildID, FamilyID, YearWeek, EntryID, EntryType, Amount, TransDate, Description, ChgDate, CCBApprovalID,  TOC ) " &
                         " VALUES (" & SummaryRecord("ChildID") & "," & SummaryRecord("FamilyID") & "," &
                         "'" & SummaryRecord("YearWeek") & "'," & intEntryType & "," & EntryTypes.CCBJet & "," & SummaryRecord("JetAmount") & "," & SqlDate(SundayDate) & "," & "'" & strDescription & "'," &
-                        SqlDate(Now) & "," & "'" & clsCentreDetails.ServiceCCBApprovalIDLDC & "'," & intTOC & ")"
+                        SqlDate(Now) & "," & "'" & clsCentreDetails.ServiceCCBApprovalIDOCC & "'," & intTOC & ")"
                 End If
 
             Case "BSC"
                 intTOC = 1
-                deleteText = "Delete * From Transactions" &
+                deleteText = "Delete From Transactions" &
                     " Where YearWeek = '" & SummaryRecord("YearWeek") & "' " &
                     " and ChildID = " & SummaryRecord("ChildID") &
                     " and TOC = " & intTOC &
@@ -1372,7 +1376,7 @@ Module modCCBCalc
 
             Case "ASC"
                 intTOC = 2
-                deleteText = "Delete * From Transactions" &
+                deleteText = "Delete From Transactions" &
                     " Where YearWeek = '" & SummaryRecord("YearWeek") & "' " &
                     " and ChildID = " & SummaryRecord("ChildID") &
                     " and TOC = " & intTOC &
@@ -1407,7 +1411,7 @@ Module modCCBCalc
 
             Case "VAC"
                 intTOC = 3
-                deleteText = "Delete * From Transactions" &
+                deleteText = "Delete From Transactions" &
                     " Where YearWeek = '" & SummaryRecord("YearWeek") & "' " &
                     " and ChildID = " & SummaryRecord("ChildID") &
                     " and TOC = " & intTOC &
