@@ -223,7 +223,7 @@ Module modCCMS
 									Dim mySqlCmd As MySqlCommand = New MySqlCommand(sqlString, sqlConn)
 									mySqlCmd.CommandType = CommandType.Text
 									mySqlCmd.CommandText = sqlString
-									mySqlCmd.Parameters.AddWithValue("@AttendanceID", pAttendanceID)
+									mySqlCmd.Parameters.AddWithValue("@AttendanceID", dbNullCheck(DR.FaCSIAAttendanceId))
 									Dim pChildID As Long = mySqlCmd.ExecuteScalar()
 
 									mySqlCmd.Dispose()
@@ -274,7 +274,8 @@ Module modCCMS
 											' The summary update runs on a separate connection
 											' while sqlConn is still open. Both the connection
 											' and the command are disposed after the update.
-											Dim cmd As New MySqlCommand(sqlString, New MySqlConnection(gblConnectionString))
+											Using cmdConn As New MySqlConnection(gblConnectionString)
+											Dim cmd As New MySqlCommand(sqlString, cmdConn)
 											cmd.Connection.Open()
 
 											cmd.CommandType = CommandType.Text
@@ -289,6 +290,7 @@ Module modCCMS
 
 											cmd.Connection.Dispose()
 											cmd.Dispose()
+											End Using
 
 										Catch ex As Exception
 											Throw
