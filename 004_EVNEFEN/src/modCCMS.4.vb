@@ -117,6 +117,7 @@ Partial Module modCCMS
         End With
 
         SesCount = 0
+        Try
         While mySQLRDR.Read
 
             ' The session array grows by one for each row read. With no matching rows,
@@ -153,7 +154,7 @@ Partial Module modCCMS
                 End If
 
                 ' A null Amount or TransDate makes these conversions throw. This happens before
-                ' the Try block, so the exception reaches the caller and no message is returned.
+                ' the transmission Try block, so the exception reaches the caller and no message is returned.
                 .FeeCharged = CDec(mySQLRDR.Item("Amount"))
                 ' Every session is sent with MoreThanFour as "N" and an empty 24-hour care start.
                 .MoreThanFour = "N"
@@ -173,6 +174,10 @@ Partial Module modCCMS
                 SesCount = SesCount + 1
             End With
         End While
+        Finally
+            mySQLRDR.Close()
+            mySQLCmd.Connection.Close()
+        End Try
 
         ' Sets the shared MessageText as a side effect, even when the count is zero.
         MessageText = "Number Of Sessions: (" & SesCount & ")"
@@ -190,14 +195,15 @@ Partial Module modCCMS
             If rtn.ReturnCode > 0 Then
                 RetMessage = rtn.ReturnMessage.ToString
             End If
-            ' A response without a received-attendance list makes the Length access throw. That is
-            ' then reported as a transmission error.
+            ' A response without a received-attendance list has no per-session results to check.
+            If rtn.ListOfReceivedAttendances IsNot Nothing Then
             For x = 0 To rtn.ListOfReceivedAttendances.Length - 1
                 If rtn.ListOfReceivedAttendances(x).ReturnCode > 0 Then
                     ' Per-session errors overwrite any batch-level message set above.
                     RetMessage = "Session Error -" & rtn.ListOfReceivedAttendances(x).ReturnMessage.ToString
                 End If
             Next
+            End If
         Catch ex As Exception
             RetMessage = "Transmission Error - " & ex.Message.ToString
         End Try
@@ -291,6 +297,7 @@ Partial Module modCCMS
         End With
 
         SesCount = 0
+        Try
         While mySQLRDR.Read
 
             ReDim Preserve OutArray(0).ListOfSessions(SesCount)
@@ -332,6 +339,10 @@ Partial Module modCCMS
                 SesCount = SesCount + 1
             End With
         End While
+        Finally
+            mySQLRDR.Close()
+            mySQLCmd.Connection.Close()
+        End Try
 
         MessageText = "Number Of Sessions: (" & SesCount & ")"
 
