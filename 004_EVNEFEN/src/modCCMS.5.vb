@@ -197,7 +197,7 @@ Partial Module modCCMS
                                 Dim cmd1 As MySqlCommand = New MySqlCommand(sql, CNString)
                                 cmd1.CommandType = CommandType.Text
                                 cmd1.CommandText = sql
-                                cmd1.Parameters.AddWithValue("@AttendanceID", WeekEnding)
+                                cmd1.Parameters.AddWithValue("@AttendanceID", dbNullCheck(AttendanceQueryResult.ListOfAttendances(0).FaCSIAAttendanceId))
                                 ' With no matching row, ExecuteScalar returns Nothing, which VB
                                 ' turns into 0 for a Long. The summary update then filters on
                                 ' ChildID = 0.
@@ -247,7 +247,8 @@ Partial Module modCCMS
                                     Try
                                         ' This runs on its own new connection, separate from
                                         ' CNString, which is still open for the adapter.
-                                        Dim cmdUpdate As MySqlCommand = New MySqlCommand(sql, New MySqlConnection(gblConnectionString))
+                                        Using cnUpdate As New MySqlConnection(gblConnectionString)
+                                        Dim cmdUpdate As MySqlCommand = New MySqlCommand(sql, cnUpdate)
                                         cmdUpdate.Connection.Open()
                                         cmdUpdate.CommandType = CommandType.Text
                                         cmdUpdate.CommandText = sql
@@ -257,6 +258,7 @@ Partial Module modCCMS
                                         Application.DoEvents()
                                         cmdUpdate.Connection.Dispose()
                                         cmdUpdate.Dispose()
+                                        End Using
                                     Catch ex As Exception
                                     End Try
                                 End If
@@ -389,7 +391,7 @@ Partial Module modCCMS
             Exit Function
         End Try
 
-        Dim CN As New MySqlConnection(gblConnectionString)
+        Using CN As New MySqlConnection(gblConnectionString)
         CN.Open()
         Dim NoMessages As Integer = 0
 
@@ -444,6 +446,7 @@ Partial Module modCCMS
         Else
             MsgBox("No New Messages ", MsgBoxStyle.Information, TOC)
         End If
+        End Using
     End Function
 
 
