@@ -91,7 +91,7 @@ Partial Module modCCMS
             End Try
 
             ''''Save return message to database 
-            Dim sqlConn = New MySqlConnection(gblConnectionString)
+            Using sqlConn = New MySqlConnection(gblConnectionString)
             sqlConn.Open()
 
             Counter = 0
@@ -152,6 +152,7 @@ Partial Module modCCMS
         Else
             MsgBox("No New Messages ", MsgBoxStyle.Information, "Messages")
         End If
+            End Using
 
         Return outputstatus
     End Function
@@ -201,7 +202,7 @@ Partial Module modCCMS
             If Outputs.ReturnMessage = "OK" Then
 
                 ''' INSERT Recieved PAYMENTS INTO DATABASE
-                Dim sqlConn = New MySqlConnection(gblConnectionString)
+                Using sqlConn = New MySqlConnection(gblConnectionString)
                 sqlConn.Open()
                 Dim mySqlAdapter = New MySqlDataAdapter("Select * From CCMSPayments", sqlConn)
                 Using mySqlAdapter
@@ -248,6 +249,7 @@ Partial Module modCCMS
                         End Try
                         dtInvoices.Dispose()
                     End Using
+                End Using
                 End Using
             Else
                 ' A non-"OK" reply from the service is shown as-is and returns False.
