@@ -199,7 +199,7 @@ Partial Module modCCMS
                                                         newAttendanceRow.Item("JFATotalHours") = dbNullCheck(SynchronizeAttendance_Output.ListOfAttendances(RecordCtr).JFATotalHours)
                                                         newAttendanceRow.Item("CCBType") = dbNullCheck(SynchronizeAttendance_Output.ListOfAttendances(RecordCtr).CCBType)
                                                         newAttendanceRow.Item("CCBMethod") = dbNullCheck(SynchronizeAttendance_Output.ListOfAttendances(RecordCtr).CCBMethod)
-                                                        newAttendanceRow.Item(" CCBPercentage") = DecCheck(SynchronizeAttendance_Output.ListOfAttendances(RecordCtr).CCBPercentage)
+                                                        newAttendanceRow.Item("CCBPercentage") = DecCheck(SynchronizeAttendance_Output.ListOfAttendances(RecordCtr).CCBPercentage)
                                                         PercentForThisWeek = DecCheck(SynchronizeAttendance_Output.ListOfAttendances(RecordCtr).CCBPercentage)
                                                         newAttendanceRow.Item("CCBStandardHoursFeeReduction") = DecCheck(SynchronizeAttendance_Output.ListOfAttendances(RecordCtr).CCBStandardHoursFeeReduction)
                                                         newAttendanceRow.Item("CCBNonStandardHoursFeeReduction") = DecCheck(SynchronizeAttendance_Output.ListOfAttendances(RecordCtr).CCBNonStandardHoursFeeReduction)
@@ -320,7 +320,8 @@ Partial Module modCCMS
                                                     If CCBApprovalID > "" Then
                                                         Try
                                                             'Execute
-                                                            Dim CmdCCBSummaryCmdUpdate As New MySqlCommand(UpdateCCBSummary, New MySqlConnection(gblConnectionString))
+                                                            Using CmdCCBSummaryConnection As New MySqlConnection(gblConnectionString)
+                                                            Dim CmdCCBSummaryCmdUpdate As New MySqlCommand(UpdateCCBSummary, CmdCCBSummaryConnection)
                                                             CmdCCBSummaryCmdUpdate.Connection.Open()
                                                             CmdCCBSummaryCmdUpdate.CommandType = CommandType.Text
                                                             CmdCCBSummaryCmdUpdate.CommandText = UpdateCCBSummary
@@ -331,9 +332,10 @@ Partial Module modCCMS
                                                             Application.DoEvents()
                                                             CmdCCBSummaryCmdUpdate.Connection.Dispose()
                                                             CmdCCBSummaryCmdUpdate.Dispose()
+                                                            End Using
 
                                                         Catch ex As Exception
-
+                                                            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Error Updating CCB Summary")
                                                         End Try
                                                     End If
                                                 Catch ex As Exception
@@ -361,12 +363,14 @@ Partial Module modCCMS
                                         ' so status refreshes made to existing rows are written
                                         ' before the next page or the next approval.
                                         Dim attendanceChanges As DataSet = dasAttendances.GetChanges()
-                                        mysqlAttendanceCommandCCMS.Update(attendanceChanges, "tblAttendances")
-                                        dasAttendances.Tables("tblAttendances").AcceptChanges()
-                                        attendanceChanges.Dispose()
+                                        If attendanceChanges IsNot Nothing Then
+                                            mysqlAttendanceCommandCCMS.Update(attendanceChanges, "tblAttendances")
+                                            dasAttendances.Tables("tblAttendances").AcceptChanges()
+                                            attendanceChanges.Dispose()
+                                        End If
 
                                     Catch ex As Exception
-
+                                        MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Error Saving Attendances")
                                     End Try
                                 Loop
                             Catch ex As Exception
