@@ -50,7 +50,7 @@ Partial Module modCCMS
                 For x As Integer = 0 To Output.ListOfISCaseClaims.Length - 1
                     Dim ISCaseCaseClaim As CCMSISSCaseClaimInterface.ISCaseClaim = Output.ListOfISCaseClaims(x)
                     'Uses only those being modified in the WE
-                    If ISCaseCaseClaim.WeekEnding.Date = WeekEndingDate.Date Then
+                    If Not (WeekEndingDate > Nothing) OrElse ISCaseCaseClaim.WeekEnding.Date = WeekEndingDate.Date Then
                         SyncProcessISCaseClaim(dt, ISCaseCaseClaim)
                     End If
                 Next
