@@ -131,6 +131,7 @@ Partial Module modCCMS
         Dim NewRegistrationsRow As DataRow
 
         SQLConnection.Open()
+        Try
 
         ' ID = 0 is used only to get the column layout for the adapter. The Update below inserts
         ' just the row added here, and any row loaded by this query is left unchanged.
@@ -163,7 +164,7 @@ Partial Module modCCMS
             NewRegistrationsRow.Item("StartDate") = FaCSIAEnrolmentInterface_CreateEnrolmentOutput.Enrolment.StartDate
 
             NewRegistrationsRow.Item("EndDate") = FaCSIAEnrolmentInterface_CreateEnrolmentOutput.Enrolment.EndDate
-            NewRegistrationsRow.Item("DeemedExitDate") = FaCSIAEnrolmentInterface_CreateEnrolmentOutput.Enrolment.StartDate
+            NewRegistrationsRow.Item("DeemedExitDate") = FaCSIAEnrolmentInterface_CreateEnrolmentOutput.Enrolment.DeemedExitDate
 
             NewRegistrationsRow.Item("Status") = FaCSIAEnrolmentInterface_CreateEnrolmentOutput.Enrolment.Status
             NewRegistrationsRow.Item("CCBEligibleHours") = FaCSIAEnrolmentInterface_CreateEnrolmentOutput.Enrolment.CCBEligibleHours
@@ -207,6 +208,10 @@ Partial Module modCCMS
             EnrolmentsCreate_AMEPOther = False
             gblEnrolmentReturnMessage = FaCSIAEnrolmentInterface_CreateEnrolmentOutput.ReturnMessage
         End If
+        Finally
+            If SQLDataAdapter IsNot Nothing Then SQLDataAdapter.Dispose()
+            SQLConnection.Dispose()
+        End Try
 
     End Function
 #End Region
