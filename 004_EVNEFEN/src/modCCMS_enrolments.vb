@@ -186,6 +186,7 @@ Partial Module modCCMS
             Enrolment_Result = False
             gblEnrolmentReturnMessage = Enrolment_ServiceOutput.ReturnMessage
         End If
+        RegistrationsConnection.Close()
 
         Return Enrolment_Result
 
@@ -303,6 +304,7 @@ Partial Module modCCMS
             Dim Cb As New MySqlCommandBuilder(RegistrationsAdapter)
             RegistrationsAdapter.Update(RegistrationsDataSet, "Registrations")
             RegistrationsTable.Clear()
+            RegistrationsConnection.Close()
         Else
             Enrolment_Result = False
         End If
@@ -463,6 +465,7 @@ Partial Module modCCMS
         Else
             Enrolment_Result = False
             gblEnrolmentReturnMessage = Enrolment_ServiceOutput.ReturnMessage
+            RegistrationsConnection.Close()
         End If
 
         Return Enrolment_Result
