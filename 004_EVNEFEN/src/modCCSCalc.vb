@@ -25,6 +25,7 @@ Module modCCSCalc
                 sSource = "ChildsFile"
             End If
             If sSource = "ChildsFile" Then
+                rdrCurrentChild.Close()
                 Dim rdrThisChild As IDataReader = gblDBConnector.GetDataReader("Select * From Children Where ID = " & inChildID, conJoin)
                 If rdrThisChild.Read = True Then
                     objClsEstimatedCCBFields.CCBPerentage = DecCheck(rdrThisChild("EstimatedCCBPercentage"))
@@ -45,6 +46,7 @@ Module modCCSCalc
                     objClsEstimatedCCBFields.AttendanceIDASC = ""
                     objClsEstimatedCCBFields.AttendanceIDVAC = ""
                 End If
+                rdrThisChild.Close()
             Else
                 ' The summary row stores the percentage as CCBPercentage, while the child record
                 ' uses EstimatedCCBPercentage.
@@ -62,7 +64,9 @@ Module modCCSCalc
                 objClsEstimatedCCBFields.AttendanceIDBSC = dbNullCheck(rdrCurrentChild("AttendanceIDBSC"))
                 objClsEstimatedCCBFields.AttendanceIDASC = dbNullCheck(rdrCurrentChild("AttendanceIDASC"))
                 objClsEstimatedCCBFields.AttendanceIDVAC = dbNullCheck(rdrCurrentChild("AttendanceIDVAC"))
+                rdrCurrentChild.Close()
             End If
+            conJoin.Close()
 
         End If
         Return objClsEstimatedCCBFields
@@ -258,11 +262,12 @@ Module modCCSCalc
                         Using CbrCurrentFamilyAccounts As New MySql.Data.MySqlClient.MySqlCommandBuilder(dadCurrentFamilyPopulate)
                             dadCurrentFamilyPopulate.Fill(thisDs, "SummaryTable")
                             For Each dtbRowCurrentFamilyPopulate As DataRow In thisDs.Tables("SummaryTable").Rows
-                                ' A failure on one row shows its message and moves on. That row
-                                ' may be partly changed and is still saved by the update below.
+                                ' A failure on one row shows its message and moves on. That row's
+                                ' changes are discarded, so the update below leaves it as it was.
                                 Try
                                     SummariseAccountTransactions(dtbRowCurrentFamilyPopulate("YearWeek"), Guid.Parse(dtbRowCurrentFamilyPopulate("ChildGUID")), Guid.Parse(dtbRowCurrentFamilyPopulate("FamilyGuid")), dtbRowCurrentFamilyPopulate)
                                 Catch ex As Exception
+                                    dtbRowCurrentFamilyPopulate.RejectChanges()
                                     MsgBox(ex.Message)
                                 End Try
                             Next
