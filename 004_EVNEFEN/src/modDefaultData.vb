@@ -2,55 +2,65 @@ Module modDefaultData
 
     ''' <summary>
     ''' Calls CheckClassificationDefaults once for each category listed. Each call opens its own
-    ''' connection and touches only its own TypeID, so the calls do not depend on each other. Their
-    ''' order matters only because an exception stops the calls after it.
+    ''' connection and touches only its own TypeID, so the calls do not depend on each other. A
+    ''' category that throws does not stop the ones after it; the failures are reported together at
+    ''' the end.
     ''' </summary>
     Public Sub CreateDefaultClassications()
         ' Make not if missing add them with default information specifed here.
-        Try
+        Dim failures As New System.Text.StringBuilder()
 
-            ' The Try around these calls has an empty Catch. The first exception from any
-            ' category, such as a failed connection or a missing column, ends the whole run with
-            ' no message, and the categories listed after it are not checked. Running this again
+            ' Each category runs in its own Try. An exception from one category, such as a failed
+            ' connection or a missing column, is recorded and the categories after it are still
+            ' checked; all recorded failures are raised together at the end. Running this again
             ' adds nothing to a category that already has rows. StateFunding is the exception: it
             ' adds only the codes that are still missing.
-            CheckClassificationDefaults(TypeOfClassification.AbsencesType)
+            SeedCategoryDefaults(TypeOfClassification.AbsencesType, failures)
 
-            CheckClassificationDefaults(TypeOfClassification.AgeGroupType)
-            CheckClassificationDefaults(TypeOfClassification.BankNameType)
+            SeedCategoryDefaults(TypeOfClassification.AgeGroupType, failures)
+            SeedCategoryDefaults(TypeOfClassification.BankNameType, failures)
 
-            CheckClassificationDefaults(TypeOfClassification.BondRefundType)
-            CheckClassificationDefaults(TypeOfClassification.BondType)
+            SeedCategoryDefaults(TypeOfClassification.BondRefundType, failures)
+            SeedCategoryDefaults(TypeOfClassification.BondType, failures)
 
-            CheckClassificationDefaults(TypeOfClassification.BookingCategoryType)
-            CheckClassificationDefaults(TypeOfClassification.EmployeeDepartments)
-            CheckClassificationDefaults(TypeOfClassification.EmployeeQualifications)
+            SeedCategoryDefaults(TypeOfClassification.BookingCategoryType, failures)
+            SeedCategoryDefaults(TypeOfClassification.EmployeeDepartments, failures)
+            SeedCategoryDefaults(TypeOfClassification.EmployeeQualifications, failures)
             ' CheckClassificationDefaults has no Case for ClassType, so this call reads nothing
             ' and writes nothing.
-            CheckClassificationDefaults(TypeOfClassification.ClassType)
+            SeedCategoryDefaults(TypeOfClassification.ClassType, failures)
 
-            CheckClassificationDefaults(TypeOfClassification.ExcursionType)
-            CheckClassificationDefaults(TypeOfClassification.ImmunisationType)
-            CheckClassificationDefaults(TypeOfClassification.PaymentRefundType)
+            SeedCategoryDefaults(TypeOfClassification.ExcursionType, failures)
+            SeedCategoryDefaults(TypeOfClassification.ImmunisationType, failures)
+            SeedCategoryDefaults(TypeOfClassification.PaymentRefundType, failures)
 
             ' ***** ADD the default payment types *****  
-            CheckClassificationDefaults(TypeOfClassification.PaymentType)
-            CheckClassificationDefaults(TypeOfClassification.ReligionType)
-            CheckClassificationDefaults(TypeOfClassification.BusRunType)
-            CheckClassificationDefaults(TypeOfClassification.SubsidyType)
-            CheckClassificationDefaults(TypeOfClassification.SuburbNamesType)
+            SeedCategoryDefaults(TypeOfClassification.PaymentType, failures)
+            SeedCategoryDefaults(TypeOfClassification.ReligionType, failures)
+            SeedCategoryDefaults(TypeOfClassification.BusRunType, failures)
+            SeedCategoryDefaults(TypeOfClassification.SubsidyType, failures)
+            SeedCategoryDefaults(TypeOfClassification.SuburbNamesType, failures)
 
-            CheckClassificationDefaults(TypeOfClassification.SurchargeCreditType)
-            CheckClassificationDefaults(TypeOfClassification.SurchargeType)
+            SeedCategoryDefaults(TypeOfClassification.SurchargeCreditType, failures)
+            SeedCategoryDefaults(TypeOfClassification.SurchargeType, failures)
 
-            CheckClassificationDefaults(TypeOfClassification.WaitingListPriorityType)
+            SeedCategoryDefaults(TypeOfClassification.WaitingListPriorityType, failures)
 
             ' StateFunding is the one category that can add rows to a list that is not empty. It
             ' reads clsCentreDetails.State, so centre details must be loaded before this runs;
             ' otherwise no state matches and nothing is added.
-            CheckClassificationDefaults(TypeOfClassification.StateFunding)
+            SeedCategoryDefaults(TypeOfClassification.StateFunding, failures)
 
-        Catch
+        If failures.Length > 0 Then
+            Throw New ApplicationException("Default classifications could not be created for:" & vbCrLf & failures.ToString)
+        End If
+    End Sub
+
+    Private Sub SeedCategoryDefaults(ByVal ct As TypeOfClassification, ByVal failures As System.Text.StringBuilder)
+        Try
+            CheckClassificationDefaults(ct)
+        Catch ex As Exception
+            failures.AppendLine(ct.ToString & ": " & ex.Message)
         End Try
     End Sub
 
