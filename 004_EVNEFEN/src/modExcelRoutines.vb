@@ -14,6 +14,7 @@ Module modExcelRoutines
         Dim xlWorkBook As Excel.Workbook
         Dim xlWorkSheet As Excel.Worksheet
 
+        Try
         xlWorkBook = xlApp.Workbooks.Open("C:\KMData\PHASE 2 MASTER_Dordania.xlsx")
         xlWorkSheet = xlWorkBook.Worksheets("CCSS Family Data")
 
@@ -262,7 +263,9 @@ Module modExcelRoutines
             End Using
         End Using
 
-        xlApp.Quit()
+        Finally
+            xlApp.Quit()
+        End Try
 
     End Sub
 
@@ -328,7 +331,7 @@ Module modExcelRoutines
             ' The whole column is read at once into a two-dimensional array. Once flattened, list
             ' index i holds sheet row i + 1, and empty cells become empty strings.
             columnValues = shtRegister.Range(xlRange1, xlRange2).Value
-            Dim filter = (From item As String In columnValues
+            Dim filter = (From item As Object In columnValues
                           Select text = If(item, "").ToString)
             Dim listFilter As List(Of String) = filter.ToList()
             ' The import stops two rows above the last ENDOFIMPORT marker. For example, a marker
@@ -371,12 +374,18 @@ Module modExcelRoutines
                         ' RowCounter - 1 turns the sheet row back into a list index, so the search
                         ' starts at the current row. The + 1 turns the found index back into a
                         ' sheet row.
-                        RowCounter = listFilter.IndexOf("Parent/Guardian Details", RowCounter - 1) + 1
-                        GetParentDetails(newFamily, RowCounter, shtRegister, xl_Col_FamilyDetails, xl_Col_Limit, lastRowNumber)
+                        Dim sectionIndex As Integer = listFilter.IndexOf("Parent/Guardian Details", RowCounter - 1)
+                        If sectionIndex > -1 Then
+                            RowCounter = sectionIndex + 1
+                            GetParentDetails(newFamily, RowCounter, shtRegister, xl_Col_FamilyDetails, xl_Col_Limit, lastRowNumber)
+                        End If
                         lblFamily.Text = newFamily("GuardiansSurname").ToString + ", " + newFamily("GuardiansFirstName")
 
-                        RowCounter = listFilter.IndexOf("Doctor Details", RowCounter - 1) + 1
-                        GetDoctorDetails(newFamily, RowCounter, shtRegister, xl_Col_FamilyDetails, xl_Col_Limit, lastRowNumber)
+                        sectionIndex = listFilter.IndexOf("Doctor Details", RowCounter - 1)
+                        If sectionIndex > -1 Then
+                            RowCounter = sectionIndex + 1
+                            GetDoctorDetails(newFamily, RowCounter, shtRegister, xl_Col_FamilyDetails, xl_Col_Limit, lastRowNumber)
+                        End If
 
                         RowCounter = listFilter.IndexOf("Contacts:", RowCounter - 1) + 1
                         ' A missing Contacts: heading gives -1 + 1 = 0, and the section is
@@ -430,6 +439,7 @@ Module modExcelRoutines
                         Next
                     End If
                 End If
+                Dim isImported As Boolean = row.RowState <> DataRowState.Unchanged
                 ' Values are cut to column sizes before the single save. Where the check is > 40,
                 ' > 50, > 30 or > 20, the cut keeps one character fewer than the limit, so 41
                 ' characters become 39.
@@ -442,18 +452,22 @@ Module modExcelRoutines
 
                 ' ProcessAddress splits the street off in place. fAddress comes back as the text
                 ' before the first comma, and the rest selects or creates a suburb classification.
-                ' This runs for every family row, including rows loaded from the database, and a
-                ' street with no comma yields an empty suburb GUID.
+                ' This runs only for rows added or merged by this import, and a street with no
+                ' comma yields an empty suburb GUID.
                 Dim fAddress As String = row.Item("GuardiansStreet").ToString
-                row.Item("GuardiansSuburbGuid") = ProcessAddress(fAddress, dtSuburbs)
-                row.Item("GuardiansStreet") = fAddress
+                If isImported Then
+                    row.Item("GuardiansSuburbGuid") = ProcessAddress(fAddress, dtSuburbs)
+                    row.Item("GuardiansStreet") = fAddress
+                End If
                 If row.Item("GuardiansStreet").ToString.Length > 39 Then
                     row.Item("GuardiansStreet") = row.Item("GuardiansStreet").ToString.Substring(0, 39)
                 End If
 
                 fAddress = row.Item("PartnersStreet").ToString
-                row.Item("PartnersSuburbGuid") = ProcessAddress(fAddress, dtSuburbs)
-                row.Item("PartnersStreet") = fAddress
+                If isImported Then
+                    row.Item("PartnersSuburbGuid") = ProcessAddress(fAddress, dtSuburbs)
+                    row.Item("PartnersStreet") = fAddress
+                End If
                 If row.Item("PartnersStreet").ToString.Length > 39 Then
                     row.Item("PartnersStreet") = row.Item("PartnersStreet").ToString.Substring(0, 39)
                 End If
@@ -732,7 +746,7 @@ Module modExcelRoutines
                                 rw("DoctorsPhone") = listFilter.Item(crnIndex - 1)
                             End If
 
-                            If listFilter.Count > crnIndex + 1 Then
+                            If crnIndex > -1 AndAlso listFilter.Count > crnIndex + 1 Then
                                 rw("MedicareNo") = listFilter.Item(crnIndex + 1)
                             End If
 
@@ -996,10 +1010,10 @@ Module modExcelRoutines
                     Dim gotoNextNameRg As Excel.Range = Nothing
                     Dim rowEnd As Integer = 0
                     Dim itemIndex As Integer = 0
-                    ' Each bold cell in the block is a contact name. That contact's fields are the
-                    ' labelled rows up to the next bold name.
+                    ' Each bold cell with a value in the block is a contact name. That contact's
+                    ' fields are the labelled rows up to the next bold name.
                     namesRgs = (From itm In groupOfCells
-                                Where itm.Font.Bold).ToList
+                                Where itm.Font.Bold AndAlso itm.Value IsNot Nothing).ToList
                     namesRgsIndex = 0
                     Do While namesRgsIndex < namesRgs.Count
 
@@ -1234,7 +1248,7 @@ Module modExcelRoutines
                                 If crnIndex > 0 AndAlso Not listFilter.Item(crnIndex - 1).Equals("Mobile:") Then
                                     rw("GuardiansMobilePhone") = listFilter.Item(crnIndex - 1)
                                 End If
-                                If listFilter.Count > crnIndex + 1 Then
+                                If crnIndex > -1 AndAlso listFilter.Count > crnIndex + 1 Then
                                     ' This CRN is the key that matches existing families in
                                     ' ImportJalbeRelData.
                                     rw("CRN") = listFilter.Item(crnIndex + 1)
@@ -1260,7 +1274,7 @@ Module modExcelRoutines
                                 End If
 
 
-                                If listFilter.Count > mobileIndex + 1 Then
+                                If mobileIndex > -1 AndAlso listFilter.Count > mobileIndex + 1 Then
                                     rw("GuardiansEmployerPhone") = listFilter.Item(mobileIndex + 1)
                                 End If
 
@@ -1378,7 +1392,7 @@ Module modExcelRoutines
                 End If
             End While
 
-            If (j >= str2.Length OrElse str2(j) = " "c) Then
+            If (j > 0 AndAlso (j >= str2.Length OrElse str2(j) = " "c)) Then
 
                 j -= 1
 
