@@ -332,7 +332,7 @@ Module modEziPayments
                         If Not IsDBNull(currentRow("EziPaymentID")) AndAlso currentRow("EziPaymentID") = row("PaymentID") AndAlso
                             currentRow("ChildID") = dbRow("ChildID") AndAlso currentRow("EziKMStatus").ToString = "LATE RETURN" Then
                             IsLateReturnProcessed = True
-                            LateReturnPayRow = dbRow
+                            LateReturnPayRow = currentRow
                         End If
                         i = i + 1
                     End While
@@ -397,7 +397,9 @@ Module modEziPayments
                     End If
 
                     amountToReverse = amountToReverse - Amount
-                    ReversePayment(EziPayId, ChildID, FamilyID, RcptID, RcptNo, YW, Amount, row("PaymentReference"), row("SettlementDate"), conn, tran)
+                    If Not IsLateReturnProcessed AndAlso Amount > 0 Then
+                        ReversePayment(EziPayId, ChildID, FamilyID, RcptID, RcptNo, YW, Amount, row("PaymentReference"), row("SettlementDate"), conn, tran)
+                    End If
 
                 End If
             Next
@@ -765,11 +767,12 @@ Module modEziPayments
             cmd7.ExecuteNonQuery()
             tran.Commit()
         Catch ex As Exception
-            ' On failure everything done here is rolled back and the method returns without
-            ' raising.
+            ' On failure everything done here is rolled back and the error is passed on to the
+            ' caller.
             If tran IsNot Nothing Then
                 tran.Rollback()
             End If
+            Throw
         Finally
             conn.Close()
         End Try
