@@ -27,7 +27,7 @@ Module modFileCleanupRoutines
 
         If CalledFrom = "Closing Down" Then
 
-            strSQL = "Select  t.ID, t.FamilyID, t.ChildID, t.EntryType, t.entryId, t.FamilyGUID, t.ChildGUID, t.TransactionsGUID, t.entryGuid, t.TransDate, t.CentreGuid From Transactions as t inner join Sessions as s On t.EntryId = s.Id LIMIT 100"
+            strSQL = "Select  t.ID, t.FamilyID, t.ChildID, t.EntryType, t.entryId, t.FamilyGUID, t.ChildGUID, t.TransactionsGUID, t.entryGuid, t.TransDate, t.CentreGuid From Transactions as t inner join Sessions as s On t.EntryId = s.Id "
 
         Else
 
@@ -63,7 +63,7 @@ Module modFileCleanupRoutines
 
         End If
 
-        strSQL += " Order by t.TransDate "
+        strSQL += " Order by t.TransDate " & If(CalledFrom = "Closing Down", " LIMIT 100", "")
 
         Dim dtAllTransactions = gblDBConnector.GetDataTable(strSQL)
 
@@ -95,6 +95,8 @@ Module modFileCleanupRoutines
 
         Next
         watch2.Stop()
+
+        Return Task.FromResult(0)
 
     End Function
 
