@@ -239,8 +239,7 @@ Module modLibrary
         cmdH.Connection.Open()
         cmdH.CommandType = CommandType.Text
         cmdH.CommandText = sql
-        Create_Reader_RecordSet = cmdH.ExecuteReader
-        cmdH.Connection.Dispose()
+        Create_Reader_RecordSet = cmdH.ExecuteReader(CommandBehavior.CloseConnection)
         cmdH.Dispose()
 
     End Function
@@ -250,7 +249,7 @@ Module modLibrary
         ' **** TimeSpan is used as to allow easier calculations of hours ****
 
         ' Return Hours monute as 000:00 format
-        ReturnHourAsString = String.Format("{0:000}", CInt(inHours.Hours)) & ":" & String.Format("{0:00}", CInt(inHours.Minutes))
+        ReturnHourAsString = String.Format("{0:000}", CInt(inHours.Days * 24 + inHours.Hours)) & ":" & String.Format("{0:00}", CInt(inHours.Minutes))
 
 
     End Function
@@ -312,7 +311,7 @@ Module modLibrary
 
         Dim blnReturn = True
         Select Case KeyAscii
-            Case 48 To 57, 96 To 105 ' Is it in the range 0-9 normal keyboard or numeric keyboard ?
+            Case 48 To 57 ' Is it in the range 0-9 ?
 
             Case 8, 46 ' Allow backSpace and the decimal point
 
@@ -357,8 +356,8 @@ Module modLibrary
             paymentCriteria = String.Format(" and TransDate < #{0}#", DE_Date.ToString("yyyy/MM/dd"))
         End If
 
-        stSql = " SELECT Sum(Transactions.Amount) AS SumOfAmount " & " FROM Transactions " & " Where " & " Transactions.EntryType = 2" & " and Transactions.FeeGenerated = " & -1 & " and ChildGuid = @ChildGuid and Transactions.TransDate <= #" & DE_Date.ToString("yyyy/MM/dd") & "#" & " and Transactions.TransDate >= #" & DS_Date.ToString("yyyy/MM/dd") & "#"
-        stSqlPayment = " SELECT Sum(Transactions.Amount) AS SumOfAmount " & " FROM Transactions " & " Where " & " (  Transactions.EntryType = 6" & " Or Transactions.EntryType = 3" & " Or Transactions.EntryType = 11" & ") and ChildGuid = @ChildGuid and Transactions.TransDate <= #" & DE_Date.ToString("yyyy/MM/dd") & "#" & " and Transactions.TransDate >= #" & DS_Date.ToString("yyyy/MM/dd") & "#"
+        stSql = " SELECT Sum(Transactions.Amount) AS SumOfAmount " & " FROM Transactions " & " Where " & " Transactions.EntryType = 2" & " and Transactions.FeeGenerated = " & -1 & " and ChildGuid = @ChildGuid and Transactions.TransDate <= " & SqlDate(DE_Date) & " and Transactions.TransDate >= " & SqlDate(DS_Date)
+        stSqlPayment = " SELECT Sum(Transactions.Amount) AS SumOfAmount " & " FROM Transactions " & " Where " & " (  Transactions.EntryType = 6" & " Or Transactions.EntryType = 3" & " Or Transactions.EntryType = 11" & ") and ChildGuid = @ChildGuid and Transactions.TransDate <= " & SqlDate(DE_Date) & " and Transactions.TransDate >= " & SqlDate(DS_Date)
         stSqlAdjustment = " SELECT Sum(Transactions.Amount) AS SumOfAmount " & " FROM Transactions " & " Where " & " ( " &
             " Transactions.EntryType = 1" &
             " Or Transactions.EntryType = 7" &
@@ -368,11 +367,11 @@ Module modLibrary
             " Or Transactions.EntryType = 5" &
             " Or Transactions.EntryType = 10" &
             " or Transactions.EntryType = 12" &
-            ") and ChildGuid = @ChildGuid and Transactions.TransDate <= #" & DE_Date.ToString("yyyy/MM/dd") & "#" & " and Transactions.TransDate >= #" & DS_Date.ToString("yyyy/MM/dd") & "#"
+            ") and ChildGuid = @ChildGuid and Transactions.TransDate <= " & SqlDate(DE_Date) & " and Transactions.TransDate >= " & SqlDate(DS_Date)
         'Excursions paid on the day of the excursion. It is added unless the feegenerated flag is set
         ' we need to adjust the ob for that day
         stSqlExcursions = " SELECT Sum(Transactions.ExcursionCost) AS SumOfExcursions " & " FROM Transactions " & " Where  " &
-            " Transactions.EntryType = 2" & " and ChildGuid = @ChildGuid and Transactions.FeeGenerated = " & -1 & " and Transactions.TransDate <= #" & DE_Date.ToString("yyyy/MM/dd") & "#" & " and Transactions.TransDate >= #" & DS_Date.ToString("yyyy/MM/dd") & "#"
+            " Transactions.EntryType = 2" & " and ChildGuid = @ChildGuid and Transactions.FeeGenerated = " & -1 & " and Transactions.TransDate <= " & SqlDate(DE_Date) & " and Transactions.TransDate >= " & SqlDate(DS_Date)
 
         stSqlAdditionalCharge = " select CCMSOB from children where ChildGuid = @ChildGuid"
 
@@ -405,6 +404,7 @@ Module modLibrary
 
         Catch ex As Exception
             MsgBox("You Failed - Calculating the OB")
+            Throw
         Finally
             cn.Close()
             cn.Dispose()
@@ -439,8 +439,8 @@ Module modLibrary
             paymentCriteria = String.Format(" and TransDate < #{0}#", DE_Date.ToString("yyyy/MM/dd"))
         End If
 
-        stSql = " SELECT Sum(Transactions.Amount) AS SumOfAmount " & " FROM Transactions " & " Where " & " Transactions.EntryType = 2" & " and Transactions.FeeGenerated = " & -1 & " and ChildID = " & CStr(ChildID) & " and Transactions.TransDate <= #" & DE_Date.ToString("yyyy/MM/dd") & "#" & " and Transactions.TransDate >= #" & DS_Date.ToString("yyyy/MM/dd") & "#"
-        stSqlPayment = " SELECT Sum(Transactions.Amount) AS SumOfAmount " & " FROM Transactions " & " Where " & " (  Transactions.EntryType = 6" & " Or Transactions.EntryType = 3" & " Or Transactions.EntryType = 11" & ") and ChildID = " & CStr(ChildID) & " and Transactions.TransDate <= #" & DE_Date.ToString("yyyy/MM/dd") & "#" & " and Transactions.TransDate >= #" & DS_Date.ToString("yyyy/MM/dd") & "#"
+        stSql = " SELECT Sum(Transactions.Amount) AS SumOfAmount " & " FROM Transactions " & " Where " & " Transactions.EntryType = 2" & " and Transactions.FeeGenerated = " & -1 & " and ChildID = " & CStr(ChildID) & " and Transactions.TransDate <= " & SqlDate(DE_Date) & " and Transactions.TransDate >= " & SqlDate(DS_Date)
+        stSqlPayment = " SELECT Sum(Transactions.Amount) AS SumOfAmount " & " FROM Transactions " & " Where " & " (  Transactions.EntryType = 6" & " Or Transactions.EntryType = 3" & " Or Transactions.EntryType = 11" & ") and ChildID = " & CStr(ChildID) & " and Transactions.TransDate <= " & SqlDate(DE_Date) & " and Transactions.TransDate >= " & SqlDate(DS_Date)
         stSqlAdjustment = " SELECT Sum(Transactions.Amount) AS SumOfAmount " & " FROM Transactions " & " Where " & " ( " &
             " Transactions.EntryType = 1" &
             " Or Transactions.EntryType = 7" &
@@ -450,11 +450,11 @@ Module modLibrary
             " Or Transactions.EntryType = 5" &
             " Or Transactions.EntryType = 10" &
             " or Transactions.EntryType = 12" &
-            ") and ChildID = " & CStr(ChildID) & " and Transactions.TransDate <= #" & DE_Date.ToString("yyyy/MM/dd") & "#" & " and Transactions.TransDate >= #" & DS_Date.ToString("yyyy/MM/dd") & "#"
+            ") and ChildID = " & CStr(ChildID) & " and Transactions.TransDate <= " & SqlDate(DE_Date) & " and Transactions.TransDate >= " & SqlDate(DS_Date)
         'Excursions paid on the day of the excursion. It is added unless the feegenerated flag is set
         ' we need to adjust the ob for that day
         stSqlExcursions = " SELECT Sum(Transactions.ExcursionCost) AS SumOfExcursions " & " FROM Transactions " & " Where  " &
-            " Transactions.EntryType = 2" & " and ChildID = " & CStr(ChildID) & " and Transactions.FeeGenerated = " & -1 & " and Transactions.TransDate <= #" & DE_Date.ToString("yyyy/MM/dd") & "#" & " and Transactions.TransDate >= #" & DS_Date.ToString("yyyy/MM/dd") & "#"
+            " Transactions.EntryType = 2" & " and ChildID = " & CStr(ChildID) & " and Transactions.FeeGenerated = " & -1 & " and Transactions.TransDate <= " & SqlDate(DE_Date) & " and Transactions.TransDate >= " & SqlDate(DS_Date)
 
         stSqlAdditionalCharge = String.Format(" select CCMSOB from children where id = {0}", ChildID)
 
@@ -542,6 +542,7 @@ Module modLibrary
 
         Catch ex As Exception
             MsgBox("You Failed - Calculating the OB")
+            Throw
         Finally
             cn.Close()
             cn.Dispose()
@@ -773,6 +774,8 @@ Module modLibrary
         Dim cmd As New MySqlCommand("Delete from ReceiptAllocations Where ChildID = " & inChildID, cn)
         cn.Open()
         cmd.ExecuteNonQuery()
+        cn.Close()
+        cn.Dispose()
 
         Dim dataCommandSummary As New MySqlDataAdapter("Select * From CCBSummary " &
                                                        " Where ChildId = " & inChildID & " and YearWeek > '0026' Order by YearWeek ", gblConnectionString)
@@ -852,6 +855,13 @@ Module modLibrary
 
 
                             summaryRowNo += 1
+                            If summaryRowNo < dtSummary.Rows.Count Then
+                                If clsCentreDetails.CentreType = 1 Then
+                                    summaryBalance = DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueBSC")) + DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueASC")) + DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueVac"))
+                                Else
+                                    summaryBalance = DecCheck(dtSummary.Rows(summaryRowNo)("AmountDue"))
+                                End If
+                            End If
 
                         End While
                     End If
