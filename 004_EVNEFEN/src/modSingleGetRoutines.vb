@@ -41,13 +41,14 @@ Module modSingleGetRoutines
         CmdEnrols.CommandText = sqlEnrol
         CmdEnrols.Parameters.AddWithValue("@ChildID", inChildID)
 
+        Try
         ConEnrols.Open()
         RdrEnrols = CmdEnrols.ExecuteReader
 
         While RdrEnrols.Read
             ' The four approval IDs are tested in order and the first match wins. A row that
-            ' matches none of them keeps the prefix of the row before it, or no prefix on the
-            ' first row.
+            ' matches none of them gets no prefix.
+            serviceType = ""
             Dim theCCBApprovalID As Object = RdrEnrols("CCBApprovalID")
             If theCCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDLDC Then ''LDC
                 serviceType = ""
@@ -69,7 +70,9 @@ Module modSingleGetRoutines
             temp &= serviceType & RdrEnrols("FaCSIAEnrolmentID") & "  From " & RdrEnrols("StartDate") & theEndDate
 
         End While
-        ConEnrols.Close()
+        Finally
+            ConEnrols.Close()
+        End Try
         If temp.Length < 1 Then temp = "No CCMS Enrolment"
 
         GetEnrolmentDetailsAsSingleStr = temp
