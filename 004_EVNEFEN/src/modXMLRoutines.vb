@@ -42,7 +42,6 @@ Module modXMLRoutines
 			End If
 			' if 1st try fails then try legacy
 			ReadCompanyXMLFile = ReadCompanyXMLFileOld()
-			ReadCompanyXMLFile = True
 		End Try
 		Return ReadCompanyXMLFile
 	End Function
@@ -60,10 +59,11 @@ Module modXMLRoutines
 			gblFaCSIA_URL = tempXMLDB.FaCSIA_URL
 			gblSourceSystemCodeType = tempXMLDB.SourceSystemCodeType
 			Vars.gblXMLDB = New XMLDBNEW
-			If gblConnectionString.IndexOf("Data Source=") > 0 Then
+			If gblConnectionString.IndexOf("Data Source=") >= 0 Then
 				' The 12 characters of "Data Source=" are skipped: "Provider=X;Data
 				' Source=C:\db.accdb" gives "C:\db.accdb".
 				Dim x2 As String = gblConnectionString.Substring(gblConnectionString.IndexOf("Data Source=") + 12)
+				If x2.IndexOf(";") >= 0 Then x2 = x2.Substring(0, x2.IndexOf(";"))
 				Vars.gblXMLDB.DatabaseLocation = x2
 			End If
 			Vars.gblXMLDB.DatabaseType = "ACCDB"
@@ -82,7 +82,6 @@ Module modXMLRoutines
 				x.Close()
 			End If
 			ReadCompanyXMLFileOld = False
-			ReadCompanyXMLFileOld = True
 		End Try
 	End Function
 	Function WriteCompanyXMLFileOld() As Boolean
