@@ -112,9 +112,9 @@ Public Class ucCCSSupportingDocuments
         Dim supportingDocumentsTable = CType(gdNewSupportingDocuments.DataSource, DataTable)
         Dim file As New FileInfo(CStr(txtDocumentName.Tag))
 
-        ' The selected file's own name is checked against names already listed. It is escaped
+        ' The name that will be stored is checked against names already listed. It is escaped
         ' because it sits inside a quoted filter expression.
-        If supportingDocumentsTable.Select($"fileName = '{file.Name.EscapeToSql()}'").Count > 0 Then
+        If supportingDocumentsTable.Select($"fileName = '{RemoveSpecialCharacters(If(String.IsNullOrEmpty(txtDocumentName.Text), file.Name, txtDocumentName.Text)).EscapeToSql()}'").Count > 0 Then
             MessageBox.Show("Document already in the list, please change its name..", "Validation", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Exit Sub
