@@ -152,7 +152,6 @@ Public Class ucDatabaseCleanupRoutines
 
     Private Sub FixCCSBCPPayments()
         Try
-            BeginLongTask()
             SetProgressAsContinuous(pgbCCSBCPPayments)
             Application.DoEvents()
 
@@ -165,9 +164,7 @@ Public Class ucDatabaseCleanupRoutines
             Application.DoEvents()
 
         Catch ex As Exception
-            ParentForm.ShowErrorMessage(ex, "Unsuccessful")
-        Finally
-            FinishLongTask()
+            Throw
         End Try
 
     End Sub
