@@ -750,7 +750,7 @@ Public Class frmQueryPaymentsCCBApprovals
        " AmountDueAfter  =  WeeklyFeeAfter  +  SurchargesAfter  + IF(ExcursionsAfter  > 0 ,ExcursionsAfter  ,0) - CreditsAfter   - CCBAmountAfter  -  JetAmountAfter  - CCBSpecialAfter,  " &
        " AmountDueVac    =  WeeklyFeeVac    +  SurchargesVac    + IF(ExcursionsVac    > 0 ,ExcursionsVac    ,0) - CreditsVac     - CCBAmountVac    -  JetAmountVac    - CCBSpecialVac     " &
        " Where YearWeek = @YearWeek"
-        sqlDelete = "Delete * From Transactions Where YearWeek = @YearWeek  and (EntryType = " & EntryTypes.CCB & " or EntryType = " & EntryTypes.CCBJet & " or EntryType = " & EntryTypes.CCBSpecial & ")"
+        sqlDelete = "Delete From Transactions Where YearWeek = @YearWeek  and (EntryType = " & EntryTypes.CCB & " or EntryType = " & EntryTypes.CCBJet & " or EntryType = " & EntryTypes.CCBSpecial & ")"
         Try
             With cmdSumUpdate
                 .Connection = New MySqlConnection(gblConnectionString)

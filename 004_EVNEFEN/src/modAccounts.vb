@@ -926,7 +926,7 @@ Module modAccounts
 
         Dim strSql As String
         'Delete existing payments and estimates from the YearWeek and ChildID
-        strSql = "Delete * From Transactions Where YearWeek = @YearWeek  and ChildID = " & ChildID & " and AttendanceID = @AttendanceID" &
+        strSql = "Delete From Transactions Where YearWeek = @YearWeek  and ChildID = " & ChildID & " and AttendanceID = @AttendanceID" &
       " and (EntryType = 4 or EntryType = 8 or EntryType = 5 or EntryType = 9)"
 
         Dim cnCCMSPayments As New MySqlConnection(gblConnectionString)
