@@ -835,7 +835,7 @@ Module modAccounts
               "from CCMSPayments,CCMSAttendance,CCMSEnrolments " &
               " where CCMSEnrolments.ChildID = " & childID & " and CCMSPayments.AttendanceID = CCMSAttendance.FaCSIAAttendanceID " &
               "and CCMSPayments.EnrolmentID = CCMSEnrolments.FaCSIAEnrolmentID and " &
-              " CCMSPayments.CCBApprovalID = @CCBApprovalID and CCMSAttendance.WeekEnding = #" & EOWDate.ToString("MM\/dd\/yyyy") & "#" &
+              " CCMSPayments.CCBApprovalID = @CCBApprovalID and CCMSAttendance.WeekEnding = @WeekEnding" &
               " GROUP BY PaymentType"
 
         Dim totalCCB As Decimal = 0
@@ -850,6 +850,7 @@ Module modAccounts
 
             Dim cmd As New MySqlCommand(SQL, cnCCMSPayments)
             cmd.Parameters.AddWithValue("@CCBApprovalID", CCBApprovalID)
+            cmd.Parameters.AddWithValue("@WeekEnding", EOWDate)
 
             cnCCMSPayments.Open()
             rdr = cmd.ExecuteReader()
