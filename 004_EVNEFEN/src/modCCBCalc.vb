@@ -629,10 +629,12 @@ Module modCCBCalc
             'Check we are not updating an ISS that has appeared from Attendance
             If TransactionsExist = True Then
                 Try
-                    Command.CommandText = "Update Transactions Set Amount = " & CumulativeSessionFee & ", Hours = " & CumulativeSessionHours & ", EnrolmentID = @EnrolmentID, AttendanceID = @AttendanceID, TransDate = " & SqlDate(CumulativeSessionDate) & ", Arrival = '" & EarlyArrival & "', Departure = '" & LateDepart & "', Jet = " & CumulativeJet & ", FeeGenerated = True , AbsComments = @AbsComments Where ID = " & ThisTransactionsID
+                    Command.CommandText = "Update Transactions Set Amount = " & CumulativeSessionFee & ", Hours = " & CumulativeSessionHours & ", EnrolmentID = @EnrolmentID, AttendanceID = @AttendanceID, TransDate = " & SqlDate(CumulativeSessionDate) & ", Arrival = @Arrival, Departure = @Departure, Jet = " & CumulativeJet & ", FeeGenerated = True , AbsComments = @AbsComments Where ID = " & ThisTransactionsID
                     Command.Parameters.AddWithValue("@EnrolmentID", CumulativeSessionEnrolmentID)
                     Command.Parameters.AddWithValue("@AttendanceID", CumulativeSessionAttendanceID)
                     Command.Parameters.AddWithValue("@AbsComments", CumulativeTextOfAbsence)
+                    Command.Parameters.AddWithValue("@Arrival", EarlyArrival)
+                    Command.Parameters.AddWithValue("@Departure", LateDepart)
                     Command.ExecuteNonQuery()
 
                 Catch ex As Exception
@@ -776,13 +778,16 @@ Module modCCBCalc
                     " AttendanceID, EnrolmentID, CCBApprovalID, FeeGenerated, " &
                     " ServiceProviderSessionReference )" &
                     " Values (" & SqlDate(Now) & "," & clsCentreDetails.KMLoginUserID & "," & CumulativeSessionChildID & "," & CumulativeSessionFamilyID & "," _
-                    & " '" & PassedIn_YearWeek & "', '" & CumulativeSessionDate & "', " & 0 & "," & EntryTypes.Fees & ", " _
+                    & " '" & PassedIn_YearWeek & "', @TransDate, " & 0 & "," & EntryTypes.Fees & ", " _
                     & CumulativeSessionFee & ", @SessionType, @SessionName, " _
-                    & CumDayOfWeekNo & ", " & CumulativeSessionHours & ", '" & EarlyArrival & "', '" & LateDepart & "'," & CumulativeJet & ", '" & Comment & "', @Description, " & PassedIn_CareType & ", @AttendanceID , @EnrolmentID, @CCBApprovalID,   True, @ServiceProviderSessionReference )"
+                    & CumDayOfWeekNo & ", " & CumulativeSessionHours & ", @Arrival, @Departure," & CumulativeJet & ", '" & Comment & "', @Description, " & PassedIn_CareType & ", @AttendanceID , @EnrolmentID, @CCBApprovalID,   True, @ServiceProviderSessionReference )"
 
                 Using connTrans As New MySqlConnection(gblConnectionString)
                     connTrans.Open()
                     Using cmdTrans As New MySqlCommand(SqlTrans, connTrans)
+                        cmdTrans.Parameters.AddWithValue("@TransDate", CumulativeSessionDate)
+                        cmdTrans.Parameters.AddWithValue("@Arrival", EarlyArrival)
+                        cmdTrans.Parameters.AddWithValue("@Departure", LateDepart)
                         cmdTrans.Parameters.AddWithValue("@SessionType", CumulativeSessionType)
                         cmdTrans.Parameters.AddWithValue("@SessionName", TransDescriptionSuffix)
                         cmdTrans.Parameters.AddWithValue("@Description", Description)
