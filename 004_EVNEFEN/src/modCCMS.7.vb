@@ -262,8 +262,8 @@ Partial Module modCCMS
                                                     ' the week, and the match is exact and
                                                     ' case-sensitive. For any other status,
                                                     ' FaCSIAAttendanceID1 is blank, and that blank value
-                                                    ' is used both for the ChildID lookup and as the
-                                                    ' AttendanceID written below.
+                                                    ' is the AttendanceID written below, clearing an
+                                                    ' earlier link.
                                                     If AttendanceStatus = "Processed" Or AttendanceStatus = "Processing" Or AttendanceStatus = "Submitted" Then
                                                         FaCSIAAttendanceID1 = dbNullCheck(SynchronizeAttendance_Output.ListOfAttendances(RecordCtr).FaCSIAAttendanceId)
                                                     Else
@@ -281,7 +281,7 @@ Partial Module modCCMS
                                                     Dim FetchChildIDCommand As New MySqlCommand(UpdateCCBSummary, ccmsAttendanceQueryConnection)
                                                     FetchChildIDCommand.CommandType = CommandType.Text
                                                     FetchChildIDCommand.CommandText = UpdateCCBSummary
-                                                    FetchChildIDCommand.Parameters.AddWithValue("@FaCSIAAttendanceID", FaCSIAAttendanceID1)
+                                                    FetchChildIDCommand.Parameters.AddWithValue("@FaCSIAAttendanceID", dbNullCheck(SynchronizeAttendance_Output.ListOfAttendances(RecordCtr).FaCSIAAttendanceId))
                                                     ' When the join returns no row, ExecuteScalar gives
                                                     ' Nothing, which becomes 0 in a Long.
                                                     ChildID = FetchChildIDCommand.ExecuteScalar()
