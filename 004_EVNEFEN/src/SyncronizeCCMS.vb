@@ -1215,7 +1215,8 @@ Youcantgoforward:
                                 ' A failed summary update is shown, and the attendance is still
                                 ' processed.
                                 Try
-                                    Dim cmd_01 As New MySqlCommand(strSQL, New MySqlConnection(gblConnectionString))
+                                    Using cmdConn As New MySqlConnection(gblConnectionString)
+                                    Dim cmd_01 As New MySqlCommand(strSQL, cmdConn)
                                     cmd_01.Connection.Open()
                                     cmd_01.CommandType = CommandType.Text
                                     cmd_01.CommandText = strSQL
@@ -1225,6 +1226,7 @@ Youcantgoforward:
                                     Application.DoEvents()
                                     cmd_01.Connection.Dispose()
                                     cmd_01.Dispose()
+                                    End Using
                                 Catch ex As Exception
                                     MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Updating CCB Summary " & x)
                                 End Try
