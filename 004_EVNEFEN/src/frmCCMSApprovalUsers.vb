@@ -695,7 +695,7 @@ Public Class frmCCMSApprovalUsers
                     ValidateUserEntry = False
                     Exit Function
                 End If
-                If txtPhoneNumber.ToString.Length = 0 Then
+                If txtPhoneNumber.Text.Length = 0 Then
                     txtPhoneNumber.BackColor = ErrorColour()
                     txtPhoneNumber.Focus()
                     ValidateUserEntry = False
