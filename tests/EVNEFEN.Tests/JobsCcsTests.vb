@@ -419,6 +419,39 @@ Public Class JobsCcsTests
         Assert.Contains("""MANCON""", personnel.ToString())
     End Sub
 
+    ' A service role with no end date, taken off the personnel in the roles grid, ends at CCS from
+    ' tomorrow.
+    <Fact>
+    Public Sub J33_AServiceRoleRemovedFromAPersonnelIsEndedAtCcs()
+        NewCentre("j33r")
+        Dim personId = ServiceId.Substring(4)
+        Using form As New frmUsersDetail(), modal As New ModalHandler(Sub(f) f.Close())
+            form.Show()
+            Assert.True(WaitFor(Function() form.gdUserRoles.DataSource IsNot Nothing))
+            form.btnNewUser.PerformClick()
+            form.txtKMFirstName.Text = "Kim"
+            form.txtKMLastName.Text = "Park"
+            form.txtKMUserName.Text = "kim"
+            form.txtKMPassword.Text = "secret2"
+            form.btnSave.PerformClick()
+            form.btnCCSLinkNewUser.PerformClick()
+            form.txtPersonnelId.Text = personId
+            form.txtFirstName.Text = "Kim"
+            form.txtLastName.Text = "Park"
+            Dim roles = CType(form.gdUserRoles.DataSource, DataTable)
+            roles.Rows.Add("OPERAT", Nothing, Nothing, Date.Today.AddYears(-1))
+            roles.AcceptChanges()
+            roles.Rows(0).Delete()
+            form.btnCCSUpdateUserDetails.PerformClick()
+            Assert.True(WaitFor(Function() StandInServers.Kept("ccs:/rest/ccs/v2.0/personnelprofiles").Any(Function(p) CStr(p("personID")) = personId)))
+            CType(form.Controls.Find("dgvUsers", True).Single(), DataGridView).DataSource = Nothing
+        End Using
+        Dim personnel = StandInServers.Kept("ccs:/rest/ccs/v2.0/personnelprofiles").Single(Function(p) CStr(p("personID")) = personId)
+        Dim role = personnel("Roles").Single(Function(r) CStr(r("type")) = "OPERAT")
+        Assert.Equal("03", CStr(role("action")))
+        Assert.Equal(Date.Today.AddDays(1), role.Value(Of Date)("endDate"))
+    End Sub
+
     <Fact>
     Public Sub J33_TheProviderAtCcsIsShownWithItsServicesWhenItHasNoBankAccountOnRecord()
         NewCentre("j33p")
