@@ -315,9 +315,9 @@ Public Class frmWaitingListTransferPending
                         & NULLValue(ChildRecords.Rows(0)("ChildFirstName")) & ", " _
                         & NULLValue(ChildRecords.Rows(0)("ChildLastName")) & ", " _
                         & FormatDateForDBEntry("" & ChildRecords.Rows(0)("ChildDOB")) & ", " _
-                        & NULLValue(ChildRecords.Rows(0)("ChildCRN")) & ", " _
+                        & NULLValue("" & ChildRecords.Rows(0)("ChildCRN")) & ", " _
                         & FormatDateForDBEntry("" & ChildRecords.Rows(0)("DateRequired")) & ", " _
-                        & NULLValue(ChildRecords.Rows(0)("ChildGender")) & ", " _
+                        & NULLValue("" & ChildRecords.Rows(0)("ChildGender")) & ", " _
                         & Priority & ", " _
                         & FormatDateForDBEntry("" & ChildRecords.Rows(0)("DateApplied")) & ", " _
                         & "0, True)"
