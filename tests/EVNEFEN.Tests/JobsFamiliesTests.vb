@@ -273,6 +273,20 @@ Public Class JobsFamiliesTests
         Assert.Equal("Lee|Lily|F|1|1", Scalar("Select concat_ws('|', f.GuardiansSurname, c.FirstName, c.Gender, c.FamilyID = f.ID, b.DayOfWeekNo) From Families f Join Children c On c.FamilyGuid = f.FamilyGuid Join BookingsTemplate b On b.ChildGuid = c.ChildrenGuid"))
     End Sub
 
+    ' A pending child left as Not stated (the screen's default) is not stored as female.
+    <Fact>
+    Public Sub J11_APendingChildLeftAsGenderNotStatedIsNotStoredAsFemale()
+        NewCentre("j11gender")
+        Using form As New frmWaitingListChildren()
+            form.Show()
+            form.txtChildSurname.Text = "Lee"
+            form.txtChildFirstname.Text = "Sam"
+            form.rdoNotStated.Checked = True
+            form.btnSave.PerformClick()
+        End Using
+        Assert.Equal("N", Scalar("Select ChildGender From WaitingListPendingChildren Where ChildFirstName = 'Sam'"))
+    End Sub
+
     <Fact>
     Public Sub J12_AnEnrolmentReceivedFromAParentIsImportedAsAFamilyAndChild()
         NewCentre("j12")
