@@ -287,6 +287,43 @@ Public Class JobsFamiliesTests
         Assert.Equal("N", Scalar("Select ChildGender From WaitingListPendingChildren Where ChildFirstName = 'Sam'"))
     End Sub
 
+    ' A date applied that is not a date stops the entry's save: the message shows, the entry stays
+    ' open and no day is written.
+    <Fact>
+    Public Sub J11_AWaitingListEntryWithABadDateAppliedWritesNoDay()
+        NewCentre("j11baddate")
+        Execute(gblConnectionString, $"INSERT INTO WaitingListPendingChildren (WaitingListPendingChildrenGuid, ChildLastName, ChildFirstName) VALUES ('{ChildGuid}', 'Lee', 'Lily')")
+        Dim messages As New List(Of String)
+        Dim started = False
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f IsNot frmWaitingListEntry Then
+                                                messages.Add(MessageText(f))
+                                                f.Close()
+                                            ElseIf Not started Then
+                                                started = True
+                                                Dim entry = CType(f, frmWaitingListEntry)
+                                                entry.cmbChild.SelectedIndex = 1
+                                                entry.txtDateApplied.Text = "2026-13-45"
+                                                entry.txtDateRequired.Text = "2027-03-01"
+                                                entry.cmbPriority.SelectedIndex = 1
+                                                entry.butInsert.PerformClick()
+                                                entry.grdDaysRequired.GetRow(0).Cells("DayNumber").Value = 1
+                                                entry.grdDaysRequired.GetRow(0).Cells("SessionGuid").Value = SessionGuid
+                                                ' Saved after this handler returns, so that it can close the message.
+                                                entry.BeginInvoke(New MethodInvoker(AddressOf entry.butSave.PerformClick))
+                                            ElseIf messages.Count > 0 Then
+                                                f.Close()
+                                            End If
+                                        End Sub),
+              form As New frmWaitingList()
+            form.Show()
+            CType(form.tabPending.Parent, TabControl).SelectedTab = form.tabPending
+            form.butAddPending.PerformClick()
+        End Using
+        Assert.Contains("Invalid Date", messages)
+        Assert.Equal(0, CInt(Scalar("Select count(*) From WaitingListDays")))
+    End Sub
+
     <Fact>
     Public Sub J12_AnEnrolmentReceivedFromAParentIsImportedAsAFamilyAndChild()
         NewCentre("j12")
