@@ -18,8 +18,9 @@ Public Class frmQryISS
     End Sub
     Private Sub LoadDataFromDatabase(ByVal yw As String)
         dgvISSClaims.DataSource = Nothing
-        ' The query runs only while the ISCaseClaim table is absent, so only the first call reads
-        ' the database; later calls rebind the table already held, whatever yw is.
+        ' A new data set drops the table held, so every call reads the database again for yw and
+        ' the grid binds afresh.
+        dsDisplayISSClaims = New DataSet
         If dsDisplayISSClaims.Tables.Contains("ISCaseClaim") = False Then
             ' The year-week is joined into the SQL text, so it is escaped first.
             dt = gblDBConnector.GetDataTable("select * from ISCaseClaim where YearWeek = '" & MySqlHelper.EscapeString(yw) & "'")
@@ -28,7 +29,7 @@ Public Class frmQryISS
             dt.TableName = "ISCaseClaim"
             dsDisplayISSClaims.Tables.Add(dt)
 
-            ds.Tables.Add("ISCaseClaim")
+            If ds.Tables.Contains("ISCaseClaim") = False Then ds.Tables.Add("ISCaseClaim")
 
         End If
 
@@ -93,6 +94,7 @@ Public Class frmQryISS
                 Case 5
                     CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDVAC
                 Case 6
+                    CCBApprovalID = ""
             End Select
             If CCBApprovalID > "" Then
                 SyncronizeISSClaims(dt, CCBApprovalID, strError, Nothing, Nothing, thisWE, Nothing, Nothing)
@@ -129,11 +131,11 @@ Public Class frmQryISS
                 Dim dbConnection As IDbConnection = gblDBConnector.GetDBConnection
                 Dim dataAdapter As Common.DbDataAdapter
                 dataAdapter = gblDBConnector.BuildDataAdapter(CType(dbConnection, MySqlConnection), "select * from ISCaseClaim", "ISCaseClaim")
-                dataAdapter.Update(ds)
+                dataAdapter.Update(dsDisplayISSClaims)
                 MsgBox("Claims Synchronized")
-                LoadDataFromDatabase(txtYearWeek.Text)
             End If
         Next
+        LoadDataFromDatabase(txtYearWeek.Text)
     End Sub
 
     Private Sub butCancel_Click(sender As Object, e As EventArgs) Handles butCancel.Click
@@ -145,15 +147,16 @@ Public Class frmQryISS
             If IsDBNull(row.Cells("ISCaseClaimID").Value) = False Then
                 ISCaseClaimID = CStr(row.Cells("ISCaseClaimID").Value)
                 ISCaseID = CStr(row.Cells("ISCaseID").Value)
+                strError = ""
                 CancelISClaim(CStr(row.Cells("CCBApprovalID").Value), ISCaseID, ISCaseClaimID, strError)
                 If Trim(strError) <> "" Then
                     MsgBox(strError)
+                Else
+                    MsgBox("Claim Cancelled")
                 End If
-                LoadDataFromDatabase(txtYearWeek.Text)
-                MsgBox("Claim Cancelled")
-                LoadDataFromDatabase(txtYearWeek.Text)
             End If
         Next
+        LoadDataFromDatabase(txtYearWeek.Text)
     End Sub
 
     Private Sub frmQryISS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
