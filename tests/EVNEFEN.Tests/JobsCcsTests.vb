@@ -305,6 +305,25 @@ Public Class JobsCcsTests
     End Sub
 
     <Fact>
+    Public Sub J28_TheClaimsScreenListsTheClaimsOfEachWeekSynchronised()
+        NewCentre("j28w")
+        Execute(gblConnectionString, "INSERT INTO ISCaseClaim (ISCaseClaimGuid, ISCaseID, ISCaseClaimID, YearWeek, HoursClaimed) VALUES (uuid(), 'IS-1', 'C-2649', '2649', '004:00'), (uuid(), 'IS-1', 'C-2650', '2650', '005:00')")
+        Dim shown As New List(Of String)
+        Using query As New frmQryISSv2(), modal = KeepAndClose(shown)
+            query.Show()
+            ' One week, then the next, each entered and synchronised in turn.
+            For Each week In {"2649", "2650"}
+                shown.Clear()
+                query.txtYearWeek.Text = week
+                query.butSynchronizeWithFaHSCIA.PerformClick()
+                Assert.True(WaitFor(Function() shown.Any()))
+                Assert.EndsWith(": Claims Synchronized", shown.Single())
+                Assert.Equal({"C-" & week}, query.dgvISSClaims.Rows.Cast(Of DataGridViewRow)().Select(Function(r) $"{r.Cells("ISCaseClaimID").FormattedValue}"))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J29_TheSubsidyEntitlementStatementOfATickedFamilyIsSavedAsAPdf()
         NewCentre("j29")
         Dim saved As String = Nothing
