@@ -29,8 +29,9 @@ Public Class frmSignatureDialog
     Public Sub ShowPictureFromStreamDialog(ByVal stream As Stream, ByVal title As String, Optional ByVal signedBy As String = "", Optional ByVal contactNumber As String = "")
         lblUnavailableImage.Visible = False
         Try
-            Dim pic As Image = Image.FromStream(stream)
-            PictureBox1.Image = ImageUtils.ResizeImage(pic, PictureBox1.Width, PictureBox1.Height)
+            Using pic As Image = Image.FromStream(stream)
+                PictureBox1.Image = ImageUtils.ResizeImage(pic, PictureBox1.Width, PictureBox1.Height)
+            End Using
         Catch ex As Exception
             PictureBox1.Image = Nothing
             lblUnavailableImage.Visible = True
