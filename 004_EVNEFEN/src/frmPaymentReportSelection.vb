@@ -241,7 +241,7 @@ Public Class frmPaymentReportSelection
                     ElseIf rdoOrderByDate.Checked Then
                         ' The escaped slashes give literal "/" whatever the culture's date
                         ' separator is.
-                        p.GroupField = "Date " & p.PayDate.ToString("dd\/MM\/yyyy")
+                        p.GroupField = "Date " & p.PayDate.ToString("yyyy\/MM\/dd")
                     ElseIf rdoOrderByReceipt.Checked Then
                         p.GroupField = ""
                     End If
@@ -289,7 +289,7 @@ Public Class frmPaymentReportSelection
             If rdoOrderByWeek.Checked Then
                 p.GroupField = "Week " & p.YearWeek
             ElseIf rdoOrderByDate.Checked Then
-                p.GroupField = "Date " & p.PayDate.ToString("dd\/MM\/yyyy")
+                p.GroupField = "Date " & p.PayDate.ToString("yyyy\/MM\/dd")
             ElseIf rdoOrderByReceipt.Checked Then
                 p.GroupField = ""
             End If
