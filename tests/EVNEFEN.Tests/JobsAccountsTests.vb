@@ -275,6 +275,29 @@ Public Class JobsAccountsTests
         Assert.Contains("Shire Council.pdf", mail)
     End Sub
 
+    ' Bella picked with the council, then the blank entry of the child list: no child is shown
+    ' chosen, so Insert adds no payment row.
+    <Fact>
+    Public Sub J23_NoThirdPartyPaymentIsAddedOnceTheBlankChildIsPicked()
+        NewCentre("j23b")
+        Dim council = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, $"INSERT INTO ThirdParties (ThirdPartiesGuid, Organisation) VALUES ('{council}', 'Shire Council')",
+                $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, EntryGuid, Amount, ThirdPartyGuid) VALUES
+                    ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '{Week}', '2026-03-17', 2, '{SessionGuid}', 100, '{council}')")
+        Using modal = CloseAndKeep(), form As New frmThirdPartyPayments()
+            form.Show()
+            form.cmbChild.SelectedValue = ChildGuid
+            Raise(form, "cmbChild_DropDownClosed")
+            form.cmbThirdParty.SelectedValue = council
+            Raise(form, "cmbThirdParty_DropDownClosed")
+            form.cmbChild.SelectedIndex = 0
+            Raise(form, "cmbChild_DropDownClosed")
+            form.butInsert.PerformClick()
+            Assert.Equal(0, form.GridEX1.RowCount)
+        End Using
+        Assert.Empty(Messages)
+    End Sub
+
     ' Pumps the window messages until the condition holds, closing the message boxes on the way;
     ' the progress dialog is left to finish its work.
     Private Sub WaitWhileWorking(condition As Func(Of Boolean))
