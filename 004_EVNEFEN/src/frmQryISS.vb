@@ -21,17 +21,14 @@ Public Class frmQryISS
         ' A new data set drops the table held, so every call reads the database again for yw and
         ' the grid binds afresh.
         dsDisplayISSClaims = New DataSet
-        If dsDisplayISSClaims.Tables.Contains("ISCaseClaim") = False Then
-            ' The year-week is joined into the SQL text, so it is escaped first.
-            dt = gblDBConnector.GetDataTable("select * from ISCaseClaim where YearWeek = '" & MySqlHelper.EscapeString(yw) & "'")
+        ' The year-week is joined into the SQL text, so it is escaped first.
+        dt = gblDBConnector.GetDataTable("select * from ISCaseClaim where YearWeek = '" & MySqlHelper.EscapeString(yw) & "'")
 
-            dsDisplayISSClaims.Tables.Clear()
-            dt.TableName = "ISCaseClaim"
-            dsDisplayISSClaims.Tables.Add(dt)
+        dt.TableName = "ISCaseClaim"
+        dsDisplayISSClaims.Tables.Add(dt)
 
-            If ds.Tables.Contains("ISCaseClaim") = False Then ds.Tables.Add("ISCaseClaim")
+        If ds.Tables.Contains("ISCaseClaim") = False Then ds.Tables.Add("ISCaseClaim")
 
-        End If
 
 
         ' The grid is unbound and redrawn before it is rebound, so it reloads from the table

@@ -29,16 +29,12 @@ Public Class frmQryISSv2
         ' A new data set drops any table held from an earlier call, so the query runs again for
         ' the yw passed and the grid binds afresh.
         dsDisplayISSClaims = New DataSet
-        If Not dsDisplayISSClaims.Tables.Contains("ISCaseClaim") Then
+        dt = gblDBConnector.GetDataTable("select * from ISCaseClaim where YearWeek = '" & EscapeSql(yw) & "'")
+        dt.TableName = "ISCaseClaim"
 
-            dt = gblDBConnector.GetDataTable("select * from ISCaseClaim where YearWeek = '" & EscapeSql(yw) & "'")
-            dsDisplayISSClaims.Tables.Clear()
-            dt.TableName = "ISCaseClaim"
+        dsDisplayISSClaims.Tables.Add(dt)
+        If Not ds.Tables.Contains("ISCaseClaim") Then ds.Tables.Add("ISCaseClaim")
 
-            dsDisplayISSClaims.Tables.Add(dt)
-            If Not ds.Tables.Contains("ISCaseClaim") Then ds.Tables.Add("ISCaseClaim")
-
-        End If
 
         ' Unbinding and refreshing first makes the grid drop its current rows, so rebinding to the
         ' same data set forces it to read them again.
