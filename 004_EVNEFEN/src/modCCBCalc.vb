@@ -758,8 +758,12 @@ Module modCCBCalc
 
 
             Dim Sql As String = "Select * From Transactions Where ChildID = " & PassedIn_ChildID & " and TransDate = " & SqlDate(DailySessions(ThisSession)("SessionDate")) & " And " & byISS &
-                " And ServiceProviderSessionReference = '" & Replace(CumulativeServiceProviderSessionReference, "'", "''") & "'"
-            Dim TransTable As DataTable = Vars.gblDBConnector.GetDataTable(Sql)
+                " And ServiceProviderSessionReference = @ServiceProviderSessionReference"
+            Dim TransTable As New DataTable
+            Using daTrans As New MySqlDataAdapter(Sql, gblConnectionString)
+                daTrans.SelectCommand.Parameters.AddWithValue("@ServiceProviderSessionReference", CumulativeServiceProviderSessionReference)
+                daTrans.Fill(TransTable)
+            End Using
 
             If TransTable.Rows.Count > 0 Then
                 If TransTable.Rows.Count > 1 Then
