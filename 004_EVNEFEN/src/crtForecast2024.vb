@@ -1,5 +1,5 @@
 ''' <summary>
-''' The crtForecast2024 report. Made by frmQKFSForecast.10. There is no .rpt layout: it prints the data and formula
+''' The crtForecast2024 report. Made by frmQKFSForecast.ChildSummaries. There is no .rpt layout: it prints the data and formula
 ''' fields that its caller sets.
 ''' </summary>
 Public Class crtForecast2024
