@@ -718,7 +718,7 @@ namespace VALLANOR.CCS.Client.Constants
                 /// Gives the same numbering as ToWeekDay, but as a string, so it can be used
                 /// directly as a key into All below. Sunday becomes "7" and Saturday becomes "6".
                 /// </summary>
-                public static string ParseDay(DayOfWeek dayOfWeek) => dayOfWeek == 0 ? "7" : Convert.ToInt32(dayOfWeek).ToString();
+                public static string ParseDay(DayOfWeek dayOfWeek) => dayOfWeek == DayOfWeek.Sunday ? "7" : Convert.ToInt32(dayOfWeek).ToString();
 
                 public static readonly IReadOnlyDictionary<string, string> All = new Dictionary<string, string>
                 {
