@@ -47,7 +47,7 @@ namespace VALLANOR.CCS.Client.Constants
         /// it is moved to 7; for example Wednesday (3) stays 3. The result lines up with the keys
         /// of CareProvidedVacancy.DaysOfWeek.All.
         /// </summary>
-        public static int ToWeekDay(DayOfWeek week) => week == DayOfWeek.Sunday ? 7 : (int) week;
+        public static int ToWeekDay(DayOfWeek dayOfWeek) => dayOfWeek == DayOfWeek.Sunday ? 7 : (int) dayOfWeek;
 
         public static class AccountManagement
         {
