@@ -1,5 +1,5 @@
 ''' <summary>
-''' The crtAcquittalResults report. Made by frmQKSFAcquittal.8. There is no .rpt layout: it prints the data and formula
+''' The crtAcquittalResults report. Made by frmQKSFAcquittal.AcquittalResults. There is no .rpt layout: it prints the data and formula
 ''' fields that its caller sets.
 ''' </summary>
 Public Class crtAcquittalResults
