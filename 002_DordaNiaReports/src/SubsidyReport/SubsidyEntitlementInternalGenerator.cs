@@ -633,11 +633,11 @@ namespace DordaNia.Reports.SubsidyReport
                 return;
             }
 
-            var inv = section.AddTable(1, 1);
-            inv.Columns[0].Width = "19cm";
-            inv.Borders.Width = 0.5;
-            inv.TopPadding = inv.BottomPadding = 2;
-            inv[0, 0].AddParagraph(CurrentEntity.AccountTransactionSummary.StatementMessage).Format.KeepWithNext = true;
+            var table = section.AddTable(1, 1);
+            table.Columns[0].Width = "19cm";
+            table.Borders.Width = 0.5;
+            table.TopPadding = table.BottomPadding = 2;
+            table[0, 0].AddParagraph(CurrentEntity.AccountTransactionSummary.StatementMessage).Format.KeepWithNext = true;
         }
 
         /// <summary>
