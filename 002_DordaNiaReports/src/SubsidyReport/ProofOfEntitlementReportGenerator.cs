@@ -207,17 +207,17 @@ namespace DordaNia.Reports.SubsidyReport
                     formattedText.Font.Color = ColorPalette.DangerRed;
                 }
 
-                var tableRow = careRow[1];
-                tableRow.Style = "TableHeader";
-                tableRow.Shading.Color = ColorPalette.TableHeaderBackground;
-                tableRow.MergeRight = 3;
-                tableRow.VerticalAlignment = VerticalAlignment.Center;
+                var cell = careRow[1];
+                cell.Style = "TableHeader";
+                cell.Shading.Color = ColorPalette.TableHeaderBackground;
+                cell.MergeRight = 3;
+                cell.VerticalAlignment = VerticalAlignment.Center;
 
-                paragraph = tableRow.AddParagraph("Entitlements");
+                paragraph = cell.AddParagraph("Entitlements");
                 paragraph.Format.Font.Bold = true;
                 paragraph.Format.LeftIndent = "0.2cm";
                 paragraph.Format.Font.Size = 8;
-                tableRow.Borders.Width = 0.7;
+                cell.Borders.Width = 0.7;
 
                 // The first entitlement fills the types row that was already added. Later
                 // entitlements use rows added at the end of the previous pass.
@@ -228,47 +228,47 @@ namespace DordaNia.Reports.SubsidyReport
                     entitlementRow.Height = "0.9cm";
 
                     var row = entitlementRow.Index;
-                    tableRow = entitlementRow[1];
-                    tableRow.AddBoldParagraph("Type");
-                    tableRow.AddParagraph(entitlement.Type);
+                    cell = entitlementRow[1];
+                    cell.AddBoldParagraph("Type");
+                    cell.AddParagraph(entitlement.Type);
 
-                    tableRow = entitlementRow[2];
-                    tableRow.AddBoldParagraph("Amount");
+                    cell = entitlementRow[2];
+                    cell.AddBoldParagraph("Amount");
                     // Amounts are shown to three decimal places, unlike the two used in the
                     // summary.
-                    tableRow.AddParagraph(ReportUtils.FormatCurrency(entitlement.Amount, 3));
+                    cell.AddParagraph(ReportUtils.FormatCurrency(entitlement.Amount, 3));
 
-                    tableRow = entitlementRow[3];
-                    tableRow.AddBoldParagraph("Subsidised Hours");
-                    tableRow.AddParagraph(ReportUtils.FormatNumber(entitlement.SubsidisedHours));
+                    cell = entitlementRow[3];
+                    cell.AddBoldParagraph("Subsidised Hours");
+                    cell.AddParagraph(ReportUtils.FormatNumber(entitlement.SubsidisedHours));
 
-                    tableRow = entitlementRow[4];
-                    tableRow.AddBoldParagraph("Recipient");
+                    cell = entitlementRow[4];
+                    cell.AddBoldParagraph("Recipient");
                     // The recipient paragraph is added only when there is a value, leaving just
                     // the label otherwise.
-                    tableRow.AddParagraphIfNotEmpty(entitlement.Recipient);
+                    cell.AddParagraphIfNotEmpty(entitlement.Recipient);
 
                     entitlementRow = table.AddRow();
                     entitlementRow.Height = "0.9cm";
                     mergedRowsCount++;
 
-                    tableRow = entitlementRow[1];
+                    cell = entitlementRow[1];
                     // Processed On spans columns 1 and 2; Reason, when present, spans 3 and 4.
-                    tableRow.MergeRight = 1;
-                    tableRow.AddBoldParagraph("Processed On");
+                    cell.MergeRight = 1;
+                    cell.AddBoldParagraph("Processed On");
                     // Converted to the local time zone of the machine producing the report, as
                     // with the submitted time in the summary.
-                    tableRow.AddParagraph(string.Format("{0:dd/MM/yyyy HH:mm:ss}", entitlement.ProcessedOn.ToLocalTime()));
+                    cell.AddParagraph(string.Format("{0:dd/MM/yyyy HH:mm:ss}", entitlement.ProcessedOn.ToLocalTime()));
 
                     // The Reason block appears only when a reason has visible text. Otherwise
                     // columns 3 and 4 of this row stay empty.
                     if (!string.IsNullOrWhiteSpace(entitlement.Reason))
                     {
-                        tableRow = entitlementRow[3];
-                        tableRow.MergeRight = 1;
-                        tableRow.AddBoldParagraph("Reason");
-                        var textCell = tableRow.AddParagraph(entitlement.Reason);
-                        textCell.Format.Font.Color = ColorPalette.DangerRed;
+                        cell = entitlementRow[3];
+                        cell.MergeRight = 1;
+                        cell.AddBoldParagraph("Reason");
+                        var reasonParagraph = cell.AddParagraph(entitlement.Reason);
+                        reasonParagraph.Format.Font.Color = ColorPalette.DangerRed;
                     }
 
                     // Draws one box around columns 1 to 4 over the two rows of this entitlement,
