@@ -196,32 +196,32 @@ namespace DordaNia.Reports.SubsidyReport
                 guardianNameParaph.Format.Alignment = ParagraphAlignment.Center;
             }
             
-            var centreAddressRow = headerRow[2].AddParagraph();
-            centreAddressRow.Format.Alignment = ParagraphAlignment.Right;
+            var centreAddressParagraph = headerRow[2].AddParagraph();
+            centreAddressParagraph.Format.Alignment = ParagraphAlignment.Right;
 
             if(!string.IsNullOrWhiteSpace(CentreDetails.AddressLine1))
             {
-                centreAddressRow.AddText(CentreDetails.AddressLine1);
-                centreAddressRow.AddLineBreak();
+                centreAddressParagraph.AddText(CentreDetails.AddressLine1);
+                centreAddressParagraph.AddLineBreak();
             }
 
             if(!string.IsNullOrWhiteSpace(CentreDetails.AddressLine2))
             {
-                centreAddressRow.AddText(CentreDetails.AddressLine2);
-                centreAddressRow.AddLineBreak();
+                centreAddressParagraph.AddText(CentreDetails.AddressLine2);
+                centreAddressParagraph.AddLineBreak();
             }
 
             if(!string.IsNullOrWhiteSpace(CentreDetails.ContactNumber))
             {
-                centreAddressRow.AddText(CentreDetails.ContactNumber);
-                centreAddressRow.AddLineBreak();
+                centreAddressParagraph.AddText(CentreDetails.ContactNumber);
+                centreAddressParagraph.AddLineBreak();
             }
 
             // ABN and provider lines are always printed, even when the values are empty, so the
             // labels stay in place.
-            centreAddressRow.AddText("ABN: " + CentreDetails.ServiceABN); centreAddressRow.AddLineBreak();
-            centreAddressRow.AddText("CCS Provider: " + CentreDetails.ProviderId); centreAddressRow.AddLineBreak();
-            centreAddressRow.AddText("CCS Service: " + CentreDetails.ServiceId);
+            centreAddressParagraph.AddText("ABN: " + CentreDetails.ServiceABN); centreAddressParagraph.AddLineBreak();
+            centreAddressParagraph.AddText("CCS Provider: " + CentreDetails.ProviderId); centreAddressParagraph.AddLineBreak();
+            centreAddressParagraph.AddText("CCS Service: " + CentreDetails.ServiceId);
 
             headerTable.Rows.VerticalAlignment = VerticalAlignment.Center;
 
