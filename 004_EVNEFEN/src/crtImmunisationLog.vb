@@ -1,5 +1,5 @@
 ''' <summary>
-''' The crtImmunisationLog report. Made by frmChildren.6. There is no .rpt layout: it prints the data and formula
+''' The crtImmunisationLog report. Made by frmChildren.ControlHandlers. There is no .rpt layout: it prints the data and formula
 ''' fields that its caller sets.
 ''' </summary>
 Public Class crtImmunisationLog
