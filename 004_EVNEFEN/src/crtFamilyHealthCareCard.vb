@@ -1,5 +1,5 @@
 ''' <summary>
-''' The crtFamilyHealthCareCard report. Made by frmMDIParent.2. There is no .rpt layout: it prints the data and formula
+''' The crtFamilyHealthCareCard report. Made by frmMDIParent.ReportMenus. There is no .rpt layout: it prints the data and formula
 ''' fields that its caller sets.
 ''' </summary>
 Public Class crtFamilyHealthCareCard
