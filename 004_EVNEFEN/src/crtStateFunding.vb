@@ -1,5 +1,5 @@
 ''' <summary>
-''' The crtStateFunding report. Made by frmNSWStartStrong.4, frmQKSFAllocation. There is no .rpt layout: it prints the data and formula
+''' The crtStateFunding report. Made by frmNSWStartStrong.Printing, frmQKSFAllocation. There is no .rpt layout: it prints the data and formula
 ''' fields that its caller sets.
 ''' </summary>
 Public Class crtStateFunding
