@@ -1,5 +1,5 @@
 ''' <summary>
-''' The crtCCBEstimator report. Made by frmCCBEstimator, frmUpdateDataStructure.4. There is no .rpt layout: it prints the data and formula
+''' The crtCCBEstimator report. Made by frmCCBEstimator, frmUpdateDataStructure.UpdateTasks. There is no .rpt layout: it prints the data and formula
 ''' fields that its caller sets.
 ''' </summary>
 Public Class crtCCBEstimator
