@@ -44,7 +44,6 @@ Partial Public Class frmChildren
         ' DestinationTransaction. Each Fill creates its table by name with the destination's
         ' columns.
         Dim ds As New DataSet
-        Dim strNewFamilyGUID As String = ""
         ' Errors from Fill or Update are not caught inside this block and leave the handler. The
         ' Using still closes the connection.
         Using sql As New MySqlConnection(strConnection)
@@ -79,8 +78,7 @@ Partial Public Class frmChildren
 
                                 ' The source FamilyGuid is kept, so the child and transactions
                                 ' copied below point at this family.
-                                strNewFamilyGUID = FamilyGuid
-                                dr("FamilyGuid") = strNewFamilyGUID
+                                dr("FamilyGuid") = FamilyGuid
                                 dr("CentreGuid") = strDestinationCentre
 
                                 dr("GuardiansTitle") = mRow("GuardiansTitle")
