@@ -485,7 +485,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                     gblDBConnector.ExecuteNonQuery(strSQL)
                     Application.DoEvents()
                 Catch ex As Exception
-                    MsgBox("Error - Transaction Not Recovered " & vbCrLf & ex.Message.ToString, , FixType)
+                    MsgBox("Error - Transaction Not Recovered " & vbCrLf & ex.Message, , FixType)
                 End Try
             End If
 
@@ -549,7 +549,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                             gblDBConnector.ExecuteNonQuery(strSQL)
                             Application.DoEvents()
                         Catch ex As Exception
-                            MsgBox("Error - Receipt Not Recovered " & vbCrLf & ex.Message.ToString, , "Receipt")
+                            MsgBox("Error - Receipt Not Recovered " & vbCrLf & ex.Message, , "Receipt")
                             Exit Sub
                         End Try
                         gblDBConnector.ExecuteNonQuery("Update AccountTransactions Set EntryGuid = '" & NewReceiptGuid & "' Where AccountTransactionsGuid = '" & TransactionRow & "'")
@@ -599,7 +599,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                         gblDBConnector.ExecuteNonQuery(strSQL)
                         Application.DoEvents()
                     Catch ex As Exception
-                        MsgBox("Error - Refund Not Recovered " & vbCrLf & ex.Message.ToString, , "Refund")
+                        MsgBox("Error - Refund Not Recovered " & vbCrLf & ex.Message, , "Refund")
                         Exit Sub
                     End Try
                     gblDBConnector.ExecuteNonQuery("Update AccountTransactions Set EntryGuid = '" & NewRefundsGUID & "' Where AccountTransactionsGuid = '" & TransactionRow & "'")

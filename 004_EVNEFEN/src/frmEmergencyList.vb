@@ -109,7 +109,7 @@ Public Class frmEmergencyList
             reader.Close()
         Catch ex As Exception
             Console.WriteLine(ex.ToString())
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
         conn.Close()
