@@ -383,9 +383,9 @@ Public Class frmCCBApprovalsFees
                 UpdateFeeItem.AgeGroup = CurrentRow.Cells("AgeGroup").Text.ToString
                 UpdateFeeItem.Period = CurrentRow.Cells("Period").Text.ToString
                 Try
-                    UpdateFeeItem.RateMin = CType(CurrentRow.Cells("RateMin").Text.ToString, Decimal)
+                    UpdateFeeItem.RateMin = CType(CurrentRow.Cells("RateMin").Text, Decimal)
                 Catch ex As Exception
-                    MsgBox("Rate must be a number: " & CurrentRow.Cells("RateMin").Text.ToString, MsgBoxStyle.OkOnly, "Uploading Failed")
+                    MsgBox("Rate must be a number: " & CurrentRow.Cells("RateMin").Text, MsgBoxStyle.OkOnly, "Uploading Failed")
                     Exit Sub
                 End Try
                 ' RateMax is hidden for centre types 0 to 3. For every type except 4 the upload
