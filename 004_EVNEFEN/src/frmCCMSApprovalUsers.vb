@@ -608,8 +608,7 @@ Public Class frmCCMSApprovalUsers
     Private Sub btnAddNew_Click(sender As Object, e As EventArgs) Handles btnAddNew.Click
         CancelRow = -1
         If CancelRow < 0 Then
-            Dim rowMaybeThree As DataGridViewRow = DataGridView1.CurrentRow
-            rowMaybeThree.Selected = False
+            DataGridView1.CurrentRow.Selected = False
             ' Selecting grid row 0 loads the empty placeholder through SelectionChanged. This
             ' depends on the placeholder staying first.
             DataGridView1.Rows(0).Selected = True
