@@ -362,9 +362,9 @@ Public Class frmCCBEstimator
         crv.DataDefinition.FormulaFields("Comments").Text = "'" + commentdoublequotes + "'"
 
         ' The report opens modally, so this handler waits until the viewer is closed.
-        Dim frmBlaBla As New frmReportsViewer(crv, "CCB Estimation")
-        frmBlaBla.ShowDialog()
-        frmBlaBla.Dispose()
+        Dim viewer As New frmReportsViewer(crv, "CCB Estimation")
+        viewer.ShowDialog()
+        viewer.Dispose()
 
     End Sub
 
