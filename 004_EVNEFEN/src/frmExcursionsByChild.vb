@@ -309,10 +309,10 @@ Public Class frmExcursionsByChild
         Dim ExcursionFormDateTimeChanged As Date
         ' DImensioning and Setting current date to Fields in the Control,
         ' To avoid repetitions in the loop, so that values saved will be informative
-        Dim strMOment As Date = Format((dtpDateOfExcursion.Value), "dd/MM/yyyy")
-        Dim strTack As Date = Format((dtpTimeOfExcursion.Value), "HH:mm:ss tt")
+        Dim DateOfExcursion As Date = Format((dtpDateOfExcursion.Value), "dd/MM/yyyy")
+        Dim TimeOfExcursion As Date = Format((dtpTimeOfExcursion.Value), "HH:mm:ss tt")
 
-        Dim CurrentDateTime As Date = Format(strMOment, "dd/MM/yyyy") & " " & Format(strTack, "HH: mm: ss tt")
+        Dim CurrentDateTime As Date = Format(DateOfExcursion, "dd/MM/yyyy") & " " & Format(TimeOfExcursion, "HH: mm: ss tt")
         Try
             For Each grp As Janus.Windows.GridEX.GridEXRow In gridexBookings.GetRows
                 ExcursionEntryID = NumCheck(grp.Cells("ExcursionID").Value) '' Returns 0 if not there
@@ -380,9 +380,9 @@ Public Class frmExcursionsByChild
                     ' Without an excursion form time of its own, the row takes the pickers' date
                     ' and time. The value is written only when the row has an excursion.
                     If DateCheck(grp.Cells("ExcursionFormReceivedOnDate").Value) = DateTime.MinValue Then
-                        Dim strMom As Date = Format((dtpDateOfExcursion.Value), "dd/MM/yyyy")
-                        Dim strTack1 As Date = Format((dtpTimeOfExcursion.Value), "HH:mm:ss tt")
-                        ExcursionFormDateTimeChanged = Format(strMom, "dd/MM/yyyy") & " " & Format(strTack1, "HH: mm: ss tt")
+                        Dim PickedDate As Date = Format((dtpDateOfExcursion.Value), "dd/MM/yyyy")
+                        Dim PickedTime As Date = Format((dtpTimeOfExcursion.Value), "HH:mm:ss tt")
+                        ExcursionFormDateTimeChanged = Format(PickedDate, "dd/MM/yyyy") & " " & Format(PickedTime, "HH: mm: ss tt")
                     Else
                         ExcursionFormDateTimeChanged = Format(grp.Cells("ExcursionFormReceivedOnDate").Value, "dd/MM/yyyy") & " " & Format(grp.Cells("ExcursionFormReceivedOnTime").Value, "HH: mm: ss tt")
                     End If
