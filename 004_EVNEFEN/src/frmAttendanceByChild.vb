@@ -300,67 +300,67 @@ Public Class frmAttendanceByChild
 
             Next
 
-            Dim crist7 As New crtStatAttendanceByChild
-            crist7.SetDataSource(dsReportData)
+            Dim rpt As New crtStatAttendanceByChild
+            rpt.SetDataSource(dsReportData)
 
             ' Formula text is a Crystal string literal in single quotes, so any quote in the
             ' centre name is removed to keep the literal intact.
-            crist7.DataDefinition.FormulaFields("CentreName").Text = "'" & clsCentreDetails.CentreName.Replace("'", "") & "'"
-            crist7.DataDefinition.FormulaFields("txtReportHeading").Text = "'Attendance Report - By Class'"
+            rpt.DataDefinition.FormulaFields("CentreName").Text = "'" & clsCentreDetails.CentreName.Replace("'", "") & "'"
+            rpt.DataDefinition.FormulaFields("txtReportHeading").Text = "'Attendance Report - By Class'"
 
             If chkShowByClass.Checked Then
-                crist7.DataDefinition.FormulaFields("txtUserSelection1").Text = "'Display Classes'"
+                rpt.DataDefinition.FormulaFields("txtUserSelection1").Text = "'Display Classes'"
             Else
-                crist7.DataDefinition.FormulaFields("txtUserSelection1").Text = "' '"
+                rpt.DataDefinition.FormulaFields("txtUserSelection1").Text = "' '"
             End If
 
             If chkShowChildren.Checked Then
-                crist7.DataDefinition.FormulaFields("txtUserSelection2").Text = "'Display Children'"
+                rpt.DataDefinition.FormulaFields("txtUserSelection2").Text = "'Display Children'"
 
             Else
-                crist7.DataDefinition.FormulaFields("txtUserSelection2").Text = "' '"
+                rpt.DataDefinition.FormulaFields("txtUserSelection2").Text = "' '"
             End If
 
             If chkShowPercentage.Checked Then
-                crist7.DataDefinition.FormulaFields("txtUserSelection3").Text = "'Display Percentages'"
+                rpt.DataDefinition.FormulaFields("txtUserSelection3").Text = "'Display Percentages'"
 
             Else
-                crist7.DataDefinition.FormulaFields("txtUserSelection3").Text = "' '"
+                rpt.DataDefinition.FormulaFields("txtUserSelection3").Text = "' '"
             End If
 
             ' These are defaults. The blocks below may override them, and the Show by Class block
             ' runs last, so its values win. Unticking Show by Class also unticks Show Children, so
             ' both blocks run and blnPrintYearWeek ends True.
-            crist7.DataDefinition.FormulaFields("blnPrintYearWeek").Text = "False"
-            crist7.DataDefinition.FormulaFields("blnPrintClasses").Text = "False"
+            rpt.DataDefinition.FormulaFields("blnPrintYearWeek").Text = "False"
+            rpt.DataDefinition.FormulaFields("blnPrintClasses").Text = "False"
 
 
             If Not chkShowPercentage.Checked Then
-                crist7.GroupFooterClassPercentages.SectionFormat.EnableSuppress = True
-                crist7.GroupFooterYearWeekPercentages.SectionFormat.EnableSuppress = True
+                rpt.GroupFooterClassPercentages.SectionFormat.EnableSuppress = True
+                rpt.GroupFooterYearWeekPercentages.SectionFormat.EnableSuppress = True
             End If
 
             If Not chkShowChildren.Checked Then
-                crist7.DetailSection.SectionFormat.EnableSuppress = True
-                crist7.GroupHeaderClasses.SectionFormat.EnableSuppress = True
-                crist7.DataDefinition.FormulaFields("blnPrintClasses").Text = "True"
-                crist7.DataDefinition.FormulaFields("blnPrintYearWeek").Text = "False"
+                rpt.DetailSection.SectionFormat.EnableSuppress = True
+                rpt.GroupHeaderClasses.SectionFormat.EnableSuppress = True
+                rpt.DataDefinition.FormulaFields("blnPrintClasses").Text = "True"
+                rpt.DataDefinition.FormulaFields("blnPrintYearWeek").Text = "False"
             End If
 
 
             ' Without class grouping only the year-week header, footers and totals remain.
             If Not chkShowByClass.Checked Then
-                crist7.GroupHeaderYearWeek.SectionFormat.EnableSuppress = True
-                crist7.GroupHeaderClasses.SectionFormat.EnableSuppress = True
-                crist7.DetailSection.SectionFormat.EnableSuppress = True
-                crist7.GroupFooterClassNumbers.SectionFormat.EnableSuppress = True
-                crist7.GroupFooterClassPercentages.SectionFormat.EnableSuppress = True
-                crist7.DataDefinition.FormulaFields("blnPrintYearWeek").Text = "True"
-                crist7.DataDefinition.FormulaFields("blnPrintClasses").Text = "False"
+                rpt.GroupHeaderYearWeek.SectionFormat.EnableSuppress = True
+                rpt.GroupHeaderClasses.SectionFormat.EnableSuppress = True
+                rpt.DetailSection.SectionFormat.EnableSuppress = True
+                rpt.GroupFooterClassNumbers.SectionFormat.EnableSuppress = True
+                rpt.GroupFooterClassPercentages.SectionFormat.EnableSuppress = True
+                rpt.DataDefinition.FormulaFields("blnPrintYearWeek").Text = "True"
+                rpt.DataDefinition.FormulaFields("blnPrintClasses").Text = "False"
 
             End If
 
-            Dim frmre As New frmReportsViewer(crist7, "Attendance Report")
+            Dim frmre As New frmReportsViewer(rpt, "Attendance Report")
             frmre.ShowDialog()
             frmre.Dispose()
 
