@@ -138,7 +138,7 @@ Public Class frmAttendanceByClassReport
         Dim blnNewRow As Boolean = True
         Dim blnChildCounted As Boolean = False
         Dim lobjTable As DataTable = ds.Tables("dtWeekChildCounter")
-        Dim decerator As Decimal = 0
+        Dim decIncrement As Decimal = 0
         For Each row As DataRow In dt.Rows
             ProgressBar1.Increment(1)
             ' Breaks are only detected in the order week, then class, then session, so the ORDER
@@ -231,26 +231,26 @@ Public Class frmAttendanceByClassReport
                     ' In count mode each row adds 1. In dollar mode it adds the row's Amount, so
                     ' Monday rows of 10, 10 and 12.50 give Mon = 32.50. TotalAttendances still
                     ' counts rows in both modes.
-                    decerator = 1
+                    decIncrement = 1
                 End If
                 If radioDollarValue.Checked Then
-                    decerator = DecCheck(row("Amount"))
+                    decIncrement = DecCheck(row("Amount"))
                 End If
                 Select Case lDayOfWeek
                     Case DayOfWeek.Monday
-                        objRow.Mon += decerator
+                        objRow.Mon += decIncrement
                     Case DayOfWeek.Tuesday
-                        objRow.Tue += decerator
+                        objRow.Tue += decIncrement
                     Case DayOfWeek.Wednesday
-                        objRow.Wed += decerator
+                        objRow.Wed += decIncrement
                     Case DayOfWeek.Thursday
-                        objRow.Thu += decerator
+                        objRow.Thu += decIncrement
                     Case DayOfWeek.Friday
-                        objRow.Fri += decerator
+                        objRow.Fri += decIncrement
                     Case DayOfWeek.Saturday
-                        objRow.Sat += decerator
+                        objRow.Sat += decIncrement
                     Case DayOfWeek.Sunday
-                        objRow.Sun += decerator
+                        objRow.Sun += decIncrement
                 End Select
                 objRow.TotalAttendances += 1
                 If blnChildCounted Then
