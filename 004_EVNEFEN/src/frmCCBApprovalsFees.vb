@@ -390,7 +390,7 @@ Public Class frmCCBApprovalsFees
                 End Try
                 ' RateMax is hidden for centre types 0 to 3. For every type except 4 the upload
                 ' sends RateMin as both minimum and maximum.
-                If clsCentreDetails.CentreType = 4 Then
+                If clsCentreDetails.CentreType = TypeOfCentre.FamilyDayCare Then
                     UpdateFeeItem.RateMax = CType(CurrentRow.Cells("RateMax").Text.ToString, Decimal)
                 Else
                     UpdateFeeItem.RateMax = CType(CurrentRow.Cells("RateMin").Text.ToString, Decimal)

@@ -69,7 +69,7 @@ Public Class frmCreateClaim
                 Case clsCentreDetails.ServiceCCBApprovalIDLDC
                     If clsCentreDetails.CentreType = 0 Then
                         ReturnString &= " (LDC)"
-                    ElseIf clsCentreDetails.CentreType = 4 Then
+                    ElseIf clsCentreDetails.CentreType = TypeOfCentre.FamilyDayCare Then
                         ReturnString &= " (FDC)"
                     ElseIf clsCentreDetails.CentreType = 3 Then
                         ReturnString &= " (PSC)"
