@@ -157,7 +157,7 @@ Public Class BirthdayListReport
     Public Sub CreateReport(Optional ExportToExcelSpreadsheet As Boolean = False)
         ' ProcessBookings takes the row here with the smallest month limit that is at least the
         ' child's age in months. A non-numeric Code throws at the CInt below.
-        AgeGroupDataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 16 & " order by Name")
+        AgeGroupDataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.AgeGroupType & " order by Name")
         AgeGroupDataTable.Columns.Add("intNumberOfMonths", GetType(Integer))
         If AgeGroupDataTable.Rows.Count = 0 Then
             MsgBox("Setup Age Groups in Setting - Classifications", MsgBoxStyle.OkOnly, "Opps - No Age Groups")
@@ -375,7 +375,7 @@ Public Class BirthdayListReport
     ''' Repeats CreateReport step for step.
     ''' </summary>
     Public Sub CreateReport_org(Optional ExportToExcelSpreadsheet As Boolean = False)
-        AgeGroupDataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 16 & " order by Name")
+        AgeGroupDataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.AgeGroupType & " order by Name")
         AgeGroupDataTable.Columns.Add("intNumberOfMonths", GetType(Integer))
         If AgeGroupDataTable.Rows.Count = 0 Then
             MsgBox("Setup Age Groups in Setting - Classifications", MsgBoxStyle.OkOnly, "Opps - No Age Groups")

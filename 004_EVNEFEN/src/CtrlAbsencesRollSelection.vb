@@ -42,7 +42,7 @@ Public Class CtrlAbsencesRollSelection
         Dim rsClassifications As DataTable
         ' Only visible classifications with TypeID 1 are listed. The list is bound to this table,
         ' so its selected items are DataRowView rows carrying ClassificationsGUID.
-        rsClassifications = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & "  and Visible = True order by Name")
+        rsClassifications = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ClassType & "  and Visible = True order by Name")
         rsClassifications.TableName = "Class"
 
         dsReportDataSet.Tables.Add(rsClassifications)

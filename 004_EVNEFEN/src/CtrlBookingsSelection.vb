@@ -19,7 +19,7 @@ Public Class CtrlBookingsSelection
     End Sub
 
     Private Sub CtrlBookingsSelection_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim dt = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & " and Visible = True  order by Name")
+        Dim dt = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ClassType & " and Visible = True  order by Name")
         dt.TableName = "Class"
         dsReportDataSet.Tables.Add(dt)
         lbClasses.DataSource = dt

@@ -70,7 +70,7 @@ Public Class CtrlDailyRollSelectionTest
 
 
         'Classes list
-        Dim dtClasses As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & "  and Visible = True " & " order by Name")
+        Dim dtClasses As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ClassType & "  and Visible = True " & " order by Name")
 
         dtClasses.TableName = "Class"
         dsReportDataSet.Tables.Add(dtClasses)

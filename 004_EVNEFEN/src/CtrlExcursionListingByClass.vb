@@ -28,9 +28,9 @@ Public Class CtrlExcursionListingByClass
         ' 11 and makes the query builders take their excursion branch, so both tests must stay in
         ' step.
         If Me.ListType = "By Class" Then
-            DT = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & "  and Visible = True order by Name")
+            DT = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ClassType & "  and Visible = True order by Name")
         Else
-            DT = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 11 & "  and Visible = True order by Name")
+            DT = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ExcursionType & "  and Visible = True order by Name")
         End If
         DT.TableName = "Class"
         dsReportDataSet.Tables.Add(DT)

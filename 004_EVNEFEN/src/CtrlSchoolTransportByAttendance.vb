@@ -55,7 +55,7 @@ Public Class CtrlSchoolTransportByAttendance
     ''' </summary>
     Private Sub CtrlSchoolTransportByAttendance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-		Dim dtTable As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 9 & "  and Visible = True  order by Name")
+		Dim dtTable As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.SchoolsType & "  and Visible = True  order by Name")
 
 		dtTable.TableName = "Schools"
 		' dsReportDataSet is replaced when the transport data is built.

@@ -83,7 +83,7 @@ Public Class CtrlTeachersRollSelection
         End If
     End Sub
     Private Sub CtrlTeachersRollSelection_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim dt As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & "  and Visible = True order by Name")
+        Dim dt As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ClassType & "  and Visible = True order by Name")
         dt.TableName = "Class"
         Me.dsReportDataSet.Tables.Add(dt)
 

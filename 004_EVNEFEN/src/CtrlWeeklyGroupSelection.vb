@@ -17,7 +17,7 @@ Public Class CtrlWeeklyGroupSelection
     Private SelectedWeek2 As String
 
     Private Sub CtrlWeeklyRollSelection_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim dt As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 23 & " and Visible = True  order by Name")
+        Dim dt As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ChildGroups & " and Visible = True  order by Name")
         dt.TableName = "Class"
         dsReportDataSet.Tables.Add(dt)
         ' SelectedItems yields rows of this table, which is why the builders read

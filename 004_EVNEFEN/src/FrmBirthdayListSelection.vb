@@ -5,7 +5,7 @@ Public Class FrmBirthdayListSelection
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         MyBase.OnLoad(e)
         butExport.Visible = UCase(clsCentreDetails.KMLoginPassword) = "EXPORT_PASSWORD_PLACEHOLDER"
-        Dim DT As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & "  order by Name")
+        Dim DT As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ClassType & "  order by Name")
         DT.TableName = "Class"
 
         ds.Tables.Add(DT)

@@ -93,7 +93,7 @@ Public Class ImmunisationReport
         My.Application.DoEvents()
 
         '==  do fill for each disease age pick data
-        gblDBConnector.FillDataTable(dtAges, "SELECT Name as Disease, Text1 as AgeGroup FROM Classifications WHERE TypeID = " & 15 & " and Visible = 1 ORDER BY Code")
+        gblDBConnector.FillDataTable(dtAges, "SELECT Name as Disease, Text1 as AgeGroup FROM Classifications WHERE TypeID = " & TypeOfClassification.ImmunisationType & " and Visible = 1 ORDER BY Code")
         ' Builds distinct disease and age-group lists in Classifications Code order. The first
         ' appearance of each age group fixes its column, slot and heading position.
         For Each dtRow As DataRow In dtAges.Rows
@@ -148,7 +148,7 @@ Public Class ImmunisationReport
                                                       "INNER JOIN Classifications ON Sessions.ClassGuid = Classifications.ClassificationsGuid) " &
                                                       "INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid " &
                                                       " WHERE AccountTransactions.YearWeek = '" & Replace(SelectedWeekNumber, "'", "''") & _
-                                                          "' And Classifications.TypeID = " & 1 & _
+                                                          "' And Classifications.TypeID = " & TypeOfClassification.ClassType & _
                                                           "  And Children.Visible = 1 and Classifications.ClassificationsGuid in (" & sqlClasses & ")" &
                                                           " ORDER BY ChildName "
             Else
@@ -167,7 +167,7 @@ Public Class ImmunisationReport
                                               "INNER JOIN Classifications ON Sessions.ClassID = Classifications.ID) " &
                                               "INNER JOIN Children ON BookingDetails.ChildID = Children.ID " &
                                               " WHERE BookingDetails.YearWeek = '" & Replace(SelectedWeekNumber, "'", "''") &
-                                                       "' And Classifications.TypeID = " & 1 &
+                                                       "' And Classifications.TypeID = " & TypeOfClassification.ClassType &
                                                        "  And Children.Visible = 1 and Classifications.ID in (" & sqlClasses & ")" &
                                               " ORDER BY ChildName "
             End If

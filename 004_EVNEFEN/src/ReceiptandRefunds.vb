@@ -207,7 +207,7 @@ Public Class ReceiptandRefunds
         ' Exactly one blank ReportData row is added per run.
         dr = ds.ReportData.NewRow
         ds.ReportData.AddReportDataRow(dr)
-        gblDBConnector.FillDataTable(ds.Classification, "select ID, Name as Description from Classifications where (TypeID = " & 3 & " or TypeID = " & 13 & " or TypeID = " & 7 & ")")
+        gblDBConnector.FillDataTable(ds.Classification, "select ID, Name as Description from Classifications where (TypeID = " & TypeOfClassification.PaymentType & " or TypeID = " & TypeOfClassification.PaymentRefundType & " or TypeID = " & TypeOfClassification.BankNameType & ")")
     End Sub
 
 End Class

@@ -56,7 +56,7 @@ Public Class frmContactsMedAllergies
         MyBase.OnLoad(e)
         ' Only classifications with TypeID 1 are offered. The report query filters on the same
         ' TypeID.
-        Dim sql As String = "select * from Classifications where TypeID = " & 1 & " order by Name"
+        Dim sql As String = "select * from Classifications where TypeID = " & TypeOfClassification.ClassType & " order by Name"
         Dim dt As DataTable = gblDBConnector.GetDataTable(sql)
         dt.TableName = "Class"
         ds.Tables.Add(dt)

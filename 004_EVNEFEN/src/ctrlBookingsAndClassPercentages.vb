@@ -7,7 +7,7 @@ Public Class CtrlBookingsAndClassPercentages
     Private ds As New DataSet
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
-        Dim dtClasses As DataTable = Vars.gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " & 1 & " and Visible = True order by Name")
+        Dim dtClasses As DataTable = Vars.gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " & TypeOfClassification.ClassType & " and Visible = True order by Name")
         dtClasses.TableName = "Class"
         ds.Tables.Add(dtClasses)
         lbClasses.DataSource = dtClasses

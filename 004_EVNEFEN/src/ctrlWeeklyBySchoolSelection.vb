@@ -27,7 +27,7 @@ Public Class ctrlWeeklyBySchoolSelection
     ''' </summary>
     Private Sub CtrlWeeklyRollSelection_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        Dim dtSchools As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 9 & " and Visible = True  order by Name")
+        Dim dtSchools As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.SchoolsType & " and Visible = True  order by Name")
     dtSchools.TableName = "Schools"
         dsReportDataSet.Tables.Add(dtSchools)
 
@@ -196,7 +196,7 @@ Public Class ctrlWeeklyBySchoolSelection
              & " And AccountTransactions.YearWeek = '" & SelectedWeek & "'"
         ' Uses the same TypeID as the school list in Load, so only classifications offered there
         ' can match.
-        strStatement &= "  And Classifications.TypeID  = " & 9 _
+        strStatement &= "  And Classifications.TypeID  = " & TypeOfClassification.SchoolsType _
           & "  and " & QueryStr & " Order By Classifications.Name, Children.Surname, Children.Firstname "
 
         dtWeeklyChildList = gblDBConnector.GetDataTable(strStatement)
@@ -563,7 +563,7 @@ Public Class ctrlWeeklyBySchoolSelection
              & " Classifications.TypeID, Classifications.Name as NameOfSchool, " _
              & " Classifications.ClassificationsGUID as SchoolGuid " _
              & " FROM((AccountTransactions INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) INNER JOIN Sessions On AccountTransactions.EntryGuid = Sessions.SessionsGuid) INNER JOIN Classifications On Children.SchoolGuid = Classifications.ClassificationsGuid " _
-             & String.Format(" WHERE AccountTransactions.EntryType  = 2  And AccountTransactions.YearWeek Between '{0}' and '{1}' And Classifications.TypeID  = ", SelectedWeek, SelectedWeek2) & 9 _
+             & String.Format(" WHERE AccountTransactions.EntryType  = 2  And AccountTransactions.YearWeek Between '{0}' and '{1}' And Classifications.TypeID  = ", SelectedWeek, SelectedWeek2) & TypeOfClassification.SchoolsType _
           & "  and " & QueryStr & " Order By Classifications.Name, Children.Surname, Children.Firstname, AccountTransactions.TransDate "
 
         dtWeeklyChildList = gblDBConnector.GetDataTable(strStatement)
@@ -884,7 +884,7 @@ Public Class ctrlWeeklyBySchoolSelection
              & " FROM((Transactions INNER JOIN Children ON Transactions.ChildID = Children.ID) INNER JOIN Sessions On Transactions.EntryID = Sessions.ID) INNER JOIN Classifications On Children.SchoolGuid = Classifications.ClassificationsGuid " _
              & " WHERE Transactions.EntryType  = " & 2 _
              & " And Transactions.YearWeek = '" & SelectedWeek & "'"
-        strStatement &= "  And Classifications.TypeID  = " & 9 _
+        strStatement &= "  And Classifications.TypeID  = " & TypeOfClassification.SchoolsType _
           & "  and " & QueryStr & " Order By Classifications.Name, Children.Surname, Children.Firstname "
 
         dtWeeklyChildList = gblDBConnector.GetDataTable(strStatement)

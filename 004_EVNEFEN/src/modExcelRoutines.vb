@@ -308,7 +308,7 @@ Module modExcelRoutines
             ds.Tables.Add(dtFamilies)
 
 
-            dtSuburbs = Vars.gblDBConnector.GetDataTable("Select * from classifications where TypeID = " & 14)
+            dtSuburbs = Vars.gblDBConnector.GetDataTable("Select * from classifications where TypeID = " & TypeOfClassification.SuburbNamesType)
             dtSuburbs.TableName = "classifications"
             ds.Tables.Add(dtSuburbs)
 
