@@ -966,7 +966,7 @@ Public Class BirthdayListReport
             sql = " Select Children.ChildrenGuid, Children.Surname, Children.FirstName, Children.DOB, Children.Visible, Children.Gender, Children.FamilyGuid,  AccountTransactions.YearWeek, AccountTransactions.EntryGuid, AccountTransactions.EntryType, WeekDay(AccountTransactions.TransDate) as  DayOfWeekNo, AccountTransactions.Absent, "
             sql += " Classifications.Name As ClassName, Classifications.ClassificationsGuid as ClassRoomGuid  " _
                 & "   From Children, AccountTransactions, Sessions, Classifications "
-            sql += " Where AccountTransactions.ChildGuid = Children.ChildrenGuid And  AccountTransactions.YearWeek = '{0}' and AccountTransactions.EntryGuid = Sessions.SessionsGuid and Sessions.ClassGuid = Classifications.ClassificationsGuid and AccountTransactions.EntryType = " & 2
+            sql += " Where AccountTransactions.ChildGuid = Children.ChildrenGuid And  AccountTransactions.YearWeek = '{0}' and AccountTransactions.EntryGuid = Sessions.SessionsGuid and Sessions.ClassGuid = Classifications.ClassificationsGuid and AccountTransactions.EntryType = " & EntryTypes.Fees
             sql = String.Format(sql, MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(SelectedWeekNo, "")))
             ' Rows come grouped by child and then by day. The class does not start a new row in
             ' this mode, so a child whose class changes between days still gets one row.

@@ -41,7 +41,7 @@ Public Class CrtlQuaterlyRollSelection : Implements IPrint
         ' Only EntryType 2 rows in the selected week range count as bookings.
         Dim sql As String = " SELECT DISTINCT Children.ChildrenGuid as ChildGuid, AccountTransactions.EntryType  " &
             "FROM Children LEFT JOIN AccountTransactions ON Children.ChildrenGuid = AccountTransactions.ChildGuid " &
-            " WHERE AccountTransactions.EntryType = " & 2 & " And Children.Visible = True And AccountTransactions.YearWeek Between '" & Replace(SelectedStartWeek, "'", "''") & "' And '" & Replace(SelectedEndWeek, "'", "''") & "' "
+            " WHERE AccountTransactions.EntryType = " & EntryTypes.Fees & " And Children.Visible = True And AccountTransactions.YearWeek Between '" & Replace(SelectedStartWeek, "'", "''") & "' And '" & Replace(SelectedEndWeek, "'", "''") & "' "
         Dim dtBookings As DataTable = Vars.gblDBConnector.GetDataTable(sql)
 
 

@@ -150,7 +150,7 @@ Public Class CtrlDailyRollSelectionTest
                 " and Sessions.ClassID = Classifications.ID " & _
                 " and Transactions.ChildID = Children.ID " & _
                 " and Transactions.YearWeek = '" & SelectedWeek & "' " & _
-                " and Transactions.DayOfWeekNo is Not Null and EntryType =  " & 2 & " and Sessions.Name Not Like '%ISS%' " & ClassesList & ClassOrder
+                " and Transactions.DayOfWeekNo is Not Null and EntryType =  " & EntryTypes.Fees & " and Sessions.Name Not Like '%ISS%' " & ClassesList & ClassOrder
 
 
         dtWeekDataTable = gblDBConnector.GetDataTable(sSQL)
@@ -531,7 +531,7 @@ Public Class CtrlDailyRollSelectionTest
                 " and Sessions.ClassID = Classifications.ID " & _
                 " and Transactions.ChildID = Children.ID " & _
                 " and Transactions.YearWeek = '" & SelectedWeek & "' " & _
-                " and Transactions.DayOfWeekNo is Not Null and EntryType =  " & 2 & " and Sessions.Name Not Like '%ISS%' " & ClassesList & ClassOrder
+                " and Transactions.DayOfWeekNo is Not Null and EntryType =  " & EntryTypes.Fees & " and Sessions.Name Not Like '%ISS%' " & ClassesList & ClassOrder
 
         dtWeekDataTable = gblDBConnector.GetDataTable(sSQL)
 

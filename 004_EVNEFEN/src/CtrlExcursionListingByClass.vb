@@ -136,14 +136,14 @@ Public Class CtrlExcursionListingByClass
 
             ssql = " Select Classifications.Name & ' (Max-' & Classifications.Maximum & ')   ' & format(Transactions.Transdate,'ddd dd MMM yyyy') as GroupName, Transactions.TransDate, Transactions.BookingAllocation as Allocation, " _
                  & "Children.Surname & ' ' & Children.FirstName as ChildsName, Transactions.EntryType  " _
-                 & "FROM((Transactions INNER JOIN Children ON Transactions.ChildID = Children.ID) INNER JOIN Sessions On Transactions.EntryID = Sessions.ID) INNER JOIN Classifications On Sessions.ClassID = Classifications.ID  WHERE Transactions.EntryType = " & 2 & " And " _
+                 & "FROM((Transactions INNER JOIN Children ON Transactions.ChildID = Children.ID) INNER JOIN Sessions On Transactions.EntryID = Sessions.ID) INNER JOIN Classifications On Sessions.ClassID = Classifications.ID  WHERE Transactions.EntryType = " & EntryTypes.Fees & " And " _
                  & "Transactions.YearWeek = '" & SelectedWeek & "' And Transactions.DayOfWeekNo In " & sDaysOfWeek & "  And " & sClassWhereClause & " And Children.Visible = True  ORDER BY Classifications.Name, Transactions.TransDate, Transactions.BookingAllocation, Children.Surname, Children.FirstName "
         Else
             sClassWhereClause &= " ExcursionID in (" & sClassList & ")"
 
             ssql = " Select Classifications.Name & ' (Max-' & Classifications.Maximum & ')   ' & format(Transactions.Transdate,'ddd dd MMM yyyy') as GroupName, Transactions.TransDate, Transactions.ExcursionAllocation as Allocation, " _
                  & "Children.Surname & ' ' & Children.FirstName as ChildsName, Transactions.EntryType  " _
-                 & "FROM (Transactions INNER JOIN Children ON Transactions.ChildID = Children.ID) INNER JOIN Classifications ON Transactions.ExcursionID = Classifications.ID  WHERE Transactions.EntryType = " & 2 & " And " _
+                 & "FROM (Transactions INNER JOIN Children ON Transactions.ChildID = Children.ID) INNER JOIN Classifications ON Transactions.ExcursionID = Classifications.ID  WHERE Transactions.EntryType = " & EntryTypes.Fees & " And " _
                  & "Transactions.YearWeek = '" & SelectedWeek & "' And Transactions.DayOfWeekNo In " & sDaysOfWeek & "  And " & sClassWhereClause & " And Children.Visible = True  ORDER BY Classifications.Name, Transactions.TransDate, Transactions.BookingAllocation, Children.Surname, Children.FirstName "
         End If
 
@@ -217,14 +217,14 @@ Public Class CtrlExcursionListingByClass
             ' grouped.
             ssql = " Select concat_ws(' ',Classifications.Name,' Max-', Classifications.Maximum, DATE_Format(AccountTransactions.Transdate,'%W %D %b %Y')) as GroupName, AccountTransactions.TransDate, AccountTransactions.BookingAllocation as Allocation, " _
                  & "concat_ws(' ',Children.Surname, Children.FirstName) as ChildsName, AccountTransactions.EntryType  " _
-                 & "FROM((AccountTransactions INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) INNER JOIN Sessions On AccountTransactions.EntryGuid = Sessions.SessionsGuid) INNER JOIN Classifications On Sessions.ClassGuid = Classifications.ClassificationsGuid  WHERE AccountTransactions.EntryType = " & 2 & " And " _
+                 & "FROM((AccountTransactions INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) INNER JOIN Sessions On AccountTransactions.EntryGuid = Sessions.SessionsGuid) INNER JOIN Classifications On Sessions.ClassGuid = Classifications.ClassificationsGuid  WHERE AccountTransactions.EntryType = " & EntryTypes.Fees & " And " _
                  & "AccountTransactions.YearWeek = '" & SelectedWeek & "' and AccountTransactions.TransDate In " & sDaysOfWeek & "  And " & sClassWhereClause & " And Children.Visible = True  ORDER BY Classifications.Name, AccountTransactions.TransDate, AccountTransactions.BookingAllocation, Children.Surname, Children.FirstName "
         Else
             sClassWhereClause &= " ExcursionGuid in (" & sClassList & ")"
 
             ssql = " Select concat_ws(' ',Classifications.Name, ' Max-', Classifications.Maximum, DATE_FORMAT(AccountTransactions.Transdate,'%W %D %b %Y')) as GroupName, AccountTransactions.TransDate, AccountTransactions.ExcursionAllocation as Allocation, " _
                  & "concat_ws(' ',Children.Surname, Children.FirstName) as ChildsName, AccountTransactions.EntryType  " _
-                 & "FROM (AccountTransactions INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) INNER JOIN Classifications ON AccountTransactions.ExcursionGuid = Classifications.ClassificationsGuid  WHERE AccountTransactions.EntryType = " & 2 & " And " _
+                 & "FROM (AccountTransactions INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) INNER JOIN Classifications ON AccountTransactions.ExcursionGuid = Classifications.ClassificationsGuid  WHERE AccountTransactions.EntryType = " & EntryTypes.Fees & " And " _
                  & "AccountTransactions.YearWeek = '" & SelectedWeek & "' and AccountTransactions.TransDate In " & sDaysOfWeek & "  And " & sClassWhereClause & " And Children.Visible = True  ORDER BY Classifications.Name, AccountTransactions.TransDate, AccountTransactions.ExcursionAllocation, Children.Surname, Children.FirstName "
         End If
 

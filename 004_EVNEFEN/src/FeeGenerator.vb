@@ -127,7 +127,7 @@ Public Class FeeGenerator
         End If
 
         ' Only EntryType 2 rows are session bookings, and only those are checked or priced.
-        Dim tblTransactions As DataTable = GetTable("Select * From Transactions Where YearWeek = @YearWeek and ChildID =" & ChildID & " and EntryType = " & 2, New MySql.Data.MySqlClient.MySqlParameter("@YearWeek", strYearWeek)) ' All Session based transactions only
+        Dim tblTransactions As DataTable = GetTable("Select * From Transactions Where YearWeek = @YearWeek and ChildID =" & ChildID & " and EntryType = " & EntryTypes.Fees, New MySql.Data.MySqlClient.MySqlParameter("@YearWeek", strYearWeek)) ' All Session based transactions only
 
         For Each tranRow As DataRow In tblTransactions.Rows
             ' A session with no type of care stops this child before anything is saved. The week's
@@ -186,7 +186,7 @@ Public Class FeeGenerator
                 Tempds.Tables("CCBSummary_Table").Rows.Add(Temprow)
             End If
 
-            Dim TransDa = New MySql.Data.MySqlClient.MySqlDataAdapter("Select * From Transactions Where YearWeek = @YearWeek and ChildID =" & ChildID & " and EntryType = " & 2, gblConnectionString)
+            Dim TransDa = New MySql.Data.MySqlClient.MySqlDataAdapter("Select * From Transactions Where YearWeek = @YearWeek and ChildID =" & ChildID & " and EntryType = " & EntryTypes.Fees, gblConnectionString)
             TransDa.SelectCommand.Parameters.AddWithValue("@YearWeek", strYearWeek)
 
             Dim TransCB As New MySql.Data.MySqlClient.MySqlCommandBuilder(TransDa)
@@ -345,7 +345,7 @@ Public Class FeeGenerator
         For Each MrowChildren As DataRow In TableOfChildren.Rows
             Dim SelectedRows As DataTable, ClassificationID As Long
             ' TOC must be a numeric string, because CInt converts it before it goes into the SQL.
-            SelectedRows = GetTable("select * From Transactions where ChildID = " & MrowChildren("ID") & " and TOC = " & CInt(TOC) & " and YearWeek = @YearWeek and EntryType = " & 2, New MySql.Data.MySqlClient.MySqlParameter("@YearWeek", YearWeekNo))
+            SelectedRows = GetTable("select * From Transactions where ChildID = " & MrowChildren("ID") & " and TOC = " & CInt(TOC) & " and YearWeek = @YearWeek and EntryType = " & EntryTypes.Fees, New MySql.Data.MySqlClient.MySqlParameter("@YearWeek", YearWeekNo))
             For Each Mrow As DataRow In SelectedRows.Rows
 
                 Mrow.BeginEdit()
@@ -585,7 +585,7 @@ Public Class FeeGenerator
             dbCon = gblDBConnector.GetDBConnection
             TransDa = gblDBConnector.BuildDataAdapter(dbCon, "select * from Transactions", "Transactions")
         End If
-        transDt = GetTable("select * from Transactions where ChildID = " & childRow.Item("ID") & " and TOC = " & CInt(toc) & " and YearWeek = @YearWeek and EntryType = " & 2, New MySql.Data.MySqlClient.MySqlParameter("@YearWeek", Weekno))
+        transDt = GetTable("select * from Transactions where ChildID = " & childRow.Item("ID") & " and TOC = " & CInt(toc) & " and YearWeek = @YearWeek and EntryType = " & EntryTypes.Fees, New MySql.Data.MySqlClient.MySqlParameter("@YearWeek", Weekno))
 
 
         transDt.TableName = "Transactions"

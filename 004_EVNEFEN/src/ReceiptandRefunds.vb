@@ -76,7 +76,7 @@ Public Class ReceiptandRefunds
                 ' TotalAmount.
                 SelectQuery = " SELECT Receipt.ReceiptNo, Receipt.ReceiptDate, Receipt.TotalAmount, concat_ws(' ',GuardiansSurname, GuardiansFirstName) AS FamilyName, concat_ws(' ',Surname, Firstname) AS ChildsName, Classifications.Name AS PaymentDescription, AccountTransactions.Amount as ChildAmount, AccountTransactions.Comments  " &
                               "FROM Families INNER JOIN (Classifications INNER JOIN ((AccountTransactions INNER JOIN Receipt ON AccountTransactions.EntryGuid = Receipt.ReceiptGUID) INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) ON Classifications.ClassificationsGuid = Receipt.PaymentTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid  " &
-                              "WHERE AccountTransactions.EntryType  = " & 1 & String.Format(" and Receipt.ReceiptNo  = {0} ", ReceiptNo) &
+                              "WHERE AccountTransactions.EntryType  = " & EntryTypes.Payment & String.Format(" and Receipt.ReceiptNo  = {0} ", ReceiptNo) &
                               " ORDER BY Receipt.ReceiptNo "
 
             Case "RefundByRefund"
@@ -85,7 +85,7 @@ Public Class ReceiptandRefunds
                 ' report layout serve both.
                 SelectQuery = " SELECT Refunds.RefundNo as ReceiptNo, Refunds.RefundDate as ReceiptDate, Refunds.TotalAmount, concat_ws(' ',GuardiansSurname, GuardiansFirstName) AS FamilyName, concat_ws(' ',Surname, Firstname) AS ChildsName, Classifications.Name AS PaymentDescription, AccountTransactions.Amount as ChildAmount, AccountTransactions.Comments  " &
                               "FROM Families INNER JOIN (Classifications INNER JOIN ((AccountTransactions INNER JOIN Refunds ON AccountTransactions.EntryGuid = Refunds.RefundsGuid) INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) ON Classifications.ClassificationsGuid = Refunds.RefundTypeGuid) ON Families.FamilyGuid = AccountTransactions.FamilyGuid  " &
-                              "WHERE AccountTransactions.EntryType  = " & 3 & String.Format(" and Refunds.RefundNo   = {0} ", ReceiptNo) &
+                              "WHERE AccountTransactions.EntryType  = " & EntryTypes.PaymentRefund & String.Format(" and Refunds.RefundNo   = {0} ", ReceiptNo) &
                               " ORDER BY Refunds.RefundNo "
         End Select
 

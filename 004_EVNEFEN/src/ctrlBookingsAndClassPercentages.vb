@@ -76,7 +76,7 @@ Public Class CtrlBookingsAndClassPercentages
 
         ' Single quotes are doubled so the typed text stays inside the SQL literal. BETWEEN
         ' includes both end weeks.
-        strSQL &= " WHERE T.YearWeek Between '" & txtStartYW.Text.Replace("'", "''") & "' And '" & txtEndYW.Text.Replace("'", "''") & "' AND T.EntryType = " & 2 & " And T.EntryType = " & 2
+        strSQL &= " WHERE T.YearWeek Between '" & txtStartYW.Text.Replace("'", "''") & "' And '" & txtEndYW.Text.Replace("'", "''") & "' AND T.EntryType = " & EntryTypes.Fees & " And T.EntryType = " & EntryTypes.Fees
 
         If Not chkIncludeABS.Checked Then
             strSQL = strSQL & " and T.Absent = 0 "

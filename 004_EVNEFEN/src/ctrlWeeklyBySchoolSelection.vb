@@ -192,7 +192,7 @@ Public Class ctrlWeeklyBySchoolSelection
              & "  Classifications.TypeID, Classifications.Name as NameOfSchool, " _
              & " Classifications.ClassificationsGUID as SchoolGuid " _
              & " FROM((AccountTransactions INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) INNER JOIN Sessions On AccountTransactions.EntryGuid = Sessions.SessionsGuid) INNER JOIN Classifications On Children.SchoolGuid = Classifications.ClassificationsGuid " _
-             & " WHERE AccountTransactions.EntryType  = " & 2 _
+             & " WHERE AccountTransactions.EntryType  = " & EntryTypes.Fees _
              & " And AccountTransactions.YearWeek = '" & SelectedWeek & "'"
         ' Uses the same TypeID as the school list in Load, so only classifications offered there
         ' can match.
@@ -882,7 +882,7 @@ Public Class ctrlWeeklyBySchoolSelection
              & " Classifications.TypeID, Classifications.Name as NameOfSchool, " _
              & " Classifications.ID as SchoolID " _
              & " FROM((Transactions INNER JOIN Children ON Transactions.ChildID = Children.ID) INNER JOIN Sessions On Transactions.EntryID = Sessions.ID) INNER JOIN Classifications On Children.SchoolGuid = Classifications.ClassificationsGuid " _
-             & " WHERE Transactions.EntryType  = " & 2 _
+             & " WHERE Transactions.EntryType  = " & EntryTypes.Fees _
              & " And Transactions.YearWeek = '" & SelectedWeek & "'"
         strStatement &= "  And Classifications.TypeID  = " & TypeOfClassification.SchoolsType _
           & "  and " & QueryStr & " Order By Classifications.Name, Children.Surname, Children.Firstname "

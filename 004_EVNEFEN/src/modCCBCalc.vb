@@ -384,7 +384,7 @@ Module modCCBCalc
                                             " Where YearWeek = '" & PassedIn_YearWeek & "' " &
                                             " and ChildID = " & PassedIn_ChildID &
                                             " and CCBApprovalID = '" & CCBApprovalID & "'" &
-                                            " and (EntryType = " & 4 & " or EntryType = " & 8 & " or EntryType = " & 5 & " or EntryType = " & 9 & ")"
+                                            " and (EntryType = " & EntryTypes.CCB & " or EntryType = " & EntryTypes.CCBJet & " or EntryType = " & EntryTypes.CCBSpecial & " or EntryType = " & EntryTypes.CCR & ")"
 
                                     Dim cn As New MySqlConnection(gblConnectionString)
                                     Dim cmd As New MySqlCommand(SqlString, cn)
@@ -1279,7 +1279,7 @@ Module modCCBCalc
                     " Where YearWeek = '" & SummaryRecord("YearWeek") & "' " &
                     " and ChildID = " & SummaryRecord("ChildID") &
                     " and TOC = " & intTOC &
-                    " and (EntryType = " & 4 & " or EntryType = " & 8 & " or EntryType = " & 5 & " or EntryType = " & EntryTypes.CCR & ")"
+                    " and (EntryType = " & EntryTypes.CCB & " or EntryType = " & EntryTypes.CCBJet & " or EntryType = " & EntryTypes.CCBSpecial & " or EntryType = " & EntryTypes.CCR & ")"
 
                 If DecCheck(SummaryRecord("CCBAmount")) > 0 Then
                     intTOC = 0
@@ -1316,7 +1316,7 @@ Module modCCBCalc
                 deleteText = "Delete From Transactions" &
                     " Where YearWeek = '" & SummaryRecord("YearWeek") & "' " &
                     " and ChildID = " & SummaryRecord("ChildID") &
-                    " and (EntryType = " & 4 & " or EntryType = " & 8 & " or EntryType = " & 5 & " or EntryType = " & EntryTypes.CCR & ")"
+                    " and (EntryType = " & EntryTypes.CCB & " or EntryType = " & EntryTypes.CCBJet & " or EntryType = " & EntryTypes.CCBSpecial & " or EntryType = " & EntryTypes.CCR & ")"
 
                 If DecCheck(SummaryRecord("CCBAmount")) > 0 Then
                     intTOC = 0
@@ -1354,14 +1354,14 @@ Module modCCBCalc
                     " Where YearWeek = '" & SummaryRecord("YearWeek") & "' " &
                     " and ChildID = " & SummaryRecord("ChildID") &
                     " and TOC = " & intTOC &
-                    " and (EntryType = " & 4 & " or EntryType = " & 8 & " or EntryType = " & 5 & " or EntryType = " & EntryTypes.CCR & ")"
+                    " and (EntryType = " & EntryTypes.CCB & " or EntryType = " & EntryTypes.CCBJet & " or EntryType = " & EntryTypes.CCBSpecial & " or EntryType = " & EntryTypes.CCR & ")"
 
                 If DecCheck(SummaryRecord("CCBAmountBSC")) > 0 Then
                     strDescription = "  (B)Estimated CCB @" & Format(DecCheck(SummaryRecord("WeeklyHoursBSC")), "##.00") & "hrs "
                     ccbText = "INSERT INTO Transactions" &
                         " (ChildID, FamilyID, YearWeek, EntryID, EntryType, Amount, TransDate, Description, ChgDate, CCBApprovalID, TOC ) " &
                         " VALUES (" & SummaryRecord("ChildID") & "," & SummaryRecord("FamilyID") & "," &
-                        "'" & SummaryRecord("YearWeek") & "'," & intEntryType & "," & 4 & "," & SummaryRecord("CCBAmountBSC") & "," & SqlDate(SundayDate) & "," & "'" & strDescription & "'," &
+                        "'" & SummaryRecord("YearWeek") & "'," & intEntryType & "," & EntryTypes.CCB & "," & SummaryRecord("CCBAmountBSC") & "," & SqlDate(SundayDate) & "," & "'" & strDescription & "'," &
                         SqlDate(Now) & "," & "'" & clsCentreDetails.ServiceCCBApprovalIDBSC & "'," & intTOC & ")"
                 End If
 
@@ -1389,14 +1389,14 @@ Module modCCBCalc
                     " Where YearWeek = '" & SummaryRecord("YearWeek") & "' " &
                     " and ChildID = " & SummaryRecord("ChildID") &
                     " and TOC = " & intTOC &
-                    " and (EntryType = " & 4 & " or EntryType = " & 8 & " or EntryType = " & 5 & " or EntryType = " & EntryTypes.CCR & ")"
+                    " and (EntryType = " & EntryTypes.CCB & " or EntryType = " & EntryTypes.CCBJet & " or EntryType = " & EntryTypes.CCBSpecial & " or EntryType = " & EntryTypes.CCR & ")"
 
                 If DecCheck(SummaryRecord("CCBAmountASC")) > 0 Then
                     strDescription = "  (A)Estimated CCB @" & Format(DecCheck(SummaryRecord("WeeklyHoursASC")), "##.00") & "hrs "
                     ccbText = "INSERT INTO Transactions" &
                         " (ChildID, FamilyID, YearWeek, EntryID, EntryType, Amount, TransDate, Description, ChgDate, CCBApprovalID, TOC ) " &
                         " VALUES (" & SummaryRecord("ChildID") & "," & SummaryRecord("FamilyID") & "," &
-                        "'" & SummaryRecord("YearWeek") & "'," & intEntryType & "," & 4 & "," & SummaryRecord("CCBAmountASC") & "," & SqlDate(SundayDate) & "," & "'" & strDescription & "'," &
+                        "'" & SummaryRecord("YearWeek") & "'," & intEntryType & "," & EntryTypes.CCB & "," & SummaryRecord("CCBAmountASC") & "," & SqlDate(SundayDate) & "," & "'" & strDescription & "'," &
                         SqlDate(Now) & "," & "'" & clsCentreDetails.ServiceCCBApprovalIDASC & "'," & intTOC & ")"
                 End If
 
@@ -1424,14 +1424,14 @@ Module modCCBCalc
                     " Where YearWeek = '" & SummaryRecord("YearWeek") & "' " &
                     " and ChildID = " & SummaryRecord("ChildID") &
                     " and TOC = " & intTOC &
-                    " and (EntryType = " & 4 & " or EntryType = " & 8 & " or EntryType = " & 5 & " or EntryType = " & EntryTypes.CCR & ")"
+                    " and (EntryType = " & EntryTypes.CCB & " or EntryType = " & EntryTypes.CCBJet & " or EntryType = " & EntryTypes.CCBSpecial & " or EntryType = " & EntryTypes.CCR & ")"
 
                 If DecCheck(SummaryRecord("CCBAmountVAC")) > 0 Then
                     strDescription = "  (V)Estimated CCB @" & Format(DecCheck(SummaryRecord("WeeklyHoursVAC")), "##.00") & "hrs "
                     ccbText = "INSERT INTO Transactions" &
                         " (ChildID, FamilyID, YearWeek, EntryID, EntryType, Amount, TransDate, Description, ChgDate, CCBApprovalID, TOC ) " &
                         " VALUES (" & SummaryRecord("ChildID") & "," & SummaryRecord("FamilyID") & "," &
-                        "'" & SummaryRecord("YearWeek") & "'," & intEntryType & "," & 4 & "," & SummaryRecord("CCBAmountVAC") & "," & SqlDate(SundayDate) & "," & "'" & strDescription & "'," &
+                        "'" & SummaryRecord("YearWeek") & "'," & intEntryType & "," & EntryTypes.CCB & "," & SummaryRecord("CCBAmountVAC") & "," & SqlDate(SundayDate) & "," & "'" & strDescription & "'," &
                         SqlDate(Now) & "," & "'" & clsCentreDetails.ServiceCCBApprovalIDVAC & "'," & intTOC & ")"
                 End If
 
