@@ -7,8 +7,7 @@ Public Class HttpUtils
     ''' The caller owns the returned stream and must dispose it. A non-success HTTP status throws.
     ''' </summary>
     Public Shared Async Function LoadImageStream(imageUrl As String) As Task(Of System.IO.Stream)
-        Dim httpClient = SharedHttpClient
-        Return Await httpClient.GetStreamAsync(imageUrl)
+        Return Await SharedHttpClient.GetStreamAsync(imageUrl)
     End Function
 
 End Class
