@@ -27,14 +27,14 @@ Public MustInherit Class DataTableUtils
             End If
         Next
 
-        Dim fc = ds.Relations(0)
+        Dim relation = ds.Relations(0)
 
         ' With child rows, the output has one row per child, and parents with no children are left
         ' out. With no child rows at all, each parent appears once and the child columns are
         ' DBNull.
         If chidTable.Rows.Count > 0 Then
             For Each chidRow As DataRow In chidTable.Rows
-                Dim parentRow = chidRow.GetParentRow(fc)
+                Dim parentRow = chidRow.GetParentRow(relation)
                 Dim flattenRow = flatTable.NewRow()
                 For Each column As DataColumn In flatTable.Columns
                     flattenRow(column.ColumnName) = If(parentTable.Columns.Contains(column.ColumnName), If(parentRow Is Nothing, DBNull.Value, parentRow(column.ColumnName)), chidRow(column.ColumnName))
