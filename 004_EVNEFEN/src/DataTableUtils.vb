@@ -16,12 +16,12 @@ Public MustInherit Class DataTableUtils
 
         Dim flatTable As New DataTable()
         Dim parentTable As DataTable = ds.Tables.Item(0)
-        Dim chidTable As DataTable = ds.Tables.Item(1)
+        Dim childTable As DataTable = ds.Tables.Item(1)
         For Each column As DataColumn In parentTable.Columns
             flatTable.Columns.Add(column.ColumnName, column.DataType)
         Next
 
-        For Each column As DataColumn In chidTable.Columns
+        For Each column As DataColumn In childTable.Columns
             If Not flatTable.Columns.Contains(column.ColumnName) Then
                 flatTable.Columns.Add(column.ColumnName, column.DataType)
             End If
@@ -32,12 +32,12 @@ Public MustInherit Class DataTableUtils
         ' With child rows, the output has one row per child, and parents with no children are left
         ' out. With no child rows at all, each parent appears once and the child columns are
         ' DBNull.
-        If chidTable.Rows.Count > 0 Then
-            For Each chidRow As DataRow In chidTable.Rows
-                Dim parentRow = chidRow.GetParentRow(relation)
+        If childTable.Rows.Count > 0 Then
+            For Each childRow As DataRow In childTable.Rows
+                Dim parentRow = childRow.GetParentRow(relation)
                 Dim flattenRow = flatTable.NewRow()
                 For Each column As DataColumn In flatTable.Columns
-                    flattenRow(column.ColumnName) = If(parentTable.Columns.Contains(column.ColumnName), If(parentRow Is Nothing, DBNull.Value, parentRow(column.ColumnName)), chidRow(column.ColumnName))
+                    flattenRow(column.ColumnName) = If(parentTable.Columns.Contains(column.ColumnName), If(parentRow Is Nothing, DBNull.Value, parentRow(column.ColumnName)), childRow(column.ColumnName))
                 Next
                 flatTable.Rows.Add(flattenRow)
             Next
