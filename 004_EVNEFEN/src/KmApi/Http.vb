@@ -30,26 +30,26 @@ Public Class Http
         ' With no body this serializes to the JSON text null, and PUT and POST still send it.
         Dim content As New StringContent(JsonConvert.SerializeObject(body))
         content.Headers.ContentType = New MediaTypeHeaderValue("application/json")
-        Dim respoonse As HttpResponseMessage
+        Dim response As HttpResponseMessage
 
         ' Only PUT and GET are matched. Every other method, DELETE included, goes out as POST.
         Select Case method
             Case HttpMethod.Put
-                respoonse = Await client.PutAsync(fullUrl, content)
+                response = Await client.PutAsync(fullUrl, content)
             Case HttpMethod.Get
                 ' GET never sends the body.
-                respoonse = Await client.GetAsync(fullUrl)
+                response = Await client.GetAsync(fullUrl)
             Case Else
-                respoonse = Await client.PostAsync(fullUrl, content)
+                response = Await client.PostAsync(fullUrl, content)
         End Select
 
-        Using respoonse
+        Using response
 
-        If respoonse.IsSuccessStatusCode Then
+        If response.IsSuccessStatusCode Then
 
-            Select Case respoonse.StatusCode
+            Select Case response.StatusCode
                 Case HttpStatusCode.OK
-                    Using streamReader = New StreamReader(Await respoonse.Content.ReadAsStreamAsync())
+                    Using streamReader = New StreamReader(Await response.Content.ReadAsStreamAsync())
                         Return Await streamReader.ReadToEndAsync()
                     End Using
                 Case HttpStatusCode.NoContent
@@ -60,13 +60,13 @@ Public Class Http
         Else
 
 
-            Select Case respoonse.StatusCode
+            Select Case response.StatusCode
                 ' A 401 gets its own message pointing at the token. Every other failure status
                 ' reports the server's reason phrase.
                 Case HttpStatusCode.Unauthorized
                     Throw New Exception("Error to authenticate with the server. Check if the API token is updated.")
                 Case Else
-                    Throw New Exception($"Error to communicate with the server. Please try again. ({respoonse.ReasonPhrase})")
+                    Throw New Exception($"Error to communicate with the server. Please try again. ({response.ReasonPhrase})")
             End Select
         End If
 
