@@ -360,8 +360,8 @@ Module modCCBCalc
                                     Dim DeleteIt As Boolean = False
                                     'This allows for a delete problem.
                                     If dsSummary.Tables("SummaryTable").Rows.Count > 1 Then
-                                        For Each Roux As DataRow In dsSummary.Tables("SummaryTable").Rows
-                                            Roux.Delete()
+                                        For Each summaryRow As DataRow In dsSummary.Tables("SummaryTable").Rows
+                                            summaryRow.Delete()
                                             DeleteIt = True
                                         Next
                                     End If
@@ -441,8 +441,8 @@ Module modCCBCalc
                                     Dim DeleteIt As Boolean = False
                                     'This allows for a delete problem.
                                     If dsSummary.Tables("SummaryTable").Rows.Count > 1 Then
-                                        For Each Roux As DataRow In dsSummary.Tables("SummaryTable").Rows
-                                            Roux.Delete()
+                                        For Each summaryRow As DataRow In dsSummary.Tables("SummaryTable").Rows
+                                            summaryRow.Delete()
                                             DeleteIt = True
                                         Next
                                     End If
