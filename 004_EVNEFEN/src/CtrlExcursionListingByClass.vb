@@ -74,9 +74,9 @@ Public Class CtrlExcursionListingByClass
         crp.DataDefinition.FormulaFields("CentreName").Text = "'" & clsCentreDetails.CentreName.Replace("'", "''") & "'"
         Try
             ' ShowDialog blocks until the viewer closes, and only then is it disposed.
-            Dim ySpecClass As New frmReportsViewer(crp, "Excursion List")
-            ySpecClass.ShowDialog()
-            ySpecClass.Dispose()
+            Dim viewer As New frmReportsViewer(crp, "Excursion List")
+            viewer.ShowDialog()
+            viewer.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
