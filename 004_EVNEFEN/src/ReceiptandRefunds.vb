@@ -95,11 +95,11 @@ Public Class ReceiptandRefunds
         Dim rptReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = New crtReceiptsCompressed
         rptReport.SetDataSource(ds)
         ' Needs at least one CentreDetails row, or Rows(0) throws.
-        Dim CoId As String = dbNullCheck(ds.dtCentreDetails.Rows(0)("SuburbGuid"))
+        Dim centreSuburbGuid As String = dbNullCheck(ds.dtCentreDetails.Rows(0)("SuburbGuid"))
         Dim Suburb As String = ""
-        ' A string comparison, true for any non-empty CoId.
-        If CoId > "" Then
-            Dim drSuburb As DataRow = GetSuburbByGuid(CoId)
+        ' A string comparison, true for any non-empty centreSuburbGuid.
+        If centreSuburbGuid > "" Then
+            Dim drSuburb As DataRow = GetSuburbByGuid(centreSuburbGuid)
             If drSuburb IsNot Nothing Then
                 Suburb = drSuburb("Name").ToString
                 Suburb &= "   " & drSuburb("Text1").ToString
