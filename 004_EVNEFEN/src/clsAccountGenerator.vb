@@ -344,7 +344,7 @@ Public Class clsAccountGenerator
 
             Dim amountDue As Decimal = rs.Sum(Function(row) modLibrary.DecCheck(row("AmountDue")))
             Dim totalPayment As Decimal = rs.Sum(Function(row) modLibrary.DecCheck(row("AmountPaid")))
-            Dim refundsGiver As Decimal = rs.Sum(Function(row) modLibrary.DecCheck(row("RefundGiven")))
+            Dim refundsGiven As Decimal = rs.Sum(Function(row) modLibrary.DecCheck(row("RefundGiven")))
             Dim totalStateFundingAmount = rs.Sum(Function(row) modLibrary.DecCheck(row("StateFundingAmount")))
 
 
@@ -352,11 +352,11 @@ Public Class clsAccountGenerator
             rsdr("AmountDue") = amountDue
             ' Shown net of refunds. PaymentsExist uses the gross amount, so a fully refunded week
             ' still counts as paid.
-            rsdr("PaymentMade") = (totalPayment - refundsGiver)
+            rsdr("PaymentMade") = (totalPayment - refundsGiven)
             rsdr("PaymentsExist") = totalPayment > 0 ' Use Total Payment without refund
             ' Same formula per week, added onto the running balance. Each row's Balance is the
             ' total owing up to the end of that week.
-            Dim balanceAmount As Decimal = amountDue - (totalPayment + totalStateFundingAmount) + refundsGiver
+            Dim balanceAmount As Decimal = amountDue - (totalPayment + totalStateFundingAmount) + refundsGiven
             balance = balance + balanceAmount
             rsdr("Balance") = balance
 
