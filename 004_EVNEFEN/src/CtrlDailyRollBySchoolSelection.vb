@@ -231,14 +231,14 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
         dtr1 = dtReportDataTable.NewRow
         Dim dtr2 As dsReportsRolls.DailyRollRow = dtReportDataTable.NewRow
         For Each row As DataRow In rcd.Rows
-            Dim tester As Date
-            Date.TryParse(row("TransDate").ToString, tester)
+            Dim transDate As Date
+            Date.TryParse(row("TransDate").ToString, transDate)
 
             ' Consecutive rows for the same child are collapsed into one roll line, so a child
             ' with two sessions that day appears once and the first row's absence flag is kept.
-            If strChildID <> row.Item("ChildrenGUID") OrElse strClassName <> row.Item("SchoolName") & " - " & Format(tester, "ddd  dd/MM/yyyy") Then
+            If strChildID <> row.Item("ChildrenGUID") OrElse strClassName <> row.Item("SchoolName") & " - " & Format(transDate, "ddd  dd/MM/yyyy") Then
                 'NEW CLASS / DATE
-                If strClassName <> row.Item("SchoolName") & " - " & Format(tester, "ddd  dd/MM/yyyy") Then
+                If strClassName <> row.Item("SchoolName") & " - " & Format(transDate, "ddd  dd/MM/yyyy") Then
                     If strClassName <> "New" Then
                         dtReportDataTable.Rows.Add(dtr1)
                         ' Reset so the check just below does not add the same pending row a second
@@ -267,7 +267,7 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
                 End If
                 strChildID = row.Item("ChildrenGUID")
 
-                strClassName = row.Item("SchoolName") & " - " & Format(tester, "ddd  dd/MM/yyyy")
+                strClassName = row.Item("SchoolName") & " - " & Format(transDate, "ddd  dd/MM/yyyy")
 
                 dtBookingDate = row.Item("TransDate")
                 ' With Monday as first day this gives 1 for Monday through 7 for Sunday.
