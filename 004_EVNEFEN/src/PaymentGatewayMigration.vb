@@ -98,44 +98,44 @@ Public MustInherit Class PaymentGatewayMigration
     End Function
 
     Public Shared Sub MigrateEziDebitTransactions()
-        Dim sqtmt As String = ""
+        Dim sql As String = ""
 
-        sqtmt = "Update EziDebitTransactions Set GatewayType = 'ezidebit'"
-        gblDBConnector.ExecuteNonQuery(sqtmt)
+        sql = "Update EziDebitTransactions Set GatewayType = 'ezidebit'"
+        gblDBConnector.ExecuteNonQuery(sql)
 
         '--EziPaymentMethods migrations
-        sqtmt = "Update EziDebitTransactions 
+        sql = "Update EziDebitTransactions 
                         Set EziPaymentMethodType = 'bank'
                         Where EziPaymentMethod = 'DR'"
 
-        gblDBConnector.ExecuteNonQuery(sqtmt)
+        gblDBConnector.ExecuteNonQuery(sql)
 
-        sqtmt = "Update EziDebitTransactions 
+        sql = "Update EziDebitTransactions 
                         Set EziPaymentMethodType = 'credit-card'
                         Where EziPaymentMethod = 'CR'"
 
-        gblDBConnector.ExecuteNonQuery(sqtmt)
+        gblDBConnector.ExecuteNonQuery(sql)
 
         '--Payment Status migration
-        sqtmt = "Update EziDebitTransactions 
+        sql = "Update EziDebitTransactions 
                         Set KMStatus = 'failed'
                         Where EziPaymentStatus In ('D', 'F')"
 
-        gblDBConnector.ExecuteNonQuery(sqtmt)
+        gblDBConnector.ExecuteNonQuery(sql)
 
         ' Runs after the failed update, so a D or F row with KMStatus Completed stays failed.
-        sqtmt = "Update EziDebitTransactions 
+        sql = "Update EziDebitTransactions 
                         Set KMStatus = 'paid'
                         Where EziPaymentStatus = 'S' Or KMStatus = 'Completed'"
 
-        gblDBConnector.ExecuteNonQuery(sqtmt)
+        gblDBConnector.ExecuteNonQuery(sql)
 
         ' Runs after the paid update, so an S row with KMStatus Uploaded stays paid.
-        sqtmt = "Update EziDebitTransactions 
+        sql = "Update EziDebitTransactions 
                         Set KMStatus = 'pending'
                         Where EziPaymentStatus In ('P', 'W') Or KMStatus = 'Uploaded'"
 
-        gblDBConnector.ExecuteNonQuery(sqtmt)
+        gblDBConnector.ExecuteNonQuery(sql)
     End Sub
 
     Public Shared Function MigrateEziDebitTransactionsAsync() As Task
