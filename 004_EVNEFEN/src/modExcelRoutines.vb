@@ -588,15 +588,15 @@ Module modExcelRoutines
         Dim State As String = ""
         Dim postCode As String = ""
         Dim parts As String()
-        Dim traversal As String = ""
+        Dim street As String = ""
         Dim dtResults As List(Of DataRow) = Nothing
         Dim rw As DataRow = Nothing
         Dim listSuburb As List(Of DataRow) = dtSuburbs.Rows.Cast(Of DataRow).ToList()
 
         parts = fullAddress.Split(",")
-        traversal = parts.FirstOrDefault
+        street = parts.FirstOrDefault
 
-        fullAddress = traversal
+        fullAddress = street
         If parts.Length > 0 Then
 
             ' Blank parts are dropped so that doubled commas do not shift positions. Kept parts
@@ -614,12 +614,12 @@ Module modExcelRoutines
             postCode = parts(parts.Length - 1)
             State = parts(parts.Length - 2)
             suburb = parts(parts.Length - 3)
-            traversal = ""
+            street = ""
             For x As Integer = 0 To parts.Length - 4
                 If x > 0 Then
-                    traversal &= " "
+                    street &= " "
                 End If
-                traversal &= parts(x)
+                street &= parts(x)
             Next
         ElseIf parts.Count = 3 Then
             suburb = parts(1)
