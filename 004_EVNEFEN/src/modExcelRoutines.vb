@@ -1125,7 +1125,7 @@ Module modExcelRoutines
                 ' The guardian is the first contact scoring above 0.8, not necessarily the highest
                 ' scoring one.
                 contact = ContactList.Where(Function(x) Compare(x.Name.Trim.ToUpper.Replace(" ", ""), fname) > 0.8).FirstOrDefault
-                Dim fatherLst As ContactDetail
+                Dim partnerContact As ContactDetail
                 If Not contact Is Nothing Then
                     ' A DOB equal to Nothing is DateTime.MinValue, meaning no date was parsed, so
                     ' GuardiansDOB is left as it was.
@@ -1137,35 +1137,35 @@ Module modExcelRoutines
                     ' before FATHER.
                     If contact.ContactType.Equals("MOTHER") Then
 
-                        fatherLst = ContactList.Where(Function(x) x.ContactType.Contains("FATHER")).FirstOrDefault
+                        partnerContact = ContactList.Where(Function(x) x.ContactType.Contains("FATHER")).FirstOrDefault
                     Else
-                        fatherLst = ContactList.Where(Function(x) x.ContactType.Contains("MOTHER")).FirstOrDefault
+                        partnerContact = ContactList.Where(Function(x) x.ContactType.Contains("MOTHER")).FirstOrDefault
                     End If
                     ContactList.Remove(contact)
                 Else
-                    fatherLst = ContactList.Where(Function(x) x.ContactType.Contains("MOTHER")).FirstOrDefault
-                    If fatherLst Is Nothing Then
-                        fatherLst = ContactList.Where(Function(x) x.ContactType.Contains("FATHER")).FirstOrDefault
+                    partnerContact = ContactList.Where(Function(x) x.ContactType.Contains("MOTHER")).FirstOrDefault
+                    If partnerContact Is Nothing Then
+                        partnerContact = ContactList.Where(Function(x) x.ContactType.Contains("FATHER")).FirstOrDefault
 
                     End If
                 End If
 
-                If Not fatherLst Is Nothing Then
-                    If Not fatherLst Is contact Then
-                        ContactList.Remove(fatherLst)
+                If Not partnerContact Is Nothing Then
+                    If Not partnerContact Is contact Then
+                        ContactList.Remove(partnerContact)
                     End If
-                    If fatherLst.Name.Split(" ").Count > 1 Then
-                        rw("PartnersFirstName") = fatherLst.Name.Split(" ").FirstOrDefault
-                        rw("PartnersSurname") = fatherLst.Name.Split(" ")(1)
+                    If partnerContact.Name.Split(" ").Count > 1 Then
+                        rw("PartnersFirstName") = partnerContact.Name.Split(" ").FirstOrDefault
+                        rw("PartnersSurname") = partnerContact.Name.Split(" ")(1)
                     Else
-                        rw("PartnersSurname") = fatherLst.Name
-                        rw("PartnersFirstName") = fatherLst.Name
+                        rw("PartnersSurname") = partnerContact.Name
+                        rw("PartnersFirstName") = partnerContact.Name
                     End If
-                    rw("PartnersStreet") = fatherLst.Address
-                    rw("PartnersEmployerPhone") = fatherLst.WorkPhone
-                    rw("PartnersEmployerName") = fatherLst.WorkName
-                    rw("PartnersMobilePhone") = fatherLst.Mobile
-                    rw("Email2") = fatherLst.Email
+                    rw("PartnersStreet") = partnerContact.Address
+                    rw("PartnersEmployerPhone") = partnerContact.WorkPhone
+                    rw("PartnersEmployerName") = partnerContact.WorkName
+                    rw("PartnersMobilePhone") = partnerContact.Mobile
+                    rw("Email2") = partnerContact.Email
 
                 End If
 
