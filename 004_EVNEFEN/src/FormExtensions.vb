@@ -54,10 +54,10 @@ Module FormExtensions
             message = inner.Message
         End If
 
-        Dim inneraggrerate As AggregateException = TryCast(ex.InnerException, AggregateException)
+        Dim innerAggregate As AggregateException = TryCast(ex.InnerException, AggregateException)
 
-        If inneraggrerate IsNot Nothing Then
-            message = String.Join(Environment.NewLine, inneraggrerate.InnerExceptions.Select(Function(e) e.Message))
+        If innerAggregate IsNot Nothing Then
+            message = String.Join(Environment.NewLine, innerAggregate.InnerExceptions.Select(Function(e) e.Message))
         End If
 
         Call sourceForm.ShowErrorMessage(message, title)
