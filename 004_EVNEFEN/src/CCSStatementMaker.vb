@@ -93,7 +93,6 @@ Public Class CCSStatementMaker
             Dim SignedOutDateTime As String
             Dim DayLine As Integer = 0
             Dim strSQL As String = ""
-            Dim loudReader As Integer = 0
             Dim FamilyBalance As Decimal = 0
             For Each x In FamilyIds
                 Dim FamilyID As Guid = x.Key

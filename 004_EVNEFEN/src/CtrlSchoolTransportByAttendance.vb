@@ -343,10 +343,7 @@ Public Class CtrlSchoolTransportByAttendance
 
 		Dim dsSourceData As DataTable
 		Dim sdtSetup As String
-		Dim ssdf As Guid
 		Dim dtReTurnDate As DateTime = Nothing
-
-		ssdf.ToString()
 
 		dtReportDataTable = New dsReportsRolls.DailyRollDataTable
 

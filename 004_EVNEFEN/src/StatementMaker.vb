@@ -801,7 +801,6 @@ Public Class StatementMaker
             dt1 = table.Copy
             table.Rows.Clear()
 
-            Dim IDAL As New ArrayList
             Dim PreviousChildId As Integer
 
             ' Rows sort by family, child name, then date. Each child's opening balance row, dated
