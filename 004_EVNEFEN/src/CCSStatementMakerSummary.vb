@@ -257,7 +257,7 @@ Public Class CCSStatementMakerSummary
                         & "LIMIT 1")
                     End If
                     AmountDue = Fees - FeeRelief + Surcharges
-                    RunningBalance = RunningBalance + (AmountDue - (CDec(AmountPaid) + FmlyStateFnding))
+                    RunningBalance = RunningBalance + (AmountDue - (AmountPaid + FmlyStateFnding))
                     Dim dRow2 As DataRow = ReportData.Tables("dtTransactionSummary").NewRow
                     dRow2.Item("GuardiansName") = GuardiansName
                     dRow2.Item("GuardiansAddress1") = GuardiansAddress1
