@@ -249,7 +249,7 @@ Module modLibrary
         ' **** TimeSpan is used as to allow easier calculations of hours ****
 
         ' Return Hours monute as 000:00 format
-        ReturnHourAsString = String.Format("{0:000}", CInt(inHours.Days * 24 + inHours.Hours)) & ":" & String.Format("{0:00}", CInt(inHours.Minutes))
+        ReturnHourAsString = String.Format("{0:000}", inHours.Days * 24 + inHours.Hours) & ":" & String.Format("{0:00}", inHours.Minutes)
 
 
     End Function
