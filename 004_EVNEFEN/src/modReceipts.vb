@@ -376,7 +376,7 @@ Module modReceipts
             End If
             ' Adds the amount to the first matching summary row, counting a NULL amount there as
             ' 0. With no match, a new row starts the total.
-            descriptions = ds.PaymentSummary.Select("PaymentType = '" & row.PaymentType.ToString.Replace("'", "''") & "'")
+            descriptions = ds.PaymentSummary.Select("PaymentType = '" & row.PaymentType.Replace("'", "''") & "'")
             If descriptions.Length > 0 Then
                 If IsDBNull(descriptions(0).Item("Amount")) Then
                     descriptions(0).Item("Amount") = 0
@@ -386,7 +386,7 @@ Module modReceipts
                 Dim drSRow As dsPaymentsReport.PaymentSummaryRow = ds.PaymentSummary.NewPaymentSummaryRow
 
                 drSRow.Amount = row.Amount
-                drSRow.PaymentType = row.PaymentType.ToString
+                drSRow.PaymentType = row.PaymentType
 
                 ds.PaymentSummary.AddPaymentSummaryRow(drSRow)
             End If
