@@ -416,8 +416,7 @@ Public Class frmWaitingListTransferPending
         If Len(Value) = 0 Then
             Return "NULL"
         Else
-            Dim Inst As String = Value
-            Inst = Replace(Inst, "'", "''")
+            Dim Inst As String = Replace(Value, "'", "''")
             Return "'" & Inst & "'"
         End If
     End Function
