@@ -226,7 +226,7 @@ Public Class frmPaymentReportSelection
                     ' with the same name share one total, and all unmatched guids share the
                     ' "DELETED DESCRIPTION" total. For example, cash payments of 50 and 30 and a
                     ' cash refund of 20 give a Cash total of 60.
-                    dr = ds.PaymentSummary.Select("PaymentType = '" & p.PaymentType.ToString.Replace("'", "''") & "'")
+                    dr = ds.PaymentSummary.Select("PaymentType = '" & p.PaymentType.Replace("'", "''") & "'")
                     If dr.Length > 0 Then
                         If IsDBNull(dr(0)("Amount")) Then dr(0)("Amount") = 0
                         dr(0)("Amount") += p.Amount
@@ -274,7 +274,7 @@ Public Class frmPaymentReportSelection
                 End If
             End If
 
-            dr = ds.PaymentSummary.Select("PaymentType = '" & p.PaymentType.ToString.Replace("'", "''") & "'")
+            dr = ds.PaymentSummary.Select("PaymentType = '" & p.PaymentType.Replace("'", "''") & "'")
             If dr.Length > 0 Then
                 If IsDBNull(dr(0)("Amount")) Then dr(0)("Amount") = 0
                 dr(0)("Amount") += p.Amount
