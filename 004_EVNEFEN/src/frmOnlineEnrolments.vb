@@ -461,7 +461,7 @@ Public Class frmOnlineEnrolments
             commandAdmin.Connection = connectionAdmin
             ' Reached only when neither insert failed. Marks the enrolment Approved and records
             ' which family and child it became.
-            clsAdminManager.ExecuteNonQuery_Admin(String.Format("Update Enrolment_Details Set EnrolmentStatus = 'Approved', FamilyGuid = '{0}',  ChildrenGuid = '{1}' Where Enrolment_DetailsGuid = '{2}' ", FamilyGUID, ChildGUID, txtEnrolmentDetailsGuid.Text.ToString))
+            clsAdminManager.ExecuteNonQuery_Admin(String.Format("Update Enrolment_Details Set EnrolmentStatus = 'Approved', FamilyGuid = '{0}',  ChildrenGuid = '{1}' Where Enrolment_DetailsGuid = '{2}' ", FamilyGUID, ChildGUID, txtEnrolmentDetailsGuid.Text))
         End Using
         LoadData()
 
@@ -496,7 +496,7 @@ Public Class frmOnlineEnrolments
             connectionAdmin.Open()
             Dim commandAdmin As New MySqlCommand()
             commandAdmin.Connection = connectionAdmin
-            clsAdminManager.ExecuteNonQuery_Admin(String.Format("Update Enrolment_Details Set EnrolmentStatus = 'Removed'  Where Enrolment_DetailsGuid = '{0}' ", txtEnrolmentDetailsGuid.Text.ToString))
+            clsAdminManager.ExecuteNonQuery_Admin(String.Format("Update Enrolment_Details Set EnrolmentStatus = 'Removed'  Where Enrolment_DetailsGuid = '{0}' ", txtEnrolmentDetailsGuid.Text))
         End Using
         LoadData()
 
@@ -661,7 +661,7 @@ Public Class frmOnlineEnrolments
             commandAdmin.Connection = connectionAdmin
             ' Marks the enrolment as on the waiting list. FamilyGuid and ChildrenGuid are left for
             ' the later import.
-            clsAdminManager.ExecuteNonQuery_Admin(String.Format("Update Enrolment_Details Set EnrolmentStatus = 'On Waiting List' Where Enrolment_DetailsGuid = '{0}' ", txtEnrolmentDetailsGuid.Text.ToString))
+            clsAdminManager.ExecuteNonQuery_Admin(String.Format("Update Enrolment_Details Set EnrolmentStatus = 'On Waiting List' Where Enrolment_DetailsGuid = '{0}' ", txtEnrolmentDetailsGuid.Text))
         End Using
         LoadData()
 
