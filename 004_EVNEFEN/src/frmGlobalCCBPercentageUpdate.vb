@@ -271,10 +271,10 @@ Public Class frmGlobalCCBPercentageUpdate
                                 End If
                             Next
                         Catch autorunError As Exception
-                            MsgBox(autorunError.Message.ToString, MsgBoxStyle.OkOnly, "Transferring Values")
+                            MsgBox(autorunError.Message, MsgBoxStyle.OkOnly, "Transferring Values")
                         End Try
                     Catch ex As Exception
-                        MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Opening Childrens Table")
+                        MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Opening Childrens Table")
                     End Try
                     Try
                         ' Only changed rows are sent. If nothing changed, no update is issued.
@@ -285,7 +285,7 @@ Public Class frmGlobalCCBPercentageUpdate
                         End If
                         childrenDataSet.Tables("tblChildren").AcceptChanges()
                     Catch ex As Exception
-                        MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Saving Changes")
+                        MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Saving Changes")
                         Return
                     End Try
                 End Using

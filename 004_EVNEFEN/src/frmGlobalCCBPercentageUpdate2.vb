@@ -329,10 +329,10 @@ Public Class frmGlobalCCBPercentageUpdate2
                             Next
 
                         Catch ex As Exception
-                            MsgBox(ex.Message.ToString, , "Transferring Values")
+                            MsgBox(ex.Message, , "Transferring Values")
                         End Try
                     Catch ex As Exception
-                        MsgBox(ex.Message.ToString, , "Opening Childrens Table")
+                        MsgBox(ex.Message, , "Opening Childrens Table")
                     End Try
 
                     Try
@@ -346,7 +346,7 @@ Public Class frmGlobalCCBPercentageUpdate2
 
                         EnrolmentsDataSet.Tables("tblChildren").AcceptChanges()
                     Catch ex As Exception
-                        MsgBox(ex.Message.ToString, , "Saving Childrens Table")
+                        MsgBox(ex.Message, , "Saving Childrens Table")
                         Return
                     End Try
 

@@ -398,7 +398,7 @@ Partial Public Class frmQKFSSetup
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString(),, "Check QKFS Login Credentials")
+            MsgBox(ex.Message,, "Check QKFS Login Credentials")
             Return
         End Try
 
@@ -508,9 +508,9 @@ Partial Public Class frmQKFSSetup
                 End If
 
             Catch ex As Exception
-                lblReturnMessage.Text = ex.Message.ToString()
+                lblReturnMessage.Text = ex.Message
                 lblReturnMessage.Visible = True
-                MsgBox(ex.Message.ToString(),, "Error")
+                MsgBox(ex.Message,, "Error")
             End Try
 
         End If

@@ -422,7 +422,7 @@ Partial Public Class frmQKSFAcquittal
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, vbOKOnly, "Check QKFS Login Credentials")
+            MsgBox(ex.Message, vbOKOnly, "Check QKFS Login Credentials")
             lblReturnMessage.Text = "Data Not Sent" & " - " & "Check QKFS Login Credentials"
             Return
         End Try
@@ -523,7 +523,7 @@ Partial Public Class frmQKSFAcquittal
 
                     End If
                 Catch ex As Exception
-                    MsgBox(ex.Message.ToString, vbOKOnly, "Data Not Sent")
+                    MsgBox(ex.Message, vbOKOnly, "Data Not Sent")
                     lblReturnMessage.Text = "Data Not Sent" & " - " & ex.Message
                     lblReturnMessage.Visible = True
                 End Try
