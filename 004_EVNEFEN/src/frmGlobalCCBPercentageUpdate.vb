@@ -57,7 +57,7 @@ Public Class frmGlobalCCBPercentageUpdate
                                 " FROM (CCMSEnrolments INNER JOIN CCMSAttendance ON CCMSEnrolments.FaCSIAEnrolmentID = CCMSAttendance.FaCSIAEnrolmentID) INNER JOIN Children ON CCMSEnrolments.ChildID = Children.ID " & _
                                 " WHERE CCMSAttendance.WeekEnding between " & SqlDate(startDate) & " and " & SqlDate(endDate) & " and Children.Visible = True and CCMSAttendance.AttendanceStatus = 'Processed' " & _
                                 " Order By Children.Surname, Children.FirstName "
-            Dim dtCledgerDataTable As DataTable = Vars.gblDBConnector.GetDataTable(sql)
+            Dim dtAttendanceDataTable As DataTable = Vars.gblDBConnector.GetDataTable(sql)
 
             sql = " SELECT Children.ID as ChildID, Children.Surname, Children.FirstName, " & _
                   " CCMSEnrolments.StartDate, CCMSEnrolments.EndDate, CCMSEnrolments.CCBEligibleHours, CCMSEnrolments.CCRMethod, CCMSEnrolments.Type, CCMSEnrolments.Status, CCMSEnrolments.CCBPercentage As EnrolmentCCB " & _
@@ -79,7 +79,7 @@ Public Class frmGlobalCCBPercentageUpdate
             ' A new grid row starts only when ChildID changes, so this relies on each child's rows
             ' being adjacent in the surname order. Only the first processed attendance row per
             ' child supplies the payment status and claimed percentage.
-            For Each dr As DataRow In dtCledgerDataTable.Rows
+            For Each dr As DataRow In dtAttendanceDataTable.Rows
                 If curChild <> NumCheck(dr("ChildID")) Then
                     ' Here for the first time with this child.
                     curChild = NumCheck(dr("ChildID"))
@@ -158,7 +158,7 @@ Public Class frmGlobalCCBPercentageUpdate
             ' Visible children with no processed attendance this week are appended after the
             ' attended ones, with no claimed percentages.
             For Each dr As DataRow In dtChildTable.Rows
-                If dtCledgerDataTable.Select("ChildID = " & dr("ChildID")).Length = 0 Then
+                If dtAttendanceDataTable.Select("ChildID = " & dr("ChildID")).Length = 0 Then
                     drGridDataTable = dtGridDataTable.NewRow
                     prevEstimate = DecCheck(dr("EstimatedCCBPercentage"))
                     prevMaxHours = DecCheck(dr("NominatedCCBHours"))
