@@ -198,8 +198,8 @@ Partial Public Class frmUsers
 
                     ' Need to input the records into the database
 
-                    Dim cmma As New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString)
-                    Dim cmd1 As New MySql.Data.MySqlClient.MySqlDataAdapter("Select * From Approvals_Users Where ID = 0 ", cmma)
+                    Dim conn As New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString)
+                    Dim adapter As New MySql.Data.MySqlClient.MySqlDataAdapter("Select * From Approvals_Users Where ID = 0 ", conn)
                     Dim ds1 As New DataSet
                     Dim datatbl1 As New DataTable
                     Dim dr1 As DataRow
@@ -210,9 +210,9 @@ Partial Public Class frmUsers
 
                         Application.DoEvents()
 
-                        Dim insert As New MySql.Data.MySqlClient.MySqlCommandBuilder(cmd1)
-                        cmd1.FillSchema(ds1, SchemaType.Source, "DownloadedUsers")
-                        cmd1.Fill(ds1, "DownloadedUsers")
+                        Dim insert As New MySql.Data.MySqlClient.MySqlCommandBuilder(adapter)
+                        adapter.FillSchema(ds1, SchemaType.Source, "DownloadedUsers")
+                        adapter.Fill(ds1, "DownloadedUsers")
 
                         'Ensure that any record with an End Date later than today is not selected
                         If _Centre.EndDate.Date > Today Then GoTo NextCNC
@@ -289,7 +289,7 @@ Partial Public Class frmUsers
                             ds1.Tables("DownloadedUsers").Rows.Add(dr1)
                         End If
 
-                        cmd1.Update(ds1, "DownloadedUsers")
+                        adapter.Update(ds1, "DownloadedUsers")
                         ds1.Tables("DownloadedUsers").AcceptChanges()
 
                         Using connect As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString),
