@@ -110,7 +110,7 @@ Partial Public Class frmNSWStartStrong
                                                 " where ChildrenGuid in (" & ChildList & ") and  YearWeek Between '" & FromYWString & "' and '" & ToYWString & "' " &
                                                 " Order By Children.Surname, Children.Firstname")
 
-        Dim ChildsGple As String = ""
+        Dim ChildsGuid As String = ""
         Dim Sessions As Integer = 0
         Dim Absent As Integer = 0
         Dim TransDate As Date = Nothing
@@ -129,12 +129,12 @@ Partial Public Class frmNSWStartStrong
         ' - got first and last date in week for session
         For Each GetChildL In GetChildT.Rows
             ListCounter += 1
-            ChildsGple = GetChildL.item("ChildrenGuid")
+            ChildsGuid = GetChildL.item("ChildrenGuid")
 
             Dim ChildR As DataRow
             ' ChildTable uses the same child list and week range as GetChildT, so each child here
             ' has at least one matching row.
-            ChildR = ChildTable.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).FirstOrDefault
+            ChildR = ChildTable.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).FirstOrDefault
 
             Dim RowCreate As DataRow
             RowCreate = CSV.NewRow
@@ -151,7 +151,7 @@ Partial Public Class frmNSWStartStrong
             ' When no enrolment was joined, the EnrolmentID from the child's first Z401 payment
             ' row is used instead, if one exists.
             If ChildR("EnrolmentID").ToString.Trim.Length = 0 Then
-                If ReturnPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).Count > 0 Then RowCreate("ChildsEnrolmentID") = ReturnPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).FirstOrDefault.Item("EnrolmentID").ToString
+                If ReturnPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).Count > 0 Then RowCreate("ChildsEnrolmentID") = ReturnPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).FirstOrDefault.Item("EnrolmentID").ToString
             End If
 
             RowCreate("ChildsGender") = ChildR("Gender")
@@ -205,30 +205,30 @@ Partial Public Class frmNSWStartStrong
             LastDate = ""
             ' Each Select re-filters the table. At most one row per child exists here because of
             ' the grouping by ChildGuid and EntryType.
-            If SessionT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).Length > 0 Then
-                Fee = SessionT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).FirstOrDefault.Item("Fees")
-                Sessions = SessionT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).FirstOrDefault.Item("SessionsAttended")
-                Hours = SessionT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).FirstOrDefault.Item("PreSchoolHours")
-                Absent = SessionT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).FirstOrDefault.Item("SessionsAbsent")
+            If SessionT.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).Length > 0 Then
+                Fee = SessionT.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).FirstOrDefault.Item("Fees")
+                Sessions = SessionT.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).FirstOrDefault.Item("SessionsAttended")
+                Hours = SessionT.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).FirstOrDefault.Item("PreSchoolHours")
+                Absent = SessionT.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).FirstOrDefault.Item("SessionsAbsent")
             End If
 
-            If SessionSSt.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).Length > 0 Then
-                TotalStartStrong = SessionSSt.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).FirstOrDefault.Item("TotalStartStrong")
+            If SessionSSt.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).Length > 0 Then
+                TotalStartStrong = SessionSSt.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).FirstOrDefault.Item("TotalStartStrong")
             End If
 
-            If ReturnPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).Length > 0 Then
-                CCSPayment = DecCheck(ReturnPaymentsT.Compute("Sum(Payment)", String.Format("ChildGuid = '{0}'", ChildsGple)))
+            If ReturnPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).Length > 0 Then
+                CCSPayment = DecCheck(ReturnPaymentsT.Compute("Sum(Payment)", String.Format("ChildGuid = '{0}'", ChildsGuid)))
             End If
 
-            If StartStrongPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).Length > 0 Then
-                ACCSPayment = DecCheck(StartStrongPaymentsT.Compute("Sum(Payment)", String.Format("ChildGuid = '{0}'", ChildsGple)))
+            If StartStrongPaymentsT.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).Length > 0 Then
+                ACCSPayment = DecCheck(StartStrongPaymentsT.Compute("Sum(Payment)", String.Format("ChildGuid = '{0}'", ChildsGuid)))
             End If
 
             ' FirstDate and LastDate stay empty for children with no relief entries in range, and
             ' DateCheck converts them before formatting.
-            If StartStrongStart.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).Length > 0 Then
-                FirstDate = StartStrongStart.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).FirstOrDefault.Item("TransDate")
-                LastDate = StartStrongStart.Select(String.Format("ChildGuid = '{0}'", ChildsGple)).LastOrDefault.Item("TransDate")
+            If StartStrongStart.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).Length > 0 Then
+                FirstDate = StartStrongStart.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).FirstOrDefault.Item("TransDate")
+                LastDate = StartStrongStart.Select(String.Format("ChildGuid = '{0}'", ChildsGuid)).LastOrDefault.Item("TransDate")
             End If
 
             ' Fee Source
