@@ -27,10 +27,10 @@ Partial Public Class frmQKFSForecast
             ' The whole table is loaded so that the command builder can produce the INSERT or
             ' UPDATE. That needs a primary key on QKFSForecastTransactions for the modify path to
             ' work.
-            Using avo As New MySql.Data.MySqlClient.MySqlDataAdapter(" Select * From QKFSForecastTransactions ", adapCnn)
-                Using bldr As New MySql.Data.MySqlClient.MySqlCommandBuilder(avo)
+            Using adapter As New MySql.Data.MySqlClient.MySqlDataAdapter(" Select * From QKFSForecastTransactions ", adapCnn)
+                Using bldr As New MySql.Data.MySqlClient.MySqlCommandBuilder(adapter)
                     Using ds As New DataSet("QKFSForecastTransactions")
-                        avo.Fill(ds, "QKFSForecastTransactions")
+                        adapter.Fill(ds, "QKFSForecastTransactions")
                         ' Find the row to update
                         Dim bRow As DataRow = ds.Tables("QKFSForecastTransactions").
                         Select(String.Format("ChildGuid = '{0}' and TransDate = '{1}' ", ChildGuid, TransDate)).FirstOrDefault()
@@ -162,9 +162,9 @@ Partial Public Class frmQKFSForecast
                         ' an INSERT. A modified row is already tracked and goes out as an UPDATE.
                         If TransMode = "ADD" Then
                             ds.Tables("QKFSForecastTransactions").Rows.Add(bRow)
-                            avo.Update(ds.Tables("QKFSForecastTransactions"))
+                            adapter.Update(ds.Tables("QKFSForecastTransactions"))
                         Else
-                            avo.Update(ds.Tables("QKFSForecastTransactions"))
+                            adapter.Update(ds.Tables("QKFSForecastTransactions"))
                         End If
 
                         TransMode = ""
