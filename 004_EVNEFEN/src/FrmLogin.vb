@@ -101,11 +101,11 @@ Public Class FrmLogin
                     login = "select * from UserDetails where Login = @Login and Password1 = @Password"
                 End If
 
-                Dim cedits As MySqlCommand = New MySqlCommand(login, cn)
-                cedits.Parameters.AddWithValue("@Login", UsernameTextBox.Text)
-                cedits.Parameters.AddWithValue("@Password", PasswordTextBox.Text)
+                Dim loginCommand As MySqlCommand = New MySqlCommand(login, cn)
+                loginCommand.Parameters.AddWithValue("@Login", UsernameTextBox.Text)
+                loginCommand.Parameters.AddWithValue("@Password", PasswordTextBox.Text)
 
-                Dim read As MySqlDataReader = cedits.ExecuteReader()
+                Dim read As MySqlDataReader = loginCommand.ExecuteReader()
                 clsCentreDetails.IsIxririoPassword = UCase(PasswordTextBox.Text) = UCase("Samson")
 
                 If read.Read() Then
