@@ -183,7 +183,7 @@ Public Class frmAccountEntryReceiptsAddNew
             'Load lookup table for combobox
             Dim dt As DataTable
             dt = Vars.gblDBConnector.GetDataTable("Select ID, Name As PayType, ClassificationsGuid FROM Classifications " & _
-                                    "WHERE TypeID = " & 3 & "  And Visible = True " & _
+                                    "WHERE TypeID = " & TypeOfClassification.PaymentType & "  And Visible = True " & _
                                     " ORDER BY Name")
             dt.TableName = "PayTypes"
 
@@ -208,7 +208,7 @@ Public Class frmAccountEntryReceiptsAddNew
             'load refund types
             Dim dtRefunds As DataTable
             dtRefunds = Vars.gblDBConnector.GetDataTable("Select ID, Name As RefundType, ClassificationsGuid FROM Classifications " & _
-                                    "WHERE TypeID = " & 13 & "  And Visible = True " & _
+                                    "WHERE TypeID = " & TypeOfClassification.PaymentRefundType & "  And Visible = True " & _
                                     " ORDER BY Name")
             dtRefunds.TableName = "RefundTypes"
 

@@ -18,7 +18,7 @@ Public Class frmAttendanceByAgeGroupReport
         MyBase.OnLoad(e)
         Dim dtAges As DataTable
         ' The same TypeID is used for the age definitions read in PrintAgeGroupNumbers.
-        dtAges = gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " & 16 & " and Visible = True order by Name")
+        dtAges = gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " & TypeOfClassification.AgeGroupType & " and Visible = True order by Name")
         dtAges.TableName = "Ages"
         ds.Tables.Add(dtAges)
 
@@ -124,7 +124,7 @@ Public Class frmAttendanceByAgeGroupReport
         dt01WeeklyTransactions = gblDBConnector.GetDataTable(strSQL)
 
         Dim dtAgesDefinitionDT As DataTable
-        dtAgesDefinitionDT = gblDBConnector.GetDataTable("Select Code, Name From Classifications Where TypeID = " & 16)
+        dtAgesDefinitionDT = gblDBConnector.GetDataTable("Select Code, Name From Classifications Where TypeID = " & TypeOfClassification.AgeGroupType)
         dtAgesDefinitionDT.Columns.Add("intNumberOfMonths", GetType(Integer))
         For Each r As DataRow In dtAgesDefinitionDT.Rows
             ' Code must hold a whole number of months, or CInt throws and the report stops here.

@@ -444,7 +444,7 @@ Public Class frmCCSBooking
     ''' </summary>
     Private Sub LoadSessionsCombo()
         'Used bu both grids
-        dtSessions = gblDBConnector.GetDataTable("Select Sessions.Name as SessName,Classifications.Code as ClassName, Hours, Start,Finish,Cost, Sessions.SessionsGuid, Classifications.TypeOfCare from Sessions,Classifications  where Classifications.ClassificationsGUID = Sessions.ClassGUID and Classifications.TypeID = " & 1 & " and Sessions.Visible  Order By Classifications.Name, Sessions.Name ")
+        dtSessions = gblDBConnector.GetDataTable("Select Sessions.Name as SessName,Classifications.Code as ClassName, Hours, Start,Finish,Cost, Sessions.SessionsGuid, Classifications.TypeOfCare from Sessions,Classifications  where Classifications.ClassificationsGUID = Sessions.ClassGUID and Classifications.TypeID = " & TypeOfClassification.ClassType & " and Sessions.Visible  Order By Classifications.Name, Sessions.Name ")
         dtSessions.TableName = "SessionsTable"
         dtSessions.Columns.Add("SessionName", GetType(String))
 
@@ -477,7 +477,7 @@ Public Class frmCCSBooking
     Private Sub LoadBusRunCombo()
         If clsCentreDetails.UseTransportOption Then
             Dim busRunDs = New DataSet
-            Dim busRunDt As DataTable = gblDBConnector.GetDataTable("Select ClassificationsGUID as BusRunGuid, Code, Name from Classifications Where Classifications.TypeID = " & 19)
+            Dim busRunDt As DataTable = gblDBConnector.GetDataTable("Select ClassificationsGUID as BusRunGuid, Code, Name from Classifications Where Classifications.TypeID = " & TypeOfClassification.BusRunType)
             busRunDt.TableName = "BusRunTable"
             busRunDs.Tables.Add(busRunDt)
 

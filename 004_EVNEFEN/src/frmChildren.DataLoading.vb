@@ -87,7 +87,7 @@ Partial Public Class frmChildren
         cmbFamily.ValueMember = "FamilyGUID"
 
         '---FUNDING PRIORITY---
-        Dim dtPriority As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PriorityName FROM Classifications WHERE TypeID = " & 10 & " ORDER BY Code")
+        Dim dtPriority As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PriorityName FROM Classifications WHERE TypeID = " & TypeOfClassification.WaitingListPriorityType & " ORDER BY Code")
         dtPriority.TableName = "Priorities"
         ds.Tables.Add(dtPriority)
 
@@ -103,7 +103,7 @@ Partial Public Class frmChildren
         cmbPriority.ValueMember = "ClassificationsGuid"
 
         '--SCHOOLS--
-        Dim dtSchools As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name FROM Classifications WHERE TypeID = " & 9 & " and Visible = True ORDER BY Name")
+        Dim dtSchools As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name FROM Classifications WHERE TypeID = " & TypeOfClassification.SchoolsType & " and Visible = True ORDER BY Name")
         dtSchools.TableName = "Schools"
         ds.Tables.Add(dtSchools)
 
@@ -127,7 +127,7 @@ Partial Public Class frmChildren
         grdBookings.DropDowns("DropDownSchools").AutoSizeColumns()
 
         '-- Child Group ---------------
-        Dim dtChildGroups As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name FROM Classifications WHERE TypeID = " & 23 & " and Visible = True ORDER BY Name")
+        Dim dtChildGroups As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name FROM Classifications WHERE TypeID = " & TypeOfClassification.ChildGroups & " and Visible = True ORDER BY Name")
         dtChildGroups.TableName = "ChildGroups"
         ds.Tables.Add(dtChildGroups)
 
@@ -140,7 +140,7 @@ Partial Public Class frmChildren
         cmbChildGroups.ValueMember = "ClassificationsGuid"
 
         '--RELIGION--
-        Dim dtReligion As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name FROM Classifications WHERE TypeID = " & 2 & " and Visible = True ORDER BY Name")
+        Dim dtReligion As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name FROM Classifications WHERE TypeID = " & TypeOfClassification.ReligionType & " and Visible = True ORDER BY Name")
         dtReligion.TableName = "Religion"
         ds.Tables.Add(dtReligion)
 
@@ -258,7 +258,7 @@ Partial Public Class frmChildren
         If ds.Tables.Contains("ImmunisationsList") = False Then
 
 
-            Dim dtImmList As DataTable = gblDBConnector.GetDataTable("SELECT * FROM Classifications WHERE TypeID = " & 15 & " and Visible = True ORDER BY Code")
+            Dim dtImmList As DataTable = gblDBConnector.GetDataTable("SELECT * FROM Classifications WHERE TypeID = " & TypeOfClassification.ImmunisationType & " and Visible = True ORDER BY Code")
             dtImmList.TableName = "ImmunisationsList"
             ds.Tables.Add(dtImmList)
         End If
@@ -391,7 +391,7 @@ Partial Public Class frmChildren
                 "Classifications cl " & _
                 "WHERE wld.SessionGuid = sess.SessionsGuid " & _
                 "AND sess.ClassGuid = cl.ClassificationsGuid " & _
-                "AND cl.TypeID = " & 1 & " " & _
+                "AND cl.TypeID = " & TypeOfClassification.ClassType & " " & _
                 "AND wld.ExistingChild = True " & _
                 "AND wld.ChildGuid = '" & gblChildGuid.ToString & "' " & _
                 "ORDER BY wld.DayNumber "

@@ -23,7 +23,7 @@ Public Class frmEmergencyReport
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         MyBase.OnLoad(e)
 
-        Dim dt As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & " order by Name")
+        Dim dt As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ClassType & " order by Name")
         dt.TableName = "Class"
 
         ds.Tables.Add(dt)
