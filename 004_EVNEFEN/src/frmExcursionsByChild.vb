@@ -107,7 +107,7 @@ Public Class frmExcursionsByChild
                 strSql = " Select Sessions.ID as SessionID, Sessions.Name as SessName,Classifications.Code as ClassName, Classifications.TypeOfCare, " &
                          " Hours, Start, Finish, Cost " &
                          " From Sessions, Classifications  " &
-                         " Where Classifications.ClassificationsGUID = Sessions.ClassGuid and Classifications.TypeID = " & 1 &
+                         " Where Classifications.ClassificationsGUID = Sessions.ClassGuid and Classifications.TypeID = " & TypeOfClassification.ClassType &
                          " Order By Classifications.Name, Sessions.Name "
 
                 dt = gblDBConnector.GetDataTable(strSql)
@@ -135,7 +135,7 @@ Public Class frmExcursionsByChild
                 'Adding Excursions-
                 strSql = " Select ID as ExcursionID, Name as ExcursionName, SubsidyValue as Cost  " &
                       " From Classifications  " &
-                      " Where TypeID = " & 11 &
+                      " Where TypeID = " & TypeOfClassification.ExcursionType &
                       " Order By Name "
 
                 dt = gblDBConnector.GetDataTable(strSql)

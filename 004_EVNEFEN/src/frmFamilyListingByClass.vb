@@ -21,7 +21,7 @@ Public Class frmFamilyListingByClass
         MyBase.OnLoad(e)
         ' Uses the same TypeID = 1 filter as the print query, so every class listed here can match
         ' it.
-        Dim dt = gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " & 1 & " and Visible = 1 order by Name")
+        Dim dt = gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " & TypeOfClassification.ClassType & " and Visible = 1 order by Name")
         dt.TableName = "Class"
         ds.Tables.Add(dt)
         lbClasses.DataSource = dt

@@ -12,7 +12,7 @@ Public Class frmGlobalAdditionalFeesAdd
     Private GridWeek As String
 
     Private Sub frmGlobalAdditionalFeesAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim tblClasses As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & " order by Name")
+        Dim tblClasses As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ClassType & " order by Name")
         tblClasses.TableName = "Class"
         dsReportDataSet.Tables.Add(tblClasses)
         lbClasses.DataSource = tblClasses
@@ -91,7 +91,7 @@ Public Class frmGlobalAdditionalFeesAdd
 
 
         Dim ClasssificationsDT As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as AdditionalFee " _
-                                                        & "FROM Classifications WHERE TypeID = " & 21 & " ORDER BY Name")
+                                                        & "FROM Classifications WHERE TypeID = " & TypeOfClassification.AdditionalFee & " ORDER BY Name")
         ClasssificationsDT.TableName = "AdditionalFee"
 
         'add a empty row for non session fee

@@ -10,7 +10,7 @@ Public Class frmGlobalPayemtnsAdd
         ' Setting Text raises TextChanged, which fills the week label on open.
         txtDate.Text = Today.ToString("dd/MM/yyyy")
         ' Loads the combobox
-        Dim sql As String = "Select Name As PayType, ClassificationsGuid FROM Classifications WHERE TypeID = " & 3 & "  and Visible = True  ORDER BY Name"
+        Dim sql As String = "Select Name As PayType, ClassificationsGuid FROM Classifications WHERE TypeID = " & TypeOfClassification.PaymentType & "  and Visible = True  ORDER BY Name"
         '--- Get the data for the combo boxes ---
         Dim dtPayTypes As DataTable = Vars.gblDBConnector.GetDataTable(sql)
         dtPayTypes.TableName = "PayTypes"

@@ -27,7 +27,7 @@ Public Class frmGlobalSurchargesCCS
 
         ' Rows with TypeID 1 fill the class list. Their ClassificationsGUID values are what
         ' CreateReportData filters on.
-        aClass = Vars.gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & " order by Name")
+        aClass = Vars.gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ClassType & " order by Name")
         aClass.TableName = "Class"
 
         dsReportDataSet.Tables.Add(aClass)
@@ -163,7 +163,7 @@ Public Class frmGlobalSurchargesCCS
             ' load all classifications with the surcharge type as a table and set the Name as the 
             'displaymember and the Guid as the value member.
 
-            aSurchargeTypes = Vars.gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as SurchargeTypes FROM Classifications WHERE TypeID = " & 4 & " ORDER BY Name")
+            aSurchargeTypes = Vars.gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as SurchargeTypes FROM Classifications WHERE TypeID = " & TypeOfClassification.SurchargeType & " ORDER BY Name")
             aSurchargeTypes.TableName = "SurchargeTypes"
             ' A blank row with a DBNull value goes on top so no surcharge type is preselected. It
             ' is only added when at least one type exists, and AcceptChanges marks it unchanged.

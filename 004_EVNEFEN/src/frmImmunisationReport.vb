@@ -20,7 +20,7 @@ Public Class frmImmunisationReport
         MyBase.OnLoad(e)
 
         ' TypeID 1 is the same filter the booking query uses for classes.
-        Dim dtClasses = gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " & 1 & " order by Name")
+        Dim dtClasses = gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " & TypeOfClassification.ClassType & " order by Name")
         dtClasses.TableName = "Class"
         ds.Tables.Add(dtClasses)
         lbClasses.DataSource = dtClasses
@@ -98,7 +98,7 @@ Public Class frmImmunisationReport
 
             ' TypeID 15 rows supply the disease and age-group pairs. Ordering by Code fixes the
             ' column order of the age headings.
-            gblDBConnector.FillDataTable(dtDiseaseAges, "SELECT Name as Disease, Text1 as AgeGroup FROM Classifications WHERE TypeID = " & 15 & " ORDER BY Code")
+            gblDBConnector.FillDataTable(dtDiseaseAges, "SELECT Name as Disease, Text1 as AgeGroup FROM Classifications WHERE TypeID = " & TypeOfClassification.ImmunisationType & " ORDER BY Code")
 
             ' A disease spans several age groups and an age group spans several diseases, so both
             ' lists are de-duplicated. Columns.Add would throw on a repeated column name.
@@ -155,7 +155,7 @@ Public Class frmImmunisationReport
                 " BookingDetails.YearWeek, " & _
                 " Classifications.Name AS ClassName, Classifications.TypeID  " & _
                 " FROM ((BookingDetails INNER JOIN Sessions ON BookingDetails.SessionID = Sessions.ID) INNER JOIN Classifications ON Sessions.ClassID = Classifications.ID) INNER JOIN Children ON BookingDetails.ChildID = Children.ID " & _
-                " WHERE BookingDetails.YearWeek = '" & SelectedWeek & "' And Classifications.TypeID = " & 1 & " " & _
+                " WHERE BookingDetails.YearWeek = '" & SelectedWeek & "' And Classifications.TypeID = " & TypeOfClassification.ClassType & " " & _
                 " And Children.Visible = True and Classifications.ID in (" & SelectedClasses & ") ORDER BY Surname, Firstname "
             gblDBConnector.FillDataTable(dtChildData, sql)
 

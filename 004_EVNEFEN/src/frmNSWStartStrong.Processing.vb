@@ -177,9 +177,9 @@ Partial Public Class frmNSWStartStrong
 
         ' The NSW_SS classification is set to type 24 first, so the lookup by type 24 below finds
         ' it. A new one is inserted only when no type 24 row exists.
-        gblDBConnector.ExecuteNonQuery("Update Classifications Set TypeID = " & 24 & "  Where Code = 'NSW_SS' ")
+        gblDBConnector.ExecuteNonQuery("Update Classifications Set TypeID = " & TypeOfClassification.StateFunding & "  Where Code = 'NSW_SS' ")
         Dim ClassificationsGuid As Object
-        ClassificationsGuid = gblDBConnector.GetSQLValue("Select ClassificationsGuid From Classifications Where TypeID = " & 24)
+        ClassificationsGuid = gblDBConnector.GetSQLValue("Select ClassificationsGuid From Classifications Where TypeID = " & TypeOfClassification.StateFunding)
 
 
         ' Every type 17 transaction for the week is removed before posting, so processing a week
@@ -195,7 +195,7 @@ Partial Public Class frmNSWStartStrong
             '-- Insert the Classifications
             Dim newID As Guid = Guid.NewGuid()
             ClassificationsGuid = newID.ToString
-            gblDBConnector.ExecuteNonQuery($"Insert Into Classifications (Code, Name, ClassificationsGuid, TypeID, Visible) Values ('NSW_SS', 'NSW Start Strong', '{ClassificationsGuid}', " & 24 & " , True)")
+            gblDBConnector.ExecuteNonQuery($"Insert Into Classifications (Code, Name, ClassificationsGuid, TypeID, Visible) Values ('NSW_SS', 'NSW Start Strong', '{ClassificationsGuid}', " & TypeOfClassification.StateFunding & " , True)")
         End If
 
         lblProcessing.Visible = True

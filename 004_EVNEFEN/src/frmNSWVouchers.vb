@@ -692,7 +692,7 @@ Public Class frmNSWVouchers
                                                     concat_ws(' ',Classifications.Code, '-', Sessions.Name) As SessionDescription, Hours, Start,Finish,Cost
                                           from      Sessions, Classifications
                                           where     Classifications.ClassificationsGUID = Sessions.ClassGuid 
-                                                and Classifications.TypeID = " & 1 & " 
+                                                and Classifications.TypeID = " & TypeOfClassification.ClassType & " 
                                                 and Sessions.Visible = True  
                                           Order By  Classifications.Name, Sessions.Name ")
 
