@@ -16,7 +16,7 @@ Public Class frmAttendanceByChild
         Dim dtClass As System.Data.DataTable
 
         dtClass = gblDBConnector.GetDataTable("Select * from Classifications where TypeID = " _
-                                            & 1 _
+                                            & TypeOfClassification.ClassType _
                                             & " and Visible = True order by Name")
 
         dtClass.TableName = "Class"

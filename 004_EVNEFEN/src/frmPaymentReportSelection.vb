@@ -46,7 +46,7 @@ Public Class frmPaymentReportSelection
         txtStart.Text = GetPreviousYW(clsCentreDetails.CentreYearWeek)
         txtEnd.Text = txtStart.Text
 
-        Dim dtPayTypes As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PayType FROM Classifications WHERE TypeID = " & 3 & " ORDER BY Name")
+        Dim dtPayTypes As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PayType FROM Classifications WHERE TypeID = " & TypeOfClassification.PaymentType & " ORDER BY Name")
         dtPayTypes.TableName = "PayTypes"
 
         ' Adds an "ALL" row at index 0 with a DBNull guid. The print routines test for the text
@@ -64,7 +64,7 @@ Public Class frmPaymentReportSelection
         cmbPaymentType.DisplayMember = "PayType"
         cmbPaymentType.ValueMember = "ClassificationsGuid"
 
-        Dim dtRefundTypes As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as RefundType FROM Classifications WHERE TypeID = " & 13 & " ORDER BY Name")
+        Dim dtRefundTypes As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as RefundType FROM Classifications WHERE TypeID = " & TypeOfClassification.PaymentRefundType & " ORDER BY Name")
         dtRefundTypes.TableName = "RefundTypes"
 
         If dtRefundTypes.Rows.Count > 0 Then
@@ -196,7 +196,7 @@ Public Class frmPaymentReportSelection
         ds.ReportData.AddReportDataRow(reportrow)
         ' Both classification kinds are loaded together so the description lookups can resolve
         ' payment and refund guids from one table.
-        gblDBConnector.FillDataTable(ds.Classification, "select ID, ClassificationsGuid, Name as Description from Classifications where (TypeID = " & 3 & " or TypeID = " & 13 & ")")
+        gblDBConnector.FillDataTable(ds.Classification, "select ID, ClassificationsGuid, Name as Description from Classifications where (TypeID = " & TypeOfClassification.PaymentType & " or TypeID = " & TypeOfClassification.PaymentRefundType & ")")
     End Sub
 
     ''' <summary>

@@ -23,7 +23,7 @@ Public Class frmQKSFAllocation
         TabNSWStartStrong.TabPages.RemoveAt(2)
 
         ' Funding Types
-        dtFundingTypes = gblDBConnector.GetDataTable("Select Name, ClassificationsGuid From Classifications Where TypeID = " & 24 & " and Visible = 1 ")
+        dtFundingTypes = gblDBConnector.GetDataTable("Select Name, ClassificationsGuid From Classifications Where TypeID = " & TypeOfClassification.StateFunding & " and Visible = 1 ")
         dtFundingTypes.TableName = "dtFundingTypes"
         Dim DR As DataRow = dtFundingTypes.NewRow
         ' This placeholder row carries Guid.Empty, and btnSave treats that key as no selection.
@@ -49,7 +49,7 @@ Public Class frmQKSFAllocation
         ds_Lists.Tables.Add(dtFundingLists)
 
         ' State Types
-        dtFundingTypesReports = gblDBConnector.GetDataTable("Select Name, ClassificationsGuid From Classifications Where TypeID = " & 24 & " and Visible = 1 ")
+        dtFundingTypesReports = gblDBConnector.GetDataTable("Select Name, ClassificationsGuid From Classifications Where TypeID = " & TypeOfClassification.StateFunding & " and Visible = 1 ")
         dtFundingTypesReports.TableName = "dtFundingTypesReports"
         Dim DR2 As DataRow = dtFundingTypesReports.NewRow
         ' This placeholder has its own table so the report combo keeps its own position. butPrint

@@ -151,7 +151,7 @@ Partial Public Class frmRollReportSelection
 
         ' The four transport and by-school items are listed only when classifications of type 9
         ' exist.
-        Dim SchoolTransport As Integer = gblDBConnector.GetSQLValue("Select Count(ClassificationsGuid) as CountSchools From Classifications Where TypeID = " & 9)
+        Dim SchoolTransport As Integer = gblDBConnector.GetSQLValue("Select Count(ClassificationsGuid) as CountSchools From Classifications Where TypeID = " & TypeOfClassification.SchoolsType)
 
         ' Replaces the designer's item list, so this list decides which reports are offered.
         lbClassificationType.Items.Clear()
@@ -181,7 +181,7 @@ Partial Public Class frmRollReportSelection
 
 
         ' Excursion items appear only when type 11 classifications exist.
-        If gblDBConnector.GetSQLValue("Select Count(ClassificationsGuid) as CountSchools From Classifications Where TypeID = " & 11) > 0 Then
+        If gblDBConnector.GetSQLValue("Select Count(ClassificationsGuid) as CountSchools From Classifications Where TypeID = " & TypeOfClassification.ExcursionType) > 0 Then
             lbClassificationType.Items.Add("Excursion - Confirmations")
             lbClassificationType.Items.Add("Excursion - Prority By Class")
             lbClassificationType.Items.Add("Excursion - Prority By Excursion")
@@ -189,7 +189,7 @@ Partial Public Class frmRollReportSelection
         End If
 
         ' The groups roll appears only when type 23 classifications exist.
-        If gblDBConnector.GetSQLValue("Select Count(ClassificationsGuid) as CountSchools From Classifications Where TypeID = " & 23) > 0 Then
+        If gblDBConnector.GetSQLValue("Select Count(ClassificationsGuid) as CountSchools From Classifications Where TypeID = " & TypeOfClassification.ChildGroups) > 0 Then
             lbClassificationType.Items.Add("Groups - Roll")
         End If
 

@@ -116,7 +116,7 @@ Public Class frmThirdPartyPayments
         End If
         dsThirdPartyPayments.Tables.Add(dtThirdPartyPayments)
         GridEX1.DataSource = dsThirdPartyPayments.Tables("dtThirdPartyPayments")
-        Dim PayTypes = Vars.gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PayType FROM Classifications WHERE TypeID = " & 3 & " ORDER BY Name")
+        Dim PayTypes = Vars.gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PayType FROM Classifications WHERE TypeID = " & TypeOfClassification.PaymentType & " ORDER BY Name")
         ' The "DropDownPayments" drop-down must exist in the grid's design-time layout.
         GridEX1.DropDowns("DropDownPayments").DataSource = PayTypes
         GridEX1.RootTable.Columns("EntryGuid").ValueList.PopulateValueList(PayTypes.DefaultView, "ClassificationsGuid", "PayType")   ' the layout's list, lost

@@ -27,7 +27,7 @@ Public Class frmTransportBookings
         Dim ds As Data.DataTable
         Dim dr As DataRow
 
-        sSQL = "Select Name, ID, ClassificationsGuid from Classifications Where Classifications.TypeID = " & 9 & " Order by Name"
+        sSQL = "Select Name, ID, ClassificationsGuid from Classifications Where Classifications.TypeID = " & TypeOfClassification.SchoolsType & " Order by Name"
         ds = gblDBConnector.GetDataTable(sSQL)
         ds.TableName = "dtSchools"
 

@@ -49,7 +49,7 @@ Public Class frmWaitingListChildren
 
         LoadFamilyDropDown()
 
-        Dim dtPriorities As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PriorityName FROM Classifications WHERE TypeID = " & 10 & " and Visible = True ORDER BY Code")
+        Dim dtPriorities As DataTable = gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PriorityName FROM Classifications WHERE TypeID = " & TypeOfClassification.WaitingListPriorityType & " and Visible = True ORDER BY Code")
         dtPriorities.TableName = "Priorities"
         ds.Tables.Add(dtPriorities)
         Dim drPriorities As DataRow = dtPriorities.NewRow

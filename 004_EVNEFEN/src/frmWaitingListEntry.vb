@@ -237,7 +237,7 @@ Partial Public Class frmWaitingListEntry
     End Function
     Private Sub LoadSessionsCombo()
 
-        dtSessions = Vars.gblDBConnector.GetDataTable("Select Sessions.Name as SessName,Classifications.Code as ClassName, Hours, Start,Finish,Cost, Sessions.SessionsGuid, Classifications.TypeOfCare from Sessions,Classifications  where Classifications.ClassificationsGUID = Sessions.ClassGUID and Classifications.TypeID = " & 1 & "  Order By Classifications.Name, Sessions.Name ")
+        dtSessions = Vars.gblDBConnector.GetDataTable("Select Sessions.Name as SessName,Classifications.Code as ClassName, Hours, Start,Finish,Cost, Sessions.SessionsGuid, Classifications.TypeOfCare from Sessions,Classifications  where Classifications.ClassificationsGUID = Sessions.ClassGUID and Classifications.TypeID = " & TypeOfClassification.ClassType & "  Order By Classifications.Name, Sessions.Name ")
         dtSessions.TableName = "SessionsTable"
 
         ' Derived display text, for example ClassName "Toddlers" with SessName "AM" gives
@@ -266,7 +266,7 @@ Partial Public Class frmWaitingListEntry
 
     End Sub
     Private Sub LoadPriorityCombo()
-        dtPriorityCombo = Vars.gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PriorityName FROM Classifications WHERE TypeID = " & 10 & " ORDER BY Code")
+        dtPriorityCombo = Vars.gblDBConnector.GetDataTable("SELECT ClassificationsGuid, Name as PriorityName FROM Classifications WHERE TypeID = " & TypeOfClassification.WaitingListPriorityType & " ORDER BY Code")
         ' The blank first row leaves cmbPriority.Text empty until a priority is picked, and
         ' ValidateChildDetails then returns False.
         dtNewPriority = dtPriorityCombo.NewRow()

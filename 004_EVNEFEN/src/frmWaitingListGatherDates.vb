@@ -89,7 +89,7 @@ Public Class frmWaitingListGatherDates
             'we may already have a date required to display
             txtDateRequired.Text = mstrDateRequired
 
-            Dim tbl As DataTable = Vars.gblDBConnector.GetDataTable("SELECT ID, Name as PriorityName FROM Classifications WHERE TypeID = " & 10 & " ORDER BY Code")
+            Dim tbl As DataTable = Vars.gblDBConnector.GetDataTable("SELECT ID, Name as PriorityName FROM Classifications WHERE TypeID = " & TypeOfClassification.WaitingListPriorityType & " ORDER BY Code")
             tbl.TableName = "Priorities"
             Dim newrow As DataRow = tbl.NewRow
             newrow.Item("ID") = DBNull.Value

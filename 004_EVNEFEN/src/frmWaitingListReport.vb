@@ -6,14 +6,14 @@ Public Class frmWaitingListReport
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         MyBase.OnLoad(e)
 
-        Dim dtClasses As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 1 & " and Visible = True order by Name")
+        Dim dtClasses As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.ClassType & " and Visible = True order by Name")
         dtClasses.TableName = "Class"
         ReportData.Tables.Add(dtClasses)
         lbClasses.DataSource = dtClasses
         lbClasses.DisplayMember = "Name"
 
 
-        Dim dtPriorities As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & 10 & " and Visible = True order by Name")
+        Dim dtPriorities As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.WaitingListPriorityType & " and Visible = True order by Name")
         dtPriorities.TableName = "Priorities"
         ReportData.Tables.Add(dtPriorities)
 
