@@ -110,7 +110,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                                                    "AccountTransactions.EntryGuid) INNER JOIN Children ON AccountTransactions.ChildGuid = " & _
                                                    "Children.ChildrenGuid " & _
                                                    " WHERE AccountTransactions.FamilyGuid = '" & mCurrFamilyGuid.ToString & "'" & " AND AccountTransactions.YearWeek  = '" & mCurrYearWeek & "' " & _
-                                                   " and EntryType = " & 1)
+                                                   " and EntryType = " & EntryTypes.Payment)
         If CBool(mCheckMissingRecords) Then
             RecDetailsDS.Dispose()
             RecDetailsDS = gblDBConnector.GetDataTable(" SELECT AccountTransactions.TransDate as ReceiptDate, " & _
@@ -127,7 +127,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                                                  "  AccountTransactions INNER JOIN Children ON AccountTransactions.ChildGuid = " & _
                                                  "Children.ChildrenGuid " & _
                                                  " WHERE  AccountTransactions.FamilyGuid = '" & mCurrFamilyGuid.ToString & "' AND AccountTransactions.YearWeek  = '" & mCurrYearWeek & "' " & _
-                                                 " and EntryType = " & 1)
+                                                 " and EntryType = " & EntryTypes.Payment)
 
 
         End If
@@ -154,7 +154,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                                                    "AccountTransactions ON Refunds.RefundsGUID = AccountTransactions.EntryGuid) INNER JOIN Children ON AccountTransactions.ChildGuid = " & _
                                                    "Children.ChildrenGuid " & _
                                                    " WHERE AccountTransactions.FamilyGuid = '" & mCurrFamilyGuid.ToString & "'" & " AND AccountTransactions.YearWeek  = '" & mCurrYearWeek & "' " & _
-                                                    " and EntryType = " & 3)
+                                                    " and EntryType = " & EntryTypes.PaymentRefund)
 
 
         If CBool(mCheckMissingRecords) Then
@@ -174,7 +174,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                                                            " ON AccountTransactions.ChildGuid = " & _
                                                            "Children.ChildrenGuid " & _
                                                             " WHERE AccountTransactions.FamilyGuid = '" & mCurrFamilyGuid.ToString & "'" & " AND AccountTransactions.YearWeek  = '" & mCurrYearWeek & "' " & _
-                                                            " and EntryType = " & 3)
+                                                            " and EntryType = " & EntryTypes.PaymentRefund)
 
 
         End If
@@ -273,7 +273,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                 lblUpdating.Visible = True
                 Application.DoEvents()
                 Dim RecDetailsDS As DataTable
-                RecDetailsDS = gblDBConnector.GetDataTable("Select * From AccountTransactions Where EntryGuid = '" & SelectedGuid & "' and EntryType = " & 1)
+                RecDetailsDS = gblDBConnector.GetDataTable("Select * From AccountTransactions Where EntryGuid = '" & SelectedGuid & "' and EntryType = " & EntryTypes.Payment)
                 For Each CurrRow As DataRow In RecDetailsDS.Rows
                     '' Insert the entry into the deleted receipt table
 
@@ -317,7 +317,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                 Next
                 ' delete the receipt and its values
                 gblDBConnector.ExecuteNonQuery("Delete From Receipt Where ReceiptGUID = '" & SelectedGuid & "'")
-                gblDBConnector.ExecuteNonQuery("Delete From AccountTransactions Where EntryGuid = '" & SelectedGuid & "' and EntryType = " & 1)
+                gblDBConnector.ExecuteNonQuery("Delete From AccountTransactions Where EntryGuid = '" & SelectedGuid & "' and EntryType = " & EntryTypes.Payment)
 
                 ' now recalc the balance
 
@@ -338,7 +338,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                 lblUpdating.Visible = True
                 Application.DoEvents()
                 Dim RecDetailsDS As DataTable
-                RecDetailsDS = gblDBConnector.GetDataTable("Select * From AccountTransactions Where EntryGuid = '" & SelectedGuid & "' and EntryType = " & 3)
+                RecDetailsDS = gblDBConnector.GetDataTable("Select * From AccountTransactions Where EntryGuid = '" & SelectedGuid & "' and EntryType = " & EntryTypes.PaymentRefund)
                 For Each CurrRow As DataRow In RecDetailsDS.Rows
                     '' Insert the entry into the deleted receipt table
 
@@ -376,7 +376,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                 Next
                 ' delete the receipt and its values
                 gblDBConnector.ExecuteNonQuery("Delete From Refunds Where RefundsGUID = '" & SelectedGuid & "'")
-                gblDBConnector.ExecuteNonQuery("Delete From AccountTransactions Where EntryGuid = '" & SelectedGuid & "' and EntryType = " & 3)
+                gblDBConnector.ExecuteNonQuery("Delete From AccountTransactions Where EntryGuid = '" & SelectedGuid & "' and EntryType = " & EntryTypes.PaymentRefund)
 
                 ' now recalc the balance
                 modCCSCalc.RefreshAccountSummaryTable(mCurrYearWeek, mCurrFamilyGuid)

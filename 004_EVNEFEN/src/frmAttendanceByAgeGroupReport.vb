@@ -101,7 +101,7 @@ Public Class frmAttendanceByAgeGroupReport
             strSQL = strSQL & " FROM Children Inner Join ((AccountTransactions INNER JOIN Sessions ON AccountTransactions.EntryGuid = Sessions.SessionsGuid) INNER JOIN Classifications ON Sessions.ClassGuid = Classifications.ClassificationsGuid) ON Children.ChildrenGuid = AccountTransactions.ChildGuid "
             ' Single quotes are doubled so the typed text stays inside the SQL string literal.
             ' Only EntryType 2 rows with generated fees are read.
-            strSQL = strSQL & " WHERE AccountTransactions.YearWeek Between '" & txtStartYW.Text.Replace("'", "''") & "' And '" & txtEndYW.Text.Replace("'", "''") & "' And AccountTransactions.EntryType = " & 2 & " AND AccountTransactions.EntryGuid = Sessions.SessionsGuid  AND FeeGenerated = True "
+            strSQL = strSQL & " WHERE AccountTransactions.YearWeek Between '" & txtStartYW.Text.Replace("'", "''") & "' And '" & txtEndYW.Text.Replace("'", "''") & "' And AccountTransactions.EntryType = " & EntryTypes.Fees & " AND AccountTransactions.EntryGuid = Sessions.SessionsGuid  AND FeeGenerated = True "
             ' In this schema, absences are excluded by the Absent flag.
             If chkIncludeABS.Checked = False Then
                 strSQL = strSQL & " and AccountTransactions.Absent = 0  "
@@ -111,7 +111,7 @@ Public Class frmAttendanceByAgeGroupReport
             strSQL = " SELECT Transactions.YearWeek, Classifications.Name as ClassName, Sessions.Name AS SessionName, Children.DOB, Children.Firstname, Children.Surname, Transactions.TransDate, Transactions.EntryType, Transactions.ISCaseID, Transactions.SessionType, Transactions.ChildID, Transactions.Amount "
             strSQL = strSQL & " FROM Children Inner Join ((Transactions INNER JOIN Sessions ON Transactions.EntryID = Sessions.ID) INNER JOIN Classifications ON Sessions.ClassID = Classifications.ID) ON Children.ID = Transactions.ChildID "
             ' The ISS session types are always excluded here, whatever the absence option.
-            strSQL = strSQL & " WHERE Transactions.YearWeek Between '" & txtStartYW.Text.Replace("'", "''") & "' And '" & txtEndYW.Text.Replace("'", "''") & "' And Transactions.EntryType = " & 2 & " And Transactions.SessionType <> 'ISS Regular Hrs' And Transactions.SessionType <> 'ISS Absence' " & "  " & "AND Transactions.EntryID = Sessions.ID  AND FeeGenerated = True "
+            strSQL = strSQL & " WHERE Transactions.YearWeek Between '" & txtStartYW.Text.Replace("'", "''") & "' And '" & txtEndYW.Text.Replace("'", "''") & "' And Transactions.EntryType = " & EntryTypes.Fees & " And Transactions.SessionType <> 'ISS Regular Hrs' And Transactions.SessionType <> 'ISS Absence' " & "  " & "AND Transactions.EntryID = Sessions.ID  AND FeeGenerated = True "
             ' In the older schema, absences are excluded by SessionType name instead.
             If chkIncludeABS.Checked = False Then
                 strSQL = strSQL & " and Transactions.SessionType <> 'Hrs Additional Absence' " & " and Transactions.SessionType <> 'Hrs Absence' " & " and Transactions.SessionType <> 'Hrs Additional Absence' "

@@ -91,8 +91,8 @@ Public Class frmAttendanceByChild
                 ' Single quotes are doubled because the year-week texts go straight into SQL
                 ' string literals.
                 sSQLQuery = sSQLQuery & " WHERE T.YearWeek Between '" & txtStartYW.Text.Replace("'", "''") & "' And '" & txtEndYW.Text.Replace("'", "''") & "'" _
-                                & " AND T.EntryType = " & 2 _
-                                & " And T.EntryType = " & 2 _
+                                & " AND T.EntryType = " & EntryTypes.Fees _
+                                & " And T.EntryType = " & EntryTypes.Fees _
                                 & " And T.FeeGenerated = True "
 
                 If Not chkIncludeABS.Checked Then

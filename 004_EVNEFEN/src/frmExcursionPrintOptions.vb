@@ -161,7 +161,7 @@ Public Class frmExcursionPrintOptions
                                 "LEFT JOIN Classifications As Classifications_1 On Transactions.ExcursionID = Classifications_1.ID) " &
                                 "INNER JOIN ((Children INNER JOIN Families On Children.FamilyID = Families.ID) " &
                                 "LEFT JOIN Classifications As Classifications_2 On Families.GuardiansSuburbID = Classifications_2.ID) On Transactions.ChildID = Children.ID " _
-                             & " WHERE Transactions.EntryType = " & 2 & " and Transactions.YearWeek Between  '" & SqlText(yw) & "'  and '" & SqlText(nw) & "'" _
+                             & " WHERE Transactions.EntryType = " & EntryTypes.Fees & " and Transactions.YearWeek Between  '" & SqlText(yw) & "'  and '" & SqlText(nw) & "'" _
                              & " ORDER BY Families.GuardiansSurname, Families.GuardiansFirstName, Children.Surname, Children.FirstName, Transactions.TransDate "
 
         Dim dtWeeksTransactions As DataTable = Vars.gblDBConnector.GetDataTable(strSQL1)
@@ -285,7 +285,7 @@ Public Class frmExcursionPrintOptions
                                 "LEFT JOIN Classifications As Classifications_1 On AccountTransactions.ExcursionGuid = Classifications_1.ClassificationsGuid) " &
                                 "INNER JOIN ((Children INNER JOIN Families On Children.FamilyGuid = Families.FamilyGuid) " &
                                 "LEFT JOIN Classifications As Classifications_2 On Families.GuardiansSuburbGuid = Classifications_2.ClassificationsGuid) On AccountTransactions.ChildGuid = Children.ChildrenGuid " _
-                             & " WHERE AccountTransactions.EntryType = " & 2 & " and AccountTransactions.YearWeek Between  '" & SqlText(txtFromWeekNo.Text) & "'  and '" & SqlText(txtToWeekNo.Text) & "'" _
+                             & " WHERE AccountTransactions.EntryType = " & EntryTypes.Fees & " and AccountTransactions.YearWeek Between  '" & SqlText(txtFromWeekNo.Text) & "'  and '" & SqlText(txtToWeekNo.Text) & "'" _
                              & " ORDER BY Families.GuardiansSurname, Families.GuardiansFirstName, Children.Surname, Children.FirstName, AccountTransactions.TransDate "
 
         Dim dtWeeksTransactions As DataTable = Vars.gblDBConnector.GetDataTable(strSQL1)

@@ -81,7 +81,7 @@ Public Class frmExcursionsByChild
                 strSql = " Select * From Transactions " &
                          " Where ChildID = " & SelectedChildID &
                          " And YearWeek Between " & " '" & MySqlHelper.EscapeString(startYearWeek) & "' " & " and '" & MySqlHelper.EscapeString(EndYearWeek) & "'" &
-                         " And EntryType = " & 2 &
+                         " And EntryType = " & EntryTypes.Fees &
                          " Order By TransDate "
                 ' The three tables are rebuilt on every load, and adding a table whose name is
                 ' already in the set would throw.
@@ -487,7 +487,7 @@ Public Class frmExcursionsByChild
                     ' For example, four bookings in the class that day with a maximum of 3 become
                     ' 1/3, 2/3, 3/3 and 4/3, and the last one shows Waiting.
                     Dim strSql As String = " Select ID, BookingAllocation,BookingAllocationMax From Transactions " _
-                                           & " Where EntryType = " & 2 & strSQLFilter & " And  " _
+                                           & " Where EntryType = " & EntryTypes.Fees & strSQLFilter & " And  " _
                                            & " DATE(TransDate) =  '" & CurrentDate.ToString("yyyy-MM-dd") & "' Order By BookingFormReceivedOn "
 
                     ' The command builder derives the UPDATE from this SELECT, so ID must stay in
@@ -533,7 +533,7 @@ Public Class frmExcursionsByChild
                     ' excursion queue to bookings in that class.
                     Dim strSql As String = " Select ID, ExcursionAllocation, ExcursionAllocationMax " _
                                            & " From Transactions " _
-                                           & " Where EntryType = " & 2 & strSQLFilter & " And  " _
+                                           & " Where EntryType = " & EntryTypes.Fees & strSQLFilter & " And  " _
                                            & " DATE(TransDate) =  '" & CurrentDate.ToString("yyyy-MM-dd") & "'" _
                                            & " And ExcursionID = " & BookingEntryIDToBeSelected _
                                            & " Order By ExcursionFormReceivedOn "
