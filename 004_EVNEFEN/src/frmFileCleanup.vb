@@ -1135,7 +1135,7 @@ Public Class frmFileCleanup
             intRecordCount2 += 1
 
             'So we start cherry picking.
-            Dim firstdto = gblDBConnector.GetSQLValue("Select TransDate, ChildGuid  from AccountTransactions where EntryType = " & 2 &
+            Dim firstdto = gblDBConnector.GetSQLValue("Select TransDate, ChildGuid  from AccountTransactions where EntryType = " & EntryTypes.Fees &
                                                       $" and FeeGenerated = True and childGuid = '{objChildren("ChildrenGuid")}' order by TransDate Asc")
 
             If Not IsNothing(firstdto) Then

@@ -19,7 +19,7 @@ Public Class frmGlobalAdditionalFeesRemove
                   " FROM (AccountTransactions" &
                   " INNER JOIN Children On AccountTransactions.ChildGuid = Children.ChildrenGuid)" &
                   " INNER JOIN Classifications On AccountTransactions.AdditionalFeeGuid = Classifications.ClassificationsGuid " &
-                  " WHERE AccountTransactions.EntryType = " & 2 & " and Transdate = " & SqlDate(DateCheck(DateOfFee)) &
+                  " WHERE AccountTransactions.EntryType = " & EntryTypes.Fees & " and Transdate = " & SqlDate(DateCheck(DateOfFee)) &
                   " ORDER BY Children.Surname, Children.Firstname, Classifications.Name   "
 
         retDS = gblDBConnector.GetDataTable(SQLStmt)

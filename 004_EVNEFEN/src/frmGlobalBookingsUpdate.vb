@@ -85,7 +85,7 @@ Public Class frmGlobalBookingsUpdate
         'reload the session display
         Dim q As String = "SELECT Transactions.ChildID, Transactions.YearWeek, Format(Transactions.Transdate,'ddd') as DisplayDay, Sessions.ID AS SessionID, Sessions.Name AS SessName, Sessions.Hours, Sessions.Start, Sessions.Finish, Sessions.Cost, Classifications.Code as ClassCode, Classifications.Name AS ClassName, Classifications.TypeOfCare " &
                           "FROM (Transactions INNER JOIN Sessions ON Transactions.EntryID = Sessions.ID) INNER JOIN Classifications ON Sessions.ClassID = Classifications.ID " &
-                          "WHERE Transactions.YearWeek = '" & SelectedWeekNo & "' AND Classifications.ID = Sessions.ClassID  AND Transactions.EntryType = " & 2
+                          "WHERE Transactions.YearWeek = '" & SelectedWeekNo & "' AND Classifications.ID = Sessions.ClassID  AND Transactions.EntryType = " & EntryTypes.Fees
 
         dtSessionsDisplay = gblDBConnector.GetDataTable(q)
         dtSessionsDisplay.TableName = "SessionsDisplay"
@@ -181,7 +181,7 @@ Public Class frmGlobalBookingsUpdate
 
                 ' SelectedWeekNo is set only by Refresh, so the template is the week last
                 ' refreshed, which may not be the week now shown in txtTempleWeek.
-                dtTemplate = gblDBConnector.GetDataTable("Select * From Transactions Where YearWeek = '" & SelectedWeekNo & "' and ChildID = " & ChildID & " and Entrytype = " & 2)
+                dtTemplate = gblDBConnector.GetDataTable("Select * From Transactions Where YearWeek = '" & SelectedWeekNo & "' and ChildID = " & ChildID & " and Entrytype = " & EntryTypes.Fees)
 
                 Dim ThisChildHasGeneratedRows As Boolean
                 ' Each selected child starts again from the first week of the range.

@@ -270,7 +270,7 @@ Public Class frmGlobalBookingsUpdateCCS
                 ' Removes bookings for every child, not only those selected in the grid. Only rows
                 ' with EntryType 2 whose FeeGenerated is NULL or FALSE go, so fee-generated rows
                 ' stay. BETWEEN includes both end weeks.
-                gblDBConnector.ExecuteNonQuery("Delete From AccountTransactions Where (FeeGenerated IS NULL or FeeGenerated = FALSE) and YearWeek Between '" & fromYearWeek & "' and '" & toYearWeek & "' and EntryType = " & 2)
+                gblDBConnector.ExecuteNonQuery("Delete From AccountTransactions Where (FeeGenerated IS NULL or FeeGenerated = FALSE) and YearWeek Between '" & fromYearWeek & "' and '" & toYearWeek & "' and EntryType = " & EntryTypes.Fees)
                 MsgBox("Bookings Removed", , "Complete")
             Catch ex As Exception
                 MsgBox(ex.Message)

@@ -12,7 +12,7 @@ Public Class frmGlobalExcursionsRemove
         ' entries already removed disappear on the next refresh.
         Dim sql As String = " Select Children.ChildrenGuid as ChildGuid, Children.FamilyGuid, concat_ws(' ',Children.Surname, Children.FirstName) as ChildsFullName,  AccountTransactions.AccountTransactionsGuid, AccountTransactions.TransDate, AccountTransactions.EntryType, AccountTransactions.Amount, ExcursionCost,    Classifications.Name as Excursion" &
                 " FROM (AccountTransactions INNER JOIN Children On AccountTransactions.ChildGuid = Children.ChildrenGuid) INNER JOIN Classifications On AccountTransactions.ExcursionGuid = Classifications.ClassificationsGuid " &
-                " WHERE AccountTransactions.EntryType = " & 2 & " and Transdate = " & SqlDate(DateCheck(DateOfExcursion)) & " ORDER BY Children.Surname, Children.Firstname, Classifications.Name   "
+                " WHERE AccountTransactions.EntryType = " & EntryTypes.Fees & " and Transdate = " & SqlDate(DateCheck(DateOfExcursion)) & " ORDER BY Children.Surname, Children.Firstname, Classifications.Name   "
         Dim dt As DataTable = gblDBConnector.GetDataTable(sql)
         For Each _DataRow As DataRow In dt.Rows
             Dim gr As Janus.Windows.GridEX.GridEXRow = grdDisplay.AddItem()

@@ -26,13 +26,13 @@ Public Class frmGlobalSurchargesRemoveCCS
             ' reads back from the grid.
             SQL = " Select Children.ID as ChildID, Children.FamilyID, Children.ChildrenGuid as ChildGuid, Children.FamilyGuid, concat_ws(' ',Children.Surname, Children.FirstName) as ChildsFullName, Transactions.ID as TransID, Transactions.TransDate, Transactions.EntryType, Transactions.Amount, Classifications.Name as Surcharge " &
                 " FROM (Transactions INNER JOIN Children On Transactions.ChildID = Children.ID) INNER JOIN Classifications On Transactions.EntryID = Classifications.ID " &
-                " WHERE Transactions.EntryType = " & 6 &
+                " WHERE Transactions.EntryType = " & EntryTypes.Surcharge &
                 " and Transdate = " & SqlDate(DateCheck(SurchargeDate)) &
                 " ORDER BY Children.Surname, Children.Firstname, Classifications.Name  "
         Else
             SQL = " Select Children.ChildrenGuid as ChildGuid, Children.FamilyGuid, concat_ws(' ',Children.Surname, Children.FirstName) as ChildsFullName, AccountTransactions.AccountTransactionsGuid, AccountTransactions.TransDate, AccountTransactions.EntryType, AccountTransactions.Amount, AccountTransactions.EligibleForFeeRelief, Classifications.Name as Surcharge " &
                 " FROM (AccountTransactions INNER JOIN Children On AccountTransactions.ChildGuid = Children.ChildrenGuid) INNER JOIN Classifications On AccountTransactions.EntryGuid = Classifications.ClassificationsGuid " &
-                " WHERE AccountTransactions.EntryType = " & 6 &
+                " WHERE AccountTransactions.EntryType = " & EntryTypes.Surcharge &
                 " and Transdate = " & SqlDate(DateCheck(SurchargeDate)) &
                 " ORDER BY Children.Surname, Children.Firstname, Classifications.Name   "
         End If
