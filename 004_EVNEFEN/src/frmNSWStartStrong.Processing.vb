@@ -189,7 +189,7 @@ Partial Public Class frmNSWStartStrong
             da.SelectCommand.Parameters.AddWithValue("@YearWeek", YearWeek)
             da.Fill(dtDeletedFamilies)
         End Using
-        gblDBConnector.ExecuteNonQuery($"Delete From AccountTransactions Where YearWeek = '{YearWeek}'  and EntryType = " & 17)
+        gblDBConnector.ExecuteNonQuery($"Delete From AccountTransactions Where YearWeek = '{YearWeek}'  and EntryType = " & EntryTypes.StateFunding)
 
         If IsNothing(ClassificationsGuid) Then
             '-- Insert the Classifications
@@ -218,7 +218,7 @@ Partial Public Class frmNSWStartStrong
                         ' A row is posted only when something is due and the capped amount does
                         ' not exceed it.
                         If TheRow.Cells("AmountDue").Value >= TheRow.Cells("Amount").Value And TheRow.Cells("AmountDue").Value > 0 Then
-                            Dim DTRow As DataRow = dt.Select($"ChildGuid =   '{ChildGuid}'  and YearWeek =  '{YearWeek}'   and EntryType = " & 17).FirstOrDefault      '--  Update data table
+                            Dim DTRow As DataRow = dt.Select($"ChildGuid =   '{ChildGuid}'  and YearWeek =  '{YearWeek}'   and EntryType = " & EntryTypes.StateFunding).FirstOrDefault      '--  Update data table
                             If IsNothing(DTRow) Then
                                 '-- Insert the Start Strong transaction
                                 DTRow = dt.NewRow

@@ -108,7 +108,7 @@ Public Class frmThirdPartyPayments
         dtThirdPartyPayments = New DataTable
         ' Rows are filtered by child and EntryType 16 only; the chosen third party does not narrow
         ' them.
-        dtThirdPartyPayments = Vars.gblDBConnector.GetDataTable("Select AccountTransactionsGuid, ID, ModifiedOn, ModifiedBy, CentreGuid, UserName, TransDate, YearWeek, EntryGuid, ChildGuid, FamilyGUID, ThirdPartyGUID, Amount, EntryType  From AccountTransactions Where ChildGuid = '" + MySqlHelper.EscapeString(If(SelectedChildGuid, "")) + "' and EntryType = " & 16)
+        dtThirdPartyPayments = Vars.gblDBConnector.GetDataTable("Select AccountTransactionsGuid, ID, ModifiedOn, ModifiedBy, CentreGuid, UserName, TransDate, YearWeek, EntryGuid, ChildGuid, FamilyGUID, ThirdPartyGUID, Amount, EntryType  From AccountTransactions Where ChildGuid = '" + MySqlHelper.EscapeString(If(SelectedChildGuid, "")) + "' and EntryType = " & EntryTypes.ThirdPartyPayment)
         dtThirdPartyPayments.TableName = "dtThirdPartyPayments"
         ' DataSet.Tables.Add throws if a table of the same name is already present.
         If dsThirdPartyPayments.Tables.Contains("dtThirdPartyPayments") Then

@@ -113,7 +113,7 @@ Public Class frmThirdPartyStatements
       & "LEFT JOIN Classifications AS PaymentTypes ON AccountTransactions.EntryGuid = PaymentTypes.ClassificationsGUID  " _
       & "WHERE (" _
                 & "( " & strWhereClause & " and AccountTransactions.ThirdPartyAmount > 0 ) " _
-                & " OR (" & strWhereClause & " and AccountTransactions.EntryType = " & 16 & ")) " _
+                & " OR (" & strWhereClause & " and AccountTransactions.EntryType = " & EntryTypes.ThirdPartyPayment & ")) " _
                 & String.Format(" And (yearweek between '{0}' and '{1}' ) ", MySqlHelper.EscapeString(txtFromWeekNo.Text), MySqlHelper.EscapeString(txtToWeekNo.Text)) _
                  & " ORDER BY ThirdParties.Organisation, Children.Surname, Children.FirstName, AccountTransactions.TransDate "
 
