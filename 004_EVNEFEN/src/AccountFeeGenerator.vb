@@ -232,7 +232,7 @@ Public Class AccountFeeGenerator
 
             ' Centre type 3 (preschool) does not require an active enrolment. Elsewhere the flag
             ' below skips QLD state funding.
-            If validEnrolments.Count = 0 And clsCentreDetails.CentreType <> 3 Then
+            If validEnrolments.Count = 0 And clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Then
                 strProgressComment = "Child does not have any active enrolment."
                 RaiseProgressMessage(strProgressComment)
                 hasValidEnrolment = False

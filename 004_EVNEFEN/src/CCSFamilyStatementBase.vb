@@ -39,7 +39,7 @@ Public Class CCSFamilyStatementBase
 
         ' The formula text is wrapped in single quotes to make it a Crystal string literal. It is
         ' set only for centre types 0 and 1.
-        If clsCentreDetails.CentreType = 0 Or clsCentreDetails.CentreType = 1 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.LongDayCare Or clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
             Rpt.DataDefinition.FormulaFields("NoFeeReliefMessage").Text = "'" & Replace(NoFeeReliefMessage, "'", "''") & "'"
         End If
 

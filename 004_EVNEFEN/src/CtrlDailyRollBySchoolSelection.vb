@@ -33,8 +33,8 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
 
     Private Sub CtrlDailyRollBySchoolSelection_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Type of care is only shown, required and filtered on when CentreType is 1.
-        lblTypeOfCare.Visible = (clsCentreDetails.CentreType = 1)
-        cmbTOC.Visible = (clsCentreDetails.CentreType = 1)
+        lblTypeOfCare.Visible = (clsCentreDetails.CentreType = TypeOfCentre.OSHC)
+        cmbTOC.Visible = (clsCentreDetails.CentreType = TypeOfCentre.OSHC)
         'Add in the Schools to the ListBox
         Dim rcd = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & TypeOfClassification.SchoolsType & "  and Visible = True " &
                                               " order by Name")
@@ -80,7 +80,7 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
         bSaturdaySelected = chkSaturday.Checked
         bSundaySelected = chkSunday.Checked
 
-        If clsCentreDetails.CentreType = 1 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
             If cmbTOC.SelectedIndex = -1 Then
                 MsgBox("No Type of Care Selected", MsgBoxStyle.OkOnly, "OOPS - Type of Care Required")
                 Exit Sub
@@ -218,7 +218,7 @@ Public Class CtrlDailyRollBySchoolSelection  : Implements IPrint
                             & " And AccountTransactions.YearWeek = '" & SelectedWeek _
                             & "' And AccountTransactions.TransDate In " & weekdays _
                             & " And Classifications_1.ClassificationsGUID In " & SelectedSchoolsGuid _
-                            & If(clsCentreDetails.CentreType = 1, " And " & sqlTypeOfCare, "") _
+                            & If(clsCentreDetails.CentreType = TypeOfCentre.OSHC, " And " & sqlTypeOfCare, "") _
                             & " Order By AccountTransactions.TransDate, Classifications_1.Name, Children.Surname, Children.Firstname "
 
         Dim rcd = gblDBConnector.GetDataTable(SQL)

@@ -119,7 +119,7 @@ Public Class CtrlSchoolTransportByAttendance
 		bThursdaySelected = chkThursday.Checked
 		bFridaySelected = chkFriday.Checked
 
-		If clsCentreDetails.CentreType = 1 Then
+		If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
 			If cmbTOC.SelectedIndex = -1 Then MsgBox("No Type of Care Selected", MsgBoxStyle.OkOnly, "OOPS - Type of Care Required") : Exit Sub
 			' The number filter relies on the item order set in Load: BSC is index 0 and gives 1,
 			' ASC gives 2 and VAC gives 3.
@@ -353,7 +353,7 @@ Public Class CtrlSchoolTransportByAttendance
 		' surname and first name.
 		sdtSetup = " SELECT AccountTransactions.YearWeek, AccountTransactions.TransDate, AccountTransactions.Absent, AccountTransactions.TypeOfCare, Children.ChildrenGUID, Children.Surname, Children.FirstName, Children.DOB, Children.TransportRollComment, AccountTransactions.EntryType, Sessions.Name as SessionName, Classifications.ClassificationsGUID, Classifications.Code as ClassCode, Classifications.Name as ClassName, Classifications_1.ClassificationsGUID, Classifications_1.Name as SchoolName, Classifications_1.Text1 as SchoolComment, Classifications.Text2 as SchoolTime " & _
 				   " FROM (((AccountTransactions INNER JOIN Children ON AccountTransactions.ChildGUID = Children.ChildrenGUID) INNER JOIN Sessions ON AccountTransactions.EntryGuid = Sessions.SessionsGUID) INNER JOIN Classifications ON Sessions.ClassGUID = Classifications.ClassificationsGUID) INNER JOIN Classifications AS Classifications_1 ON Children.SchoolGuid = Classifications_1.ClassificationsGUID " & _
-				   " WHERE AccountTransactions.EntryType  = " & EntryTypes.Fees & " And AccountTransactions.YearWeek = '" & SelectedWeek & "' And AccountTransactions.TransDate In " & weekdays & " And Classifications_1.ClassificationsGUID In " & SelectedSchoolsGuid & If(clsCentreDetails.CentreType = 1, " And " & sqlTypeOfCare, "") & If(clsCentreDetails.CentreType = 0, " And  " & sqlTypeOfCare, "") & " Order By AccountTransactions.TransDate, Classifications_1.Name, Children.Surname, Children.Firstname "
+				   " WHERE AccountTransactions.EntryType  = " & EntryTypes.Fees & " And AccountTransactions.YearWeek = '" & SelectedWeek & "' And AccountTransactions.TransDate In " & weekdays & " And Classifications_1.ClassificationsGUID In " & SelectedSchoolsGuid & If(clsCentreDetails.CentreType = TypeOfCentre.OSHC, " And " & sqlTypeOfCare, "") & If(clsCentreDetails.CentreType = TypeOfCentre.LongDayCare, " And  " & sqlTypeOfCare, "") & " Order By AccountTransactions.TransDate, Classifications_1.Name, Children.Surname, Children.Firstname "
 
 		dsSourceData = gblDBConnector.GetDataTable(sdtSetup)
 

@@ -9,7 +9,7 @@ Public Class frmCCMSEnrolmentsContactDet
 
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
-        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = 1
+        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = TypeOfCentre.OSHC
         lblTypeOfCare.Visible = cmbTypeOfCare.Visible
         ' A care type is offered only when its approval ID is non-blank, so the lookup in
         ' btnReport_Click never yields a blank ID for a listed item.
@@ -31,7 +31,7 @@ Public Class frmCCMSEnrolmentsContactDet
 
         ' The care-type filter only applies to centre type 1. Other centres always pass an empty
         ' approval ID.
-        If clsCentreDetails.CentreType = 1 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
 
             ' Any text other than the three added items leaves the approval ID empty, so the
             ' report is not filtered by care type.
@@ -159,7 +159,7 @@ lbInside:
         For Each row As dsCCMSEnrollments.CCMSEnrolmentsRow In enrollDataTable
             ' If two approval IDs are equal, BSC wins because it is tested first. Rows matching
             ' none keep their existing TypeOfCare.
-            If clsCentreDetails.CentreType = 1 AndAlso Not row.IsCCBApprovalIDNull Then
+            If clsCentreDetails.CentreType = TypeOfCentre.OSHC AndAlso Not row.IsCCBApprovalIDNull Then
                 If row.CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDBSC Then
                     row.TypeOfCare = "BSC"
                 ElseIf row.CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDASC Then
