@@ -425,7 +425,7 @@ Public Class StatementMaker
 
         ' Nothing for a Date is 1/01/0001. Type 3 centres therefore pass the earliest possible
         ' date as the start, while other centres start at the Monday of CCMSStartWeek.
-        If clsCentreDetails.CentreType <> 3 Then
+        If clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Then
             StartOfTime = GetMondayDateFromYW(clsCentreDetails.CCMSStartWeek)
         Else
             StartOfTime = Nothing
@@ -696,7 +696,7 @@ Public Class StatementMaker
         Dim strSQL As String
         Dim StartOfTime As Date
 
-        If clsCentreDetails.CentreType <> 3 Then
+        If clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Then
             StartOfTime = GetMondayDateFromYW(clsCentreDetails.CCMSStartWeek)
         Else
             StartOfTime = Nothing
@@ -945,7 +945,7 @@ Public Class StatementMaker
         " Transactions.TransDate,Transactions.Description "
 
 
-        If clsCentreDetails.CentreType = 3 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
             strSQL = "SELECT        Families.ID, Families.GuardiansTitle, Families.GuardiansFirstName, Families.GuardiansSurname, Families.GuardiansStreet, " & _
              " Families.GuardiansTitle & ' ' & Families.GuardiansFirstName & ' ' & Families.GuardiansSurname AS InvoiceTo, Families.BPayReferenceNumber, Families.Email, Families.Email2, IncludeEmail1 ,IncludeEmail2, " & _
              " Classifications.Name & ' ' & Classifications.Text1 & ' ' & Classifications.Text2 AS Address2, Classifications.Name as Suburb, Classifications.Text1 as State, Classifications.Text2  as PostCode, " & _
@@ -1025,7 +1025,7 @@ Public Class StatementMaker
         " Transactions.TransDate,Transactions.Description "
 
 
-        If clsCentreDetails.CentreType = 3 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
             strSQL = "SELECT        Families.ID, Families.GuardiansTitle, Families.GuardiansFirstName, Families.GuardiansSurname, Families.GuardiansStreet, " & _
          " Families.PartnersFirstname, Families.PartnersSurname, " & _
          " Families.GuardiansTitle & ' ' & Families.GuardiansFirstName & ' ' & Families.GuardiansSurname AS InvoiceTo, Families.BPayReferenceNumber, Families.Email, Families.Email2, Families.IncludeEmail1, Families.IncludeEmail2, " & _
@@ -1179,7 +1179,7 @@ Public Class StatementMaker
 
         Dim strPDFPath As String
         Dim FolderToSave As String = EmailFolder
-        Dim IsCCMSWeekly As Boolean = (clsCentreDetails.CentreType = 3)
+        Dim IsCCMSWeekly As Boolean = (clsCentreDetails.CentreType = TypeOfCentre.PreSchool)
 
         'Initialse the report
         InitReport()

@@ -169,7 +169,7 @@ Public Class StatementMakerSummary
                     " Children.Surname & ' ' & Children.FirstName AS ChildsName, Children.ID AS CHILDID, Children.ChildrenGuid, Children.FamilyID, Children.YTDAbsences, Families.BPayReferenceNumber, Children.ChildrenGuid, Children.FamilyGuid " & _
                     " FROM            (((Families LEFT OUTER JOIN  Classifications ON Families.GuardiansSuburbID = Classifications.ID) INNER JOIN  ReportSelection ON Families.ID = ReportSelection.SelectedID) INNER JOIN  Children ON Children.FamilyID = Families.ID) Order By Families.GuardiansFirstName, Families.GuardiansSurname,Children.FirstName,Children.Surname"
         Dim YearWeekStart As Date
-        If clsCentreDetails.CentreType <> 3 Then
+        If clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Then
             YearWeekStart = GetMondayDateFromYW(clsCentreDetails.CCMSStartWeek)
         Else
             YearWeekStart = Nothing
@@ -466,7 +466,7 @@ Public Class StatementMakerSummary
                     " FROM            (((Families LEFT OUTER JOIN  Classifications ON Families.GuardiansSuburbID = Classifications.ID) INNER JOIN  ReportSelection ON Families.ID = ReportSelection.SelectedID) INNER JOIN  Children ON Children.FamilyID = Families.ID) " & _
                     "where Families.ID = " & FamilyId & " Order By Families.GuardiansFirstName, Families.GuardiansSurname,Children.FirstName,Children.Surname"
         Dim YearWeekStart As Date
-        If clsCentreDetails.CentreType <> 3 Then
+        If clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Then
             YearWeekStart = GetMondayDateFromYW(clsCentreDetails.CCMSStartWeek)
         Else
             YearWeekStart = Nothing
@@ -813,7 +813,7 @@ Public Class StatementMakerSummary
                     " ORDER BY Families.GuardiansTitle & ' ' & Families.GuardiansFirstName & ' ' & Families.GuardiansSurname, Children.Surname & ' ' & Children.FirstName, " & _
                      " Transactions.TransDate "
 
-        If clsCentreDetails.CentreType = 3 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
             strSQL = "SELECT        Families.ID, Families.GuardiansTitle, Families.GuardiansFirstName, Families.GuardiansSurname, Families.GuardiansStreet, " & _
                     " Families.PartnersFirstname, Families.PartnersSurname, " & _
                     " Families.GuardiansTitle & ' ' & Families.GuardiansFirstName & ' ' & Families.GuardiansSurname AS InvoiceTo, Families.BPayReferenceNumber, Families.Email, Families.Email2, IncludeEmail1, IncludeEmail2, " & _

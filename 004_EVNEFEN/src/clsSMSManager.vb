@@ -236,7 +236,7 @@ Public Class clsSMSManager
                             dr3("UserName") = clsCentreDetails.EmailAddress
                             dr3("UserPassword") = "<default-portal-password>"
                             dr3("KMUser") = True
-                            If clsCentreDetails.CentreType = 1 Then
+                            If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
                                 dr3("OptionBookingsASC") = True
                                 dr3("OptionBookingsBSC") = True
                                 dr3("OptionBookingsVAC") = True

@@ -804,7 +804,7 @@ Module modLibrary
                 With dtSummary
                     If dtSummary.Rows.Count > 0 Then
                         If summaryRowNo < dtSummary.Rows.Count Then
-                            If clsCentreDetails.CentreType = 1 Then
+                            If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
                                 summaryBalance = DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueBSC")) + DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueASC")) + DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueVac"))
                             Else
                                 summaryBalance = DecCheck(dtSummary.Rows(summaryRowNo)("AmountDue"))
@@ -823,7 +823,7 @@ Module modLibrary
                                 ' -- Standard values
                                 .Item("TransID") = CCBID
                                 .Item("YearWeek") = dbNullCheck(dtSummary.Rows(summaryRowNo)("YearWeek"))
-                                If clsCentreDetails.CentreType = 1 Then
+                                If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
                                     .Item("Hours") = DecCheck(dtSummary.Rows(summaryRowNo)("WeeklyHoursBSC")) + DecCheck(dtSummary.Rows(summaryRowNo)("WeeklyHoursASC")) + DecCheck(dtSummary.Rows(summaryRowNo)("WeeklyHoursVac"))
                                     .Item("CCBAmount") = System.Math.Round(DecCheck(dtSummary.Rows(summaryRowNo)("CCBAmountBSC")) + DecCheck(dtSummary.Rows(summaryRowNo)("CCBAmountASC")) + DecCheck(dtSummary.Rows(summaryRowNo)("CCBAmountVac")), 2)
                                     .Item("AllocatedAmount") = System.Math.Round(DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueBSC")) + DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueASC")) + DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueVac")), 2)
@@ -842,7 +842,7 @@ Module modLibrary
 
                             ' -- Assign the record to the table
                             ' Error if assigning before adding values
-                            If clsCentreDetails.CentreType = 1 Then
+                            If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
                                 dueAmount = dueAmount - (DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueBSC")) + DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueASC")) + DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueVac")))
                             Else
 
@@ -856,7 +856,7 @@ Module modLibrary
 
                             summaryRowNo += 1
                             If summaryRowNo < dtSummary.Rows.Count Then
-                                If clsCentreDetails.CentreType = 1 Then
+                                If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
                                     summaryBalance = DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueBSC")) + DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueASC")) + DecCheck(dtSummary.Rows(summaryRowNo)("AmountDueVac"))
                                 Else
                                     summaryBalance = DecCheck(dtSummary.Rows(summaryRowNo)("AmountDue"))
