@@ -18,7 +18,7 @@ Public Class frmAbsencesReport
         ' join CCSEnrolments, so a child with no enrolment row is left out and one with several
         ' enrolments appears once per enrolment. FamilyGuid is aliased as FamilyID so both queries
         ' fill the same ChildrenParent columns.
-        If clsCentreDetails.CentreType = 3 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
             sSQL = "Select Children.ID as ChildID, Children.ChildrenGUID, Children.Surname, Children.FirstName, Families.GuardiansSurname, Families.GuardiansFirstName, Children.Visible, Children.FamilyID, Children.YTDAbsences " _
          & "FROM Children INNER JOIN Families ON Children.FamilyID = Families.ID " _
          & "WHERE Children.Visible = True Order By  GuardiansSurname,GuardiansFirstName, Surname, Firstname "
@@ -81,7 +81,7 @@ Public Class frmAbsencesReport
         Dim rpt As crtAbsenceReport
         ' The string is converted to a Date under the current culture before the comparison. Type
         ' 3 centres and earlier start dates use the query without enrolment fields.
-        If dtpStart.Value >= "07/02/2018" And clsCentreDetails.CentreType <> 3 Then
+        If dtpStart.Value >= "07/02/2018" And clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Then
             ds_CCS.Absences.Clear()
             Dim dStartDate As Date = dtpStart.Value
             Dim dEndDate As Date = dtpEnd.Value
@@ -113,8 +113,8 @@ Public Class frmAbsencesReport
         rpt.DataDefinition.FormulaFields("FromDate").Text = "'" & dtpStart.Value.ToString("dd\/MM\/yyyy") & "'"
         rpt.DataDefinition.FormulaFields("ToDate").Text = "'" & dtpEnd.Value.ToString("dd\/MM\/yyyy") & "'"
         ' Type 3 centres have no enrolment count, so both YTD fields are hidden.
-        rpt.ReportDefinition.ReportObjects("txtAbsencesOnEnrolment").ObjectFormat.EnableSuppress = (clsCentreDetails.CentreType = 3)
-        rpt.ReportDefinition.ReportObjects("YTDAbsences1").ObjectFormat.EnableSuppress = (clsCentreDetails.CentreType = 3)
+        rpt.ReportDefinition.ReportObjects("txtAbsencesOnEnrolment").ObjectFormat.EnableSuppress = (clsCentreDetails.CentreType = TypeOfCentre.PreSchool)
+        rpt.ReportDefinition.ReportObjects("YTDAbsences1").ObjectFormat.EnableSuppress = (clsCentreDetails.CentreType = TypeOfCentre.PreSchool)
 
         Dim frm As New frmReportsViewer(rpt, "Absence Reports")
         frm.WindowState = FormWindowState.Normal
@@ -127,7 +127,7 @@ Public Class frmAbsencesReport
         'create the sql date range
         Dim sSQL As String
 
-        If clsCentreDetails.CentreType = 3 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
             sSQL = " SELECT Children.ChildrenGuid , Children.Surname, Children.FirstName, AccountTransactions.SessionName, AccountTransactions.TransDate, AccountTransactions.SessionType, 0 as YTDAbsences " _
                  & " FROM AccountTransactions, Children"
             sSQL = sSQL & " WHERE AccountTransactions.ChildGuid = Children.ChildrenGuid AND " _
@@ -142,7 +142,7 @@ Public Class frmAbsencesReport
 
         ' Unlike the register, this filter is strictly greater than, and it applies only when an
         ' enrolment join is present.
-        If clsCentreDetails.CentreType <> 3 AndAlso NumCheck(txtAbsCount.Text) > 0 Then
+        If clsCentreDetails.CentreType <> TypeOfCentre.PreSchool AndAlso NumCheck(txtAbsCount.Text) > 0 Then
             sSQL = sSQL & " and CCSEnrolments.AbsenceCount > " & NumCheck(txtAbsCount.Text)
         End If
 
@@ -208,7 +208,7 @@ Public Class frmAbsencesReport
         If NumCheck(txtAbsCount.Text) > 0 Then
             rpt.DataDefinition.FormulaFields("MinNumber").Text = "'" & "Absences >   " & txtAbsCount.Text.ToString & "'"
         End If
-        If clsCentreDetails.CentreType = 3 Then rpt.ReportDefinition.ReportObjects("Text1").ObjectFormat.EnableSuppress = True
+        If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then rpt.ReportDefinition.ReportObjects("Text1").ObjectFormat.EnableSuppress = True
 
         Dim frm As New frmReportsViewer(rpt, "Absence Summary Report")
         frm.WindowState = FormWindowState.Normal
@@ -231,7 +231,7 @@ Public Class frmAbsencesReport
         Dim StartDate As Date = dtpStart.Value
         Dim EndDate As Date = dtpEnd.Value
 
-        If clsCentreDetails.CentreType = 3 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
             sSQL = " SELECT Children.ChildrenGuid , Children.Surname, Children.FirstName, AccountTransactions.SessionName, AccountTransactions.TransDate, AccountTransactions.SessionType, AccountTransactions.Absent, 0 as YTDAbsences " _
                 & " FROM AccountTransactions, Children"
             ' Present and absent entries are both fetched, newest first, so the loop can find

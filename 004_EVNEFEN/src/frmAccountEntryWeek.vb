@@ -471,7 +471,7 @@ Public Class frmAccountEntryWeek
                     Dim saveChanges As Boolean = True
                     ' Recalculation needs at least one enrolment passing IsValidEnrolmentToAssign,
                     ' except when CentreType is 3.
-                    If validChildEnrolment.Count = 0 And clsCentreDetails.CentreType <> 3 Then
+                    If validChildEnrolment.Count = 0 And clsCentreDetails.CentreType <> TypeOfCentre.PreSchool Then
                         saveChanges = False
                     End If
 

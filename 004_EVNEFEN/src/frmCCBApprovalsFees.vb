@@ -40,26 +40,26 @@ Public Class frmCCBApprovalsFees
 
         ' CentreType 1 picks ASC, BSC or VAC from the combo, which sets the approval ID later.
         ' Types 0, 2 and 3 fix the type of care and approval ID here.
-        If clsCentreDetails.CentreType = 1 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
             lblApprovalType.Visible = True
             cmbApprovalType.Visible = True
             lblDisplayTOC.Visible = False
             GridFees.RootTable.Columns("RateMax").Visible = False
             GridFees.RootTable.Columns("RateMin").Caption = "Rate $"
-        ElseIf clsCentreDetails.CentreType = 0 Then
+        ElseIf clsCentreDetails.CentreType = TypeOfCentre.LongDayCare Then
             SelectedTypeOfCare = "LDC"
             SelectedApprovalID = clsCentreDetails.ServiceCCBApprovalIDLDC
             lblDisplayTOC.Text = "LDC"
             GridFees.RootTable.Columns("RateMax").Visible = False
 
-		ElseIf clsCentreDetails.CentreType = 2 Then
+		ElseIf clsCentreDetails.CentreType = TypeOfCentre.Occasional Then
 			SelectedTypeOfCare = "OCC"
 			SelectedApprovalID = clsCentreDetails.ServiceCCBApprovalIDOCC
 			lblDisplayTOC.Text = "OCC"
 			GridFees.RootTable.Columns("RateMax").Visible = False
 			GridFees.RootTable.Columns("RateMin").Caption = "Rate $"
 
-		ElseIf clsCentreDetails.CentreType = 3 Then
+		ElseIf clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
 			SelectedTypeOfCare = "PS"
 			SelectedApprovalID = clsCentreDetails.ServiceCCBApprovalIDPS
 			lblDisplayTOC.Text = "PS"
@@ -121,7 +121,7 @@ Public Class frmCCBApprovalsFees
         ' Both value lists start with a blank entry. A row left blank in either column is skipped
         ' by the upload.
         GridFees.RootTable.Columns("Period").ValueList.Add(New GridEXValueListItem("", ""))
-        If clsCentreDetails.CentreType = 1 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
             GridFees.RootTable.Columns("AgeGroup").ValueList.Add(New GridEXValueListItem("", ""))
             GridFees.RootTable.Columns("AgeGroup").ValueList.Add(New GridEXValueListItem("36 Months - Preschool Age", "36 Months - Preschool Age"))
             GridFees.RootTable.Columns("AgeGroup").ValueList.Add(New GridEXValueListItem("Over Preschool Age", "Over Preschool Age"))

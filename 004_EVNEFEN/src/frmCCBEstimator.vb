@@ -16,7 +16,7 @@ Public Class frmCCBEstimator
 
 
         'Set CCB1 Screen for OSHC as Required
-        If clsCentreDetails.CentreType = 1 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
             ' Centre type 1 ticks both boxes, so every row gets 85% of the rate and a part-time
             ' percentage of 100.
             chkSchoolAge.Checked = True
