@@ -9,7 +9,7 @@ Public Class frmCCMSEnrollments
 
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
-        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = 1
+        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = TypeOfCentre.OSHC
         lblTypeOfCare.Visible = cmbTypeOfCare.Visible
         ' A session is only offered when its approval ID is not blank, so each choice maps to a
         ' real ID when printing.
@@ -29,7 +29,7 @@ Public Class frmCCMSEnrollments
         Dim vForText As String = ""
         ' A blank or unmatched care-type text leaves vApprovalID empty, so that case reports every
         ' session.
-        If clsCentreDetails.CentreType = 1 AndAlso cmbTypeOfCare.Text <> "All" Then  'Service and Out of School Care
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC AndAlso cmbTypeOfCare.Text <> "All" Then  'Service and Out of School Care
             Select Case cmbTypeOfCare.Text
                 Case "Before"
                     vApprovalID = clsCentreDetails.ServiceCCBApprovalIDBSC
@@ -172,7 +172,7 @@ Public Class frmCCMSEnrollments
         For Each enrollTableRow As dsCCMSEnrollments.CCMSEnrolmentsRow In enrollDataTable
             ' TypeOfCare is only set for centre type 1. For other centres, or when no ID matches,
             ' it keeps whatever the query returned.
-            If clsCentreDetails.CentreType = 1 Then
+            If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
                 If Not enrollTableRow.IsCCBApprovalIDNull Then
                     If enrollTableRow.CCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDBSC Then
                         enrollTableRow.TypeOfCare = "BSC"

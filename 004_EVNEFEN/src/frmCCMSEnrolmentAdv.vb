@@ -34,7 +34,7 @@ Public Class frmCCMSEnrolmentAdv
         lblDates.Text = ""
         ' The care-type filter only applies to centre type 1. "All" is already in the list, and
         ' only care types with a non-blank approval ID are added to it.
-        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = 1
+        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = TypeOfCentre.OSHC
         lblTypeOfCare.Visible = cmbTypeOfCare.Visible
 
         If Trim(clsCentreDetails.ServiceCCBApprovalIDBSC) <> "" Then
@@ -62,7 +62,7 @@ Public Class frmCCMSEnrolmentAdv
         Dim vForText As String = "All"
         ' An empty vApprovalId means no care-type filter, and the callers then use the unfiltered
         ' adapter query. Text that matches no case also falls back to "All".
-        If clsCentreDetails.CentreType = 1 AndAlso cmbTypeOfCare.Text <> "All" Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC AndAlso cmbTypeOfCare.Text <> "All" Then
             Select Case cmbTypeOfCare.Text
                 Case "Before"
                     vApprovalId = clsCentreDetails.ServiceCCBApprovalIDBSC
@@ -194,7 +194,7 @@ Public Class frmCCMSEnrolmentAdv
                 destDR.Item("ClearingNumber") = demoDetailsDataRow.Item("ClearingNumber")
                 ' This table is never passed to processPaymentsTable, so the care-type prefix is
                 ' applied here instead.
-                If clsCentreDetails.CentreType = 1 Then
+                If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
                     If srcDR.Item("CCBApprovalId") = clsCentreDetails.ServiceCCBApprovalIDBSC Then
                         destDR.Item("PaymentType") = "BSC - " & demoDetailsDataRow.Item("PaymentType")
                     ElseIf srcDR.Item("CCBApprovalId") = clsCentreDetails.ServiceCCBApprovalIDASC Then
@@ -295,7 +295,7 @@ Public Class frmCCMSEnrolmentAdv
     ''' </summary>
     Private Sub processPaymentsTable(ByVal payDataTable As dsCCMSPayments.CCMSPaymentsDataTable)
         For Each row As dsCCMSPayments.CCMSPaymentsRow In payDataTable
-            If clsCentreDetails.CentreType = 1 Then
+            If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
                 If row.CCBApprovalId = clsCentreDetails.ServiceCCBApprovalIDBSC Then
                     row.PaymentType = "BSC - " & row.PaymentType
                 ElseIf row.CCBApprovalId = clsCentreDetails.ServiceCCBApprovalIDASC Then
@@ -329,7 +329,7 @@ Public Class frmCCMSEnrolmentAdv
         toggleBoxes()
         ' Clearing numbers are not filtered by care type, so the care-type picker is hidden in
         ' that mode only.
-        cmbTypeOfCare.Visible = (clsCentreDetails.CentreType = 1 AndAlso (Not (rdoClearingNumber.Checked)))
+        cmbTypeOfCare.Visible = (clsCentreDetails.CentreType = TypeOfCentre.OSHC AndAlso (Not (rdoClearingNumber.Checked)))
         lblTypeOfCare.Visible = cmbTypeOfCare.Visible
         If rdoClearingNumber.Checked Then
 
@@ -397,7 +397,7 @@ Public Class frmCCMSEnrolmentAdv
 
     Private Sub rdoChild_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoChild.CheckedChanged
         toggleBoxes()
-        cmbTypeOfCare.Visible = (clsCentreDetails.CentreType = 1 AndAlso (Not (rdoClearingNumber.Checked)))
+        cmbTypeOfCare.Visible = (clsCentreDetails.CentreType = TypeOfCentre.OSHC AndAlso (Not (rdoClearingNumber.Checked)))
         lblTypeOfCare.Visible = cmbTypeOfCare.Visible
 
         If rdoChild.Checked Then

@@ -37,7 +37,7 @@ Public Class frmCCMSPayments
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
         Me.lblDates.Text = ""
-        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = 1 ' Only show for School Centres
+        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = TypeOfCentre.OSHC ' Only show for School Centres
         lblTypeOfCare.Visible = cmbTypeOfCare.Visible
         If Trim(clsCentreDetails.ServiceCCBApprovalIDBSC) <> "" Then
             cmbTypeOfCare.Items.Add("Before")
@@ -57,7 +57,7 @@ Public Class frmCCMSPayments
     Private Sub btnReport_Click(sender As Object, e As EventArgs) Handles btnReport.Click
         Dim vApprovalId = ""
         Dim vForText = "All"
-        If clsCentreDetails.CentreType = 1 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
             Select Case cmbTypeOfCare.Text
                 Case "All"
                 Case "Before"
@@ -189,7 +189,7 @@ Public Class frmCCMSPayments
     ''' </summary>
     Private Sub processPaymentsTable(payDataTable As dsCCMSPayments.CCMSPaymentsDataTable)
         For Each payTableRow As dsCCMSPayments.CCMSPaymentsRow In payDataTable
-            If clsCentreDetails.CentreType = 1 Then
+            If clsCentreDetails.CentreType = TypeOfCentre.OSHC Then
                 ' For school centres, the care type is prefixed by matching the approval ID. The
                 ' checks run in order, so if two approval IDs are equal, BSC wins. Rows that match
                 ' none are left unprefixed.
@@ -221,7 +221,7 @@ Public Class frmCCMSPayments
         toggleBoxes()
         ' The visibility rule is the same in both radio handlers, so type of care is hidden only
         ' in clearing-number mode.
-        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = 1 AndAlso rdoClearingNumber.Checked = False ' Only show for School Centres
+        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = TypeOfCentre.OSHC AndAlso rdoClearingNumber.Checked = False ' Only show for School Centres
         lblTypeOfCare.Visible = cmbTypeOfCare.Visible
         ' The list is queried only the first time this mode is picked, then cached in dsPay for
         ' the life of the form.
@@ -260,7 +260,7 @@ Public Class frmCCMSPayments
 
     Private Sub rdoChild_CheckedChanged(sender As Object, e As EventArgs) Handles rdoChild.CheckedChanged
         toggleBoxes()
-        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = 1 AndAlso rdoClearingNumber.Checked = False ' Only show for School Centres
+        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = TypeOfCentre.OSHC AndAlso rdoClearingNumber.Checked = False ' Only show for School Centres
         lblTypeOfCare.Visible = cmbTypeOfCare.Visible
         ' The child list is loaded once and cached in dsChildren.
         If rdoChild.Checked = True AndAlso IsNothing(dsChildren) Then

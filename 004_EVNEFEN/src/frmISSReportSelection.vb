@@ -7,7 +7,7 @@ Public Class frmISSReportSelection
         MyBase.OnLoad(e)
         ' The care-type list is filled whether or not it is shown. Only the OSHC branch in
         ' btnShow_Click reads its text.
-        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = 1
+        cmbTypeOfCare.Visible = clsCentreDetails.CentreType = TypeOfCentre.OSHC
         lblTypeOfCare.Visible = cmbTypeOfCare.Visible
         ' A care type is offered only when the centre has a non-blank approval ID for it.
         If Trim(clsCentreDetails.ServiceCCBApprovalIDBSC) <> "" Then
