@@ -46,7 +46,7 @@ Public Class frmCCSEstimator
         IsSchoolAge = True
         ' Only CentreType 0 is treated as not school age. Every other type uses the school age
         ' cap.
-        If clsCentreDetails.CentreType = 0 Then
+        If clsCentreDetails.CentreType = TypeOfCentre.LongDayCare Then
             IsSchoolAge = False
         End If
 

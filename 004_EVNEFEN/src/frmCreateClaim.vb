@@ -67,11 +67,11 @@ Public Class frmCreateClaim
                 Case clsCentreDetails.ServiceCCBApprovalIDVAC
                     ReturnString &= " (VAC)"
                 Case clsCentreDetails.ServiceCCBApprovalIDLDC
-                    If clsCentreDetails.CentreType = 0 Then
+                    If clsCentreDetails.CentreType = TypeOfCentre.LongDayCare Then
                         ReturnString &= " (LDC)"
                     ElseIf clsCentreDetails.CentreType = TypeOfCentre.FamilyDayCare Then
                         ReturnString &= " (FDC)"
-                    ElseIf clsCentreDetails.CentreType = 3 Then
+                    ElseIf clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
                         ReturnString &= " (PSC)"
                     End If
             End Select

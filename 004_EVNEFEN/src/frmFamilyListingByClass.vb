@@ -67,7 +67,7 @@ Public Class frmFamilyListingByClass
             ' Only this branch leaves out CCSEnrolments. The other branch uses an INNER JOIN on
             ' CCSEnrolments, so a child with no enrolment row is dropped. A child with, for
             ' example, 3 enrolments gives 3 rows, since DISTINCT only merges identical rows.
-            If clsCentreDetails.CentreType = 3 Then
+            If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
                 ' The RIGHT JOIN on PartnersSuburb and the LEFT JOIN on GuardiansSuburb keep a
                 ' family that has no suburb set. The week filter uses SelectedWeek, not the text
                 ' box.

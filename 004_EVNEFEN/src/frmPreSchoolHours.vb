@@ -66,7 +66,7 @@ Public Class frmPreSchoolHours
             ' Centre type 3 reads Transactions joined by integer IDs, and other types read
             ' AccountTransactions joined by GUIDs. Both queries return the same column names, so
             ' one loop handles either.
-            If clsCentreDetails.CentreType = 3 Then 'Family Based Centre
+            If clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then 'Family Based Centre
                 sSql = " SELECT Transactions.YearWeek, concat_ws(' ',Ucase(Trim(SurName)),Trim(FirstName)) as ChildFullName, Children.Visible, " _
                 & "Transactions.Amount, Transactions.PreSchoolIndicator, Transactions.PreSchoolHours, Transactions.EntryType, " _
                 & "Transactions.TransDate, Classifications.Name " _

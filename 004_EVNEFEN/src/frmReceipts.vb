@@ -142,7 +142,7 @@ Public Class frmReceipts
 			' The new layout needs a start after 1 July 2018 and a centre type other than 3. Any
 			' other range goes to the legacy printer, which only accepts ends on or before that
 			' date.
-			If DateCheck(txtStart.Text) > New Date(2018, 7, 1) And Not clsCentreDetails.CentreType = 3 Then
+			If DateCheck(txtStart.Text) > New Date(2018, 7, 1) And Not clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
 				If rdoPay.Checked Then
 					PrintAccountReceipts("ReceiptByDate", txtStart.Text, txtEnd.Text, cmbStartFamily.Text, cmbEndFamily.Text, "Print")
 				Else
@@ -173,7 +173,7 @@ Public Class frmReceipts
 			Dim Rno As Long = NumCheck(txtStart.Text)
 			' The year-week of the starting receipt or refund alone picks the layout for the whole
 			' range. It is compared as text against "1826".
-			If dbNullCheck(gblDBConnector.GetSQLValue(If(rdoPay.Checked, "Select YearWeek From Receipt Where ReceiptNo = ", "Select YearWeek From Refunds Where RefundNo = ") & Rno)) > "1826" And Not clsCentreDetails.CentreType = 3 Then
+			If dbNullCheck(gblDBConnector.GetSQLValue(If(rdoPay.Checked, "Select YearWeek From Receipt Where ReceiptNo = ", "Select YearWeek From Refunds Where RefundNo = ") & Rno)) > "1826" And Not clsCentreDetails.CentreType = TypeOfCentre.PreSchool Then
 				If rdoPay.Checked Then
 					PrintAccountReceipts("ReceiptByReceipt", txtStart.Text, txtEnd.Text, cmbStartFamily.Text, cmbEndFamily.Text, "Print")
 				Else

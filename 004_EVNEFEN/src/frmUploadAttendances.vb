@@ -30,7 +30,7 @@ Public Class frmUploadAttendances
         _ccsClient = Bootstrap.ServiceProvider.GetService(Of VALLANOR.CCS.Client.ICCSClient)()
 
         ' PreSchoolHours is shown only when CentreType is 0.
-        If clsCentreDetails.CentreType <> 0 Then
+        If clsCentreDetails.CentreType <> TypeOfCentre.LongDayCare Then
             grdTransactions.RootTable.Columns("PreSchoolHours").Visible = False
         End If
 
