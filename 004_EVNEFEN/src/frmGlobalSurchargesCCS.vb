@@ -574,7 +574,7 @@ Public Class frmGlobalSurchargesCCS
                         MakeSql(aSQLString, "FamilyGUID", "'" & thisRow.Cells("FamilyGuid").Value & "'", False, False)
                         ' YearWeek stays as the @YearWeek placeholder and is bound on myCmd below.
                         MakeSql(aSQLString, "YearWeek", "@YearWeek", False, False)
-                        MakeSql(aSQLString, "EntryType", CStr(6), False, False)
+                        MakeSql(aSQLString, "EntryType", CStr(EntryTypes.Surcharge), False, False)
                         MakeSql(aSQLString, "EntryGuid", "'" & aSurchargeGuid.ToString() & "'", False, False)
                         MakeSql(aSQLString, "Amount", CStr(DecCheck(txtSurchargeAmount.Text)), False, False)
                         MakeSql(aSQLString, "TransDate", DateCheckDB(cmbDate.Text, True, False), False, False)
@@ -742,7 +742,7 @@ Public Class frmGlobalSurchargesCCS
                         MakeSql(aSQLString, "TransactionsGUID", "'" & Guid.NewGuid.ToString() & "'", False, False)
                         MakeSql(aSQLString, "FamilyGUID", "'" & thisRow.Cells("FamilyGuid").Value & "'", False, False)
                         MakeSql(aSQLString, "YearWeek", "@YearWeek", False, False)
-                        MakeSql(aSQLString, "EntryType", CStr(6), False, False)
+                        MakeSql(aSQLString, "EntryType", CStr(EntryTypes.Surcharge), False, False)
                         MakeSql(aSQLString, "EntryGuid", "'" & aSurchargeGuid.ToString() & "'", False, False)
                         MakeSql(aSQLString, "EntryID", aSurchargeID.ToString, False, False)
                         MakeSql(aSQLString, "Amount", CStr(DecCheck(txtSurchargeAmount.Text)), False, False)
