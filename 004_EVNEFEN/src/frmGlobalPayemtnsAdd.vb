@@ -176,7 +176,7 @@ Public Class frmGlobalPayemtnsAdd
                     MakeSql(strSQL, "YearWeek", "'" & strYearWeek & "'")
                     ' The transaction points back to its receipt through the receipt's Guid.
                     MakeSql(strSQL, "EntryGuid", "'" & strNewReceiptGuid.ToString & "'")
-                    MakeSql(strSQL, "EntryType", 1)
+                    MakeSql(strSQL, "EntryType", EntryTypes.Payment)
                     MakeSql(strSQL, "Amount", dec)
                     MakeSql(strSQL, "Comments", "'" & strComments & "'")
                     MakeSql(strSQL, "Description", "'" & MySqlHelper.EscapeString(strDescription) & "'")
