@@ -363,7 +363,7 @@ Public Class AccessDB
                     objDB.TableDefs.Append(objTable)
                 End If
             Catch ex As Exception
-                MsgBox(ex.Message.ToString + vbCrLf + If(ex.InnerException IsNot Nothing, ex.InnerException.ToString, ""), MsgBoxStyle.OkOnly, "")
+                MsgBox(ex.Message + vbCrLf + If(ex.InnerException IsNot Nothing, ex.InnerException.ToString, ""), MsgBoxStyle.OkOnly, "")
                 Throw
             Finally
                 ' The database must be closed before the AddField calls below, because each of
@@ -416,7 +416,7 @@ Public Class AccessDB
                     objDB.TableDefs.Append(objTable)
                 End If
             Catch ex As Exception
-                MsgBox(ex.Message.ToString + vbCrLf + If(ex.InnerException IsNot Nothing, ex.InnerException.ToString, ""), MsgBoxStyle.OkOnly, "")
+                MsgBox(ex.Message + vbCrLf + If(ex.InnerException IsNot Nothing, ex.InnerException.ToString, ""), MsgBoxStyle.OkOnly, "")
                 Throw
             Finally
                 objDB.Close()
@@ -629,7 +629,7 @@ Public Class AccessDB
                 Try
                     objDB.TableDefs.Delete(tblName)
                 Catch ex As Exception
-                    MsgBox(ex.Message.ToString + vbCrLf + If(ex.InnerException IsNot Nothing, ex.InnerException.ToString, ""), MsgBoxStyle.OkOnly, "")
+                    MsgBox(ex.Message + vbCrLf + If(ex.InnerException IsNot Nothing, ex.InnerException.ToString, ""), MsgBoxStyle.OkOnly, "")
                     Throw
                 Finally
                     objDB.Close()

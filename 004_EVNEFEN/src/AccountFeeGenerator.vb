@@ -373,7 +373,7 @@ Public Class AccountFeeGenerator
             Try
                 clsCCSCalculator.CalculateFeeRelief(ChildGUID.ToString, strYearWeek)
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
 
             ' Existing state-funding rows are deleted first so the recalculation cannot duplicate
@@ -397,14 +397,14 @@ Public Class AccountFeeGenerator
             Try
                 SummariseAccountTransactions(strYearWeek, ChildGUID, FamilyGUID, accountSummaryRow)
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
 
             Try
                 adAccountSummary.Update(accountSummaryDataSet.Tables("AccountSummary_Table"))
                 accountSummaryDataSet.AcceptChanges()
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
 
             ' LastDay is written only when a row was priced in this call.
@@ -412,7 +412,7 @@ Public Class AccountFeeGenerator
 
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
         ' This block is outside the Try, so its exceptions reach the caller. It also runs when the

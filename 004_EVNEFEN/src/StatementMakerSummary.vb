@@ -42,7 +42,7 @@ Public Class StatementMakerSummary
                 Rpt.ReportDefinition.ReportObjects.Item("BPayBillerCode1").ObjectFormat.EnableSuppress = True
                 Rpt.ReportDefinition.ReportObjects.Item("BPayReferenceNumber1").ObjectFormat.EnableSuppress = True
             Catch ex As Exception
-                MsgBox(ex.Message.ToString, , "Adding BPay Logo")
+                MsgBox(ex.Message, , "Adding BPay Logo")
             End Try
         End If
 

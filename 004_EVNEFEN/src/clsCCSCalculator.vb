@@ -802,7 +802,7 @@ Public Class clsCCSCalculator
             intTimesAttending = intTimesAttending + If(CBool(.Item("Thursday")), 1, 0)
             intTimesAttending = intTimesAttending + If(CBool(.Item("Friday")), 1, 0)
           Catch ex As Exception
-            MsgBox(ex.Message.ToString(), MsgBoxStyle.OkOnly)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly)
           End Try
         End With
 
@@ -964,7 +964,7 @@ Public Class clsCCSCalculator
                       cmd.ExecuteNonQuery()
                       Application.DoEvents()
                     Catch ex As Exception
-                      MsgBox("Transactions Table Not Updated" & vbCrLf & ex.Message.ToString(),
+                      MsgBox("Transactions Table Not Updated" & vbCrLf & ex.Message,
                           MsgBoxStyle.OkOnly, "Error Ref-QKFS")
                       ' A failed insert returns False, and entries already inserted for earlier
                       ' sessions stay in place.

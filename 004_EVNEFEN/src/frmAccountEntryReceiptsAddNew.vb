@@ -260,7 +260,7 @@ Public Class frmAccountEntryReceiptsAddNew
             txtRefundNo.ReadOnly = True
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -390,7 +390,7 @@ Public Class frmAccountEntryReceiptsAddNew
                         System.Windows.Forms.Application.DoEvents()
                     Catch ex As Exception
                         lblSaving.Visible = False
-                        MsgBox("Receipt Table Not Updated" & vbNewLine & ex.Message.ToString, Title:="Error Rec-22")
+                        MsgBox("Receipt Table Not Updated" & vbNewLine & ex.Message, Title:="Error Rec-22")
                         SaveError = True
                         btnSave.Enabled = True
                         Exit Sub
@@ -439,7 +439,7 @@ Public Class frmAccountEntryReceiptsAddNew
                                 Application.DoEvents()
                             Catch ex As Exception
                                 lblSaving.Visible = False
-                                MsgBox("Transaction Table Not Updated" & vbNewLine & ex.Message.ToString, Title:=strChildName)
+                                MsgBox("Transaction Table Not Updated" & vbNewLine & ex.Message, Title:=strChildName)
                                 receiptTrans.Rollback()
                                 SaveError = True
                                 btnSave.Enabled = True
@@ -499,7 +499,7 @@ Public Class frmAccountEntryReceiptsAddNew
                                         Try
                                             dta.Update(summaryDataset, "SummaryTable")
                                         Catch ex As Exception
-                                            MsgBox("Summary Table Not Updated - Receipts" + vbNewLine + ex.Message.ToString, Title:=strChildName)
+                                            MsgBox("Summary Table Not Updated - Receipts" + vbNewLine + ex.Message, Title:=strChildName)
                                         End Try
                                     End Using
                                 End Using
@@ -562,7 +562,7 @@ Public Class frmAccountEntryReceiptsAddNew
                         Application.DoEvents()
                     Catch ex As Exception
                         lblSaving.Visible = False
-                        MsgBox("Refund Table Not Updated" & vbNewLine & ex.Message.ToString, Title:="Error Ref-22")
+                        MsgBox("Refund Table Not Updated" & vbNewLine & ex.Message, Title:="Error Ref-22")
                         SaveError = True
                         btnSave.Enabled = True
                         Exit Sub
@@ -651,7 +651,7 @@ Public Class frmAccountEntryReceiptsAddNew
                                     Catch ex As Exception
                                         lblSaving.Visible = False
                                         btnSave.Enabled = True
-                                        MsgBox("Summary Table Not Updated - Refunds" + vbNewLine + ex.Message.ToString, Title:=strChildName)
+                                        MsgBox("Summary Table Not Updated - Refunds" + vbNewLine + ex.Message, Title:=strChildName)
                                         SaveError = True
                                     End Try
                                 End Using

@@ -309,7 +309,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                     Try
                         gblDBConnector.ExecuteNonQuery(strSQL)
                     Catch ex As Exception
-                        MsgBox("Error - Receipt Not Deleted " & vbCrLf & ex.Message.ToString, , sChildName)
+                        MsgBox("Error - Receipt Not Deleted " & vbCrLf & ex.Message, , sChildName)
                         Exit Sub
                     End Try
 
@@ -369,7 +369,7 @@ Partial Public Class frmAccountEntryReceiptsViewer
                     Try
                         gblDBConnector.ExecuteNonQuery(strSQL)
                     Catch ex As Exception
-                        MsgBox("Error - Refund Not Deleted " & vbCrLf & ex.Message.ToString, , sChildName)
+                        MsgBox("Error - Refund Not Deleted " & vbCrLf & ex.Message, , sChildName)
                         Exit Sub
                     End Try
 

@@ -237,11 +237,11 @@ Public Class frmBondAdd
                                                                .GetSQLValue(
                                                                    "Select Max(ID) as NewID From Receipt "))
                     Catch ex As Exception
-                        MsgBox("Error - Next Receipt ID" & vbCrLf & ex.Message.ToString(), , "Error BondRec-21")
+                        MsgBox("Error - Next Receipt ID" & vbCrLf & ex.Message, , "Error BondRec-21")
                         Exit Sub
                     End Try
                 Catch ex As Exception
-                    MsgBox("Receipt Table Not Updated" & vbCrLf & ex.Message.ToString(), , "Error BondRec-22")
+                    MsgBox("Receipt Table Not Updated" & vbCrLf & ex.Message, , "Error BondRec-22")
                     Exit Sub
                 End Try
 
@@ -283,7 +283,7 @@ Public Class frmBondAdd
 
                     System.Windows.Forms.Application.DoEvents()
                 Catch ex As Exception
-                    MsgBox("Transaction Table Not Updated" & vbCrLf & ex.Message.ToString(), , ErrorComment)
+                    MsgBox("Transaction Table Not Updated" & vbCrLf & ex.Message, , ErrorComment)
                     Exit Sub
                 End Try
 
@@ -334,11 +334,11 @@ Public Class frmBondAdd
                                                               .GetSQLValue(
                                                                   "Select Max(ID) as NewID From Refunds "))
                     Catch ex As Exception
-                        MsgBox("Error - Next Refund ID" & vbCrLf & ex.Message.ToString(), , "Error BondRefund-21")
+                        MsgBox("Error - Next Refund ID" & vbCrLf & ex.Message, , "Error BondRefund-21")
                         Exit Sub
                     End Try
                 Catch ex As Exception
-                    MsgBox("Refund Table Not Updated" & vbCrLf & ex.Message.ToString(), , "Error BondRefund-22")
+                    MsgBox("Refund Table Not Updated" & vbCrLf & ex.Message, , "Error BondRefund-22")
                     Exit Sub
                 End Try
 
@@ -378,7 +378,7 @@ Public Class frmBondAdd
 
                     System.Windows.Forms.Application.DoEvents()
                 Catch ex As Exception
-                    MsgBox("Transaction Table Not Updated" & vbCrLf & ex.Message.ToString(), , ErrorComment)
+                    MsgBox("Transaction Table Not Updated" & vbCrLf & ex.Message, , ErrorComment)
                     Exit Sub
                 End Try
 
@@ -430,7 +430,7 @@ Public Class frmBondAdd
                             Try
                                 SummaryDad.Update(smDs, "AccountSummaryTable")
                             Catch ex As Exception
-                                MsgBox("Summary Table Not Updated - Receipts" & vbCrLf & ex.Message.ToString(), ,
+                                MsgBox("Summary Table Not Updated - Receipts" & vbCrLf & ex.Message, ,
                                        ErrorComment)
                             End Try
                         End Using
@@ -716,11 +716,11 @@ Public Class frmBondAdd
                                                                .GetSQLValue(
                                                                    "Select Max(ID) as NewID From Receipt "))
                     Catch ex As Exception
-                        MsgBox("Error - Next Receipt ID" & vbCrLf & ex.Message.ToString(), , "Error BondRec-21")
+                        MsgBox("Error - Next Receipt ID" & vbCrLf & ex.Message, , "Error BondRec-21")
                         Exit Sub
                     End Try
                 Catch ex As Exception
-                    MsgBox("Receipt Table Not Updated" & vbCrLf & ex.Message.ToString(), , "Error BondRec-22")
+                    MsgBox("Receipt Table Not Updated" & vbCrLf & ex.Message, , "Error BondRec-22")
                     Exit Sub
                 End Try
 
@@ -761,7 +761,7 @@ Public Class frmBondAdd
 
                     System.Windows.Forms.Application.DoEvents()
                 Catch ex As Exception
-                    MsgBox("Transaction Table Not Updated" & vbCrLf & ex.Message.ToString(), , ErrorComment)
+                    MsgBox("Transaction Table Not Updated" & vbCrLf & ex.Message, , ErrorComment)
                     Exit Sub
                 End Try
             End Using
@@ -806,7 +806,7 @@ Public Class frmBondAdd
                                 Try
                                     SummaryDad.Update(smDs, "AccountSummaryTable")
                                 Catch ex As Exception
-                                    MsgBox("Summary Table Not Updated - Receipts" & vbCrLf & ex.Message.ToString(), ,
+                                    MsgBox("Summary Table Not Updated - Receipts" & vbCrLf & ex.Message, ,
                                            ErrorComment)
                                 End Try
                             End Using

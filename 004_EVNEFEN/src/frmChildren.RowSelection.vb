@@ -271,7 +271,7 @@ Partial Public Class frmChildren
                     End If
 
                 Catch ex As Exception
-                    MsgBox(ex.Message.ToString & vbNewLine & ex.InnerException?.ToString)
+                    MsgBox(ex.Message & vbNewLine & ex.InnerException?.ToString)
                 End Try
 
                 txtTransportRollComment.Text = dbNullCheck(dr("TransportRollComment"))

@@ -22,7 +22,7 @@ Public Class frmEarlyWorks
             Exit Sub
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             Exit Sub
         End Try
 
@@ -46,7 +46,7 @@ Public Class frmEarlyWorks
             Exit Sub
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             Exit Sub
         End Try
 
@@ -77,7 +77,7 @@ Public Class frmEarlyWorks
             Exit Sub
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             Exit Sub
         End Try
 

@@ -739,7 +739,7 @@ Public Class frmEmailing
                     rw.cells("PrintStatement").value = strTest.Contains(rw.cells("FamilyGuid").value)
                 End If
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
         Next
 

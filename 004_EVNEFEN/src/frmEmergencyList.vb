@@ -80,7 +80,7 @@ Public Class frmEmergencyList
             End Using
         Catch ex As Exception
             ' On failure the grid receives the empty three-column table instead of stale rows.
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
         Return dtSummary

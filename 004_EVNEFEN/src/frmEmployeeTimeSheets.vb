@@ -183,7 +183,7 @@ Public Class frmEmployeeTimeSheets
                 Catch ex As Exception
                     ' Errors are shown here because nothing can catch them from an Async Sub
                     ' handler.
-                    MessageBox.Show(Me, ex.Message.ToString, "Failed to Upload Changes")
+                    MessageBox.Show(Me, ex.Message, "Failed to Upload Changes")
                 End Try
 
 

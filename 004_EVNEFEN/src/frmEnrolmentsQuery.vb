@@ -405,7 +405,7 @@ Public Class frmEnrolmentsQuery
                 Vars.gblDBConnector.ExecuteNonQuery("Delete From CCMSEnrolments Where FaCSIAEnrolmentId = '" & MySqlHelper.EscapeString(SelectedEnrolment.FaCSIAEnrolmentId.ToString) & "'")
                 MsgBox("Enrolement Recorded Removed", MsgBoxStyle.OkOnly, "Removed Complete")
             Catch ex As Exception
-                MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Delete Command Failed")
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Delete Command Failed")
             End Try
 
         End If

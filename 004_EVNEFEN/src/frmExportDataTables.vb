@@ -366,7 +366,7 @@ Public Class frmExportDataTables
                     ' Flushes anything still pending after the loop.
                     AccessAdapter.Update(dsYardSales.Tables($"{strDataTableName}"))
                 Catch ex As Exception
-                    txtLog.Text &= ex.Message.ToString() & vbCrLf
+                    txtLog.Text &= ex.Message & vbCrLf
 
                 End Try
 
@@ -419,7 +419,7 @@ Public Class frmExportDataTables
                 ' The rethrow reaches the outer catch, so a failure shows two messages and the
                 ' table is not created. The outer catch passes it on, which stops the create
                 ' handler.
-                MsgBox(ex.Message.ToString() & vbCrLf & ex.InnerException?.ToString(), MsgBoxStyle.OkOnly, "")
+                MsgBox(ex.Message & vbCrLf & ex.InnerException?.ToString(), MsgBoxStyle.OkOnly, "")
                 Throw
             Finally
                 db.Close()

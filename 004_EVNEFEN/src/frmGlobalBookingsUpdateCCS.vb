@@ -80,7 +80,7 @@ Public Class frmGlobalBookingsUpdateCCS
                 ' value above 7 throws, and the loop reports it and moves to the next row.
                 row("DisplayDay") = WeekdayName(CInt(row("DayOfWeekNo")), True, FirstDayOfWeek.Monday)
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
 
             Application.DoEvents()

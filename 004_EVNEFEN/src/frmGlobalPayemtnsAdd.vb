@@ -157,7 +157,7 @@ Public Class frmGlobalPayemtnsAdd
                         sw.Stop()
                         Application.DoEvents()
                     Catch myerror As Exception
-                        MsgBox("Receipt Table Not Updated" & vbCrLf & myerror.Message.ToString, MsgBoxStyle.OkOnly, "Error Rec-22")
+                        MsgBox("Receipt Table Not Updated" & vbCrLf & myerror.Message, MsgBoxStyle.OkOnly, "Error Rec-22")
                         ' An error here ends the whole batch. Earlier rows keep their records,
                         ' later rows are not written, the button stays disabled and no completion
                         ' message appears.
@@ -191,7 +191,7 @@ Public Class frmGlobalPayemtnsAdd
                         sw.Stop()
                         Application.DoEvents()
                     Catch myerror As Exception
-                        MsgBox("Transaction Table Not Updated" & vbCrLf & myerror.Message.ToString, MsgBoxStyle.OkOnly, strChildsName)
+                        MsgBox("Transaction Table Not Updated" & vbCrLf & myerror.Message, MsgBoxStyle.OkOnly, strChildsName)
                         ' At this point the receipt row for this child is already written without
                         ' its transaction.
                         Exit Sub
@@ -235,7 +235,7 @@ Public Class frmGlobalPayemtnsAdd
                                     ' on, unlike the two inserts above.
                                     da.Update(ds, "SummaryTable")
                                 Catch myerror As Exception
-                                    MsgBox("Summary Table Not Updated - Receipts" & vbCrLf & myerror.Message.ToString, MsgBoxStyle.OkOnly, strChildsName)
+                                    MsgBox("Summary Table Not Updated - Receipts" & vbCrLf & myerror.Message, MsgBoxStyle.OkOnly, strChildsName)
                                 End Try
                             End Using
                         End Using

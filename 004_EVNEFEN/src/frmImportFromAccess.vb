@@ -213,7 +213,7 @@ Public Class frmImportFromAccess
                                 Catch ex As Exception
                                     ' A failed column is logged, and the row is still inserted
                                     ' without that value.
-                                    ListBox2.Items.Add(ex.Message.ToString)
+                                    ListBox2.Items.Add(ex.Message)
 
                                 End Try
 
@@ -234,7 +234,7 @@ Public Class frmImportFromAccess
 
 
                     Catch ex As Exception
-                        ListBox2.Items.Add(ex.Message.ToString)
+                        ListBox2.Items.Add(ex.Message)
 
                     End Try
                 End If

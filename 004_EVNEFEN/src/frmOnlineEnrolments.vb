@@ -378,7 +378,7 @@ Public Class frmOnlineEnrolments
                     Application.DoEvents()
                     MsgBox("Family Details Updated", , "Update Completed")
                 Catch myerror As Exception
-                    MsgBox("Family Table Not Updated" & vbCrLf & myerror.Message.ToString, , "Error Rec-51")
+                    MsgBox("Family Table Not Updated" & vbCrLf & myerror.Message, , "Error Rec-51")
                     ' The enrolment status only changes after both the family and child steps
                     ' succeed, so returning here leaves it as it was.
                     Return
@@ -450,7 +450,7 @@ Public Class frmOnlineEnrolments
                     Application.DoEvents()
                     MsgBox("Child Details Updated", , "Update Completed")
                 Catch myerror As Exception
-                    MsgBox("Child Table Not Updated" & vbCrLf & myerror.Message.ToString, , "Error Rec-52")
+                    MsgBox("Child Table Not Updated" & vbCrLf & myerror.Message, , "Error Rec-52")
                     Return
                 End Try
             End Using
@@ -595,7 +595,7 @@ Public Class frmOnlineEnrolments
                     Application.DoEvents()
                     MsgBox("Family Details Updated", , "Update Completed")
                 Catch myerror As Exception
-                    MsgBox("Family Table Not Updated" & vbCrLf & myerror.Message.ToString, , "Error Rec-51")
+                    MsgBox("Family Table Not Updated" & vbCrLf & myerror.Message, , "Error Rec-51")
                     Return
                 End Try
             End Using
@@ -650,7 +650,7 @@ Public Class frmOnlineEnrolments
                     Application.DoEvents()
                     MsgBox("Child Details Updated", , "Update Completed")
                 Catch myerror As Exception
-                    MsgBox("Child Table Not Updated" & vbCrLf & myerror.Message.ToString, , "Error Rec-52")
+                    MsgBox("Child Table Not Updated" & vbCrLf & myerror.Message, , "Error Rec-52")
                     Return
                 End Try
             End Using

@@ -78,7 +78,7 @@ Partial Public Class frmParent
             End Using
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             Exit Sub
         End Try
         'Update the familytable to indicate that the family has been added to the kindyplanner
@@ -124,7 +124,7 @@ Partial Public Class frmParent
             lblUpdated1.Visible = True
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
         DataGridView2.Visible = True
@@ -148,7 +148,7 @@ Partial Public Class frmParent
                 End If
                 lblUpdated2.Visible = True
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
 
         End If
@@ -167,7 +167,7 @@ Partial Public Class frmParent
                                      New MySqlParameter("@FamilyGuid", String.Format("{0}", dr("FamilyGuid"))))
                 lblUpdated3.Visible = True
             Catch ex As Exception
-                MsgBox(ex.Message.ToString)
+                MsgBox(ex.Message)
             End Try
 
         End If

@@ -332,7 +332,7 @@ Partial Public Class frmParent
             frmLookUp.Dispose()
             frmLookUp = Nothing
         Catch ex As Exception
-            MsgBox(ex.Message.ToString & vbLf & ex.InnerException?.ToString)
+            MsgBox(ex.Message & vbLf & ex.InnerException?.ToString)
         End Try
 
         ' Cleared even when the lookup handling throws.

@@ -398,7 +398,7 @@ Partial Public Class frmQKFSForecast
                 Me.DataGridView1.DataSource = result
             End If
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, vbOKOnly, "Check QKFS Login Credentials")
+            MsgBox(ex.Message, vbOKOnly, "Check QKFS Login Credentials")
             Exit Sub
         End Try
         Dim ReturnMessage As String = ""

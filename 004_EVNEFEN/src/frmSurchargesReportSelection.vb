@@ -155,13 +155,13 @@ Public Class frmSurchargesReportSelection
             ds.ReportData.Clear()
             ds.Surcharges.Clear()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Error 1.1")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Error 1.1")
         End Try
 
         Try
             gblDBConnector.FillDataTable(ds.dtCentreDetails, "select * from CentreDetails")
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Error 2.2")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Error 2.2")
         End Try
 
         Try
@@ -180,7 +180,7 @@ Public Class frmSurchargesReportSelection
             ds.ReportData.AddReportDataRow(dr)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Error 3.3")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Error 3.3")
         End Try
 
         Try
@@ -188,7 +188,7 @@ Public Class frmSurchargesReportSelection
             ' only find rows with these two TypeIDs.
             gblDBConnector.FillDataTable(ds.Classification, "select ID, ClassificationsGuid, Name as Description, IncludesGST from Classifications where (TypeID = " & TypeOfClassification.SurchargeCreditType & " or TypeID = " & TypeOfClassification.SurchargeType & ")")
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Error 4.4")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Error 4.4")
         End Try
 
     End Sub
@@ -335,7 +335,7 @@ Public Class frmSurchargesReportSelection
                 strFilter = ""
             End If
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Set Start/End Families")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Set Start/End Families")
         End Try
 
         Dim whereClause As String = ""
@@ -361,13 +361,13 @@ Public Class frmSurchargesReportSelection
             gblDBConnector.FillDataTable(ds.Surcharges, strSql)
             ds.Surcharges.DefaultView.Sort = "YearWeek"
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Add Surcharges")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Add Surcharges")
         End Try
 
         Try
             SetDescriptionsWithGuid()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Set Desc Error ")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Set Desc Error ")
         End Try
 
         Dim rptReport As New crtSurcharges

@@ -154,7 +154,7 @@ Module modCCBCalc
             End Using
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Checking For Empty Receords")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Checking For Empty Receords")
 
         End Try
 
@@ -190,7 +190,7 @@ Module modCCBCalc
                 End Using
             End Using
         Catch ex As Exception
-            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "Checking For Empty Receords")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Checking For Empty Receords")
         End Try
         Return missingYearWeek
     End Function

@@ -205,7 +205,7 @@ Partial Module modCCMS
             Next
             End If
         Catch ex As Exception
-            RetMessage = "Transmission Error - " & ex.Message.ToString
+            RetMessage = "Transmission Error - " & ex.Message
         End Try
 
         Return RetMessage

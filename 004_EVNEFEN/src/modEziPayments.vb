@@ -128,7 +128,7 @@ Module modEziPayments
         Catch ex As Exception
             ' The error is shown to the user and still rethrown, so callers receive the exception
             ' after the message box.
-            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly, "")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "")
             Throw
 
         End Try

@@ -65,7 +65,7 @@ Module modEziPaymentsV3_5
 
         Catch Ex As Exception
             EziIsSystemLockedV3_5 = True
-            MsgBox(Ex.Message.ToString, MsgBoxStyle.OkOnly, "Ezi Debit Server Not Available ")
+            MsgBox(Ex.Message, MsgBoxStyle.OkOnly, "Ezi Debit Server Not Available ")
         End Try
 
         ' Resp is still Nothing when the call threw, so the error-code check is skipped and
@@ -658,7 +658,7 @@ Module modEziPaymentsV3_5
 
                             Loop
                         Catch ex As Exception
-                            MsgBox(ex.Message.ToString, MsgBoxStyle.OkOnly)
+                            MsgBox(ex.Message, MsgBoxStyle.OkOnly)
                         End Try
                     End If
                 End If

@@ -58,7 +58,7 @@ Namespace My
                         blnCheck = True
                     Catch ex As Exception
                         blnCheck = False 'Unable to connect to the database
-                        strFaultMessage = ex.Message.ToString
+                        strFaultMessage = ex.Message
                         ' Only the "Unknown database" case is shortened to that phrase; any other
                         ' error message is shown in full.
                         If strFaultMessage.Contains("Unknown database") Then strFaultMessage = "Unknown database"
