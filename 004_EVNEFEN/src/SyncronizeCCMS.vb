@@ -61,11 +61,11 @@ Public Class SyncronizeCCMS
             ' the BSC, ASC and VAC approvals are not blank. Any other type yields no approval IDs,
             ' but the update steps below still run.
             Select Case clsCentreDetails.CentreType
-                Case 0
+                Case TypeOfCentre.LongDayCare
                     serviceIds.Add(clsCentreDetails.ServiceCCBApprovalIDLDC)
-                Case 2
+                Case TypeOfCentre.Occasional
                     serviceIds.Add(clsCentreDetails.ServiceCCBApprovalIDOCC)
-                Case 1
+                Case TypeOfCentre.OSHC
                     If Trim(clsCentreDetails.ServiceCCBApprovalIDBSC) <> "" Then serviceIds.Add(clsCentreDetails.ServiceCCBApprovalIDBSC)
                     If Trim(clsCentreDetails.ServiceCCBApprovalIDASC) <> "" Then serviceIds.Add(clsCentreDetails.ServiceCCBApprovalIDASC)
                     If Trim(clsCentreDetails.ServiceCCBApprovalIDVAC) <> "" Then serviceIds.Add(clsCentreDetails.ServiceCCBApprovalIDVAC)

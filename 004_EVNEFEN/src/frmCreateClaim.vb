@@ -193,22 +193,22 @@ Public Class frmCreateClaim
         ' The payment types offered depend on CentreType. A type not listed here leaves the list
         ' empty, and ValidateForm then blocks sending unless text is typed in.
         Select Case clsCentreDetails.CentreType
-            Case 4
+            Case TypeOfCentre.FamilyDayCare
                 cmbPaymentType.Items.Add("IDF Subsidy-FDC Top Up")
                 cmbPaymentType.Items.Add("IDF Subsidy-FDC Excursion")
                 cmbPaymentType.Items.Add("IDF Subsidy-FDC Pupil Free Day")
-            Case 0
+            Case TypeOfCentre.LongDayCare
                 cmbPaymentType.Items.Add("IDF Subsidy-Centre Based Care")
                 cmbPaymentType.Items.Add("IDF Subsidy-Pupil Free Day")
                 cmbPaymentType.Items.Add("IDF Subsidy-Immediate Support")
                 cmbPaymentType.Items.Add("ISS Regular Hrs")
                 cmbPaymentType.Items.Add("ISS Pupil Free Day Hrs")
-            Case 2
+            Case TypeOfCentre.Occasional
                 cmbPaymentType.Items.Add("IDF Subsidy-Centre Based Care")
                 cmbPaymentType.Items.Add("IDF Subsidy-Pupil Free Day")
                 cmbPaymentType.Items.Add("IDF Subsidy-Immediate Support")
                 cmbPaymentType.Items.Add("ISS Regular Hrs")
-            Case 1
+            Case TypeOfCentre.OSHC
                 cmbPaymentType.Items.Add("IDF Subsidy-Centre Based Care")
                 cmbPaymentType.Items.Add("IDF Subsidy-Pupil Free Day")
                 cmbPaymentType.Items.Add("IDF Subsidy-Immediate Support")

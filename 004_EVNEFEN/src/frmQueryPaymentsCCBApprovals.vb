@@ -1063,11 +1063,11 @@ Public Class frmQueryPaymentsCCBApprovals
                 ' approval IDs downloaded below.
                 FirstWeekFound = txtYearWeek.Text
                 Select Case clsCentreDetails.CentreType
-                    Case 0
+                    Case TypeOfCentre.LongDayCare
                         DownloadPayments(clsCentreDetails.ServiceCCBApprovalIDLDC, NewRecordsCounter, FirstWeekFound)
-                    Case 2
+                    Case TypeOfCentre.Occasional
                         DownloadPayments(clsCentreDetails.ServiceCCBApprovalIDOCC, NewRecordsCounter, FirstWeekFound)
-                    Case 1
+                    Case TypeOfCentre.OSHC
                         If clsCentreDetails.ServiceCCBApprovalIDBSC > "" Then DownloadPayments(clsCentreDetails.ServiceCCBApprovalIDBSC, NewRecordsCounter, FirstWeekFound)
                         If clsCentreDetails.ServiceCCBApprovalIDASC > "" Then DownloadPayments(clsCentreDetails.ServiceCCBApprovalIDASC, NewRecordsCounter, FirstWeekFound)
                         If clsCentreDetails.ServiceCCBApprovalIDVAC > "" Then DownloadPayments(clsCentreDetails.ServiceCCBApprovalIDVAC, NewRecordsCounter, FirstWeekFound)
@@ -1095,11 +1095,11 @@ Public Class frmQueryPaymentsCCBApprovals
                 End If
             Case "butRemitanceQuery"
                 Select Case clsCentreDetails.CentreType
-                    Case 0
+                    Case TypeOfCentre.LongDayCare
                         DownloadPaymentsRemitance(clsCentreDetails.ServiceCCBApprovalIDLDC, NewRecordsCounter)
-                    Case 2
+                    Case TypeOfCentre.Occasional
                         DownloadPaymentsRemitance(clsCentreDetails.ServiceCCBApprovalIDOCC, NewRecordsCounter)
-                    Case 1
+                    Case TypeOfCentre.OSHC
                         If clsCentreDetails.ServiceCCBApprovalIDBSC > "" Then DownloadPaymentsRemitance(clsCentreDetails.ServiceCCBApprovalIDBSC, NewRecordsCounter)
                         If clsCentreDetails.ServiceCCBApprovalIDASC > "" Then DownloadPaymentsRemitance(clsCentreDetails.ServiceCCBApprovalIDASC, NewRecordsCounter)
                         If clsCentreDetails.ServiceCCBApprovalIDVAC > "" Then DownloadPaymentsRemitance(clsCentreDetails.ServiceCCBApprovalIDVAC, NewRecordsCounter)

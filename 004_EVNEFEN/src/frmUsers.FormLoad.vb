@@ -56,20 +56,20 @@ Partial Public Class frmUsers
 
         ' Any other centre type shows no care-type buttons and keeps SelectedCCBApprovalID empty.
         Select Case clsCentreDetails.CentreType
-            Case 0
+            Case TypeOfCentre.LongDayCare
                 butTypeOfCare1.Visible = True
                 butTypeOfCare1.Text = "LDC"
                 lblDisplayTOC.Text = "LDC"
                 SelectedCCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDLDC
                 txtCCBApprovalID.Text = SelectedCCBApprovalID
-            Case 2
+            Case TypeOfCentre.Occasional
                 butTypeOfCare1.Visible = True
                 lblDisplayTOC.Text = "OCC"
                 butTypeOfCare1.Text = "OCC"
                 SelectedCCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDOCC
                 txtCCBApprovalID.Text = SelectedCCBApprovalID
 
-            Case 1
+            Case TypeOfCentre.OSHC
                 butTypeOfCare1.Visible = True
                 butTypeOfCare1.Text = "BSC"
                 ' VB compares Nothing as an empty string, so the button is enabled only when an
@@ -85,7 +85,7 @@ Partial Public Class frmUsers
                 butTypeOfCare3.Text = "VAC"
                 butTypeOfCare3.Enabled = If(clsCentreDetails.ServiceCCBApprovalIDVAC > "", True, False)
 
-            Case 3
+            Case TypeOfCentre.PreSchool
                 ' Removing the second tab shifts later pages down by one, so index-based tab
                 ' references differ for this centre type.
                 tabUsers.TabPages.RemoveAt(1)

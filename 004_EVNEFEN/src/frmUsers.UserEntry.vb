@@ -535,19 +535,19 @@ Partial Public Class frmUsers
     Private Sub butTypeOfCare1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butTypeOfCare1.Click
 
         Select Case clsCentreDetails.CentreType
-            Case 0
+            Case TypeOfCentre.LongDayCare
                 SelectedCCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDLDC
                 txtCCBApprovalID.Text = SelectedCCBApprovalID
                 lblDisplayTOC.Text = "LDC"
-            Case 2
+            Case TypeOfCentre.Occasional
                 SelectedCCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDOCC
                 txtCCBApprovalID.Text = SelectedCCBApprovalID
                 lblDisplayTOC.Text = "OCC"
-            Case 1
+            Case TypeOfCentre.OSHC
                 SelectedCCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDBSC
                 txtCCBApprovalID.Text = SelectedCCBApprovalID
                 lblDisplayTOC.Text = "BSC"
-            Case 3
+            Case TypeOfCentre.PreSchool
                 SelectedCCBApprovalID = clsCentreDetails.ServiceCCBApprovalIDPS
                 txtCCBApprovalID.Text = SelectedCCBApprovalID
                 lblDisplayTOC.Text = "PS"
