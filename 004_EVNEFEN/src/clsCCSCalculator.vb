@@ -951,7 +951,7 @@ Public Class clsCCSCalculator
                     MakeSql(strSQLBase, "CentreGuid", "'" & $"{clsCentreDetails.CentreGUID}" & "'")
                     MakeSql(strSQLBase, "YearWeek", "'" & strYearWeek & "'")
                     ' EntryType 17 entries are also what the Start Strong year-to-date sum counts.
-                    MakeSql(strSQLBase, "EntryType", CStr(17))
+                    MakeSql(strSQLBase, "EntryType", CStr(EntryTypes.StateFunding))
                     MakeSql(strSQLBase, "EntryGuid", "'" & QKFSClassificationscode & "'")
                     MakeSql(strSQLBase, "Amount", CStr(num))
                     MakeSql(strSQLBase, "Description", "'QLD Free Kindy'")
@@ -1013,7 +1013,7 @@ Public Class clsCCSCalculator
     Dim dblAnnualProgAmount3yo As Decimal = 0
     Dim dblAmountAllocated As Decimal = 0
 
-    Dim StartStrongCodeGuid = gblDBConnector.GetSQLValue("Select ClassificationsGuid From Classifications Where TypeID = " & CStr(24))
+    Dim StartStrongCodeGuid = gblDBConnector.GetSQLValue("Select ClassificationsGuid From Classifications Where TypeID = " & CStr(TypeOfClassification.StateFunding))
 
     Dim strStartStrongYear As String = "20" & Mid(strYearWeek, 1, 2)
 

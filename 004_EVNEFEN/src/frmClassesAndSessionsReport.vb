@@ -6,7 +6,7 @@ Public Class frmClassesAndSessionsReport
 
     Private Sub frmClassesAndSessionsReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only Classifications rows with TypeID 1 are listed, sorted by Name.
-        Dim dt As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & CStr(1) & " order by Name")
+        Dim dt As DataTable = gblDBConnector.GetDataTable("select * from Classifications where TypeID = " & CStr(TypeOfClassification.ClassType) & " order by Name")
 
         dt.TableName = "Class"
         dsReportDataSet.Tables.Add(dt)

@@ -57,7 +57,7 @@ Public Class frmExcursionsByChildCCS
         'and load into dropdown for data entry
         Dim SQLstring As String = "Select Sessions.Name as SessName,Classifications.Code as ClassName, Hours, Start,Finish,Cost, Sessions.SessionsGuid, Classifications.TypeOfCare from Sessions,Classifications " &
                                   " where Classifications.ClassificationsGUID = Sessions.ClassGUID and " &
-                                  "Classifications.TypeID = " & CStr(1) &
+                                  "Classifications.TypeID = " & CStr(TypeOfClassification.ClassType) &
                                   " and Sessions.Visible = -True " &
                                   "Order By Classifications.Name, Sessions.Name "
         Dim dt As DataTable = gblDBConnector.GetDataTable(SQLstring)
@@ -91,7 +91,7 @@ Public Class frmExcursionsByChildCCS
             ' use the same value, so they must change together.
             SQLstring = " Select * From AccountTransactions " &
                         " Where ChildGuid = '" & SelectedChildGuid.ToString & "' And YearWeek Between  '" & fromYW & "' " &
-                        " and '" & toYW & "' And EntryType = " & CStr(2) & " Order By TransDate "
+                        " and '" & toYW & "' And EntryType = " & CStr(EntryTypes.Fees) & " Order By TransDate "
             'Get All existing Bookings
             dsExcursions.Tables.Clear()
             Dim dtBookings As DataTable = gblDBConnector.GetDataTable(SQLstring)
@@ -114,7 +114,7 @@ Public Class frmExcursionsByChildCCS
             SQLstring = " Select Sessions.SessionsGuid as SessionGuid, Sessions.Name as SessName,Classifications.Code as ClassName, Classifications.TypeOfCare, " &
                          " Hours, Start, Finish, Cost " &
                          " From Sessions, Classifications  " &
-                         " Where Classifications.ClassificationsGuid = Sessions.ClassGuid and Classifications.TypeID = " & CStr(1) & " and Sessions.Visible = True " &
+                         " Where Classifications.ClassificationsGuid = Sessions.ClassGuid and Classifications.TypeID = " & CStr(TypeOfClassification.ClassType) & " and Sessions.Visible = True " &
                          " Order By Classifications.Name, Sessions.Name "
             Dim dtSessions As DataTable = gblDBConnector.GetDataTable(SQLstring)
             dtSessions.TableName = "SessionsTable"
@@ -129,7 +129,7 @@ Public Class frmExcursionsByChildCCS
             ' Next Add to data grid options from the excursions table the grid view 
             SQLstring = " Select ClassificationsGuid as ExcursionGuid, Name as ExcursionName, SubsidyValue as Cost, CCSEligible  " &
                         " From Classifications  " &
-                        " Where TypeID = " & CStr(11) & " Order By Name "
+                        " Where TypeID = " & CStr(TypeOfClassification.ExcursionType) & " Order By Name "
             Dim dtExcursions As DataTable = gblDBConnector.GetDataTable(SQLstring)
             dtExcursions.TableName = "ExcursionsTable"
             dsExcursions.Tables.Add(dtExcursions)
@@ -315,7 +315,7 @@ Public Class frmExcursionsByChildCCS
                         MakeSql(sqlstring, "YearWeek", "'" & SqlText(Row.Cells("YearWeek").Value) & "'", False, False)
                         MakeSql(sqlstring, "TransDate", "'" & (bookingFormReceivedOn.ToString("yyyy-MM-dd HH:mm")) & "'", False, False)
                         MakeSql(sqlstring, "EntryGuid", "'" & entrygUID.ToString & "'", False, False)
-						MakeSql(sqlstring, "EntryType", CStr(2), False, False)
+						MakeSql(sqlstring, "EntryType", CStr(EntryTypes.Fees), False, False)
                         MakeSql(sqlstring, "Amount", CStr(Row.Cells("Amount").Value), False, False)
 						MakeSql(sqlstring, "SessionTimeIN", SqlDate(Row.Cells("SessionTimeIN").Value), False, False)
                         MakeSql(sqlstring, "SessionTimeOut", SqlDate(Row.Cells("SessionTimeOut").Value), False, False)
@@ -364,7 +364,7 @@ Public Class frmExcursionsByChildCCS
                     MakeSql(sqlstring, "ModifiedOn", "'" & ((Today).ToString("yyyy-MM-dd HH:mm:ss")) & "'", True, True)
                     MakeSql(sqlstring, "ModifiedBy", "'" & SqlText(clsCentreDetails.KMLoginFullName) & "'", True, False)
                     MakeSql(sqlstring, "EntryGuid", "'" & entrygUID.ToString & "'", True, False)
-					MakeSql(sqlstring, "EntryType", CStr(2), True, False)
+					MakeSql(sqlstring, "EntryType", CStr(EntryTypes.Fees), True, False)
                     MakeSql(sqlstring, "Amount", CStr(Row.Cells("Amount").Value), True, False)
                     MakeSql(sqlstring, "SessionTimeIN", SqlDate(Row.Cells("SessionTimeIN").Value), True, False)
                     MakeSql(sqlstring, "SessionTimeOut", SqlDate(Row.Cells("SessionTimeOut").Value), True, False)
@@ -455,7 +455,7 @@ Public Class frmExcursionsByChildCCS
 
                     'Update BookingAllocation
                     Using da As MySqlDataAdapter = New MySqlDataAdapter(" Select AccountTransactionsGuid, BookingAllocation, BookingAllocationMax" &
-                                                        " From AccountTransactions  Where EntryType = " & CStr(2) & whereClause & " And   TransDate =  '" & BookingDate.ToString("yyyy-MM-dd") & "'" &
+                                                        " From AccountTransactions  Where EntryType = " & CStr(EntryTypes.Fees) & whereClause & " And   TransDate =  '" & BookingDate.ToString("yyyy-MM-dd") & "'" &
                                                         " Order By BookingFormReceivedOn ", cn)
                         'Prevent ConcurrencyViolation MSG Box From Being displayed
                         Using cb As New MySqlCommandBuilder(da)
@@ -495,7 +495,7 @@ Public Class frmExcursionsByChildCCS
                     Using da As MySqlDataAdapter = New MySqlDataAdapter(
                         " Select AccountTransactionsGuid, ExcursionAllocation, ExcursionAllocationMax " &
                         " From AccountTransactions " &
-                        " Where EntryType = " & CStr(2) & whereClause & " And   TransDate =  '" & BookingDate.ToString("yyyy-MM-dd") & "' And ExcursionGuid = '" & ExcursionGuid.ToString & "'" &
+                        " Where EntryType = " & CStr(EntryTypes.Fees) & whereClause & " And   TransDate =  '" & BookingDate.ToString("yyyy-MM-dd") & "' And ExcursionGuid = '" & ExcursionGuid.ToString & "'" &
                         " Order By ExcursionFormReceivedOn ", cn)
                         'Prevent ConcurrencyViolation MSG Box From Being displayed
                         Using cb As New MySqlCommandBuilder(da)
