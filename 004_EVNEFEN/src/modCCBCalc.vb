@@ -759,11 +759,7 @@ Module modCCBCalc
 
             Dim Sql As String = "Select * From Transactions Where ChildID = " & PassedIn_ChildID & " and TransDate = " & SqlDate(DailySessions(ThisSession)("SessionDate")) & " And " & byISS &
                 " And ServiceProviderSessionReference = @ServiceProviderSessionReference"
-            Dim TransTable As New DataTable
-            Using daTrans As New MySqlDataAdapter(Sql, gblConnectionString)
-                daTrans.SelectCommand.Parameters.AddWithValue("@ServiceProviderSessionReference", CumulativeServiceProviderSessionReference)
-                daTrans.Fill(TransTable)
-            End Using
+            Dim TransTable As DataTable = ParamSql.Table(Sql, "@ServiceProviderSessionReference", CumulativeServiceProviderSessionReference)
 
             If TransTable.Rows.Count > 0 Then
                 If TransTable.Rows.Count > 1 Then
