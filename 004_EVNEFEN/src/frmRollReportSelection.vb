@@ -26,13 +26,7 @@ Partial Public Class frmRollReportSelection
         ' Each choice disposes the previous option panel before building a new one. This keeps at
         ' most one panel in Panel1, owned by mCurrCtrl.
         If lbClassificationType.SelectedIndex <> mLastIndex Then
-            If mCurrCtrl IsNot Nothing Then
-                If Panel1.Controls.Contains(mCurrCtrl) Then
-                    Panel1.Controls.Remove(mCurrCtrl)
-                End If
-                mCurrCtrl.Dispose()
-                mCurrCtrl = Nothing
-            End If
+            RemoveCurrentPanel()
             ' Items are matched by exact text, which must equal the strings added in Load. Text
             ' with no match leaves Panel1 empty and mCurrCtrl Nothing, so Print and Export do
             ' nothing.
@@ -206,10 +200,7 @@ Partial Public Class frmRollReportSelection
             Next
             ' Builds the bookings panel in auto mode for the requested year and week, instead of
             ' through the selection handler.
-            If mCurrCtrl IsNot Nothing Then
-                Panel1.Controls.Remove(mCurrCtrl)
-                mCurrCtrl.Dispose()
-            End If
+            RemoveCurrentPanel()
             mCurrCtrl = New CtrlBookingsSelection(True, AutoYearWeek)
             Panel1.Controls.Add(mCurrCtrl)
             ' Lets pending layout and paint messages run before Load returns.
@@ -226,15 +217,22 @@ Partial Public Class frmRollReportSelection
                 End If
             Next
             ' Teachers roll opened in auto mode for the requested year and week.
-            If mCurrCtrl IsNot Nothing Then
-                Panel1.Controls.Remove(mCurrCtrl)
-                mCurrCtrl.Dispose()
-            End If
+            RemoveCurrentPanel()
             mCurrCtrl = New CtrlTeachersRollSelection("Teachers Roll", True, AutoYearWeek)
             Panel1.Controls.Add(mCurrCtrl)
             Application.DoEvents()
         End If
 
+    End Sub
+
+    Private Sub RemoveCurrentPanel()
+        If mCurrCtrl IsNot Nothing Then
+            If Panel1.Controls.Contains(mCurrCtrl) Then
+                Panel1.Controls.Remove(mCurrCtrl)
+            End If
+            mCurrCtrl.Dispose()
+            mCurrCtrl = Nothing
+        End If
     End Sub
 
     Private Sub butExcelExport_Click(sender As Object, e As EventArgs) Handles butExcelExport.Click
