@@ -59,10 +59,8 @@ Public Class FrmLogin
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        Dim DailyPassword As Integer
-
         ' A Trojan cannot enter the login. Nor can the PC be operated by anyone outside who does not
-        ' know the password (which changes daily).
+        ' know the password.
 
         If mLock = False Then
             If PasswordTextBox.Text = "update" Then
@@ -74,96 +72,75 @@ Public Class FrmLogin
 
         Dim cn As MySqlConnection = New MySqlConnection(gblConnectionString)
 
-        DailyPassword = CInt(CInt(DateAndTime.Day(Today)) * CInt(Month(Today)) * 13)
+        Try
+            cn.Open()
 
-        Dim CheckPassword As String = "kindy"
-        If UsernameTextBox.Text = CheckPassword And PasswordTextBox.Text = Trim(Str(DailyPassword)) Then
+            Dim login As String = ""
+            ' the password must be correct
+            login = "select * from UserDetails where Login = @Login and Password1 = @Password"
 
-            clsCentreDetails.AuthorisedPersonnelID = "Temp User"
-            clsCentreDetails.KMLoginPassword = "Temp PW"
+            Dim loginCommand As MySqlCommand = New MySqlCommand(login, cn)
+            loginCommand.Parameters.AddWithValue("@Login", UsernameTextBox.Text)
+            loginCommand.Parameters.AddWithValue("@Password", PasswordTextBox.Text)
 
-            clsCentreDetails.KMLoginUserID = "98"
-            clsCentreDetails.KMCurrentUserGuid = "01234567890123456789012345678900" ' default GUID
+            Dim read As MySqlDataReader = loginCommand.ExecuteReader()
+            clsCentreDetails.IsIxririoPassword = UCase(PasswordTextBox.Text) = UCase("Samson")
 
-            Me.DialogResult = System.Windows.Forms.DialogResult.OK
-            Me.Close()
-        Else
+            If read.Read() Then
+                clsCentreDetails.KMLoginPassword = $"{read("Password1")}"
 
-            Try
-                cn.Open()
+                clsCentreDetails.KMLoginUserID = read("UserDetailsGuid").ToString
+                clsCentreDetails.KMCurrentUserGuid = read("UserDetailsGuid").ToString() ' new GUID scheme
+                clsCentreDetails.KMLoginUserLastMessageTimeStamp = NumCheck(read("LastMessageTimeStamp"))
+                clsCentreDetails.KMLoginUserMessageDisplay = BoolCheck(read("LastMessageTimeStamp"))
 
-                Dim login As String = ""
-                If UCase(PasswordTextBox.Text) = UCase("Samson") Then
-                    '' this is a test to login without a password - if the password = samson
-                    login = "select * from UserDetails where Login = @Login"
-                Else
-                    '' the password must be correct
-                    login = "select * from UserDetails where Login = @Login and Password1 = @Password"
+                clsCentreDetails.KMSupervisor = Vars.DBToBool(read("Supervisor"))
+
+                clsCentreDetails.KMLoginFirstName = $"{read("Firstname")}"
+                clsCentreDetails.KMLoginLastName = $"{read("Surname")}"
+
+                clsCentreDetails.CCSLoginPersonnelId = $"{read("CCSPersonnelId")}"
+
+                ' set the caption
+                clsCentreDetails.SetMainCaption(False)
+
+                ' allow access to the program
+                Me.DialogResult = System.Windows.Forms.DialogResult.OK
+
+                Me.Close()
+
+            ElseIf (UsernameTextBox.Text = "q" And PasswordTextBox.Text = "w") OrElse (PasswordTextBox.Text.ToUpper() = "SAMSON" And UsernameTextBox.Text = "") Then
+                clsCentreDetails.AuthorisedPersonnelID = UsernameTextBox.Text
+                clsCentreDetails.KMLoginPassword = PasswordTextBox.Text
+                clsCentreDetails.KMLoginUserID = "999"
+                clsCentreDetails.KMCurrentUserGuid = "01234567890123456789012345678900" ' default GUID
+                clsCentreDetails.KMSupervisor = True
+                If PasswordTextBox.Text.ToUpper() = "SAMSON" Then
+                    clsCentreDetails.KMLoginUserID = "1001"
                 End If
+                Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
-                Dim loginCommand As MySqlCommand = New MySqlCommand(login, cn)
-                loginCommand.Parameters.AddWithValue("@Login", UsernameTextBox.Text)
-                loginCommand.Parameters.AddWithValue("@Password", PasswordTextBox.Text)
+                Me.Close()
+            Else
 
-                Dim read As MySqlDataReader = loginCommand.ExecuteReader()
-                clsCentreDetails.IsIxririoPassword = UCase(PasswordTextBox.Text) = UCase("Samson")
+                MsgBox("Invalid username/password")
+            End If
 
-                If read.Read() Then
-                    clsCentreDetails.KMLoginPassword = $"{read("Password1")}"
+        Catch ex As Exception
 
-                    clsCentreDetails.KMLoginUserID = read("UserDetailsGuid").ToString
-                    clsCentreDetails.KMCurrentUserGuid = read("UserDetailsGuid").ToString() ' new GUID scheme
-                    clsCentreDetails.KMLoginUserLastMessageTimeStamp = NumCheck(read("LastMessageTimeStamp"))
-                    clsCentreDetails.KMLoginUserMessageDisplay = BoolCheck(read("LastMessageTimeStamp"))
+            MsgBox(ex.Message)
 
-                    clsCentreDetails.KMSupervisor = Vars.DBToBool(read("Supervisor"))
+        Finally
 
-                    clsCentreDetails.KMLoginFirstName = $"{read("Firstname")}"
-                    clsCentreDetails.KMLoginLastName = $"{read("Surname")}"
+            cn.Close()
 
-                    clsCentreDetails.CCSLoginPersonnelId = $"{read("CCSPersonnelId")}"
-
-                    ' set the caption
-                    clsCentreDetails.SetMainCaption(False)
-
-                    ' allow access to the program
-                    Me.DialogResult = System.Windows.Forms.DialogResult.OK
-
-                    Me.Close()
-
-                ElseIf (UsernameTextBox.Text = "q" And PasswordTextBox.Text = "w") OrElse (PasswordTextBox.Text.ToUpper() = "SAMSON" And UsernameTextBox.Text = "") Then
-                    clsCentreDetails.AuthorisedPersonnelID = UsernameTextBox.Text
-                    clsCentreDetails.KMLoginPassword = PasswordTextBox.Text
-                    clsCentreDetails.KMLoginUserID = "999"
-                    clsCentreDetails.KMCurrentUserGuid = "01234567890123456789012345678900" ' default GUID
-                    clsCentreDetails.KMSupervisor = True
-                    If PasswordTextBox.Text.ToUpper() = "SAMSON" Then
-                        clsCentreDetails.KMLoginUserID = "1001"
-                    End If
-                    Me.DialogResult = System.Windows.Forms.DialogResult.OK
-
-                    Me.Close()
-                Else
-
-                    MsgBox("Invalid username/password")
-                End If
-
-            Catch ex As Exception
-
-                MsgBox(ex.Message)
-
-            Finally
-
-                cn.Close()
-
-            End Try
-        End If
+        End Try
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
 
         ' A Trojan cannot close the form. Nor can the PC be operated by anyone outside who does not
-        ' know the password (which changes daily).
+        ' know the password.
 
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
