@@ -164,7 +164,7 @@ Public Class clsSMSManager
                             dr2("Suburb") = clsCentreDetails.Suburb
                             dr2("Postcode") = clsCentreDetails.PostCode
                             dr2("LastLogin") = Today
-                            dr2("ConnectionString") = gblConnectionString
+                            dr2("ConnectionString") = New MySqlConnectionStringBuilder(gblConnectionString).GetConnectionString(False)
                             If KioskSettingsLoaded Then
                                 dr2("KioskUsername") = KioskUserName
                                 dr2("KioskPassword") = KioskPassword

@@ -103,9 +103,11 @@ Public Class JobsStartTests
         NewCentre("j02")
         Execute(gblConnectionString, "INSERT INTO UserDetails (UserDetailsGuid, Firstname, Surname, Login, Password1, Supervisor, Visible) VALUES (UUID(), 'Ben', 'Ng', 'ben', 'gum2', 0, 1), (UUID(), 'Vic', 'Ng', 'vic', '<master_password>', 0, 1)")
         Using modal As New ModalHandler(AddressOf KeepAndAnswerYes)
-            ' A wrong password is refused with a message.
+            ' A wrong password is refused with a message, the support word and the day's code too.
             LogIn("ann", "wattle2", DialogResult.None)
-            Assert.Single(Messages)
+            LogIn("ann", "Samson", DialogResult.None)
+            LogIn("kindy", CStr(Today.Day * Today.Month * 13), DialogResult.None)
+            Assert.Equal(3, Messages.Count)
             Messages.Clear()
             LogIn("ann", "wattle1")
             Using main = OpenMainWindow()
@@ -176,6 +178,10 @@ Public Class JobsStartTests
             End Using
         End Using
         Assert.True(CDate(gblDBConnector.GetSQLValue("Select CCSDeviceKeyExpiryOn From CentreDetails")) > Date.Today.AddDays(30))
+        ' The centre's row in the vendor's database names its database but keeps no password of it.
+        Dim uploaded As New MySql.Data.MySqlClient.MySqlConnectionStringBuilder(CStr(Scalar($"Select ConnectionString From CentreDetails Where CentreGuid = '{clsCentreDetails.CentreGUID}'", Server & ";Database=administration")))
+        Assert.Equal(Db, uploaded.Database)
+        Assert.Equal("", uploaded.Password)
         Assert.Contains(StandInServers.Kept("vendor:centres"), Function(c) CStr(c("Id")) = clsCentreDetails.CentreGUID AndAlso CStr(c("Name")) = "Wattle Kindy")
     End Sub
 
