@@ -181,7 +181,7 @@ Public Class CtrlWeeklyGroupSelection
             ClassSelected = "'0'"
         End If
 
-        WhereClause &= " ClassGuid in (" & ClassSelected & ")"
+        WhereClause &= " Classifications.ClassificationsGUID in (" & ClassSelected & ")"
 
         ' For now default always to listing by class --- was... if isOrderedByAge Then
 
@@ -195,8 +195,8 @@ Public Class CtrlWeeklyGroupSelection
         Dim SQL As String = String.Format(" SELECT    concat_ws(' ',Surname, Firstname) AS ChildsFullName, Children.ChildrenGuid, Classifications.Name as ClassName, AccountTransactions.YearWeek," &
                                 " AccountTransactions.TransDate, AccountTransactions.EntryType, AccountTransactions.Absent, Children.DOB as ChildDOB   " & vbCrLf &
                                 "                                  FROM     (Children INNER JOIN Classifications ON Children.ChildGroupGuid = Classifications.ClassificationsGUID) INNER JOIN AccountTransactions ON Children.ChildrenGUID = AccountTransactions.ChildGUID" & vbCrLf &
-                                "                                  WHERE  (((AccountTransactions.YearWeek)='{0}') AND ((AccountTransactions.EntryType)=2))" & vbCrLf &
-                                "                                  ORDER BY Classifications.Name, Children.Surname, Children.FirstName, Children.ChildrenGuid, AccountTransactions.TransDate ", SelectedWeek)
+                                "                                  WHERE  (((AccountTransactions.YearWeek)='{0}') AND ((AccountTransactions.EntryType)=2)) AND {1}" & vbCrLf &
+                                "                                  ORDER BY Classifications.Name, Children.Surname, Children.FirstName, Children.ChildrenGuid, AccountTransactions.TransDate ", SelectedWeek, WhereClause)
 
         Dim Source As DataTable = gblDBConnector.GetDataTable(SQL)
 

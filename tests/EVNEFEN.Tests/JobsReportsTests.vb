@@ -430,6 +430,33 @@ Public Class JobsReportsTests
         Assert.DoesNotContain("Bus", text)
     End Sub
 
+    ' The groups roll of the week, with the Possums picked: Mia, in the Possums, and not Leo, in
+    ' the Wombats.
+    <Fact>
+    Public Sub J38_TheGroupsRollListsOnlyTheChildrenOfTheGroupPicked()
+        NewCentre("groups")
+        AddLeo()
+        Dim possums = Guid.NewGuid().ToString(), wombats = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Name, Visible) VALUES ('{possums}', {CInt(TypeOfClassification.ChildGroups)}, 'Possums', 1), ('{wombats}', {CInt(TypeOfClassification.ChildGroups)}, 'Wombats', 1)",
+                $"UPDATE Children SET ChildGroupGuid = If(ChildrenGuid = '{ChildGuid}', '{possums}', '{wombats}')")
+        Dim text As String = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmReportsViewer Then text = Exported(CType(CType(f, frmReportsViewer).CrystalReportViewer1.ReportSource, ReportDocument)) Else Messages.Add(MessageText(f))
+                                            f.Close()
+                                        End Sub),
+              form As New frmRollReportSelection(False, "", "")
+            form.Show()
+            form.lbClassificationType.SelectedItem = "Groups - Roll"
+            Dim selection = form.Panel1.Controls.OfType(Of CtrlWeeklyGroupSelection)().Single()
+            selection.txtWeekNo.Text = Week
+            selection.lbClasses.SetSelected(0, True)
+            form.btnPrint.PerformClick()
+        End Using
+        Assert.Empty(Messages)
+        Assert.Contains("Cooper Mia", text)
+        Assert.DoesNotContain("Cooper Leo", text)
+    End Sub
+
     <Fact>
     Public Sub J42_AttendanceByDayAndHourCountsTheChildrenInEachHalfHour()
         NewCentre("j42")
