@@ -1314,13 +1314,10 @@ Public Class StatementMaker
         End If
 
 
-        'Close the crystal report.
+        ' The Using block above has closed the crystal report.
         If ExportOption = "ToPDF" Then
             ' leave the report printing
         ElseIf ExportOption = "ToEmail" Then
-            Rpt.Close()
-            'These cause a crash.. May be a crystal bug but not fatal
-            Rpt.Dispose()
             If EmailErrorsFlag Then
                 MsgBox("There were errors sending emails please check the message column", MsgBoxStyle.OkOnly, "Email errors")
             End If
