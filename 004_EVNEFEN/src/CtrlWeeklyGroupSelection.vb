@@ -412,7 +412,7 @@ Public Class CtrlWeeklyGroupSelection
             ClassSelected = "'0'"
         End If
 
-        WhereClause &= " ClassGuid in (" & ClassSelected & ")"
+        WhereClause &= " Children.ChildGroupGuid in (" & ClassSelected & ")"
 
         Dim ChildLastGUID As String = System.Guid.Empty.ToString
         Dim ClassLastName As String = "New"

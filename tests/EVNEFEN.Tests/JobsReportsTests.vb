@@ -430,8 +430,8 @@ Public Class JobsReportsTests
         Assert.DoesNotContain("Bus", text)
     End Sub
 
-    ' The groups roll of the week, with the Possums picked: Mia, in the Possums, and not Leo, in
-    ' the Wombats.
+    ' The groups roll of the week and its check list, with the Possums picked: Mia, in the Possums,
+    ' and not Leo, in the Wombats.
     <Fact>
     Public Sub J38_TheGroupsRollListsOnlyTheChildrenOfTheGroupPicked()
         NewCentre("groups")
@@ -450,6 +450,13 @@ Public Class JobsReportsTests
             Dim selection = form.Panel1.Controls.OfType(Of CtrlWeeklyGroupSelection)().Single()
             selection.txtWeekNo.Text = Week
             selection.lbClasses.SetSelected(0, True)
+            form.btnPrint.PerformClick()
+            Assert.Contains("Cooper Mia", text)
+            Assert.DoesNotContain("Cooper Leo", text)
+            ' The check list of the same week, by the classes of their sessions.
+            selection.chkCheckListOnly.Checked = True
+            selection.txtWeekNo2.Text = Week
+            text = Nothing
             form.btnPrint.PerformClick()
         End Using
         Assert.Empty(Messages)
