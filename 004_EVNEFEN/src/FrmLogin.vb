@@ -75,9 +75,8 @@ Public Class FrmLogin
         Try
             cn.Open()
 
-            Dim login As String = ""
             ' the password must be correct
-            login = "select * from UserDetails where Login = @Login and Password1 = @Password"
+            Dim login As String = "select * from UserDetails where Login = @Login and Password1 = @Password"
 
             Dim loginCommand As MySqlCommand = New MySqlCommand(login, cn)
             loginCommand.Parameters.AddWithValue("@Login", UsernameTextBox.Text)
