@@ -181,7 +181,7 @@ Public Class CtrlWeeklyGroupSelection
             ClassSelected = "'0'"
         End If
 
-        WhereClause &= " Classifications.ClassificationsGUID in (" & ClassSelected & ")"
+        WhereClause &= " Children.ChildGroupGuid in (" & ClassSelected & ")"
 
         ' For now default always to listing by class --- was... if isOrderedByAge Then
 
