@@ -178,8 +178,11 @@ Public Class JobsStartTests
             End Using
         End Using
         Assert.True(CDate(gblDBConnector.GetSQLValue("Select CCSDeviceKeyExpiryOn From CentreDetails")) > Date.Today.AddDays(30))
-        ' The centre's row in the vendor's database names its database but keeps no password of it.
-        Dim uploaded As New MySql.Data.MySqlClient.MySqlConnectionStringBuilder(CStr(Scalar($"Select ConnectionString From CentreDetails Where CentreGuid = '{clsCentreDetails.CentreGUID}'", Server & ";Database=administration")))
+        ' The centre's row in the vendor's database, written once the start's kiosk call has
+        ' answered, names its database but keeps no password of it.
+        Dim row = Function() CStr(Scalar($"Select ConnectionString From CentreDetails Where CentreGuid = '{clsCentreDetails.CentreGUID}'", Server & ";Database=administration"))
+        WaitFor(Function() row() <> "", "the centre's row on the vendor's server")
+        Dim uploaded As New MySql.Data.MySqlClient.MySqlConnectionStringBuilder(row())
         Assert.Equal(Db, uploaded.Database)
         Assert.Equal("", uploaded.Password)
         Assert.Contains(StandInServers.Kept("vendor:centres"), Function(c) CStr(c("Id")) = clsCentreDetails.CentreGUID AndAlso CStr(c("Name")) = "Wattle Kindy")
