@@ -24,8 +24,12 @@ Public Class frmStaffQualifications
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim tblServices As DataTable = ds.Tables("Classifications")
-        ' selectedRow is kept, so clicking Save again after a failed name check reuses this row
-        ' rather than adding another.
+        ' Names of 4 or more characters pass; "abc" is rejected.
+        If Len(txtStaffOption.Text) < 4 Then
+            MsgBox("Please enter a valid name greater than 4 characters")
+            Exit Sub
+        End If
+        ' The new row joins the table only after the name check passes.
         If selectedRow Is Nothing Then
             selectedRow = tblServices.NewRow
             selectedRow("ClassificationsGuid") = Guid.NewGuid.ToString
@@ -34,11 +38,6 @@ Public Class frmStaffQualifications
             tblServices.Rows.Add(selectedRow)
         End If
 
-        ' Names of 4 or more characters pass; "abc" is rejected.
-        If Len(txtStaffOption.Text) < 4 Then
-            MsgBox("Please enter a valid name greater than 4 characters")
-            Exit Sub
-        End If
         selectedRow("Code") = txtShortCode.Text
         selectedRow("Name") = txtStaffOption.Text
         selectedRow("TypeID") = TypeOfClassification.EmployeeQualifications

@@ -25,8 +25,12 @@ Public Class frmStateFundingCodes
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Dim tblServices As DataTable = ds.Tables("Classifications")
-        ' selectedRow is kept, so clicking Save again after a failed name check reuses this row
-        ' rather than adding another.
+        ' Names of 3 or more characters pass; "ab" is rejected.
+        If Len(txtDescription.Text) < 3 Then
+            MsgBox("Please enter a valid name greater than 3 characters")
+            Exit Sub
+        End If
+        ' The new row joins the table only after the name check passes.
         If selectedRow Is Nothing Then
             selectedRow = tblServices.NewRow
             selectedRow("ClassificationsGuid") = Guid.NewGuid.ToString
@@ -35,11 +39,6 @@ Public Class frmStateFundingCodes
             tblServices.Rows.Add(selectedRow)
         End If
 
-        ' Names of 3 or more characters pass; "ab" is rejected.
-        If Len(txtDescription.Text) < 3 Then
-            MsgBox("Please enter a valid name greater than 3 characters")
-            Exit Sub
-        End If
         selectedRow("Code") = txtShortCode.Text
         selectedRow("Name") = txtDescription.Text
         ' TypeID tells these rows apart from other kinds in the shared Classifications table.

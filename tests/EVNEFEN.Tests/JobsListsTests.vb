@@ -142,6 +142,30 @@ Public Class JobsListsTests
     End Sub
 
     <Fact>
+    Public Sub J06_ANameRefusedOnACodeFormLeavesNoBlankCodeToBeSavedLater()
+        NewCentre("refusedname")
+        Dim ds As New DataSet()
+        ds.Tables.Add(gblDBConnector.GetDataTable("Select * from Classifications where TypeID = 25 and Visible = true order by Name"))
+        ds.Tables(0).TableName = "Classifications"
+        ' Too short a name on each form, refused; the dialogs are then closed.
+        Using quals As New frmStaffQualifications(ds), funding As New frmStateFundingCodes(ds), modal As New ModalHandler(Sub(f) f.Close())
+            quals.Show()
+            quals.txtStaffOption.Text = "RN"
+            quals.btnSave.PerformClick()
+            funding.Show()
+            funding.txtDescription.Text = "K"
+            funding.btnSave.PerformClick()
+        End Using
+        ' The next code added on the same list.
+        Using form As New frmStaffQualifications(ds)
+            form.Show()
+            form.txtStaffOption.Text = "Diploma"
+            form.btnSave.PerformClick()
+        End Using
+        Assert.Equal(0L, Scalar("Select Count(*) From Classifications Where Name Is Null"))
+    End Sub
+
+    <Fact>
     Public Sub J07_TheClassListShowsTheSessionsOfTheClassAndDeletingAClassHidesItsSessions()
         Dim babies = Guid.NewGuid().ToString(), toddlers = Guid.NewGuid().ToString(), full = Guid.NewGuid().ToString()
         NewCentre("classes", $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Code, Name, Visible) VALUES ('{babies}', 1, 'BAB', 'Babies', 1), ('{toddlers}', 1, 'TOD', 'Toddlers', 1), (UUID(), 2, 'NONE', 'No religion', 1)",
