@@ -43,11 +43,11 @@ Public Class frmClassificationCodes
                     End If
                 Case "Bonds"
                     If MsgBox("Would you Like to Create Sample Codes for " & CStr(lbClassificationType.SelectedItem), MsgBoxStyle.YesNo, "Sample Codes") = MsgBoxResult.Yes Then
-                        CheckClassificationDefaults(TypeOfClassification.BondRefundType)
+                        CheckClassificationDefaults(TypeOfClassification.BondType)
                     End If
                 Case "Bond Refunds"
                     If MsgBox("Would you Like to Create Sample Codes for " & CStr(lbClassificationType.SelectedItem), MsgBoxStyle.YesNo, "Sample Codes") = MsgBoxResult.Yes Then
-                        CheckClassificationDefaults(TypeOfClassification.BondType)
+                        CheckClassificationDefaults(TypeOfClassification.BondRefundType)
                     End If
                 Case "Employee Departments"
                 Case "Employee Qualifications"
