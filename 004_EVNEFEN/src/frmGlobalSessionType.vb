@@ -27,6 +27,7 @@ Public Class frmGlobalSessionType
         Else
             lblTypeOfCare.Visible = False
             cmbTypeOfCare.Visible = False
+            cmbTypeOfCare.Items.AddRange(New Object() {"LDC", "FDC", "OCC", "PSC"})
             cmbTypeOfCare.SelectedIndex = 0
         End If
         loadComplete = True
