@@ -168,7 +168,7 @@ Public Class ctrlWeeklyBySchoolSelection
         'The user may click print with out a list of classes. Prevent sql errors
         If QueryClasses = "" Then
             MsgBox("No Selected School", , "No School have been selected")
-            QueryClasses = ""
+            QueryClasses = "'0'"
         End If
 
         QueryStr &= " SchoolGuid in (" & QueryClasses & ")"
@@ -544,7 +544,7 @@ Public Class ctrlWeeklyBySchoolSelection
         'The user may click print with out a list of classes. Prevent sql errors
         If QueryClasses = "" Then
             MsgBox("No Selected School", , "No School have been selected")
-            QueryClasses = ""
+            QueryClasses = "'0'"
         End If
 
         QueryStr &= " SchoolGuid in (" & QueryClasses & ")"
@@ -866,7 +866,7 @@ Public Class ctrlWeeklyBySchoolSelection
         'The user may click print with out a list of classes. Prevent sql errors
         If QueryClasses = "" Then
             MsgBox("No Selected School", , "No School have been selected")
-            QueryClasses = ""
+            QueryClasses = "'0'"
         End If
 
         QueryStr &= " SchoolGuid in (" & QueryClasses & ")"

@@ -464,6 +464,34 @@ Public Class JobsReportsTests
         Assert.DoesNotContain("Cooper Leo", text)
     End Sub
 
+    ' The weekly roll by school and its check list printed with no school picked: each says so and
+    ' shows its roll, empty.
+    <Fact>
+    Public Sub J38_TheWeeklyRollBySchoolWithNoSchoolPickedSaysSoAndShowsAnEmptyRoll()
+        NewCentre("noschool")
+        Execute(gblConnectionString, $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Name, Visible) VALUES (UUID(), {CInt(TypeOfClassification.SchoolsType)}, 'Gum Primary', 1)",
+                $"UPDATE Children SET SchoolGuid = (Select ClassificationsGuid From Classifications Where Name = 'Gum Primary')")
+        Dim rolls As New List(Of String)
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmReportsViewer Then rolls.Add(Exported(CType(CType(f, frmReportsViewer).CrystalReportViewer1.ReportSource, ReportDocument))) Else Messages.Add(MessageText(f))
+                                            f.Close()
+                                        End Sub),
+              form As New frmRollReportSelection(False, "", "")
+            form.Show()
+            form.lbClassificationType.SelectedItem = "Roll - Weekly by School"
+            Dim selection = form.Panel1.Controls.OfType(Of ctrlWeeklyBySchoolSelection)().Single()
+            selection.txtWeekNo.Text = Week
+            selection.lbClasses.ClearSelected()
+            form.btnPrint.PerformClick()
+            selection.chkCheckListOnly.Checked = True
+            selection.txtWeekNo2.Text = Week
+            form.btnPrint.PerformClick()
+        End Using
+        Assert.Equal({"No Selected School", "No Selected School"}, Messages)
+        Assert.Equal(2, rolls.Count)
+        Assert.All(rolls, Sub(roll) Assert.DoesNotContain("Mia", roll))
+    End Sub
+
     <Fact>
     Public Sub J42_AttendanceByDayAndHourCountsTheChildrenInEachHalfHour()
         NewCentre("j42")
