@@ -109,9 +109,11 @@ Public Class frmFamilyListingByClass
                 ' With zero rows the loop is skipped and an empty report is still shown.
                 For i As Long = 0 To .Count - 1
                     ' The first matching approval ID wins, in the order ASC, BSC, LDC, PS, VAC. If
-                    ' none match, EnrolmentTOC is left as filled.
+                    ' none match, or the row has no approval ID, EnrolmentTOC is left as filled. An
+                    ' empty ID would equal every approval ID the centre has not set.
                     ServiceCCBID = .Rows(i)("CCBApprovalID").ToString
-                    If ServiceCCBID = clsCentreDetails.ServiceCCBApprovalIDASC Then
+                    If ServiceCCBID = "" Then
+                    ElseIf ServiceCCBID = clsCentreDetails.ServiceCCBApprovalIDASC Then
                         .Rows(i).Item("EnrolmentTOC") = "ASC"
                     ElseIf ServiceCCBID = clsCentreDetails.ServiceCCBApprovalIDBSC Then
                         .Rows(i).Item("EnrolmentTOC") = "BSC"

@@ -372,6 +372,27 @@ Public Class JobsReportsTests
         End Using
     End Sub
 
+    ' The family details of the Koalas that week: Mia, in long day care, with no approval ID to
+    ' give her a type of care, is not labelled after school care.
+    <Fact>
+    Public Sub J40_TheFamilyDetailsByClassLabelNoChildWithACareTypeItHasNoApprovalFor()
+        NewCentre("byclass")
+        Dim text As String = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmReportsViewer Then text = Exported(CType(CType(f, frmReportsViewer).CrystalReportViewer1.ReportSource, ReportDocument)) Else Messages.Add(MessageText(f))
+                                            f.Close()
+                                        End Sub),
+              form As New frmFamilyListingByClass()
+            form.Show()
+            form.txtWeekNo.Text = Week
+            form.lbClasses.SetSelected(0, True)
+            form.btnPrintSelected.PerformClick()
+        End Using
+        Assert.Empty(Messages)
+        Assert.Contains("| Cooper | Mia |", text)
+        Assert.DoesNotContain("| ASC |", text)
+    End Sub
+
     ' The Koalas (2 places a day) in week 2610: Mia on Monday and Wednesday, Leo away on Tuesday;
     ' his Thursday, not yet charged, does not count.
     <Fact>
