@@ -50,7 +50,7 @@ Public Class frmAttendancesByHour
 
 
         Dim dt As New DataTable
-        dt = gblDBConnector.GetDataTable("SELECT DatePart(DateInterval.Hour, " & TimeNow & ") + IF(DatePart(DateInterval.Minute, " & TimeNow & " ) > 30, 30, 00)  as xx FROM AccountTransactions")
+        dt = ParamSql.Table("SELECT HOUR(@TimeNow) + IF(MINUTE(@TimeNow) > 30, 30, 00)  as xx FROM AccountTransactions", "@TimeNow", TimeNow)
     End Sub
 
     ''' <summary>
