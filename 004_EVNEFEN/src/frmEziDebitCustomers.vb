@@ -77,7 +77,7 @@ Public Class frmEziDebitCustomers
                 rowsToDelete.AddRange(g.Where(Function(r) String.Format("{0}", r("GatewayType")) <> gatewayTypeFilter))
             Else
                 ' Otherwise the first row is kept with its gateway columns blanked, so another
-                ' gateway's status is not shown as this one's.
+                ' gateway's status is not shown as this one's, nor its payment token sent to it.
                 Dim row = g.FirstOrDefault
                 row("KMStatus") = DBNull.Value
                 row("GatewayStatus") = DBNull.Value
@@ -85,6 +85,7 @@ Public Class frmEziDebitCustomers
                 row("GatewayCustomerId") = DBNull.Value
                 row("GatewayGeneralReference") = DBNull.Value
                 row("GatewayType") = DBNull.Value
+                row("PaymentMethodToken") = DBNull.Value
 
                 rowsToDelete.AddRange(g.Skip(1))
             End If

@@ -455,6 +455,23 @@ Public Class JobsAccountsTests
         Assert.Equal({" - Smith, Bella: $ 60.00", " - Smith, Tom: $ 40.00"}, asked.OrderBy(Function(s) s))
     End Sub
 
+    ' The Smiths paid by EziDebit before the centre moved to EzyPay: their new bank account becomes
+    ' their EzyPay method, and the EziDebit token is not sent to EzyPay as the method it replaces.
+    <Fact>
+    Public Sub J35_AFamilyKnownOnlyToAnotherGatewayHasItsNewAccountLinkedAsItsMethod()
+        NewCentre("moved")
+        Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'", $"UPDATE Families SET EziDebit = 1 WHERE FamilyGuid = '{FamilyGuid}'",
+                $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', 'm-{Guid.NewGuid():N}')",
+                $"INSERT INTO FamilyPaymentGateway (FamilyPaymentGatewayGuid, FamilyGuid, GatewayType, CustomerId, PaymentMethod) VALUES (UUID(), '{FamilyGuid}', 'ezidebit', 'E-1', 'ezidebit-token')")
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        RegisterGateways()
+        UploadTheSmithsBankAccount()
+        Assert.Empty(Messages)
+        Dim customer = StandInServers.Kept("ezypay:/v2/billing/customers").Single(Function(c) CStr(c("referenceCode")) = FamilyGuid)
+        Dim token = CStr(gblDBConnector.GetSQLValue($"Select PaymentMethod From FamilyPaymentGateway Where FamilyGuid = '{FamilyGuid}' And GatewayType = 'ezypay'"))
+        Assert.Equal(token, CStr(customer("paymentmethods")?("paymentMethodToken")))
+    End Sub
+
     <Fact>
     Public Sub J24_APaidEziDebitPaymentOfTheChosenUploadDayIsSetBackToPending()
         NewCentre("j24")
