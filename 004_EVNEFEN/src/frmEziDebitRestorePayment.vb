@@ -213,7 +213,9 @@ Public Class frmEziDebitRestorePayment
     End Sub
 
     Private Sub RestorePayment()
-        Dim drPayment As DataRowView = grdPayments.GetRow.DataRow
+        ' This runs on a worker through Task.Run, so the grids are reached through the form's Invoke.
+        Dim drPayment As DataRowView = Nothing
+        Me.Invoke(New MethodInvoker(Sub() drPayment = grdPayments.GetRow.DataRow))
         Dim paymentReference = $"{drPayment("EziPaymentReference")}"
         Dim payment = mPayments.FirstOrDefault(Function(p) p.ReferenceCode = paymentReference)
         Dim totalAmountPerChild = DecCheck(dtChildren.Compute("SUM(Amount)", Nothing))
@@ -336,8 +338,10 @@ Public Class frmEziDebitRestorePayment
 
                     ' Removing the row from the list stops the same payment from being restored
                     ' twice.
-                    drPayment.Delete()
-                    grdPayments.Refresh()
+                    Me.Invoke(New MethodInvoker(Sub()
+                                            drPayment.Delete()
+                                            grdPayments.Refresh()
+                                        End Sub))
                 End Using
             End Using
         End Using

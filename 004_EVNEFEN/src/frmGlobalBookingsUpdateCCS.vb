@@ -139,8 +139,15 @@ Public Class frmGlobalBookingsUpdateCCS
 
     Private Sub GenerateBookingsFromTemplate()
         Dim bmrManager As New BookingManager
-        Dim fromYearWeek = txtFromWeek.Text.Trim
-        Dim toYearWeek = txtToWeek.Text.Trim
+        ' This runs on a worker through Task.Run, so the boxes and the grid are reached through the
+        ' form's Invoke.
+        Dim fromYearWeek As String = Nothing, toYearWeek As String = Nothing
+        Dim selectedItems As Janus.Windows.GridEX.GridEXSelectedItem() = Nothing
+        Me.Invoke(New MethodInvoker(Sub()
+                                fromYearWeek = txtFromWeek.Text.Trim
+                                toYearWeek = txtToWeek.Text.Trim
+                                selectedItems = grdChildren.SelectedItems.Cast(Of Janus.Windows.GridEX.GridEXSelectedItem).ToArray()
+                            End Sub))
 
         ' Validate year weeks
         If Not clsYearWeekDates.ValidateYearWeek({fromYearWeek, toYearWeek}) Then
@@ -158,7 +165,7 @@ Public Class frmGlobalBookingsUpdateCCS
         Loop While yearWeek <= toYearWeek
 
         ' Generate Bookings
-        For Each selChild As Janus.Windows.GridEX.GridEXSelectedItem In grdChildren.SelectedItems
+        For Each selChild As Janus.Windows.GridEX.GridEXSelectedItem In selectedItems
             If selChild.RowType = Janus.Windows.GridEX.RowType.Record Then
                 Dim objgrdRow = CType(selChild.GetRow.DataRow, DataRowView)
                 Dim ChildGuid = $"{objgrdRow("ChildGuid")}"
@@ -171,7 +178,7 @@ Public Class frmGlobalBookingsUpdateCCS
                 bmrManager.GenerateBookingsFromTemplate(ChildGuid, yearWeeks.ToArray)
 
                 ' Update the grid
-                objgrdRow("Comments") = "Updated"
+                Me.Invoke(New MethodInvoker(Sub() objgrdRow("Comments") = "Updated"))
             End If
         Next
     End Sub

@@ -458,7 +458,8 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
 
     Public Function BuildSessionReportListFromTransactions() As IList(Of SessionReport)
 
-        grdTransactions.UpdateData()
+        ' CheckAttendances calls this on a worker, so the grid is reached through the form's Invoke.
+        Me.Invoke(New MethodInvoker(Sub() grdTransactions.UpdateData()))
         Dim dataTable As DataTable = dsAttendances.Tables(TRANSACTIONS_TABLE)
 
         Return mSessionAttendances.BuildSessionReportListFromTransactions(dataTable.AsEnumerable())
@@ -779,7 +780,9 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
         ' Step #3: Gets session reports already informed to CCS for the selected yearWeek.
         UpdateProcessingStatus("Loading session reports from CCS.")
 
-        Dim previousCheckpointSessionReports As IList(Of SessionReport) = Await DownloadCurrentSessionsReportForYearWeek(txtYearWeek.Text)
+        Dim weekText As String = Nothing
+        Me.Invoke(New MethodInvoker(Sub() weekText = txtYearWeek.Text))
+        Dim previousCheckpointSessionReports As IList(Of SessionReport) = Await DownloadCurrentSessionsReportForYearWeek(weekText)
 
         ' Step #4: Generates the delta between local saved sessions and the informed sessions, and returns a list of sessions ready to be sent to CCS.
         UpdateProcessingStatus("Generating session report delta.")

@@ -93,10 +93,12 @@ Public Class frmUploadAttendancesProgressDialog
                 newStatusMessage = String.Join(" | ", subResp.Errors.Select(Function(e) e.Message))
             End If
 
-            For Each row As DataRow In matchedRows
-                row("UploadStatusCode") = newStatus
-                row("UploadStatus") = newStatusMessage
-            Next
+            Me.Invoke(New MethodInvoker(Sub()
+                                    For Each row As DataRow In matchedRows
+                                        row("UploadStatusCode") = newStatus
+                                        row("UploadStatus") = newStatusMessage
+                                    Next
+                                End Sub))
         Next
 
         Me.Invoke(New MethodInvoker(Sub() grdAttendances.Refresh()))
@@ -166,8 +168,8 @@ Public Class frmUploadAttendancesProgressDialog
 
     ''' <summary>
     ''' Runs on a thread-pool thread via Task.Run, and the code after each Await does not return to
-    ''' the UI thread. All control access must therefore go through uiDispatcher. Exceptions are
-    ''' caught here because nothing observes this Async Sub.
+    ''' the UI thread. All control access, and every change to the grid's table, must therefore go
+    ''' through the form's Invoke. Exceptions are caught here because nothing observes this Async Sub.
     ''' </summary>
     Private Async Sub StartUpload()
         Dim currentReportIndex As Integer
@@ -215,15 +217,15 @@ Public Class frmUploadAttendancesProgressDialog
 
     Private Async Function SubmitReports(sessionReports As IEnumerable(Of SessionReport)) As Task
         ' Update the dtAttendances uploading status
-        For Each sreport In sessionReports
-            Dim matchedRows = dtAttendances.Select($"EnrolmentId = '{sreport.EnrolmentId}'")
-
-            For Each row As DataRow In matchedRows
-                row("UploadStatusCode") = UPLOAD_STATUS_UPLOADING
-                row("UploadStatus") = "Uploading..."
-            Next
-        Next
         Me.Invoke(New MethodInvoker(Sub()
+                                For Each sreport In sessionReports
+                                    Dim matchedRows = dtAttendances.Select($"EnrolmentId = '{sreport.EnrolmentId}'")
+
+                                    For Each row As DataRow In matchedRows
+                                        row("UploadStatusCode") = UPLOAD_STATUS_UPLOADING
+                                        row("UploadStatus") = "Uploading..."
+                                    Next
+                                Next
                                 grdAttendances.Refresh()
                             End Sub))
 
@@ -240,10 +242,12 @@ Public Class frmUploadAttendancesProgressDialog
             For Each sreport In sessionReports
                 Dim matchedRows = dtAttendances.Select($"EnrolmentId = '{sreport.EnrolmentId}'")
 
-                For Each row As DataRow In matchedRows
-                    row("UploadStatusCode") = UPLOAD_STATUS_FAIL
-                    row("UploadStatus") = ex.Message
-                Next
+                Me.Invoke(New MethodInvoker(Sub()
+                                        For Each row As DataRow In matchedRows
+                                            row("UploadStatusCode") = UPLOAD_STATUS_FAIL
+                                            row("UploadStatus") = ex.Message
+                                        Next
+                                    End Sub))
             Next
         End Try
     End Function
