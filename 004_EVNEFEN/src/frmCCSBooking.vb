@@ -429,6 +429,8 @@ Public Class frmCCSBooking
                 grdSummary.SelectedItems.Clear()
                 ' Restores the selection by position within the page, not by week. After paging,
                 ' the same slot is selected.
+                ' Another page holds another week in that slot, which SelectionChanged must load.
+                If no <> Currpage Then mCurrSelectedSummaryIndex = -1
                 grdSummary.SelectedItems.Add(position)
 
                 ' The page is committed only after the load succeeded.

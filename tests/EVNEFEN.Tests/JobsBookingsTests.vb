@@ -105,6 +105,24 @@ Public Class JobsBookingsTests
         End Using
     End Sub
 
+    ' The next page of the summary keeps the same row picked, and the week grid follows it to the
+    ' week that row now holds.
+    <Fact>
+    Public Sub J15_TheNextPageOfWeeksShowsTheWeekOfThePickedRow()
+        NewCentre("j15page")
+        BookMondayAndWednesday()
+        gblChildGuid = Guid.Parse(ChildGuid)
+        Using modal = CloseAndKeep(), form As New frmCCSBooking()
+            form.Show()
+            form.grdSummary.MoveToRowIndex(IndexOf(form.grdSummary, "YearWeek", Week))
+            Assert.Equal(2, form.grdBooking.RowCount)
+            form.Button2.PerformClick()
+            Dim picked = CStr(form.grdSummary.SelectedItems(0).GetRow().DataRow("YearWeek"))
+            Assert.Equal({"2623", "Week No 2623", "0"}, {picked, form.grdBooking.RootTable.Caption, $"{form.grdBooking.RowCount}"})
+            form.Close()
+        End Using
+    End Sub
+
     ' Monday and Wednesday booked through the program's template booking (BookingManager).
     Private Sub BookMondayAndWednesday()
         Execute(gblConnectionString, $"INSERT INTO BookingsTemplate (BookingsTemplateGuid, ChildGuid, DayOfWeekNo, SessionGuid, SessionTimeIn, SessionTimeOut, KFundingScheme) VALUES
