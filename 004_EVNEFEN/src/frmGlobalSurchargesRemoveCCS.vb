@@ -118,6 +118,7 @@ Public Class frmGlobalSurchargesRemoveCCS
         grdDisplay.RootTable.FormatConditions.Add(amountcondition)
         For Each GEXrow As Janus.Windows.GridEX.GridEXRow In grdDisplay.GetRows
             If GEXrow.Cells("Selected").Value = True Then
+                bool = False
                 childGuid = GuidCheck(GEXrow.Cells("ChildGuid").Value)
                 familyGuid = GuidCheck(GEXrow.Cells("FamilyGuid").Value)
                 yearweek = clsYearWeekDates.GetYWFromDate(SurchargeDate)
