@@ -254,7 +254,6 @@ Partial Module modCCMS
 
         End If
 
-        ReturnMessage = ""
         Return ReturnMessage
 
     End Function
