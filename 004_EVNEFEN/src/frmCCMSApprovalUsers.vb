@@ -114,7 +114,7 @@ Public Class frmCCMSApprovalUsers
         dt_CCMSUsers = New DataTable
         ' The grid's only column binds to Name; AutoGenerateColumns is off below, so no other
         ' columns appear.
-        gblDBConnector.FillDataTable(dt_CCMSUsers, "Select concat_ws('  ', Lastname, Firstname) as Name, * from Approvals_Users Order by Lastname, Firstname ")
+        gblDBConnector.FillDataTable(dt_CCMSUsers, "Select concat_ws('  ', Lastname, Firstname) as Name, Approvals_Users.* from Approvals_Users Order by Lastname, Firstname ")
         dt_CCMSUsers.TableName = "CCMSUsers"
         ds.Tables.Add(dt_CCMSUsers)
 
@@ -416,8 +416,8 @@ Public Class frmCCMSApprovalUsers
 
             ' Section 3: Setting the services parameters up
             inputs2.CCBApprovalId = txtCCBApprovalID.Text
-            inputs2.AuthorisedPersonFirstName = clsCentreDetails.AuthorisedPersonnelLastName
-            inputs2.AuthorisedPersonLastName = clsCentreDetails.AuthorisedPersonnelFirstName
+            inputs2.AuthorisedPersonFirstName = clsCentreDetails.AuthorisedPersonnelFirstName
+            inputs2.AuthorisedPersonLastName = clsCentreDetails.AuthorisedPersonnelLastName
             inputs2.AuthorisedPersonId = clsCentreDetails.AuthorisedPersonnelID
             Dim AllPersonnel As New CCBApprovalInterface.UpdateAllPersonnel
             Dim ListOfAllPersonnel As New ArrayList

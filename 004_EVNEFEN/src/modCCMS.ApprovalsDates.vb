@@ -45,7 +45,7 @@ Partial Module modCCMS
             ' Every qualifying row overwrites the details, so the last one wins. If rows exist but
             ' none qualifies, nothing is changed and no warning is set.
             For Each dr As DataRow In objAuth.Rows
-                If CBool(dr("IsAuthorisedPerson")) = True AndAlso CBool(dr("IsAuthorisedPerson")) = True AndAlso dr("AuthorisationStatus").ToString = "Authorised" AndAlso dr("CCBApprovalID").ToString = inCCBApprovalID Then
+                If CBool(dr("IsAuthorisedPerson") Or dr("IsKeyPersonnel")) = True AndAlso dr("AuthorisationStatus").ToString = "Authorised" AndAlso dr("CCBApprovalID").ToString = inCCBApprovalID Then
                     clsCentreDetails.AuthorisedPersonnelFirstName = dr("Firstname").ToString
                     clsCentreDetails.AuthorisedPersonnelLastName = dr("Lastname").ToString
                     clsCentreDetails.AuthorisedPersonnelID = dr("SPPersonnelId").ToString

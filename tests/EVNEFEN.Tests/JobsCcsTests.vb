@@ -481,6 +481,26 @@ Public Class JobsCcsTests
         End Using
     End Sub
 
+    ' Ann, key personnel on file for the service's approval (no row of hers is current), updates her
+    ' details at CCMS, which takes her as the authorised person, first name first.
+    <Fact>
+    Public Sub J33_AnApprovalPersonnelUpdateNamesTheKeyPersonnelOnFileAsTheAuthorisedPerson()
+        NewCentre("j33a")
+        clsCentreDetails.ServiceCCBApprovalIDLDC = ServiceId
+        clsCentreDetails.KMLoginFirstName = "Ann"
+        clsCentreDetails.KMLoginLastName = "Lee"
+        Execute(gblConnectionString, "INSERT INTO Approvals_Users (ID, CCBApprovalID, Firstname, Lastname, IsCurrent, IsKeyPersonnel, IsAuthorisedPerson, AuthorisationStatus, SPPersonnelId, PhoneNumber, Qualification1, DateOfEffect, StartDate) " &
+                $"VALUES (1, '{ServiceId}', 'Ann', 'Lee', 0, 1, 0, 'Authorised', '{ServiceId}', '0400000000', 'Diploma', '2026-01-01', '2026-01-01')")
+        Using form As New frmCCMSApprovalUsers(), modal As New ModalHandler(Sub(f) f.Close())
+            form.Show()
+            form.DataGridView1.Rows(1).Selected = True
+            form.cmbKMUsers.SelectedIndex = 1
+            form.butUpdateCCMS.PerformClick()
+        End Using
+        Dim sent = StandInServers.Kept("soap:ccms.dss.gov.au/SPInterface/provider.interface").Single(Function(c) CStr(c("arguments")("CCBApprovalId")) = ServiceId)("arguments")
+        Assert.Equal($"Ann|Lee|{ServiceId}", $"{sent("AuthorisedPersonFirstName")}|{sent("AuthorisedPersonLastName")}|{sent("AuthorisedPersonId")}")
+    End Sub
+
     <Fact>
     Public Sub J34_TheServicesCorrespondencesAreListed()
         NewCentre("j34")
