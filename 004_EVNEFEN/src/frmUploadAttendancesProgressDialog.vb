@@ -13,7 +13,7 @@ Public Class frmUploadAttendancesProgressDialog
 #Region "Form Initialization"
 
     Private Sub frmUploadAttendancesProgressDialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Must be captured here on the UI thread. Background code uses it to reach the controls.
+        ' Captured here on the UI thread. Background code reaches the controls through the form's Invoke.
         uiDispatcher = Windows.Threading.Dispatcher.CurrentDispatcher
         ' The client must be registered with the service provider; otherwise GetService returns
         ' Nothing and reading SessionReport throws.
