@@ -170,7 +170,7 @@ Public Class clsSMSManager
                                 dr2("KioskPassword") = KioskPassword
                                 dr2("KioskPinNumber") = KioskPinNumber
                             End If
-                            dr2("KioskExpiryDate") = clsCentreDetails.KioskExpiryDate
+                            dr2("KioskExpiryDate") = If(clsCentreDetails.KioskExpiryDate, CObj(DBNull.Value))
                             dr2("SupportExpiryDate") = clsCentreDetails.SupportExpiryDate
                             dt2.Rows.Add(dr2)
                         Else
@@ -199,7 +199,7 @@ Public Class clsSMSManager
                                     .Item("KioskPassword") = KioskPassword
                                     .Item("KioskPinNumber") = KioskPinNumber
                                 End If
-                                .Item("KioskExpiryDate") = clsCentreDetails.KioskExpiryDate
+                                .Item("KioskExpiryDate") = If(clsCentreDetails.KioskExpiryDate, CObj(DBNull.Value))
                                 .Item("SupportExpiryDate") = clsCentreDetails.SupportExpiryDate
                                 Dim OtherDetails As String = clsCentreDetails.KMLoginFullName
                                 OtherDetails &= vbCrLf & clsCentreDetails.PaymentGatewayType

@@ -179,10 +179,11 @@ Public Class JobsStartTests
         End Using
         Assert.True(CDate(gblDBConnector.GetSQLValue("Select CCSDeviceKeyExpiryOn From CentreDetails")) > Date.Today.AddDays(30))
         ' The centre's row in the vendor's database, written once the start's kiosk call has
-        ' answered, names its database but keeps no password of it.
-        Dim row = Function() CStr(Scalar($"Select ConnectionString From CentreDetails Where CentreGuid = '{clsCentreDetails.CentreGUID}'", Server & ";Database=administration"))
-        WaitFor(Function() row() <> "", "the centre's row on the vendor's server")
-        Dim uploaded As New MySql.Data.MySqlClient.MySqlConnectionStringBuilder(row())
+        ' answered and brought up to date by the next start (OtherDetails) although the admin
+        ' server gave no kiosk expiry, names its database but keeps no password of it.
+        Dim row = Function(column As String) $"{Scalar($"Select {column} From CentreDetails Where CentreGuid = '{clsCentreDetails.CentreGUID}'", Server & ";Database=administration")}"
+        WaitFor(Function() row("OtherDetails") <> "", "the centre's row on the vendor's server, updated by the second start")
+        Dim uploaded As New MySql.Data.MySqlClient.MySqlConnectionStringBuilder(row("ConnectionString"))
         Assert.Equal(Db, uploaded.Database)
         Assert.Equal("", uploaded.Password)
         Assert.Contains(StandInServers.Kept("vendor:centres"), Function(c) CStr(c("Id")) = clsCentreDetails.CentreGUID AndAlso CStr(c("Name")) = "Wattle Kindy")
