@@ -239,16 +239,16 @@ Public Class frmUploadAttendancesProgressDialog
             ProcessReportSubmissionResponse(submitResponses)
 
         Catch ex As Exception
-            For Each sreport In sessionReports
-                Dim matchedRows = dtAttendances.Select($"EnrolmentId = '{sreport.EnrolmentId}'")
+            Me.Invoke(New MethodInvoker(Sub()
+                                    For Each sreport In sessionReports
+                                        Dim matchedRows = dtAttendances.Select($"EnrolmentId = '{sreport.EnrolmentId}'")
 
-                Me.Invoke(New MethodInvoker(Sub()
                                         For Each row As DataRow In matchedRows
                                             row("UploadStatusCode") = UPLOAD_STATUS_FAIL
                                             row("UploadStatus") = ex.Message
                                         Next
-                                    End Sub))
-            Next
+                                    Next
+                                End Sub))
         End Try
     End Function
 
