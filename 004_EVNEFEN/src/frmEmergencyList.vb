@@ -126,10 +126,10 @@ Public Class frmEmergencyList
         Dim EmergencyDate = selectedRow.Cells(0).Value
         Dim EmergencyType = dbNullCheck(selectedRow.Cells(1).Value)
         ' load detail grid
-        LoadBottomGrid(EmergencyType)
+        LoadBottomGrid(EmergencyType, dbNullCheck(EmergencyDate))
     End Sub
 
-    Private Sub LoadBottomGrid(ByVal EmergencyType As String)
+    Private Sub LoadBottomGrid(ByVal EmergencyType As String, ByVal EmergencyDate As String)
         ' Class and child names come through a different connector than the bookings query, so
         ' they are joined to each booking row in memory below.
         Dim classificationsTable As DataTable = Vars.gblDBConnector.GetDataTable($"Select * From Classifications Where TypeID = {1} ")
@@ -137,7 +137,7 @@ Public Class frmEmergencyList
 
         Dim SQLString As String = " SELECT Date as EmergencyDate, EmergencyType, ClassID, StudentID, Format(SignInDateTime,'hh:mm') as TimeIn, Format(SignOutDateTime,'hhh:mm') as TimeOut, EmergencyCheck as Marked
                                 FROM [dbo].[Bookings]
-                                Where [dbo].[Bookings].CentreId = @CentreId and [dbo].[Bookings].EmergencyType = @EmergencyType
+                                Where [dbo].[Bookings].CentreId = @CentreId and [dbo].[Bookings].EmergencyType = @EmergencyType and format([dbo].[Bookings].Date,'dd/MM/yyyy') = @EmergencyDate
                                 ORDER BY Date "
 
 
@@ -155,6 +155,7 @@ Public Class frmEmergencyList
             Using sqladapt As New SqlClient.SqlDataAdapter(SQLString, conn)
                 sqladapt.SelectCommand.Parameters.AddWithValue("@CentreId", If(clsCentreDetails.CentreGUID, ""))
                 sqladapt.SelectCommand.Parameters.AddWithValue("@EmergencyType", If(EmergencyType, ""))
+                sqladapt.SelectCommand.Parameters.AddWithValue("@EmergencyDate", If(EmergencyDate, ""))
                 'Here you build a command for the specific sql statement and connection
                 Using cb As New SqlClient.SqlCommandBuilder(sqladapt)
                     'Here you fill the data table based on your adapter
