@@ -224,10 +224,11 @@ Public Class frmGlobalMarkAbsencesCCS
                                               " AccountTransactions.Comments, " &
                                               " AccountTransactions.KioskLock,  " &
                                               " AccountTransactions.LatestAttendanceUploadToGovDate, AccountTransactions.LatestPaymentReceivedFromGovDate, " &
-                                              " Classifications.Name as ClassName  " &
+                                              " Classifications.Name as ClassName, CCSEnrolments.EnrolmentID  " &
                                               " FROM ((Children INNER JOIN AccountTransactions ON Children.ChildrenGuid = AccountTransactions.ChildGuid) " &
                                               " INNER JOIN Sessions ON AccountTransactions.EntryGuid = Sessions.SessionsGuid)" &
                                               " INNER JOIN Classifications ON Sessions.ClassGuid = Classifications.ClassificationsGuid " &
+                                              " LEFT JOIN CCSEnrolments ON AccountTransactions.EnrolmentGuid = CCSEnrolments.CCSEnrolmentsGuid " &
                                               " WHERE AccountTransactions.YearWeek " & SelectedWeek & " And AccountTransactions.EntryType = " & EntryTypes.Fees & " And AccountTransactions.FeeGenerated " &
                                               " ORDER BY Children.Surname, Children.FirstName, AccountTransactions.TransDate "
 

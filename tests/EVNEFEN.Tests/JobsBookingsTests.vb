@@ -257,6 +257,36 @@ Public Class JobsBookingsTests
         End Using
     End Sub
 
+    ' The absences print of Bella's charged Monday shows the enrolment the booking was made under.
+    <Fact>
+    Public Sub J17_TheMarkAbsencesPrintShowsEachBookingsEnrolment()
+        NewCentre("j17print")
+        Dim enrolment = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, $"INSERT INTO CCSEnrolments (CCSEnrolmentsGuid, childGuid, enrolmentID) VALUES ('{enrolment}', '{ChildGuid}', 'EN0001')",
+                $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, TransDate, YearWeek, EntryType, EntryGuid, FeeGenerated, EnrolmentGuid) VALUES (UUID(), '{ChildGuid}', '{Monday:yyyy-MM-dd}', '{Week}', 2, '{SessionGuid}', 1, '{enrolment}')")
+        Dim printed As String() = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmReportsViewer Then
+                                                Application.DoEvents()
+                                                printed = CType(f, frmReportsViewer).CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().
+                                                    Select(Function(r) $"{r.Cells("Child").Value} {r.Cells("EnrolmentID").Value}").ToArray()
+                                            Else
+                                                Messages.Add(MessageText(f))
+                                            End If
+                                            f.Close()
+                                        End Sub),
+              form As New frmGlobalMarkAbsencesCCS()
+            form.Show()
+            form.txtFromWeekNo.Text = Week
+            form.butRefresh.PerformClick()
+            ' The designer keeps the Print button hidden, so its handler is called as its click would.
+            form.GetType().GetMethod("butPrint_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form.butPrint, EventArgs.Empty})
+            form.Close()
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal({"Smith Bella EN0001"}, printed)
+    End Sub
+
     ' Excursions by child: Bella's Full day on the Monday, with the Zoo, is saved on that day and
     ' given its place in the class and on the excursion.
     <Fact>
