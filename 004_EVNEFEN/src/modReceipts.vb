@@ -191,7 +191,7 @@ Module modReceipts
 
             Case "ReceiptByDate"
                 strSQL = " SELECT Receipt.ReceiptNo, Receipt.ReceiptDate, Receipt.TotalAmount, " _
-                & "[GuardiansSurname]+' '+[GuardiansFirstName] AS FamilyName, " _
+                & "concat_ws(' ',GuardiansSurname, GuardiansFirstName) AS FamilyName, " _
                 & "concat_ws(' ',Surname, Firstname) AS ChildsName, Classifications.Name AS PaymentDescription, " _
                 & "Transactions.Amount as ChildAmount, Transactions.Comments " _
                 & "  FROM Families INNER JOIN (Classifications INNER JOIN ((Transactions " _
