@@ -276,12 +276,12 @@ Public Class frmSurchargesReportSelection
                 End If
             End If
             ' This runs after the sign flip, so credits get a negative value. When IncludesGST is
-            ' set, 11.00 gives 10.00 and -11.00 gives -10.00. Otherwise GST keeps its loaded
+            ' set, 11.00 gives 1.00 and -11.00 gives -1.00. Otherwise GST keeps its loaded
             ' value.
             If drSurchargeCredtiTypes.Length > 0 Then
                 If Not IsDBNull(drSurchargeCredtiTypes(0)("IncludesGST")) Then
                     If drSurchargeCredtiTypes(0)("IncludesGST") Then
-                        flr.GST = Math.Round(flr.Amount / 1.1, 2)
+                        flr.GST = Math.Round(flr.Amount / 11, 2)
                     End If
                 End If
             End If
@@ -516,7 +516,7 @@ Public Class frmSurchargesReportSelection
                             & " Amount, EntryID as SurchargeCreditTypeID,EntryType,Description as SurchargeCreditType " _
                             & " from Transactions, Children where  Transactions.ChildID = Children.ID " _
                             & " and  " & whereClause _
-                            & " and TransDate >= #" & DateFromStr(txtStart.Text).ToString("yyyy-MM-dd") & "# and TransDate <= #" & DateFromStr(txtEnd.Text).ToString("yyyy-MM-dd") & "# " & strFilter
+                            & " and TransDate >= '" & DateFromStr(txtStart.Text).ToString("yyyy-MM-dd") & "' and TransDate <= '" & DateFromStr(txtEnd.Text).ToString("yyyy-MM-dd") & "' " & strFilter
 
         strSql = strSql & " order by TransDate,Children.Surname, Children.Firstname"
 
