@@ -902,7 +902,7 @@ Public Class frmQueryPaymentsCCBApprovals
                                         If PayAmount > 0 Then
                                             SQLSummary = "INSERT INTO Transactions (ChildID, FamilyID, YearWeek, EntryID, EntryType, Amount, TransDate, Description, ChgDate, CCBApprovalID, EnrolmentID, AttendanceID, TOC )  " &
                                                             "VALUES (" & ChildID & "," & FamilyID & ",@YearWeek," & PayTypeDetail & "," & PayType & ",@Amount," &
-                                                            SqlDate(WeekEnding) & ",@Description,Now, @CCBApprovalID, @EnrolmentID, @AttendanceID," & CentreID & ")"
+                                                            SqlDate(WeekEnding) & ",@Description,Now(), @CCBApprovalID, @EnrolmentID, @AttendanceID," & CentreID & ")"
                                             With cmdDayAmount
                                                 .Connection = New MySqlConnection(gblConnectionString)
                                                 .Connection.Open()
