@@ -369,7 +369,7 @@ Public Class FeeGenerator
                 ' The reader's connection is closed for each row, so one connection is not held
                 ' open across the loop.
                 dbCon.Close()
-                SelectedRows.AcceptChanges()
+                DatabaseUtils.UpdateTableData(SelectedRows, "Transactions")
             Next
         Next
     End Sub
