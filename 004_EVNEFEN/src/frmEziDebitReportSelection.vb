@@ -70,7 +70,7 @@ Public Class frmEziDebitReportSelection
         End If
 
         sCriteria = "SELECT 
-                        EziDebitTransactions.KMStatus, EziDebitTransactions.UploadedDate, EziDebitTransactions.UploadedAmount, EziDebitTransactions.EziDebitDate, EziDebitTransactions.EziSettlementDate, EziDebitTransactions.EziPaymentStatus, EziDebitTransactions.EziBankFailedReason, EziDebitTransactions.EziScheduledAmount, EziDebitTransactions.EziPaymentAmount, EziDebitTransactions.KMReceiptId, 
+                        EziDebitTransactions.KMStatus as EziKMStatus, EziDebitTransactions.UploadedDate, EziDebitTransactions.UploadedAmount, EziDebitTransactions.EziDebitDate, EziDebitTransactions.EziSettlementDate, EziDebitTransactions.EziPaymentStatus, EziDebitTransactions.EziBankFailedReason, EziDebitTransactions.EziScheduledAmount, EziDebitTransactions.EziPaymentAmount, EziDebitTransactions.KMReceiptId, 
                         Families.GuardiansSurname, Families.GuardiansFirstName, Families.FamilyGUID, 
                         Children.Surname, Children.FirstName
                     FROM 
@@ -102,6 +102,12 @@ Public Class frmEziDebitReportSelection
                 End If
             Next
         End If
+
+        ' The rows kept (a reader skips the deleted ones) become the report's EziReport rows, whose
+        ' old lengths are not enforced, and get their names and reasons.
+        ds.EnforceConstraints = False
+        ds.EziReport.Load(dt.CreateDataReader())
+        ProcessData(ds.EziReport)
 
         lblGatheringData.Visible = False
 
