@@ -402,6 +402,7 @@ Public Class frmEziDebitCustomers
         familyRow("StatusReason") = If(String.IsNullOrEmpty(gatewayCustomer.StatusReason), gatewayCustomer.Status, gatewayCustomer.StatusReason)
         familyRow("GatewayCustomerId") = savingRow("CustomerId")
         familyRow("GatewayGeneralReference") = savingRow("CustomerReference")
+        familyRow("PaymentMethodToken") = savingRow("PaymentMethod")
     End Function
 
     Private Async Function UpdateBankDetails(gatewayCustomerId As String, currentPaymentMethodToken As String) As Task(Of CreatePaymentMethodResult)
