@@ -25,8 +25,8 @@ Public Class frmEziDebitReportSelection
         dtpToDate.Value = Today()
         dtpToDate.Checked = True
 
-        ' Only visible families with EziDebit = -1 are offered.
-        Dim dt As DataTable = gblDBConnector.GetDataTable("Select concat(GuardiansSurname, ' ', GuardiansFirstName)  as GuardianName, FamilyGUID from Families where Visible = " & gblDBConnector.GetBool(True) & " and EziDebit = -1  order by GuardiansSurname,GuardiansFirstName")
+        ' Only visible families paying by EziDebit are offered.
+        Dim dt As DataTable = gblDBConnector.GetDataTable("Select concat(GuardiansSurname, ' ', GuardiansFirstName)  as GuardianName, FamilyGUID from Families where Visible = " & gblDBConnector.GetBool(True) & " and EziDebit = " & gblDBConnector.GetBool(True) & "  order by GuardiansSurname,GuardiansFirstName")
         dt.TableName = "Families"
         ds.Tables.Add(dt)
 

@@ -15,7 +15,7 @@ Public Class frmEziReportSelection
         dtpFromDate.Checked = True
         dtpToDate.Value = Today
         dtpToDate.Checked = True
-        Dim dt As DataTable = gblDBConnector.GetDataTable("select concat_ws(' ', GuardiansSurname, GuardiansFirstName)  as GuardianName,ID from Families where Visible = " & gblDBConnector.GetBool(True) & " and EziDebit = -1  order by GuardiansSurname,GuardiansFirstName")
+        Dim dt As DataTable = gblDBConnector.GetDataTable("select concat_ws(' ', GuardiansSurname, GuardiansFirstName)  as GuardianName,ID from Families where Visible = " & gblDBConnector.GetBool(True) & " and EziDebit = " & gblDBConnector.GetBool(True) & "  order by GuardiansSurname,GuardiansFirstName")
         dt.TableName = "Families"
         ds.Tables.Add(dt)
         Dim dr As DataRow = dt.NewRow
