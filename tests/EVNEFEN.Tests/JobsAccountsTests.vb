@@ -326,17 +326,22 @@ Public Class JobsAccountsTests
         Return key
     End Function
 
-    ' The Smiths with their bank account, uploaded to the centre's gateway.
-    Private Sub UploadTheSmithsBankAccount()
+    ' The Smiths with their bank account, uploaded to the centre's gateway (as many times as asked,
+    ' on one opening of the screen).
+    Private Sub UploadTheSmithsBankAccount(Optional times As Integer = 1)
         Using form As New frmEziDebitCustomers()
             form.Show()
             WaitWhileWorking(Function() form.grdCustomers.RowCount = 1)
             form.grdCustomers.MoveToRowIndex(0)
-            form.rbBankAccount.Checked = True
-            form.txtBSB.Text = "062000"
-            form.txtBankAccNo.Text = "12345678"
-            form.btnUpload.PerformClick()
-            WaitWhileWorking(Function() form.lblReturnMessage.Text = "Customer Details Updated..." OrElse Messages.Any())
+            For upload = 1 To times
+                ' An upload clears the payment choice, so it is made again each time.
+                form.rbBankAccount.Checked = True
+                form.txtBSB.Text = "062000"
+                form.txtBankAccNo.Text = "12345678"
+                form.lblReturnMessage.Text = ""
+                form.btnUpload.PerformClick()
+                WaitWhileWorking(Function() (form.lblReturnMessage.Text = "Customer Details Updated..." AndAlso Not form.UseWaitCursor) OrElse Messages.Any())
+            Next
         End Using
     End Sub
 
@@ -470,6 +475,37 @@ Public Class JobsAccountsTests
         Dim customer = StandInServers.Kept("ezypay:/v2/billing/customers").Single(Function(c) CStr(c("referenceCode")) = FamilyGuid)
         Dim token = CStr(gblDBConnector.GetSQLValue($"Select PaymentMethod From FamilyPaymentGateway Where FamilyGuid = '{FamilyGuid}' And GatewayType = 'ezypay'"))
         Assert.Equal(token, CStr(customer("paymentmethods")?("paymentMethodToken")))
+    End Sub
+
+    ' The Smiths' bank account uploaded twice on one opening of the EzyPay customers screen: the
+    ' second upload replaces the method that the first one saved.
+    <Fact>
+    Public Sub J35_ASecondUploadOnTheSameScreenReplacesTheMethodTheFirstSaved()
+        NewCentre("twice")
+        Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'", $"UPDATE Families SET EziDebit = 1 WHERE FamilyGuid = '{FamilyGuid}'",
+                $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', 'm-{Guid.NewGuid():N}')")
+        Assert.True(clsCentreDetails.RefreshCentreDetails())
+        RegisterGateways()
+        UploadTheSmithsBankAccount(2)
+        Assert.Empty(Messages)
+        Dim customer = StandInServers.Kept("ezypay:/v2/billing/customers").Single(Function(c) CStr(c("referenceCode")) = FamilyGuid)
+        Dim first = CStr(customer("paymentmethods")?("paymentMethodToken"))
+        Dim token = CStr(gblDBConnector.GetSQLValue($"Select PaymentMethod From FamilyPaymentGateway Where FamilyGuid = '{FamilyGuid}'"))
+        Assert.NotEqual(first, token)
+        Assert.Equal(token, CStr(customer($"paymentmethods/{first}/new")?("newPaymentMethodToken")))
+    End Sub
+
+    ' The EziDebit payments report (Print on the download screen) offers, after All, the families
+    ' paying by EziDebit.
+    <Fact>
+    Public Sub J35_TheEziDebitPaymentsReportOffersTheFamiliesPayingByEziDebit()
+        NewCentre("report")
+        Execute(gblConnectionString, $"UPDATE Families SET EziDebit = 1 WHERE FamilyGuid = '{FamilyGuid}'")
+        Using modal = CloseAndKeep(), form As New frmEziDebitReportSelection()
+            form.Show()
+            Assert.Equal({"All", "Smith Jo"}, CType(form.cmbFamily.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("GuardianName"))))
+        End Using
+        Assert.Empty(Messages)
     End Sub
 
     <Fact>
