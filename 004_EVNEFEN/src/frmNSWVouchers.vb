@@ -750,6 +750,8 @@ Public Class frmNSWVouchers
             dtDates.Rows.Add(DateRow)
         Loop
 
+        TransDt = gblDBConnector.GetDataTable("Select ClassificationsGUID As ExcursionGuid, Name as ExcursionName from Classifications  where TypeID = 11 and Visible = True Order By Name ")
+        TransDt.TableName = "Excursions"
         TransDt.AcceptChanges()
 
         If ds.Tables.Contains("Excursions") Then
