@@ -237,11 +237,11 @@ Public Class frmQLDCensus
             SQL = " " &
                 "SELECT AccountTransactions.PreSchoolHours, AccountTransactions.SessionType, AccountTransactions.TransDate, AccountTransactions.FeeGenerated, Children.ChildrenGuid  " &
                  " FROM Children INNER JOIN AccountTransactions ON Children.ChildrenGuid = AccountTransactions.ChildGuid " &
-                 " WHERE AccountTransactions.PreSchoolHours > 0  AND AccountTransactions.TransDate  Between  " & SqlDate(AttendStartDate) & " and " & SqlDate(EndDate)
+                 " WHERE AccountTransactions.PreSchoolHours > 0  AND AccountTransactions.TransDate <= " & SqlDate(EndDate)
         Else
             SQL = "SELECT Transactions.PreSchoolHours, Transactions.SessionType, Transactions.TransDate, Children.ID " &
                 " FROM Children INNER JOIN Transactions ON Children.ID = Transactions.ChildID" &
-                " WHERE Transactions.PreSchoolHours > 0  AND Transactions.TransDate  Between  " & SqlDate(AttendStartDate) & " and " & SqlDate(EndDate)
+                " WHERE Transactions.PreSchoolHours > 0  AND Transactions.TransDate <= " & SqlDate(EndDate)
         End If
 
 

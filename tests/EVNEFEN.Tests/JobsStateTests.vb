@@ -240,10 +240,12 @@ Public Class JobsStateTests
     End Sub
 
     ' A voucher added for Mia in the NSW vouchers grid (its child column picked, the rest left as
-    ' the new row has them) is saved with the $500 a voucher is worth.
+    ' the new row has them) is saved with the $500 a voucher is worth. The transactions of all
+    ' children in week 2640 then offer the centre's excursion in their excursion list.
     <Fact>
     Public Sub J37_AVoucherAddedForAChildIsSaved()
         NewCentre("vouchers")
+        Execute(gblConnectionString, "INSERT INTO Classifications (ClassificationsGuid, TypeID, Name, Visible) VALUES (uuid(), 11, 'Zoo Visit', 1)")
         Using modal = CloseAndKeep(), form As New frmNSWVouchers()
             form.Show()
             form.btnInsert.PerformClick()
@@ -255,17 +257,21 @@ Public Class JobsStateTests
             view.CurrentCell.Value = ChildGuid
             Assert.Equal("Lee Mia", form.grdVouchers.GetRow(view.RowCount - 1).Cells("ChildrenGuid").Text)
             form.btnSave.PerformClick()
+            form.cmbChildren.SelectedIndex = 1
+            form.txtYearWeek.Text = "2640"
+            Assert.Equal({"Zoo Visit"}, form.grdTransactions.DropDowns("DropDownExcursion").GetRows().Select(Function(r) $"{r.Cells("ExcursionName").Value}"))
         End Using
         Assert.Empty(Messages)
         Assert.Equal(500D, CDec(Value($"SELECT VoucherValue FROM StateVouchers WHERE ChildrenGuid = '{ChildGuid}'")))
     End Sub
 
     ' The QLD census of week 2640: Mia, four at the census date, counted enrolled and attending,
-    ' and her 15 pre-school hours written to the upload file.
+    ' and her 15 pre-school hours written to the upload file, not repeating (2). With pre-school
+    ' hours of March 2025 as well, she repeats the program.
     <Fact>
     Public Sub J36_TheQldCensusCountsTheChildrenAndWritesTheirUploadFile()
         NewCentre("census")
-        Dim upload As String
+        Dim upload, repeats As String
         Using modal = CloseAndKeep(), form As New frmQLDCensus()
             form.Show()
             form.txtYearWeek.Text = "2640"
@@ -275,9 +281,13 @@ Public Class JobsStateTests
             form.butDisplayChildrenDetails.PerformClick()
             form.butCreateCSVFile.PerformClick()
             upload = form.lblAttachMessage2.Text.Replace("Name of file is ", "")
+            Execute(gblConnectionString, $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, EntryGuid, PreSchoolHours, FeeGenerated) VALUES (uuid(), '{ChildGuid}', '{FamilyGuid}', '2510', '2025-03-03', 2, '{SessionGuid}', 7.5, 1)")
+            form.butDisplayChildrenDetails.PerformClick()
+            repeats = $"{CType(form.gdxChildrensDetails.DataSource, DataTable).Rows(0)("PreschoolProgramRepeatIndicator")}"
         End Using
         Assert.Equal({"Process Complete: File Created Successfully"}, Messages)
         Assert.Equal("Mia,Lee,15/10/2021,2,4,2,2,2 High St,ASHGROVE,4060,QLD,15,15,0,2,2", File.ReadAllLines(upload)(1))
+        Assert.Equal("Yes", repeats)
     End Sub
 
     ' Mia's visa picked in the global QKFS options grid is saved to her record.
