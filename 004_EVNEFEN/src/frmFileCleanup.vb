@@ -269,7 +269,7 @@ Public Class frmFileCleanup
     Private Sub CheckInclusionSupport()
         Dim strSQL As String = "Select Distinct t.* 
                     From AccountTransactions as t
-                    Inner Join AccountTransactions t2 On t.ChildGuid + '@' + t.YearWeek = t2.ChildGuid + '@' + t2.YearWeek 
+                    Inner Join AccountTransactions t2 On CONCAT(t.ChildGuid, '@', t.YearWeek) = CONCAT(t2.ChildGuid, '@', t2.YearWeek) 
                     Where t2.SessionName like '%ISS%' And t.EntryType = 2"
         Dim dtTinyTransaction = gblDBConnector.GetDataTable(strSQL)
         Dim selectTrans = dtTinyTransaction.AsEnumerable().GroupBy(Function(row) $"{row("ChildGuid")}@{row("TransDate")}@{row("TypeOfCare")}")

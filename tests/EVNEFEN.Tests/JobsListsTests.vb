@@ -92,6 +92,24 @@ Public Class JobsListsTests
         Assert.Equal(minh, Scalar("Select group_concat(ChildrenGuid) From Children"))
     End Sub
 
+    ' The inclusion support check merges Mia's ISS session of Monday 5 October into her day
+    ' session there, and leaves Leo, with no ISS session in that week, alone: no summary is made
+    ' for him.
+    <Fact>
+    Public Sub FileCleanupMergesAnIssSessionForItsOwnChildAndWeekOnly()
+        Dim family = Guid.NewGuid().ToString(), mia = "a" & Guid.NewGuid().ToString().Substring(1), leo = "b" & Guid.NewGuid().ToString().Substring(1)
+        NewCentre("inclusion", "INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, Amount, SessionHours, SessionName, TypeOfCare) VALUES " &
+                  $"(UUID(), '{mia}', '{family}', '2640', '2026-10-05', 2, 80, 8, 'Kindy Day', 0), (UUID(), '{mia}', '{family}', '2640', '2026-10-05', 2, 0, 3, 'Kindy ISS', 0), " &
+                  $"(UUID(), '{leo}', '{family}', '2640', '2026-10-06', 2, 80, 8, 'Kindy Day', 0)")
+
+        Using form As New frmFileCleanup()
+            form.Show()
+            GetType(frmFileCleanup).GetMethod("CheckInclusionSupport", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, Nothing)
+        End Using
+        Assert.Equal(3D, CDec(Scalar($"Select ISHours From AccountTransactions Where ChildGuid = '{mia}'")))
+        Assert.Equal(0L, Scalar($"Select Count(*) From AccountSummary Where ChildGuid = '{leo}'"))
+    End Sub
+
     <Fact>
     Public Sub ADeletedSessionCanBeTickedAndRestored()
         Dim babies = Guid.NewGuid().ToString()
