@@ -38,10 +38,10 @@ Partial Public Class frmQKFSAcquittal2024
             ' Values are escaped because they are placed inside quoted SQL text.
             Dim strSQLDelete As String = String.Format("Delete From QKFSForecastPrograms Where QKFSForecastProgramsGuid = '{0}' ", MySqlHelper.EscapeString(Convert.ToString(dgvDisplayProgramsForecast.SelectedRows(0).Cells("QKFSForecastProgramsGuid").Value)))
             gblDBConnector.ExecuteNonQuery(strSQLDelete)
-            ' The day rows are removed only for this forecast's period. The program's days in
-            ' other periods stay.
-            Dim strSQLDelete1 As String = String.Format("Delete From QKFSProgramDays Where QKFSProgramGuid = '{0}' and PeriodNumber = '{1}' ", MySqlHelper.EscapeString(Convert.ToString(QKFSForecastPRogramGuid)), MySqlHelper.EscapeString(Convert.ToString(period)))
-            gblDBConnector.ExecuteNonQuery(strSQLDelete1)
+            ' The day rows are removed only for this forecast, in its period. The program's days in
+            ' other forecasts stay, those of the same term in other years too.
+            Dim strSQLDelete1 As String = "Delete From QKFSProgramDays Where QKFSProgramGuid = @ProgramGuid and PeriodNumber = @Period and QKFSForecastGuid = @ForecastGuid "
+            ParamSql.Execute(strSQLDelete1, "@ProgramGuid", Convert.ToString(QKFSForecastPRogramGuid), "@Period", Convert.ToString(period), "@ForecastGuid", Convert.ToString(SelectedQKFSForecastGuid))
             CType(dgvDisplayProgramsForecast.SelectedRows(0).DataBoundItem, DataRowView).Delete()
             ds_ProgramGroup.Tables("table_ForecastsPrograms").AcceptChanges()
 

@@ -53,6 +53,7 @@ Partial Public Class frmQKFSForecast
         If IsNothing(cboForecastsTerms.SelectedValue) Then Exit Sub
 
         Dim newQKFSForecastGuid As String = cboForecastsTerms.SelectedValue.ToString
+        SelectedQKFSForecastGuid = newQKFSForecastGuid
 
         BindingSource_Forecasts.Position = BindingSource_Forecasts.Find("QKFSForecastsGuid", newQKFSForecastGuid)
         RefreshProgramDays()
@@ -245,12 +246,13 @@ Partial Public Class frmQKFSForecast
                     cmdDeleteProgram.ExecuteNonQuery()
                 End Using
 
-                ' Days are limited to the forecast's period, so the same program's days in other
-                ' periods remain.
-                strSQL = "Delete From QKFSProgramDays Where QKFSProgramGuid = @QKFSProgramGuid and PeriodNumber = @PeriodNumber "
+                ' Days are limited to this forecast and its period, so the same program's days in
+                ' other forecasts remain, those of the same term in other years too.
+                strSQL = "Delete From QKFSProgramDays Where QKFSProgramGuid = @QKFSProgramGuid and PeriodNumber = @PeriodNumber and QKFSForecastGuid = @QKFSForecastGuid "
                 Using cmdDeleteDays As New MySqlCommand(strSQL, mySQLConn)
                     cmdDeleteDays.Parameters.AddWithValue("@QKFSProgramGuid", If(QKFSForecastProgramsGuid Is Nothing OrElse IsDBNull(QKFSForecastProgramsGuid), "", QKFSForecastProgramsGuid.ToString))
                     cmdDeleteDays.Parameters.AddWithValue("@PeriodNumber", If(PeriodNumber Is Nothing OrElse IsDBNull(PeriodNumber), "", PeriodNumber.ToString))
+                    cmdDeleteDays.Parameters.AddWithValue("@QKFSForecastGuid", If(SelectedQKFSForecastGuid, ""))
                     cmdDeleteDays.ExecuteNonQuery()
                 End Using
             End Using

@@ -161,6 +161,28 @@ Public Class JobsStateTests
         Assert.Empty(Messages)
     End Sub
 
+    ' Term 4 reached in the forecasts list by the keyboard (no click), so the Enrolments tab's list
+    ' still shows another term when P001 is clicked there; term 4 then picked in the Terms tab's
+    ' list shows P001's 13 weeks and Mia, enrolled in it for term 4.
+    <Fact>
+    Public Sub J36_TheTermPickedOnTheTermsTabShowsItsProgramDaysAndChildren()
+        NewCentre("pickterm")
+        Dim term4 = Term4Forecast()
+        Using modal = CloseAndKeep(), form As New frmQKFSForecast()
+            form.Show()
+            SelectForecast(form.dgvForecasts, term4)
+            form.QKFSSetup.SelectedTab = form.tpProgramEnrolments
+            Assert.NotEqual(term4, form.cboForecastsEnrolments.SelectedValue)
+            form.dgvDisplayProgramsEnrolments.CurrentCell = form.dgvDisplayProgramsEnrolments.Rows(0).Cells(0)
+            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.dgvDisplayProgramsEnrolments, {New DataGridViewCellEventArgs(0, 0)})
+            form.QKFSSetup.SelectedTab = form.tpTerms
+            form.cboForecastsTerms.SelectedValue = term4
+            Assert.Equal(13, form.gridexQKFSProgramDays.RowCount)
+            Assert.Equal("Lee Mia", $"{CType(form.dgvQKFSEnrolmentsAllocation.Rows(0).DataBoundItem, DataRowView)("ChildsFullName")}")
+        End Using
+        Assert.Empty(Messages)
+    End Sub
+
     ' The 2023 QKFS screen opened the first time makes the 2023 terms; P001 picked and saved again
     ' keeps its cost, and the P002 program saved there is added to term 2, the second forecast.
     <Fact>
@@ -477,12 +499,17 @@ Public Class JobsStateTests
             Assert.Equal(13, CInt(Value($"SELECT Count(*) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term4}' AND QKFSProgramGuid = '{ProgramGuid}'")))
             Assert.Equal(1, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))
 
+            ' P001 also has a week in 2025 term 4, which its removal from 2026 term 4 keeps.
+            Dim term4of2025 = $"{Value("SELECT QKFSForecastsGuid FROM QKFSForecasts WHERE Year = '2025' AND Period = '4'")}"
+            Execute(gblConnectionString, $"INSERT INTO QKFSProgramDays (QKFSProgramDaysGuid, QKFSForecastGuid, QKFSProgramGuid, PeriodNumber, Year, YearWeek, WeekNumber) VALUES (UUID(), '{term4of2025}', '{ProgramGuid}', 4, '2025', '2540', 1)")
+
             form.QKFSSetup.SelectedTab = form.tpProgramEnrolments
             form.cboForecastsEnrolments.SelectedValue = term4
             form.QKFSSetup.SelectedTab = form.tpForescasts
             form.dgvDisplayProgramsForecast.Rows(0).Selected = True
             form.butRemoveProgramToForecast.PerformClick()
             Assert.Equal(0, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))
+            Assert.Equal(1, CInt(Value($"SELECT Count(*) FROM QKFSProgramDays WHERE QKFSForecastGuid = '{term4of2025}'")))
             form.butAddProgramToForecast.PerformClick()
             Assert.Equal(1, CInt(Value("SELECT Count(*) FROM QKFSForecastPrograms")))
             form.QKFSSetup.SelectedTab = form.tpProgramTeachers
