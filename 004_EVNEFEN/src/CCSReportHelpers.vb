@@ -494,10 +494,11 @@ Public Class CCSReportHelpers
                 Dim dr = dtCareSummary.NewRow()
                 progressUpdate($"Sync session of care for {enrolmentId} {sessionWeek} {caredate}")
                 ' A session's subsidy is found through the Monday of its care date's week, then by
-                ' the same date and start time within that week's SessionOfCares.
+                ' the same date and start time within that week's SessionOfCares. A session whose
+                ' subsidy CCS has not yet given gets no entitlements, so its amounts are 0.
                 Dim subsidiesPerSession = sessionsPerChild.Where(Function(s) s.SessionReportStartDate = reportStartDate)
-                Dim subsidyPerCareDate = subsidiesPerSession.SelectMany(Function(s) s.SessionOfCares).
-                    FirstOrDefault(Function(s) s.Date = session.Date AndAlso s.StartTime = session.StartTime)
+                Dim subsidyPerCareDate = If(subsidiesPerSession.SelectMany(Function(s) s.SessionOfCares).
+                    FirstOrDefault(Function(s) s.Date = session.Date AndAlso s.StartTime = session.StartTime), New SessionCareDate())
 
                 dr("CCSSessionCareSummaryGuid") = Guid.NewGuid().ToString()
                 dr("ChildId") = dr1("ChildGuid")
