@@ -752,10 +752,9 @@ Public Class frmCCMSApprovalUsers
             conMain.Open()
             conCmd = gblDBConnector.GetCommand
             conCmd.Connection = conMain
-            ' Every stored row is deleted before the service is queried. If the query or save
-            ' below fails, the rows are already gone and nothing restores them.
+            ' Every stored row is deleted once the service has returned the approval, below. If
+            ' the save then fails, the rows are already gone and nothing restores them.
             conCmd.CommandText = "Delete from Approvals_Users where ID > 0 "
-            conCmd.ExecuteNonQuery()
 
         Catch ex As Exception
 
@@ -781,11 +780,12 @@ Public Class frmCCMSApprovalUsers
             Dim address As New CCBApprovalInterface.Address
             Approval = outputs1.Approval
 
-            If IsNothing(authorisedPerson) Then
+            If IsNothing(Approval) Then
                 MsgBox("No Records Found")
 
                 Exit Sub
             End If
+            conCmd.ExecuteNonQuery()
 
             Dim i As Integer = 0
             ' The bar counts every returned entry, current or not, so it reaches its maximum when
