@@ -1306,7 +1306,7 @@ Public Class frmCCSBooking
             Dim timeOUT As DateTime = CDate(grdBooking.GetValue(grdBooking.RootTable.Columns("SessionTimeOut")))
 
             Dim TS As TimeSpan = timeOUT.TimeOfDay.Subtract(timeIN.TimeOfDay)
-            grdBooking.SetValue(grdBooking.RootTable.Columns("Hours"), Math.Round(TS.TotalHours, 2))
+            grdBooking.SetValue(grdBooking.RootTable.Columns("SessionHours"), Math.Round(TS.TotalHours, 2))
         ElseIf e.Column.Key = "ThirdPartyGuid" Then
             Dim thirdPartyGuid As String = String.Format("{0}", grdBooking.GetRow.DataRow("ThirdPartyGuid"))
             If String.IsNullOrEmpty(thirdPartyGuid) Then
