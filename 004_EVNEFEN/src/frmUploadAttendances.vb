@@ -736,17 +736,18 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
 
         Else
 
-            ' Selection, errors and statuses are reset, so rows CCS does not report for this week
-            ' end up with NoChangesFlag False and no status.
-            grdTransactions.UnCheckAllRecords()
-            ClearAttendanceUploadErrors()
-            ClearAttendanceReportStatus()
-
-            grdTransactions.UpdateData()
-            ' This lets the grid repaint the cleared state before the long task starts.
-            Application.DoEvents()
-
             Try
+
+                ' Selection, errors and statuses are reset, so rows CCS does not report for this
+                ' week end up with NoChangesFlag False and no status. Before a week is displayed
+                ' there is no table, and the error is shown as an upload's is.
+                grdTransactions.UnCheckAllRecords()
+                ClearAttendanceUploadErrors()
+                ClearAttendanceReportStatus()
+
+                grdTransactions.UpdateData()
+                ' This lets the grid repaint the cleared state before the long task starts.
+                Application.DoEvents()
 
                 ' This sits inside the Try so the Finally always sets canCloseForm back to True.
                 BeginLongTaskRequested()
