@@ -132,7 +132,9 @@ Public Class frmGlobalSurchargesRemoveCCS
                     ' Only the first row is used, which relies on at most one summary per child
                     ' and week.
                     acSumRow = ccDataTable.Rows(0)
-                    If BoolCheck(GEXrow.Cells("FamilyGuid").Value) AndAlso BoolCheck(GEXrow.Cells("CCS")) Then
+                    ' The summary's CCSAttendancesStatus is set once the week's attendances are
+                    ' uploaded to CCS (AttendancesUploaded, then PaymentReceived).
+                    If Not String.IsNullOrEmpty($"{acSumRow("CCSAttendancesStatus")}") Then
                         GEXrow.BeginEdit()
                         GEXrow.Cells("ErrorMessage").Value = "CCS Hours already uploaded"
                         GEXrow.EndEdit()
