@@ -114,6 +114,50 @@ Public Class JobsCcsFinanceTests
         Assert.Equal("0.0000|0.0000", Scalar("Select concat_ws('|', t.Amount, s.CCSAmount) From AccountTransactions t, AccountSummary s Where t.EntryType = 4 And s.YearWeek = '2649'"))
     End Sub
 
+    ' The session subsidies synchronised for a week whose session report CCS has not yet
+    ' subsidised: the day's care is kept with no CCS amount, and the sync completes.
+    <Fact>
+    Public Sub J32_ACareDayCcsHasNotYetSubsidisedIsSynchronisedWithNoCcsAmount()
+        NewCentre("sync")
+        CentreSettingsManager.Initialise()
+        CentreSettingsManager.SaveValue("BCPPaymentsEnabled", False)
+        AtCcs("/rest/ccs/v2.0/sessionreports", New JObject From {{"serviceID", ServiceId}, {"enrolmentID", "5000000032"}, {"sessionReportStartDate", "2026-12-07"},
+                  {"sessionReportEndDate", "2026-12-13"}, {"reportType", "AC"},
+                  {"SessionOfCares", New JArray(New JObject From {{"date", "2026-12-07"}, {"startTime", "09:00:00"}, {"endTime", "17:00:00"}, {"amountCharged", "120.00"}})}})
+        Dim shown As New List(Of String)
+        Using form As New frmSessionSubsidySync(), modal = KeepAndClose(shown)
+            form.Show()
+            form.txtStartWeek.Text = "2649"
+            form.txtEndWeek.Text = "2649"
+            form.btnSync.PerformClick()
+            Assert.True(WaitFor(Function() form.lblProgress.Text = "Sync Completed" OrElse shown.Any()), String.Join("|", shown))
+        End Using
+        Assert.Empty(shown)
+        Assert.Equal("120.0000|0.0000", $"{Scalar("Select concat_ws('|', UsualFee, CCSAmount) From CCSSessionCareSummary Where EnrolmentId = '5000000032'")}")
+    End Sub
+
+    ' A surcharge of a week whose attendances are uploaded to CCS is not removed: its row says so
+    ' and the charge stays.
+    <Fact>
+    Public Sub J32_ASurchargeOfAWeekUploadedToCcsIsNotRemoved()
+        NewCentre("surcharge")
+        Dim surcharge = Guid.NewGuid().ToString()
+        Execute(gblConnectionString,
+                "INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, Amount, EntryGuid) " &
+                $"VALUES ('{surcharge}', '{ChildGuid}', '{FamilyGuid}', '2649', '2026-12-08', 6, 30, '{ClassGuid}')",
+                "INSERT INTO AccountSummary (AccountSummaryGuid, ChildGuid, FamilyGuid, YearWeek, CCSAttendancesStatus) " &
+                $"VALUES ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '2649', 'AttendancesUploaded')")
+        Using form As New frmGlobalSurchargesRemoveCCS(), modal As New ModalHandler(Sub(f) f.Close())
+            form.Show()
+            form.dtpDate.Value = #12/8/2026#
+            form.butRefreshGrid.PerformClick()
+            form.butSelectAll.PerformClick()
+            form.butRemove.PerformClick()
+            Assert.Equal("CCS Hours already uploaded", $"{form.grdDisplay.GetRow(0).Cells("ErrorMessage").Value}")
+        End Using
+        Assert.Equal("30.0000", $"{Scalar($"Select Amount From AccountTransactions Where AccountTransactionsGuid = '{surcharge}'")}")
+    End Sub
+
     <Fact>
     Public Sub J32_AReturnFeeReductionIsCancelledFromItsRowButton()
         NewCentre("rfr")
