@@ -367,6 +367,25 @@ Public Class JobsCcsTests
         Assert.IsType(Of frmCCSSessionReportHistoryView)(history)
     End Sub
 
+    ' Check Attendances clicked before a week is displayed says it failed, and the screen stays
+    ' open for a week to be displayed.
+    <Fact>
+    Public Sub J30_CheckAttendancesBeforeAWeekIsDisplayedSaysItFailed()
+        NewCentre("j30check")
+        clsCentreDetails.Street = "1 Wattle St"
+        clsCentreDetails.Suburb = "Wattle Grove"
+        clsCentreDetails.State = "NSW"
+        clsCentreDetails.PostCode = "2173"
+        Dim shown As New List(Of String)
+        ' The handler comes first: the screen's empty week box already warns as it is made.
+        Using modal = KeepAndClose(shown), form As New frmUploadAttendances()
+            form.Show()
+            form.btnCheckAttendances.PerformClick()
+            Assert.True(WaitFor(Function() shown.Any(Function(m) m.StartsWith("Unsuccessful")) AndAlso form.btnClose.Enabled), String.Join("|", shown))
+            Assert.False(form.IsDisposed)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub J31_TheWeeksVacanciesAreUploadedDayByDay()
         NewCentre("j31")
@@ -499,6 +518,20 @@ Public Class JobsCcsTests
         End Using
         Dim sent = StandInServers.Kept("soap:ccms.dss.gov.au/SPInterface/provider.interface").Single(Function(c) CStr(c("arguments")("CCBApprovalId")) = ServiceId)("arguments")
         Assert.Equal($"Ann|Lee|{ServiceId}", $"{sent("AuthorisedPersonFirstName")}|{sent("AuthorisedPersonLastName")}|{sent("AuthorisedPersonId")}")
+    End Sub
+
+    ' A synchronise of the approval's personnel that CCMS answers with no approval keeps the
+    ' personnel on file.
+    <Fact>
+    Public Sub J33_ASynchroniseThatGetsNoApprovalKeepsThePersonnelOnFile()
+        NewCentre("j33s")
+        clsCentreDetails.ServiceCCBApprovalIDLDC = ServiceId
+        Execute(gblConnectionString, $"INSERT INTO Approvals_Users (ID, CCBApprovalID, Firstname, Lastname, IsCurrent) VALUES (1, '{ServiceId}', 'Ann', 'Lee', 1)")
+        Using form As New frmCCMSApprovalUsers(), modal As New ModalHandler(Sub(f) f.Close())
+            form.Show()
+            form.butSynchronizeAll.PerformClick()
+        End Using
+        Assert.Equal("Ann", $"{Scalar("Select GROUP_CONCAT(Firstname) From Approvals_Users")}")
     End Sub
 
     <Fact>
