@@ -123,6 +123,25 @@ Public Class JobsBookingsTests
         End Using
     End Sub
 
+    ' A booking's time out changed in the week grid gives it the hours from its time in: 9:00 to
+    ' 15:00 is 6 hours.
+    <Fact>
+    Public Sub J15_ABookingsTimeOutChangedInTheWeekGridGivesItsHours()
+        NewCentre("j15hours")
+        BookMondayAndWednesday()
+        gblChildGuid = Guid.Parse(ChildGuid)
+        Using modal = CloseAndKeep(), form As New frmCCSBooking()
+            form.Show()
+            form.grdSummary.MoveToRowIndex(IndexOf(form.grdSummary, "YearWeek", Week))
+            Dim timeOut = CDate(form.grdBooking.GetRow(0).Cells("SessionTimeOut").Value)
+            Edit(form.grdBooking, 0, "SessionTimeOut", timeOut.Date.AddHours(15))
+            form.butSaveBookings.PerformClick()
+            form.Close()
+        End Using
+        Assert.Empty(Messages)
+        Assert.Equal({6D, 8D}, Rows($"Select SessionHours From AccountTransactions Where ChildGuid = '{ChildGuid}' And EntryType = 2 Order By SessionHours").Select(Function(r) CDec(r(0))))
+    End Sub
+
     ' Monday and Wednesday booked through the program's template booking (BookingManager).
     Private Sub BookMondayAndWednesday()
         Execute(gblConnectionString, $"INSERT INTO BookingsTemplate (BookingsTemplateGuid, ChildGuid, DayOfWeekNo, SessionGuid, SessionTimeIn, SessionTimeOut, KFundingScheme) VALUES
