@@ -516,7 +516,7 @@ Public Class frmSurchargesReportSelection
                             & " Amount, EntryID as SurchargeCreditTypeID,EntryType,Description as SurchargeCreditType " _
                             & " from Transactions, Children where  Transactions.ChildID = Children.ID " _
                             & " and  " & whereClause _
-                            & " and TransDate >= '" & DateFromStr(txtStart.Text).ToString("yyyy-MM-dd") & "' and TransDate <= '" & DateFromStr(txtEnd.Text).ToString("yyyy-MM-dd") & "' " & strFilter
+                            & " and TransDate >= " & SqlDate(DateFromStr(txtStart.Text)) & " and TransDate <= " & SqlDate(DateFromStr(txtEnd.Text)) & " " & strFilter
 
         strSql = strSql & " order by TransDate,Children.Surname, Children.Firstname"
 
