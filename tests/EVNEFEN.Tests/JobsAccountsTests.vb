@@ -326,6 +326,11 @@ Public Class JobsAccountsTests
         Return key
     End Function
 
+    ' The centre's EzyPay account, with the merchant ID given, in its gateway settings.
+    Private Shared Function EzyPaySettings(merchantId As String) As String
+        Return $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', '{merchantId}')"
+    End Function
+
     ' The Smiths with their bank account, uploaded to the centre's gateway (as many times as asked,
     ' on one opening of the screen).
     Private Sub UploadTheSmithsBankAccount(Optional times As Integer = 1)
@@ -401,7 +406,7 @@ Public Class JobsAccountsTests
         Dim suburb = Guid.NewGuid().ToString()
         Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'", $"UPDATE Families SET EziDebit = 1, GuardiansSuburbGuid = '{suburb}' WHERE FamilyGuid = '{FamilyGuid}'",
                 $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Name, Text1, Text2, Visible) VALUES ('{suburb}', 14, 'ASHGROVE', 'QLD', '4060', 1)",
-                $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', 'm-{Guid.NewGuid():N}')")
+                EzyPaySettings($"m-{Guid.NewGuid():N}"))
         Assert.True(clsCentreDetails.RefreshCentreDetails())
         RegisterGateways()
         UploadTheSmithsBankAccount()
@@ -436,7 +441,7 @@ Public Class JobsAccountsTests
     Public Sub J35_TheRefundOfAPaymentForTwoChildrenAsksBackWhatEachWasPaid()
         NewCentre("refund")
         Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'",
-                "INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', 'm-refund')",
+                EzyPaySettings("m-refund"),
                 $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, Visible) VALUES (UUID(), '{FamilyGuid}', 'Tom', 'Smith', 1)",
                 $"INSERT INTO EziDebitTransactions (EziDebitTransactionsGuid, ChildGuid, FamilyGuid, KMStatus, KMReceiptId, UploadedDate, UploadedAmount, EziKmReference, GatewayType)
                     SELECT UUID(), ChildrenGuid, FamilyGuid, 'paid', '1', CURDATE(), IF(FirstName = 'Bella', 60, 40), 'REF-1', 'ezypay' FROM Children WHERE FamilyGuid = '{FamilyGuid}'")
@@ -466,7 +471,7 @@ Public Class JobsAccountsTests
     Public Sub J35_AFamilyKnownOnlyToAnotherGatewayHasItsNewAccountLinkedAsItsMethod()
         NewCentre("moved")
         Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'", $"UPDATE Families SET EziDebit = 1 WHERE FamilyGuid = '{FamilyGuid}'",
-                $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', 'm-{Guid.NewGuid():N}')",
+                EzyPaySettings($"m-{Guid.NewGuid():N}"),
                 $"INSERT INTO FamilyPaymentGateway (FamilyPaymentGatewayGuid, FamilyGuid, GatewayType, CustomerId, PaymentMethod) VALUES (UUID(), '{FamilyGuid}', 'ezidebit', 'E-1', 'ezidebit-token')")
         Assert.True(clsCentreDetails.RefreshCentreDetails())
         RegisterGateways()
@@ -483,7 +488,7 @@ Public Class JobsAccountsTests
     Public Sub J35_ASecondUploadOnTheSameScreenReplacesTheMethodTheFirstSaved()
         NewCentre("twice")
         Execute(gblConnectionString, "UPDATE CentreDetails SET PaymentGatewayType = 'ezypay'", $"UPDATE Families SET EziDebit = 1 WHERE FamilyGuid = '{FamilyGuid}'",
-                $"INSERT INTO PaymentGatewaySettings (GatewayType, SettingKey, SettingValue) VALUES ('ezypay', 'client-id', 'sunny'), ('ezypay', 'client-secret', 's3cret'), ('ezypay', 'username', 'gina'), ('ezypay', 'password', 'sunny55'), ('ezypay', 'merchant-id', 'm-{Guid.NewGuid():N}')")
+                EzyPaySettings($"m-{Guid.NewGuid():N}"))
         Assert.True(clsCentreDetails.RefreshCentreDetails())
         RegisterGateways()
         UploadTheSmithsBankAccount(2)
