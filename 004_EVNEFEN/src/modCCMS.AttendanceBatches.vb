@@ -264,7 +264,8 @@ Partial Module modCCMS
 
         Dim HrsRate, AdditionalHrsRate, AbsenceHrsRate, AdditionalAbsenceRate As Decimal
 
-        ' Only codes 0, 1, 2, 3 and 5 set the hour caps. Any other code leaves all four at zero.
+        ' Only codes 0, 1, 2, 3 and 5 set the hour caps. Any other code leaves all four at zero,
+        ' and a zero cap leaves its sessions uncapped.
         Select Case typeOfCareCode
             Case "0", "3"
                 'Long Day Care (FDC = FCC -- OSHC is formally Before - After School Hours)
@@ -338,7 +339,8 @@ Partial Module modCCMS
         ' Splits one transaction's arrival-to-departure span into sessions. The first is capped at
         ' BasicHrsAllow and each later one at BasicHrsAllowAdditional. For example, code "2" from
         ' 07:00 to 19:00 gives 07:00-10:30 (3.5h), then 10:30-19:00 (8.5h). If departure is not
-        ' after arrival, the loop never runs and the transaction adds no sessions.
+        ' after arrival, the loop never runs and the transaction adds no sessions. With a zero cap
+        ' the rest of the span is one session.
         Do While periodTS.TotalMinutes > 0
             sCount += 1
             Dim sess As New EVNEFEN.CCMSAttendanceInterface.Session
@@ -363,7 +365,7 @@ Partial Module modCCMS
                     hoursCap = BasicHrsAllowAdditional
                 End If
 
-                If sessionTS.TotalHours > hoursCap Then
+                If hoursCap > 0 AndAlso sessionTS.TotalHours > hoursCap Then
                     sessionTS = TimeSpan.FromHours(hoursCap)
                 End If
                 If typeOfCareCode = "1" Then
