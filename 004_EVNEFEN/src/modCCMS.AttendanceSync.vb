@@ -65,279 +65,286 @@ Module modCCMS
 		Inputs.SourceSystemCode = gblSourceSystemCode
 		Inputs.CCBApprovalId = CCBApprovalID
 		Inputs.ServiceProviderAttendanceBatchNumber = BatchNumber
-		' Asks for page 1 of up to 50 claims. Both values are sent as three-digit strings.
+		' Asks for pages of up to 50 claims, page 1 first. Both values are sent as three-digit
+		' strings.
 		Inputs.PageSize = "050"
-		Inputs.PageNumber = "001"
+		Dim PageNumber As Integer = 0
 
-		Ouputs = FACS.QueryAttendances(Inputs)
+		Do
+			PageNumber += 1
+			Inputs.PageNumber = PageNumber.ToString("000")
 
-		If Ouputs.ReturnMessage = "OK" Then
+			Ouputs = FACS.QueryAttendances(Inputs)
 
-			For i = 0 To Ouputs.ListOfAttendances.Length - 1
+			If Ouputs.ReturnMessage = "OK" Then
 
-				Dim DR As Attendance = Ouputs.ListOfAttendances(i)
-				' These are the local rows whose TransactionID equals the reference the
-				' service sends back. There may be none or several, and all are marked below.
-				Dim dr1 As DataRow() = ds.DispAttendences.Select("TransactionID = '" & DR.ServiceProviderAttendanceReference & "'")
+				For i = 0 To Ouputs.ListOfAttendances.Length - 1
 
-				' Each returned claim gets its own connection and Try. A failure is written to
-				' that claim's matched rows and the loop moves on to the next claim.
-				Using sqlConn As New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString)
-					Using da As New MySql.Data.MySqlClient.MySqlDataAdapter("Select * from CCMSAttendance Where FaCSIAAttendanceId =  @FaCSIAAttendanceId", sqlConn)
-						da.SelectCommand.Parameters.AddWithValue("@FaCSIAAttendanceId", DR.FaCSIAAttendanceId)
-						Dim MySqlCB As New MySql.Data.MySqlClient.MySqlCommandBuilder(da)
-						Using ds1 As New DataSet("tblAttendances")
-							Try
-								sqlConn.Open()
+					Dim DR As Attendance = Ouputs.ListOfAttendances(i)
+					' These are the local rows whose TransactionID equals the reference the
+					' service sends back. There may be none or several, and all are marked below.
+					Dim dr1 As DataRow() = ds.DispAttendences.Select("TransactionID = '" & DR.ServiceProviderAttendanceReference & "'")
 
-								' FillSchema loads the key columns, which the command builder
-								' needs to generate the insert and update run by da.Update.
-								da.FillSchema(ds1, SchemaType.Source, "tblAttendances")
-								da.Fill(ds1, "tblAttendances")
-
-								dtAttendanceQuery = ds1.Tables("tblAttendances")
-
+					' Each returned claim gets its own connection and Try. A failure is written to
+					' that claim's matched rows and the loop moves on to the next claim.
+					Using sqlConn As New MySql.Data.MySqlClient.MySqlConnection(gblConnectionString)
+						Using da As New MySql.Data.MySqlClient.MySqlDataAdapter("Select * from CCMSAttendance Where FaCSIAAttendanceId =  @FaCSIAAttendanceId", sqlConn)
+							da.SelectCommand.Parameters.AddWithValue("@FaCSIAAttendanceId", DR.FaCSIAAttendanceId)
+							Dim MySqlCB As New MySql.Data.MySqlClient.MySqlCommandBuilder(da)
+							Using ds1 As New DataSet("tblAttendances")
 								Try
+									sqlConn.Open()
 
-									Application.DoEvents()
+									' FillSchema loads the key columns, which the command builder
+									' needs to generate the insert and update run by da.Update.
+									da.FillSchema(ds1, SchemaType.Source, "tblAttendances")
+									da.Fill(ds1, "tblAttendances")
 
-									Dim pCCBPercent As Decimal = 0
-									Dim pLDCPartTimeLoading As Decimal = 0
+									dtAttendanceQuery = ds1.Tables("tblAttendances")
 
-									' A claim not yet stored locally gets a full row. A known
-									' claim only has its status fields refreshed below.
-									If dtAttendanceQuery.Rows.Count = 0 Then
-										Dim newRow As DataRow = dtAttendanceQuery.NewRow
-										newRow.Item("CCBApprovalId") = dbNullCheck(DR.CCBApprovalId)
-										newRow.Item("FaCSIAEnrolmentID") = dbNullCheck(DR.FaCSIAEnrolmentId)
-										newRow.Item("FaCSIAAttendanceID") = dbNullCheck(DR.FaCSIAAttendanceId)
-										newRow.Item("ServiceProviderAttendanceReference") = DR.ServiceProviderAttendanceReference
-										newRow.Item("ServiceProviderAttendanceBatchNumber") = DR.ServiceProviderAttendanceBatchNumber
-										newRow.Item("WeekEnding") = DateCheck(DR.WeekEnding)
+									Try
 
-										newRow.Item("FeeForChargedStandardHours") = DecCheck(DR.FeeForChargedStandardHours)
-										newRow.Item("FeeForChargedNonStandardHours") = DecCheck(DR.FeeForChargedNonStandardHours)
+										Application.DoEvents()
 
-										newRow.Item("FeeForChargedAllStandardHours") = DecCheck(DR.FeeForAllChargedHours)
+										Dim pCCBPercent As Decimal = 0
+										Dim pLDCPartTimeLoading As Decimal = 0
 
-										newRow.Item("TotalFee") = DecCheck(DR.TotalFee)
-										newRow.Item("ChargedStandardHours") = dbNullCheck(DR.ChargedStandardHours)
-										newRow.Item("ChargedNonStandardHours") = dbNullCheck(DR.ChargedNonStandardHours)
-										newRow.Item("IncreaseEntitlementReason") = dbNullCheck(DR.IncreaseEntitlementReason)
-										newRow.Item("IncreaseHoursReason") = dbNullCheck(DR.IncreaseHoursReason)
-										newRow.Item("NumberofAbsences") = NumCheck(DR.NumberofAbsences)
-										newRow.Item("ClaimedPeriodsOf24HourCare") = NumCheck(DR.ClaimedPeriodsOf24HourCare)
-										newRow.Item("ChargedJFAStandardHours") = dbNullCheck(DR.ChargedJFAStandardHours)
-										newRow.Item("ChargedJFANonStandardHours") = dbNullCheck(DR.ChargedJFANonStandardHours)
+										' A claim not yet stored locally gets a full row. A known
+										' claim only has its status fields refreshed below.
+										If dtAttendanceQuery.Rows.Count = 0 Then
+											Dim newRow As DataRow = dtAttendanceQuery.NewRow
+											newRow.Item("CCBApprovalId") = dbNullCheck(DR.CCBApprovalId)
+											newRow.Item("FaCSIAEnrolmentID") = dbNullCheck(DR.FaCSIAEnrolmentId)
+											newRow.Item("FaCSIAAttendanceID") = dbNullCheck(DR.FaCSIAAttendanceId)
+											newRow.Item("ServiceProviderAttendanceReference") = DR.ServiceProviderAttendanceReference
+											newRow.Item("ServiceProviderAttendanceBatchNumber") = DR.ServiceProviderAttendanceBatchNumber
+											newRow.Item("WeekEnding") = DateCheck(DR.WeekEnding)
 
-										newRow.Item("FeeForChargedJFAStandardHours") = DecCheck(DR.FeeForChargedJFAStandardHours)
-										newRow.Item("FeeForChargedJFANonStandardHours") = DecCheck(DR.FeeForChargedJFANonStandardHours)
-										newRow.Item("FeeForAllChargedJFAHours") = DecCheck(DR.FeeForAllChargedJFAHours)
+											newRow.Item("FeeForChargedStandardHours") = DecCheck(DR.FeeForChargedStandardHours)
+											newRow.Item("FeeForChargedNonStandardHours") = DecCheck(DR.FeeForChargedNonStandardHours)
 
-										newRow.Item("CCBSchoolChild") = dbNullCheck(DR.CCBSchoolChild)
-										newRow.Item("ClaimedMultipleChildCount") = DR.ClaimedMultipleChildCount
-										newRow.Item("NominatedHours") = dbNullCheck(DR.NominatedHours)
-										newRow.Item("AttendanceStatus") = dbNullCheck(DR.AttendanceStatus)
-										newRow.Item("CCBPaymentStatus") = dbNullCheck(DR.CCBPaymentStatus)
-										newRow.Item("JFAPaymentStatus") = dbNullCheck(DR.JFAPaymentStatus)
-										newRow.Item("CentrelinkInterfaceStatus") = dbNullCheck(DR.CentrelinkInterfaceStatus)
+											newRow.Item("FeeForChargedAllStandardHours") = DecCheck(DR.FeeForAllChargedHours)
 
-										newRow.Item("CCBTotalFeeReduction") = DecCheck(DR.CCBTotalFeeReduction)
-										newRow.Item("CCBAdjustments") = DecCheck(DR.CCBAdjustments)
-										newRow.Item("CCBPayToService") = DecCheck(DR.CCBPayToService)
-										newRow.Item("JFATotalEntitlement") = DecCheck(DR.JFATotalEntitlement)
-										newRow.Item("JFAAdjustments") = DecCheck(DR.JFAAdjustments)
-										newRow.Item("JFAPayToService") = DecCheck(DR.JFAPayToService)
-										newRow.Item("CCBTotalHours") = dbNullCheck(DR.CCBTotalHours)
-										newRow.Item("JFATotalHours") = dbNullCheck(DR.JFATotalHours)
-										newRow.Item("CCBType") = dbNullCheck(DR.CCBType)
-										newRow.Item("CCBMethod") = dbNullCheck(DR.CCBMethod)
-										newRow.Item("CCBPercentage") = DecCheck(DR.CCBPercentage)
-										' The percent and loading are captured in both
-										' branches so the summary update always uses the
-										' values just returned.
-										pCCBPercent = DecCheck(Ouputs.ListOfAttendances(i).CCBPercentage)
-										newRow.Item("CCBStandardHoursFeeReduction") = DecCheck(DR.CCBStandardHoursFeeReduction)
-										newRow.Item("CCBNonStandardHoursFeeReduction") = DecCheck(DR.CCBNonStandardHoursFeeReduction)
-										newRow.Item("CCBStandardHours") = DecCheck(DR.CCBStandardHours)
-										newRow.Item("CCBNonStandardHours") = dbNullCheck(DR.CCBNonStandardHours)
-										newRow.Item("CCBCalculationDetails") = dbNullCheck(DR.CCBCalculationDetails)
-										newRow.Item("CCBIneligible") = dbNullCheck(DR.CCBIneligible)
-										newRow.Item("CCBIneligibleReason") = dbNullCheck(DR.CCBIneligibleReason)
-										newRow.Item("CCBLDCPartTimeRate") = DecCheck(DR.CCBLDCPartTimeRate)
-										pLDCPartTimeLoading = DecCheck(Ouputs.ListOfAttendances(i).CCBLDCPartTimeRate)
-										newRow.Item("CCBNumberofAbsencesPaid") = NumCheck(DR.CCBNumberofAbsencesPaid)
-										newRow.Item("CCBPeriodof24HourCarePaid") = NumCheck(DR.CCBPeriodof24HourCarePaid)
-										newRow.Item("CCBMultipleChildCount") = NumCheck(DR.CCBMultipleChildCount)
-										newRow.Item("JFAStandardHoursEntitlement") = DecCheck(DR.JFAStandardHoursEntitlement)
-										newRow.Item("JFANonStandardHoursEntitlement") = DecCheck(DR.JFANonStandardHoursEntitlement)
-										newRow.Item("JFAStandardHours") = dbNullCheck(DR.JFAStandardHours)
-										newRow.Item("JFANonStandardHours") = dbNullCheck(DR.JFANonStandardHours)
-										newRow.Item("JFACalculationDetails") = dbNullCheck(DR.JFACalculationDetails)
-										newRow.Item("JFAIneligible") = dbNullCheck(DR.JFAIneligible)
-										newRow.Item("JFAIneligibleReason") = dbNullCheck(DR.JFAIneligibleReason)
-										newRow.Item("YTDAbsences") = NumCheck(DR.YTDAbsences)
-										newRow.Item("CentrelinkProcessedDate") = DateCheck(DR.CentrelinkProcessedDate)
-										newRow.Item("CCBRecovery") = dbNullCheck(DR.CCBRecovery)
+											newRow.Item("TotalFee") = DecCheck(DR.TotalFee)
+											newRow.Item("ChargedStandardHours") = dbNullCheck(DR.ChargedStandardHours)
+											newRow.Item("ChargedNonStandardHours") = dbNullCheck(DR.ChargedNonStandardHours)
+											newRow.Item("IncreaseEntitlementReason") = dbNullCheck(DR.IncreaseEntitlementReason)
+											newRow.Item("IncreaseHoursReason") = dbNullCheck(DR.IncreaseHoursReason)
+											newRow.Item("NumberofAbsences") = NumCheck(DR.NumberofAbsences)
+											newRow.Item("ClaimedPeriodsOf24HourCare") = NumCheck(DR.ClaimedPeriodsOf24HourCare)
+											newRow.Item("ChargedJFAStandardHours") = dbNullCheck(DR.ChargedJFAStandardHours)
+											newRow.Item("ChargedJFANonStandardHours") = dbNullCheck(DR.ChargedJFANonStandardHours)
 
-										dtAttendanceQuery.Rows.Add(newRow)
-										da.Update(ds1, "tblAttendances")
-										ds1.Tables("tblAttendances").AcceptChanges()
-									Else
-										With dtAttendanceQuery.Rows(0)
+											newRow.Item("FeeForChargedJFAStandardHours") = DecCheck(DR.FeeForChargedJFAStandardHours)
+											newRow.Item("FeeForChargedJFANonStandardHours") = DecCheck(DR.FeeForChargedJFANonStandardHours)
+											newRow.Item("FeeForAllChargedJFAHours") = DecCheck(DR.FeeForAllChargedJFAHours)
 
-											!AttendanceStatus = dbNullCheck(DR.AttendanceStatus)
-											!CCBPaymentStatus = dbNullCheck(DR.CCBPaymentStatus)
-											!CentrelinkInterfaceStatus = dbNullCheck(DR.CentrelinkInterfaceStatus)
-											!CentrelinkProcessedDate = dbNullCheck(DR.CentrelinkProcessedDate)
+											newRow.Item("CCBSchoolChild") = dbNullCheck(DR.CCBSchoolChild)
+											newRow.Item("ClaimedMultipleChildCount") = DR.ClaimedMultipleChildCount
+											newRow.Item("NominatedHours") = dbNullCheck(DR.NominatedHours)
+											newRow.Item("AttendanceStatus") = dbNullCheck(DR.AttendanceStatus)
+											newRow.Item("CCBPaymentStatus") = dbNullCheck(DR.CCBPaymentStatus)
+											newRow.Item("JFAPaymentStatus") = dbNullCheck(DR.JFAPaymentStatus)
+											newRow.Item("CentrelinkInterfaceStatus") = dbNullCheck(DR.CentrelinkInterfaceStatus)
 
+											newRow.Item("CCBTotalFeeReduction") = DecCheck(DR.CCBTotalFeeReduction)
+											newRow.Item("CCBAdjustments") = DecCheck(DR.CCBAdjustments)
+											newRow.Item("CCBPayToService") = DecCheck(DR.CCBPayToService)
+											newRow.Item("JFATotalEntitlement") = DecCheck(DR.JFATotalEntitlement)
+											newRow.Item("JFAAdjustments") = DecCheck(DR.JFAAdjustments)
+											newRow.Item("JFAPayToService") = DecCheck(DR.JFAPayToService)
+											newRow.Item("CCBTotalHours") = dbNullCheck(DR.CCBTotalHours)
+											newRow.Item("JFATotalHours") = dbNullCheck(DR.JFATotalHours)
+											newRow.Item("CCBType") = dbNullCheck(DR.CCBType)
+											newRow.Item("CCBMethod") = dbNullCheck(DR.CCBMethod)
+											newRow.Item("CCBPercentage") = DecCheck(DR.CCBPercentage)
+											' The percent and loading are captured in both
+											' branches so the summary update always uses the
+											' values just returned.
+											pCCBPercent = DecCheck(Ouputs.ListOfAttendances(i).CCBPercentage)
+											newRow.Item("CCBStandardHoursFeeReduction") = DecCheck(DR.CCBStandardHoursFeeReduction)
+											newRow.Item("CCBNonStandardHoursFeeReduction") = DecCheck(DR.CCBNonStandardHoursFeeReduction)
+											newRow.Item("CCBStandardHours") = DecCheck(DR.CCBStandardHours)
+											newRow.Item("CCBNonStandardHours") = dbNullCheck(DR.CCBNonStandardHours)
+											newRow.Item("CCBCalculationDetails") = dbNullCheck(DR.CCBCalculationDetails)
+											newRow.Item("CCBIneligible") = dbNullCheck(DR.CCBIneligible)
+											newRow.Item("CCBIneligibleReason") = dbNullCheck(DR.CCBIneligibleReason)
+											newRow.Item("CCBLDCPartTimeRate") = DecCheck(DR.CCBLDCPartTimeRate)
+											pLDCPartTimeLoading = DecCheck(Ouputs.ListOfAttendances(i).CCBLDCPartTimeRate)
+											newRow.Item("CCBNumberofAbsencesPaid") = NumCheck(DR.CCBNumberofAbsencesPaid)
+											newRow.Item("CCBPeriodof24HourCarePaid") = NumCheck(DR.CCBPeriodof24HourCarePaid)
+											newRow.Item("CCBMultipleChildCount") = NumCheck(DR.CCBMultipleChildCount)
+											newRow.Item("JFAStandardHoursEntitlement") = DecCheck(DR.JFAStandardHoursEntitlement)
+											newRow.Item("JFANonStandardHoursEntitlement") = DecCheck(DR.JFANonStandardHoursEntitlement)
+											newRow.Item("JFAStandardHours") = dbNullCheck(DR.JFAStandardHours)
+											newRow.Item("JFANonStandardHours") = dbNullCheck(DR.JFANonStandardHours)
+											newRow.Item("JFACalculationDetails") = dbNullCheck(DR.JFACalculationDetails)
+											newRow.Item("JFAIneligible") = dbNullCheck(DR.JFAIneligible)
+											newRow.Item("JFAIneligibleReason") = dbNullCheck(DR.JFAIneligibleReason)
+											newRow.Item("YTDAbsences") = NumCheck(DR.YTDAbsences)
+											newRow.Item("CentrelinkProcessedDate") = DateCheck(DR.CentrelinkProcessedDate)
+											newRow.Item("CCBRecovery") = dbNullCheck(DR.CCBRecovery)
 
+											dtAttendanceQuery.Rows.Add(newRow)
 											da.Update(ds1, "tblAttendances")
 											ds1.Tables("tblAttendances").AcceptChanges()
+										Else
+											With dtAttendanceQuery.Rows(0)
 
-											pCCBPercent = DecCheck(Ouputs.ListOfAttendances(i).CCBPercentage)
-											pLDCPartTimeLoading = DecCheck(Ouputs.ListOfAttendances(i).CCBLDCPartTimeRate)
+												!AttendanceStatus = dbNullCheck(DR.AttendanceStatus)
+												!CCBPaymentStatus = dbNullCheck(DR.CCBPaymentStatus)
+												!CentrelinkInterfaceStatus = dbNullCheck(DR.CentrelinkInterfaceStatus)
+												!CentrelinkProcessedDate = dbNullCheck(DR.CentrelinkProcessedDate)
 
-										End With
-									End If
 
-									Dim CCBApprovalIDStatus = dbNullCheck(DR.AttendanceStatus)
-									' The summary row is keyed by the year-week derived from
-									' the claim's week ending.
-									Dim pYearWeek As String = clsYearWeekDates.GetYWFromDate(DateCheck(DR.WeekEnding))
-									Dim pAttendanceID As String
+												da.Update(ds1, "tblAttendances")
+												ds1.Tables("tblAttendances").AcceptChanges()
 
-									' Only these three statuses link the claim to the weekly
-									' summary. Any other status writes "" into the summary's
-									' attendance column, clearing an earlier link.
-									If CCBApprovalIDStatus = "Processed" Or CCBApprovalIDStatus = "Processing" Or CCBApprovalIDStatus = "Submitted" Then
-										pAttendanceID = dbNullCheck(DR.FaCSIAAttendanceId)
-									Else
-										pAttendanceID = ""
-									End If
+												pCCBPercent = DecCheck(Ouputs.ListOfAttendances(i).CCBPercentage)
+												pLDCPartTimeLoading = DecCheck(Ouputs.ListOfAttendances(i).CCBLDCPartTimeRate)
 
-									' This reads the row saved just above, so it must run
-									' after da.Update. The child is found through the claim's
-									' enrolment.
-									sqlString = "SELECT CCMSEnrolments.ChildID FROM (CCMSAttendance INNER JOIN CCMSEnrolments ON CCMSAttendance.FaCSIAEnrolmentID = CCMSEnrolments.FaCSIAEnrolmentID) INNER JOIN Children ON CCMSEnrolments.ChildID = Children.ID  Where CCMSAttendance.FaCSIAAttendanceID = @AttendanceID "
-									Dim mySqlCmd As MySqlCommand = New MySqlCommand(sqlString, sqlConn)
-									mySqlCmd.CommandType = CommandType.Text
-									mySqlCmd.CommandText = sqlString
-									mySqlCmd.Parameters.AddWithValue("@AttendanceID", dbNullCheck(DR.FaCSIAAttendanceId))
-									Dim pChildID As Long = mySqlCmd.ExecuteScalar()
+											End With
+										End If
 
-									mySqlCmd.Dispose()
+										Dim CCBApprovalIDStatus = dbNullCheck(DR.AttendanceStatus)
+										' The summary row is keyed by the year-week derived from
+										' the claim's week ending.
+										Dim pYearWeek As String = clsYearWeekDates.GetYWFromDate(DateCheck(DR.WeekEnding))
+										Dim pAttendanceID As String
 
-									Application.DoEvents()
+										' Only these three statuses link the claim to the weekly
+										' summary. Any other status writes "" into the summary's
+										' attendance column, clearing an earlier link.
+										If CCBApprovalIDStatus = "Processed" Or CCBApprovalIDStatus = "Processing" Or CCBApprovalIDStatus = "Submitted" Then
+											pAttendanceID = dbNullCheck(DR.FaCSIAAttendanceId)
+										Else
+											pAttendanceID = ""
+										End If
 
-									Dim pColName As String = ""
-									' Example: percent 50 and loading 1.2 give ",
-									' CCBPercent{0} = 50, PartTimeLoading = 1.2". The case
-									' below fills {0}, e.g. "Before" gives CCBPercentBefore.
-									pColName = ", CCBPercent{0} = " & pCCBPercent & ", PartTimeLoading = " & pLDCPartTimeLoading
+										' This reads the row saved just above, so it must run
+										' after da.Update. The child is found through the claim's
+										' enrolment.
+										sqlString = "SELECT CCMSEnrolments.ChildID FROM (CCMSAttendance INNER JOIN CCMSEnrolments ON CCMSAttendance.FaCSIAEnrolmentID = CCMSEnrolments.FaCSIAEnrolmentID) INNER JOIN Children ON CCMSEnrolments.ChildID = Children.ID  Where CCMSAttendance.FaCSIAAttendanceID = @AttendanceID "
+										Dim mySqlCmd As MySqlCommand = New MySqlCommand(sqlString, sqlConn)
+										mySqlCmd.CommandType = CommandType.Text
+										mySqlCmd.CommandText = sqlString
+										mySqlCmd.Parameters.AddWithValue("@AttendanceID", dbNullCheck(DR.FaCSIAAttendanceId))
+										Dim pChildID As Long = mySqlCmd.ExecuteScalar()
 
-									' The approval ID passed in picks which set of summary
-									' columns the claim updates. LDC and OCC share the
-									' unsuffixed columns.
-									Select Case CCBApprovalID
+										mySqlCmd.Dispose()
 
-										Case clsCentreDetails.ServiceCCBApprovalIDLDC, clsCentreDetails.ServiceCCBApprovalIDOCC
+										Application.DoEvents()
 
-											pColName = String.Format(pColName, "")
-											sqlString = "Update CCBSummary Set AttendanceID = @AttendanceID" & pColName & " Where YearWeek  = @YearWeek and ChildID = @ChildID"
+										Dim pColName As String = ""
+										' Example: percent 50 and loading 1.2 give ",
+										' CCBPercent{0} = 50, PartTimeLoading = 1.2". The case
+										' below fills {0}, e.g. "Before" gives CCBPercentBefore.
+										pColName = ", CCBPercent{0} = " & pCCBPercent & ", PartTimeLoading = " & pLDCPartTimeLoading
 
-										Case clsCentreDetails.ServiceCCBApprovalIDBSC
+										' The approval ID passed in picks which set of summary
+										' columns the claim updates. LDC and OCC share the
+										' unsuffixed columns.
+										Select Case CCBApprovalID
 
-											pColName = String.Format(pColName, "Before")
-											sqlString = "Update CCBSummary Set AttendanceIDBefore = @AttendanceID" & pColName & " Where YearWeek  = @YearWeek and ChildID = @ChildID"
+											Case clsCentreDetails.ServiceCCBApprovalIDLDC, clsCentreDetails.ServiceCCBApprovalIDOCC
 
-										Case clsCentreDetails.ServiceCCBApprovalIDASC
+												pColName = String.Format(pColName, "")
+												sqlString = "Update CCBSummary Set AttendanceID = @AttendanceID" & pColName & " Where YearWeek  = @YearWeek and ChildID = @ChildID"
 
-											pColName = String.Format(pColName, "After")
-											sqlString = "Update CCBSummary Set AttendanceIDAfter =  @AttendanceID" & pColName & " Where YearWeek  = @YearWeek and ChildID = @ChildID"
+											Case clsCentreDetails.ServiceCCBApprovalIDBSC
 
-										Case clsCentreDetails.ServiceCCBApprovalIDVAC
+												pColName = String.Format(pColName, "Before")
+												sqlString = "Update CCBSummary Set AttendanceIDBefore = @AttendanceID" & pColName & " Where YearWeek  = @YearWeek and ChildID = @ChildID"
 
-											pColName = String.Format(pColName, "Vac")
-											sqlString = "Update CCBSummary Set AttendanceIDVAC =    @AttendanceID" & pColName & " Where YearWeek  = @YearWeek and ChildID = @ChildID"
+											Case clsCentreDetails.ServiceCCBApprovalIDASC
 
-										Case Else
-											' This blanks the parameter itself, so for this
-											' claim and every later claim in the batch the
-											' summary update is skipped.
-											CCBApprovalID = ""
+												pColName = String.Format(pColName, "After")
+												sqlString = "Update CCBSummary Set AttendanceIDAfter =  @AttendanceID" & pColName & " Where YearWeek  = @YearWeek and ChildID = @ChildID"
 
-									End Select
+											Case clsCentreDetails.ServiceCCBApprovalIDVAC
 
-									If CCBApprovalID > "" Then
-										Try
-											' The summary update runs on a separate connection
-											' while sqlConn is still open. Both the connection
-											' and the command are disposed after the update.
-											Using cmdConn As New MySqlConnection(gblConnectionString)
-											Dim cmd As New MySqlCommand(sqlString, cmdConn)
-											cmd.Connection.Open()
+												pColName = String.Format(pColName, "Vac")
+												sqlString = "Update CCBSummary Set AttendanceIDVAC =    @AttendanceID" & pColName & " Where YearWeek  = @YearWeek and ChildID = @ChildID"
 
-											cmd.CommandType = CommandType.Text
-											cmd.CommandText = sqlString
-											cmd.Parameters.AddWithValue("@AttendanceID", pAttendanceID)
-											cmd.Parameters.AddWithValue("@YearWeek", pYearWeek)
-											cmd.Parameters.AddWithValue("@ChildID", pChildID)
+											Case Else
+												' This blanks the parameter itself, so for this
+												' claim and every later claim in the batch the
+												' summary update is skipped.
+												CCBApprovalID = ""
 
-											cmd.ExecuteNonQuery()
+										End Select
 
-											Application.DoEvents()
+										If CCBApprovalID > "" Then
+											Try
+												' The summary update runs on a separate connection
+												' while sqlConn is still open. Both the connection
+												' and the command are disposed after the update.
+												Using cmdConn As New MySqlConnection(gblConnectionString)
+												Dim cmd As New MySqlCommand(sqlString, cmdConn)
+												cmd.Connection.Open()
 
-											cmd.Connection.Dispose()
-											cmd.Dispose()
-											End Using
+												cmd.CommandType = CommandType.Text
+												cmd.CommandText = sqlString
+												cmd.Parameters.AddWithValue("@AttendanceID", pAttendanceID)
+												cmd.Parameters.AddWithValue("@YearWeek", pYearWeek)
+												cmd.Parameters.AddWithValue("@ChildID", pChildID)
 
-										Catch ex As Exception
-											Throw
-										End Try
-									End If
+												cmd.ExecuteNonQuery()
 
-									' Rows are flagged as synchronised only after the claim
-									' and its summary were saved. Any exception before this
-									' sends them to the error branch instead.
+												Application.DoEvents()
+
+												cmd.Connection.Dispose()
+												cmd.Dispose()
+												End Using
+
+											Catch ex As Exception
+												Throw
+											End Try
+										End If
+
+										' Rows are flagged as synchronised only after the claim
+										' and its summary were saved. Any exception before this
+										' sends them to the error branch instead.
+										For Each dr2 As dsAttendances.DispAttendencesRow In dr1
+											dr2.BeginEdit()
+											dr2.Synchronized = True
+											dr2.AttendanceID = dbNullCheck(DR.FaCSIAAttendanceId)
+											dr2.EndEdit()
+										Next
+
+									Catch ex As Exception
+										Throw
+									End Try
+
+								Catch ex As Exception
 									For Each dr2 As dsAttendances.DispAttendencesRow In dr1
 										dr2.BeginEdit()
-										dr2.Synchronized = True
-										dr2.AttendanceID = dbNullCheck(DR.FaCSIAAttendanceId)
+										dr2.Errors = "Synchronization error - " & ex.Message
 										dr2.EndEdit()
 									Next
 
-								Catch ex As Exception
-									Throw
 								End Try
+							End Using
 
-							Catch ex As Exception
-								For Each dr2 As dsAttendances.DispAttendencesRow In dr1
-									dr2.BeginEdit()
-									dr2.Errors = "Synchronization error - " & ex.Message
-									dr2.EndEdit()
-								Next
-
-							End Try
 						End Using
-
 					End Using
-				End Using
 
-			Next
+				Next
 
 
-			Return ("")
+				' The next page is asked for only while the service says this one is not the last.
+				If Ouputs.LastPage <> "false" Then Return ("")
 
-		ElseIf Not (Ouputs Is Nothing) Then
+			ElseIf Not (Ouputs Is Nothing) Then
 
-			Return (Ouputs.ReturnMessage)
+				Return (Ouputs.ReturnMessage)
 
-		Else
+			Else
 
-			Return ("")
+				Return ("")
 
-		End If
+			End If
+		Loop
 
 	End Function
 
