@@ -875,10 +875,9 @@ Order by c.Surname, c.FirstName, t.TransDate", 2, startWeek.Replace("\", "\\").R
             Return sessionReports
 
         Catch ex As Exception
-            ' On failure the error is shown and an empty list is returned, which the delta then
-            ' treats like a week with no reports lodged.
-            Me.ShowErrorMessage(ex, "Unsuccessful")
-            Return New List(Of SessionReport)
+            ' On failure the error goes to the caller, which shows it and stops the check or
+            ' upload, so a failed download is never taken for a week with no reports lodged.
+            Throw
         End Try
 
     End Function

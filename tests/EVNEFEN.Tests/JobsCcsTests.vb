@@ -386,6 +386,29 @@ Public Class JobsCcsTests
         End Using
     End Sub
 
+    ' A check of a displayed week whose download of the reports lodged at CCS fails (the centre's
+    ' PRODA device has no key yet) says it failed, and not that the week was checked and can be
+    ' uploaded: nothing is taken as lodged.
+    <Fact>
+    Public Sub J30_ACheckWhoseDownloadFailsSaysSoAndNotThatTheWeekWasChecked()
+        NewCentre("j30fail")
+        clsCentreDetails.Street = "1 Wattle St"
+        clsCentreDetails.Suburb = "Wattle Grove"
+        clsCentreDetails.State = "NSW"
+        clsCentreDetails.PostCode = "2173"
+        clsCentreDetails.CentreYearWeek = "2650"
+        clsCentreDetails.CCSRSAPrivateKeyXML = Nothing
+        Bootstrap.RegisterDependencyInjection()
+        Dim shown As New List(Of String)
+        Using modal = KeepAndClose(shown), form As New frmUploadAttendances()
+            form.Show()
+            form.butDisplayAttendance.PerformClick()
+            form.btnCheckAttendances.PerformClick()
+            Assert.True(WaitFor(Function() shown.Any(Function(m) m.StartsWith("Unsuccessful")) AndAlso form.btnClose.Enabled), String.Join("|", shown))
+            Assert.DoesNotContain("Attendances checked", form.lblProcessing.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub J31_TheWeeksVacanciesAreUploadedDayByDay()
         NewCentre("j31")
