@@ -337,9 +337,10 @@ Module modDateRoutines
 
         If IsDate(inDOBofChild) = True And IsDate(inReportDate) = True Then
 
-            ' This counts month boundaries crossed, not completed months. 31 Jan to 1 Feb counts
-            ' as 1.
+            ' This counts completed months: the month boundaries crossed, less one while the
+            ' report date's day is before the birth day. 31 Jan to 1 Feb counts as 0.
             TEMP_AGE = DateDiff(DateInterval.Month, inDOBofChild, inReportDate)
+            If Microsoft.VisualBasic.Day(inReportDate) < Microsoft.VisualBasic.Day(inDOBofChild) Then TEMP_AGE = TEMP_AGE - 1
             ' For example, 40 months gives "3Y 4M".
             AgeYear = Int(TEMP_AGE / 12)
             AgeMonth = TEMP_AGE Mod 12

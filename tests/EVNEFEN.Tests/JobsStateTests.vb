@@ -578,6 +578,32 @@ Public Class JobsStateTests
         Assert.Equal({"True", "True", "False"}, mia)
     End Sub
 
+    ' The same roll gives Mia's age at the week's Monday in completed months: born 15 October 2021,
+    ' she is 4 years and 11 months on Monday 5 October 2026.
+    <Fact>
+    Public Sub J38_TheWeeklyRollGivesEachChildsAgeInCompletedMonths()
+        NewCentre("rollage")
+        Dim age As String = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmReportsViewer Then
+                                                Application.DoEvents()
+                                                Dim row = CType(f, frmReportsViewer).CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().
+                                                    Single(Function(r) $"{r.Cells("ChildsFullName").Value}".Contains("Mia"))
+                                                age = $"{row.Cells("ChildAge").Value}"
+                                            End If
+                                            f.Close()
+                                        End Sub),
+              form As New frmRollReportSelection(False, "", "")
+            form.Show()
+            form.lbClassificationType.SelectedItem = "Roll - Weekly"
+            Dim selection = form.Panel1.Controls.OfType(Of CtrlWeeklyRollByGroupSelection)().Single()
+            selection.lbClasses.SetSelected(0, True)
+            selection.txtWeekNo.Text = "2640"
+            form.btnPrint.PerformClick()
+        End Using
+        Assert.Equal("4Y 11M", age)
+    End Sub
+
     ' Mia away on Tuesday 13 October: the absence register of the year shows that day.
     <Fact>
     Public Sub J41_TheAbsenceRegisterListsTheDaysAChildWasAway()
