@@ -52,9 +52,10 @@ Public Class clsCCSCalculator
             hrsFortnighly = FortnighlyHours
             ' In week two, the allowance left is the maximum minus the hours already used in week
             ' one. For example, 60 fortnight hours with 30 this week and a maximum of 50 gives 30
-            ' hours in the previous week and 20 CCS hours now.
+            ' hours in the previous week and 20 CCS hours now. Week one alone over the maximum
+            ' leaves none.
             hrsPrevWk = hrsFortnighly - HoursForSelectedWeek
-            CCSHoursForSelectedWeek = MaxHoursAllowed - hrsPrevWk
+            CCSHoursForSelectedWeek = Math.Max(0D, MaxHoursAllowed - hrsPrevWk)
 
             ' This only applies when the previous week had no hours or fewer, so the remainder
             ' would otherwise exceed the maximum.

@@ -224,4 +224,12 @@ Public Class JobsCcsFinanceTests
             Assert.Equal($"2023-2024|13.73|{SessionGuid}", $"{form.cmbFinancialYear.SelectedItem}|{form.txtGovHourlyRateCap.Text}|{form.GridEXDisplay.GetRow(0).Cells("EntryGuid").Value}")
         End Using
     End Sub
+
+    ' The CCS of the second week of a fortnight whose first week alone used more hours than the
+    ' allowance: none of the allowance is left, so the week gets no CCS, not a negative amount.
+    <Fact>
+    Public Sub J32_TheSecondWeekOfAFortnightWhoseFirstWeekUsedTheAllowanceHasNoCcs()
+        ' 60 hours in the fortnight, 20 of them this week, against 36 allowed: the first week had 40.
+        Assert.Equal(0D, clsCCSCalculator.GetCCSAmount(85, 15.04D, 36, 60, 900, 20, 2))
+    End Sub
 End Class
