@@ -911,7 +911,8 @@ Public Class CCSReportHelpers
 
                 For Each time In sessionReport.SessionOfCares
                     Dim sessionSummary = New SessionSummary()
-                    Dim session = sessionSubsidy.SessionOfCares.FirstOrDefault(Function(c) c.Date = time.Date AndAlso c.StartTime = time.StartTime)
+                    ' A session CCS has not yet subsidised gets no entitlements, so its amounts are 0.
+                    Dim session = If(sessionSubsidy.SessionOfCares.FirstOrDefault(Function(c) c.Date = time.Date AndAlso c.StartTime = time.StartTime), New SessionCareDate())
 
                     sessionSummary.Date = time.Date
                     sessionSummary.ChildId = chillren(sessionReport.EnrolmentId)

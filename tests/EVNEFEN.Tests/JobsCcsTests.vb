@@ -409,6 +409,26 @@ Public Class JobsCcsTests
         End Using
     End Sub
 
+    ' The statement printed from a week's session subsidy, when CCS has subsidised only one of the
+    ' week's two reported sessions: the statement is made, the other session with no CCS amount.
+    <Fact>
+    Public Sub J30_TheStatementOfAWeekIsPrintedWhenASessionReportedHasNoSubsidyYet()
+        NewCentre("j30soe")
+        AddEnrolment("5000000078")
+        Dim care = Function(day As String) New JObject From {{"date", day}, {"startTime", "09:00:00"}, {"endTime", "17:00:00"}, {"amountCharged", "120.00"}}
+        AtCcs("/rest/ccs/v2.0/sessionreports", New JObject From {{"serviceID", ServiceId}, {"enrolmentID", "5000000078"}, {"sessionReportStartDate", "2026-12-07"},
+                  {"sessionReportEndDate", "2026-12-13"}, {"reportType", "AC"}, {"SessionOfCares", New JArray(care("2026-12-07"), care("2026-12-08"))}})
+        AtCcs("/rest/ccs/v1.0/sessionsubsidy", New JObject From {{"serviceID", ServiceId}, {"enrolmentID", "5000000078"}, {"sessionReportStartDate", "2026-12-07"},
+                  {"initialSubmittedDateTime", "2026-12-14T10:00:00+10:00"}, {"weeklyFeeChargedByService", "240.00"}, {"weeklyHoursInCare", "16"}, {"weeklySubsidisedHours", "8"},
+                  {"SessionOfCares", New JArray(New JObject From {{"date", "2026-12-07"}, {"startTime", "09:00:00"}, {"endTime", "17:00:00"},
+                      {"Entitlements", New JArray(New JObject From {{"type", "CCS"}, {"amount", "100.00"}})}})}})
+        ' What the session subsidy dialog's Print Statement previews.
+        Dim made = New CCSReportHelpers().GenerateReportDocument(New List(Of String) From {"5000000078"}, "2649", "2649")
+        Assert.True(WaitFor(Function() made.IsCompleted))
+        Assert.Null(made.Exception)
+        Assert.NotNull(made.Result)
+    End Sub
+
     <Fact>
     Public Sub J31_TheWeeksVacanciesAreUploadedDayByDay()
         NewCentre("j31")
