@@ -121,6 +121,7 @@ Public Class frmRemittancev2
                         newPayment("GSTExclusiveAmount") = dbNullCheck(paymentItem.GSTExclusiveAmount)
                         newPayment("PaymentOrRefund") = dbNullCheck(paymentItem.PaymentOrRefund)
                         newPayment("OffsetIndicator") = dbNullCheck(paymentItem.OffsetIndicator)
+                        newPayment("EnrolmentID") = dbNullCheck(paymentItem.EnrolmentId)
                         payments.Rows.Add(newPayment)
                     Next
                 Else

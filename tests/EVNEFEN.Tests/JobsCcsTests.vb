@@ -323,6 +323,37 @@ Public Class JobsCcsTests
         End Using
     End Sub
 
+    ' A remittance line that CCMS pays for an enrolment of the centre's child is shown with the
+    ' child's name on the remittance advice.
+    <Fact>
+    Public Sub J28_ARemittanceLinePaidForAnEnrolmentShowsItsChild()
+        NewCentre("j28remit")
+        AddEnrolment("5000000086")
+        Execute(gblConnectionString, "UPDATE CCSEnrolments SET childFirstName = 'Ava', childLastName = 'Nguyen'")
+        Dim clearing = "86" & ServiceId.Substring(4)
+        ' The department's remittance line, as CCMS lists it for the clearing.
+        Using http As New HttpClient()
+            http.DefaultRequestHeaders.Authorization = New Headers.AuthenticationHeaderValue("Basic", Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("department:secret")))
+            Dim payment = New JObject From {{"Payment", New JObject From {{"PaymentLineItemId", "PL-" & clearing}, {"ClearingNumber", clearing}, {"PayeeId", ServiceId},
+                {"DatePaid", "2026-12-10T00:00:00"}, {"PaymentType", "ISS"}, {"GSTExclusiveAmount", "150.00"}, {"OffsetIndicator", "N"}, {"EnrolmentId", "5000000086"}}}}
+            Assert.True(http.PostAsync("http://127.0.0.1:8790/childcare/ccms/remittance/json/queryremittance", New StringContent(payment.ToString(), Text.Encoding.UTF8, "application/json")).Result.IsSuccessStatusCode)
+        End Using
+        Dim shown As New List(Of String)
+        Dim names As String() = Nothing
+        Using form As New frmRemittancev2(), modal = KeepAndClose(shown)
+            form.Show()
+            form.cmbClearingNumbers.Text = clearing
+            form.btnRemittanceAdvice.PerformClick()
+            Assert.True(WaitFor(Function() Application.OpenForms.OfType(Of frmReportsViewer)().Any() OrElse shown.Any()), String.Join("|", shown))
+            Dim viewer = Application.OpenForms.OfType(Of frmReportsViewer)().Single()
+            Application.DoEvents()
+            names = viewer.CrystalReportViewer1.Controls.OfType(Of DataGridView)().Single().Rows.Cast(Of DataGridViewRow)().Select(Function(r) $"{r.Cells("ChildName").Value}").ToArray()
+            viewer.Close()
+        End Using
+        Assert.Empty(shown)
+        Assert.Equal({"Nguyen Ava"}, names)
+    End Sub
+
     <Fact>
     Public Sub J29_TheSubsidyEntitlementStatementOfATickedFamilyIsSavedAsAPdf()
         NewCentre("j29")

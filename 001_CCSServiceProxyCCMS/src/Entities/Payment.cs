@@ -77,6 +77,11 @@ namespace CCSServiceProxy.CCMS.Entities
         public string OffsetIndicator { get; set; }
 
         /// <summary>
+        /// Gets or sets the enrolment identifier.
+        /// </summary>
+        public string EnrolmentId { get; set; }
+
+        /// <summary>
         /// Gets or sets the IS case number.
         /// </summary>
         public string CaseId { get; set; }
