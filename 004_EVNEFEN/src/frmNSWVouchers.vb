@@ -1381,6 +1381,10 @@ Public Class frmNSWVouchers
 
         TransDt = gblDBConnector.GetDataTable(strSQL)
 
+        ' Each insert is for a visible child, so the bar is sized by them.
+        pbVouchers.Value = 0
+        pbVouchers.Maximum = dt.Rows.Count + 2
+
         '--  Find Next Blank Line
         Dim FirstEmptyRow As Boolean = False
 
@@ -1547,7 +1551,7 @@ Public Class frmNSWVouchers
         Dim row As Janus.Windows.GridEX.GridEXRow
         row = Me.grdTransactions.GetRow
 
-        If String.IsNullOrEmpty(row.Cells("ReceiptNumber").Value) Then
+        If String.IsNullOrEmpty(Convert.ToString(row.Cells("ReceiptNumber").Value)) Then
             Exit Sub
         End If
 
