@@ -57,6 +57,7 @@ Partial Public Class frmQKFSForecast
                 drNew("programHours") = DecCheck(txtProgramHours.Text)
                 drNew("programknownEnrolments") = NumCheck(txtprogramKnownEnrolments.Text)
                 drNew("programUnknownEnrolments") = NumCheck(txtprogramUnknownEnrolments.Text)
+                drNew("programUnknownKindyPlus") = NumCheck(txtprogramUnknownKFSPlus.Text)
                 drNew("programUnknownFTB") = NumCheck(txtprogramUnknownFTB.Text)
                 ds_ProgramGroup.Tables("table_Programs").Rows.Add(drNew)
             Case Else
@@ -317,7 +318,7 @@ Partial Public Class frmQKFSForecast
             drChild("ChildsFullName") = cboChildren.Text
             ' This needs the child record to exist. An empty result makes Rows(0) throw.
             drChild("ChildsDOB") = dtC.Rows(0)("DOB")
-            drChild("QKFSForecastsGuid") = SelectedQKFSForecastGuid
+            drChild("QKFSForecastsGuid") = aSelectedForecastGuid
             drChild("Period") = mPeriod
             drChild("Year") = mYear
             drChild("CreatedBy") = clsCentreDetails.KMLoginFullName
