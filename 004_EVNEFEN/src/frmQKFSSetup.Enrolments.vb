@@ -59,7 +59,7 @@ Partial Public Class frmQKFSSetup
                     ' The child must exist in Children. An empty result makes Rows(0) throw before
                     ' anything is saved.
                     NewRow("ChildsDOB") = DTchildren.Rows(0)("DOB")
-                    NewRow("QKFSForecastsGuid") = SelectedQKFSForecastGuid
+                    NewRow("QKFSForecastsGuid") = QKFSForecastsGuid
                     NewRow("Period") = period
                     NewRow("Year") = forecastYear
                     NewRow("CreatedBy") = clsCentreDetails.KMLoginFullName
