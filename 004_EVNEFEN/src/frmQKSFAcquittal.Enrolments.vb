@@ -342,6 +342,7 @@ Partial Public Class frmQKSFAcquittal
             Dim strSQL = String.Format("Update QKFSProgramEnrolments Set AcquittalLodged = 1 Where QKFSForecastsGuid = '{0}'   ", SelectedQKFSForecastGuid)
             gblDBConnector.ExecuteNonQuery(strSQL)
         Catch ex As Exception
+            MsgBox(ex.Message, vbOKOnly, "Acquittal Not Marked Lodged")
         End Try
     End Sub
 
