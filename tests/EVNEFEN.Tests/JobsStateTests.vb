@@ -550,6 +550,67 @@ Public Class JobsStateTests
         Assert.Empty(Messages)
     End Sub
 
+    ' A new program saved on the forecast screen's Programs tab with 3 unknown Kindy Plus children
+    ' keeps them.
+    <Fact>
+    Public Sub J36_ANewProgramKeepsItsUnknownKindyPlusChildren()
+        NewCentre("kindyplus")
+        Using modal = CloseAndKeep(), form As New frmQKFSForecast()
+            form.Show()
+            form.QKFSSetup.SelectedTab = form.tpPrograms
+            form.butNewProgram.PerformClick()
+            form.txtProgramID.Text = "P002"
+            form.dtpStartTime.Value = #1/1/2026 9:00#
+            form.dtpEndTime.Value = #1/1/2026 15:00#
+            form.txtprogramUnknownKFSPlus.Text = "3"
+            form.butSaveProgram.PerformClick()
+        End Using
+        Assert.Equal("3", $"{Value("SELECT programUnknownKindyPlus FROM QKFSPrograms WHERE ProgramID = 'P002'")}")
+        Assert.Empty(Messages)
+    End Sub
+
+    ' Term 4 reached in the 2023 setup's forecasts list by the keyboard (no click), so the
+    ' Enrolments tab's list still shows another term: Leo, added there to the program current, is
+    ' enrolled in the term that list shows, with its year and period.
+    <Fact>
+    Public Sub J36_AChildAddedInTheQkfsSetupIsEnrolledInTheTermItsListShows()
+        NewCentre("setupenrol")
+        Dim term4 = Term4Forecast()
+        Dim leo = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, "UPDATE QKFSForecasts SET Year = '2023'", $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, DOB, Visible) VALUES ('{leo}', '{FamilyGuid}', 'Leo', 'Lee', '2021-11-01', 1)")
+        Dim shown As String
+        Using modal = CloseAndKeep(), form As New frmQKFSSetup()
+            form.Show()
+            SelectForecast(form.dgvForecasts, term4)
+            form.QKFSSetup.SelectedTab = form.tpProgramEnrolments
+            shown = $"{form.cboForecastsEnrolments.SelectedValue}"
+            Assert.NotEqual(term4, shown)
+            form.dgvDisplayProgramsEnrolments.CurrentCell = form.dgvDisplayProgramsEnrolments.Rows(0).Cells(0)
+            form.cboChildren.SelectedValue = leo
+            form.butAddChild.PerformClick()
+        End Using
+        Assert.Equal(1, CInt(Value($"SELECT Count(*) FROM QKFSProgramEnrolments e JOIN QKFSForecasts f ON f.QKFSForecastsGuid = e.QKFSForecastsGuid AND f.Year = e.Year AND f.Period = e.Period WHERE e.ChildrenGuid = '{leo}' AND e.QKFSForecastsGuid = '{shown}'")))
+        Assert.Empty(Messages)
+    End Sub
+
+    ' Mia's sessions of week 2640 on the vouchers screen: her Wednesday, a day with no booking and
+    ' so no receipt, double-clicked deletes nothing and asks nothing.
+    <Fact>
+    Public Sub J37_ADayWithNoReceiptDoubleClickedOnTheVouchersScreenDoesNothing()
+        NewCentre("voucherday")
+        Execute(gblConnectionString, $"INSERT INTO StateVouchers (StateVouchersGuid, ChildrenGuid, VoucherValue, VoucherActive, VoucherDate) VALUES (uuid(), '{ChildGuid}', 500, 1, '2026-01-05')")
+        Using modal = CloseAndKeep(), form As New frmNSWVouchers()
+            form.Show()
+            form.cmbChildren.SelectedIndex = 1
+            form.txtYearWeek.Text = "2640"
+            Dim view = form.grdTransactions.Controls.OfType(Of DataGridView)().Single()
+            Dim wednesday = form.grdTransactions.GetRows().Select(Function(r, i) New With {r, i}).Single(Function(x) CDate(x.r.Cells("TransDate").Value) = #10/7/2026#).i
+            view.CurrentCell = view(view.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index, wednesday)
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {EventArgs.Empty})
+        End Using
+        Assert.Empty(Messages)
+    End Sub
+
     ' The weekly roll of week 2640 for the Kindy class: the viewer lists Mia, in on Monday and
     ' Tuesday.
     <Fact>
