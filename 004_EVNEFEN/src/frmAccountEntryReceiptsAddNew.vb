@@ -231,8 +231,8 @@ Public Class frmAccountEntryReceiptsAddNew
 
             conRecNoSelect.Open()
             cmdRecNoSelect.Connection = conRecNoSelect
-            ' The next numbers are MAX plus one, read once when the form opens. Saving and
-            ' printing use these stored values and don't read them again.
+            ' The next numbers are MAX plus one, shown when the form opens. Saving reads them
+            ' again and printing uses the number saved.
             cmdRecNoSelect.CommandText = "Select max(Receiptno) from Receipt"
             Dim MyDataReaderRec As MySqlDataReader = cmdRecNoSelect.ExecuteReader()
 
@@ -358,6 +358,11 @@ Public Class frmAccountEntryReceiptsAddNew
                     my_command.Connection = con
                     Dim receiptTrans As MySqlTransaction = con.BeginTransaction()
                     my_command.Transaction = receiptTrans
+                    ' Read again under a lock, so a receipt saved from another form since this one
+                    ' opened does not share its number.
+                    my_command.CommandText = "Select max(Receiptno) from Receipt for update"
+                    mReceiptNo = NumCheck(my_command.ExecuteScalar()) + 1
+                    txtReceiptNo.Text = Str(mReceiptNo)
                     Dim ReceiptGUID As String
                     Dim ParentsName As String
                     ReceiptGUID = Guid.NewGuid.ToString
@@ -535,6 +540,9 @@ Public Class frmAccountEntryReceiptsAddNew
                     my_command.Connection = con
                     Dim refundTrans As MySqlTransaction = con.BeginTransaction()
                     my_command.Transaction = refundTrans
+                    my_command.CommandText = "Select max(Refundno) from Refunds for update"
+                    mRefundNo = NumCheck(my_command.ExecuteScalar()) + 1
+                    txtRefundNo.Text = Str(mRefundNo)
                     Dim RefundsGuid As String
                     RefundsGuid = Guid.NewGuid.ToString
                     'save Refund Header

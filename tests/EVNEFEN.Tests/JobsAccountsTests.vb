@@ -121,6 +121,28 @@ Public Class JobsAccountsTests
         End Using
     End Sub
 
+    ' Two people open a new receipt for the Smiths at once and both save one: the second is
+    ' numbered after the first.
+    <Fact>
+    Public Sub J21_TwoReceiptsOpenedAtOnceAndBothSavedGetTheirOwnNumbers()
+        NewCentre("j21b")
+        Using modal = CloseAndKeep(),
+              first As New frmAccountEntryReceiptsAddNew(Guid.Parse(ChildGuid), Week, Guid.Parse(FamilyGuid)),
+              second As New frmAccountEntryReceiptsAddNew(Guid.Parse(ChildGuid), Week, Guid.Parse(FamilyGuid))
+            first.Show()
+            second.Show()
+            For Each receipt In {first, second}
+                receipt.cmbDate.SelectedIndex = 2
+                receipt.cmbPaymentType.SelectedValue = CashGuid
+                Edit(receipt.grdReceipts, 0, "AmountPaid", 40D)
+                receipt.btnSave.PerformClick()
+            Next
+        End Using
+        Assert.Empty(Messages)
+        Dim numbers = Rows($"Select ReceiptNo From Receipt Where FamilyGuid = '{FamilyGuid}' Order By ReceiptNo").Select(Function(r) CLng(r("ReceiptNo")))
+        Assert.Equal({1L, 2L}, numbers)
+    End Sub
+
     ' Pumps the window messages until the condition holds (the form awaits work of its own).
     Private Sub WaitFor(condition As Func(Of Boolean))
         Dim until = Date.Now.AddSeconds(60)
