@@ -358,15 +358,15 @@ Public Class frmAccountEntryWeek
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
 
         If CheckData() Then
-            SaveToDb()
-            Me.Close()
+            If SaveToDb() Then Me.Close()
         End If
 
     End Sub
 
-    Private Sub SaveToDb()
+    Private Function SaveToDb() As Boolean
         ' SaveToDb opens no transaction of its own. An exception at any step is shown to the user,
-        ' and writes already made by earlier steps remain.
+        ' and writes already made by earlier steps remain. It then returns False, so the form
+        ' stays open with the edits.
         Try
             Dim da = gblDBConnector.GetDataAdapter
             Dim cn As IDbConnection
@@ -494,12 +494,13 @@ Public Class frmAccountEntryWeek
             Dim funding As New AccountFeeGenerator
             funding.DeleteDublicatedAccountSummary(Me.mChildGUID.ToString, FamilyGUID.ToString)
             funding.SummariseAccount(mChildGUID.ToString, FamilyGUID.ToString, strYearWeek)
-
+            Return True
         Catch ex As Exception
             Me.ShowErrorMessage(ex, "Unsuccessful")
+            Return False
         End Try
 
-    End Sub
+    End Function
 
     Private Function CheckData() As Boolean
         Dim OkToSave As Boolean = False
@@ -705,8 +706,7 @@ Public Class frmAccountEntryWeek
                             If Not (dr("EmptyAdded") AndAlso IsDBNull(dr("EntryGuid"))) Then
                                 dr("FeeGenerated") = False
                                 If CheckData() Then
-                                    SaveToDb()
-                                    Me.Close()
+                                    If SaveToDb() Then Me.Close()
                                 End If
                             End If
                         End If

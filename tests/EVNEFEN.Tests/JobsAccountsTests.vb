@@ -143,6 +143,24 @@ Public Class JobsAccountsTests
         Assert.Equal({1L, 2L}, numbers)
     End Sub
 
+    ' Bella's Tuesday is removed from another computer while her week is open here (under the
+    ' main window, which owns the error message), and a Wednesday is added here: OK says the save
+    ' failed and the week stays open with the Wednesday.
+    <Fact>
+    Public Sub J21_AWeekWhoseSaveFailsStaysOpenWithItsEdits()
+        NewCentre("j21c")
+        BookTuesday()
+        Using main As New frmMDIParent(), modal = CloseAndKeep(), entry As New frmAccountEntryWeek(Guid.Parse(ChildGuid), Week, TypeOfCare.LongDayCare)
+            entry.Show()
+            Execute(gblConnectionString, $"DELETE FROM AccountTransactions Where ChildGuid = '{ChildGuid}'")
+            Edit(entry.grdTransactions, 2, "EntryGuid", SessionGuid)
+            entry.btnOk.PerformClick()
+            Assert.Single(Messages, Function(m) m.StartsWith("Unsuccessful"))
+            Assert.True(entry.Visible)
+            Assert.Equal("Koalas - Full day", entry.grdTransactions.GetRow(2).Cells("EntryGuid").Text)
+        End Using
+    End Sub
+
     ' Pumps the window messages until the condition holds (the form awaits work of its own).
     Private Sub WaitFor(condition As Func(Of Boolean))
         Dim until = Date.Now.AddSeconds(60)
