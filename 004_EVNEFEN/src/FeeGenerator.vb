@@ -663,17 +663,17 @@ Public Class FeeGenerator
             End If
             Select Case clsCentreDetails.CentreType
                 Case TypeOfCentre.LongDayCare
-                    UpdateTransaction(Mrow, TypeOfCare.LongDayCare, clsCentreDetails.ServiceCCBApprovalDateLDC)
+                    UpdateTransaction(Mrow, TypeOfCare.LongDayCare, clsCentreDetails.ServiceCCBApprovalIDLDC)
                 Case TypeOfCentre.Occasional
-                    UpdateTransaction(Mrow, TypeOfCare.OccasionalCare, clsCentreDetails.ServiceCCBApprovalDateLDC)
+                    UpdateTransaction(Mrow, TypeOfCare.OccasionalCare, clsCentreDetails.ServiceCCBApprovalIDLDC)
                 Case TypeOfCentre.FamilyDayCare
-                    UpdateTransaction(Mrow, TypeOfCare.FamilyDayCare, clsCentreDetails.ServiceCCBApprovalDateLDC)
+                    UpdateTransaction(Mrow, TypeOfCare.FamilyDayCare, clsCentreDetails.ServiceCCBApprovalIDLDC)
                 ' BSC centres are processed once for each of their three types of care, each with
                 ' its own approval value.
                 Case TypeOfCentre.OSHC     'Combined BSC & ASC & VAC
-                    UpdateTransaction(Mrow, TypeOfCare.BeforeSchoolCare, clsCentreDetails.ServiceCCBApprovalDateBSC)
-                    UpdateTransaction(Mrow, TypeOfCare.AfterSchoolCare, clsCentreDetails.ServiceCCBApprovalDateASC)
-                    UpdateTransaction(Mrow, TypeOfCare.VacationalCare, clsCentreDetails.ServiceCCBApprovalDateVAC)
+                    UpdateTransaction(Mrow, TypeOfCare.BeforeSchoolCare, clsCentreDetails.ServiceCCBApprovalIDBSC)
+                    UpdateTransaction(Mrow, TypeOfCare.AfterSchoolCare, clsCentreDetails.ServiceCCBApprovalIDASC)
+                    UpdateTransaction(Mrow, TypeOfCare.VacationalCare, clsCentreDetails.ServiceCCBApprovalIDVAC)
             End Select
             ' The summary is written after each child, so children already processed stay saved if
             ' a later child fails.
