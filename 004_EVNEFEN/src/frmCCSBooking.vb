@@ -591,6 +591,7 @@ Public Class frmCCSBooking
             If row.RowState <> DataRowState.Deleted Then
                 If mBookingManager.CanBookingBeDeleted(row) = BookingCanNotBeDeletedReason.None Then
                     row.Delete()
+                    mBookingsDirty = True
                 Else
                     canDeleteAll = False
                 End If
@@ -1531,14 +1532,14 @@ Public Class frmCCSBooking
     ''' <summary>
     ''' Saves in order: bookings, then template, then notes. The first exception stops the rest, and
     ''' earlier saves stay. A SaveBookings validation failure shows its own message without
-    ''' throwing, so this continues.
+    ''' throwing, so this continues, and then returns False, as the week grid still has errors.
     ''' </summary>
     Private Function SaveAllChanges() As Boolean
         Try
             SaveBookings()
             SaveTemplate()
             SaveChildrenNotes()
-            Return True
+            Return Not dsBookings.Tables(WEEK_DISPLAY_TABLE_NAME).HasErrors
         Catch ex As Exception
             ShowErrorMessage(Me, ex, "Unsuccessful")
             Return False

@@ -142,6 +142,53 @@ Public Class JobsBookingsTests
         Assert.Equal({6D, 8D}, Rows($"Select SessionHours From AccountTransactions Where ChildGuid = '{ChildGuid}' And EntryType = 2 Order By SessionHours").Select(Function(r) CDec(r(0))))
     End Sub
 
+    ' A third party amount typed on Monday's booking with no third party picked, then the form
+    ' closed and the save answered Yes: the save says what is wrong and the form stays open.
+    <Fact>
+    Public Sub J15_ClosingWithABookingInErrorAndSavingKeepsTheFormOpen()
+        NewCentre("j15error")
+        BookMondayAndWednesday()
+        gblChildGuid = Guid.Parse(ChildGuid)
+        Dim answer = "Yes"
+        Using modal As New ModalHandler(Sub(f)
+                                            Messages.Add(f.Text & ": " & MessageText(f))
+                                            If answer = "Yes" Then AnswerYes(f) Else f.Close()
+                                        End Sub),
+              form As New frmCCSBooking()
+            form.Show()
+            form.grdSummary.MoveToRowIndex(IndexOf(form.grdSummary, "YearWeek", Week))
+            Edit(form.grdBooking, 0, "ThirdPartyAmount", 20D)
+            form.Close()
+            Assert.True(form.Visible)
+            ' Closed again, not saving.
+            answer = "No"
+            form.Close()
+        End Using
+        Assert.Equal({"Confirmation: Do you wish to save the changes?", "Validation: There are errors in the transaction grid, please check it.", "Confirmation: Do you wish to save the changes?"}, Messages)
+    End Sub
+
+    ' Delete All in the week grid, then the form closed and the save answered Yes: the week's
+    ' bookings are gone.
+    <Fact>
+    Public Sub J15_BookingsDeletedWithDeleteAllAreSavedWhenTheFormIsClosed()
+        NewCentre("j15deleteall")
+        BookMondayAndWednesday()
+        gblChildGuid = Guid.Parse(ChildGuid)
+        Using modal As New ModalHandler(Sub(f)
+                                            Messages.Add(f.Text & ": " & MessageText(f))
+                                            AnswerYes(f)
+                                        End Sub),
+              form As New frmCCSBooking()
+            form.Show()
+            form.grdSummary.MoveToRowIndex(IndexOf(form.grdSummary, "YearWeek", Week))
+            Assert.Equal(2, form.grdBooking.RowCount)
+            form.btnBookingDeleteAll.PerformClick()
+            form.Close()
+        End Using
+        Assert.Equal({"Confirmation: Do you wish to save the changes?"}, Messages)
+        Assert.Empty(Rows($"Select * From AccountTransactions Where ChildGuid = '{ChildGuid}' And EntryType = 2"))
+    End Sub
+
     ' Monday and Wednesday booked through the program's template booking (BookingManager).
     Private Sub BookMondayAndWednesday()
         Execute(gblConnectionString, $"INSERT INTO BookingsTemplate (BookingsTemplateGuid, ChildGuid, DayOfWeekNo, SessionGuid, SessionTimeIn, SessionTimeOut, KFundingScheme) VALUES
