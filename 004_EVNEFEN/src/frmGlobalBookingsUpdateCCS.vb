@@ -224,8 +224,10 @@ Public Class frmGlobalBookingsUpdateCCS
 
     Private Sub grdChildren_Click(sender As Object, e As EventArgs) Handles grdChildren.Click
         Dim grdRow As Janus.Windows.GridEX.GridEXRow = grdChildren.GetRow
-        ' Shows only the clicked child's template sessions in grdDays. This depends on bs1 having
-        ' been created by LoadGrid.
+        ' Shows only the clicked child's template sessions in grdDays. The grid is bound only after
+        ' LoadGrid has created bs1, so a click with no current row, as after its early exit, does
+        ' nothing.
+        If grdRow Is Nothing Then Exit Sub
         bs1.Filter = "ChildGuid = '" & grdRow.Cells("ChildGuid").Value & "'"
         grdDays.DataSource = bs1
     End Sub

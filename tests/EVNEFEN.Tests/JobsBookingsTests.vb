@@ -323,6 +323,22 @@ Public Class JobsBookingsTests
         End Using
     End Sub
 
+    ' A template day left blank stops the load of the global bookings update with its message; a
+    ' click on the children grid then shows nothing.
+    <Fact>
+    Public Sub J17_AClickOnTheChildrenAfterABlankTemplateDayStoppedTheLoadDoesNothing()
+        NewCentre("j17blank")
+        Execute(gblConnectionString, $"INSERT INTO BookingsTemplate (BookingsTemplateGuid, ChildGuid, DayOfWeekNo, SessionGuid, KFundingScheme) VALUES ('{Guid.NewGuid()}', '{ChildGuid}', 0, '{SessionGuid}', 0)")
+        Using modal = CloseAndKeep(), form As New frmGlobalBookingsUpdateCCS()
+            form.Show()
+            WaitFor(Function() form.pnMain.Enabled)
+            form.GetType().GetMethod("grdChildren_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form.grdChildren, EventArgs.Empty})
+            Assert.Null(form.grdDays.DataSource)
+            form.Close()
+        End Using
+        Assert.Contains("Please check the Bookings Template for", Assert.Single(Messages))
+    End Sub
+
     ' The absences print of Bella's charged Monday shows the enrolment the booking was made under.
     <Fact>
     Public Sub J17_TheMarkAbsencesPrintShowsEachBookingsEnrolment()
