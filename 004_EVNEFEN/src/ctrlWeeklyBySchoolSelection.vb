@@ -559,7 +559,7 @@ Public Class ctrlWeeklyBySchoolSelection
         ' child's entries in date order within the child.
         strStatement = " Select DISTINCT Children.ChildrenGuid as ChildGuid, Children.Surname, Children.FirstName, " _
              & " AccountTransactions.EntryType, AccountTransactions.YearWeek, AccountTransactions.TransDate, " _
-             & " AccountTransactions.TypeOfCare, AccountTransactions.Absent, " _
+             & " AccountTransactions.TypeOfCare, AccountTransactions.Absent, AccountTransactions.EntryGuid, " _
              & " Classifications.TypeID, Classifications.Name as NameOfSchool, " _
              & " Classifications.ClassificationsGUID as SchoolGuid " _
              & " FROM((AccountTransactions INNER JOIN Children ON AccountTransactions.ChildGuid = Children.ChildrenGuid) INNER JOIN Sessions On AccountTransactions.EntryGuid = Sessions.SessionsGuid) INNER JOIN Classifications On Children.SchoolGuid = Classifications.ClassificationsGuid " _
@@ -683,9 +683,14 @@ Public Class ctrlWeeklyBySchoolSelection
       End If
 
             'All drEntry are childguid sessions for this week
-            dtWeeklyChildRow("TypeOfCare") = drEntry("TypeOfCare")
-            ' Here TypeOfCare is taken as stored, and absent entries also print "True", since the
+            ' A null TypeOfCare (older data) is looked up from the session's classification through
+            ' EntryGuid, as in CreateReportDataAccount. Absent entries also print "True", since the
             ' Absent column is not read.
+            If IsDBNull(drEntry("TypeOfCare")) Then
+                dtWeeklyChildRow("TypeOfCare") = ParamSql.Value("Select TypeOfCare From Classifications inner join Sessions on Classifications.ClassificationsGuid = Sessions.ClassGuid Where Sessions.SessionsGuid = @EntryGuid", "@EntryGuid", drEntry("EntryGuid"))
+            Else
+                dtWeeklyChildRow("TypeOfCare") = drEntry("TypeOfCare")
+            End If
             Select Case TransDate.DayOfWeek
         Case DayOfWeek.Monday
 

@@ -513,6 +513,32 @@ Public Class JobsReportsTests
         Assert.All(rolls, Sub(roll) Assert.DoesNotContain("Mia", roll))
     End Sub
 
+    ' The weekly check list by school of Mia and Leo at Gum Primary: Leo's bookings, of older data
+    ' with no care type stored, are ticked on his days by the care type of their session's class.
+    <Fact>
+    Public Sub J38_TheWeeklyCheckListBySchoolTicksTheDaysOfBookingsWithNoCareTypeStored()
+        NewCentre("checklist")
+        AddLeo()
+        Execute(gblConnectionString, $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Name, Visible) VALUES (UUID(), {CInt(TypeOfClassification.SchoolsType)}, 'Gum Primary', 1)",
+                $"UPDATE Children SET SchoolGuid = (Select ClassificationsGuid From Classifications Where Name = 'Gum Primary')")
+        Dim checkList As DataTable = Nothing
+        Using modal = CloseBoxes(), form As New frmRollReportSelection(False, "", "")
+            form.Show()
+            form.lbClassificationType.SelectedItem = "Roll - Weekly by School"
+            Dim selection = form.Panel1.Controls.OfType(Of ctrlWeeklyBySchoolSelection)().Single()
+            selection.txtWeekNo.Text = Week
+            selection.lbClasses.SetSelected(0, True)
+            selection.chkCheckListOnly.Checked = True
+            selection.txtWeekNo2.Text = Week
+            form.btnPrint.PerformClick()
+            checkList = CType(selection.GetType().GetField("dtReportDataTable", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(selection), DataTable)
+        End Using
+        Assert.Empty(Messages)
+        Dim days = Function(r As DataRow) String.Join(" ", {"Monday", "Tuesday", "Wednesday", "Thursday", "Friday"}.Select(Function(d) $"{r(d & "AM")}/{r(d & "PM")}"))
+        Assert.Equal({"Leo False/False True/True False/False True/True False/False", "Mia True/True False/False True/True False/False False/False"},
+                     checkList.Rows.Cast(Of DataRow).Where(Function(r) $"{r("FirstName")}" <> "").Select(Function(r) $"{r("FirstName")} {days(r)}"))
+    End Sub
+
     <Fact>
     Public Sub J42_AttendanceByDayAndHourCountsTheChildrenInEachHalfHour()
         NewCentre("j42")
