@@ -1,8 +1,10 @@
 using System;
 using System.Collections.Generic;
+using System.IO;
 using System.Linq;
 using System.Net;
 using System.Net.Http;
+using System.Net.Sockets;
 using System.Text;
 using System.Threading;
 using System.Threading.Tasks;
@@ -63,6 +65,68 @@ namespace Libraries.Tests
                 new HttpClient(new ServicesHttpHandler(HttpStatusCode.BadRequest)));
 
             await Assert.ThrowsAsync<HttpRequestException>(() => service.SendAsync(NewMessage(new byte[1])));
+        }
+
+        [Fact]
+        public async Task SmtpServiceSendsTheReplyToAddress()
+        {
+            var listener = new TcpListener(IPAddress.Loopback, 0);
+            listener.Start();
+            try
+            {
+                var received = new TaskCompletionSource<string>();
+                _ = Task.Run(() => ReceiveOneMail(listener, received));
+                var service = new GenericSmtpMailService(new SmtpSettings { Host = "127.0.0.1", Port = ((IPEndPoint)listener.LocalEndpoint).Port });
+                var message = NewMessage(Encoding.ASCII.GetBytes("%PDF-1.4"));
+                message.ReplyTo = EmailAddress.FromEmail("office@example.com", "Office");
+
+                await service.SendAsync(message);
+
+                var headers = (await received.Task).Split(new[] { "\r\n" }, StringSplitOptions.None).TakeWhile(l => l.Length > 0);
+                Assert.Contains(headers, h => h.StartsWith("Reply-To:", StringComparison.OrdinalIgnoreCase) && h.Contains("office@example.com"));
+            }
+            finally
+            {
+                listener.Stop();
+            }
+        }
+
+        /// <summary>
+        /// One SMTP session on the listener that accepts every command and gives the message's data.
+        /// </summary>
+        private static void ReceiveOneMail(TcpListener listener, TaskCompletionSource<string> received)
+        {
+            using (var client = listener.AcceptTcpClient())
+            using (var stream = client.GetStream())
+            using (var reader = new StreamReader(stream, Encoding.ASCII))
+            using (var writer = new StreamWriter(stream, Encoding.ASCII) { NewLine = "\r\n", AutoFlush = true })
+            {
+                writer.WriteLine("220 test");
+                string line;
+                while ((line = reader.ReadLine()) != null)
+                {
+                    if (line.StartsWith("DATA", StringComparison.OrdinalIgnoreCase))
+                    {
+                        writer.WriteLine("354 go ahead");
+                        var data = new StringBuilder();
+                        while ((line = reader.ReadLine()) != null && line != ".")
+                        {
+                            data.Append(line).Append("\r\n");
+                        }
+                        writer.WriteLine("250 kept");
+                        received.TrySetResult(data.ToString());
+                    }
+                    else if (line.StartsWith("QUIT", StringComparison.OrdinalIgnoreCase))
+                    {
+                        writer.WriteLine("221 bye");
+                        break;
+                    }
+                    else
+                    {
+                        writer.WriteLine("250 ok");
+                    }
+                }
+            }
         }
     }
 

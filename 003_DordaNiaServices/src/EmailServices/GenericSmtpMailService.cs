@@ -101,6 +101,12 @@ namespace DordaNia.Services.EmailServices
                 mailMessage.Bcc.Add(new MailAddress(emailAddress.Email.Trim(), emailAddress.Name));
             }
 
+            // Reply-to is added only when it has a non-blank address, as the SendGrid service does.
+            if (!string.IsNullOrWhiteSpace(message.ReplyTo?.Email))
+            {
+                mailMessage.ReplyToList.Add(new MailAddress(message.ReplyTo.Email.Trim(), message.ReplyTo.Name));
+            }
+
             // Attachments are not null-checked here, unlike the recipient lists.
             foreach (var attachment in message.Attachments)
             {
