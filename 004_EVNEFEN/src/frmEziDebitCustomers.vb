@@ -288,7 +288,7 @@ Public Class frmEziDebitCustomers
         If Not Me.IsFormValid Then Exit Sub
         Try
             BeginLongTask()
-            Await Task.Run(AddressOf UpdateCustomerDetails)
+            Await UpdateCustomerDetails()
         Catch ex As Exception
             ShowErrorMessage(ex, "Unsuccessful")
             UpdateErrorMessage(ex.Message)
@@ -298,7 +298,8 @@ Public Class frmEziDebitCustomers
     End Sub
 
     ''' <summary>
-    ''' Runs on a pool thread through Task.Run, so label and grid changes go through Invoke (under Mono no WPF dispatcher runs).
+    ''' Runs on the UI thread, as the sync does: it reads the selection, the payment choice and its
+    ''' fields, and its awaits resume there.
     ''' </summary>
     Private Async Function UpdateCustomerDetails() As Task
         ' GetSelectedRow returns Nothing when no row is selected. The upload and sync buttons are
