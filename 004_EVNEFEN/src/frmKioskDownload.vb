@@ -49,7 +49,7 @@ Public Class frmKioskDownload
             Me.BackColor = Color.OrangeRed
         End If
 
-        txtYearWeek.Text = clsCentreDetails.CentreYearWeek
+        txtYearWeek.Text = If(autoSync, autoSyncYearWeek, clsCentreDetails.CentreYearWeek)
         Me.RunOnLoaded(AddressOf Init)
     End Sub
 
@@ -529,6 +529,9 @@ Public Class frmKioskDownload
         ' Here we know is able to communicate with the server
         '
         Me.LoadDataTables()
+
+        ' Opened by ShowAndStartDownload, the download of the given week starts at once.
+        If autoSync Then Me.Invoke(New MethodInvoker(AddressOf btnStart.PerformClick))
     End Function
 
     Private Async Sub btnStart_Click(sender As Object, e As EventArgs) Handles btnStart.Click
@@ -557,6 +560,8 @@ Public Class frmKioskDownload
             gblDBConnector.ExecuteNonQuery("Update CentreDetails Set KioskLastDownLoaded = " & SqlDateTime(DateTime.Now))
 
             If autoSync Then
+                ' The download is over, so closing is not refused as work still running.
+                Me.btnCancel.Visible = False
                 Me.Close()
             End If
         Catch ex As AggregateException

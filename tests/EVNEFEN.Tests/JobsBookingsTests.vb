@@ -577,5 +577,47 @@ Public Class JobsBookingsTests
         Assert.Equal(signedIn, CDate(signedRow("SignedTimeIn")))
         Assert.Equal("Jo Smith", CStr(signedRow("SignInIdentifyName")))
     End Sub
+
+    ' Download on the kiosk's booking list, for a week the centre has moved past: the download of
+    ' that week starts by itself, brings Bella's sign-in back and closes.
+    <Fact>
+    Public Sub J20_TheDownloadStartedForAWeekBringsThatWeeksSignInsBack()
+        NewCentre("j20w")
+        StandInServers.TestCall($"/stub/vendor/centre/{clsCentreDetails.CentreGUID}", "{""KMKioskKey"": ""wattle-kiosk-key""}")
+        BookMondayAndWednesday()
+        Dim mondayId = CStr(Rows($"Select AccountTransactionsGuid From AccountTransactions Where ChildGuid = '{ChildGuid}' And TransDate = '{Monday:yyyy-MM-dd}'").Single()(0))
+        Dim signedIn = Monday.AddHours(8.5)
+        Using modal = CloseAndKeep()
+            Using form As New frmKioskSingleUpdate()
+                form.Show()
+                form.txtYearWeek.Text = Week
+                form.btnUpload.PerformClick()
+                WaitFor(Function() form.btnUpload.Enabled, Function() String.Join("|", Messages))
+                form.Close()
+            End Using
+            Dim kiosk = frmKioskUpload.NewKioskClient()
+            Dim signing = Task.Run(Async Function()
+                                       Await kiosk.UpdateBookingDetails(Await kiosk.KioskAuthenticate(), mondayId, New Newtonsoft.Json.Linq.JObject From {
+                                           {"attendanceStatus", "signedIn"}, {"signInDateTime", signedIn}})
+                                   End Function)
+            WaitFor(Function() signing.IsCompleted)
+            Assert.Equal(TaskStatus.RanToCompletion, signing.Status)
+            Execute(gblConnectionString, "UPDATE CentreDetails SET YearWeek = '2612'")
+            Assert.True(clsCentreDetails.RefreshCentreDetails())
+
+            frmKioskDownload.ShowAndStartDownload(Week)
+            Dim download = Application.OpenForms.OfType(Of frmKioskDownload).Single()
+            Try
+                WaitFor(Function() download.IsDisposed, Function() String.Join("|", Messages))
+            Finally
+                download.Dispose()
+                For Each report In Application.OpenForms.OfType(Of frmKioskDownloadReport).ToArray()
+                    report.Close()
+                Next
+            End Try
+        End Using
+        Assert.Contains(Messages, Function(m) m.Contains("Booking downloaded successfully."))
+        Assert.Equal(signedIn, CDate(gblDBConnector.GetSQLValue($"Select SignedTimeIn From AccountTransactions Where AccountTransactionsGuid = '{mondayId}'")))
+    End Sub
 End Class
 
