@@ -220,7 +220,7 @@ Public Class frmThirdPartyStatements
         Rpt = New crtThirdPartyStatements()
         Rpt.SetDataSource(thirdPartyStatements)
         ' The message goes in as a single-quoted formula literal.
-        Rpt.DataDefinition.FormulaFields("StatementMessage").Text = "'" & txtStatementMessage.Text & "'"
+        Rpt.DataDefinition.FormulaFields("StatementMessage").Text = "'" & txtStatementMessage.Text.Replace("'", "''") & "'"
 
         Dim gotError = False
 

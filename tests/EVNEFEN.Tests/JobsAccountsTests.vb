@@ -338,6 +338,26 @@ Public Class JobsAccountsTests
         Assert.Empty(Messages)
     End Sub
 
+    ' A statement message with an apostrophe goes to the third party's statement as one string
+    ' literal of the report's formula.
+    <Fact>
+    Public Sub J23_AThirdPartyStatementMessageWithAnApostropheIsOneLiteral()
+        NewCentre("j23m")
+        Dim council = Guid.NewGuid().ToString()
+        Execute(gblConnectionString, $"INSERT INTO ThirdParties (ThirdPartiesGuid, Organisation, Surname, FirstName) VALUES ('{council}', 'Shire Council', 'Grant', 'Kim')",
+                $"INSERT INTO AccountTransactions (AccountTransactionsGuid, ChildGuid, FamilyGuid, YearWeek, TransDate, EntryType, EntryGuid, Amount, ThirdPartyGuid, ThirdPartyAmount, SessionName, FeeGenerated) VALUES
+                    ('{Guid.NewGuid()}', '{ChildGuid}', '{FamilyGuid}', '{Week}', '2026-03-17', 2, '{SessionGuid}', 100, '{council}', 50, 'Full day', 1)")
+        Using modal = CloseAndKeep(), form As New frmThirdPartyStatements()
+            form.Show()
+            form.txtStatementMessage.Text = "It's due by Friday"
+            form.butSelect.PerformClick()
+            form.butPDFs.PerformClick()
+            Dim report = CType(GetType(frmThirdPartyStatements).GetField("Rpt", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), crtThirdPartyStatements)
+            Assert.Equal("'It''s due by Friday'", report.DataDefinition.FormulaFields("StatementMessage").Text)
+        End Using
+        Assert.Empty(Messages)
+    End Sub
+
     ' Pumps the window messages until the condition holds, closing the message boxes on the way;
     ' the progress dialog is left to finish its work.
     Private Sub WaitWhileWorking(condition As Func(Of Boolean))
