@@ -219,9 +219,10 @@ Public Class frmWaitingListReport
         Else
             dteFinishDate = Today()
         End If
-        ' DateDiff counts month boundaries crossed, not whole months: born 31 Jan, measured 1 Feb
-        ' gives 1. 40 months prints "3Y 4M".
+        ' Whole months: the month boundaries DateDiff counts, less one while the finish date's day
+        ' is before the birth day, so born 31 Jan, measured 1 Feb gives 0. 40 months prints "3Y 4M".
         Age = DateDiff(DateInterval.Month, ChildDOB, dteFinishDate)
+        If dteFinishDate.Day < ChildDOB.Day Then Age = Age - 1
         Dim y As Integer = Math.Floor(Age / 12)
         Dim mm As Integer = Age Mod 12
         Return y & "Y " & mm & "M"

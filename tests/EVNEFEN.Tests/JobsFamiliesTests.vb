@@ -273,6 +273,30 @@ Public Class JobsFamiliesTests
         Assert.Equal("Lee|Lily|F|1|1", Scalar("Select concat_ws('|', f.GuardiansSurname, c.FirstName, c.Gender, c.FamilyID = f.ID, b.DayOfWeekNo) From Families f Join Children c On c.FamilyGuid = f.FamilyGuid Join BookingsTemplate b On b.ChildGuid = c.ChildrenGuid"))
     End Sub
 
+    ' A child on the waiting list born 20 May 2022 is 3Y 9M on 9 March 2026, the date the report's
+    ' ages are taken at: her tenth month is not yet complete.
+    <Fact>
+    Public Sub J11_TheWaitingListReportGivesEachChildsAgeInCompletedMonths()
+        NewCentre("j11age")
+        AddFamily(FamilyGuid, "Lee", "Tom")
+        Execute(gblConnectionString,
+                $"INSERT INTO Children (ChildrenGuid, FamilyGuid, FirstName, Surname, DOB, Visible) VALUES ('{ChildGuid}', '{FamilyGuid}', 'Lily', 'Lee', '2022-05-20', 1)",
+                $"INSERT INTO WaitingListDays (WaitingListDaysGuid, ChildGuid, SessionGuid, DayNumber, ExistingChild) VALUES (UUID(), '{ChildGuid}', '{SessionGuid}', 1, 1)")
+        Dim report As List(Of String) = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmReportsViewer Then report = Shown(f)
+                                            f.Close()
+                                        End Sub),
+              form As New frmWaitingListReport()
+            form.Show()
+            form.lbClasses.SelectedIndex = 0
+            form.chkPrintAgeAsAt.Checked = True
+            form.dtpAsAt.Value = #3/9/2026#
+            form.btnPrint.PerformClick()
+        End Using
+        Assert.Contains("CurrentAge=3Y 9M", Assert.Single(report))
+    End Sub
+
     ' A pending child left as Not stated (the screen's default) is not stored as female.
     <Fact>
     Public Sub J11_APendingChildLeftAsGenderNotStatedIsNotStoredAsFemale()
