@@ -197,13 +197,14 @@ Public Class frmChildrenAndGuardian
     End Sub
 
     ''' <summary>
-    ''' DateDiff counts calendar month boundaries and ignores the day of the month, e.g. 62 months
-    ''' gives "5 Y 2 M".
+    ''' Counts completed months: the calendar month boundaries DateDiff counts, less one while the
+    ''' report date's day is before the birth day, e.g. 62 months gives "5 Y 2 M".
     ''' </summary>
     Private Function CalcAge(inDOBofChild As Date, inReportDate As Date) As String
 
         If IsDate(inDOBofChild) = True And IsDate(inReportDate) = True Then
             Dim Months As Integer = DateDiff(DateInterval.Month, inDOBofChild, inReportDate)
+            If inReportDate.Day < inDOBofChild.Day Then Months = Months - 1
 
             Dim years As Integer = Math.Floor(Months / 12)
             Months = Months Mod 12

@@ -357,6 +357,28 @@ Public Class JobsReportsTests
         Assert.DoesNotContain("Leo", text)
     End Sub
 
+    ' The child and guardian list of week 2610 gives Mia's age at Monday 9 March in completed
+    ' months: born 20 May 2022, she is 3 Y 9 M.
+    <Fact>
+    Public Sub J40_TheChildAndGuardianListGivesEachChildsAgeInCompletedMonths()
+        NewCentre("guardian")
+        Execute(gblConnectionString, $"UPDATE Children SET DOB = '2022-05-20' WHERE ChildrenGuid = '{ChildGuid}'")
+        Dim text As String = Nothing
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f Is frmReportsViewer Then text = Exported(CType(CType(f, frmReportsViewer).CrystalReportViewer1.ReportSource, ReportDocument)) Else Messages.Add(MessageText(f))
+                                            f.Close()
+                                        End Sub),
+              form As New frmChildrenAndGuardian()
+            form.Show()
+            form.txtWeekNo.Text = Week
+            form.lstClasses.SetSelected(0, True)
+            form.btnPrint.PerformClick()
+        End Using
+        Assert.Empty(Messages)
+        Assert.Contains("Cooper Mia", text)
+        Assert.Contains("3 Y 9 M", text)
+    End Sub
+
     ' Mia, booked twice in the Koalas that week, is listed once as indigenous; Leo is not
     ' indigenous, and nobody is booked the next week.
     <Fact>
