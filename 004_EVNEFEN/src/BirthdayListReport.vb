@@ -792,6 +792,7 @@ Public Class BirthdayListReport
                 End If
 
                 TotalMonths = DateDiff(DateInterval.Month, DateDOB, EndDate)
+                If EndDate.Day < DateDOB.Day Then TotalMonths = TotalMonths - 1
                 Dim tmpTotalMonths As Integer
                 tmpTotalMonths = TotalMonths
                 Dim Years As Integer
