@@ -661,9 +661,11 @@ Public Class BirthdayListReport
                     Dim dob As Date = DateCheck(dr("DOB"))
                     Dim WeekStartDate As Date = GetMondayDateFromYW(SelectedWeekNo)
                     Dim Months As Integer
-                    ' DateDiff counts month boundaries crossed, not whole months. A DOB on the
-                    ' last day of one month and a week starting the next day counts as 1 month.
+                    ' Whole months: the month boundaries crossed, less one while the week starts
+                    ' before the birth day. A DOB on the last day of one month and a week starting
+                    ' the next day counts as 0 months.
                     Months = DateDiff(DateInterval.Month, dob, WeekStartDate)
+                    If WeekStartDate.Day < dob.Day Then Months = Months - 1
                     Dim str As String
                     str = ""
                     Dim dra() As DataRow = AgeGroupDataTable.Select("intNumberOfMonths >= " & Months, "intNumberOfMonths")
