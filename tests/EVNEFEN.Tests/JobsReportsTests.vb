@@ -544,7 +544,11 @@ Public Class JobsReportsTests
         Execute(gblConnectionString, $"INSERT INTO Classifications (ClassificationsGuid, TypeID, Name, Visible) VALUES (UUID(), {CInt(TypeOfClassification.SchoolsType)}, 'Gum Primary', 1)",
                 $"UPDATE Children SET SchoolGuid = (Select ClassificationsGuid From Classifications Where Name = 'Gum Primary')")
         Dim checkList As DataTable = Nothing
-        Using modal = CloseBoxes(), form As New frmRollReportSelection(False, "", "")
+        Using modal As New ModalHandler(Sub(f)
+                                            If TypeOf f IsNot frmReportsViewer Then Messages.Add(MessageText(f))
+                                            f.Close()
+                                        End Sub),
+              form As New frmRollReportSelection(False, "", "")
             form.Show()
             form.lbClassificationType.SelectedItem = "Roll - Weekly by School"
             Dim selection = form.Panel1.Controls.OfType(Of ctrlWeeklyBySchoolSelection)().Single()
